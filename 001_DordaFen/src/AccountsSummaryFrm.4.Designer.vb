@@ -1,0 +1,67 @@
+Imports Microsoft.Reporting.WinForms
+Partial Class AccountsSummaryFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CloseBtn As Button
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents Panel11 As Panel
+    Friend WithEvents Panel13 As Panel
+    Friend WithEvents Button12 As Button
+    Friend WithEvents MoreTemplate As LinkLabel
+    Friend WithEvents Button5 As Button
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents FlowLayoutPanel1 As FlowLayoutPanel
+    Friend WithEvents DataGridViewTextBoxColumn12 As DataGridViewTextBoxColumn
+    Friend WithEvents LedLedgerType As DataGridViewTextBoxColumn
+    Friend WithEvents LedStatementBalance As DataGridViewTextBoxColumn
+    Friend WithEvents LedgerUnder As DataGridViewTextBoxColumn
+    Friend WithEvents TotalDebit As DataGridViewTextBoxColumn
+    Friend WithEvents TotalCredit As DataGridViewTextBoxColumn
+    Friend WithEvents logopnl As PictureBox
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents ReDesignTemplateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ImportNewTemplatesFromStoreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ImportTemplatesFromFileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CopyTemplateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteTemplateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RefreshTemplateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReportViewer1 As ReportViewer
+    Friend WithEvents CompanyTBLBindingSource As BindingSource
+    Friend WithEvents CompanyTBLDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn34 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn36 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn37 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn38 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewImageColumn1 As DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn39 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn40 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn41 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn42 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn43 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn45 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn46 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn48 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn49 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn50 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn51 As DataGridViewTextBoxColumn
+    Friend WithEvents CompanyTBLTableAdapter As DordaFenDBDataSetTableAdapters.CompanyTBLTableAdapter
+    Friend WithEvents ReportTittleBindingSource As BindingSource
+    Friend WithEvents ReportTittleTableAdapter As DordaFenDBDataSetTableAdapters.ReportTittleTableAdapter
+    Friend WithEvents ReportGeneratedAtTextBox As TextBox
+    Friend WithEvents RptDateFrmAndToTextBox As TextBox
+    Friend WithEvents RptTittleTextBox As TextBox
+    Friend WithEvents RptBranchTextBox As TextBox
+    Friend WithEvents LedgerHeadTblBindingSource1 As BindingSource
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As DataGridViewTextBoxColumn
+End Class

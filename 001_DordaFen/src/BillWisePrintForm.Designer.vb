@@ -1,0 +1,27 @@
+Partial Class BillWisePrintForm
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Dim con5 As New SqlClient.SqlConnection
+    Dim cmd5 As New SqlClient.SqlCommand
+    Dim con6 As New SqlClient.SqlConnection
+    Dim cmd6 As New SqlClient.SqlCommand
+End Class

@@ -1,0 +1,26 @@
+Partial Class ExcelImportFrm
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Private OpenFileDialog As New System.Windows.Forms.OpenFileDialog
+    Private con21 As New SqlClient.SqlConnection
+    Private cmd21 As New SqlClient.SqlCommand
+End Class

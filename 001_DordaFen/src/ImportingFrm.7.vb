@@ -1,0 +1,7 @@
+Partial Public Class ImportingFrm
+    Inherits System.Windows.Forms.Form
+
+    Private Sub chkstk_Click(sender As Object, e As EventArgs)
+
+    End Sub
+End Class

@@ -1,0 +1,450 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class KOTChaingeStatusFrm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(KOTChaingeStatusFrm))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.DordaFenDBDataSet = New DordaFen.DordaFenDBDataSet()
+        Me.KOTStatusTBLBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.KOTStatusTBLTableAdapter = New DordaFen.DordaFenDBDataSetTableAdapters.KOTStatusTBLTableAdapter()
+        Me.TableAdapterManager = New DordaFen.DordaFenDBDataSetTableAdapters.TableAdapterManager()
+        Me.KOTStatusTBLBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.KOTStatusTBLBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
+        Me.KOTStatusTBLDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.MoveLbl = New System.Windows.Forms.Label()
+        Me.SaveAndNew = New System.Windows.Forms.Button()
+        Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
+        Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Button1 = New System.Windows.Forms.Button()
+        CType(Me.DordaFenDBDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KOTStatusTBLBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KOTStatusTBLBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KOTStatusTBLBindingNavigator.SuspendLayout()
+        CType(Me.KOTStatusTBLDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DordaFenDBDataSet
+        '
+        Me.DordaFenDBDataSet.DataSetName = "DordaFenDBDataSet"
+        Me.DordaFenDBDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'KOTStatusTBLBindingSource
+        '
+        Me.KOTStatusTBLBindingSource.DataMember = "KOTStatusTBL"
+        Me.KOTStatusTBLBindingSource.DataSource = Me.DordaFenDBDataSet
+        '
+        'KOTStatusTBLTableAdapter
+        '
+        Me.KOTStatusTBLTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.AccountGroupHeadTableAdapter = Nothing
+        Me.TableAdapterManager.AccountUndersTblTableAdapter = Nothing
+        Me.TableAdapterManager.AccTBtblTableAdapter = Nothing
+        Me.TableAdapterManager.ActivityMonitor2TableAdapter = Nothing
+        Me.TableAdapterManager.AlternativeItemsTableAdapter = Nothing
+        Me.TableAdapterManager.AreaPartyTBLTableAdapter = Nothing
+        Me.TableAdapterManager.AttachDocTblTableAdapter = Nothing
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.BalanceSheetAssetsTableAdapter = Nothing
+        Me.TableAdapterManager.BalanceSheetLiabilitiesTableAdapter = Nothing
+        Me.TableAdapterManager.BarcodeImageTblTableAdapter = Nothing
+        Me.TableAdapterManager.BatchAutoGenTableAdapter = Nothing
+        Me.TableAdapterManager.BatchHeadTableAdapter = Nothing
+        Me.TableAdapterManager.BranchHeadTblTableAdapter = Nothing
+        Me.TableAdapterManager.BudgetAssignTableAdapter = Nothing
+        Me.TableAdapterManager.BudgetMainTableAdapter = Nothing
+        Me.TableAdapterManager.BVSettleTableAdapter = Nothing
+        Me.TableAdapterManager.CategoryHeadTableAdapter = Nothing
+        Me.TableAdapterManager.CLTraItmRptTableAdapter = Nothing
+        Me.TableAdapterManager.CLTraSingleRptTableAdapter = Nothing
+        Me.TableAdapterManager.CompanyTBLTableAdapter = Nothing
+        Me.TableAdapterManager.CounterClossingTableAdapter = Nothing
+        Me.TableAdapterManager.CounterTrSummaryTableAdapter = Nothing
+        Me.TableAdapterManager.CounterUserLoginTableAdapter = Nothing
+        Me.TableAdapterManager.CountryListTBLTableAdapter = Nothing
+        Me.TableAdapterManager.CurrencyHeadTableAdapter = Nothing
+        Me.TableAdapterManager.CusTAndCTableAdapter = Nothing
+        Me.TableAdapterManager.DataEntryUpdTableAdapter = Nothing
+        Me.TableAdapterManager.DBverTBLTableAdapter = Nothing
+        Me.TableAdapterManager.ERGTableAdapter = Nothing
+        Me.TableAdapterManager.InquiryListTblTableAdapter = Nothing
+        Me.TableAdapterManager.InquiryStatusTblTableAdapter = Nothing
+        Me.TableAdapterManager.ItemAddonsTableAdapter = Nothing
+        Me.TableAdapterManager.ItemDescriptionTableAdapter = Nothing
+        Me.TableAdapterManager.ItemGroupTblTableAdapter = Nothing
+        Me.TableAdapterManager.ItemHeadSettingsTableAdapter = Nothing
+        Me.TableAdapterManager.ItemHeadTblTableAdapter = Nothing
+        Me.TableAdapterManager.KOTStatusTBLTableAdapter = Me.KOTStatusTBLTableAdapter
+        Me.TableAdapterManager.LedgerAllMainTableAdapter = Nothing
+        Me.TableAdapterManager.LedgerHeadTblTableAdapter = Nothing
+        Me.TableAdapterManager.LedgerMainTBLTableAdapter = Nothing
+        Me.TableAdapterManager.LedgerVoucherTBLTableAdapter = Nothing
+        Me.TableAdapterManager.ManufacturerTblTableAdapter = Nothing
+        Me.TableAdapterManager.MOPBankSummaryTableAdapter = Nothing
+        Me.TableAdapterManager.MOPCreditSummaryTableAdapter = Nothing
+        Me.TableAdapterManager.MOPEmployeeSummaryTableAdapter = Nothing
+        Me.TableAdapterManager.MOPSummaryTableAdapter = Nothing
+        Me.TableAdapterManager.MOPUserSummaryTableAdapter = Nothing
+        Me.TableAdapterManager.NotesTBLTableAdapter = Nothing
+        Me.TableAdapterManager.OrderMgmtTableAdapter = Nothing
+        Me.TableAdapterManager.PandLAccountTableAdapter = Nothing
+        Me.TableAdapterManager.PartyDataTableAdapter = Nothing
+        Me.TableAdapterManager.PayRollTableAdapter = Nothing
+        Me.TableAdapterManager.PhysicalInventoryRegisterTableAdapter = Nothing
+        Me.TableAdapterManager.ProfitMarginTBLTableAdapter = Nothing
+        Me.TableAdapterManager.ProjectHeadTableAdapter = Nothing
+        Me.TableAdapterManager.ProjectItemHeadTableAdapter = Nothing
+        Me.TableAdapterManager.ProjectLabelsTBLTableAdapter = Nothing
+        Me.TableAdapterManager.RackHeadTblTableAdapter = Nothing
+        Me.TableAdapterManager.ReminderTableAdapter = Nothing
+        Me.TableAdapterManager.ReportTittleTableAdapter = Nothing
+        Me.TableAdapterManager.SectionsTBLTableAdapter = Nothing
+        Me.TableAdapterManager.SerialsLedTBLTableAdapter = Nothing
+        Me.TableAdapterManager.SerialsTBLTableAdapter = Nothing
+        Me.TableAdapterManager.SMSSettingsTBLTableAdapter = Nothing
+        Me.TableAdapterManager.SMSStoreTBLTableAdapter = Nothing
+        Me.TableAdapterManager.SMSTemplateTBLTableAdapter = Nothing
+        Me.TableAdapterManager.StateListTBLTableAdapter = Nothing
+        Me.TableAdapterManager.StkRptWidthRpTableAdapter = Nothing
+        Me.TableAdapterManager.StockLocationHeadTableAdapter = Nothing
+        Me.TableAdapterManager.SummarisedTraItmRptTableAdapter = Nothing
+        Me.TableAdapterManager.SummariseSingleRptTableAdapter = Nothing
+        Me.TableAdapterManager.TaxCategoryHeadTableAdapter = Nothing
+        Me.TableAdapterManager.TaxHeadTblTableAdapter = Nothing
+        Me.TableAdapterManager.TaxSummaryTBLTableAdapter = Nothing
+        Me.TableAdapterManager.TradingAccountTableAdapter = Nothing
+        Me.TableAdapterManager.TransactionSingleTBLTableAdapter = Nothing
+        Me.TableAdapterManager.TransactionsTBLTableAdapter = Nothing
+        Me.TableAdapterManager.TransactioRpdWidthTableAdapter = Nothing
+        Me.TableAdapterManager.UnitConvertionHeadTableAdapter = Nothing
+        Me.TableAdapterManager.UnitTblTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = DordaFen.DordaFenDBDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UserAcc2TableAdapter = Nothing
+        Me.TableAdapterManager.UsrPrmissTableAdapter = Nothing
+        Me.TableAdapterManager.VCRefHeadTableAdapter = Nothing
+        Me.TableAdapterManager.VoucherNamesTBLTableAdapter = Nothing
+        Me.TableAdapterManager.VoucherSettingTBLTableAdapter = Nothing
+        Me.TableAdapterManager.ZPOSReportTableAdapter = Nothing
+        '
+        'KOTStatusTBLBindingNavigator
+        '
+        Me.KOTStatusTBLBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.KOTStatusTBLBindingNavigator.BindingSource = Me.KOTStatusTBLBindingSource
+        Me.KOTStatusTBLBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.KOTStatusTBLBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.KOTStatusTBLBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.KOTStatusTBLBindingNavigatorSaveItem})
+        Me.KOTStatusTBLBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.KOTStatusTBLBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.KOTStatusTBLBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.KOTStatusTBLBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.KOTStatusTBLBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.KOTStatusTBLBindingNavigator.Name = "KOTStatusTBLBindingNavigator"
+        Me.KOTStatusTBLBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.KOTStatusTBLBindingNavigator.Size = New System.Drawing.Size(800, 25)
+        Me.KOTStatusTBLBindingNavigator.TabIndex = 0
+        Me.KOTStatusTBLBindingNavigator.Text = "BindingNavigator1"
+        Me.KOTStatusTBLBindingNavigator.Visible = False
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'KOTStatusTBLBindingNavigatorSaveItem
+        '
+        Me.KOTStatusTBLBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.KOTStatusTBLBindingNavigatorSaveItem.Image = CType(resources.GetObject("KOTStatusTBLBindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.KOTStatusTBLBindingNavigatorSaveItem.Name = "KOTStatusTBLBindingNavigatorSaveItem"
+        Me.KOTStatusTBLBindingNavigatorSaveItem.Size = New System.Drawing.Size(23, 22)
+        Me.KOTStatusTBLBindingNavigatorSaveItem.Text = "Save Data"
+        '
+        'KOTStatusTBLDataGridView
+        '
+        Me.KOTStatusTBLDataGridView.AllowUserToAddRows = False
+        Me.KOTStatusTBLDataGridView.AllowUserToDeleteRows = False
+        Me.KOTStatusTBLDataGridView.AutoGenerateColumns = False
+        Me.KOTStatusTBLDataGridView.BackgroundColor = System.Drawing.SystemColors.Control
+        Me.KOTStatusTBLDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.KOTStatusTBLDataGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.KOTStatusTBLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.KOTStatusTBLDataGridView.ColumnHeadersVisible = False
+        Me.KOTStatusTBLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2})
+        Me.KOTStatusTBLDataGridView.DataSource = Me.KOTStatusTBLBindingSource
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.ActiveCaption
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.Desktop
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.KOTStatusTBLDataGridView.DefaultCellStyle = DataGridViewCellStyle1
+        Me.KOTStatusTBLDataGridView.Location = New System.Drawing.Point(12, 44)
+        Me.KOTStatusTBLDataGridView.Name = "KOTStatusTBLDataGridView"
+        Me.KOTStatusTBLDataGridView.ReadOnly = True
+        Me.KOTStatusTBLDataGridView.RowHeadersVisible = False
+        Me.KOTStatusTBLDataGridView.RowTemplate.Height = 35
+        Me.KOTStatusTBLDataGridView.Size = New System.Drawing.Size(343, 348)
+        Me.KOTStatusTBLDataGridView.TabIndex = 1
+        '
+        'Button4
+        '
+        Me.Button4.BackColor = System.Drawing.Color.Teal
+        Me.Button4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button4.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.Button4.FlatAppearance.BorderSize = 0
+        Me.Button4.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive
+        Me.Button4.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
+        Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button4.ForeColor = System.Drawing.Color.White
+        Me.Button4.Location = New System.Drawing.Point(285, 0)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(79, 33)
+        Me.Button4.TabIndex = 414
+        Me.Button4.Text = "X"
+        Me.Button4.UseVisualStyleBackColor = False
+        '
+        'MoveLbl
+        '
+        Me.MoveLbl.BackColor = System.Drawing.Color.Teal
+        Me.MoveLbl.Dock = System.Windows.Forms.DockStyle.Top
+        Me.MoveLbl.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MoveLbl.ForeColor = System.Drawing.Color.White
+        Me.MoveLbl.Location = New System.Drawing.Point(0, 0)
+        Me.MoveLbl.Name = "MoveLbl"
+        Me.MoveLbl.Size = New System.Drawing.Size(367, 33)
+        Me.MoveLbl.TabIndex = 415
+        Me.MoveLbl.Text = "  Change Status"
+        Me.MoveLbl.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'SaveAndNew
+        '
+        Me.SaveAndNew.BackColor = System.Drawing.Color.Teal
+        Me.SaveAndNew.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.SaveAndNew.FlatAppearance.BorderSize = 0
+        Me.SaveAndNew.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive
+        Me.SaveAndNew.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
+        Me.SaveAndNew.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.SaveAndNew.ForeColor = System.Drawing.Color.White
+        Me.SaveAndNew.Location = New System.Drawing.Point(227, 400)
+        Me.SaveAndNew.Name = "SaveAndNew"
+        Me.SaveAndNew.Size = New System.Drawing.Size(128, 32)
+        Me.SaveAndNew.TabIndex = 413
+        Me.SaveAndNew.Text = "Change Status"
+        Me.SaveAndNew.UseVisualStyleBackColor = False
+        '
+        'RectangleShape2
+        '
+        Me.RectangleShape2.BackColor = System.Drawing.Color.Transparent
+        Me.RectangleShape2.BorderColor = System.Drawing.Color.Teal
+        Me.RectangleShape2.BorderWidth = 6
+        Me.RectangleShape2.Location = New System.Drawing.Point(685, 217)
+        Me.RectangleShape2.Name = "RectangleShape2"
+        Me.RectangleShape2.Size = New System.Drawing.Size(43, 17)
+        '
+        'ShapeContainer1
+        '
+        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer1.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer1.Name = "ShapeContainer1"
+        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.RectangleShape2})
+        Me.ShapeContainer1.Size = New System.Drawing.Size(367, 444)
+        Me.ShapeContainer1.TabIndex = 416
+        Me.ShapeContainer1.TabStop = False
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "KOTStatus"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "KOTStatus"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.Teal
+        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.Button1.FlatAppearance.BorderSize = 0
+        Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive
+        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(12, 400)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(38, 32)
+        Me.Button1.TabIndex = 417
+        Me.Button1.Text = "+"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'KOTChaingeStatusFrm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(367, 444)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.MoveLbl)
+        Me.Controls.Add(Me.SaveAndNew)
+        Me.Controls.Add(Me.KOTStatusTBLDataGridView)
+        Me.Controls.Add(Me.KOTStatusTBLBindingNavigator)
+        Me.Controls.Add(Me.ShapeContainer1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "KOTChaingeStatusFrm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "KOTChaingeStatusFrm"
+        CType(Me.DordaFenDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KOTStatusTBLBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KOTStatusTBLBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KOTStatusTBLBindingNavigator.ResumeLayout(False)
+        Me.KOTStatusTBLBindingNavigator.PerformLayout()
+        CType(Me.KOTStatusTBLDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents KOTStatusTBLBindingSource As BindingSource
+    Friend WithEvents KOTStatusTBLTableAdapter As DordaFenDBDataSetTableAdapters.KOTStatusTBLTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents KOTStatusTBLBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents KOTStatusTBLBindingNavigatorSaveItem As ToolStripButton
+    Friend WithEvents KOTStatusTBLDataGridView As DataGridView
+    Friend WithEvents Button4 As Button
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents SaveAndNew As Button
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents Button1 As Button
+End Class

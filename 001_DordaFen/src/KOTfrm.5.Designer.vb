@@ -1,0 +1,4 @@
+Partial Class KOTfrm
+    Inherits System.Windows.Forms.Form
+
+End Class

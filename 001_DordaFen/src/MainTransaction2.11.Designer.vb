@@ -1,0 +1,54 @@
+Partial Class MainTransaction2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label101 As Label
+    Friend WithEvents ConvNetTotTxt As TextBox
+    Friend WithEvents Label102 As Label
+    Friend WithEvents FreeQtyTotTxt As TextBox
+    Friend WithEvents Label103 As Label
+    Friend WithEvents FreeAmtTxt As TextBox
+    Friend WithEvents DesignModeChk As CheckBox
+    Friend WithEvents Button41 As Button
+    Friend WithEvents LineCombo As ComboBox
+    Friend WithEvents CalculateValTimer As Timer
+    Friend WithEvents addonstimer As Timer
+    Friend WithEvents RndSymbol As Label
+    Friend WithEvents DiscountPerTX As TextBox
+    Friend WithEvents Label105 As Label
+    Friend WithEvents Label104 As Label
+    Friend WithEvents PrintTypeTxt As TextBox
+    Friend WithEvents RadioWithoutPrint As RadioButton
+    Friend WithEvents RadioDirectPrint As RadioButton
+    Friend WithEvents RadioShowPrew As RadioButton
+    Friend WithEvents Label39 As Label
+    Friend WithEvents TransactionsBtn As Button
+    Friend WithEvents ContextMenuStrip4 As ContextMenuStrip
+    Friend WithEvents SalesOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CashMemoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ServiceRegisterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents POSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesReturnToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents LocalPurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseReturnToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents QuotationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReceiptNoteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeliveryNoteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProformaInvoiceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents JobCardToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StockTransferToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LocationTransferToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents OpeningStockToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StockAdjustmentINToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StockAdjustmentOUTToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PhysicalStockToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KOTChk As CheckBox
+    Friend WithEvents PartyContextStrip As ContextMenuStrip
+    Friend WithEvents SelectPartyToolStripMenuItem As ToolStripMenuItem
+End Class

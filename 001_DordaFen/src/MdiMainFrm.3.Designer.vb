@@ -1,0 +1,55 @@
+Partial Class MdiMainFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TrialBalanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProfitAndLossAccountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BalanceSheetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdministrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserAccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearTransactionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoteSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContactUsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegistrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegisterApplicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents SMSConfigurationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemindersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EndOfTheYearToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents UserLBL As System.Windows.Forms.Label
+    Friend WithEvents UpdateDBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompanyLbl As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExpiryReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExcelImpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemGroupingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarcodeManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents CompanyTBLTableAdapter As DordaFenDBDataSetTableAdapters.CompanyTBLTableAdapter
+    Friend WithEvents VoucherSettingTBLTableAdapter As DordaFenDBDataSetTableAdapters.VoucherSettingTBLTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents VoucherSettingTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CompanyTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents inwordsseperatetimer As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ProductionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraReportsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CollectionReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SysarexStoreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SysarexStoreAppsCreativesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpeningAmountPayableToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpeningAmountReceivableToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpeningAmountCashBankToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpeningBalanceToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents UsrPrmissBindingSource As BindingSource
+    Friend WithEvents UsrPrmissTableAdapter As DordaFenDBDataSetTableAdapters.UsrPrmissTableAdapter
+    Friend WithEvents SQLCommandToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents UserRollLbl As Label
+    Friend WithEvents ToolStripSeparator23 As ToolStripSeparator
+    Friend WithEvents BusinessNotesToolStripMenuItem As ToolStripMenuItem
+End Class

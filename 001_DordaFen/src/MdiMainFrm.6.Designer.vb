@@ -1,0 +1,56 @@
+Partial Public Class MdiMainFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DaySummaryPOSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShiftTimer As System.Windows.Forms.Timer
+    Friend WithEvents ZrptBtn As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents RepairDordaFenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhysicalStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TendersZReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForceDeleteTransactionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateAnywhereSearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProformaInvoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpiryTrackingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiptToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiptFromCustomersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaymentToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaymentToSuppliersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiscountAllowedToCustomersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiscountReceivedFromSuppliersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WriteOffUnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountsSummaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountsSummaryBtn As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label12 As Label
+    Friend WithEvents CompolsoryShiftTxt As TextBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents GroupBox16 As GroupBox
+    Friend WithEvents WScaleWeightFractionTextBox As TextBox
+    Friend WithEvents WScaleRateDigitsTextBox As TextBox
+    Friend WithEvents WScaleWeightDigitsTextBox As TextBox
+    Friend WithEvents WScaleBarcodeDigitsTextBox As TextBox
+    Friend WithEvents WScaleQtyIdendificationTextBox As TextBox
+    Friend WithEvents WScaleWeightIdendificationTextBox As TextBox
+    Friend WithEvents WeighingScaleStatusComboBox As ComboBox
+    Friend WithEvents CompKOTTextBox As TextBox
+    Friend WithEvents ZreportTextBox As TextBox
+    Friend WithEvents CompNHRATextBox As TextBox
+    Friend WithEvents CompBasicSettingsTextBox As TextBox
+    Friend WithEvents DutyAndTaxesPostingTextBox As TextBox
+    Friend WithEvents ComTransactionQRcodeTextBox As TextBox
+    Friend WithEvents ComBatchWiseCostingTextBox As TextBox
+    Friend WithEvents TrdtSelectTXT As TextBox
+    Friend WithEvents ComStockCalculationModeTextBox As TextBox
+    Friend WithEvents CompanyBranch As ComboBox
+    Friend WithEvents ComDesimalPlsTextBox As TextBox
+    Friend WithEvents ComTaxTypeLabel1 As Label
+    Friend WithEvents ComIDTextBox As TextBox
+    Friend WithEvents ComStateLabel2 As Label
+    Friend WithEvents ComNameTextBox As TextBox
+    Friend WithEvents ComCountryLabel2 As Label
+    Friend WithEvents ComTaxNoTextBox As TextBox
+    Friend WithEvents ComCountryTextBox As TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class MenueFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LogoPnl As Panel
+    Friend WithEvents DeleteBtn As Button
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents AnalysisBtn As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents TransactionPNL As Panel
+    Friend WithEvents JournalBtn As Button
+    Friend WithEvents JobCardBtn As Button
+    Friend WithEvents ContraBtn As Button
+    Friend WithEvents ReciptNoteBtn As Button
+    Friend WithEvents DeliveryNoteBtn As Button
+    Friend WithEvents QuotationBtn As Button
+    Friend WithEvents StkAdjOutBtn As Button
+    Friend WithEvents StkAdjInBtn As Button
+    Friend WithEvents PaymentBtn As Button
+    Friend WithEvents ReciptBtn As Button
+    Friend WithEvents OpeningStockBtn As Button
+    Friend WithEvents PurchaseOrderBtn As Button
+    Friend WithEvents SalesOrderBtn As Button
+    Friend WithEvents PurchaseRtnBtn As Button
+    Friend WithEvents SalesRtnBtn As Button
+    Friend WithEvents PurchaseBtn As Button
+    Friend WithEvents SalesBtn As Button
+    Friend WithEvents ReportPnl As Panel
+    Friend WithEvents JobcardRptBtn As Button
+    Friend WithEvents StockRptBtn As Button
+    Friend WithEvents AccountHeadRptBtn As Button
+    Friend WithEvents ReciptNoteRpt As Button
+    Friend WithEvents DeliveryRpt As Button
+    Friend WithEvents QotRpt As Button
+    Friend WithEvents StockOutRpt As Button
+    Friend WithEvents StkInRpt As Button
+    Friend WithEvents OpeningRpt As Button
+    Friend WithEvents PurchaseOrderRpt As Button
+    Friend WithEvents SalesOrderRpt As Button
+    Friend WithEvents PurchaRetReport As Button
+    Friend WithEvents SalesRtnRpt As Button
+    Friend WithEvents PurchRptBtn As Button
+    Friend WithEvents SalesRptbtn As Button
+    Friend WithEvents HeadPnl As Panel
+    Friend WithEvents LedgersBtn As Button
+    Friend WithEvents UnitBtn As Button
+    Friend WithEvents CustomerHddBtn As Button
+    Friend WithEvents SupplierHddBtn As Button
+    Friend WithEvents CategoryHedBtn As Button
+    Friend WithEvents ItemHedBtn As Button
+End Class

@@ -1,0 +1,53 @@
+Partial Class MenueFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents opCashbankbtn As Button
+    Friend WithEvents opReceivablebtn As Button
+    Friend WithEvents oppayablebtn As Button
+    Friend WithEvents opBtn As Button
+    Friend WithEvents opAssetsbtn As Button
+    Friend WithEvents Button15 As Button
+    Friend WithEvents StockLocHead As Button
+    Friend WithEvents VoucherHeasBtn As Button
+    Friend WithEvents VCTempOpenBtn As Button
+    Friend WithEvents VouvhrTemp As TextBox
+    Friend WithEvents VCTypeTemp As TextBox
+    Friend WithEvents VatBtn As Button
+    Friend WithEvents PaymentVerifyBtn As Button
+    Friend WithEvents ActivityMonitorBtn As Button
+    Friend WithEvents Bmanagebtn As Button
+    Friend WithEvents BugetBtn As Button
+    Friend WithEvents Button16 As Button
+    Friend WithEvents menubtn2 As Button
+    Friend WithEvents ToolBtn2 As Button
+    Friend WithEvents dashboardbtn As Button
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents StatementLockBtn As Button
+    Friend WithEvents createnewbtn As Button
+    Friend WithEvents LedgerPanel As Panel
+    Friend WithEvents BankHedBtn As Button
+    Friend WithEvents CashHedBtn As Button
+    Friend WithEvents ExpenseHedBtn As Button
+    Friend WithEvents IncomeHedBtn As Button
+    Friend WithEvents EmployeeHedBtn As Button
+    Friend WithEvents LedgersBtn2 As Button
+    Friend WithEvents CustomerBtn2 As Button
+    Friend WithEvents SupplierBtn2 As Button
+    Friend WithEvents LoanPayableBtn2 As Button
+    Friend WithEvents LoanReceivableBtn2 As Button
+    Friend WithEvents FixedAssetBt2 As Button
+    Friend WithEvents CapitalBt2 As Button
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents ReminderBtn2 As Button
+    Friend WithEvents NotesBtn2 As Button
+    Friend WithEvents PurchaseBtn2 As Button
+    Friend WithEvents SalesBtn2 As Button
+    Friend WithEvents AmcBtn2 As Button
+    Friend WithEvents ServiceBtn2 As Button
+    Friend WithEvents ProjectBtn2 As Button
+    Friend WithEvents CohPnl As Panel
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Button10 As Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class MenueFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AddBtn As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents CapitalBtn As System.Windows.Forms.Button
+    Friend WithEvents newledgersbtn As System.Windows.Forms.Button
+    Friend WithEvents newloanpayablebtn As System.Windows.Forms.Button
+    Friend WithEvents newloanrecevbtn As System.Windows.Forms.Button
+    Friend WithEvents newfixassetbtn As System.Windows.Forms.Button
+    Friend WithEvents newincomebtn As System.Windows.Forms.Button
+    Friend WithEvents newexpbtn As System.Windows.Forms.Button
+    Friend WithEvents newbankbtn As System.Windows.Forms.Button
+    Friend WithEvents newcashbtn As System.Windows.Forms.Button
+    Friend WithEvents newemployeebtn As System.Windows.Forms.Button
+    Friend WithEvents newcustomerbtn As System.Windows.Forms.Button
+    Friend WithEvents newsupplierbtn As System.Windows.Forms.Button
+    Friend WithEvents newtaxclassbtn As System.Windows.Forms.Button
+    Friend WithEvents newmanufactbtn As System.Windows.Forms.Button
+    Friend WithEvents neunitbtn As System.Windows.Forms.Button
+    Friend WithEvents newcategorybtn As System.Windows.Forms.Button
+    Friend WithEvents newitmbtn As System.Windows.Forms.Button
+    Friend WithEvents dashpnl As System.Windows.Forms.Panel
+    Friend WithEvents OutstandingBillsBtn As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents trandash As System.Windows.Forms.Button
+    Friend WithEvents JournalAdvBtn3 As System.Windows.Forms.Button
+    Friend WithEvents PurchaseOrderBtn3 As System.Windows.Forms.Button
+    Friend WithEvents SalesOrderBtn3 As System.Windows.Forms.Button
+    Friend WithEvents JobcardBtn3 As System.Windows.Forms.Button
+    Friend WithEvents ReceiptNoteBtn3 As System.Windows.Forms.Button
+    Friend WithEvents DeliveryNoteBtn3 As System.Windows.Forms.Button
+    Friend WithEvents ProductionBtn3 As System.Windows.Forms.Button
+    Friend WithEvents PurchaseRtnBtn3 As System.Windows.Forms.Button
+    Friend WithEvents SalesRtnBtn3 As System.Windows.Forms.Button
+    Friend WithEvents QuotationBtn3 As System.Windows.Forms.Button
+    Friend WithEvents PurchaseBtn3 As System.Windows.Forms.Button
+    Friend WithEvents SalesBtn3 As System.Windows.Forms.Button
+    Friend WithEvents gstanalysbtn As System.Windows.Forms.Button
+    Friend WithEvents TransactionAllBranchesBtn As System.Windows.Forms.Button
+    Friend WithEvents areabtn As System.Windows.Forms.Button
+    Friend WithEvents bellPic As System.Windows.Forms.PictureBox
+    Friend WithEvents belltimer As System.Windows.Forms.Timer
+    Friend WithEvents nhrabtn As System.Windows.Forms.Button
+    Friend WithEvents nhraframe As System.Windows.Forms.Panel
+    Friend WithEvents importationbtn As System.Windows.Forms.Button
+    Friend WithEvents DistributionBtn As System.Windows.Forms.Button
+    Friend WithEvents ServiceMgmt As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class

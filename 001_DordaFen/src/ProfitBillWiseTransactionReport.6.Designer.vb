@@ -1,0 +1,4 @@
+Partial Class ProfitBillWiseTransactionReport
+    Inherits System.Windows.Forms.Form
+
+End Class

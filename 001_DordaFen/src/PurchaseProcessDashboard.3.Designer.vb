@@ -1,0 +1,4 @@
+Partial Class PurchaseProcessDashboard
+    Inherits System.Windows.Forms.Form
+
+End Class

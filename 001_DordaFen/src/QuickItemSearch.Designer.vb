@@ -1,0 +1,50 @@
+Partial Class QuickItemSearch
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+
+    Private cmd23 As New SqlClient.SqlCommand
+    Private con23 As New SqlClient.SqlConnection
+    Private cmd24 As New SqlClient.SqlCommand
+    Private con24 As New SqlClient.SqlConnection
+    Private cmd250 As New SqlClient.SqlCommand
+    Private con250 As New SqlClient.SqlConnection
+    Private cmd251 As New SqlClient.SqlCommand
+    Private con251 As New SqlClient.SqlConnection
+    Private cmd252 As New SqlClient.SqlCommand
+    Private con252 As New SqlClient.SqlConnection
+    Private cmd253 As New SqlClient.SqlCommand
+    Private con253 As New SqlClient.SqlConnection
+    Private cmd254 As New SqlClient.SqlCommand
+    Private con254 As New SqlClient.SqlConnection
+    Private cmd255 As New SqlClient.SqlCommand
+    Private con255 As New SqlClient.SqlConnection
+    Private cmd256 As New SqlClient.SqlCommand
+    Private con256 As New SqlClient.SqlConnection
+    Private cmd257 As New SqlClient.SqlCommand
+    Private con257 As New SqlClient.SqlConnection
+    Private cmd258 As New SqlClient.SqlCommand
+    Private con258 As New SqlClient.SqlConnection
+    Private cmd259 As New SqlClient.SqlCommand
+    Private con259 As New SqlClient.SqlConnection
+    Private con21 As New SqlClient.SqlConnection
+    Private cmd21 As New SqlClient.SqlCommand
+End Class

@@ -1,0 +1,28 @@
+Imports System.ComponentModel
+
+Partial Class SMSSettingFrm
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Dim con As New SqlClient.SqlConnection
+    Dim cmd As New SqlClient.SqlCommand
+    Dim connection3 As New SqlClient.SqlConnection(Form1.DTConText.Text + ";Persist Security Info=True")
+
+End Class

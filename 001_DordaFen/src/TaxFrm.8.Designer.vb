@@ -1,0 +1,4 @@
+Partial Class TaxFrm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class TransactionsColumnWidthSettings
+    Inherits System.Windows.Forms.Form
+
+End Class

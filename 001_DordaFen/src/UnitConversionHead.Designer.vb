@@ -1,0 +1,31 @@
+Partial Class UnitConversionHead
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Private con20 As New System.Data.SqlClient.SqlConnection
+    Private cmd20 As New System.Data.SqlClient.SqlCommand
+    Private con21 As New System.Data.SqlClient.SqlConnection
+    Private cmd21 As New System.Data.SqlClient.SqlCommand
+    Private con22 As New System.Data.SqlClient.SqlConnection
+    Private cmd22 As New System.Data.SqlClient.SqlCommand
+    Private con23 As New System.Data.SqlClient.SqlConnection
+    Private cmd23 As New System.Data.SqlClient.SqlCommand
+End Class

@@ -1,0 +1,4 @@
+Partial Class VoucherDefault
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,408 @@
+namespace DordaFen {
+    
+    
+    /// <summary>
+    ///Represents a strongly typed in-memory cache of data.
+    ///</summary>
+    [global::System.Serializable()]
+    [global::System.ComponentModel.DesignerCategoryAttribute("code")]
+    [global::System.ComponentModel.ToolboxItem(true)]
+    [global::System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema")]
+    [global::System.Xml.Serialization.XmlRootAttribute("DordaFenDBDataSet")]
+    [global::System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")]
+    public partial class DordaFenDBDataSet : global::System.Data.DataSet {
+        /// <summary>
+        ///Represents the strongly named DataTable class.
+        ///</summary>
+        [global::System.Serializable()]
+        [global::System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")]
+        public partial class TransactionSingleTBLDataTable : global::System.Data.TypedTableBase<TransactionSingleTBLRow> {
+            
+            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+            [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")]
+            internal void InitVars() {
+                this.columnMSID = base.Columns["MSID"];
+                this.columnMSVoucherName = base.Columns["MSVoucherName"];
+                this.columnMSVoucherType = base.Columns["MSVoucherType"];
+                this.columnMSInvNo = base.Columns["MSInvNo"];
+                this.columnMSParyt = base.Columns["MSParyt"];
+                this.columnMSTaxNo = base.Columns["MSTaxNo"];
+                this.columnMSReference = base.Columns["MSReference"];
+                this.columnMSDate = base.Columns["MSDate"];
+                this.columnMSTime = base.Columns["MSTime"];
+                this.columnMSPriceList = base.Columns["MSPriceList"];
+                this.columnMSEmployee = base.Columns["MSEmployee"];
+                this.columnMSUser = base.Columns["MSUser"];
+                this.columnMSBranch = base.Columns["MSBranch"];
+                this.columnMSTotalQty = base.Columns["MSTotalQty"];
+                this.columnMSSgstTotal = base.Columns["MSSgstTotal"];
+                this.columnMSCgstTotal = base.Columns["MSCgstTotal"];
+                this.columnMSIgstTotal = base.Columns["MSIgstTotal"];
+                this.columnMSCessTotal = base.Columns["MSCessTotal"];
+                this.columnMSGrandTotal = base.Columns["MSGrandTotal"];
+                this.columnMSDiscountTotal = base.Columns["MSDiscountTotal"];
+                this.columnMSTaxableAmtTotal = base.Columns["MSTaxableAmtTotal"];
+                this.columnMSTaxTotal = base.Columns["MSTaxTotal"];
+                this.columnMSNetTotal = base.Columns["MSNetTotal"];
+                this.columnMSProfitTotal = base.Columns["MSProfitTotal"];
+                this.columnMSModeOfPayment = base.Columns["MSModeOfPayment"];
+                this.columnMSMOPCashAccount = base.Columns["MSMOPCashAccount"];
+                this.columnMSMOPCashAmt = base.Columns["MSMOPCashAmt"];
+                this.columnMSMOPBankAccount = base.Columns["MSMOPBankAccount"];
+                this.columnMSMOPBankAmt = base.Columns["MSMOPBankAmt"];
+                this.columnMSMOPCreditAccount = base.Columns["MSMOPCreditAccount"];
+                this.columnMSMOPCreditAmt = base.Columns["MSMOPCreditAmt"];
+                this.columnMSExtraAccounts = base.Columns["MSExtraAccounts"];
+                this.columnMSExtraAccDetails = base.Columns["MSExtraAccDetails"];
+                this.columnMSNarration = base.Columns["MSNarration"];
+                this.columnMSImportingStatus = base.Columns["MSImportingStatus"];
+                this.columnMSAmtInwords = base.Columns["MSAmtInwords"];
+                this.columnMSCollectedAmt = base.Columns["MSCollectedAmt"];
+                this.columnMSBalanceAmt = base.Columns["MSBalanceAmt"];
+                this.columnMSExtraAccAmt = base.Columns["MSExtraAccAmt"];
+                this.columnMSNetMinExtraAcc = base.Columns["MSNetMinExtraAcc"];
+                this.columnMSDestinationBranch = base.Columns["MSDestinationBranch"];
+                this.columnMSTransactionBranch = base.Columns["MSTransactionBranch"];
+                this.columnMSProcessStatus = base.Columns["MSProcessStatus"];
+                this.columnMSStkLocation = base.Columns["MSStkLocation"];
+                this.columnMSStkDestLocation = base.Columns["MSStkDestLocation"];
+                this.columnMSRoud = base.Columns["MSRoud"];
+                this.columnMSRoudSymbol = base.Columns["MSRoudSymbol"];
+                this.columnMSProjectRef = base.Columns["MSProjectRef"];
+                this.columnMSArea = base.Columns["MSArea"];
+                this.columnMSTotalCost = base.Columns["MSTotalCost"];
+                this.columnMSTAXCatShortNo = base.Columns["MSTAXCatShortNo"];
+                this.columnMSDateTime = base.Columns["MSDateTime"];
+                this.columnMSPartyState = base.Columns["MSPartyState"];
+                this.columnMSPartyStateCode = base.Columns["MSPartyStateCode"];
+                this.columnMSGSTTransactonType = base.Columns["MSGSTTransactonType"];
+                this.columnMSGSTBusinessType = base.Columns["MSGSTBusinessType"];
+                this.columnMSConvCurrencyNM = base.Columns["MSConvCurrencyNM"];
+                this.columnMSConvCurrencyRate = base.Columns["MSConvCurrencyRate"];
+                this.columnMSConvPriceTotal = base.Columns["MSConvPriceTotal"];
+                this.columnMSConvDiscTotal = base.Columns["MSConvDiscTotal"];
+                this.columnMSConvNetPriceTotal = base.Columns["MSConvNetPriceTotal"];
+                this.columnMSConvTaxTotal = base.Columns["MSConvTaxTotal"];
+                this.columnMSConvNetTotal = base.Columns["MSConvNetTotal"];
+                this.columnMSConvInwords = base.Columns["MSConvInwords"];
+                this.columnMDueDate = base.Columns["MDueDate"];
+                this.columnMSRef1 = base.Columns["MSRef1"];
+                this.columnMSRef2 = base.Columns["MSRef2"];
+                this.columnMSRef3 = base.Columns["MSRef3"];
+                this.columnMSRef4 = base.Columns["MSRef4"];
+                this.columnMSRef5 = base.Columns["MSRef5"];
+                this.columnMSRef6 = base.Columns["MSRef6"];
+                this.columnMSRef7 = base.Columns["MSRef7"];
+                this.columnMSRef8 = base.Columns["MSRef8"];
+                this.columnMSRef9 = base.Columns["MSRef9"];
+                this.columnMSRef10 = base.Columns["MSRef10"];
+                this.columnMSNonTaxableValue = base.Columns["MSNonTaxableValue"];
+                this.columnMSPartyMob = base.Columns["MSPartyMob"];
+                this.columnMSPartyAddress = base.Columns["MSPartyAddress"];
+                this.columnMSOrderType = base.Columns["MSOrderType"];
+                this.columnMSOrderRef = base.Columns["MSOrderRef"];
+                this.columnMSProfitPer = base.Columns["MSProfitPer"];
+                this.columnMSShift = base.Columns["MSShift"];
+                this.columnMSFreeQty = base.Columns["MSFreeQty"];
+                this.columnMSFreeAmt = base.Columns["MSFreeAmt"];
+                this.columnMSOrderID = base.Columns["MSOrderID"];
+                this.columnMSTaxCalculationMode = base.Columns["MSTaxCalculationMode"];
+                this.columnMSCustomsDate = base.Columns["MSCustomsDate"];
+                this.columnMSCustomsDocNo = base.Columns["MSCustomsDocNo"];
+                this.columnMSCustomsCurrency = base.Columns["MSCustomsCurrency"];
+                this.columnMSCustomsBillAmt = base.Columns["MSCustomsBillAmt"];
+                this.columnMSCustomsCIFValue = base.Columns["MSCustomsCIFValue"];
+                this.columnMSCustomsDuty = base.Columns["MSCustomsDuty"];
+                this.columnMSCustomsTaxable = base.Columns["MSCustomsTaxable"];
+                this.columnMSCustomsVAT = base.Columns["MSCustomsVAT"];
+                this.columnMSCustomsOtherCharges = base.Columns["MSCustomsOtherCharges"];
+                this.columnMSCustomsDefinite = base.Columns["MSCustomsDefinite"];
+                this.columnMSCustomsMOP = base.Columns["MSCustomsMOP"];
+                this.columnMSTotalLastCost = base.Columns["MSTotalLastCost"];
+                this.columnMSTotalAverageCost = base.Columns["MSTotalAverageCost"];
+                this.columnMSTotalLandingCost = base.Columns["MSTotalLandingCost"];
+                this.columnMSWIPRef = base.Columns["MSWIPRef"];
+                this.columnMSEmployeeMob = base.Columns["MSEmployeeMob"];
+            }
+            
+            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+            [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")]
+            private void InitClass() {
+                this.columnMSID = new global::System.Data.DataColumn("MSID", typeof(int), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSID);
+                this.columnMSVoucherName = new global::System.Data.DataColumn("MSVoucherName", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSVoucherName);
+                this.columnMSVoucherType = new global::System.Data.DataColumn("MSVoucherType", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSVoucherType);
+                this.columnMSInvNo = new global::System.Data.DataColumn("MSInvNo", typeof(int), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSInvNo);
+                this.columnMSParyt = new global::System.Data.DataColumn("MSParyt", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSParyt);
+                this.columnMSTaxNo = new global::System.Data.DataColumn("MSTaxNo", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTaxNo);
+                this.columnMSReference = new global::System.Data.DataColumn("MSReference", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSReference);
+                this.columnMSDate = new global::System.Data.DataColumn("MSDate", typeof(global::System.DateTime), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSDate);
+                this.columnMSTime = new global::System.Data.DataColumn("MSTime", typeof(global::System.TimeSpan), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTime);
+                this.columnMSPriceList = new global::System.Data.DataColumn("MSPriceList", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSPriceList);
+                this.columnMSEmployee = new global::System.Data.DataColumn("MSEmployee", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSEmployee);
+                this.columnMSUser = new global::System.Data.DataColumn("MSUser", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSUser);
+                this.columnMSBranch = new global::System.Data.DataColumn("MSBranch", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSBranch);
+                this.columnMSTotalQty = new global::System.Data.DataColumn("MSTotalQty", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTotalQty);
+                this.columnMSSgstTotal = new global::System.Data.DataColumn("MSSgstTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSSgstTotal);
+                this.columnMSCgstTotal = new global::System.Data.DataColumn("MSCgstTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCgstTotal);
+                this.columnMSIgstTotal = new global::System.Data.DataColumn("MSIgstTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSIgstTotal);
+                this.columnMSCessTotal = new global::System.Data.DataColumn("MSCessTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCessTotal);
+                this.columnMSGrandTotal = new global::System.Data.DataColumn("MSGrandTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSGrandTotal);
+                this.columnMSDiscountTotal = new global::System.Data.DataColumn("MSDiscountTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSDiscountTotal);
+                this.columnMSTaxableAmtTotal = new global::System.Data.DataColumn("MSTaxableAmtTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTaxableAmtTotal);
+                this.columnMSTaxTotal = new global::System.Data.DataColumn("MSTaxTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTaxTotal);
+                this.columnMSNetTotal = new global::System.Data.DataColumn("MSNetTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSNetTotal);
+                this.columnMSProfitTotal = new global::System.Data.DataColumn("MSProfitTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSProfitTotal);
+                this.columnMSModeOfPayment = new global::System.Data.DataColumn("MSModeOfPayment", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSModeOfPayment);
+                this.columnMSMOPCashAccount = new global::System.Data.DataColumn("MSMOPCashAccount", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSMOPCashAccount);
+                this.columnMSMOPCashAmt = new global::System.Data.DataColumn("MSMOPCashAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSMOPCashAmt);
+                this.columnMSMOPBankAccount = new global::System.Data.DataColumn("MSMOPBankAccount", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSMOPBankAccount);
+                this.columnMSMOPBankAmt = new global::System.Data.DataColumn("MSMOPBankAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSMOPBankAmt);
+                this.columnMSMOPCreditAccount = new global::System.Data.DataColumn("MSMOPCreditAccount", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSMOPCreditAccount);
+                this.columnMSMOPCreditAmt = new global::System.Data.DataColumn("MSMOPCreditAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSMOPCreditAmt);
+                this.columnMSExtraAccounts = new global::System.Data.DataColumn("MSExtraAccounts", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSExtraAccounts);
+                this.columnMSExtraAccDetails = new global::System.Data.DataColumn("MSExtraAccDetails", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSExtraAccDetails);
+                this.columnMSNarration = new global::System.Data.DataColumn("MSNarration", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSNarration);
+                this.columnMSImportingStatus = new global::System.Data.DataColumn("MSImportingStatus", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSImportingStatus);
+                this.columnMSAmtInwords = new global::System.Data.DataColumn("MSAmtInwords", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSAmtInwords);
+                this.columnMSCollectedAmt = new global::System.Data.DataColumn("MSCollectedAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCollectedAmt);
+                this.columnMSBalanceAmt = new global::System.Data.DataColumn("MSBalanceAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSBalanceAmt);
+                this.columnMSExtraAccAmt = new global::System.Data.DataColumn("MSExtraAccAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSExtraAccAmt);
+                this.columnMSNetMinExtraAcc = new global::System.Data.DataColumn("MSNetMinExtraAcc", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSNetMinExtraAcc);
+                this.columnMSDestinationBranch = new global::System.Data.DataColumn("MSDestinationBranch", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSDestinationBranch);
+                this.columnMSTransactionBranch = new global::System.Data.DataColumn("MSTransactionBranch", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTransactionBranch);
+                this.columnMSProcessStatus = new global::System.Data.DataColumn("MSProcessStatus", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSProcessStatus);
+                this.columnMSStkLocation = new global::System.Data.DataColumn("MSStkLocation", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSStkLocation);
+                this.columnMSStkDestLocation = new global::System.Data.DataColumn("MSStkDestLocation", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSStkDestLocation);
+                this.columnMSRoud = new global::System.Data.DataColumn("MSRoud", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRoud);
+                this.columnMSRoudSymbol = new global::System.Data.DataColumn("MSRoudSymbol", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRoudSymbol);
+                this.columnMSProjectRef = new global::System.Data.DataColumn("MSProjectRef", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSProjectRef);
+                this.columnMSArea = new global::System.Data.DataColumn("MSArea", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSArea);
+                this.columnMSTotalCost = new global::System.Data.DataColumn("MSTotalCost", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTotalCost);
+                this.columnMSTAXCatShortNo = new global::System.Data.DataColumn("MSTAXCatShortNo", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTAXCatShortNo);
+                this.columnMSDateTime = new global::System.Data.DataColumn("MSDateTime", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSDateTime);
+                this.columnMSPartyState = new global::System.Data.DataColumn("MSPartyState", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSPartyState);
+                this.columnMSPartyStateCode = new global::System.Data.DataColumn("MSPartyStateCode", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSPartyStateCode);
+                this.columnMSGSTTransactonType = new global::System.Data.DataColumn("MSGSTTransactonType", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSGSTTransactonType);
+                this.columnMSGSTBusinessType = new global::System.Data.DataColumn("MSGSTBusinessType", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSGSTBusinessType);
+                this.columnMSConvCurrencyNM = new global::System.Data.DataColumn("MSConvCurrencyNM", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvCurrencyNM);
+                this.columnMSConvCurrencyRate = new global::System.Data.DataColumn("MSConvCurrencyRate", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvCurrencyRate);
+                this.columnMSConvPriceTotal = new global::System.Data.DataColumn("MSConvPriceTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvPriceTotal);
+                this.columnMSConvDiscTotal = new global::System.Data.DataColumn("MSConvDiscTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvDiscTotal);
+                this.columnMSConvNetPriceTotal = new global::System.Data.DataColumn("MSConvNetPriceTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvNetPriceTotal);
+                this.columnMSConvTaxTotal = new global::System.Data.DataColumn("MSConvTaxTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvTaxTotal);
+                this.columnMSConvNetTotal = new global::System.Data.DataColumn("MSConvNetTotal", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvNetTotal);
+                this.columnMSConvInwords = new global::System.Data.DataColumn("MSConvInwords", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSConvInwords);
+                this.columnMDueDate = new global::System.Data.DataColumn("MDueDate", typeof(global::System.DateTime), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMDueDate);
+                this.columnMSRef1 = new global::System.Data.DataColumn("MSRef1", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef1);
+                this.columnMSRef2 = new global::System.Data.DataColumn("MSRef2", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef2);
+                this.columnMSRef3 = new global::System.Data.DataColumn("MSRef3", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef3);
+                this.columnMSRef4 = new global::System.Data.DataColumn("MSRef4", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef4);
+                this.columnMSRef5 = new global::System.Data.DataColumn("MSRef5", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef5);
+                this.columnMSRef6 = new global::System.Data.DataColumn("MSRef6", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef6);
+                this.columnMSRef7 = new global::System.Data.DataColumn("MSRef7", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef7);
+                this.columnMSRef8 = new global::System.Data.DataColumn("MSRef8", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef8);
+                this.columnMSRef9 = new global::System.Data.DataColumn("MSRef9", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef9);
+                this.columnMSRef10 = new global::System.Data.DataColumn("MSRef10", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSRef10);
+                this.columnMSNonTaxableValue = new global::System.Data.DataColumn("MSNonTaxableValue", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSNonTaxableValue);
+                this.columnMSPartyMob = new global::System.Data.DataColumn("MSPartyMob", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSPartyMob);
+                this.columnMSPartyAddress = new global::System.Data.DataColumn("MSPartyAddress", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSPartyAddress);
+                this.columnMSOrderType = new global::System.Data.DataColumn("MSOrderType", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSOrderType);
+                this.columnMSOrderRef = new global::System.Data.DataColumn("MSOrderRef", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSOrderRef);
+                this.columnMSProfitPer = new global::System.Data.DataColumn("MSProfitPer", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSProfitPer);
+                this.columnMSShift = new global::System.Data.DataColumn("MSShift", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSShift);
+                this.columnMSFreeQty = new global::System.Data.DataColumn("MSFreeQty", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSFreeQty);
+                this.columnMSFreeAmt = new global::System.Data.DataColumn("MSFreeAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSFreeAmt);
+                this.columnMSOrderID = new global::System.Data.DataColumn("MSOrderID", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSOrderID);
+                this.columnMSTaxCalculationMode = new global::System.Data.DataColumn("MSTaxCalculationMode", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTaxCalculationMode);
+                this.columnMSCustomsDate = new global::System.Data.DataColumn("MSCustomsDate", typeof(global::System.DateTime), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsDate);
+                this.columnMSCustomsDocNo = new global::System.Data.DataColumn("MSCustomsDocNo", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsDocNo);
+                this.columnMSCustomsCurrency = new global::System.Data.DataColumn("MSCustomsCurrency", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsCurrency);
+                this.columnMSCustomsBillAmt = new global::System.Data.DataColumn("MSCustomsBillAmt", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsBillAmt);
+                this.columnMSCustomsCIFValue = new global::System.Data.DataColumn("MSCustomsCIFValue", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsCIFValue);
+                this.columnMSCustomsDuty = new global::System.Data.DataColumn("MSCustomsDuty", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsDuty);
+                this.columnMSCustomsTaxable = new global::System.Data.DataColumn("MSCustomsTaxable", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsTaxable);
+                this.columnMSCustomsVAT = new global::System.Data.DataColumn("MSCustomsVAT", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsVAT);
+                this.columnMSCustomsOtherCharges = new global::System.Data.DataColumn("MSCustomsOtherCharges", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsOtherCharges);
+                this.columnMSCustomsDefinite = new global::System.Data.DataColumn("MSCustomsDefinite", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsDefinite);
+                this.columnMSCustomsMOP = new global::System.Data.DataColumn("MSCustomsMOP", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSCustomsMOP);
+                this.columnMSTotalLastCost = new global::System.Data.DataColumn("MSTotalLastCost", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTotalLastCost);
+                this.columnMSTotalAverageCost = new global::System.Data.DataColumn("MSTotalAverageCost", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTotalAverageCost);
+                this.columnMSTotalLandingCost = new global::System.Data.DataColumn("MSTotalLandingCost", typeof(decimal), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSTotalLandingCost);
+                this.columnMSWIPRef = new global::System.Data.DataColumn("MSWIPRef", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSWIPRef);
+                this.columnMSEmployeeMob = new global::System.Data.DataColumn("MSEmployeeMob", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnMSEmployeeMob);
+                this.Constraints.Add(new global::System.Data.UniqueConstraint("Constraint1", new global::System.Data.DataColumn[] {
+                                this.columnMSID}, true));
+                this.columnMSID.AutoIncrement = true;
+                this.columnMSID.AutoIncrementSeed = -1;
+                this.columnMSID.AutoIncrementStep = -1;
+                this.columnMSID.AllowDBNull = false;
+                this.columnMSID.ReadOnly = true;
+                this.columnMSID.Unique = true;
+                this.columnMSVoucherName.MaxLength = 50;
+                this.columnMSVoucherType.MaxLength = 50;
+                this.columnMSParyt.MaxLength = 250;
+                this.columnMSTaxNo.MaxLength = 50;
+                this.columnMSReference.MaxLength = 2147483647;
+                this.columnMSPriceList.MaxLength = 50;
+                this.columnMSEmployee.MaxLength = 50;
+                this.columnMSUser.MaxLength = 50;
+                this.columnMSBranch.MaxLength = 50;
+                this.columnMSModeOfPayment.MaxLength = 50;
+                this.columnMSMOPCashAccount.MaxLength = 250;
+                this.columnMSMOPBankAccount.MaxLength = 250;
+                this.columnMSMOPCreditAccount.MaxLength = 250;
+                this.columnMSExtraAccDetails.MaxLength = 2147483647;
+                this.columnMSNarration.MaxLength = 2147483647;
+                this.columnMSImportingStatus.MaxLength = 50;
+                this.columnMSAmtInwords.MaxLength = 2147483647;
+                this.columnMSDestinationBranch.MaxLength = 50;
+                this.columnMSTransactionBranch.MaxLength = 50;
+                this.columnMSProcessStatus.MaxLength = 50;
+                this.columnMSStkLocation.MaxLength = 150;
+                this.columnMSStkDestLocation.MaxLength = 150;
+                this.columnMSRoudSymbol.MaxLength = 50;
+                this.columnMSProjectRef.MaxLength = 100;
+                this.columnMSArea.MaxLength = 100;
+                this.columnMSTAXCatShortNo.MaxLength = 100;
+                this.columnMSDateTime.MaxLength = 100;
+                this.columnMSPartyState.MaxLength = 100;
+                this.columnMSPartyStateCode.MaxLength = 100;
+                this.columnMSGSTTransactonType.MaxLength = 100;
+                this.columnMSGSTBusinessType.MaxLength = 100;
+                this.columnMSConvCurrencyNM.MaxLength = 100;
+                this.columnMSConvInwords.MaxLength = 2147483647;
+                this.columnMSRef1.MaxLength = 2147483647;
+                this.columnMSRef2.MaxLength = 2147483647;
+                this.columnMSRef3.MaxLength = 250;
+                this.columnMSRef4.MaxLength = 250;
+                this.columnMSRef5.MaxLength = 250;
+                this.columnMSRef6.MaxLength = 250;
+                this.columnMSRef7.MaxLength = 250;
+                this.columnMSRef8.MaxLength = 250;
+                this.columnMSRef9.MaxLength = 250;
+                this.columnMSRef10.MaxLength = 250;
+                this.columnMSPartyMob.MaxLength = 50;
+                this.columnMSPartyAddress.MaxLength = 2147483647;
+                this.columnMSOrderType.MaxLength = 50;
+                this.columnMSOrderRef.MaxLength = 250;
+                this.columnMSShift.MaxLength = 100;
+                this.columnMSOrderID.MaxLength = 50;
+                this.columnMSTaxCalculationMode.MaxLength = 100;
+                this.columnMSCustomsDocNo.MaxLength = 100;
+                this.columnMSCustomsCurrency.MaxLength = 100;
+                this.columnMSCustomsMOP.MaxLength = 250;
+                this.columnMSWIPRef.MaxLength = 100;
+                this.columnMSEmployeeMob.MaxLength = 50;
+            }
+            
+            [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+            [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")]
+            public TransactionSingleTBLRow NewTransactionSingleTBLRow() {
+                return ((TransactionSingleTBLRow)(this.NewRow()));
+            }
+        }
+    }
+}
+#pragma warning restore 1591

@@ -1,0 +1,69 @@
+Namespace DordaFen
+Partial Class E_Invoice_MainFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents E_Invoice_Header_V1BindingSource As BindingSource
+    Friend WithEvents E_Invoice_Header_V1TableAdapter As DordaFenDBDataSetTableAdapters.E_Invoice_Header_V1TableAdapter
+    Friend WithEvents E_Invoice_Items_V1BindingSource As BindingSource
+    Friend WithEvents E_Invoice_Items_V1TableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.E_Invoice_Items_V1TableAdapter
+    Friend WithEvents E_Invoice_VATBreakdown_V1BindingSource As BindingSource
+    Friend WithEvents E_Invoice_VATBreakdown_V1TableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.E_Invoice_VATBreakdown_V1TableAdapter
+    Friend WithEvents SetupWorkflowButton As Button
+    Friend WithEvents OpenPreparationButton As Button
+    Friend WithEvents MainLayout As TableLayoutPanel
+    Friend WithEvents TitlePanel As Panel
+    Friend WithEvents TitleLabel As Label
+    Friend WithEvents SubtitleLabel As Label
+    Friend WithEvents FilterGroupBox As GroupBox
+    Friend WithEvents FromDateLabel As Label
+    Friend WithEvents FromDatePicker As DateTimePicker
+    Friend WithEvents ToDateLabel As Label
+    Friend WithEvents ToDatePicker As DateTimePicker
+    Friend WithEvents LatestRevisionCheckBox As CheckBox
+    Friend WithEvents LoadInvoicesButton As Button
+    Friend WithEvents ClearFiltersButton As Button
+    Friend WithEvents CompanyFilterLabel As Label
+    Friend WithEvents CompanyFilterCombo As ComboBox
+    Friend WithEvents BranchFilterLabel As Label
+    Friend WithEvents BranchFilterCombo As ComboBox
+    Friend WithEvents SearchLabel As Label
+    Friend WithEvents SearchTextBox As TextBox
+    Friend WithEvents InvoiceSplitContainer As SplitContainer
+    Friend WithEvents InvoicesGroupBox As GroupBox
+    Friend WithEvents SelectedInvoiceGroupBox As GroupBox
+    Friend WithEvents DetailsTabControl As TabControl
+    Friend WithEvents HeaderTabPage As TabPage
+    Friend WithEvents ItemsTabPage As TabPage
+    Friend WithEvents VATTabPage As TabPage
+    Friend WithEvents SelectionPanel As Panel
+    Friend WithEvents SelectedInvoiceLabel As Label
+    Friend WithEvents InvoiceUuidLabel As Label
+    Friend WithEvents InvoiceUuidTextBox As TextBox
+    Friend WithEvents SelectedTotalsLabel As Label
+    Friend WithEvents DetailStatusLabel As Label
+    Friend WithEvents StatusLabel As Label
+    Friend WithEvents E_Invoice_Header_V1DataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,76 @@
+Namespace DordaFen
+Partial Class EditPartyHead
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As Button
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents Button13 As Button
+    Friend WithEvents DisplayNameTxt As TextBox
+    Friend WithEvents LedStateComboBox As ComboBox
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Button11 As Button
+    Friend WithEvents AddBtn As Button
+    Friend WithEvents DiscPerTxt As TextBox
+    Friend WithEvents MOPCmb As ComboBox
+    Friend WithEvents PriceListCmb As ComboBox
+    Friend WithEvents Button36 As Button
+    Friend WithEvents Button37 As Button
+    Friend WithEvents Button38 As Button
+    Friend WithEvents AreaCmb As ComboBox
+    Friend WithEvents Button35 As Button
+    Friend WithEvents Button34 As Button
+    Friend WithEvents EmailTxt As TextBox
+    Friend WithEvents CriditDaysAction As ComboBox
+    Friend WithEvents Button10 As Button
+    Friend WithEvents CreditLimitDaysTxt As TextBox
+    Friend WithEvents CreditLimitAmtAction As ComboBox
+    Friend WithEvents Button25 As Button
+    Friend WithEvents DescriptionTxt As TextBox
+    Friend WithEvents Button27 As Button
+    Friend WithEvents AddressTxt As TextBox
+    Friend WithEvents Button7 As Button
+    Friend WithEvents MobNoTxt As TextBox
+    Friend WithEvents Button8 As Button
+    Friend WithEvents StateCodeTxt As TextBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents TaxRegNo As TextBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents LedIdTxt As TextBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents LedNameTxt As TextBox
+    Friend WithEvents CreditLimitAmtTxt As TextBox
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents AreaPartyTBLBindingSource As BindingSource
+    Friend WithEvents AreaPartyTBLTableAdapter As DordaFenDBDataSetTableAdapters.AreaPartyTBLTableAdapter
+    Friend WithEvents saveclose As Button
+    Friend WithEvents StateListTBLBindingSource As BindingSource
+    Friend WithEvents StateListTBLTableAdapter As DordaFenDBDataSetTableAdapters.StateListTBLTableAdapter
+    Friend WithEvents TaxCategoryHeadBindingSource As BindingSource
+    Friend WithEvents TaxCategoryHeadTableAdapter As DordaFenDBDataSetTableAdapters.TaxCategoryHeadTableAdapter
+    Friend WithEvents pernewtxt As TextBox
+    Friend WithEvents permissiontimer As Timer
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents PartyNameTxtMain As TextBox
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents DefTaxCalcCmb As ComboBox
+    Friend WithEvents Button12 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Fixlinetxt As TextBox
+    Friend WithEvents Button14 As Button
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents LedgerHeadTblBindingSource1 As BindingSource
+    Friend WithEvents ShelfRentTXT As TextBox
+    Friend WithEvents Button15 As Button
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents NextBtn1 As Button
+    Friend WithEvents CountryCodeTXT As TextBox
+    Friend WithEvents CityTXT As TextBox
+    Friend WithEvents FlatTXT As TextBox
+    Friend WithEvents BldgTXT As TextBox
+    Friend WithEvents BlockTXT As TextBox
+End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace DordaFen
+Partial Class FinanceReportFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LedLedgerNameToolStripLabel As ToolStripLabel
+    Friend WithEvents LedLedgerNameToolStripTextBox As ToolStripTextBox
+    Friend WithEvents LedDateToolStripLabel As ToolStripLabel
+    Friend WithEvents LedDateToolStripTextBox As ToolStripTextBox
+    Friend WithEvents LedDate2ToolStripLabel As ToolStripLabel
+    Friend WithEvents LedDate2ToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByLedLedgerNameLedDateRangeToolStripButton As ToolStripButton
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewTextBoxColumn
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents TBId As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents LedGroup As DataGridViewTextBoxColumn
+    Friend WithEvents PreviousPeriod As DataGridViewTextBoxColumn
+    Friend WithEvents CurrentPeriod As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As DataGridViewTextBoxColumn
+    Friend WithEvents AccLedgerName As DataGridViewTextBoxColumn
+    Friend WithEvents Tittle As DataGridViewTextBoxColumn
+    Friend WithEvents PandLEndDate As DateTimePicker
+    Friend WithEvents FinancialYearTBLBindingSource As BindingSource
+    Friend WithEvents FinancialYearTBLTableAdapter As DordaFenDBDataSetTableAdapters.FinancialYearTBLTableAdapter
+    Friend WithEvents FinancialYearTBLDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As DataGridViewTextBoxColumn
+    Friend WithEvents YearEndBalanceTBLBindingSource As BindingSource
+    Friend WithEvents YearEndBalanceTBLTableAdapter As DordaFenDBDataSetTableAdapters.YearEndBalanceTBLTableAdapter
+    Friend WithEvents YearEndBalanceTBLDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn26 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn28 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn29 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn30 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn31 As DataGridViewTextBoxColumn
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents SummaryChk As CheckBox
+    Friend WithEvents CompanyTBLBindingSource As BindingSource
+    Friend WithEvents CompanyTBLTableAdapter As DordaFenDBDataSetTableAdapters.CompanyTBLTableAdapter
+    Friend WithEvents CompanyTBLDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn32 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn33 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn34 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn36 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn37 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewImageColumn1 As DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn38 As DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace DordaFen
+Partial Class FinanceReportFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TreeView3 As System.Windows.Forms.TreeView
+    Friend WithEvents DirectIncCrTXT As System.Windows.Forms.TextBox
+    Friend WithEvents DirectIncDrTXT As System.Windows.Forms.TextBox
+    Friend WithEvents TreeView4 As System.Windows.Forms.TreeView
+    Friend WithEvents DirectExpCrTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DirectExpDrTxt As System.Windows.Forms.TextBox
+    Friend WithEvents IndirectIncCrTxt As System.Windows.Forms.TextBox
+    Friend WithEvents IndirectIncDrTxt As System.Windows.Forms.TextBox
+    Friend WithEvents TreeView5 As System.Windows.Forms.TreeView
+    Friend WithEvents IndirectExpCrTxt As System.Windows.Forms.TextBox
+    Friend WithEvents IndirectExpDrTxt As System.Windows.Forms.TextBox
+    Friend WithEvents GrossProfitTxt As System.Windows.Forms.TextBox
+    Friend WithEvents IndirectIncTxt As System.Windows.Forms.TextBox
+    Friend WithEvents IndirectExpTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn87 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn88 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn89 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn93 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn95 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn96 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn90 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn91 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn94 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Tittle2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Button53 As System.Windows.Forms.Button
+    Friend WithEvents pvtemplatepreviewbtn As System.Windows.Forms.Button
+    Friend WithEvents pttempsettlink As System.Windows.Forms.LinkLabel
+    Friend WithEvents pvtemplatescmb As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents ToExcel As System.Windows.Forms.Button
+    Friend WithEvents PrintBtn As System.Windows.Forms.Button
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents ReportViewer2 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Panel13 As Panel
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents Button1 As Button
+    Friend WithEvents PandLPreviewBtn As Button
+    Friend WithEvents LinkLabel2 As LinkLabel
+    Friend WithEvents PanLTemplateCombo As ComboBox
+    Friend WithEvents ContextMenuStrip2 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents GridBtn As Button
+    Friend WithEvents BSRadio As RadioButton
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents TabControl4 As TabControl
+    Friend WithEvents TabPage8 As TabPage
+    Friend WithEvents TabPage9 As TabPage
+    Friend WithEvents BalanceSheetVerticalTBLBindingSource As BindingSource
+    Friend WithEvents BalanceSheetVerticalTBLTableAdapter As DordaFenDBDataSetTableAdapters.BalanceSheetVerticalTBLTableAdapter
+    Friend WithEvents BalanceSheetVerticalTBLDataGridView As DataGridView
+    Friend WithEvents TreeView8 As TreeView
+End Class
+End Namespace

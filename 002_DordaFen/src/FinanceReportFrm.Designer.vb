@@ -1,0 +1,73 @@
+Namespace DordaFen
+    Partial Class FinanceReportFrm
+        Inherits System.Windows.Forms.Form
+
+        Friend WithEvents DordaFenDBDataSet As DordaFen.DordaFenDBDataSet
+        Friend WithEvents LedgerHeadTblBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents LedgerHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.LedgerHeadTblTableAdapter
+        Friend WithEvents TableAdapterManager As DordaFen.DordaFenDBDataSetTableAdapters.TableAdapterManager
+        Friend WithEvents LedgerHeadTblBindingNavigator As System.Windows.Forms.BindingNavigator
+        Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+        Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+        Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+        Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+        Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+        Friend WithEvents LedgerHeadTblBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents LedgerHeadTblDataGridView As System.Windows.Forms.DataGridView
+        Friend WithEvents BranchHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.BranchHeadTblTableAdapter
+        Friend WithEvents BranchHeadTblBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents EndDate As System.Windows.Forms.DateTimePicker
+        Friend WithEvents Button8 As System.Windows.Forms.Button
+        Friend WithEvents StartDate As System.Windows.Forms.DateTimePicker
+        Friend WithEvents Button9 As System.Windows.Forms.Button
+        Friend WithEvents BranchCombo As System.Windows.Forms.ComboBox
+        Friend WithEvents Button2 As System.Windows.Forms.Button
+        Friend WithEvents AllCheck As System.Windows.Forms.CheckBox
+        Friend WithEvents OldDate As System.Windows.Forms.DateTimePicker
+        Friend WithEvents FillByLedgerUnderToolStrip As System.Windows.Forms.ToolStrip
+        Friend WithEvents LedgerUnderToolStripLabel As System.Windows.Forms.ToolStripLabel
+        Friend WithEvents LedgerUnderToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+        Friend WithEvents FillByLedgerUnderToolStripButton As System.Windows.Forms.ToolStripButton
+        Friend WithEvents AccTBtblBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents AccTBtblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.AccTBtblTableAdapter
+        Friend WithEvents AccTBtblDataGridView As System.Windows.Forms.DataGridView
+        Friend WithEvents Panel1 As System.Windows.Forms.Panel
+        Friend WithEvents diffbaltxt As System.Windows.Forms.TextBox
+        Friend WithEvents PandLPreviousPeriod As System.Windows.Forms.Button
+        Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LedLedgerType As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LedStatementBalance As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LedgerUnder As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents TotalDebit As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents TotalCredit As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LedAct As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LED_TITTLE As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LED_MAINGROUP As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LED_GROUP As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents LED_SUBGROUP As System.Windows.Forms.DataGridViewTextBoxColumn
+        Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+        Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+        Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+        Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+        Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+        Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+        Friend WithEvents Panel2 As System.Windows.Forms.Panel
+        Friend WithEvents Panel3 As System.Windows.Forms.Panel
+        Friend WithEvents Panel10 As System.Windows.Forms.Panel
+        Friend WithEvents Button5 As System.Windows.Forms.Button
+        Friend WithEvents pvrptgenat As System.Windows.Forms.Label
+        Friend WithEvents CloseBtn As System.Windows.Forms.Button
+        Friend WithEvents pvdatebetween As System.Windows.Forms.Label
+        Friend WithEvents inclzerovaluechk As System.Windows.Forms.CheckBox
+        Friend WithEvents LedgerMainTBLBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents LedgerMainTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.LedgerMainTBLTableAdapter
+        Friend WithEvents LedgerMainTBLDataGridView As System.Windows.Forms.DataGridView
+        Friend WithEvents FillByLedLedgerNameLedDateRangeToolStrip As System.Windows.Forms.ToolStrip
+    End Class
+End Namespace

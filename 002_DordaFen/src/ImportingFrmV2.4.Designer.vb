@@ -1,0 +1,6 @@
+Namespace DordaFen
+Partial Class ImportingFrmV2
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

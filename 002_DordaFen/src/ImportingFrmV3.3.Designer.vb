@@ -1,0 +1,74 @@
+Namespace DordaFen
+Partial Class ImportingFrmV3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MVoucherNameToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MPartyToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MPartyToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MBranchToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MBranchToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents FillByMVoucherNameMPartyMBranchToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents SelectAllBtn As System.Windows.Forms.Button
+    Friend WithEvents DontCloseChk As System.Windows.Forms.CheckBox
+    Friend WithEvents ItemHeadTblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ItemHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.ItemHeadTblTableAdapter
+    Friend WithEvents ItemCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemCostRateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents searchbtn As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents UnitConvertionHeadBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UnitConvertionHeadTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.UnitConvertionHeadTableAdapter
+    Friend WithEvents ConvItemCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConvMainUnitTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConvCostPriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StkBlkTxt As System.Windows.Forms.TextBox
+    Friend WithEvents ItemLastCostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemAverageCostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemLandingCostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConvLastCostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConvAverageCostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConvLandingCostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FillByMSVoucherTypeMSParytMSBranchMSProcessStatusNoteEqualToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents MSVoucherTypeToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MSVoucherTypeToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MSParytToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MSParytToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MSBranchToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MSBranchToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MSProcessStatusToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MSProcessStatusToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents FillByMSVoucherTypeMSParytMSBranchMSProcessStatusNoteEqualToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn118 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSVoucherName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn114 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn117 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn123 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSProcessStatus As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSStkLocation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSTotalQty As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSNetTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSConvCurrencyNM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSConvCurrencyRate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRef10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRoudSymbol As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSRoud As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MSNarration As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn111 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
+End Namespace

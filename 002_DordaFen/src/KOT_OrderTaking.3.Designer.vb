@@ -1,0 +1,73 @@
+Namespace DordaFen
+Partial Class KOT_OrderTaking
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents deliverybtn As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents GetStartTab As System.Windows.Forms.TabPage
+    Friend WithEvents OrderingTab As System.Windows.Forms.TabPage
+    Friend WithEvents KOT_OrdersV2BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents KOT_OrdersV2TableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.KOT_OrdersV2TableAdapter
+    Friend WithEvents KOT_OrdersV2DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents FillByOrderMainNOrderStatuToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents OrderMainNoToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents OrderMainNoToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents OrderStatusToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents OrderStatusToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents FillByOrderMainNOrderStatuToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents CategoryHeadBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CategoryHeadTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.CategoryHeadTableAdapter
+    Friend WithEvents ItemHeadTblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ItemHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.ItemHeadTblTableAdapter
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents CategoryHeadDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn485 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents WeightBtn As System.Windows.Forms.Button
+    Friend WithEvents QtyNegBtn As System.Windows.Forms.Button
+    Friend WithEvents PriceBtn As System.Windows.Forms.Button
+    Friend WithEvents NotesBtn As System.Windows.Forms.Button
+    Friend WithEvents QtyPleisBtn As System.Windows.Forms.Button
+    Friend WithEvents OpenDrawer As System.Windows.Forms.Button
+    Friend WithEvents btndelline As System.Windows.Forms.Button
+    Friend WithEvents PartyBtn As System.Windows.Forms.Button
+    Friend WithEvents RepritBttn As System.Windows.Forms.Button
+    Friend WithEvents DiscountBTN As System.Windows.Forms.Button
+    Friend WithEvents KOT_ItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents KOT_ItemsTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.KOT_ItemsTableAdapter
+    Friend WithEvents KOT_ItemsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents OrderStartBtn As System.Windows.Forms.Button
+    Friend WithEvents EmployeeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsTab As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents KotSettingsTab As System.Windows.Forms.TabPage
+    Friend WithEvents Section4Printer As System.Windows.Forms.ComboBox
+    Friend WithEvents Section4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Section3Printer As System.Windows.Forms.ComboBox
+    Friend WithEvents Section3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Section2Printer As System.Windows.Forms.ComboBox
+    Friend WithEvents Section2 As System.Windows.Forms.ComboBox
+    Friend WithEvents SaveBtn As System.Windows.Forms.Button
+    Friend WithEvents Section1Printer As System.Windows.Forms.ComboBox
+    Friend WithEvents Section1 As System.Windows.Forms.ComboBox
+    Friend WithEvents SectionChk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionChk2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionChk3 As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionChk4 As System.Windows.Forms.CheckBox
+    Friend WithEvents SectionsTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SectionsTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.SectionsTBLTableAdapter
+    Friend WithEvents SectionsTBLBindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents SectionsTBLBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents SectionsTBLBindingSource3 As System.Windows.Forms.BindingSource
+    Friend WithEvents KOTtab As System.Windows.Forms.TabPage
+    Friend WithEvents KOT1RTBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
+End Namespace

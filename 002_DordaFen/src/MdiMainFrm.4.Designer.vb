@@ -1,0 +1,76 @@
+Namespace DordaFen
+Partial Class MdiMainFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents WTaxTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WTaxableTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WDiscTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WGrandTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WCESSAmtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WCESSPerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WIGSTAmtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WIGSTPerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WCGSTAmtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WCGSTPerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WSGSTAmtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WSGSTPerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WWithTaxPerQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WTaxPerQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WTaxablePerQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WDiscAmtPerQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WDiscPerPerQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WRateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WTaxPerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WTaxClassTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WExpDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WBatchCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WRackTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WManufacurerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WCategoryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WUnitTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WModeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WBarCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WItemCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WDefLangTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WItemTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WSnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VoucherNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VoucherTypeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CompanyBranch As System.Windows.Forms.ComboBox
+    Friend WithEvents ComDesimalPlsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComTaxNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComCountryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComStateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComAddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComLogoPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents ComCurrencyModeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComMajorCurTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComMinorCurTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComSymbolTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComFinancialYearStartDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComFinancialYearEndDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents TodaPicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VCTemp As System.Windows.Forms.TextBox
+    Friend WithEvents LastVcNoBTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ProductionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CollectionReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SysarexStoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaxCalcModeTextBox As TextBox
+    Friend WithEvents WCustomize3TextBox As TextBox
+    Friend WithEvents WCustomize2TextBox As TextBox
+    Friend WithEvents WCustomize1TextBox As TextBox
+    Friend WithEvents WCountryOfOriginTextBox As TextBox
+    Friend WithEvents WWarrantyTextBox As TextBox
+    Friend WithEvents WPartyItemReferenceTextBox As TextBox
+    Friend WithEvents WImportingReferenceTextBox As TextBox
+    Friend WithEvents WItemDescriptionTextBox As TextBox
+    Friend WithEvents OpeningAmountPayableToolStripMenuItem As ToolStripMenuItem
+End Class
+End Namespace

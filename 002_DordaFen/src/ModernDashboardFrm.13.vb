@@ -1,0 +1,6 @@
+Namespace DordaFen
+Partial Public Class ModernDashboardFrm
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace DordaFen
+Partial Class NewBranch
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As Button
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents Button26 As Button
+    Friend WithEvents Button25 As Button
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button8 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button14 As Button
+    Friend WithEvents CountryCMB As ComboBox
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents CompanyTBLBindingSource As BindingSource
+    Friend WithEvents CompanyTBLTableAdapter As DordaFenDBDataSetTableAdapters.CompanyTBLTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents CompanyTBLBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents CompanyTBLBindingNavigatorSaveItem As ToolStripButton
+    Friend WithEvents CompanyTBLDataGridView As DataGridView
+    Friend WithEvents BranchIDTXT As TextBox
+    Friend WithEvents CompanyNameTXT As TextBox
+    Friend WithEvents TAXNumberTXT As TextBox
+    Friend WithEvents StateCMB As ComboBox
+    Friend WithEvents StkCalcMode As ComboBox
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents LogoIMG As PictureBox
+    Friend WithEvents LinkLabel1 As LinkLabel
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents SaveBtn2 As Button
+    Friend WithEvents CountryListTBLTableAdapter As DordaFenDBDataSetTableAdapters.CountryListTBLTableAdapter
+    Friend WithEvents CountryListTBLBindingSource As BindingSource
+    Friend WithEvents StateListTBLTableAdapter As DordaFenDBDataSetTableAdapters.StateListTBLTableAdapter
+    Friend WithEvents StateListTBLBindingSource As BindingSource
+    Friend WithEvents ConCurrencyModeComboBox As ComboBox
+    Friend WithEvents CurMajorCurrencyTextBox As TextBox
+    Friend WithEvents CurMinorCurrTextBox As TextBox
+    Friend WithEvents CurSymbolTextBox As TextBox
+    Friend WithEvents CurDefTaxTypeComboBox As ComboBox
+    Friend WithEvents Button16 As Button
+    Friend WithEvents CurDecimalPlaceComboBox As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents BackColorCmb As ComboBox
+    Friend WithEvents Button12 As Button
+    Friend WithEvents BranchHeadTblBindingSource As BindingSource
+    Friend WithEvents BranchHeadTblTableAdapter As DordaFenDBDataSetTableAdapters.BranchHeadTblTableAdapter
+    Friend WithEvents BranchHeadTblDataGridView As DataGridView
+    Friend WithEvents StockLocationHeadBindingSource As BindingSource
+End Class
+End Namespace

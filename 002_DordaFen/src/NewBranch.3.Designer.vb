@@ -1,0 +1,74 @@
+Namespace DordaFen
+Partial Class NewBranch
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StockLocationHeadTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.StockLocationHeadTableAdapter
+    Friend WithEvents StockLocationHeadDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReportTittleBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReportTittleTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.ReportTittleTableAdapter
+    Friend WithEvents ReportTittleDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VoucherSettingTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VoucherSettingTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.VoucherSettingTBLTableAdapter
+    Friend WithEvents VoucherSettingTBLDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents VoucherNamesTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VoucherNamesTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.VoucherNamesTBLTableAdapter
+    Friend WithEvents VoucherNamesTBLDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents BranchNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VoucherTypeVC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents ComTransactionQRcodeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ComBatchWiseCostingComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents DutyAndTaxesPostingComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents contactnotxt As System.Windows.Forms.TextBox
+    Friend WithEvents emailtxt As System.Windows.Forms.TextBox
+    Friend WithEvents locationtxt As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BranchIsEnable As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WSearchLastPCost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WSearchAvgCost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WSearchLandedCost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents BldgTXT As System.Windows.Forms.TextBox
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents BlockTXT As System.Windows.Forms.TextBox
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents StreetTXT As System.Windows.Forms.TextBox
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents CRTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents CountryCodeTXT As System.Windows.Forms.TextBox
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents CityTXT As System.Windows.Forms.TextBox
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents FlatTXT As System.Windows.Forms.TextBox
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
+End Namespace

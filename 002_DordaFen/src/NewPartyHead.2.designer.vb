@@ -1,0 +1,75 @@
+Namespace DordaFen
+Partial Class NewPartyHead
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents DisplayNameTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DiscPerTxt As System.Windows.Forms.TextBox
+    Friend WithEvents MOPCmb As System.Windows.Forms.ComboBox
+    Friend WithEvents PriceListCmb As System.Windows.Forms.ComboBox
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents EmailTxt As System.Windows.Forms.TextBox
+    Friend WithEvents CriditDaysAction As System.Windows.Forms.ComboBox
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents CreditLimitDaysTxt As System.Windows.Forms.TextBox
+    Friend WithEvents CreditLimitAmtAction As System.Windows.Forms.ComboBox
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents DescriptionTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents AddressTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents MobNoTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TaxRegNo As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents LedIdTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents LedNameTxt As System.Windows.Forms.TextBox
+    Friend WithEvents SaveBtn2 As System.Windows.Forms.Button
+    Friend WithEvents CreditLimitAmtTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DordaFenDBDataSet As DordaFen.DordaFenDBDataSet
+    Friend WithEvents AreaPartyTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AreaPartyTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.AreaPartyTBLTableAdapter
+    Friend WithEvents saveclose As System.Windows.Forms.Button
+    Friend WithEvents StateListTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StateListTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.StateListTBLTableAdapter
+    Friend WithEvents TaxCategoryHeadBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TaxCategoryHeadTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.TaxCategoryHeadTableAdapter
+    Friend WithEvents pernewtxt As System.Windows.Forms.TextBox
+    Friend WithEvents MoveLbl As System.Windows.Forms.Label
+    Friend WithEvents LedgerHeadTblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LedgerHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.LedgerHeadTblTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFen.DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents LedgerHeadTblDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LedgID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LedDisplayName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LedMobNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Fixlinetxt As System.Windows.Forms.TextBox
+    Friend WithEvents DefTaxCalcCmb As ComboBox
+    Friend WithEvents Button12 As Button
+    Friend WithEvents SerialsLedTBLBindingSource As BindingSource
+    Friend WithEvents SerialsLedTBLTableAdapter As DordaFenDBDataSetTableAdapters.SerialsLedTBLTableAdapter
+    Friend WithEvents LedGenStatusTextBox As TextBox
+    Friend WithEvents LedPrefixTextBox As TextBox
+    Friend WithEvents LedStartingTextBox As TextBox
+    Friend WithEvents AD1 As TextBox
+    Friend WithEvents AD2 As TextBox
+    Friend WithEvents AD3 As TextBox
+    Friend WithEvents AD4 As TextBox
+    Friend WithEvents LedgerHeadTblBindingSource1 As BindingSource
+    Friend WithEvents FillByLedLedgerTypeToolStrip As ToolStrip
+    Friend WithEvents LedLedgerTypeToolStripLabel As ToolStripLabel
+    Friend WithEvents LedLedgerTypeToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByLedLedgerTypeToolStripButton As ToolStripButton
+    Friend WithEvents ShelfRentTXT As TextBox
+    Friend WithEvents Button15 As Button
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace DordaFen
+Partial Class NewProject
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As Button
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents SaveAndClose As Button
+    Friend WithEvents RectangleShape2 As PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As PowerPacks.ShapeContainer
+    Friend WithEvents ProjectNoTxt As TextBox
+    Friend WithEvents serialnumberlbl As Button
+    Friend WithEvents noteslbl As Button
+    Friend WithEvents ProjectDescripTxt As TextBox
+    Friend WithEvents supervisorlbl As Button
+    Friend WithEvents SupervoicerTxt As TextBox
+    Friend WithEvents referancelbl As Button
+    Friend WithEvents ProjectRefTxt As TextBox
+    Friend WithEvents estemtlbl As Button
+    Friend WithEvents EstimatedAmtTxt As TextBox
+    Friend WithEvents enddatelbl As Button
+    Friend WithEvents EndDtTxt As DateTimePicker
+    Friend WithEvents startdatelbl As Button
+    Friend WithEvents StartDtTxt As DateTimePicker
+    Friend WithEvents joblocationlbl As Button
+    Friend WithEvents ProjectLocationTxt As TextBox
+    Friend WithEvents customercontactlbl As Button
+    Friend WithEvents CustomerContactTxt As TextBox
+    Friend WithEvents cusaddresslbl As Button
+    Friend WithEvents CustomerAddress As TextBox
+    Friend WithEvents customernamelbl As Button
+    Friend WithEvents CustomerNameTxt As TextBox
+    Friend WithEvents descriptionlbl As Button
+    Friend WithEvents ProjectNameTxt As TextBox
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents VoucherSettingTBLBindingSource As BindingSource
+    Friend WithEvents VoucherSettingTBLTableAdapter As DordaFenDBDataSetTableAdapters.VoucherSettingTBLTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents VoucherSettingTBLBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents VoucherSettingTBLBindingNavigatorSaveItem As ToolStripButton
+    Friend WithEvents LastINVNoTextBox As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents assignedpersonlbl As Button
+    Friend WithEvents AssignedPersTxt As TextBox
+    Friend WithEvents saveandprintbtn As Button
+    Friend WithEvents LinkLabel1 As LinkLabel
+    Friend WithEvents LinkLabel2 As LinkLabel
+    Friend WithEvents LinkLabel3 As LinkLabel
+    Friend WithEvents DescriptionTxt As TextBox
+    Friend WithEvents datedefrtxt As TextBox
+    Friend WithEvents ProjectItemHeadBindingSource As BindingSource
+    Friend WithEvents ProjectItemHeadTableAdapter As DordaFenDBDataSetTableAdapters.ProjectItemHeadTableAdapter
+    Friend WithEvents ProjectItemHeadDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectDaysTextBox As TextBox
+    Friend WithEvents ProjectSupervisorTextBox As TextBox
+    Friend WithEvents ProjectAssignedPersonsTextBox As TextBox
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace DordaFen
+Partial Class PartyHead
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents LedgerHeadTblBindingSource As BindingSource
+    Friend WithEvents LedgerHeadTblTableAdapter As DordaFenDBDataSetTableAdapters.LedgerHeadTblTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents LedgerHeadTblBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents LedgerHeadTblBindingNavigatorSaveItem As ToolStripButton
+    Friend WithEvents LedgerHeadTblDataGridView As DataGridView
+    Friend WithEvents ItemSearchModeComboBox As ComboBox
+    Friend WithEvents SearchText2 As TextBox
+    Friend WithEvents Button29 As Button
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents SettingsBtn As Button
+    Friend WithEvents TDatails As Button
+    Friend WithEvents ShiftBtn As Button
+    Friend WithEvents DeleteBtn As Button
+    Friend WithEvents EditBtn As Button
+    Friend WithEvents NewBtn As Button
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents LedAddressLabel1 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents LedDescriptionLabel1 As Label
+    Friend WithEvents LedEmailLabel1 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents LedStateLabel1 As Label
+    Friend WithEvents LedStateIDLabel1 As Label
+    Friend WithEvents LedAreaLabel1 As Label
+    Friend WithEvents LedLedgerTypeLabel1 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents LedDefaultPricelistLabel1 As Label
+    Friend WithEvents LedDefaultDiscPerLabel1 As Label
+    Friend WithEvents LedCreditLimitAmtLabel1 As Label
+    Friend WithEvents LedCreditLimitAmtPermissionLabel1 As Label
+    Friend WithEvents LedCreditDaysLimitLabel1 As Label
+    Friend WithEvents LedCreditDaysPermissionLabel1 As Label
+    Friend WithEvents LedDefaultMOPLabel1 As Label
+    Friend WithEvents Balance As Label
+    Friend WithEvents OkBtn As Button
+    Friend WithEvents DecimalPlaceBtn As Button
+    Friend WithEvents ViewPermissoin As TextBox
+    Friend WithEvents permissiontimer As Timer
+End Class
+End Namespace

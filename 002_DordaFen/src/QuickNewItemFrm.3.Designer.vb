@@ -1,0 +1,70 @@
+Namespace DordaFen
+    Partial Class QuickNewItemFrm
+        Inherits System.Windows.Forms.Form
+
+        Friend WithEvents PurchaseVATPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents SalesVatPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents CGSTPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents SGSTPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents IGSTPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents CessPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+        Friend WithEvents ItemImagePictureBox1 As System.Windows.Forms.PictureBox
+        Friend WithEvents Button4 As System.Windows.Forms.Button
+        Friend WithEvents Button17 As System.Windows.Forms.Button
+        Friend WithEvents Button18 As System.Windows.Forms.Button
+        Friend WithEvents Button19 As System.Windows.Forms.Button
+        Friend WithEvents Button20 As System.Windows.Forms.Button
+        Friend WithEvents Button21 As System.Windows.Forms.Button
+        Friend WithEvents Button22 As System.Windows.Forms.Button
+        Friend WithEvents Panel1 As System.Windows.Forms.Panel
+        Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+        Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+        Friend WithEvents Button23 As System.Windows.Forms.Button
+        Friend WithEvents Button26 As System.Windows.Forms.Button
+        Friend WithEvents Button29 As System.Windows.Forms.Button
+        Friend WithEvents Button30 As System.Windows.Forms.Button
+        Friend WithEvents Button31 As System.Windows.Forms.Button
+        Friend WithEvents SerialsTBLBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents SerialsTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.SerialsTBLTableAdapter
+        Friend WithEvents ItemCodeStatusTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents ItemCodePrefixTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents ItemCodeStartingTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents BarcodeStatusTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents BarcodePrefixTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents BarcodeStaringTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+        Friend WithEvents ItemCodeAvoidSpecialCharTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents newpermission As TextBox
+        Friend WithEvents PermissionTimer As Timer
+        Friend WithEvents saveandnew As Button
+        Friend WithEvents Button34 As Button
+        Friend WithEvents ItemHeadTblBindingSource As BindingSource
+        Friend WithEvents ItemHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.ItemHeadTblTableAdapter
+        Friend WithEvents ItemHeadTblDataGridView1 As DataGridView
+        Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+        Friend WithEvents ItemCodePartNoSettingsToolStripMenuItem As ToolStripMenuItem
+        Friend WithEvents BarcodeSettingsToolStripMenuItem As ToolStripMenuItem
+        Friend WithEvents ItemProductListImportFromExcelToolStripMenuItem As ToolStripMenuItem
+        Friend WithEvents OpenFileDialog1 As OpenFileDialog
+        Friend WithEvents Button32 As Button
+        Friend WithEvents srpercentage As TextBox
+        Friend WithEvents Button33 As Button
+        Friend WithEvents Button35 As Button
+        Friend WithEvents Button36 As Button
+        Friend WithEvents Button37 As Button
+        Friend WithEvents wsrpercentage As TextBox
+        Friend WithEvents mrppercentage As TextBox
+        Friend WithEvents minratepercentage As TextBox
+        Friend WithEvents maxratepercentage As TextBox
+        Friend WithEvents AutoPricePercentageSettingsToolStripMenuItem As ToolStripMenuItem
+        Friend WithEvents ItemHeadSettingsBindingSource As BindingSource
+        Friend WithEvents ItemHeadSettingsTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.ItemHeadSettingsTableAdapter
+        Friend WithEvents SalesRatePercentageTextBox As TextBox
+        Friend WithEvents WholeSaleRatePercentageTextBox As TextBox
+        Friend WithEvents MRPRatePercentageTextBox As TextBox
+        Friend WithEvents MINRatePercentageTextBox As TextBox
+        Friend WithEvents MAXRatePercentageTextBox As TextBox
+        Friend WithEvents GroupBox2 As GroupBox
+    End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace DordaFen
+Partial Class QuickNewItemFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DecimalPlaceBtn As Button
+    Friend WithEvents SaveLastValue As Button
+    Friend WithEvents OpenLastValue As Button
+    Friend WithEvents MessageTxt As TextBox
+    Friend WithEvents ShortKeysToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents ItemNameDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ItemNameOthLangDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ItemCodeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ItemBarcodeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents CategoryDefTaxClassTextBox As TextBox
+    Friend WithEvents SectionsTBLBindingSource As BindingSource
+    Friend WithEvents SectionsTBLTableAdapter As DordaFenDBDataSetTableAdapters.SectionsTBLTableAdapter
+    Friend WithEvents SectionCmb As ComboBox
+    Friend WithEvents Button5 As Button
+    Friend WithEvents NewSectionBtn As Button
+    Friend WithEvents SrvRemindercmb As ComboBox
+    Friend WithEvents Button38 As Button
+    Friend WithEvents SrvReminderTxt As TextBox
+    Friend WithEvents DueTittleCmb As ComboBox
+    Friend WithEvents ReminderChk As CheckBox
+    Friend WithEvents Button39 As Button
+    Friend WithEvents Button40 As Button
+    Friend WithEvents TCDiscriptionLabel1 As Label
+    Friend WithEvents Button41 As Button
+    Friend WithEvents CountryofOrgintxt As TextBox
+    Friend WithEvents ConversionPnl As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents UnitNameBigger As TextBox
+    Friend WithEvents QtyBigger As TextBox
+    Friend WithEvents ConvUnitBigger As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents MRPPriceBigger As TextBox
+    Friend WithEvents MRPBPerBigger As TextBox
+    Friend WithEvents WholeSaleBigger As TextBox
+    Friend WithEvents WholePerBigger As TextBox
+    Friend WithEvents RetailAmtBigger As TextBox
+    Friend WithEvents RetailPerBigger As TextBox
+    Friend WithEvents CostBigger As TextBox
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Button43 As Button
+    Friend WithEvents MRPPrice2nd As TextBox
+    Friend WithEvents MRPBPer2nd As TextBox
+    Friend WithEvents WholeSale2nd As TextBox
+    Friend WithEvents WholePer2nd As TextBox
+    Friend WithEvents RetailAmt2nd As TextBox
+    Friend WithEvents RetailPer2nd As TextBox
+    Friend WithEvents Cost2nd As TextBox
+    Friend WithEvents UnitName2nd As TextBox
+    Friend WithEvents Qty2nd As TextBox
+    Friend WithEvents ConvUnit2nd As ComboBox
+    Friend WithEvents ItemName2nd As TextBox
+    Friend WithEvents Barcode2nd As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ItemNameBigger As TextBox
+    Friend WithEvents BarcodeBigger As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label9 As Label
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace DordaFen
+Partial Class RebateAnalysisReport
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DordaFenDBDataSet As DordaFen.DordaFenDBDataSet
+    Friend WithEvents VoucherSettingTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VoucherSettingTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.VoucherSettingTBLTableAdapter
+    Friend WithEvents BranchHeadTblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BranchHeadTblTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.BranchHeadTblTableAdapter
+    Friend WithEvents TransactionsTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TransactionsTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.TransactionsTBLTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFen.DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents TransactionsTBLDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents FillByDateRangeToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents MDateToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MDateToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents MDate2ToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MDate2ToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents FillByDateRangeToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pvrptgenat As System.Windows.Forms.Label
+    Friend WithEvents pvdatebetween As System.Windows.Forms.Label
+    Friend WithEvents pttempsettlink As System.Windows.Forms.LinkLabel
+    Friend WithEvents pvtemplatepreviewbtn As System.Windows.Forms.Button
+    Friend WithEvents Button53 As System.Windows.Forms.Button
+    Friend WithEvents pvtemplatescmb As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents CloseBtn As System.Windows.Forms.Button
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents CompanyTBLBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CompanyTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.CompanyTBLTableAdapter
+    Friend WithEvents CompanyTBLDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReportTittleBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReportTittleTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.ReportTittleTableAdapter
+    Friend WithEvents ReportTittleDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace DordaFen
+Partial Class SalesProcessDashboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents qotview As Button
+    Friend WithEvents qotadd As Button
+    Friend WithEvents qotcount As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents addreceipt As Button
+    Friend WithEvents Button22 As Button
+    Friend WithEvents settledview As Button
+    Friend WithEvents settledcount As Button
+    Friend WithEvents Button19 As Button
+    Friend WithEvents dnview As Button
+    Friend WithEvents dnadd As Button
+    Friend WithEvents dncount As Button
+    Friend WithEvents Button16 As Button
+    Friend WithEvents salesorderview As Button
+    Friend WithEvents salesorderadd As Button
+    Friend WithEvents salesordercount As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents nonsettlecount As Button
+    Friend WithEvents nonsettledview As Button
+    Friend WithEvents ninetyoneview As Button
+    Friend WithEvents ninetyoneabove As Button
+    Friend WithEvents zerobtn As Button
+    Friend WithEvents zerotothirty As Button
+    Friend WithEvents thirtyonebtn As Button
+    Friend WithEvents thirtyonetosixty As Button
+    Friend WithEvents sixtyonebtn As Button
+    Friend WithEvents sixtyonetoninety As Button
+    Friend WithEvents invoiceadd As Button
+    Friend WithEvents CalcBtn As Button
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents todaypic As DateTimePicker
+    Friend WithEvents partionqotbtn As Button
+    Friend WithEvents qotpartial As Button
+    Friend WithEvents partialsorderbtn As Button
+    Friend WithEvents partialso As Button
+    Friend WithEvents partialdnbtn As Button
+    Friend WithEvents partialdn As Button
+    Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+    Friend WithEvents TransactionSingleTBLBindingSource As BindingSource
+    Friend WithEvents TransactionSingleTBLTableAdapter As DordaFenDBDataSetTableAdapters.TransactionSingleTBLTableAdapter
+    Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents TransactionSingleTBLBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents TransactionSingleTBLBindingNavigatorSaveItem As ToolStripButton
+    Friend WithEvents FillByMSProcessStatusMSBranchMSVoucherTypeToolStrip As ToolStrip
+    Friend WithEvents MSProcessStatusToolStripLabel As ToolStripLabel
+    Friend WithEvents MSProcessStatusToolStripTextBox As ToolStripTextBox
+    Friend WithEvents MSBranchToolStripLabel As ToolStripLabel
+    Friend WithEvents MSBranchToolStripTextBox As ToolStripTextBox
+    Friend WithEvents MSVoucherTypeToolStripLabel As ToolStripLabel
+    Friend WithEvents MSVoucherTypeToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByMSProcessStatusMSBranchMSVoucherTypeToolStripButton As ToolStripButton
+End Class
+End Namespace

@@ -1,0 +1,26 @@
+Imports System.Data.SqlClient
+Namespace DordaFen
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class SalesProcessDashboard
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' Class-level Dim fields are Private and are Nothing until assigned. An open SqlConnection
+    ''' keeps its pooled connection until it is closed or disposed. Declaring it here does not
+    ''' register it with components, so the code that opens it is the one that must close it.
+    ''' </summary>
+    Dim con21 As SqlConnection
+    Dim cmd21 As SqlCommand
+
+    ''' <summary>
+    ''' This is a second connection and command pair. Two queries can be prepared at once without
+    ''' one overwriting the other's command text or connection state.
+    ''' </summary>
+    Dim cndcon As SqlConnection
+    Dim cndcmd As SqlCommand
+
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace DordaFen
+Partial Class StatementReconciliation
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents Panel12 As Panel
+    Friend WithEvents LedgerSelectBtn As Button
+    Friend WithEvents showtimer As Timer
+    Friend WithEvents LedNameTextBox As TextBox
+    Friend WithEvents FillByEqlLedNameToolStrip As ToolStrip
+    Friend WithEvents LedNameToolStripLabel1 As ToolStripLabel
+    Friend WithEvents LedNameToolStripTextBox1 As ToolStripTextBox
+    Friend WithEvents FillByEqlLedNameToolStripButton As ToolStripButton
+    Friend WithEvents PrintBtn As Button
+    Friend WithEvents Panel13 As Panel
+    Friend WithEvents Button6 As Button
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents BlinkTimer As Timer
+    Friend WithEvents cashorbanktxt As TextBox
+    Friend WithEvents Panel11 As Panel
+    Friend WithEvents ToExcel As Button
+    Friend WithEvents StatusCombo As ComboBox
+    Friend WithEvents Button11 As Button
+    Friend WithEvents TransactionsTBLBindingSource As BindingSource
+    Friend WithEvents TransactionsTBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.TransactionsTBLTableAdapter
+    Friend WithEvents TransactionsTBLDataGridView As DataGridView
+    Friend WithEvents FillByVCNameBranchVcNoToolStrip As ToolStrip
+    Friend WithEvents MVoucherNameToolStripLabel As ToolStripLabel
+    Friend WithEvents MVoucherNameToolStripTextBox As ToolStripTextBox
+    Friend WithEvents MBranchToolStripLabel As ToolStripLabel
+    Friend WithEvents MBranchToolStripTextBox As ToolStripTextBox
+    Friend WithEvents MInvNoToolStripLabel As ToolStripLabel
+    Friend WithEvents MInvNoToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByVCNameBranchVcNoToolStripButton As ToolStripButton
+    Friend WithEvents RichTextBox1 As RichTextBox
+    Friend WithEvents Button8 As Button
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn28 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn29 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn30 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn66 As DataGridViewTextBoxColumn
+    Friend WithEvents MTotalCost As DataGridViewTextBoxColumn
+    Friend WithEvents SentWhatsAppLink As LinkLabel
+    Friend WithEvents StatementDT As DateTimePicker
+    Friend WithEvents DataGridViewTextBoxColumn23 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents Ledger2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents LedVoucherType As DataGridViewTextBoxColumn
+    Friend WithEvents LedID As DataGridViewTextBoxColumn
+    Friend WithEvents Label16 As Label
+    Friend WithEvents CalculatedClearedBalance As Label
+End Class
+End Namespace

@@ -1,0 +1,645 @@
+using System;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace DordaFen
+{
+	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
+	public partial class TransactionsColumnWidthSettings : global::System.Windows.Forms.Form
+{
+	private void custom2chk_CheckedChanged(System.Object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WCustomize2TextBox.Text) == 0d)
+		{
+			if (custom2chk.Checked)
+			{
+				WCustomize2TextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WCustomize2TextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WCustomize2TextBox.Text) != 0d)
+		{
+			if (custom2chk.Checked)
+			{
+				WCustomize2TextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Width));
+			}
+			else
+			{
+				WCustomize2TextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WCustomize2TextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize2TextBox.Text)));
+		}
+	}
+
+	private void WCustomize2TextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WCustomize2TextBox.Text) == 0d)
+		{
+			custom2chk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Visible = false;
+		}
+		else
+		{
+			custom2chk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize2TextBox.Text)));
+		}
+	}
+
+	private void custom3chk_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WCustomize3TextBox.Text) == 0d)
+		{
+			if (custom3chk.Checked)
+			{
+				WCustomize3TextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WCustomize3TextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WCustomize3TextBox.Text) != 0d)
+		{
+			if (custom3chk.Checked)
+			{
+				WCustomize3TextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Width));
+			}
+			else
+			{
+				WCustomize3TextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WCustomize3TextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize3TextBox.Text)));
+		}
+	}
+
+	private void WCustomize3TextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WCustomize3TextBox.Text) == 0d)
+		{
+			custom3chk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Visible = false;
+		}
+		else
+		{
+			custom3chk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize3TextBox.Text)));
+		}
+	}
+
+	private void Retailperchk_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdRetailPricePerTextBox.Text) == 0d)
+		{
+			if (Retailperchk.Checked)
+			{
+				WUpdRetailPricePerTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WUpdRetailPricePerTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdRetailPricePerTextBox.Text) != 0d)
+		{
+			if (Retailperchk.Checked)
+			{
+				WUpdRetailPricePerTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Width));
+			}
+			else
+			{
+				WUpdRetailPricePerTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdRetailPricePerTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPricePerTextBox.Text)));
+		}
+	}
+
+	private void WUpdRetailPricePerTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdRetailPricePerTextBox.Text) == 0d)
+		{
+			Retailperchk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Visible = false;
+		}
+		else
+		{
+			Retailperchk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPricePerTextBox.Text)));
+		}
+	}
+
+	private void retailamtchk_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdRetailPriceAmtTextBox.Text) == 0d)
+		{
+			if (retailamtchk.Checked)
+			{
+				WUpdRetailPriceAmtTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WUpdRetailPriceAmtTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdRetailPriceAmtTextBox.Text) != 0d)
+		{
+			if (retailamtchk.Checked)
+			{
+				WUpdRetailPriceAmtTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Width));
+			}
+			else
+			{
+				WUpdRetailPriceAmtTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdRetailPriceAmtTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPriceAmtTextBox.Text)));
+		}
+	}
+
+	private void WUpdRetailPriceAmtTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdRetailPriceAmtTextBox.Text) == 0d)
+		{
+			retailamtchk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Visible = false;
+		}
+		else
+		{
+			retailamtchk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPriceAmtTextBox.Text)));
+		}
+	}
+
+	private void whperchk_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdWholesalePricePerTextBox.Text) == 0d)
+		{
+			if (whperchk.Checked)
+			{
+				WUpdWholesalePricePerTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WUpdWholesalePricePerTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdWholesalePricePerTextBox.Text) != 0d)
+		{
+			if (whperchk.Checked)
+			{
+				WUpdWholesalePricePerTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Width));
+			}
+			else
+			{
+				WUpdWholesalePricePerTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdWholesalePricePerTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePricePerTextBox.Text)));
+		}
+	}
+
+	private void WUpdWholesalePricePerTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdWholesalePricePerTextBox.Text) == 0d)
+		{
+			whperchk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Visible = false;
+		}
+		else
+		{
+			whperchk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePricePerTextBox.Text)));
+		}
+	}
+
+	private void wholesaleamtchk_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdWholesalePriceAmtTextBox.Text) == 0d)
+		{
+			if (wholesaleamtchk.Checked)
+			{
+				WUpdWholesalePriceAmtTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WUpdWholesalePriceAmtTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdWholesalePriceAmtTextBox.Text) != 0d)
+		{
+			if (wholesaleamtchk.Checked)
+			{
+				WUpdWholesalePriceAmtTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Width));
+			}
+			else
+			{
+				WUpdWholesalePriceAmtTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdWholesalePriceAmtTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePriceAmtTextBox.Text)));
+		}
+	}
+
+	private void WUpdWholesalePriceAmtTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdWholesalePriceAmtTextBox.Text) == 0d)
+		{
+			wholesaleamtchk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Visible = false;
+		}
+		else
+		{
+			wholesaleamtchk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePriceAmtTextBox.Text)));
+		}
+	}
+
+	private void mrpper_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdMRPPerTextBox.Text) == 0d)
+		{
+			if (mrpper.Checked)
+			{
+				WUpdMRPPerTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WUpdMRPPerTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdMRPPerTextBox.Text) != 0d)
+		{
+			if (mrpper.Checked)
+			{
+				WUpdMRPPerTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Width));
+			}
+			else
+			{
+				WUpdMRPPerTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdMRPPerTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPPerTextBox.Text)));
+		}
+	}
+
+	private void WUpdMRPPerTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdMRPPerTextBox.Text) == 0d)
+		{
+			mrpper.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Visible = false;
+		}
+		else
+		{
+			mrpper.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPPerTextBox.Text)));
+		}
+	}
+
+	private void mrpchk_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdMRPAmtTextBox.Text) == 0d)
+		{
+			if (mrpchk.Checked)
+			{
+				WUpdMRPAmtTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WUpdMRPAmtTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdMRPAmtTextBox.Text) != 0d)
+		{
+			if (mrpchk.Checked)
+			{
+				WUpdMRPAmtTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Width));
+			}
+			else
+			{
+				WUpdMRPAmtTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WUpdMRPAmtTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPAmtTextBox.Text)));
+		}
+	}
+
+	private void WUpdMRPAmtTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WUpdMRPAmtTextBox.Text) == 0d)
+		{
+			mrpchk.Checked = false;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Visible = false;
+		}
+		else
+		{
+			mrpchk.Checked = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Visible = true;
+			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPAmtTextBox.Text)));
+		}
+	}
+
+	private void chkotherlang_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchDefLangTextBox.Text) == 0d)
+		{
+			if (chkotherlang.Checked)
+			{
+				WSearchDefLangTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WSearchDefLangTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchDefLangTextBox.Text) != 0d)
+		{
+			if (chkotherlang.Checked)
+			{
+				WSearchDefLangTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Width));
+			}
+			else
+			{
+				WSearchDefLangTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchDefLangTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchDefLangTextBox.Text)));
+		}
+	}
+
+	private void WSearchDefLangTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchDefLangTextBox.Text) == 0d)
+		{
+			chkotherlang.Checked = false;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Visible = false;
+		}
+		else
+		{
+			chkotherlang.Checked = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchDefLangTextBox.Text)));
+		}
+	}
+
+	private void chkitmcode_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchItemCodeTextBox.Text) == 0d)
+		{
+			if (chkitmcode.Checked)
+			{
+				WSearchItemCodeTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WSearchItemCodeTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchItemCodeTextBox.Text) != 0d)
+		{
+			if (chkitmcode.Checked)
+			{
+				WSearchItemCodeTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Width));
+			}
+			else
+			{
+				WSearchItemCodeTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchItemCodeTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchItemCodeTextBox.Text)));
+		}
+	}
+
+	private void WSearchItemCodeTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchItemCodeTextBox.Text) == 0d)
+		{
+			chkitmcode.Checked = false;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Visible = false;
+		}
+		else
+		{
+			chkitmcode.Checked = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchItemCodeTextBox.Text)));
+		}
+	}
+
+	private void chkbarcode_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchBarcodeTextBox.Text) == 0d)
+		{
+			if (chkbarcode.Checked)
+			{
+				WSearchBarcodeTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WSearchBarcodeTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchBarcodeTextBox.Text) != 0d)
+		{
+			if (chkbarcode.Checked)
+			{
+				WSearchBarcodeTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Width));
+			}
+			else
+			{
+				WSearchBarcodeTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchBarcodeTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchBarcodeTextBox.Text)));
+		}
+	}
+
+	private void WSearchBarcodeTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchBarcodeTextBox.Text) == 0d)
+		{
+			chkbarcode.Checked = false;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Visible = false;
+		}
+		else
+		{
+			chkbarcode.Checked = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchBarcodeTextBox.Text)));
+		}
+	}
+
+	private void chkcost_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchCostTextBox.Text) == 0d)
+		{
+			if (chkcost.Checked)
+			{
+				WSearchCostTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WSearchCostTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchCostTextBox.Text) != 0d)
+		{
+			if (chkcost.Checked)
+			{
+				WSearchCostTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Width));
+			}
+			else
+			{
+				WSearchCostTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchCostTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchCostTextBox.Text)));
+		}
+	}
+
+	private void WSearchCostTextBox_TextChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchCostTextBox.Text) == 0d)
+		{
+			chkcost.Checked = false;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Visible = false;
+		}
+		else
+		{
+			chkcost.Checked = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchCostTextBox.Text)));
+		}
+	}
+
+	private void chkretail_CheckedChanged(object sender, System.EventArgs e)
+	{
+		if (Conversion.Val(WSearchRetailTextBox.Text) == 0d)
+		{
+			if (chkretail.Checked)
+			{
+				WSearchRetailTextBox.Text = Conversions.ToString(100);
+			}
+			else
+			{
+				WSearchRetailTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchRetailTextBox.Text) != 0d)
+		{
+			if (chkretail.Checked)
+			{
+				WSearchRetailTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Width));
+			}
+			else
+			{
+				WSearchRetailTextBox.Text = Conversions.ToString(0);
+			}
+		}
+		if (Conversion.Val(WSearchRetailTextBox.Text) == 0d)
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Visible = false;
+		}
+		else
+		{
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Visible = true;
+			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchRetailTextBox.Text)));
+		}
+	}
+}
+}

@@ -1,0 +1,562 @@
+using System;
+using System.Runtime.CompilerServices;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using System.Windows.Forms;
+
+namespace DordaFen
+{
+	public partial class TransactionsColumnWidthSettings : Form
+	{
+		private void WSearchRetailTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WSearchRetailTextBox.Text) == 0d)
+			{
+				chkretail.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Visible = false;
+			}
+			else
+			{
+				chkretail.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Width = checked((int)Math.Round(Conversion.Val(WSearchRetailTextBox.Text)));
+			}
+		}
+
+		private void chkwholesale_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WSearchWholeSaleTextBox.Text) == 0d)
+			{
+				if (chkwholesale.Checked)
+					WSearchWholeSaleTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WSearchWholeSaleTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WSearchWholeSaleTextBox.Text) != 0d)
+			{
+				if (chkwholesale.Checked)
+					WSearchWholeSaleTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Width));
+				else
+				{
+					WSearchWholeSaleTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WSearchWholeSaleTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Width = checked((int)Math.Round(Conversion.Val(WSearchWholeSaleTextBox.Text)));
+			}
+		}
+
+		private void WSearchWholeSaleTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WSearchWholeSaleTextBox.Text) == 0d)
+			{
+				chkwholesale.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Visible = false;
+			}
+			else
+			{
+				chkwholesale.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Width = checked((int)Math.Round(Conversion.Val(WSearchWholeSaleTextBox.Text)));
+			}
+		}
+
+		private void chkmrp_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WSearchMRPTextBox.Text) == 0d)
+			{
+				if (chkmrp.Checked)
+					WSearchMRPTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WSearchMRPTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WSearchMRPTextBox.Text) != 0d)
+			{
+				if (chkmrp.Checked)
+					WSearchMRPTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Width));
+				else
+				{
+					WSearchMRPTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WSearchMRPTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Width = checked((int)Math.Round(Conversion.Val(WSearchMRPTextBox.Text)));
+			}
+		}
+
+		private void WSearchMRPTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WSearchMRPTextBox.Text) == 0d)
+			{
+				chkmrp.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Visible = false;
+			}
+			else
+			{
+				chkmrp.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Width = checked((int)Math.Round(Conversion.Val(WSearchMRPTextBox.Text)));
+			}
+		}
+
+		private void CostPriceChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WCostRateTextBox.Text) == 0d)
+			{
+				if (CostPriceChk.Checked)
+					WCostRateTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WCostRateTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WCostRateTextBox.Text) != 0d)
+			{
+				if (CostPriceChk.Checked)
+					WCostRateTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Width));
+				else
+				{
+					WCostRateTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WCostRateTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Width = checked((int)Math.Round(Conversion.Val(WCostRateTextBox.Text)));
+			}
+		}
+
+		private void WCostRateTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WCostRateTextBox.Text) == 0d)
+			{
+				CostPriceChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Visible = false;
+			}
+			else
+			{
+				CostPriceChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Width = checked((int)Math.Round(Conversion.Val(WCostRateTextBox.Text)));
+			}
+		}
+
+		private void CostPlusTaxChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WCostPlusTaxTextBox.Text) == 0d)
+			{
+				if (CostPlusTaxChk.Checked)
+					WCostPlusTaxTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WCostPlusTaxTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WCostPlusTaxTextBox.Text) != 0d)
+			{
+				if (CostPlusTaxChk.Checked)
+					WCostPlusTaxTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Width));
+				else
+				{
+					WCostPlusTaxTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WCostPlusTaxTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Width = checked((int)Math.Round(Conversion.Val(WCostPlusTaxTextBox.Text)));
+			}
+		}
+
+		private void WCostPlusTaxTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WCostPlusTaxTextBox.Text) == 0d)
+			{
+				CostPlusTaxChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Visible = false;
+			}
+			else
+			{
+				CostPlusTaxChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Width = checked((int)Math.Round(Conversion.Val(WCostPlusTaxTextBox.Text)));
+			}
+		}
+
+		private void freeqtychk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WFreeQtyTextBox.Text) == 0d)
+			{
+				if (freeqtychk.Checked)
+					WFreeQtyTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WFreeQtyTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WFreeQtyTextBox.Text) != 0d)
+			{
+				if (freeqtychk.Checked)
+					WFreeQtyTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Width));
+				else
+				{
+					WFreeQtyTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WFreeQtyTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Width = checked((int)Math.Round(Conversion.Val(WFreeQtyTextBox.Text)));
+			}
+		}
+
+		private void WFreeQtyTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WFreeQtyTextBox.Text) == 0d)
+			{
+				freeqtychk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Visible = false;
+			}
+			else
+			{
+				freeqtychk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Width = checked((int)Math.Round(Conversion.Val(WFreeQtyTextBox.Text)));
+			}
+		}
+
+		private void freeamtchk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WFreeAmtTextBox.Text) == 0d)
+			{
+				if (freeamtchk.Checked)
+					WFreeAmtTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WFreeAmtTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WFreeAmtTextBox.Text) != 0d)
+			{
+				if (freeamtchk.Checked)
+					WFreeAmtTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Width));
+				else
+				{
+					WFreeAmtTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WFreeAmtTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Width = checked((int)Math.Round(Conversion.Val(WFreeAmtTextBox.Text)));
+			}
+		}
+
+		private void WFreeAmtTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WFreeAmtTextBox.Text) == 0d)
+			{
+				freeamtchk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Visible = false;
+			}
+			else
+			{
+				freeamtchk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Width = checked((int)Math.Round(Conversion.Val(WFreeAmtTextBox.Text)));
+			}
+		}
+
+		private void EmployeeChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WEmployeeTextBox.Text) == 0d)
+			{
+				if (EmployeeChk.Checked)
+					WEmployeeTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WEmployeeTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WEmployeeTextBox.Text) != 0d)
+			{
+				if (EmployeeChk.Checked)
+					WEmployeeTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Width));
+				else
+				{
+					WEmployeeTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WEmployeeTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Width = checked((int)Math.Round(Conversion.Val(WEmployeeTextBox.Text)));
+			}
+		}
+
+		private void WEmployeeTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WEmployeeTextBox.Text) == 0d)
+			{
+				EmployeeChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Visible = false;
+			}
+			else
+			{
+				EmployeeChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Width = checked((int)Math.Round(Conversion.Val(WEmployeeTextBox.Text)));
+			}
+		}
+
+		private void LineDiscChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WLineDescriptionTextBox.Text) == 0d)
+			{
+				if (LineDiscChk.Checked)
+					WLineDescriptionTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WLineDescriptionTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WLineDescriptionTextBox.Text) != 0d)
+			{
+				if (LineDiscChk.Checked)
+					WLineDescriptionTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Width));
+				else
+				{
+					WLineDescriptionTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WLineDescriptionTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Width = checked((int)Math.Round(Conversion.Val(WLineDescriptionTextBox.Text)));
+			}
+		}
+
+		private void WLineDescriptionTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WLineDescriptionTextBox.Text) == 0d)
+			{
+				LineDiscChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Visible = false;
+			}
+			else
+			{
+				LineDiscChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Width = checked((int)Math.Round(Conversion.Val(WLineDescriptionTextBox.Text)));
+			}
+		}
+
+		private void StockLocChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WStockLocationTextBox.Text) == 0d)
+			{
+				if (StockLocChk.Checked)
+					WStockLocationTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WStockLocationTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WStockLocationTextBox.Text) != 0d)
+			{
+				if (StockLocChk.Checked)
+					WStockLocationTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Width));
+				else
+				{
+					WStockLocationTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WStockLocationTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Width = checked((int)Math.Round(Conversion.Val(WStockLocationTextBox.Text)));
+			}
+		}
+
+		private void WStockLocationTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WStockLocationTextBox.Text) == 0d)
+			{
+				StockLocChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Visible = false;
+			}
+			else
+			{
+				StockLocChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Width = checked((int)Math.Round(Conversion.Val(WStockLocationTextBox.Text)));
+			}
+		}
+
+		private void PictureChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WPictureTextBox.Text) == 0d)
+			{
+				if (PictureChk.Checked)
+					WPictureTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WPictureTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WPictureTextBox.Text) != 0d)
+			{
+				if (PictureChk.Checked)
+					WPictureTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Width));
+				else
+				{
+					WPictureTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WPictureTextBox.Text) == 0d)
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Visible = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Visible = false;
+			}
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+			}
+		}
+
+		private void WPictureTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WPictureTextBox.Text) == 0d)
+			{
+				PictureChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Visible = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Visible = false;
+			}
+			else
+			{
+				PictureChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+			}
+		}
+
+		private void LandingCostChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WLandingCostTextBox.Text) == 0d)
+			{
+				if (LandingCostChk.Checked)
+					WLandingCostTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WLandingCostTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WLandingCostTextBox.Text) != 0d)
+			{
+				if (LandingCostChk.Checked)
+					WLandingCostTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Width));
+				else
+				{
+					WLandingCostTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WLandingCostTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Width = checked((int)Math.Round(Conversion.Val(WLandingCostTextBox.Text)));
+			}
+		}
+
+		private void WLandingCostTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WLandingCostTextBox.Text) == 0d)
+			{
+				LandingCostChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Visible = false;
+			}
+			else
+			{
+				LandingCostChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Width = checked((int)Math.Round(Conversion.Val(WLandingCostTextBox.Text)));
+			}
+		}
+
+		private void AvgCostChk_CheckedChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WAverageCostTextBox.Text) == 0d)
+			{
+				if (AvgCostChk.Checked)
+					WAverageCostTextBox.Text = Conversions.ToString(100);
+				else
+				{
+					WAverageCostTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WAverageCostTextBox.Text) != 0d)
+			{
+				if (AvgCostChk.Checked)
+					WAverageCostTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Width));
+				else
+				{
+					WAverageCostTextBox.Text = Conversions.ToString(0);
+				}
+			}
+			if (Conversion.Val(WAverageCostTextBox.Text) == 0d)
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Visible = false;
+			else
+			{
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Width = checked((int)Math.Round(Conversion.Val(WAverageCostTextBox.Text)));
+			}
+		}
+
+		private void WAverageCostTextBox_TextChanged(object sender, EventArgs e)
+		{
+			if (Conversion.Val(WAverageCostTextBox.Text) == 0d)
+			{
+				AvgCostChk.Checked = false;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Visible = false;
+			}
+			else
+			{
+				AvgCostChk.Checked = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Visible = true;
+				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Width = checked((int)Math.Round(Conversion.Val(WAverageCostTextBox.Text)));
+			}
+		}
+	}
+}

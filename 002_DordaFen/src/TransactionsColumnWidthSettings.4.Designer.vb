@@ -1,0 +1,6 @@
+Namespace DordaFen
+Partial Class TransactionsColumnWidthSettings
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

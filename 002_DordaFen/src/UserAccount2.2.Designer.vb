@@ -1,0 +1,73 @@
+Namespace DordaFen
+    Partial Class UserAccount2
+        Inherits System.Windows.Forms.Form
+
+        Friend WithEvents DordaFenDBDataSet As DordaFenDBDataSet
+        Friend WithEvents UserAcc2BindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents UserAcc2TableAdapter As DordaFenDBDataSetTableAdapters.UserAcc2TableAdapter
+        Friend WithEvents TableAdapterManager As DordaFenDBDataSetTableAdapters.TableAdapterManager
+        Friend WithEvents UserAcc2BindingNavigator As System.Windows.Forms.BindingNavigator
+        Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+        Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+        Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+        Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+        Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+        Friend WithEvents UserAcc2BindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+        Friend WithEvents UserAcc2DataGridView As System.Windows.Forms.DataGridView
+        Friend WithEvents UsrPrmissTableAdapter As DordaFenDBDataSetTableAdapters.UsrPrmissTableAdapter
+        Friend WithEvents UsrPrmissBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents UsrPrmissDataGridView As System.Windows.Forms.DataGridView
+        Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+        Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+        Friend WithEvents Panel2 As System.Windows.Forms.Panel
+        Friend WithEvents Button5 As System.Windows.Forms.Button
+        Friend WithEvents TittleHead As System.Windows.Forms.Label
+        Friend WithEvents Button4 As System.Windows.Forms.Button
+        Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+        Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+        Friend WithEvents SvBtn As System.Windows.Forms.Button
+        Friend WithEvents Button25 As System.Windows.Forms.Button
+        Friend WithEvents Button24 As System.Windows.Forms.Button
+        Friend WithEvents Button23 As System.Windows.Forms.Button
+        Friend WithEvents Button20 As System.Windows.Forms.Button
+        Friend WithEvents BranchTxt As System.Windows.Forms.ComboBox
+        Friend WithEvents RollTxt As System.Windows.Forms.ComboBox
+        Friend WithEvents PassTxt As System.Windows.Forms.TextBox
+        Friend WithEvents UnameTxt As System.Windows.Forms.TextBox
+        Friend WithEvents BranchHeadTblBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents BranchHeadTblTableAdapter As DordaFenDBDataSetTableAdapters.BranchHeadTblTableAdapter
+        Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+        Friend WithEvents PrmIDTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PerUserNameTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PViewTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PNewTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PEditTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PDeleteTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PViewPreviousTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PPrintTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents POptionsTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PImportTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PAttachTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PExtraAccTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PShowProfitTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PBillWiseSettleTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PDateEditTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PItemDiscPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PItemDiscAmtTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PBillDiscAmtTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PBillDiscPerTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents PVoucherTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents UserAcc2BindingSource1 As System.Windows.Forms.BindingSource
+        Friend WithEvents UserNameTextBox As System.Windows.Forms.TextBox
+        Friend WithEvents SavBtn As System.Windows.Forms.Button
+        Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+        Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+        Friend WithEvents JournalSaveBtn As System.Windows.Forms.Button
+    End Class
+End Namespace

@@ -1,0 +1,72 @@
+Namespace DordaFen
+Partial Class UserAccount2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents UsrPrmissBindingSource1 As BindingSource
+    Friend WithEvents PerTypeTextBox As TextBox
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents DashSaveBtn As Button
+    Friend WithEvents DataGridView2 As DataGridView
+    Friend WithEvents UsrPrmissBindingSource2 As BindingSource
+    Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn3 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn4 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn5 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn6 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn7 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn9 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn12 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn13 As DataGridViewCheckBoxColumn
+    Friend WithEvents Button1 As Button
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents PcnameTXT As TextBox
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents DataGridView3 As DataGridView
+    Friend WithEvents Button9 As Button
+    Friend WithEvents DataGridViewTextBoxColumn22 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn10 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn11 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn14 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn15 As DataGridViewCheckBoxColumn
+    Friend WithEvents UsrPrmissBindingSource3 As BindingSource
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn8 As DataGridViewCheckBoxColumn
+    Friend WithEvents VoucherNamesTBLBindingSource As BindingSource
+    Friend WithEvents VoucherNamesTBLTableAdapter As DordaFenDBDataSetTableAdapters.VoucherNamesTBLTableAdapter
+    Friend WithEvents VoucherNamesTBLDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As DataGridViewTextBoxColumn
+    Friend WithEvents BranchAccCmb As ComboBox
+    Friend WithEvents pintxt As TextBox
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button12 As Button
+    Friend WithEvents AppAccessCombo As ComboBox
+    Friend WithEvents Button14 As Button
+    Friend WithEvents UserGroupLBL As ComboBox
+    Friend WithEvents TabControl2 As TabControl
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents UserGroupTBLBindingSource As BindingSource
+End Class
+End Namespace

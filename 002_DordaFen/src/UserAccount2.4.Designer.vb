@@ -1,0 +1,73 @@
+Namespace DordaFen
+Partial Class UserAccount2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UserGroup_TBLTableAdapter As DordaFen.DordaFenDBDataSetTableAdapters.UserGroup_TBLTableAdapter
+    Friend WithEvents UserGroup_TBLDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents UserGroupTBLBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents UserAppAccessComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents UsrPinTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BranchAccessComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents AllowedPCTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents EditBtn As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents UsrBranchComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserRollComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PasswordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserNameTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PermiBtn As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents NewUserBtn As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents BranchAccessLabel1 As System.Windows.Forms.Label
+    Friend WithEvents AllowedPCLabel1 As System.Windows.Forms.Label
+    Friend WithEvents UsrBranchLabel1 As System.Windows.Forms.Label
+    Friend WithEvents UserAppAccessLabel1 As System.Windows.Forms.Label
+    Friend WithEvents BackBtn1 As System.Windows.Forms.Button
+    Friend WithEvents BackBtn3 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents UserGroupComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Password As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserRoll As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UsrBranch As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AllowedPC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BranchAccess As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UsrPin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserAppAccess As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserGroup As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents NewUsr As System.Windows.Forms.Button
+    Friend WithEvents UserGrpBtn As System.Windows.Forms.Button
+    Friend WithEvents PermissionsBTN As System.Windows.Forms.Button
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents BackBtn2 As System.Windows.Forms.Button
+    Friend WithEvents GroupSaveBtn As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents GroupNameTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents BackPerBtn As System.Windows.Forms.Button
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents BackToHome As Button
+    Friend WithEvents BackJ As Button
+    Friend WithEvents BackD As Button
+    Friend WithEvents BackH As Button
+    Friend WithEvents Panel9 As Panel
+End Class
+End Namespace

@@ -1,0 +1,72 @@
+Namespace DordaFen
+Partial Class WIP_Dashboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents FillByPBToolStripButton As ToolStripButton
+    Friend WithEvents ItemSearchModeComboBox As ComboBox
+    Friend WithEvents SearchText2 As TextBox
+    Friend WithEvents Button29 As Button
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents MSDate As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents MSParyt As DataGridViewTextBoxColumn
+    Friend WithEvents MSReference As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn110 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn106 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn109 As DataGridViewTextBoxColumn
+    Friend WithEvents LedSinDebitLedger As DataGridViewTextBoxColumn
+    Friend WithEvents LedSinCreditLedger As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn118 As DataGridViewTextBoxColumn
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents ProjectHeadDataGridView As DataGridView
+    Friend WithEvents SummaryGrid As DataGridView
+    Friend WithEvents VcDate As DataGridViewTextBoxColumn
+    Friend WithEvents Voucher As DataGridViewTextBoxColumn
+    Friend WithEvents Number As DataGridViewTextBoxColumn
+    Friend WithEvents Party As DataGridViewTextBoxColumn
+    Friend WithEvents Ref As DataGridViewTextBoxColumn
+    Friend WithEvents Amount As DataGridViewTextBoxColumn
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents LedgerMainTBLBindingSource As BindingSource
+    Friend WithEvents LedgerMainTBLTableAdapter As DordaFenDBDataSetTableAdapters.LedgerMainTBLTableAdapter
+    Friend WithEvents LedgerMainTBLDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents Ledger2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents LedVoucherType As DataGridViewTextBoxColumn
+    Friend WithEvents LedID As DataGridViewTextBoxColumn
+    Friend WithEvents FillByLedgerBranchWIPRefToolStrip As ToolStrip
+    Friend WithEvents LedLedgerNameToolStripLabel As ToolStripLabel
+    Friend WithEvents LedLedgerNameToolStripTextBox As ToolStripTextBox
+    Friend WithEvents LedBranchToolStripLabel As ToolStripLabel
+    Friend WithEvents LedBranchToolStripTextBox As ToolStripTextBox
+    Friend WithEvents ProjectOrWIPRefToolStripLabel As ToolStripLabel
+    Friend WithEvents ProjectOrWIPRefToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByLedgerBranchWIPRefToolStripButton As ToolStripButton
+    Friend WithEvents TransactionsBtn As Button
+End Class
+End Namespace

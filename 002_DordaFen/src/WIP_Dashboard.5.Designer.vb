@@ -1,0 +1,69 @@
+Namespace DordaFen
+Partial Class WIP_Dashboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DescriptionLBL As Label
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents VoucherSummaryGrid As DataGridView
+    Friend WithEvents SMVoucher As DataGridViewTextBoxColumn
+    Friend WithEvents SMTotal As DataGridViewTextBoxColumn
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents WIPCategoryHeadBindingSource As BindingSource
+    Friend WithEvents WIPCategoryHeadTableAdapter As DordaFenDBDataSetTableAdapters.WIPCategoryHeadTableAdapter
+    Friend WithEvents LinkLabel1 As LinkLabel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents EditBtn As Button
+    Friend WithEvents FillByStatusBranchWIPCategoryToolStrip As ToolStrip
+    Friend WithEvents ProjectStatusToolStripLabel1 As ToolStripLabel
+    Friend WithEvents ProjectStatusToolStripTextBox1 As ToolStripTextBox
+    Friend WithEvents ProjBranchToolStripLabel1 As ToolStripLabel
+    Friend WithEvents ProjBranchToolStripTextBox1 As ToolStripTextBox
+    Friend WithEvents ProjectWIPCategoryToolStripLabel As ToolStripLabel
+    Friend WithEvents ProjectWIPCategoryToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByStatusBranchWIPCategoryToolStripButton As ToolStripButton
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents LinkLabel2 As LinkLabel
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents FillByProjectCustomerToolStrip As ToolStrip
+    Friend WithEvents ProjectCustomerToolStripLabel As ToolStripLabel
+    Friend WithEvents ProjectCustomerToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByProjectCustomerToolStripButton As ToolStripButton
+    Friend WithEvents FillByProjectCustomerMobileToolStrip As ToolStrip
+    Friend WithEvents ProjectCustomerMobileToolStripLabel As ToolStripLabel
+    Friend WithEvents ProjectCustomerMobileToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByProjectCustomerMobileToolStripButton As ToolStripButton
+    Friend WithEvents FillByProjectRefNoToolStrip As ToolStrip
+    Friend WithEvents ProjectRefNoToolStripLabel As ToolStripLabel
+    Friend WithEvents ProjectRefNoToolStripTextBox As ToolStripTextBox
+    Friend WithEvents FillByProjectRefNoToolStripButton As ToolStripButton
+    Friend WithEvents FillByVBToolStrip As ToolStrip
+    Friend WithEvents ProjVcNoToolStripLabel As ToolStripLabel
+    Friend WithEvents ProjVcNoToolStripTextBox As ToolStripTextBox
+    Friend WithEvents ProjBranchToolStripLabel2 As ToolStripLabel
+    Friend WithEvents ProjBranchToolStripTextBox2 As ToolStripTextBox
+    Friend WithEvents FillByVBToolStripButton As ToolStripButton
+    Friend WithEvents DataGridViewTextBoxColumn26 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectRefNo As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectDescription As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustomer As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustomerMobile As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectReference As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectSupervaisor As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectAssignedPersons As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectStatus As DataGridViewButtonColumn
+    Friend WithEvents ProjectCustomerAddress As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectLocation As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectStartDate As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectEndDate As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectDetails As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectEstimatedAmount As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustom1 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustom2 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustom3 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustom4 As DataGridViewTextBoxColumn
+    Friend WithEvents ProjectCustom5 As DataGridViewTextBoxColumn
+End Class
+End Namespace
