@@ -4,7 +4,7 @@ Imports System.ComponentModel
 Imports System.Globalization
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class AgingAnalysisFrm
     Inherits System.Windows.Forms.Form
 

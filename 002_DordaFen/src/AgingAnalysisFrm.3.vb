@@ -9,7 +9,7 @@ Imports System.IO.Compression
 Imports <xmlns:r="http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition">
 Imports <xmlns:rd="http://schemas.microsoft.com/SQLServer/reporting/reportdesigner">
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class AgingAnalysisFrm
     Inherits Form
 

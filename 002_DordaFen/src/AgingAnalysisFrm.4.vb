@@ -1,5 +1,5 @@
 Imports <xmlns:r="http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition">
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class AgingAnalysisFrm
     Inherits System.Windows.Forms.Form
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports ZXing
 Imports ZXing.Common
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class Barcode
 
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class BranchActiveFrm
     Dim drag As Boolean
     Dim mousex As Integer

@@ -7,7 +7,7 @@ Imports System.Threading
 Imports Microsoft.Reporting.WinForms
 Imports ZXing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class BulkBarcodPrintFrm
     Inherits System.Windows.Forms.Form
 

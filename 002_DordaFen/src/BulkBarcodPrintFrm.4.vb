@@ -5,7 +5,7 @@ Imports System.Threading.Tasks
 Imports Microsoft.Reporting.WinForms
 Imports Microsoft.VisualBasic.PowerPacks
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class BulkBarcodPrintFrm
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Threading
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class BulkBarcodPrintFrm
     Inherits Form
 

@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class BulkBarcodPrintFrm
     Inherits Form
 

@@ -6,7 +6,7 @@ Imports System.Text
 Imports System.Threading
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class BulkBarcodPrintFrm
     Inherits Form
 

@@ -3,7 +3,7 @@ Imports QRCoder
 Imports System.Drawing.Text
 
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class BulkBarcodPrintFrm
     Inherits System.Windows.Forms.Form
 

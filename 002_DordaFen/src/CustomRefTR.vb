@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class CustomRefTR
     Private Sub VCRefHeadBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VCRefHeadBindingNavigatorSaveItem.Click
         ' This has the same effect as SaveBtn_Click, but the labels are not refreshed afterwards.

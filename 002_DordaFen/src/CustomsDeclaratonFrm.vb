@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class CustomsDeclaratonFrm
     ' ######## DRAG DROP ########
     Dim drag As Boolean

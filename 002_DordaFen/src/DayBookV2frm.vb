@@ -4,7 +4,7 @@ Imports System.Globalization
 Imports System.IO
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class DayBookV2frm
 
     Private NotInheritable Class FilterChoice

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class DiscountPOSFrm
     Dim drag As Boolean
     Dim mousex As Integer

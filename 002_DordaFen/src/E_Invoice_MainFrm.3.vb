@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class E_Invoice_MainFrm
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class E_Invoice_MainFrm
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class E_Invoice_PreparationFrm
     Inherits System.Windows.Forms.Form

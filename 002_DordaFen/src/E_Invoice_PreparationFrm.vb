@@ -5,7 +5,7 @@ Imports System.IO
 Imports System.Text
 Imports System.Text.RegularExpressions
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class E_Invoice_PreparationFrm
 
     ''' <summary>

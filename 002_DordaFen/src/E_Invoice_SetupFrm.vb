@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class E_Invoice_SetupFrm
     Private store As NbrStore
     Private busy As Boolean

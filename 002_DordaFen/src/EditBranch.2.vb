@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class EditBranch
     Inherits System.Windows.Forms.Form
 

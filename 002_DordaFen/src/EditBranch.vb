@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class EditBranch
     Inherits System.Windows.Forms.Form

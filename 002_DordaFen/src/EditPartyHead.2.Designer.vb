@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class EditPartyHead
     Inherits System.Windows.Forms.Form
 

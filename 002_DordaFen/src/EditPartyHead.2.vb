@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.ComponentModel
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class EditPartyHead
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,7 @@ Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class EditPartyHead
     Inherits System.Windows.Forms.Form
 

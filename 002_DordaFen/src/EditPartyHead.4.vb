@@ -1,6 +1,6 @@
 Imports System.Globalization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class EditPartyHead
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class EditProject
     Dim con As New SqlConnection
     Dim cmd As New SqlCommand

@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Borderless dialog that renames a rack and moves every item and transaction from the old name to
 ''' the new one.

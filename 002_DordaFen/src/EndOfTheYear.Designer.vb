@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class EndOfTheYear
     Inherits System.Windows.Forms.Form

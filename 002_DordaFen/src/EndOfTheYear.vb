@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class EndOfTheYear
     Private Sub EndOfTheYear_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

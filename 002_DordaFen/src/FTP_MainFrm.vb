@@ -1,7 +1,7 @@
 Imports System.Net
 Imports System.IO
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class FTP_MainFrm
     Private drag As Boolean
     Private mousex As Integer

@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 
 
-Namespace DordaFen
+Namespace Global.DordaFen
 
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form

@@ -10,7 +10,7 @@ Imports Microsoft
 Imports Microsoft.Reporting.WinForms
 Imports System.Security
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Drawing.Color
 Imports System.Drawing.Printing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

@@ -6,7 +6,7 @@ Imports System.Drawing.Printing
 Imports System.IO.Path
 Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.PowerPacks
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

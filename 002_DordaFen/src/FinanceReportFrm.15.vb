@@ -1,5 +1,5 @@
 Imports VB = Microsoft.VisualBasic
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 Imports System.Security.Cryptography
 Imports System.Drawing.Printing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports Microsoft.Reporting.WinForms
 Imports System.IO
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

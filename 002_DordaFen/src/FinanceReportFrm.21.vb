@@ -1,6 +1,6 @@
 Imports System.Drawing.Text
 Imports System.Drawing.Printing
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits Form
 

@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

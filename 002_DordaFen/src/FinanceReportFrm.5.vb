@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Data.SqlClient.SqlConnection
 Imports System.IO
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

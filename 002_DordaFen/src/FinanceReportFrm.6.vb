@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits Form
 

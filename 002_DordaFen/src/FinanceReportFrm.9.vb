@@ -2,7 +2,7 @@ Imports System.CodeDom
 Imports System.Data.Common
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form
 

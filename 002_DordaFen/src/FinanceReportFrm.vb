@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports Microsoft.VisualBasic.PowerPacks
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FinanceReportFrm
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class FtpConnectFrm
 
     Private Sub FTP_TblBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles FTP_TblBindingNavigatorSaveItem.Click

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class ImportingFrmV2
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ImportingFrmV2
     Inherits System.Windows.Forms.Form
 

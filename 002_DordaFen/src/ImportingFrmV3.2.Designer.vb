@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class ImportingFrmV3
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ImportingFrmV3
     Inherits System.Windows.Forms.Form
 

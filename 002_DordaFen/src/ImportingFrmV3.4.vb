@@ -12,7 +12,7 @@ Imports System.Security.Cryptography
 Imports System.Threading.CancellationTokenSource
 Imports System.Web.Script.Serialization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ImportingFrmV3
     Inherits System.Windows.Forms.Form
 

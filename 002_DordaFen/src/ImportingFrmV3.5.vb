@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ImportingFrmV3
     Inherits System.Windows.Forms.Form
 

@@ -5,7 +5,7 @@ Imports System.Net.Mime.MediaTypeNames
 Imports Microsoft.Reporting.WinForms
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Tab
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class ImportingFrmV3
     Inherits System.Windows.Forms.Form

@@ -4,7 +4,7 @@ Imports System.Drawing.Printing
 Imports System.Data.SqlClient
 Imports System.Web.Script.Serialization
 Imports System.Windows.Forms
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits System.Windows.Forms.Form
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Threading
 Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits Form
 

@@ -9,7 +9,7 @@ Imports Microsoft.Reporting.WinForms
 Imports System.Data.SqlClient
 Imports System.Printing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits Form
 

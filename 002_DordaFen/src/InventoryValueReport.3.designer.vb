@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class InventoryValueReport
     Inherits System.Windows.Forms.Form
 

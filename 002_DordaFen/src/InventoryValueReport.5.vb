@@ -5,7 +5,7 @@ Imports System.IO
 Imports Microsoft.Reporting.WinForms
 Imports TextBox = System.Windows.Forms.TextBox
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,7 @@ Imports System.Threading
 Imports System.ComponentModel
 Imports System.Globalization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits System.Windows.Forms.Form
 

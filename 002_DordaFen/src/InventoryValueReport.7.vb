@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Imports Microsoft.Reporting.WinForms
 Imports System.Globalization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits Form
 

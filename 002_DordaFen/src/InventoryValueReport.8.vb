@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Globalization
 Imports System.Threading
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class InventoryValueReport
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.Threading
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class InventoryValueReport
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class Inventory_Reconciliation
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class Inventory_Reconciliation
     Inherits System.Windows.Forms.Form
 

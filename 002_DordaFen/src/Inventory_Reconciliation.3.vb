@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ProgressBar
 Imports System.Globalization
 Imports System.Security.Permissions
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class Inventory_Reconciliation
     Inherits System.Windows.Forms.Form
 

@@ -7,7 +7,7 @@ Imports System.Globalization
 Imports System.Text
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class Inventory_Reconciliation
     Inherits System.Windows.Forms.Form
 

@@ -4,7 +4,7 @@ Imports System.Web.UI.WebControls
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports System.Web.UI
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class Inventory_Reconciliation
     Inherits System.Windows.Forms.Form
     Partial Private Class VoucherComparison

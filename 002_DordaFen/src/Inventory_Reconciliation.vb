@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports DordaFen.DordaFenDBDataSetTableAdapters
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class Inventory_Reconciliation
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class JV_Tracking
     Private drag As Boolean
     Private mousex As Integer

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class KOT_OrderTaking
     Inherits System.Windows.Forms.Form
 

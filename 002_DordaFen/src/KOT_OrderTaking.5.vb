@@ -1,7 +1,7 @@
 Imports System.Drawing.Text
 Imports System.Runtime.InteropServices
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class KOT_OrderTaking
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class KOT_OrderTaking
     Inherits System.Windows.Forms.Form
 

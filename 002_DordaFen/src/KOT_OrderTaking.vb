@@ -3,7 +3,7 @@ Imports System.Runtime.InteropServices
 Imports System.Windows.Interop
 Imports DordaFen.DordaFenDBDataSetTableAdapters
 Imports System.IO.Compression
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class KOT_OrderTaking
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 Imports System.IO
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Popup that adds a selected ledger as a default-filled line on the open voucher in
 ''' MainTransaction2.

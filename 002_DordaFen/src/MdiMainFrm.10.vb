@@ -4,7 +4,7 @@ Imports System.IO
 Imports System.Runtime.InteropServices
 Imports System.Threading
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

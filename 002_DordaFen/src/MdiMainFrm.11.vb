@@ -1,7 +1,7 @@
 Imports System.IO.Compression
 Imports System.Net.Http
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports System.IO
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits Form
     Implements IMessageFilter

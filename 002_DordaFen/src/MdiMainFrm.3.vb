@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

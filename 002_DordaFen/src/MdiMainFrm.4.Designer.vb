@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class MdiMainFrm
     Inherits System.Windows.Forms.Form
 

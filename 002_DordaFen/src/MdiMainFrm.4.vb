@@ -1,7 +1,7 @@
 Imports System.Drawing.Drawing2D
 Imports System.IO
 Imports Microsoft.Win32
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

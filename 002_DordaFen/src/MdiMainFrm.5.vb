@@ -7,7 +7,7 @@ Imports System.IO
 Imports System.Net.Http
 Imports System.Drawing.Printing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
 

@@ -4,7 +4,7 @@ Imports QRCoder
 Imports System.Net.Mail
 
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Microsoft
 Imports System.IO.Ports
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports System.IO
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

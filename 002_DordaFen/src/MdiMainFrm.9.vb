@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 Imports System.Net
 Imports System.IO
 Imports System.Web.Script.Serialization
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class MdiMainFrm
     Inherits System.Windows.Forms.Form
     Implements IMessageFilter

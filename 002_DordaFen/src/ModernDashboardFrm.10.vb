@@ -11,7 +11,7 @@ Imports System.IO.Compression
 Imports B = DordaFen.UiButtonFactory
 Imports D = DordaFen.AppData
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class ModernDashboardFrm
     Inherits System.Windows.Forms.Form
 

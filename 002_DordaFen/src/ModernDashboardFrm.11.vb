@@ -8,7 +8,7 @@ Imports System.Drawing.Text
 Imports Microsoft.Reporting.WinForms
 Imports Microsoft.Reporting.WinForms.ReportParameter
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits System.Windows.Forms.Form
 

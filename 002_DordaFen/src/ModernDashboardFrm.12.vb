@@ -6,7 +6,7 @@ Imports System.Text
 Imports System.Threading
 Imports System.Threading.Tasks
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits System.Windows.Forms.Form
 

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Drawing.Imaging
 Imports System.Security
 Imports System.Threading
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits Form
 

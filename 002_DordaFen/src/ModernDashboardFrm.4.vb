@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports System.Globalization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits Form
 

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
 
-Namespace DordaFen
+Namespace Global.DordaFen
 
     ''' <summary>
     ''' Dashboard's sales-by-payment donut.  One slice per payment kind, each in a

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Xml
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits Form
 

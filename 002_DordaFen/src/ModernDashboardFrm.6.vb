@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports System.Data.SqlClient
 Imports System.Drawing.Drawing2D
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Threading
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits Form
 

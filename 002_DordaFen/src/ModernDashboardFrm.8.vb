@@ -1,6 +1,6 @@
 Imports System.Threading
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits Form
 

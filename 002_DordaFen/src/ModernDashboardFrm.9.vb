@@ -5,7 +5,7 @@ Imports System.IO
 Imports System.Net.Http
 Imports System.Threading
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits Form
 

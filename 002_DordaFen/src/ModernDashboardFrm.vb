@@ -4,7 +4,7 @@ Imports System.Drawing.Printing
 Imports System.Threading
 Imports System.Web.Script.Serialization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class ModernDashboardFrm
     Inherits System.Windows.Forms.Form

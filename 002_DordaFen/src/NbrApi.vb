@@ -8,7 +8,7 @@ Imports System.Web.Script.Serialization
 Imports System.Threading.Tasks
 Imports System.Xml.Linq
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Friend NotInheritable Class NbrApi
 
     Friend Const SandboxBase As String = "https://apigw.e-invoice.gov.bh/v1/sandbox/"

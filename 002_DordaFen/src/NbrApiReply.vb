@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Friend NotInheritable Class NbrApiReply
     ''' <summary>
     ''' Outcome starts as "Unknown" until it is set.

@@ -3,7 +3,7 @@ Option Strict On
 Imports System.Globalization
 Imports System.Text
 
-Namespace DordaFen
+Namespace Global.DordaFen
     ''' <summary>
     ''' Detached copy of an ERP invoice voucher and its line items. The source
     ''' fingerprint changes whenever the voucher or any of its line items change.

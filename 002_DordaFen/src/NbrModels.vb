@@ -3,7 +3,7 @@ Imports System.Security.Principal
 Imports System.Text.RegularExpressions
 Imports System.Xml.Linq
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Friend NotInheritable Class NbrConfiguration
     Friend SdkRoot As String = ""
 

@@ -1,7 +1,7 @@
 Imports System.Security.Cryptography
 Imports System.Web.Script.Serialization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Friend NotInheritable Class NbrOnboardingSession
     Implements IDisposable
     ''' <summary>

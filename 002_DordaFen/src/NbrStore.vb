@@ -4,7 +4,7 @@ Imports System.Security.Cryptography
 Imports System.Security.Principal
 Imports System.Text
 Imports System.Web.Script.Serialization
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Friend NotInheritable Class NbrStore
     Private ReadOnly connectionString As String
     ''' <summary>

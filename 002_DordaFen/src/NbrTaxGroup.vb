@@ -1,6 +1,6 @@
 Option Strict On
 
-Namespace DordaFen
+Namespace Global.DordaFen
 
     Friend NotInheritable Class NbrTaxGroup
         Friend Category As String

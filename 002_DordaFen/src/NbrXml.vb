@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Text
 Imports System.Xml
 
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Builds the UBL 2.1 invoice XML from an NbrInvoice, reads incoming invoice XML, finds its
 ''' signature digest and names the output file.

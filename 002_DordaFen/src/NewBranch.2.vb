@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Microsoft.VisualBasic.PowerPacks
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class NewBranch
     Inherits System.Windows.Forms.Form
 

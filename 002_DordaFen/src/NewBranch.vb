@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class NewBranch
     Inherits System.Windows.Forms.Form

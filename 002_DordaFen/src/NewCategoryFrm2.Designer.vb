@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class NewCategoryFrm2
     Inherits System.Windows.Forms.Form

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Dialog for adding one category. Load reads the user's permission, permissiontimer closes the
 ''' form if it is "Block", and both save buttons insert a row into CategoryHead.

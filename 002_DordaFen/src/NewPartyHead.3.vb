@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports System.Globalization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class NewPartyHead
     Inherits System.Windows.Forms.Form
 

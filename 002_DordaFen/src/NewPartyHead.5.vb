@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Globalization
 Imports Microsoft.VisualBasic.PowerPacks
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class NewPartyHead
     Inherits Form
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
 Imports System.Data.OleDb
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class NewProject
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class NewProject
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class NewProject
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class NoteFrm2
 
     Private drag As Boolean

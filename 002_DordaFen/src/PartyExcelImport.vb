@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Imports System.Net
 
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Form that loads the first sheet of a workbook into a read-only grid for preview, then inserts
 ''' each grid row as a Customer or Supplier ledger, or downloads a sample workbook.

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Text
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class PartyHead
     Inherits Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class PartyHead
     Inherits System.Windows.Forms.Form

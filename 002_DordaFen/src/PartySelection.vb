@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Lookup form for customers and suppliers. The caller sets MoveLbl.Text to the ledger type before
 ''' showing it. The chosen row is copied into MainTransaction2, NewProject or EditProject, depending

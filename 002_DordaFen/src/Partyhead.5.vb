@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Globalization
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class PartyHead
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class PasteFrm
     Inherits System.Windows.Forms.Form
 

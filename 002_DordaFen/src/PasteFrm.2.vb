@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports DordaFen.GlobalClass
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class PasteFrm
     Inherits System.Windows.Forms.Form
 

@@ -7,7 +7,7 @@ Imports System.Net.Mail
 Imports System.Math
 
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class QuickNewItemFrm
     Inherits System.Windows.Forms.Form
 

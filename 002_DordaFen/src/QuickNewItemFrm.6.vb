@@ -8,7 +8,7 @@ Imports System.Drawing.Imaging
 
 Imports IDAutomation.Windows.Forms.LinearBarCode
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class QuickNewItemFrm
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient 'GETS MSSQL DATABASE
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class QuickNewItemFrm
     Inherits Form
 

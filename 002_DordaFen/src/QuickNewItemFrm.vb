@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class QuickNewItemFrm
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class RatePOSFrm
 
     Private drag As Boolean

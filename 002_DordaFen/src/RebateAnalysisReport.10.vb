@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports System.Drawing.Imaging
 Imports System.IO
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class RebateAnalysisReport
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class RebateAnalysisReport
     Inherits System.Windows.Forms.Form
 

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Data.OleDb
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class RebateAnalysisReport
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class RebateAnalysisReport
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class RebateAnalysisReport
     Inherits System.Windows.Forms.Form
 

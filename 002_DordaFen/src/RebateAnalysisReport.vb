@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Imports System.Drawing.Printing
 Imports System.IO
 Imports Excel = Microsoft.Office.Interop.Excel
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class RebateAnalysisReport
     Inherits System.Windows.Forms.Form
 

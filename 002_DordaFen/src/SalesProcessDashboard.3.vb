@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class SalesProcessDashboard
     Inherits System.Windows.Forms.Form
 

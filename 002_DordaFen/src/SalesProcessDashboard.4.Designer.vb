@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class SalesProcessDashboard
     Inherits System.Windows.Forms.Form
 

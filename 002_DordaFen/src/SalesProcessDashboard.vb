@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class SalesProcessDashboard
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SelectWIP
     Inherits System.Windows.Forms.Form

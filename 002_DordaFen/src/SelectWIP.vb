@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class SelectWIP
     Dim drag As Boolean
     Dim mousex As Integer

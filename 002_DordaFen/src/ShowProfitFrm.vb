@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class ShowProfitFrm
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Close()

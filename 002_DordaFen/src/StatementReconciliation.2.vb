@@ -4,7 +4,7 @@ Imports Microsoft.Office.Interop
 Imports Microsoft.Reporting.WinForms
 Imports Microsoft.Win32
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class StatementReconciliation
     Inherits System.Windows.Forms.Form
 

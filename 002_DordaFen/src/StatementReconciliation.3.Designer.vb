@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class StatementReconciliation
     Inherits System.Windows.Forms.Form
 

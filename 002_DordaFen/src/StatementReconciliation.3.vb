@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class StatementReconciliation
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class StatementReconciliation
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Globalization
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class StatementReconciliation
     Inherits System.Windows.Forms.Form
 

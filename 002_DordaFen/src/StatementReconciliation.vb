@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class StatementReconciliation
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement.TextBox
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class TransactionsColumnWidthSettings
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class TransactionsColumnWidthSettings
     Inherits Form
 

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class UserAccount2
     Inherits System.Windows.Forms.Form
 

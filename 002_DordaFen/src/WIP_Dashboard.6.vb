@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Public Class WIP_Dashboard
     Inherits System.Windows.Forms.Form
 

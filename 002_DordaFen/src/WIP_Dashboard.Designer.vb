@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace Global.DordaFen
 Partial Class WIP_Dashboard
     Inherits System.Windows.Forms.Form
 

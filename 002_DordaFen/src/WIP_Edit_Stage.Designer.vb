@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic.PowerPacks
 
-Namespace DordaFen
+Namespace Global.DordaFen
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class WIP_Edit_Stage
     Inherits System.Windows.Forms.Form

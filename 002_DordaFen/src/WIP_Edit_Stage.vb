@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Dialog that renames a work stage both in WIPStages and in ProjectHead.ProjectStatus.
 ''' </summary>

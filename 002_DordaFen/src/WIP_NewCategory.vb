@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Dialog that adds a work category and gives it its default InTake and Closed stages. A name that
 ''' is already stored is refused.

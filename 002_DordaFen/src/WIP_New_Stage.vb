@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace DordaFen
+Namespace Global.DordaFen
 ''' <summary>
 ''' Dialog that adds a stage to the category currently shown in the dashboard's ComboBox1.
 ''' </summary>

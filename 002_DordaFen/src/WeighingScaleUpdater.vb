@@ -1,5 +1,5 @@
 Imports excel = Microsoft.Office.Interop.Excel
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class WeighingScaleUpdater
     Dim drag  As Boolean
     Dim mousex, mousey As Integer

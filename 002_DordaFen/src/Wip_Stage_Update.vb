@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
 
-Namespace DordaFen
+Namespace Global.DordaFen
 Public Class Wip_Stage_Update
     Private Sub Wip_Stage_Update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.WIPStagesTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

@@ -6,7 +6,7 @@ Imports System.Text.RegularExpressions
 Imports System.Web.Script.Serialization
 Imports System.Xml.Linq
 
-Namespace DordaFen
+Namespace Global.DordaFen
 
 ''' <summary>Local SDK validation result.</summary>
 Friend NotInheritable Class NbrSdkResult

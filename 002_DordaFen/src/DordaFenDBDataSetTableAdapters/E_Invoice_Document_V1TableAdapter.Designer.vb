@@ -1,4 +1,4 @@
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

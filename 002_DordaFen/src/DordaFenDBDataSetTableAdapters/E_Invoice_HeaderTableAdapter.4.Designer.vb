@@ -1,4 +1,4 @@
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     Partial Public Class E_Invoice_HeaderTableAdapter
         Inherits Global.System.ComponentModel.Component

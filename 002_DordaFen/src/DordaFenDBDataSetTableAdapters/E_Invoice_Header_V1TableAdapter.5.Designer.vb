@@ -1,4 +1,4 @@
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     Partial Public Class E_Invoice_Header_V1TableAdapter
         Inherits Global.System.ComponentModel.Component

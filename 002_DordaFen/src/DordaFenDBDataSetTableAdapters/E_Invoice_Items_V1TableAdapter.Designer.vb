@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

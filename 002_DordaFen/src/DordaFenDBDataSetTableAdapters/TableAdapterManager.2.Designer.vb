@@ -1,4 +1,4 @@
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component

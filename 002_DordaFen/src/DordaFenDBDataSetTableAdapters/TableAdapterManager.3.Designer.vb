@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     '''<summary>
     '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios

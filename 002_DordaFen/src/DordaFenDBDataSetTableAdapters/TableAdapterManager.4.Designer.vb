@@ -1,4 +1,4 @@
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     '''<summary>
     '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
     '''</summary>

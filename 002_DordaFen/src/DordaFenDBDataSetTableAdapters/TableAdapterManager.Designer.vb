@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace DordaFen.DordaFenDBDataSetTableAdapters
+Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
     
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
