@@ -227,6 +227,20 @@ Partial Public Class DordaFenDBDataSet
         MyBase.Tables.Add(Me.tableKOT_Items)
         Me.tableItemMasterEnable = New ItemMasterEnableDataTable()
         MyBase.Tables.Add(Me.tableItemMasterEnable)
+        Me.tableE_Invoice_Header_V1 = New E_Invoice_Header_V1DataTable()
+        MyBase.Tables.Add(Me.tableE_Invoice_Header_V1)
+        Me.tableE_Invoice_Items_V1 = New E_Invoice_Items_V1DataTable()
+        MyBase.Tables.Add(Me.tableE_Invoice_Items_V1)
+        Me.tableE_Invoice_VATBreakdown_V1 = New E_Invoice_VATBreakdown_V1DataTable()
+        MyBase.Tables.Add(Me.tableE_Invoice_VATBreakdown_V1)
+        Me.tableE_Invoice_Attempt_V1 = New E_Invoice_Attempt_V1DataTable()
+        MyBase.Tables.Add(Me.tableE_Invoice_Attempt_V1)
+        Me.tableE_Invoice_Device_V1 = New E_Invoice_Device_V1DataTable()
+        MyBase.Tables.Add(Me.tableE_Invoice_Device_V1)
+        Me.tableE_Invoice_Document_V1 = New E_Invoice_Document_V1DataTable()
+        MyBase.Tables.Add(Me.tableE_Invoice_Document_V1)
+        Me.tableUserGroup_TBL = New UserGroup_TBLDataTable()
+        MyBase.Tables.Add(Me.tableUserGroup_TBL)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -662,6 +662,48 @@ Partial Public Class DordaFenDBDataSet
                 Me.tableItemMasterEnable.InitVars
             End If
         End If
+        Me.tableE_Invoice_Header_V1 = CType(MyBase.Tables("E_Invoice_Header_V1"),E_Invoice_Header_V1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableE_Invoice_Header_V1) Is Nothing) Then
+                Me.tableE_Invoice_Header_V1.InitVars
+            End If
+        End If
+        Me.tableE_Invoice_Items_V1 = CType(MyBase.Tables("E_Invoice_Items_V1"),E_Invoice_Items_V1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableE_Invoice_Items_V1) Is Nothing) Then
+                Me.tableE_Invoice_Items_V1.InitVars
+            End If
+        End If
+        Me.tableE_Invoice_VATBreakdown_V1 = CType(MyBase.Tables("E_Invoice_VATBreakdown_V1"),E_Invoice_VATBreakdown_V1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableE_Invoice_VATBreakdown_V1) Is Nothing) Then
+                Me.tableE_Invoice_VATBreakdown_V1.InitVars
+            End If
+        End If
+        Me.tableE_Invoice_Attempt_V1 = CType(MyBase.Tables("E_Invoice_Attempt_V1"),E_Invoice_Attempt_V1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableE_Invoice_Attempt_V1) Is Nothing) Then
+                Me.tableE_Invoice_Attempt_V1.InitVars
+            End If
+        End If
+        Me.tableE_Invoice_Device_V1 = CType(MyBase.Tables("E_Invoice_Device_V1"),E_Invoice_Device_V1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableE_Invoice_Device_V1) Is Nothing) Then
+                Me.tableE_Invoice_Device_V1.InitVars
+            End If
+        End If
+        Me.tableE_Invoice_Document_V1 = CType(MyBase.Tables("E_Invoice_Document_V1"),E_Invoice_Document_V1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableE_Invoice_Document_V1) Is Nothing) Then
+                Me.tableE_Invoice_Document_V1.InitVars
+            End If
+        End If
+        Me.tableUserGroup_TBL = CType(MyBase.Tables("UserGroup_TBL"),UserGroup_TBLDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableUserGroup_TBL) Is Nothing) Then
+                Me.tableUserGroup_TBL.InitVars
+            End If
+        End If
     End Sub
     
 End Class

@@ -54,6 +54,28 @@ Namespace My
                 Return CType(Me("DordaFenDBConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sql.registration.example;Initial Catalog=REGISTRATION_DB;Persist Secu" &  _
+            "rity Info=True;User ID=DB_USER;Password=DB_PASSWORD")>  _
+        Public ReadOnly Property quarotixConnectionString() As String
+            Get
+                Return CType(Me("quarotixConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=DordaFenDB;Persist Security Info=True;" &  _
+            "User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property DordaFenTrainingConnectionString() As String
+            Get
+                Return CType(Me("DordaFenTrainingConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

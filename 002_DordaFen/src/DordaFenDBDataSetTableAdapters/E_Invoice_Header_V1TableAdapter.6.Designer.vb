@@ -17,11 +17,7 @@ Namespace Global.DordaFen.DordaFenDBDataSetTableAdapters
         
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
         
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
         Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-        
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
         
         Private _clearBeforeFill As Boolean
         
