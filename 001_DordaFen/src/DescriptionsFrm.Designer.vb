@@ -1,0 +1,112 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class DescriptionsFrm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.MoveLbl = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.OkBtn = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Button4
+        '
+        Me.Button4.BackColor = System.Drawing.Color.Teal
+        Me.Button4.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.Button4.FlatAppearance.BorderSize = 0
+        Me.Button4.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive
+        Me.Button4.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
+        Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button4.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button4.ForeColor = System.Drawing.Color.White
+        Me.Button4.Location = New System.Drawing.Point(435, 0)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(86, 33)
+        Me.Button4.TabIndex = 104
+        Me.Button4.Text = "X"
+        Me.Button4.UseVisualStyleBackColor = False
+        '
+        'MoveLbl
+        '
+        Me.MoveLbl.BackColor = System.Drawing.Color.Teal
+        Me.MoveLbl.Dock = System.Windows.Forms.DockStyle.Top
+        Me.MoveLbl.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MoveLbl.ForeColor = System.Drawing.Color.White
+        Me.MoveLbl.Location = New System.Drawing.Point(0, 0)
+        Me.MoveLbl.Name = "MoveLbl"
+        Me.MoveLbl.Size = New System.Drawing.Size(520, 33)
+        Me.MoveLbl.TabIndex = 99
+        Me.MoveLbl.Text = "  Description"
+        Me.MoveLbl.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TextBox1
+        '
+        Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.TextBox1.Multiline = True
+        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBox1.Location = New System.Drawing.Point(21, 52)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(476, 160)
+        Me.TextBox1.TabIndex = 0
+        '
+        'OkBtn
+        '
+        Me.OkBtn.BackColor = System.Drawing.Color.Teal
+        Me.OkBtn.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.OkBtn.FlatAppearance.BorderSize = 0
+        Me.OkBtn.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive
+        Me.OkBtn.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
+        Me.OkBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.OkBtn.ForeColor = System.Drawing.Color.White
+        Me.OkBtn.Location = New System.Drawing.Point(167, 228)
+        Me.OkBtn.Name = "OkBtn"
+        Me.OkBtn.Size = New System.Drawing.Size(186, 28)
+        Me.OkBtn.TabIndex = 104
+        Me.OkBtn.Text = "OK"
+        Me.OkBtn.UseVisualStyleBackColor = False
+        '
+        'DescriptionsFrm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(520, 272)
+        Me.Controls.Add(Me.OkBtn)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.MoveLbl)
+        Me.Controls.Add(Me.Button4)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.KeyPreview = True
+        Me.Name = "DescriptionsFrm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "DescriptionsFrm"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Button4 As Button
+    Friend WithEvents MoveLbl As Label
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents OkBtn As Button
+End Class
