@@ -88,10 +88,5 @@ Partial Public Class StockRptFrm
     ''' last row a full sheet reaches.
     ''' </summary>
     Private Const ExportHeaderRow As Integer = 6
-    ''' <summary>
-    ''' With the header on row 6, a sheet holding this many rows ends at row 1,048,575 (6 +
-    ''' 1,048,569), which stays within the 1,048,576-row limit of an Open XML worksheet.
-    ''' </summary>
-    Private Const ExportRowsPerSheet As Integer = 1048569
 
 End Class

@@ -87,32 +87,6 @@ Partial Public Class InventoryValueReport
         End Using
     End Function
 
-    Private NotInheritable Class InventoryFocPool
-        Public Quantity As Decimal
-        Public Value As Decimal
-        Public LastAverage As Decimal
-        Public Sequence As Integer
-    End Class
-
-    Private NotInheritable Class InventoryFocPlan
-        Implements IDisposable
-        Public ItemCode As String
-        Public Snapshot As DataTable
-        Public Values As DataTable
-        Public Movements As New List(Of Integer)
-        Public Pools As New Dictionary(Of String, InventoryFocPool)(StringComparer.OrdinalIgnoreCase)
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Snapshot?.Dispose()
-            Values?.Dispose()
-        End Sub
-    End Class
-
-    Private NotInheritable Class InventoryFocPreparation
-        Public Plan As InventoryFocPlan
-        Public ErrorMessage As String
-    End Class
-
     Private Shared Function ReadInventoryFocMovements(connection As SqlConnection, transaction As SqlTransaction, itemCode As String) As DataTable
         Dim table = ReadInventoryCostTable(connection, transaction, "SELECT MID, MVoucherName, MVoucherType, MInvNo, MBranch, MDate, MSlNo, MItemCode, MBarcode, MBatchCode, MUnit, MModeOfItem, MQty, MQtyIN, MQtyOUT, MTotalCost, MCostRate, MProfitPerQty, MProfitTotal, MProfitPer, MFreeQty, MFreePandL, MRate, MDiscAmtPerItem, MTaxClass, MDestinationBranch, MProcessStatus, MNetCosting, MCoxtPlusTax, MAverageCost, MAverageCostTotal, MTaxPer, MSgstPer, MCgstPer, MIGstPer, MCessPer FROM dbo.TransactionsTBL WITH (UPDLOCK, HOLDLOCK) WHERE MItemCode = @ItemCode ORDER BY MDate, MID", New SqlParameter("@ItemCode", SqlDbType.VarChar, 100) With {.Value = itemCode})
         table.PrimaryKey = {table.Columns("MID")}

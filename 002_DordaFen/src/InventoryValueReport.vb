@@ -107,13 +107,6 @@ Partial Public Class InventoryValueReport
     ''' </summary>
     Private Const TrackingNoteFilter As String = "Trim(IsNull([MVoucherType], '')) IN ('Delivery Note', 'Receipt Note')"
     ''' <summary>
-    ''' Same voucher-type condition as TrackingNoteFilter plus a status test, so every row it keeps
-    ''' also passes that filter. Change the voucher-type list in both constants together. IsNull
-    ''' maps a missing MProcessStatus to an empty string, so a note with no status at all counts as
-    ''' uncleared, the same as 'Non Imported'.
-    ''' </summary>
-    Private Const TrackingUnclearedFilter As String = "Trim(IsNull([MVoucherType], '')) IN ('Delivery Note', 'Receipt Note') AND Trim(IsNull([MProcessStatus], '')) IN ('Non Imported', '')"
-    ''' <summary>
     ''' A single string of column names separated by a comma and a space. Each name must exist as a
     ''' column wherever this list is applied, spelled exactly as written here.
     ''' </summary>

@@ -105,13 +105,6 @@ Partial Public Class KOT_OrderTaking
     ' Declare the printing constants
     Private Const WM_USER As Integer = &H400
     ''' <summary>
-    ''' EM_FORMATRANGE is WM_USER + 57, that is 0x400 + 0x39 = 0x439 (1081). Sent to a rich edit
-    ''' control, it lays out a range of its text on a device context. A zero wParam only measures
-    ''' and a nonzero wParam also draws. lParam must point to a FORMATRANGE structure in unmanaged
-    ''' memory that stays allocated until the call returns.
-    ''' </summary>
-    Private Const EM_FORMATRANGE As Integer = WM_USER + 57
-    ''' <summary>
     ''' The parameters are declared as IntPtr so that both a flag and a structure pointer can pass
     ''' through one signature. The caller owns any unmanaged block it passes as lParam and must free
     ''' it after the call. The window handle must already exist, or the message has no control to

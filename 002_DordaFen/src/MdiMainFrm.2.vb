@@ -7,10 +7,6 @@ Partial Public Class MdiMainFrm
     Inherits Form
     Implements IMessageFilter
 #Region "Classic/Modern Navigation Toggle"
-    Private Structure SidebarEntry
-        Public Button As Button
-        Public Icon As Bitmap
-    End Structure
     Private WithEvents dashboardRevealTimer As Timer
     Private WithEvents navigationWorkspace As MdiClient
     Private sidebarEntries As New Dictionary(Of Button, SidebarEntry)

@@ -6,8 +6,6 @@ Namespace Global.DordaFen
 Partial Public Class ModernDashboardFrm
     Inherits System.Windows.Forms.Form
 
-    Private Property loginBranchLabel As Label
-
 #Region " Visual Theme And Cards "
 
     ' These colours are used by every card so the dashboard keeps one consistent look.
