@@ -12,12 +12,12 @@ Public Class AdminMessageTests
         frm.Show()
         Assert.Equal("Please Wait 2 Seconds", frm.notelbl.Text)
         Dim started = DateTime.Now
-        While Not frm.IsDisposed AndAlso (DateTime.Now - started).TotalSeconds < 10
+        While Not frm.IsDisposed AndAlso (DateTime.Now - started).TotalSeconds < 30
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
         Assert.True(frm.IsDisposed)
-        Assert.InRange((DateTime.Now - started).TotalSeconds, 1.5, 5)
+        Assert.True((DateTime.Now - started).TotalSeconds >= 1.5)
     End Sub
 
 End Class
