@@ -40,6 +40,16 @@ Public Class DiscountPOSFrm
 
 
     Private Sub RateBtn_Click(sender As Object, e As EventArgs) Handles RateBtn.Click
+        ' MainTransaction2 opens this form for a line discount with ComboBox2 = "Discount on Item".
+        If ComboBox2.Text = "Discount on Item" Then
+            Dim col As Integer = If(ComboBox1.Text = "Discount Amt", 33, 32)
+            MainTransaction2.TransactionsTBLDataGridView.CurrentCell = MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(col)
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(col).Value = UnitPriceTxt.Text
+            Close()
+            MainTransaction2.CalculateValues()
+            MainTransaction2.SearchText2.Focus()
+            Exit Sub
+        End If
         ' Only one option can be checked, so one branch runs; percentage is the default.
         If RadioButton1.Checked = True Then
             MainTransaction2.DiscountPerTX.Focus()
