@@ -390,7 +390,7 @@ Partial Public Class SalesProcessDashboard
     ''' <summary>
     ''' Gives the form, grids and panels the same background colour as MenueFrm.
     ''' </summary>
-    Private Sub SalesProcessDashboard_Load(sender As Object, e As EventArgs)
+    Private Sub SalesProcessDashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BackColor = MenueFrm.BackColor
         Me.TransactionSingleTBLDataGridView.BackgroundColor = MenueFrm.BackColor
         Me.TransactionSingleTBLDataGridView.DefaultCellStyle.BackColor = MenueFrm.BackColor

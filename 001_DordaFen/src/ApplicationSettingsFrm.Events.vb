@@ -1,0 +1,202 @@
+Partial Class ApplicationSettingsFrm
+
+    Private Sub BranchCmb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles BranchCmb.SelectedIndexChanged
+    End Sub
+
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        Close()
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        Dim directoryPath As String = My.Application.Info.DirectoryPath
+        Dim Path As String = directoryPath + "\PORTNAME.dll"
+        If IO.File.Exists(path) Then
+            IO.File.Delete(path)
+        End If
+        Dim writer As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path, True)
+        writer.WriteLine(PortCombo.Text)
+        writer.Close()
+        Dim str2 As String = My.Application.Info.DirectoryPath
+        Dim str3 As String = str2 + "\BAUNDRATE.dll"
+        Dim str4 As String = str3
+        If IO.File.Exists(str4) Then
+            IO.File.Delete(str4)
+        End If
+        Dim writer2 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str3, True)
+        writer2.WriteLine(BndrateCombo.Text)
+        writer2.Close()
+        Dim str5 As String = My.Application.Info.DirectoryPath
+        Dim str6 As String = str5 + "\DATABITS.dll"
+        Dim str7 As String = str6
+        If IO.File.Exists(str7) Then
+            IO.File.Delete(str7)
+        End If
+        Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str6, True)
+        writer3.WriteLine(DataBitsCombo.Text)
+        writer3.Close()
+        Dim str8 As String = My.Application.Info.DirectoryPath
+        Dim str9 As String = str8 + "\PARITY.dll"
+        Dim str10 As String = str9
+        If IO.File.Exists(str10) Then
+            IO.File.Delete(str10)
+        End If
+        Dim writer4 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str9, True)
+        writer4.WriteLine(PartyCombo.Text)
+        writer4.Close()
+        Dim str11 As String = My.Application.Info.DirectoryPath
+        Dim str12 As String = str11 + "\STOPBITS.dll"
+        Dim str13 As String = str12
+        If IO.File.Exists(str13) Then
+            IO.File.Delete(str13)
+        End If
+        Dim writer5 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str12, True)
+        writer5.WriteLine(StopBitsCmbo.Text)
+        writer5.Close()
+        Dim str14 As String = My.Application.Info.DirectoryPath
+        Dim str15 As String = str14 + "\Lines.dll"
+        Dim str16 As String = str15
+        If IO.File.Exists(str16) Then
+            IO.File.Delete(str16)
+        End If
+        Dim writer6 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str15, True)
+        writer6.WriteLine(LineCombo.Text)
+        writer6.Close()
+        MsgBox("Saved, Please Re-Open DordaFen", MsgBoxStyle.OkOnly, Nothing)
+        RestartBtn_Click((sender), e)
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Close()
+    End Sub
+
+    Private Sub CmbDesimal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbDesimal.SelectedIndexChanged
+        If CmbDesimal.Text = "00" Then
+            ComDesimalPlsTextBox.Text = "n2"
+        End If
+        If CmbDesimal.Text = "000" Then
+            ComDesimalPlsTextBox.Text = "n3"
+        End If
+        If CmbDesimal.Text = "0000" Then
+            ComDesimalPlsTextBox.Text = "n4"
+        End If
+        If CmbDesimal.Text = "00000" Then
+            ComDesimalPlsTextBox.Text = "n5"
+        End If
+    End Sub
+
+    Private Sub CompanyTBLBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles CompanyTBLBindingNavigatorSaveItem.Click
+        Validate()
+        CompanyTBLBindingSource.EndEdit()
+        TableAdapterManager.UpdateAll(DordaFenDBDataSet)
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Try
+            Dim dialog As FileDialog = New OpenFileDialog With {.Filter = "Image IO.File (*.jpg;*.bmp;*.gif)|*.jpg;*.bmp;*.gif"}
+            If dialog.ShowDialog() = DialogResult.OK Then
+                imgName = dialog.FileName
+                Dim image As Bitmap = New Bitmap(imgName)
+                ComLogoPictureBox.Image = image
+            End If
+        Catch ex As ArgumentException
+            imgName = " "
+            MessageBox.Show(ex.Message.ToString())
+        Catch exception3 As Exception
+            MessageBox.Show(exception3.Message.ToString())
+        End Try
+    End Sub
+
+    Private Sub Panel2_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel2.MouseDown
+        drag = True
+        mousex = (Cursor.Position.X - MyBase.Left)
+        mousey = (Cursor.Position.Y - MyBase.Top)
+    End Sub
+
+    Private Sub Panel2_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel2.MouseMove
+        If drag Then
+            MyBase.Top = (Cursor.Position.Y - mousey)
+            MyBase.Left = (Cursor.Position.X - mousex)
+        End If
+    End Sub
+
+    Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
+        drag = False
+        MyBase.Refresh()
+    End Sub
+
+    Private Sub PathBTN_Click(sender As Object, e As EventArgs) Handles PathBTN.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            PathTxt.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    Private Sub TabPage2_Click(sender As Object, e As EventArgs) Handles TabPage2.Click
+    End Sub
+
+    Private Sub TabPage2_Enter(sender As Object, e As EventArgs) Handles TabPage2.Enter
+        Try
+            Dim directoryPath As String = My.Application.Info.DirectoryPath
+            Dim Path As String = directoryPath + "\PORTNAME.dll"
+            Dim reader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            PortCombo.Text = reader.ReadLine()
+            reader.Close()
+            Dim str2 As String = My.Application.Info.DirectoryPath
+            Path = str2 + "\BAUNDRATE.dll"
+            Dim reader2 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            BndrateCombo.Text = reader2.ReadLine()
+            reader2.Close()
+            Dim str3 As String = My.Application.Info.DirectoryPath
+            Path = str3 + "\DATABITS.dll"
+            Dim reader3 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            DataBitsCombo.Text = reader3.ReadLine()
+            reader3.Close()
+            Dim str4 As String = My.Application.Info.DirectoryPath
+            Path = str4 + "\PARITY.dll"
+            Dim reader4 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            PartyCombo.Text = reader4.ReadLine()
+            reader4.Close()
+            Dim str5 As String = My.Application.Info.DirectoryPath
+            Path = str5 + "\STOPBITS.dll"
+            Dim str6 As String = Path
+            If IO.File.Exists(str6) Then
+                Dim reader5 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+                StopBitsCmbo.Text = reader5.ReadLine()
+                reader5.Close()
+            End If
+            Dim str7 As String = My.Application.Info.DirectoryPath
+            Path = str7 + "\Lines.dll"
+            Dim str8 As String = Path
+            If IO.File.Exists(str8) Then
+                Dim reader6 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+                LineCombo.Text = reader6.ReadLine()
+                reader6.Close()
+            End If
+        Catch exception As Exception
+        End Try
+    End Sub
+
+    Private Sub ViewReport_Click(sender As Object, e As EventArgs) Handles ViewReport.Click
+        Dim text As String = ComCurrencyModeComboBox.Text
+        If ComCurrencyModeComboBox.Text = "International" Then
+            ComCurrencyModeComboBox.Text = "Asian"
+        End If
+        If ComCurrencyModeComboBox.Text = "Asian" Then
+            ComCurrencyModeComboBox.Text = "International"
+        End If
+        ComCurrencyModeComboBox.Text = text
+        Validate()
+        CompanyTBLBindingSource.EndEdit()
+        TableAdapterManager.UpdateAll(DordaFenDBDataSet)
+        Dim directoryPath As String = My.Application.Info.DirectoryPath
+        Dim Path As String = directoryPath + "\DocumentsLink.dll"
+        If IO.File.Exists(path) Then
+            IO.File.Delete(path)
+        End If
+        Dim writer As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path, True)
+        writer.WriteLine(PathTxt.Text)
+        writer.Close()
+        MsgBox("Saved, Please Re-Open DordaFen", MsgBoxStyle.OkOnly, Nothing)
+        RestartBtn_Click((sender), e)
+    End Sub
+
+End Class

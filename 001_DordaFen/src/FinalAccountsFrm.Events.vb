@@ -1,0 +1,366 @@
+Partial Class FinalAccountsFrm
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If TemplateCmb.Text = "" Then
+            MsgBox("Please select a template")
+        Else
+            ReportViewer1.LocalReport.ReportPath = CStr(Environment.CurrentDirectory + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc")
+            ReportViewer1.RefreshReport()
+            ReportViewer1.Visible = True
+        End If
+    End Sub
+
+    Private Sub MoreTemplate_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles MoreTemplate.LinkClicked
+        ContextMenuStrip1.Show(Control.MousePosition.X, Control.MousePosition.Y)
+    End Sub
+
+    Private Sub PLBtn_Click(sender As Object, e As EventArgs) Handles PLBtn.Click
+        Dim grossLossValue As Object = Nothing
+        Try
+            Dim num As Integer = ((AccTBtblDataGridView.Rows.Count - 2))
+            For i As Integer = 0 To num
+                AccTBtblDataGridView.Rows.RemoveAt(0)
+            Next
+            AccTBtblDataGridView.Columns(6).Visible = True
+            Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            LedgerHeadTblBindingSource.MoveFirst()
+            For j As Integer = 1 To Val(num2) - 1
+                Dim text As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim value As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim text2 As String = Strings.Left(text, 1)
+                If text2 = "-" Then
+                    Dim value2 As String = value
+                    value = Replace(value2, "-", "", 1, -1, CompareMethod.Binary)
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text2 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text2 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                LedgerHeadTblBindingSource.MoveNext()
+            Next
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Opening Stock"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = OpeningStk.Text
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
+            Dim text3 As String = CStr(0)
+            Dim num3 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num3
+                text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+            Next
+            Dim text5 As String = CStr(0)
+            Dim num4 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num4
+                text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+            Next
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(text3)
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(text5)
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(text5) - Val(text3)
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
+            LedgerHeadTblBindingSource.MoveFirst()
+            Dim value3 As String = CStr(Val(text5) - Val(text3))
+            If Val(value3) > 0.0 Then
+                AccTBtblBindingSource.AddNew()
+                AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
+                AccTBtblDataGridView.CurrentRow.Cells(4).Value = 0
+                AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
+            End If
+            If Val(value3) < 0.0 Then
+                Dim text7 As String = value3
+                Dim text8 As String = Strings.Left(text7, 1)
+                If text8 = "-" Then
+                    grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
+                End If
+                AccTBtblBindingSource.AddNew()
+                AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
+                AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val((grossLossValue))
+                AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
+            End If
+            Dim num5 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            LedgerHeadTblBindingSource.MoveFirst()
+            For j As Integer = 1 To Val(num5) - 1
+                Dim text9 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim value5 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim text8 As String = Strings.Left(text9, 1)
+                If text8 = "-" Then
+                    Dim value6 As String = value5
+                    value5 = Replace(value6, "-", "", 1, -1, CompareMethod.Binary)
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text8 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text8 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                LedgerHeadTblBindingSource.MoveNext()
+            Next
+            Dim text10 As String = CStr(0)
+            Dim num6 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num6
+                text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+            Next
+            Dim text12 As String = CStr(0)
+            Dim num7 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num7
+                text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+            Next
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(text10) - Val(text3) - Val(text3))
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(text12) - Val(text5) - Val(text5))
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = (AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
+            NetProfitTxt.Text = CStr((AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value))
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
+            LedgerHeadTblBindingSource.MoveFirst()
+            ViewReport.Enabled = True
+            Cursor = Cursors.Default
+        Catch ex As Exception
+            AccTBtblDataGridView.Columns(6).Visible = True
+            Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            LedgerHeadTblBindingSource.MoveFirst()
+            For j As Integer = 1 To Val(num2) - 1
+                Dim text As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim value As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim text2 As String = Strings.Left(text, 1)
+                If text2 = "-" Then
+                    Dim value2 As String = value
+                    value = Replace(value2, "-", "", 1, -1, CompareMethod.Binary)
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text2 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text2 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                LedgerHeadTblBindingSource.MoveNext()
+            Next
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Opening Stock"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = OpeningStk.Text
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
+            Dim text3 As String = CStr(0)
+            Dim num3 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num3
+                text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+            Next
+            Dim text5 As String = CStr(0)
+            Dim num4 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num4
+                text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+            Next
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(text3)
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(text5)
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(text5) - Val(text3)
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
+            LedgerHeadTblBindingSource.MoveFirst()
+            Dim value3 As String = CStr(Val(text5) - Val(text3))
+            If Val(value3) > 0.0 Then
+                AccTBtblBindingSource.AddNew()
+                AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
+                AccTBtblDataGridView.CurrentRow.Cells(4).Value = 0
+                AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
+            End If
+            If Val(value3) < 0.0 Then
+                Dim text7 As String = value3
+                Dim text8 As String = Strings.Left(text7, 1)
+                If text8 = "-" Then
+                    grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
+                End If
+                AccTBtblBindingSource.AddNew()
+                AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
+                AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val((grossLossValue))
+                AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
+            End If
+            Dim num5 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            LedgerHeadTblBindingSource.MoveFirst()
+            For j As Integer = 1 To Val(num5) - 1
+                Dim text9 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim value5 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim text8 As String = Strings.Left(text9, 1)
+                If text8 = "-" Then
+                    Dim value6 As String = value5
+                    value5 = Replace(value6, "-", "", 1, -1, CompareMethod.Binary)
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text8 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
+                    AccTBtblBindingSource.AddNew()
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    If text8 = "-" Then
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                    Else
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
+                    End If
+                End If
+                LedgerHeadTblBindingSource.MoveNext()
+            Next
+            Dim text10 As String = CStr(0)
+            Dim num6 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num6
+                text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+            Next
+            Dim text12 As String = CStr(0)
+            Dim num7 As Integer = ((AccTBtblDataGridView.RowCount - 1))
+            For j As Integer = 0 To num7
+                text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+            Next
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
+            AccTBtblBindingSource.AddNew()
+            AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(text10) - Val(text3) - Val(text3))
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(text12) - Val(text5) - Val(text5))
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = (AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
+            NetProfitTxt.Text = CStr((AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value))
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
+            AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
+            LedgerHeadTblBindingSource.MoveFirst()
+            ViewReport.Enabled = True
+            Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + CStr(MdiMainFrm.UserLBL.Text) + "'and PVoucher ='" + CStr(HedderLabel.Text) + "'"
+        If MdiMainFrm.PackageLBL.Text = "POS" Then
+            Timer1.Enabled = False
+            MsgBox("For accessing this feature, Required to upgrade your package.")
+            Close()
+        ElseIf MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+            Timer1.Enabled = False
+            Close()
+        End If
+        If Timer1.Enabled Then
+            Timer1.Enabled = False
+        End If
+    End Sub
+
+    Private Sub ViewReport_Click(sender As Object, e As EventArgs) Handles ViewReport.Click
+        ViewReport.Enabled = False
+        Cursor = Cursors.WaitCursor
+        Try
+            Dim i As Integer = Nothing
+            Dim loopTo = CInt(AccTBtblDataGridView.Rows.Count - 2)
+            For i = 0 To loopTo
+                AccTBtblDataGridView.Rows.RemoveAt(0)
+            Next
+            DRBtn_Click((sender), e)
+            CompanyTBLBindingSource.Filter = "ComBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
+            RptTittleTextBox.Text = CStr(HedderLabel.Text)
+            RptDateFrmAndToTextBox.Text = CStr(StartDate.Text + " To " + EndDate.Text)
+            RptBranchTextBox.Text = CStr(MdiMainFrm.branchlbl.Text)
+            Validate()
+            ReportTittleBindingSource.EndEdit()
+            ReportTittleTableAdapter.Update(DordaFenDBDataSet)
+            PictureBox1.Visible = False
+            ReportViewer1.Visible = False
+        Catch ex As Exception
+            DRBtn_Click((sender), e)
+            CompanyTBLBindingSource.Filter = "ComBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
+            RptTittleTextBox.Text = CStr(HedderLabel.Text)
+            RptDateFrmAndToTextBox.Text = CStr(StartDate.Text + " To " + EndDate.Text)
+            RptBranchTextBox.Text = CStr(MdiMainFrm.branchlbl.Text)
+            Validate()
+            ReportTittleBindingSource.EndEdit()
+            ReportTittleTableAdapter.Update(DordaFenDBDataSet)
+            PictureBox1.Visible = False
+            ReportViewer1.Visible = False
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,476 @@
+Partial Class NewProperty
+
+    Private Sub AutoPricePercentageSettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutoPricePercentageSettingsToolStripMenuItem.Click
+        PricePercentageSettingsFrm.MdiParent = MdiMainFrm
+        PricePercentageSettingsFrm.Show()
+    End Sub
+
+    Private Sub BarCodeTxt_TextChanged(sender As Object, e As EventArgs) Handles BarCodeTxt.TextChanged
+        BarCodeTxt.Text = BarCodeTxt.Text.Replace("""", "")
+        BarCodeTxt.Text = BarCodeTxt.Text.Replace("'", "")
+        BarCodeTxt.Text = BarCodeTxt.Text.Replace("!", "")
+        BarCodeTxt.Text = BarCodeTxt.Text.Replace("%", "")
+        BarCodeTxt.Text = BarCodeTxt.Text.Replace("*", "")
+        BarCodeTxt.Text = BarCodeTxt.Text.Replace("`", "")
+        Dim i As Integer = BarCodeTxt.Text.Length
+        If i > 99 Then
+            MsgBox("Maximum Allowed 100 Letters Including Sapace.", MsgBoxStyle.OkOnly)
+            BarCodeTxt.Focus()
+        End If
+        ItemHeadTblDataGridView1.Columns(0).Visible = False
+        ItemHeadTblDataGridView1.Columns(1).Visible = False
+        ItemHeadTblDataGridView1.Columns(2).Visible = False
+        ItemHeadTblDataGridView1.Columns(3).Visible = True
+        ItemHeadTblBindingSource.Filter = "ItemBarcode Like '%" + BarCodeTxt.Text + "%'"
+        If String.Compare(BarCodeTxt.Text, "", False) = 0 Then
+            ItemHeadTblDataGridView1.Visible = False
+        Else
+            ItemHeadTblDataGridView1.Visible = True
+        End If
+    End Sub
+
+    Private Sub BarcodeSettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BarcodeSettingsToolStripMenuItem.Click
+        BarCodeAutoGenSettingsFrm.MdiParent = MdiMainFrm
+        BarCodeAutoGenSettingsFrm.Show()
+    End Sub
+
+    Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
+        ContextMenuStrip1.Show(Control.MousePosition.X, Control.MousePosition.Y)
+    End Sub
+
+    Private Sub CategoryCmb_LostFocus(sender As Object, e As EventArgs) Handles CategoryCmb.LostFocus
+        TaxClassCmb.Text = CategoryDefTaxClassTextBox.Text
+    End Sub
+
+    Private Sub CategoryCmb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CategoryCmb.SelectedIndexChanged
+    End Sub
+
+    Private Sub CostRateTxt_LostFocus(sender As Object, e As EventArgs) Handles CostRateTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub CostRateTxt_TextChanged(sender As Object, e As EventArgs) Handles CostRateTxt.TextChanged
+        If Val(CostRateTxt.Text) <> 0R Then
+            If Val(wsrpercentage.Text) <> 0R Then
+                Dim st As String
+                st = CStr(Val(CostRateTxt.Text) * Val(wsrpercentage.Text) / 100R)
+                WholeSaleRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
+            End If
+            If Val(mrppercentage.Text) <> 0R Then
+                Dim st1 As String
+                st1 = CStr(Val(CostRateTxt.Text) * Val(mrppercentage.Text) / 100R)
+                MRPTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st1))
+            End If
+            If Val(minratepercentage.Text) <> 0R Then
+                Dim st2 As String
+                st2 = CStr(Val(CostRateTxt.Text) * Val(minratepercentage.Text) / 100R)
+                MinRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st2))
+            End If
+            If Val(maxratepercentage.Text) <> 0R Then
+                Dim st3 As String
+                st3 = CStr(Val(CostRateTxt.Text) * Val(maxratepercentage.Text) / 100R)
+                MaxRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st3))
+            End If
+        End If
+    End Sub
+
+    Private Sub DecimalPlaceBtn_Click(sender As Object, e As EventArgs) Handles DecimalPlaceBtn.Click
+        Dim d As String
+        d = "{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}"
+        If String.Compare(PurchaseVATPerTextBox.Text, "", False) <> 0 Then
+            PurchaseVATPerTextBox.Text = String.Format(d, CDbl(PurchaseVATPerTextBox.Text))
+            PurchaseVATPerTextBox.Text = PurchaseVATPerTextBox.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(SalesVatPerTextBox.Text, "", False) <> 0 Then
+            SalesVatPerTextBox.Text = String.Format(d, CDbl(SalesVatPerTextBox.Text))
+            SalesVatPerTextBox.Text = SalesVatPerTextBox.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(SGSTPerTextBox.Text, "", False) <> 0 Then
+            SGSTPerTextBox.Text = String.Format(d, CDbl(SGSTPerTextBox.Text))
+            SGSTPerTextBox.Text = SGSTPerTextBox.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(CGSTPerTextBox.Text, "", False) <> 0 Then
+            CGSTPerTextBox.Text = String.Format(d, CDbl(CGSTPerTextBox.Text))
+            CGSTPerTextBox.Text = CGSTPerTextBox.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(IGSTPerTextBox.Text, "", False) <> 0 Then
+            IGSTPerTextBox.Text = String.Format(d, CDbl(IGSTPerTextBox.Text))
+            IGSTPerTextBox.Text = IGSTPerTextBox.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(CessPerTextBox.Text, "", False) <> 0 Then
+            CessPerTextBox.Text = String.Format(d, CDbl(CessPerTextBox.Text))
+            CessPerTextBox.Text = CessPerTextBox.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(CostRateTxt.Text, "", False) <> 0 Then
+            CostRateTxt.Text = String.Format(d, CDbl(CostRateTxt.Text))
+            CostRateTxt.Text = CostRateTxt.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(SalesRateTxt.Text, "", False) <> 0 Then
+            SalesRateTxt.Text = String.Format(d, CDbl(SalesRateTxt.Text))
+            SalesRateTxt.Text = SalesRateTxt.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(WholeSaleRateTxt.Text, "", False) <> 0 Then
+            WholeSaleRateTxt.Text = String.Format(d, CDbl(WholeSaleRateTxt.Text))
+            WholeSaleRateTxt.Text = WholeSaleRateTxt.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(MRPTxt.Text, "", False) <> 0 Then
+            MRPTxt.Text = String.Format(d, CDbl(MRPTxt.Text))
+            MRPTxt.Text = MRPTxt.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(MinRateTxt.Text, "", False) <> 0 Then
+            MinRateTxt.Text = String.Format(d, CDbl(MinRateTxt.Text))
+            MinRateTxt.Text = MinRateTxt.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(MaxRateTxt.Text, "", False) <> 0 Then
+            MaxRateTxt.Text = String.Format(d, CDbl(MaxRateTxt.Text))
+            MaxRateTxt.Text = MaxRateTxt.Text.Replace(", ", String.Empty)
+        End If
+        If String.Compare(DiscountPerTxt.Text, "", False) <> 0 Then
+            DiscountPerTxt.Text = String.Format(d, CDbl(DiscountPerTxt.Text))
+            DiscountPerTxt.Text = DiscountPerTxt.Text.Replace(", ", String.Empty)
+        End If
+    End Sub
+
+    Private Sub DiscountPerTxt_LostFocus(sender As Object, e As EventArgs) Handles DiscountPerTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub DiscountPerTxt_TextChanged(sender As Object, e As EventArgs) Handles DiscountPerTxt.TextChanged
+    End Sub
+
+    Private Sub ItemCodePartNoSettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ItemCodePartNoSettingsToolStripMenuItem.Click
+        ItemCodeAutoGenSettingsFrm.MdiParent = MdiMainFrm
+        ItemCodeAutoGenSettingsFrm.Show()
+    End Sub
+
+    Private Sub ItemCodeTxt_TextChanged(sender As Object, e As EventArgs) Handles ItemCodeTxt.TextChanged
+        ItemCodeTxt.Text = ItemCodeTxt.Text.Replace("""", "")
+        ItemCodeTxt.Text = ItemCodeTxt.Text.Replace("'", "")
+        ItemCodeTxt.Text = ItemCodeTxt.Text.Replace("!", "")
+        ItemCodeTxt.Text = ItemCodeTxt.Text.Replace("%", "")
+        ItemCodeTxt.Text = ItemCodeTxt.Text.Replace("*", "")
+        ItemCodeTxt.Text = ItemCodeTxt.Text.Replace("`", "")
+        Dim i As Integer = ItemCodeTxt.Text.Length
+        If i > 99 Then
+            MsgBox("Maximum Allowed 100 Letters Including Sapace.", MsgBoxStyle.OkOnly)
+            ItemCodeTxt.Focus()
+        End If
+        ItemHeadTblDataGridView1.Columns(0).Visible = False
+        ItemHeadTblDataGridView1.Columns(1).Visible = False
+        ItemHeadTblDataGridView1.Columns(2).Visible = True
+        ItemHeadTblDataGridView1.Columns(3).Visible = False
+        ItemHeadTblBindingSource.Filter = "ItemCode Like '%" + ItemCodeTxt.Text + "%'"
+        If String.Compare(ItemCodeTxt.Text, "", False) = 0 Then
+            ItemHeadTblDataGridView1.Visible = False
+        Else
+            ItemHeadTblDataGridView1.Visible = True
+        End If
+    End Sub
+
+    Private Sub ItemNameDefLangTxt_TextChanged(sender As Object, e As EventArgs) Handles ItemNameDefLangTxt.TextChanged
+        Dim i As Integer = ItemNameDefLangTxt.Text.Length
+        If i > 99 Then
+            MsgBox("Maximum Allowed 100 Letters Including Sapace.", MsgBoxStyle.OkOnly)
+            ItemNameDefLangTxt.Focus()
+        End If
+        ItemHeadTblDataGridView1.Columns(0).Visible = False
+        ItemHeadTblDataGridView1.Columns(1).Visible = True
+        ItemHeadTblDataGridView1.Columns(2).Visible = False
+        ItemHeadTblDataGridView1.Columns(3).Visible = False
+        ItemHeadTblBindingSource.Filter = "ItemNameOthLang Like '%" + ItemNameDefLangTxt.Text.Replace("'", "''") + "%'"
+        If String.Compare(ItemNameDefLangTxt.Text, "", False) = 0 Then
+            ItemHeadTblDataGridView1.Visible = False
+        Else
+            ItemHeadTblDataGridView1.Visible = True
+        End If
+    End Sub
+
+    Private Sub ItemNameTxt_KeyDown(sender As Object, e As KeyEventArgs) Handles ItemNameTxt.KeyDown
+    End Sub
+
+    Private Sub ItemNameTxt_KeyUp(sender As Object, e As KeyEventArgs) Handles ItemNameTxt.KeyUp
+    End Sub
+
+    Private Sub ItemNameTxt_LostFocus(sender As Object, e As EventArgs) Handles ItemNameTxt.LostFocus
+    End Sub
+
+    Private Sub ItemNameTxt_TextChanged(sender As Object, e As EventArgs) Handles ItemNameTxt.TextChanged
+        ItemNameTxt.Text = ItemNameTxt.Text.Replace("""", "")
+        ItemNameTxt.Text = ItemNameTxt.Text.Replace("'", "")
+        ItemNameTxt.Text = ItemNameTxt.Text.Replace("!", "")
+        ItemNameTxt.Text = ItemNameTxt.Text.Replace("%", "")
+        ItemNameTxt.Text = ItemNameTxt.Text.Replace("*", "")
+        ItemNameTxt.Text = ItemNameTxt.Text.Replace("`", "")
+        Dim i As Integer = ItemNameTxt.Text.Length
+        If i > 99 Then
+            MsgBox("Maximum Allowed 100 Letters Including Sapace.", MsgBoxStyle.OkOnly)
+            ItemNameTxt.Focus()
+        End If
+        ItemHeadTblDataGridView1.Columns(0).Visible = True
+        ItemHeadTblDataGridView1.Columns(1).Visible = False
+        ItemHeadTblDataGridView1.Columns(2).Visible = False
+        ItemHeadTblDataGridView1.Columns(3).Visible = False
+        ItemHeadTblBindingSource.Filter = "ItemName Like '%" + ItemNameTxt.Text + "%'"
+        If String.Compare(ItemNameTxt.Text, "", False) = 0 Then
+            ItemHeadTblDataGridView1.Visible = False
+        Else
+            ItemHeadTblDataGridView1.Visible = True
+        End If
+    End Sub
+
+    Private Sub ItemProductListImportFromExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ItemProductListImportFromExcelToolStripMenuItem.Click
+        ExcelImportFrm.MdiParent = MdiMainFrm
+        ExcelImportFrm.Show()
+        Close()
+    End Sub
+
+    Private Sub MRPTxt_LostFocus(sender As Object, e As EventArgs) Handles MRPTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub MRPTxt_TextChanged(sender As Object, e As EventArgs) Handles MRPTxt.TextChanged
+    End Sub
+
+    Private Sub MaxRateTxt_LostFocus(sender As Object, e As EventArgs) Handles MaxRateTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub MinRateTxt_LostFocus(sender As Object, e As EventArgs) Handles MinRateTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub NewSectionBtn_Click(sender As Object, e As EventArgs) Handles NewSectionBtn.Click
+        NewSection.MdiParent = MdiMainFrm
+        NewSection.Show()
+    End Sub
+
+    Private Sub OpenLastValue_Click(sender As Object, e As EventArgs) Handles OpenLastValue.Click
+        Try
+            Dim Dir As String = My.Application.Info.DirectoryPath
+            Dim lStr As String = CStr(Dir + "\ModeOfItem.dll")
+            Dim Obj = My.Computer.FileSystem.OpenTextFileReader(lStr)
+            Dim s As String = Obj.ReadLine()
+            Dim s1 As String = s
+            If String.Compare(s1, "", False) <> 0 Then
+                ItemModeCmb.Text = s1
+            End If
+            Obj.Close()
+            Dim Dir1 As String = My.Application.Info.DirectoryPath
+            Dim Str1 As String = CStr(Dir1 + "\Unit.dll")
+            Dim Obj1 = My.Computer.FileSystem.OpenTextFileReader(Str1)
+            Dim s2 As String = Obj1.ReadLine()
+            Dim s3 As String = s2
+            If String.Compare(s3, "", False) <> 0 Then
+                UnitCmb.Text = s3
+            End If
+            Obj1.Close()
+            Dim Dir2 As String = My.Application.Info.DirectoryPath
+            Dim Str2 As String = CStr(Dir1 + "\Manufacturer.dll")
+            Dim Obj2 = My.Computer.FileSystem.OpenTextFileReader(Str2)
+            Dim s4 As String = Obj2.ReadLine()
+            Dim s5 As String = s4
+            If String.Compare(s5, "", False) <> 0 Then
+                ManufactCmb.Text = s5
+            End If
+            Obj2.Close()
+            Dim Dir3 As String = My.Application.Info.DirectoryPath
+            Dim Str3 As String = CStr(Dir3 + "\Category.dll")
+            Dim Obj3 = My.Computer.FileSystem.OpenTextFileReader(Str3)
+            Dim s6 As String = Obj3.ReadLine()
+            Dim s7 As String = s6
+            If String.Compare(s7, "", False) <> 0 Then
+                CategoryCmb.Text = s7
+            End If
+            Obj3.Close()
+            Dim Dir4 As String = My.Application.Info.DirectoryPath
+            Dim Str4 As String = CStr(Dir4 + "\Rack.dll")
+            Dim Obj4 = My.Computer.FileSystem.OpenTextFileReader(Str4)
+            Dim s8 As String = Obj4.ReadLine()
+            Dim s9 As String = s8
+            If String.Compare(s9, "", False) <> 0 Then
+                RackCmb.Text = s9
+            End If
+            Obj4.Close()
+            Dim Dir5 As String = My.Application.Info.DirectoryPath
+            Dim Str5 As String = CStr(Dir5 + "\TaxClass.dll")
+            Dim Obj5 = My.Computer.FileSystem.OpenTextFileReader(Str5)
+            Dim s10 As String = Obj5.ReadLine()
+            Dim s11 As String = s10
+            If String.Compare(s11, "", False) <> 0 Then
+                TaxClassCmb.Text = s11
+            End If
+            Obj5.Close()
+            Dim Dir6 As String = My.Application.Info.DirectoryPath
+            Dim Str6 As String = CStr(Dir6 + "\ExpiryDT.dll")
+            Dim Obj6 = My.Computer.FileSystem.OpenTextFileReader(Str6)
+            Dim s12 As String = Obj6.ReadLine()
+            Dim s13 As String = s12
+            If String.Compare(s13, "", False) <> 0 Then
+                ExpiryCmb.Text = s13
+            End If
+            Obj6.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ReOrderLevelTxt_LostFocus(sender As Object, e As EventArgs) Handles ReOrderLevelTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub ReOrderLevelTxt_TextChanged(sender As Object, e As EventArgs) Handles ReOrderLevelTxt.TextChanged
+    End Sub
+
+    Private Sub SalesRateTxt_LostFocus(sender As Object, e As EventArgs) Handles SalesRateTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub SalesRateTxt_TextChanged(sender As Object, e As EventArgs) Handles SalesRateTxt.TextChanged
+    End Sub
+
+    Private Sub SaveLastValue_Click(sender As Object, e As EventArgs) Handles SaveLastValue.Click
+        Dim Dir As String = My.Application.Info.DirectoryPath
+        Dim lStr As String = Dir + "\ModeOfItem.dll"
+        If IO.File.Exists(lStr) = True Then
+            IO.File.Delete(lStr)
+        End If
+        Dim Obj = My.Computer.FileSystem.OpenTextFileWriter(lStr, True)
+        Obj.WriteLine(ItemModeCmb.Text)
+        Obj.Close()
+        Dim Dir1 As String = My.Application.Info.DirectoryPath
+        Dim Str1 As String = Dir1 + "\Unit.dll"
+        If IO.File.Exists(Str1) = True Then
+            IO.File.Delete(Str1)
+        End If
+        Dim Obj1 = My.Computer.FileSystem.OpenTextFileWriter(Str1, True)
+        Obj1.WriteLine(UnitCmb.Text)
+        Obj1.Close()
+        Dim Dir2 As String = My.Application.Info.DirectoryPath
+        Dim Str2 As String = Dir2 + "\Manufacturer.dll"
+        If IO.File.Exists(Str2) = True Then
+            IO.File.Delete(Str2)
+        End If
+        Dim Obj2 = My.Computer.FileSystem.OpenTextFileWriter(Str2, True)
+        Obj2.WriteLine(ManufactCmb.Text)
+        Obj2.Close()
+        Dim Dir3 As String = My.Application.Info.DirectoryPath
+        Dim Str3 As String = Dir3 + "\Category.dll"
+        If IO.File.Exists(Str3) = True Then
+            IO.File.Delete(Str3)
+        End If
+        Dim Obj3 = My.Computer.FileSystem.OpenTextFileWriter(Str3, True)
+        Obj3.WriteLine(CategoryCmb.Text)
+        Obj3.Close()
+        Dim Dir4 As String = My.Application.Info.DirectoryPath
+        Dim Str4 As String = Dir4 + "\Rack.dll"
+        If IO.File.Exists(Str4) = True Then
+            IO.File.Delete(Str4)
+        End If
+        Dim Obj4 = My.Computer.FileSystem.OpenTextFileWriter(Str4, True)
+        Obj4.WriteLine(RackCmb.Text)
+        Obj4.Close()
+        Dim Dir5 As String = My.Application.Info.DirectoryPath
+        Dim Str5 As String = Dir5 + "\TaxClass.dll"
+        If IO.File.Exists(Str5) = True Then
+            IO.File.Delete(Str5)
+        End If
+        Dim Obj5 = My.Computer.FileSystem.OpenTextFileWriter(Str5, True)
+        Obj5.WriteLine(TaxClassCmb.Text)
+        Obj5.Close()
+        Dim Dir6 As String = My.Application.Info.DirectoryPath
+        Dim Str6 As String = Dir6 + "\ExpiryDT.dll"
+        If IO.File.Exists(Str6) = True Then
+            IO.File.Delete(Str6)
+        End If
+        Dim Obj6 = My.Computer.FileSystem.OpenTextFileWriter(Str6, True)
+        Obj6.WriteLine(ExpiryCmb.Text)
+        Obj6.Close()
+    End Sub
+
+    Private Sub ShortKeysToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShortKeysToolStripMenuItem.Click
+        MsgBox(MessageTxt.Text, MsgBoxStyle.OkOnly)
+    End Sub
+
+    Private Sub SrvReminderTxt_TextChanged(sender As Object, e As EventArgs) Handles SrvReminderTxt.TextChanged
+        If Val(SrvReminderTxt.Text) <> 0R Then
+            If String.Compare(DueTittleCmb.Text, "", False) = 0 Then
+                ReminderChk.Checked = False
+            End If
+            If String.Compare(DueTittleCmb.Text, "Next Service", False) = 0 Then
+                ReminderChk.Checked = True
+            End If
+            If String.Compare(DueTittleCmb.Text, "Warranty Till", False) = 0 Then
+                ReminderChk.Checked = False
+            End If
+            If String.Compare(DueTittleCmb.Text, "AMC Expiry", False) = 0 Then
+                ReminderChk.Checked = True
+            End If
+            If String.Compare(DueTittleCmb.Text, "Insurance Expiry", False) = 0 Then
+                ReminderChk.Checked = True
+            End If
+        End If
+    End Sub
+
+    Private Sub TaxClassCmb_LostFocus(sender As Object, e As EventArgs) Handles TaxClassCmb.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub TaxClassCmb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TaxClassCmb.SelectedIndexChanged
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub WholeSaleRateTxt_LostFocus(sender As Object, e As EventArgs) Handles WholeSaleRateTxt.LostFocus
+        DecimalPlaceBtn_Click(sender, e)
+    End Sub
+
+    Private Sub WholeSaleRateTxt_TextChanged(sender As Object, e As EventArgs) Handles WholeSaleRateTxt.TextChanged
+    End Sub
+
+    Private Sub maxratepercentage_TextChanged(sender As Object, e As EventArgs) Handles maxratepercentage.TextChanged
+        If Val(CostRateTxt.Text) <> 0R Then
+            If Val(maxratepercentage.Text) <> 0R Then
+                Dim st As String
+                st = CStr(Val(CostRateTxt.Text) * Val(maxratepercentage.Text) / 100R)
+                MaxRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
+            Else
+                MaxRateTxt.Text = CStr(0)
+            End If
+        End If
+    End Sub
+
+    Private Sub minratepercentage_TextChanged(sender As Object, e As EventArgs) Handles minratepercentage.TextChanged
+        If Val(CostRateTxt.Text) <> 0R Then
+            If Val(minratepercentage.Text) <> 0R Then
+                Dim st As String
+                st = CStr(Val(CostRateTxt.Text) * Val(minratepercentage.Text) / 100R)
+                MinRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
+            Else
+                MinRateTxt.Text = CStr(0)
+            End If
+        End If
+    End Sub
+
+    Private Sub mrppercentage_TextChanged(sender As Object, e As EventArgs) Handles mrppercentage.TextChanged
+        If Val(CostRateTxt.Text) <> 0R Then
+            If Val(mrppercentage.Text) <> 0R Then
+                Dim st As String
+                st = CStr(Val(CostRateTxt.Text) * Val(mrppercentage.Text) / 100R)
+                MRPTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
+            Else
+                MRPTxt.Text = CStr(0)
+            End If
+        End If
+    End Sub
+
+    Private Sub wsrpercentage_TextChanged(sender As Object, e As EventArgs) Handles wsrpercentage.TextChanged
+        If Val(CostRateTxt.Text) <> 0R Then
+            If Val(wsrpercentage.Text) <> 0R Then
+                Dim st As String
+                st = CStr(Val(CostRateTxt.Text) * Val(wsrpercentage.Text) / 100R)
+                WholeSaleRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
+            Else
+                WholeSaleRateTxt.Text = CStr(0)
+            End If
+        End If
+    End Sub
+
+End Class
