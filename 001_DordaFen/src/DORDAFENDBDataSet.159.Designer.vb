@@ -333,6 +333,36 @@ Partial Public Class DordaFenDBDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property UserAppAccess() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUserAcc2.UserAppAccessColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserAppAccess' in table 'UserAcc2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUserAcc2.UserAppAccessColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property UserGroup() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUserAcc2.UserGroupColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserGroup' in table 'UserAcc2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUserAcc2.UserGroupColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Function IsUserNameNull() As Boolean
             Return Me.IsNull(Me.tableUserAcc2.UserNameColumn)
         End Function
@@ -449,6 +479,30 @@ Partial Public Class DordaFenDBDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Sub SetCopyVoucherNumberNull()
             Me(Me.tableUserAcc2.CopyVoucherNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Function IsUserAppAccessNull() As Boolean
+            Return Me.IsNull(Me.tableUserAcc2.UserAppAccessColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Sub SetUserAppAccessNull()
+            Me(Me.tableUserAcc2.UserAppAccessColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Function IsUserGroupNull() As Boolean
+            Return Me.IsNull(Me.tableUserAcc2.UserGroupColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Sub SetUserGroupNull()
+            Me(Me.tableUserAcc2.UserGroupColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -445,6 +445,111 @@ Partial Public Class DordaFenDBDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property CRIdentifier() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.CRIdentifierColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CRIdentifier' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.CRIdentifierColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property Street() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.StreetColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Street' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.StreetColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property Block() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.BlockColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Block' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.BlockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property Building() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.BuildingColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Building' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.BuildingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property RoomUnit() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.RoomUnitColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RoomUnit' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.RoomUnitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property City() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.CityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'City' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.CityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property CountryCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCompanyTBL.CountryCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CountryCode' in table 'CompanyTBL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCompanyTBL.CountryCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Function IsComNameNull() As Boolean
             Return Me.IsNull(Me.tableCompanyTBL.ComNameColumn)
         End Function

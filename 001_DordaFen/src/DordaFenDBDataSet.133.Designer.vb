@@ -126,6 +126,141 @@ Partial Public Class DordaFenDBDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property CRIdentifier() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.CRIdentifierColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CRIdentifier' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.CRIdentifierColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property Street() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.StreetColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Street' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.StreetColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property Block() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.BlockColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Block' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.BlockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property Building() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.BuildingColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Building' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.BuildingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property RoomUnit() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.RoomUnitColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RoomUnit' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.RoomUnitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property City() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.CityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'City' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.CityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property CountryCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.CountryCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CountryCode' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.CountryCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property PartyCategory() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.PartyCategoryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PartyCategory' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.PartyCategoryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property PartyCountry() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLedgerHeadTbl.PartyCountryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PartyCountry' in table 'LedgerHeadTbl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLedgerHeadTbl.PartyCountryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Function IsLedNameNull() As Boolean
             Return Me.IsNull(Me.tableLedgerHeadTbl.LedNameColumn)
         End Function

@@ -133,6 +133,13 @@ Partial Public Class DordaFenDBDataSet
             Me.columnInventoryLedgerPosting = MyBase.Columns("InventoryLedgerPosting")
             Me.columnKotDailyOrderNo = MyBase.Columns("KotDailyOrderNo")
             Me.columnPaymentVatIsEnable = MyBase.Columns("PaymentVatIsEnable")
+            Me.columnCRIdentifier = MyBase.Columns("CRIdentifier")
+            Me.columnStreet = MyBase.Columns("Street")
+            Me.columnBlock = MyBase.Columns("Block")
+            Me.columnBuilding = MyBase.Columns("Building")
+            Me.columnRoomUnit = MyBase.Columns("RoomUnit")
+            Me.columnCity = MyBase.Columns("City")
+            Me.columnCountryCode = MyBase.Columns("CountryCode")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -226,6 +233,20 @@ Partial Public Class DordaFenDBDataSet
             MyBase.Columns.Add(Me.columnKotDailyOrderNo)
             Me.columnPaymentVatIsEnable = New Global.System.Data.DataColumn("PaymentVatIsEnable", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPaymentVatIsEnable)
+            Me.columnCRIdentifier = New Global.System.Data.DataColumn("CRIdentifier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRIdentifier)
+            Me.columnStreet = New Global.System.Data.DataColumn("Street", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStreet)
+            Me.columnBlock = New Global.System.Data.DataColumn("Block", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBlock)
+            Me.columnBuilding = New Global.System.Data.DataColumn("Building", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBuilding)
+            Me.columnRoomUnit = New Global.System.Data.DataColumn("RoomUnit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRoomUnit)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnCountryCode = New Global.System.Data.DataColumn("CountryCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountryCode)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnComID}, true))
             Me.columnComID.AutoIncrement = true
             Me.columnComID.AutoIncrementSeed = -1
@@ -270,6 +291,13 @@ Partial Public Class DordaFenDBDataSet
             Me.columnBankSWIFT.MaxLength = 100
             Me.columnInventoryLedgerPosting.MaxLength = 100
             Me.columnPaymentVatIsEnable.MaxLength = 50
+            Me.columnCRIdentifier.MaxLength = 100
+            Me.columnStreet.MaxLength = 200
+            Me.columnBlock.MaxLength = 100
+            Me.columnBuilding.MaxLength = 100
+            Me.columnRoomUnit.MaxLength = 100
+            Me.columnCity.MaxLength = 100
+            Me.columnCountryCode.MaxLength = 2
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

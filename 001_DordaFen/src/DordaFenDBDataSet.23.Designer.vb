@@ -107,6 +107,24 @@ Partial Public Class DordaFenDBDataSet
         
         Private columnDays91to120 As Global.System.Data.DataColumn
         
+        Private columnCRIdentifier As Global.System.Data.DataColumn
+        
+        Private columnStreet As Global.System.Data.DataColumn
+        
+        Private columnBlock As Global.System.Data.DataColumn
+        
+        Private columnBuilding As Global.System.Data.DataColumn
+        
+        Private columnRoomUnit As Global.System.Data.DataColumn
+        
+        Private columnCity As Global.System.Data.DataColumn
+        
+        Private columnCountryCode As Global.System.Data.DataColumn
+        
+        Private columnPartyCategory As Global.System.Data.DataColumn
+        
+        Private columnPartyCountry As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Sub New()
@@ -531,6 +549,78 @@ Partial Public Class DordaFenDBDataSet
         Public ReadOnly Property Days91to120Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDays91to120
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property CRIdentifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRIdentifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property StreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property BlockColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBlock
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property BuildingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBuilding
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property RoomUnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRoomUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property CountryCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountryCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property PartyCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartyCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property PartyCountryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartyCountry
             End Get
         End Property
         

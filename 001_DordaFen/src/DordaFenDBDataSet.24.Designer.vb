@@ -137,6 +137,15 @@ Partial Public Class DordaFenDBDataSet
             Me.columnDays31to60 = MyBase.Columns("Days31to60")
             Me.columnDays61to90 = MyBase.Columns("Days61to90")
             Me.columnDays91to120 = MyBase.Columns("Days91to120")
+            Me.columnCRIdentifier = MyBase.Columns("CRIdentifier")
+            Me.columnStreet = MyBase.Columns("Street")
+            Me.columnBlock = MyBase.Columns("Block")
+            Me.columnBuilding = MyBase.Columns("Building")
+            Me.columnRoomUnit = MyBase.Columns("RoomUnit")
+            Me.columnCity = MyBase.Columns("City")
+            Me.columnCountryCode = MyBase.Columns("CountryCode")
+            Me.columnPartyCategory = MyBase.Columns("PartyCategory")
+            Me.columnPartyCountry = MyBase.Columns("PartyCountry")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -240,6 +249,24 @@ Partial Public Class DordaFenDBDataSet
             MyBase.Columns.Add(Me.columnDays61to90)
             Me.columnDays91to120 = New Global.System.Data.DataColumn("Days91to120", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDays91to120)
+            Me.columnCRIdentifier = New Global.System.Data.DataColumn("CRIdentifier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRIdentifier)
+            Me.columnStreet = New Global.System.Data.DataColumn("Street", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStreet)
+            Me.columnBlock = New Global.System.Data.DataColumn("Block", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBlock)
+            Me.columnBuilding = New Global.System.Data.DataColumn("Building", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBuilding)
+            Me.columnRoomUnit = New Global.System.Data.DataColumn("RoomUnit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRoomUnit)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnCountryCode = New Global.System.Data.DataColumn("CountryCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountryCode)
+            Me.columnPartyCategory = New Global.System.Data.DataColumn("PartyCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPartyCategory)
+            Me.columnPartyCountry = New Global.System.Data.DataColumn("PartyCountry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPartyCountry)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLedID}, true))
             Me.columnLedID.AutoIncrement = true
             Me.columnLedID.AutoIncrementSeed = -1
@@ -278,6 +305,15 @@ Partial Public Class DordaFenDBDataSet
             Me.columnLED_GROUP.MaxLength = 250
             Me.columnLED_SUBGROUP.MaxLength = 250
             Me.columnEmployeePIN.MaxLength = 50
+            Me.columnCRIdentifier.MaxLength = 100
+            Me.columnStreet.MaxLength = 200
+            Me.columnBlock.MaxLength = 100
+            Me.columnBuilding.MaxLength = 100
+            Me.columnRoomUnit.MaxLength = 100
+            Me.columnCity.MaxLength = 100
+            Me.columnCountryCode.MaxLength = 2
+            Me.columnPartyCategory.MaxLength = 100
+            Me.columnPartyCountry.MaxLength = 100
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

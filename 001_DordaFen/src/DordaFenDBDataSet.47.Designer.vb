@@ -236,6 +236,10 @@ Partial Public Class DordaFenDBDataSet
         
         Private columnCopyVoucherNumber As Global.System.Data.DataColumn
         
+        Private columnUserAppAccess As Global.System.Data.DataColumn
+        
+        Private columnUserGroup As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Sub New()
@@ -356,6 +360,22 @@ Partial Public Class DordaFenDBDataSet
         Public ReadOnly Property CopyVoucherNumberColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCopyVoucherNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property UserAppAccessColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserAppAccess
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property UserGroupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserGroup
             End Get
         End Property
         

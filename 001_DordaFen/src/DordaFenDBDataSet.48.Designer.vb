@@ -60,6 +60,8 @@ Partial Public Class DordaFenDBDataSet
             Me.columnCopyBranch = MyBase.Columns("CopyBranch")
             Me.columnCopyVoucher = MyBase.Columns("CopyVoucher")
             Me.columnCopyVoucherNumber = MyBase.Columns("CopyVoucherNumber")
+            Me.columnUserAppAccess = MyBase.Columns("UserAppAccess")
+            Me.columnUserGroup = MyBase.Columns("UserGroup")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -87,6 +89,10 @@ Partial Public Class DordaFenDBDataSet
             MyBase.Columns.Add(Me.columnCopyVoucher)
             Me.columnCopyVoucherNumber = New Global.System.Data.DataColumn("CopyVoucherNumber", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCopyVoucherNumber)
+            Me.columnUserAppAccess = New Global.System.Data.DataColumn("UserAppAccess", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserAppAccess)
+            Me.columnUserGroup = New Global.System.Data.DataColumn("UserGroup", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserGroup)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnUsrID}, true))
             Me.columnUsrID.AutoIncrement = true
             Me.columnUsrID.AutoIncrementSeed = -1
@@ -103,6 +109,8 @@ Partial Public Class DordaFenDBDataSet
             Me.columnUsrPin.MaxLength = 100
             Me.columnCopyBranch.MaxLength = 100
             Me.columnCopyVoucher.MaxLength = 100
+            Me.columnUserAppAccess.MaxLength = 100
+            Me.columnUserGroup.MaxLength = 100
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

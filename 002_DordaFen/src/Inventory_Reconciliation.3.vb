@@ -247,7 +247,7 @@ Partial Public Class Inventory_Reconciliation
 
         Dim issueIds As New List(Of String)()
         For Each comparison In voucherRows
-            If comparison.Key.Table Is table AndAlso comparison.Value.Status <> VoucherStatus.Equal Then
+            If comparison.Key.Table Is table AndAlso comparison.Value.Status <> VoucherStatus.Matched Then
                 ' Invariant culture keeps the ids free of locale-specific separators inside the
                 ' filter text.
                 issueIds.Add(Convert.ToString(comparison.Key(idColumn), CultureInfo.InvariantCulture))

@@ -543,10 +543,9 @@ Partial Public Class Inventory_Reconciliation
             CaptureBaseFilters()
             appliedLedgerFilter = ledgerBaseFilter
             LedgerMainTBLBindingSource.Filter = ledgerBaseFilter
-            ' The adapters receive the dates as text in the current culture's short date format,
-            ' not as DateTime values.
-            Dim startValue = StartDate.Value.Date.ToString("d", CultureInfo.CurrentCulture)
-            Dim endValue = EndDate.Value.Date.ToString("d", CultureInfo.CurrentCulture)
+            ' The adapters receive the dates without their time of day.
+            Dim startValue As Date = StartDate.Value.Date
+            Dim endValue As Date = EndDate.Value.Date
             Dim ledgerRows As Integer
             If Convert.IsDBNull(BranchCmb.SelectedValue) Then
                 ' With All Branches, transactions are limited only by the inventory filter and the

@@ -171,6 +171,13 @@ Namespace DordaFenDBDataSetTableAdapters
             tableMapping.ColumnMappings.Add("InventoryLedgerPosting", "InventoryLedgerPosting")
             tableMapping.ColumnMappings.Add("KotDailyOrderNo", "KotDailyOrderNo")
             tableMapping.ColumnMappings.Add("PaymentVatIsEnable", "PaymentVatIsEnable")
+            tableMapping.ColumnMappings.Add("CRIdentifier", "CRIdentifier")
+            tableMapping.ColumnMappings.Add("Street", "Street")
+            tableMapping.ColumnMappings.Add("Block", "Block")
+            tableMapping.ColumnMappings.Add("Building", "Building")
+            tableMapping.ColumnMappings.Add("RoomUnit", "RoomUnit")
+            tableMapping.ColumnMappings.Add("City", "City")
+            tableMapping.ColumnMappings.Add("CountryCode", "CountryCode")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -326,7 +333,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "eWeightIdendification], [WeighingScaleStatus], [WScaleBarcodeDigits], [WScaleRate"& _ 
                 "Digits], [WScaleWeightDigits], [WScaleWeightFraction], [CostingMethod], [BankAcco"& _ 
                 "untName], [BankAccountNumber], [BankName], [BankPaymetnQR], [BankSWIFT], [BankTra"& _ 
-                "nferIDorIBAN], [InventoryLedgerPosting], [KotDailyOrderNo], [PaymentVatIsEnable])"& _ 
+                "nferIDorIBAN], [InventoryLedgerPosting], [KotDailyOrderNo], [PaymentVatIsEnable], [CRIdentifier], [St"& _ 
+                "reet], [Block], [Building], [RoomUnit], [City], [CountryCode])"& _ 
                 " VALUES (@ComName, @ComTaxNo, @ComCountry, @ComState, @ComAddress, @ComLogo, @Co"& _ 
                 "mCurrencyMode, @ComMajorCur, @ComMinorCur, @ComSymbol, @ComFinancialYearStart, @"& _ 
                 "ComFinancialYearEnd, @ComDesimalPls, @ComBranch, @ComTaxType, @ComStockCalculati"& _ 
@@ -336,7 +344,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "s, @WScaleBarcodeDigits, @WScaleRateDigits, @WScaleWeightDigits, @WScaleWeightFra"& _ 
                 "ction, @CostingMethod, @BankAccountName, @BankAccountNumber, @BankName, @BankPay"& _ 
                 "metnQR, @BankSWIFT, @BankTranferIDorIBAN, @InventoryLedgerPosting, @KotDailyOrderN"& _ 
-                "o, @PaymentVatIsEnable);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ComID, C"& _ 
+                "o, @PaymentVatIsEnable, @CRIdentifier, @Street, @Block, @Building, @RoomUnit, @City, @Country"& _ 
+                "Code);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ComID, C"& _ 
                 "omName, ComTaxNo, ComCountry, ComState, ComAddress, ComLogo, ComCurrencyMode, Co"& _ 
                 "mMajorCur, ComMinorCur, ComSymbol, ComFinancialYearStart, ComFinancialYearEnd, C"& _ 
                 "omDesimalPls, ComBranch, ComTaxType, ComStockCalculationMode, ComBatchWiseCosting"& _ 
@@ -345,7 +354,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "eWeightIdendification, WeighingScaleStatus, WScaleBarcodeDigits, WScaleRateDigits"& _ 
                 ", WScaleWeightDigits, WScaleWeightFraction, CostingMethod, BankAccountName, BankA"& _ 
                 "ccountNumber, BankName, BankPaymetnQR, BankSWIFT, BankTranferIDorIBAN, InventoryL"& _ 
-                "edgerPosting, KotDailyOrderNo, PaymentVatIsEnable FROM CompanyTBL WHERE (ComID = "& _ 
+                "edgerPosting, KotDailyOrderNo, PaymentVatIsEnable, CRIdentifier, Street, Block, Building, RoomUn"& _ 
+                "it, City, CountryCode FROM CompanyTBL WHERE (ComID = "& _ 
                 "SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ComName", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ComName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -391,6 +401,13 @@ Namespace DordaFenDBDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InventoryLedgerPosting", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InventoryLedgerPosting", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KotDailyOrderNo", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KotDailyOrderNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PaymentVatIsEnable", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PaymentVatIsEnable", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CRIdentifier", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CRIdentifier", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Street", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Street", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Block", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Block", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Building", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Building", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RoomUnit", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RoomUnit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@City", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "City", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CountryCode", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CountryCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [CompanyTBL] SET [ComName] = @ComName, [ComTaxNo] = @ComTaxNo, [ComCountry]"& _ 
@@ -412,7 +429,9 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ntNumber] = @BankAccountNumber, [BankName] = @BankName, [BankPaymetnQR] = @BankPa"& _ 
                 "ymetnQR, [BankSWIFT] = @BankSWIFT, [BankTranferIDorIBAN] = @BankTranferIDorIBAN, "& _ 
                 "[InventoryLedgerPosting] = @InventoryLedgerPosting, [KotDailyOrderNo] = @KotDaily"& _ 
-                "OrderNo, [PaymentVatIsEnable] = @PaymentVatIsEnable WHERE (([ComID] = @Original_C"& _ 
+                "OrderNo, [PaymentVatIsEnable] = @PaymentVatIsEnable, [CRIdentifier] = @CRIdentifier, [Street] = @St"& _ 
+                "reet, [Block] = @Block, [Building] = @Building, [RoomUnit] = @RoomUnit, [City] = @City, [Count"& _ 
+                "ryCode] = @CountryCode WHERE (([ComID] = @Original_C"& _ 
                 "omID) AND ((@IsNull_ComName = 1 AND [ComName] IS NULL) OR ([ComName] = @Original"& _ 
                 "_ComName)) AND ((@IsNull_ComTaxNo = 1 AND [ComTaxNo] IS NULL) OR ([ComTaxNo] = @"& _ 
                 "Original_ComTaxNo)) AND ((@IsNull_ComCountry = 1 AND [ComCountry] IS NULL) OR (["& _ 
@@ -479,7 +498,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "WeighingScaleStatus, WScaleBarcodeDigits, WScaleRateDigits, WScaleWeightDigits, W"& _ 
                 "ScaleWeightFraction, CostingMethod, BankAccountName, BankAccountNumber, BankName,"& _ 
                 " BankPaymetnQR, BankSWIFT, BankTranferIDorIBAN, InventoryLedgerPosting, KotDailyO"& _ 
-                "rderNo, PaymentVatIsEnable FROM CompanyTBL WHERE (ComID = @ComID)"
+                "rderNo, PaymentVatIsEnable, CRIdentifier, Street, Block, Building, RoomUnit, City, CountryCode F"& _ 
+                "ROM CompanyTBL WHERE (ComID = @ComID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ComName", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ComName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ComTaxNo", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ComTaxNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -606,6 +626,13 @@ Namespace DordaFenDBDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_PaymentVatIsEnable", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PaymentVatIsEnable", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_PaymentVatIsEnable", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PaymentVatIsEnable", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ComID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "ComID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CRIdentifier", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CRIdentifier", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Street", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Street", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Block", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Block", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Building", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Building", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RoomUnit", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "RoomUnit", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@City", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "City", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CountryCode", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CountryCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -629,7 +656,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ation, WScaleWeightIdendification, WeighingScaleStatus, WScaleBarcodeDigits, WSca"& _ 
                 "leRateDigits, WScaleWeightDigits, WScaleWeightFraction, CostingMethod, BankAccoun"& _ 
                 "tName, BankAccountNumber, BankName, BankPaymetnQR, BankSWIFT, BankTranferIDorIBAN"& _ 
-                ", InventoryLedgerPosting, KotDailyOrderNo, PaymentVatIsEnable FROM CompanyTBL"
+                ", InventoryLedgerPosting, KotDailyOrderNo, PaymentVatIsEnable, CRIdentifier, Street, Block, B"& _ 
+                "uilding, RoomUnit, City, CountryCode FROM CompanyTBL"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
@@ -641,7 +669,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ation, WScaleWeightIdendification, WeighingScaleStatus, WScaleBarcodeDigits, WSca"& _ 
                 "leRateDigits, WScaleWeightDigits, WScaleWeightFraction, CostingMethod, BankAccoun"& _ 
                 "tName, BankAccountNumber, BankName, BankPaymetnQR, BankSWIFT, BankTranferIDorIBAN"& _ 
-                ", InventoryLedgerPosting, KotDailyOrderNo, PaymentVatIsEnable FROM CompanyTBL WHE"& _ 
+                ", InventoryLedgerPosting, KotDailyOrderNo, PaymentVatIsEnable, CRIdentifier, Street, Block, B"& _ 
+                "uilding, RoomUnit, City, CountryCode FROM CompanyTBL WHE"& _ 
                 "RE (ComBranch = @ComBranch)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ComBranch", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "ComBranch", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -1106,7 +1135,14 @@ Namespace DordaFenDBDataSetTableAdapters
                     ByVal BankTranferIDorIBAN As String,  _
                     ByVal InventoryLedgerPosting As String,  _
                     ByVal KotDailyOrderNo As Global.System.Nullable(Of Decimal),  _
-                    ByVal PaymentVatIsEnable As String) As Integer
+                    ByVal PaymentVatIsEnable As String,  _
+                    ByVal CRIdentifier As String,  _
+                    ByVal Street As String,  _
+                    ByVal Block As String,  _
+                    ByVal Building As String,  _
+                    ByVal RoomUnit As String,  _
+                    ByVal City As String,  _
+                    ByVal CountryCode As String) As Integer
             If (ComName Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -1322,6 +1358,41 @@ Namespace DordaFenDBDataSetTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(42).Value = CType(PaymentVatIsEnable,String)
             End If
+            If (CRIdentifier Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(43).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(43).Value = CType(CRIdentifier,String)
+            End If
+            If (Street Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(44).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(44).Value = CType(Street,String)
+            End If
+            If (Block Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(45).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(45).Value = CType(Block,String)
+            End If
+            If (Building Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(46).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(46).Value = CType(Building,String)
+            End If
+            If (RoomUnit Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(47).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(47).Value = CType(RoomUnit,String)
+            End If
+            If (City Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(48).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(48).Value = CType(City,String)
+            End If
+            If (CountryCode Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(49).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(49).Value = CType(CountryCode,String)
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -1385,6 +1456,13 @@ Namespace DordaFenDBDataSetTableAdapters
                     ByVal InventoryLedgerPosting As String,  _
                     ByVal KotDailyOrderNo As Global.System.Nullable(Of Decimal),  _
                     ByVal PaymentVatIsEnable As String,  _
+                    ByVal CRIdentifier As String,  _
+                    ByVal Street As String,  _
+                    ByVal Block As String,  _
+                    ByVal Building As String,  _
+                    ByVal RoomUnit As String,  _
+                    ByVal City As String,  _
+                    ByVal CountryCode As String,  _
                     ByVal Original_ComID As Integer,  _
                     ByVal Original_ComName As String,  _
                     ByVal Original_ComTaxNo As String,  _
@@ -1924,6 +2002,41 @@ Namespace DordaFenDBDataSetTableAdapters
                 Me.Adapter.UpdateCommand.Parameters(123).Value = CType(Original_PaymentVatIsEnable,String)
             End If
             Me.Adapter.UpdateCommand.Parameters(124).Value = CType(ComID,Integer)
+            If (CRIdentifier Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(125).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(125).Value = CType(CRIdentifier,String)
+            End If
+            If (Street Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(126).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(126).Value = CType(Street,String)
+            End If
+            If (Block Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(127).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(127).Value = CType(Block,String)
+            End If
+            If (Building Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(128).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(128).Value = CType(Building,String)
+            End If
+            If (RoomUnit Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(129).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(129).Value = CType(RoomUnit,String)
+            End If
+            If (City Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(130).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(130).Value = CType(City,String)
+            End If
+            If (CountryCode Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(131).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(131).Value = CType(CountryCode,String)
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -1987,6 +2100,13 @@ Namespace DordaFenDBDataSetTableAdapters
                     ByVal InventoryLedgerPosting As String,  _
                     ByVal KotDailyOrderNo As Global.System.Nullable(Of Decimal),  _
                     ByVal PaymentVatIsEnable As String,  _
+                    ByVal CRIdentifier As String,  _
+                    ByVal Street As String,  _
+                    ByVal Block As String,  _
+                    ByVal Building As String,  _
+                    ByVal RoomUnit As String,  _
+                    ByVal City As String,  _
+                    ByVal CountryCode As String,  _
                     ByVal Original_ComID As Integer,  _
                     ByVal Original_ComName As String,  _
                     ByVal Original_ComTaxNo As String,  _
@@ -2072,6 +2192,13 @@ Namespace DordaFenDBDataSetTableAdapters
                     InventoryLedgerPosting,  _
                     KotDailyOrderNo,  _
                     PaymentVatIsEnable,  _
+                    CRIdentifier,  _
+                    Street,  _
+                    Block,  _
+                    Building,  _
+                    RoomUnit,  _
+                    City,  _
+                    CountryCode,  _
                     Original_ComID,  _
                     Original_ComName,  _
                     Original_ComTaxNo,  _

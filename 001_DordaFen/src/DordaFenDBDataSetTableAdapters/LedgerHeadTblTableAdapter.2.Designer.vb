@@ -29,7 +29,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl"
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
@@ -42,7 +43,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedAccountSpecific = @L"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedAccountSpecific = @L"& _ 
                 "edAccountSpecific) AND (DisplayMOP = @DisplayMOP)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedAccountSpecific", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "LedAccountSpecific", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -58,7 +60,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
                 "TITTLE)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LED_TITTLE", Global.System.Data.SqlDbType.VarChar, 250, Global.System.Data.ParameterDirection.Input, 0, 0, "LED_TITTLE", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -73,7 +76,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
                 "TITTLE) AND (LED_MAINGROUP = @LED_MAINGROUP)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LED_TITTLE", Global.System.Data.SqlDbType.VarChar, 250, Global.System.Data.ParameterDirection.Input, 0, 0, "LED_TITTLE", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -89,7 +93,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
                 "TITTLE) AND (LED_MAINGROUP = @LED_MAINGROUP) AND (LED_GROUP = @LED_GROUP)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LED_TITTLE", Global.System.Data.SqlDbType.VarChar, 250, Global.System.Data.ParameterDirection.Input, 0, 0, "LED_TITTLE", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -106,7 +111,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LED_TITTLE = @LED_"& _ 
                 "TITTLE) AND (LED_MAINGROUP = @LED_MAINGROUP) AND (LED_GROUP = @LED_GROUP) AND (L"& _ 
                 "ED_SUBGROUP = @LED_SUBGROUP)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
@@ -125,7 +131,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedName = @LedName)"
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedName = @LedName)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(6).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedName", Global.System.Data.SqlDbType.VarChar, 250, Global.System.Data.ParameterDirection.Input, 0, 0, "LedName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(7) = New Global.System.Data.SqlClient.SqlCommand()
@@ -139,7 +146,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedAccountSpecific = @L"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedAccountSpecific = @L"& _ 
                 "edAccountSpecific)"
             Me._commandCollection(7).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(7).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedAccountSpecific", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "LedAccountSpecific", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -154,7 +162,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedArea = @LedArea)"
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedArea = @LedArea)"
             Me._commandCollection(8).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(8).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedArea", Global.System.Data.SqlDbType.VarChar, 100, Global.System.Data.ParameterDirection.Input, 0, 0, "LedArea", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(9) = New Global.System.Data.SqlClient.SqlCommand()
@@ -168,7 +177,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedgerUnder = @Led"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedgerUnder = @Led"& _ 
                 "gerUnder)"
             Me._commandCollection(9).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(9).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedgerUnder", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "LedgerUnder", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -183,7 +193,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedLedgerType = @L"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedLedgerType = @L"& _ 
                 "edLedgerType)"
             Me._commandCollection(10).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(10).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedLedgerType", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "LedLedgerType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -198,7 +209,8 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ate, LedStatementLockStatus, LedDefTaxCalculation, LedFixedLine, PreviousPeriodC" & _
                 "R, PreviousPeriodDR, PreviousPeriodTotal, DisplayMOP, LedShelfRent, LED_GROUP, L" & _
                 "ED_MAINGROUP, LED_SUBGROUP, LED_TITTLE, EmployeePIN, Over120Days, Days0to30, Day" & _
-                "s31to60, Days61to90, Days91to120 FROM LedgerHeadTbl WHERE (LedName LIKE '%' +"& _ 
+                "s31to60, Days61to90, Days91to120, CRIdentifier, Street, Block, Building, RoomUnit, City, Co" & _
+                "untryCode, PartyCategory, PartyCountry FROM LedgerHeadTbl WHERE (LedName LIKE '%' +"& _ 
                 " @LedName + '%')"
             Me._commandCollection(11).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(11).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LedName", Global.System.Data.SqlDbType.VarChar, 250, Global.System.Data.ParameterDirection.Input, 0, 0, "LedName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
