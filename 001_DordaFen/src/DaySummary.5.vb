@@ -265,7 +265,7 @@ Partial Public Class DaySummary
     ''' <summary>
     ''' Links 1 to 4 open tabs 1 to 4 with Panel18 shown, and BackBtn_Click reverses this.
     ''' </summary>
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         TabControl1.SelectedIndex = 1
         Button1.Visible = False
         CloseBtn.Visible = False
@@ -274,7 +274,7 @@ Partial Public Class DaySummary
 
 
     End Sub
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         TabControl1.SelectedIndex = 2
         Button1.Visible = False
         CloseBtn.Visible = False
@@ -282,7 +282,7 @@ Partial Public Class DaySummary
         Panel18.Visible = True
 
     End Sub
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         TabControl1.SelectedIndex = 3
         Button1.Visible = False
         CloseBtn.Visible = False
@@ -291,7 +291,7 @@ Partial Public Class DaySummary
 
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         TabControl1.SelectedIndex = 4
         Button1.Visible = False
         CloseBtn.Visible = False
@@ -408,7 +408,7 @@ Partial Public Class DaySummary
     ''' Restores the last template name saved by the preview button, then opens the preview tab at
     ''' index 5.
     ''' </summary>
-    Private Sub PrintBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintBtn.Click
         ' A missing or unreadable POSSummary.dll does not stop the preview. Control jumps to
         ' loading whatever name the combo box already holds.
         On Error GoTo loadtemplate
