@@ -29,7 +29,7 @@ Partial Public Class Update2Frm
     ''' voucher names. Nothing catches an exception from Update, so a failed save stops every later
     ''' step.
     ''' </summary>
-    Private Sub AccGroupBtn_Click(sender As Object, e As EventArgs)
+    Private Sub AccGroupBtn_Click(sender As Object, e As EventArgs) Handles AccGroupBtn.Click
         ' An empty GroupNameTextBox after filtering is taken to mean no group of this name exists.
         ' That is why rerunning the upgrade adds nothing twice. These are RowFilter strings, so a
         ' name containing an apostrophe would need it doubled.
@@ -80,7 +80,7 @@ Partial Public Class Update2Frm
     ''' Adds each missing default tax class, using the same filter-then-empty-text test as the
     ''' account groups.
     ''' </summary>
-    Private Sub TaxClassBtn_Click(sender As Object, e As EventArgs)
+    Private Sub TaxClassBtn_Click(sender As Object, e As EventArgs) Handles TaxClassBtn.Click
         ' The column name is spelled TaxSpecifcID here and must match the DataSet column exactly.
         TaxHeadTblBindingSource.Filter = "TaxSpecifcID = 'PROFIT MARGIN 21'"
         If TaxSpecifcIDTextBox.Text = "" Then
@@ -164,7 +164,7 @@ Partial Public Class Update2Frm
     ''' <summary>
     ''' Fills blank display names from ledger names, then adds any missing default ledgers.
     ''' </summary>
-    Private Sub LedDisplayName_Click(sender As Object, e As EventArgs)
+    Private Sub LedDisplayName_Click(sender As Object, e As EventArgs) Handles LedDisplayName.Click
         ' The loop runs once per grid row. For example, 5 rows give LedInt = 6, so n goes from 1
         ' to 5. The +1 and -1 cancel out.
         Dim LedInt As Integer = LedgerHeadTblDataGridView.RowCount + 1
@@ -286,7 +286,7 @@ Partial Public Class Update2Frm
         SerialsBTN_Click(sender, e)
     End Sub
 
-    Private Sub SerialsBTN_Click(sender As Object, e As EventArgs)
+    Private Sub SerialsBTN_Click(sender As Object, e As EventArgs) Handles SerialsBTN.Click
         ' Runs only when the grid shows no rows. The settings row is therefore created once, and a
         ' table that already has rows is left untouched.
         If SerialsTBLDataGridView.RowCount = "0" Then
@@ -303,7 +303,7 @@ Partial Public Class Update2Frm
         PricePercent_Click(sender, e)
     End Sub
 
-    Private Sub PricePercent_Click(sender As Object, e As EventArgs)
+    Private Sub PricePercent_Click(sender As Object, e As EventArgs) Handles PricePercent.Click
         ' Same single-row rule as the serial settings. All five pricing values start at 0.
         If ItemHeadSettingsDataGridView.RowCount = "0" Then
             ItemHeadSettingsBindingSource.AddNew()
@@ -320,7 +320,7 @@ Partial Public Class Update2Frm
         SerialLedBtn_Click(sender, e)
     End Sub
 
-    Private Sub SerialLedBtn_Click(sender As Object, e As EventArgs)
+    Private Sub SerialLedBtn_Click(sender As Object, e As EventArgs) Handles SerialLedBtn.Click
         ' Same single-row rule. Only cell 1 is set on the new row.
         If SerialsLedTBLDataGridView.RowCount = "0" Then
             SerialsLedTBLBindingSource.AddNew()
