@@ -39,7 +39,7 @@ Partial Public Class UserAccount2
 
     End Sub
 
-    Private Sub UserAccount2_Load(sender As Object, e As EventArgs)
+    Private Sub UserAccount2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each adapter's connection string must be set before its Fill runs.
         Me.VoucherNamesTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
 
@@ -50,6 +50,9 @@ Partial Public Class UserAccount2
         Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
         Me.UsrPrmissTableAdapter.Fill(Me.DordaFenDBDataSet.UsrPrmiss)
         Me.UserAcc2TableAdapter.Fill(Me.DordaFenDBDataSet.UserAcc2)
+        ' The groups feed the group grids and the group combo boxes of the 002 layout.
+        Me.UserGroup_TBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        Me.UserGroup_TBLTableAdapter.Fill(Me.DordaFenDBDataSet.UserGroup_TBL)
         ' Selecting the first category needs at least one item in ListBox1.
         ListBox1.SelectedIndex = 0
         ' Filling UserAcc2 can move the grid's current cell while the list has no selection yet,
@@ -159,7 +162,7 @@ Partial Public Class UserAccount2
     ''' Sizes the rectangle to the whole form each time it is activated, so it keeps covering the
     ''' form edge to edge after a resize.
     ''' </summary>
-    Private Sub UserAccount2_Activated(sender As Object, e As EventArgs)
+    Private Sub UserAccount2_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Me.RectangleShape2.Width = Me.Width
         Me.RectangleShape2.Height = Me.Height
         Me.RectangleShape2.Left = 0
