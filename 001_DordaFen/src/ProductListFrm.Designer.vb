@@ -47,6 +47,7 @@ Partial Class ProductListFrm
         Me.UnitConvertionHeadBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.UnitConvertionHeadTableAdapter = New DordaFen.DordaFenDBDataSetTableAdapters.UnitConvertionHeadTableAdapter()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.AddType = New System.Windows.Forms.TextBox()
         CType(Me.ItemHeadTblDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ItemHeadTblBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DordaFenDBDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -296,6 +297,14 @@ Partial Class ProductListFrm
         '
         Me.Timer2.Interval = 10
         '
+        'AddType
+        '
+        Me.AddType.Location = New System.Drawing.Point(12, 548)
+        Me.AddType.Name = "AddType"
+        Me.AddType.Size = New System.Drawing.Size(100, 20)
+        Me.AddType.TabIndex = 22
+        Me.AddType.Visible = False
+        '
         'ProductListFrm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -312,6 +321,7 @@ Partial Class ProductListFrm
         Me.Controls.Add(Me.ItemSearchModeComboBox)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.MoveLbl)
+        Me.Controls.Add(Me.AddType)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.KeyPreview = True
         Me.Name = "ProductListFrm"
@@ -349,4 +359,5 @@ Partial Class ProductListFrm
     Friend WithEvents UnitConvertionHeadBindingSource As BindingSource
     Friend WithEvents UnitConvertionHeadTableAdapter As DordaFenDBDataSetTableAdapters.UnitConvertionHeadTableAdapter
     Friend WithEvents Timer2 As Timer
+    Friend WithEvents AddType As TextBox
 End Class
