@@ -234,7 +234,8 @@ Namespace Global.DordaFen
             Dim captionStrip As New Rectangle(2, 1,
                 Math.Max(0, ClientSize.Width - buttonRowWidth - 4),
                 Math.Max(0, ClientSize.Height - 2))
-            TextRenderer.DrawText(e.Graphics, GetItemText(SelectedItem), Font, captionStrip, ForeColor, CaptionFlags)
+            ' Mono's GetItemText throws for Nothing where .NET returns "", so an empty filter draws "".
+            TextRenderer.DrawText(e.Graphics, If(SelectedItem Is Nothing, "", GetItemText(SelectedItem)), Font, captionStrip, ForeColor, CaptionFlags)
 
             ' Focus rectangle around the caption while focused and the list is closed.
             If Focused AndAlso ShowFocusCues AndAlso Not DroppedDown Then
