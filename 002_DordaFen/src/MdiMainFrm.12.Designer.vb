@@ -2096,7 +2096,7 @@ Partial Class MdiMainFrm
         Me.GroupBox13.TabIndex = 1
         Me.GroupBox13.TabStop = False
         Me.GroupBox13.Text = "GroupBox13"
-        Me.GroupBox13.Visible = False
+        Me.GroupBox13.Location = New System.Drawing.Point(-3000, -3000)
         '
         'GroupBox11
         '
@@ -2255,7 +2255,7 @@ Partial Class MdiMainFrm
         Me.GroupBox3.TabIndex = 11
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "GroupBox3"
-        Me.GroupBox3.Visible = False
+        Me.GroupBox3.Location = New System.Drawing.Point(-3000, -3000)
         '
         'LastINVNoTextBox
         '
@@ -2686,7 +2686,7 @@ Partial Class MdiMainFrm
         Me.GroupBox1.TabIndex = 62
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "GroupBox1"
-        Me.GroupBox1.Visible = False
+        Me.GroupBox1.Location = New System.Drawing.Point(-3000, -3000)
         '
         'CompanyBranch
         '
@@ -2827,7 +2827,7 @@ Partial Class MdiMainFrm
         Me.GroupBox8.TabIndex = 78
         Me.GroupBox8.TabStop = False
         Me.GroupBox8.Text = "GroupBox8"
-        Me.GroupBox8.Visible = False
+        Me.GroupBox8.Location = New System.Drawing.Point(-3000, -3000)
         '
         'TodaPicker
         '
@@ -2945,7 +2945,7 @@ Partial Class MdiMainFrm
         Me.GroupBox12.TabIndex = 92
         Me.GroupBox12.TabStop = False
         Me.GroupBox12.Text = "GroupBox12"
-        Me.GroupBox12.Visible = False
+        Me.GroupBox12.Location = New System.Drawing.Point(-3000, -3000)
         '
         'PathTxt
         '
@@ -2964,7 +2964,7 @@ Partial Class MdiMainFrm
         Me.GroupBox14.TabIndex = 94
         Me.GroupBox14.TabStop = False
         Me.GroupBox14.Text = "GroupBox14"
-        Me.GroupBox14.Visible = False
+        Me.GroupBox14.Location = New System.Drawing.Point(-3000, -3000)
         '
         'LedgerMainTBLDataGridView
         '
@@ -2999,7 +2999,7 @@ Partial Class MdiMainFrm
         Me.GroupBox2.TabIndex = 97
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "GroupBox2"
-        Me.GroupBox2.Visible = False
+        Me.GroupBox2.Location = New System.Drawing.Point(-3000, -3000)
         '
         'GroupBox6
         '
@@ -3116,7 +3116,7 @@ Partial Class MdiMainFrm
         Me.GroupBox4.TabIndex = 110
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "GroupBox4"
-        Me.GroupBox4.Visible = False
+        Me.GroupBox4.Location = New System.Drawing.Point(-3000, -3000)
         '
         'UpdNameTextBox
         '
@@ -3142,7 +3142,7 @@ Partial Class MdiMainFrm
         Me.GroupBox5.TabIndex = 113
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "GroupBox5"
-        Me.GroupBox5.Visible = False
+        Me.GroupBox5.Location = New System.Drawing.Point(-3000, -3000)
         '
         'GroupBox7
         '
@@ -3156,7 +3156,7 @@ Partial Class MdiMainFrm
         Me.GroupBox7.TabIndex = 114
         Me.GroupBox7.TabStop = False
         Me.GroupBox7.Text = "GroupBox7"
-        Me.GroupBox7.Visible = False
+        Me.GroupBox7.Location = New System.Drawing.Point(-3000, -3000)
         '
         'AutoBackupTxt
         '
@@ -3214,7 +3214,7 @@ Partial Class MdiMainFrm
         Me.GroupBox9.TabIndex = 121
         Me.GroupBox9.TabStop = False
         Me.GroupBox9.Text = "GroupBox9"
-        Me.GroupBox9.Visible = False
+        Me.GroupBox9.Location = New System.Drawing.Point(-3000, -3000)
         '
         'InterFaceTxt
         '
@@ -3290,7 +3290,7 @@ Partial Class MdiMainFrm
         Me.GroupBox10.TabIndex = 130
         Me.GroupBox10.TabStop = False
         Me.GroupBox10.Text = "GroupBox10"
-        Me.GroupBox10.Visible = False
+        Me.GroupBox10.Location = New System.Drawing.Point(-3000, -3000)
         '
         'TrdtSelectTXT
         '
@@ -3355,7 +3355,7 @@ Partial Class MdiMainFrm
         Me.GroupBox15.TabIndex = 136
         Me.GroupBox15.TabStop = False
         Me.GroupBox15.Text = "GroupBox15"
-        Me.GroupBox15.Visible = False
+        Me.GroupBox15.Location = New System.Drawing.Point(-3000, -3000)
         '
         'DutyAndTaxesPostingTextBox
         '
@@ -3498,7 +3498,7 @@ Partial Class MdiMainFrm
         Me.GroupBox16.TabIndex = 153
         Me.GroupBox16.TabStop = False
         Me.GroupBox16.Text = "GroupBox16"
-        Me.GroupBox16.Visible = False
+        Me.GroupBox16.Location = New System.Drawing.Point(-3000, -3000)
         '
         'WScaleWeightFractionTextBox
         '
@@ -3582,7 +3582,7 @@ Partial Class MdiMainFrm
         Me.GroupBox17.TabIndex = 163
         Me.GroupBox17.TabStop = False
         Me.GroupBox17.Text = "GroupBox17"
-        Me.GroupBox17.Visible = False
+        Me.GroupBox17.Location = New System.Drawing.Point(-3000, -3000)
         '
         'BankTranferIDorIBANTextBox
         '
@@ -3618,7 +3618,7 @@ Partial Class MdiMainFrm
         Me.GroupBox18.TabIndex = 166
         Me.GroupBox18.TabStop = False
         Me.GroupBox18.Text = "GroupBox18"
-        Me.GroupBox18.Visible = False
+        Me.GroupBox18.Location = New System.Drawing.Point(-3000, -3000)
         '
         'BaseFolderTextBox
         '
@@ -3713,7 +3713,7 @@ Partial Class MdiMainFrm
         Me.GroupBox19.TabIndex = 176
         Me.GroupBox19.TabStop = False
         Me.GroupBox19.Text = "GroupBox19"
-        Me.GroupBox19.Visible = False
+        Me.GroupBox19.Location = New System.Drawing.Point(-3000, -3000)
         '
         'InventoryLedgerPostingTextBox
         '

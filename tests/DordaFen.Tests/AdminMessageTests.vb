@@ -1,4 +1,3 @@
-Imports DordaFen
 
 ' The administrator's message (AdminMsgFrm, shown by Login02 and MainTransaction2) counts the
 ' seconds and closes itself when it reaches WaitSec.

@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports DordaFen
-Imports DordaFen.DordaFenDBDataSetTableAdapters
 
 ' The typed DataSet layer that every screen reads and writes through, against the company database.
 Public Class DataLayerTests
@@ -39,9 +36,9 @@ Public Class DataLayerTests
         Dim ds As New DordaFenDBDataSet()
         Dim adapter As New TransactionSingleTBLTableAdapter()
         adapter.Connection.ConnectionString = ConnectionString
-        For Each branch In {"Main", "Main", "Second"}
+        For Each lineBranch In {"Main", "Main", "Second"}
             Dim r = ds.TransactionSingleTBL.NewTransactionSingleTBLRow()
-            r.MSVoucherName = "Sales" : r.MSVoucherType = "Sales" : r.MSParyt = party : r.MSBranch = branch
+            r.MSVoucherName = "Sales" : r.MSVoucherType = "Sales" : r.MSParyt = party : r.MSBranch = lineBranch
             r.MSDate = New Date(2026, 3, 15)
             ds.TransactionSingleTBL.AddTransactionSingleTBLRow(r)
         Next

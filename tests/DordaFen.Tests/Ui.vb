@@ -1,0 +1,32 @@
+' Drives the program's windows from a test: pumps the message loop, and answers the program's
+' message boxes (modal on Mono too) by closing them, keeping their texts for the test to check.
+Public Module Ui
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents catcher As Timer
+
+    ' Starts answering message boxes; each box is closed with its default button.
+    Public Sub CatchMessages()
+        Messages.Clear()
+        If catcher Is Nothing Then catcher = New Timer() With {.Interval = 50}
+        catcher.Start()
+    End Sub
+
+    Private Sub catcher_Tick(sender As Object, e As EventArgs) Handles catcher.Tick
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Messages.Add(CStr(field.GetValue(box)))
+            box.Close()
+        Next
+    End Sub
+
+    ' Runs the message loop for the given time, or until the condition holds.
+    Public Function Pump(seconds As Double, Optional until As Func(Of Boolean) = Nothing) As Boolean
+        Dim stopAt = DateTime.Now.AddSeconds(seconds)
+        While DateTime.Now < stopAt
+            Application.DoEvents()
+            If until IsNot Nothing AndAlso until() Then Return True
+            Threading.Thread.Sleep(10)
+        End While
+        Return until IsNot Nothing AndAlso until()
+    End Function
+End Module
