@@ -7,6 +7,7 @@ Partial Public Class Session
         Public PgType As String      ' declared type; Nothing = value from the client (bound untyped first)
         Public IsString As Boolean
         Public TableName As String   ' table variables
+        Public ClientType As String  ' a client value's declared type (sp_executesql), for binding NULL typed
     End Class
 
     Private Vars As New Dictionary(Of String, VarSlot)(StringComparer.OrdinalIgnoreCase)
@@ -17,6 +18,8 @@ Partial Public Class Session
     Private Failed As Boolean
     Private Toks As IList(Of TSqlParserToken)
     Private LoopBreak As Boolean, LoopContinue As Boolean
+    Private EmptyAsZero As Boolean
+    Private FmtOnly As Boolean
     Private ReadOnly TempTables As New List(Of String)
     Private Shared ReadOnly Cache As New ConcurrentDictionary(Of String, TSqlScript)
     Public Shared Verbose As Boolean
@@ -43,16 +46,16 @@ Partial Public Class Session
     ' Returns False when the batch ended with an error.
     Function RunBatch(sql As String, pars As List(Of TdsValue), inProc As Boolean) As Boolean
         If Verbose Then Console.Error.WriteLine("batch: " & sql)
-        Vars.Clear() : RowCount = 0 : Halt = False : Failed = False
+        Vars.Clear() : RowCount = 0 : Halt = False : Failed = False : FmtOnly = False
         DoneTok = If(inProc, &HFF, &HFD)
         For Each p In pars
-            Vars(p.Name) = New VarSlot With {.Value = p.Value, .IsString = p.IsString}
+            Vars(p.Name) = New VarSlot With {.Value = p.Value, .IsString = p.IsString, .ClientType = p.DeclType}
         Next
         Dim errs As IList(Of ParseError) = Nothing
         Dim script = Parse(sql, errs)
         If errs.Count > 0 Then
             Console.Error.WriteLine("parse error: " & errs(0).Message & " in: " & sql)
-            W.Message(&HAA, 102, 1, 15, "Incorrect syntax near '" & errs(0).Message & "'.")
+            W.Message(&HAA, 102, 1, 15, errs(0).Message)
             W.Done(DoneTok, 3, 0, 0)
             Return False
         End If
@@ -123,6 +126,7 @@ Partial Public Class Session
             Case TypeOf st Is PredicateSetStatement
                 Dim s = DirectCast(st, PredicateSetStatement)
                 If (s.Options And SetOptions.NoCount) <> 0 Then NoCount = s.IsOn
+                If (s.Options And SetOptions.FmtOnly) <> 0 Then FmtOnly = s.IsOn ' column metadata only (SqlBulkCopy)
             Case TypeOf st Is SetTransactionIsolationLevelStatement, TypeOf st Is PrintStatement, TypeOf st Is UseStatement
             Case TypeOf st Is IfStatement
                 Dim s = DirectCast(st, IfStatement)
@@ -164,6 +168,7 @@ Partial Public Class Session
             Case TypeOf st Is ExecuteStatement
                 ExecProc(DirectCast(st, ExecuteStatement))
             Case Else
+                If FmtOnly AndAlso Not TypeOf st Is SelectStatement Then Return
                 RunStatement(st)
         End Select
     End Sub
@@ -172,6 +177,22 @@ Partial Public Class Session
         Dim spec = st.ExecuteSpecification
         Dim proc = TryCast(spec.ExecutableEntity, ExecutableProcedureReference)
         Dim name = If(proc Is Nothing OrElse proc.ProcedureReference.ProcedureReference Is Nothing, "", proc.ProcedureReference.ProcedureReference.Name.BaseIdentifier.Value)
+        If name.ToLowerInvariant().StartsWith("sp_tablecollations") Then
+            ' SqlBulkCopy asks for each column's collation: colid, name, tds_collation, collation_name
+            Dim tname = CStr(Scalar(proc.Parameters(0).ParameterValue, "text")).Split("."c).Last()
+            Dim rows As New List(Of Object())
+            Using cmd As New NpgsqlCommand("SELECT attnum::int, attname::text FROM pg_attribute WHERE attrelid = to_regclass($1) AND attnum > 0 AND NOT attisdropped ORDER BY attnum", Db, Tx)
+                cmd.Parameters.Add(New NpgsqlParameter() With {.Value = Translator.Unquote(tname).ToLowerInvariant()})
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        rows.Add({r.GetInt32(0), OrigName(r.GetString(1)), Collation, "SQL_Latin1_General_CP1_CI_AS"})
+                    End While
+                End Using
+            End Using
+            WriteResult(W, New List(Of String) From {"colid", "name", "tds_collation", "collation_name"}, New List(Of String) From {"integer", "text", "bytea", "text"}, rows)
+            W.Done(DoneTok, &H11, &HC1, rows.Count)
+            Return
+        End If
         If name.ToLowerInvariant() <> "sp_getapplock" Then Throw New TsqlError(2812, "Could not find stored procedure '" & name & "'.", 16, 62)
         Dim resource As Object = Nothing
         For Each p In proc.Parameters
@@ -183,7 +204,7 @@ Partial Public Class Session
 
     ' Translates tokens a..b; variables become $n parameters collected in slots.
     Private Function Translate(a As Integer, b As Integer, slots As List(Of VarSlot), Optional skip As HashSet(Of Integer) = Nothing) As String
-        Dim tr As New Translator(Toks)
+        Dim tr As New Translator(Toks) With {.EmptyAsZero = EmptyAsZero}
         If skip IsNot Nothing Then tr.Skip = skip
         Dim idx As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
         tr.IsStringVar = Function(n)
@@ -223,7 +244,10 @@ Partial Public Class Session
 
     Private Function Pred(e As BooleanExpression) As Boolean
         Dim slots As New List(Of VarSlot)
-        Dim sql = "SELECT CASE WHEN " & Translate(e.FirstTokenIndex, e.LastTokenIndex, slots) & " THEN 1 ELSE 0 END"
+        Dim a = e.FirstTokenIndex, pv = a - 1 ' ScriptDom leaves the EXISTS keyword out of a leading EXISTS(...) predicate
+        While pv >= 0 AndAlso Toks(pv).TokenType = TSqlTokenType.WhiteSpace : pv -= 1 : End While
+        If pv >= 0 AndAlso Toks(pv).TokenType = TSqlTokenType.Exists Then a = pv
+        Dim sql = "SELECT CASE WHEN " & Translate(a, e.LastTokenIndex, slots) & " THEN 1 ELSE 0 END"
         Return CInt(RunScalar(sql, slots)) = 1
     End Function
 
@@ -260,8 +284,8 @@ Partial Public Class Session
                 Return
             Catch ex As PostgresException
                 If Tx IsNot Nothing Then Tx.Rollback("tds_sp")
-                If attempt = 1 AndAlso firstError IsNot Nothing AndAlso firstError.SqlState <> "42P18" Then Throw firstError
-                If attempt = 1 OrElse Not {"42P18", "42725", "42883", "42804", "22P02", "22007", "22008"}.Contains(ex.SqlState) Then Throw
+                If attempt = 1 AndAlso firstError IsNot Nothing AndAlso firstError.SqlState <> "42P18" AndAlso firstError.SqlState <> "42P08" Then Throw firstError
+                If attempt = 1 OrElse Not {"42P18", "42P08", "42725", "42883", "42804", "22P02", "22007", "22008"}.Contains(ex.SqlState) Then Throw
                 firstError = ex
             End Try
         Next
@@ -282,6 +306,8 @@ Partial Public Class Session
         If s.IsString AndAlso s.PgType Is Nothing Then p.DataTypeName = "citext"
         If TypeOf v Is DBNull AndAlso s.PgType IsNot Nothing AndAlso s.PgType <> "x" Then
             p.DataTypeName = s.PgType.Split("("c)(0)
+        ElseIf TypeOf v Is DBNull AndAlso s.ClientType IsNot Nothing Then
+            p.DataTypeName = If(s.IsString, "citext", s.ClientType.Split("("c)(0))
         End If
         p.Value = v
         Return p
@@ -297,7 +323,22 @@ Partial Public Class Session
         Return Convert.ToString(v, Inv)
     End Function
 
+    ' A statement that fails on '' meeting a numeric column runs again with '' read as 0, as SQL Server converts it.
     Private Sub RunStatement(st As TSqlStatement)
+        Try
+            RunStatementOnce(st)
+        Catch ex As PostgresException When ex.SqlState = "22P02" AndAlso Not EmptyAsZero AndAlso
+                Text.RegularExpressions.Regex.IsMatch(ex.MessageText, "type (numeric|integer|bigint|smallint|double precision|real): """"$")
+            EmptyAsZero = True
+            Try
+                RunStatementOnce(st)
+            Finally
+                EmptyAsZero = False
+            End Try
+        End Try
+    End Sub
+
+    Private Sub RunStatementOnce(st As TSqlStatement)
         Dim slots As New List(Of VarSlot)
         Dim skip As New HashSet(Of Integer)
         Dim us = If(TypeOf st Is UpdateStatement, DirectCast(st, UpdateStatement).UpdateSpecification, Nothing)
@@ -362,8 +403,9 @@ Partial Public Class Session
                                       affected = r.RecordsAffected
                                   End Using
                               End Sub)
+        If FmtOnly Then rows.Clear()
         If fieldCount > 0 Then
-            WriteResult(W, ResultNames(st, pgNames), pgTypes, rows)
+            WriteResult(W, ResultNames(st, pgNames, pgTypes), pgTypes, rows)
             RowCount = rows.Count
             W.Done(DoneTok, &H11, If(cur = 0, &HC1, cur), rows.Count)
         Else
@@ -393,8 +435,8 @@ Partial Public Class Session
     End Function
 
     ' Result column names as SQL Server gives them: alias or column name as the query writes it, "" for
-    ' unnamed expressions, the table's own spelling for * columns.
-    Private Function ResultNames(st As TSqlStatement, pgNames As List(Of String)) As List(Of String)
+    ' unnamed expressions, the table's own spelling for * columns. GROUPING(x) columns are marked tinyint in pgTypes.
+    Private Function ResultNames(st As TSqlStatement, pgNames As List(Of String), pgTypes As List(Of String)) As List(Of String)
         Dim res = pgNames.Select(Function(n) If(n = "?column?", "", OrigName(n))).ToList()
         Dim sel = TryCast(st, SelectStatement)
         If sel Is Nothing Then Return res
@@ -409,6 +451,10 @@ Partial Public Class Session
             End If
         End While
         Dim els = DirectCast(qe, QuerySpecification).SelectElements
+        For k = 0 To If(els.Count = pgTypes.Count, els.Count - 1, -1)
+            Dim fc = TryCast(TryCast(els(k), SelectScalarExpression)?.Expression, FunctionCall)
+            If fc IsNot Nothing AndAlso fc.FunctionName.Value.ToUpperInvariant() = "GROUPING" Then pgTypes(k) = "tinyint"
+        Next
         Dim named As New List(Of String)
         For Each el In els
             If TypeOf el Is SelectStarExpression Then

@@ -7,7 +7,7 @@ Public Module Pg
     Function Open(db As String) As NpgsqlConnection
         Dim cs As New NpgsqlConnectionStringBuilder(BaseConnString)
         cs.Database = db
-        cs.Options = "-c DateStyle=ISO,MDY -c standard_conforming_strings=on"
+        cs.Options = "-c DateStyle=ISO,MDY -c standard_conforming_strings=on -c search_path=public,pg_catalog" ' public first: sum/avg(integer) give int as on SQL Server
         cs.IncludeErrorDetail = True
         cs.Pooling = db = "postgres" ' a dropped and re-created company database must not leave dead pooled connections
         Dim c As New NpgsqlConnection(cs.ConnectionString)

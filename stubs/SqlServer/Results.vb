@@ -4,6 +4,7 @@ Public Module Results
     Enum ColKind
         Int4
         Int8
+        TinyInt
         Bit
         Float8
         Float4
@@ -30,6 +31,7 @@ Public Module Results
         Dim m = Text.RegularExpressions.Regex.Match(tn, "\((\d+)(?:,(\d+))?\)")
         Select Case True
             Case tn = "integer" : c.Kind = ColKind.Int4
+            Case tn = "tinyint" : c.Kind = ColKind.TinyInt
             Case tn = "bigint" : c.Kind = ColKind.Int8
             Case tn = "smallint", tn = "boolean" : c.Kind = ColKind.Bit
             Case tn = "double precision" : c.Kind = ColKind.Float8
@@ -75,6 +77,7 @@ Public Module Results
             Select Case c.Kind
                 Case ColKind.Int4 : w.B(&H26) : w.B(4)
                 Case ColKind.Int8 : w.B(&H26) : w.B(8)
+                Case ColKind.TinyInt : w.B(&H26) : w.B(1)
                 Case ColKind.Bit : w.B(&H68) : w.B(1)
                 Case ColKind.Float8 : w.B(&H6D) : w.B(8)
                 Case ColKind.Float4 : w.B(&H6D) : w.B(4)
@@ -112,6 +115,7 @@ Public Module Results
         Select Case c.Kind
             Case ColKind.Int4 : w.B(4) : w.I32(Convert.ToInt32(v))
             Case ColKind.Int8 : w.B(8) : w.I64(Convert.ToInt64(v))
+            Case ColKind.TinyInt : w.B(1) : w.B(Convert.ToInt32(v))
             Case ColKind.Bit : w.B(1) : w.B(If(Convert.ToInt64(v) <> 0, 1, 0))
             Case ColKind.Float8 : w.B(8) : w.Bytes(BitConverter.GetBytes(Convert.ToDouble(v)))
             Case ColKind.Float4 : w.B(4) : w.Bytes(BitConverter.GetBytes(Convert.ToSingle(v)))

@@ -52,6 +52,16 @@ CREATE OR REPLACE FUNCTION upper(citext) RETURNS citext LANGUAGE sql IMMUTABLE A
 CREATE OR REPLACE FUNCTION lower(citext) RETURNS citext LANGUAGE sql IMMUTABLE AS $$ SELECT lower($1::text)::citext $$;
 CREATE OR REPLACE FUNCTION tsql_concat(citext, citext) RETURNS citext LANGUAGE sql IMMUTABLE AS $$ SELECT $1 || $2 $$;
 CREATE OR REPLACE FUNCTION tsql_concat(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT $1 || $2 $$;
+CREATE OR REPLACE FUNCTION tsql_avg_int(bigint[]) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT CASE WHEN $1[1] = 0 THEN NULL ELSE ($1[2] / $1[1])::int END $$;
+CREATE OR REPLACE AGGREGATE public.sum(integer) (SFUNC = int4pl, STYPE = integer, COMBINEFUNC = int4pl, PARALLEL = SAFE);
+CREATE OR REPLACE AGGREGATE public.avg(integer) (SFUNC = int4_avg_accum, STYPE = bigint[], FINALFUNC = tsql_avg_int, INITCOND = '{0,0}', COMBINEFUNC = int4_avg_combine, PARALLEL = SAFE);
+CREATE OR REPLACE FUNCTION tsql_like(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS $$ SELECT $1::text ILIKE $2 $$;
+CREATE OR REPLACE FUNCTION tsql_notlike(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS $$ SELECT $1::text NOT ILIKE $2 $$;
+CREATE OR REPLACE VIEW databases AS SELECT datname::text AS name, oid::int AS database_id FROM pg_database WHERE NOT datistemplate;
+DO $$ BEGIN
+  CREATE OPERATOR ~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = tsql_like);
+  CREATE OPERATOR !~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = tsql_notlike);
+EXCEPTION WHEN duplicate_function THEN NULL; END $$;
 DO $$ BEGIN
   CREATE OPERATOR + (LEFTARG = citext, RIGHTARG = citext, FUNCTION = tsql_concat);
   CREATE OPERATOR + (LEFTARG = text, RIGHTARG = text, FUNCTION = tsql_concat);
@@ -62,7 +72,10 @@ EXCEPTION WHEN duplicate_function THEN NULL; END $$;
         Dim pgName = name.ToLowerInvariant()
         Using admin = Pg.Open("postgres")
             Dim exists = New NpgsqlCommand("SELECT 1 FROM pg_database WHERE datname = '" & pgName.Replace("'", "''") & "'", admin).ExecuteScalar() IsNot Nothing
-            If exists AndAlso Not replace Then Console.WriteLine("database " & name & " exists") : Return
+            If exists AndAlso Not replace Then
+                Using c = Pg.Open(pgName) : Call New NpgsqlCommand(HelperSql, c).ExecuteNonQuery() : End Using ' helpers of a newer stand-in
+                Console.WriteLine("database " & name & " exists") : Return
+            End If
             If exists Then Call New NpgsqlCommand("DROP DATABASE """ & pgName & """ WITH (FORCE)", admin).ExecuteNonQuery()
             Call New NpgsqlCommand("CREATE DATABASE """ & pgName & """ TEMPLATE template0 ENCODING 'UTF8'", admin).ExecuteNonQuery()
         End Using

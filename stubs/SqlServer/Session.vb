@@ -1,5 +1,5 @@
 ' SqlServer stand-in: one client connection - prelogin, login, SQL batch, RPC (sp_executesql), transaction-manager
-' requests and attention. Part of stubs/SqlServer, the stand-in for Microsoft SQL Server.
+' requests, bulk load (SqlBulkCopy) and attention. Part of stubs/SqlServer, the stand-in for Microsoft SQL Server.
 Partial Public Class Session
     Private ReadOnly Client As TcpClient
     Private S As Stream
@@ -10,6 +10,7 @@ Partial Public Class Session
     Private DbName As String
     Private W As TdsWriter
     Private Names As Dictionary(Of String, String)
+    Private BulkTable As String ' target of the last "insert bulk" statement
 
     Sub New(c As TcpClient)
         Client = c
@@ -33,9 +34,16 @@ Partial Public Class Session
                         If Not Login(d) Then SendMessage(S, 4, W.Buf.ToArray(), PacketSize) : Exit Do
                     Case 1
                         Dim hl = BitConverter.ToInt32(d, 0)
-                        RunBatch(Encoding.Unicode.GetString(d, hl, d.Length - hl), New List(Of TdsValue), False)
+                        Dim sql = Encoding.Unicode.GetString(d, hl, d.Length - hl)
+                        Dim bulk = Text.RegularExpressions.Regex.Match(sql, "^\s*insert\s+bulk\s+([^\s(]+)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                        If bulk.Success Then
+                            BulkTable = Translator.Ident(Translator.Unquote(bulk.Groups(1).Value.Split("."c).Last()))
+                        Else
+                            RunBatch(sql, New List(Of TdsValue), False)
+                        End If
                         W.Finish(&HFD)
                     Case 3 : Rpc(d)
+                    Case 7 : BulkLoad(d)
                     Case 14 : TransactionRequest(d)
                     Case 6 : W.Done(&HFD, &H20, 0, 0)
                     Case Else
@@ -120,6 +128,11 @@ Partial Public Class Session
         End While
         Dim ok As Boolean
         If procName.ToLowerInvariant().EndsWith("sp_executesql") AndAlso pars.Count > 0 Then
+            Dim decl = If(pars.Count > 1 AndAlso TypeOf pars(1).Value Is String, CStr(pars(1).Value), "")
+            For Each m As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(decl, "(@\w+)\s+(?:AS\s+)?([\w\.\[\]]+(?:\s*\([^)]*\))?)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                Dim v = pars.Skip(2).FirstOrDefault(Function(x) String.Equals(x.Name, m.Groups(1).Value, StringComparison.OrdinalIgnoreCase))
+                If v IsNot Nothing Then v.DeclType = Translator.MapType(m.Groups(2).Value, False)
+            Next
             ok = RunBatch(CStr(pars(0).Value), pars.Skip(2).ToList(), True)
         Else
             W.Message(&HAA, 2812, 62, 16, "Could not find stored procedure '" & procName & "'.")
@@ -128,6 +141,36 @@ Partial Public Class Session
         End If
         W.B(&H79) : W.I32(0)
         W.Done(&HFE, If(ok, 0, 2), &HE0, 0)
+    End Sub
+
+    ' BULK LOAD data after "insert bulk": COLMETADATA as SqlBulkCopy echoes it from the FMTONLY result, ROW tokens, DONE.
+    Private Sub BulkLoad(d() As Byte)
+        Dim p = 1, count = U16At(d, 1) : p += 2
+        Dim types As New List(Of TdsType), cols As New List(Of String)
+        For k = 1 To count
+            p += 6 ' user type, flags
+            types.Add(ReadType(d, p))
+            Dim n = d(p)
+            cols.Add(Translator.Ident(Encoding.Unicode.GetString(d, p + 1, n * 2))) : p += 1 + n * 2
+        Next
+        Dim sql = "INSERT INTO " & BulkTable & " (" & String.Join(", ", cols) & ") VALUES (" & String.Join(", ", cols.Select(Function(c, k) "$" & (k + 1))) & ")"
+        Dim rows = 0
+        Try
+            While p < d.Length AndAlso d(p) = &HD1
+                p += 1
+                Dim slots As New List(Of VarSlot)
+                For Each ty In types
+                    Dim v = ReadValue(ty, d, p)
+                    slots.Add(New VarSlot With {.Value = v.Value, .IsString = v.IsString})
+                Next
+                WithRetry(sql, slots, Sub(cmd) cmd.ExecuteNonQuery())
+                rows += 1
+            End While
+            W.Done(&HFD, &H10, 0, rows)
+        Catch ex As PostgresException
+            SendPgError(ex, &HFD, sql)
+            W.Done(&HFD, 2, 0, 0)
+        End Try
     End Sub
 
     Private Sub TransactionRequest(d() As Byte)

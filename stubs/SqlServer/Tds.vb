@@ -120,14 +120,42 @@ Public Module TdsIO
         Public Name As String
         Public Value As Object   ' DBNull.Value for NULL
         Public IsString As Boolean
+        Public DeclType As String ' PostgreSQL type of the sp_executesql declaration (binds NULLs typed)
+    End Class
+
+    ' TYPE_INFO of a parameter or a bulk-load column
+    Public Class TdsType
+        Public T As Integer, MaxLen As Integer, Scale As Integer
     End Class
 
     Function ReadParamValue(d() As Byte, ByRef p As Integer) As TdsValue
+        Return ReadValue(ReadType(d, p), d, p)
+    End Function
+
+    Function ReadType(d() As Byte, ByRef p As Integer) As TdsType
+        Dim ty As New TdsType With {.T = d(p)} : p += 1
+        Select Case ty.T
+            Case &H26, &H68, &H6D, &H6E, &H6F, &H24 : ty.MaxLen = d(p) : p += 1 ' INTN BITN FLTN MONEYN DATETIMN GUID
+            Case &H6A, &H6C : ty.Scale = d(p + 2) : p += 3 ' DECIMALN NUMERICN: length, precision, scale
+            Case &H29, &H2A, &H2B : ty.Scale = d(p) : p += 1 ' TIMEN DATETIME2N DATETIMEOFFSETN
+            Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD ' (n)(var)char, (var)binary
+                ty.MaxLen = U16At(d, p) : p += 2
+                If ty.T <> &HA5 AndAlso ty.T <> &HAD Then p += 5
+            Case &H23, &H63, &H22 ' TEXT NTEXT IMAGE
+                p += 4
+                If ty.T <> &H22 Then p += 5
+            Case &H30, &H34, &H38, &H7F, &H32, &H3B, &H3E, &H3C, &H7A, &H3D, &H3A, &H28 ' fixed-length types, DATEN
+            Case Else
+                Throw New NotSupportedException("TDS parameter type 0x" & Hex(ty.T) & " is not supported")
+        End Select
+        Return ty
+    End Function
+
+    Function ReadValue(ty As TdsType, d() As Byte, ByRef p As Integer) As TdsValue
         Dim v As New TdsValue()
-        Dim t = d(p) : p += 1
+        Dim t = ty.T
         Select Case t
             Case &H26, &H68, &H6D, &H6E, &H6F, &H24 ' INTN BITN FLTN MONEYN DATETIMN GUID
-                p += 1
                 Dim n = d(p) : p += 1
                 If n = 0 Then v.Value = DBNull.Value : Return v
                 v.Value = FixedValue(t, d, p, n) : p += n
@@ -135,14 +163,12 @@ Public Module TdsIO
                 Dim n = FixedLen(t)
                 v.Value = FixedValue(t, d, p, n) : p += n
             Case &H6A, &H6C ' DECIMALN NUMERICN
-                p += 1
-                Dim scale = d(p + 1) : p += 2
                 Dim n = d(p) : p += 1
                 If n = 0 Then v.Value = DBNull.Value : Return v
                 Dim mag(n - 1) As Byte
                 Array.Copy(d, p + 1, mag, 0, n - 1)
                 Dim bi As New BigInteger(mag)
-                Dim dec = CDec(bi.ToString()) / CDec(BigInteger.Pow(10, scale).ToString())
+                Dim dec = CDec(bi.ToString()) / CDec(BigInteger.Pow(10, ty.Scale).ToString())
                 If d(p) = 0 Then dec = -dec
                 v.Value = dec : p += n
             Case &H28 ' DATEN
@@ -150,7 +176,7 @@ Public Module TdsIO
                 If n = 0 Then v.Value = DBNull.Value : Return v
                 v.Value = ReadDate(d, p) : p += 3
             Case &H29, &H2A, &H2B ' TIMEN DATETIME2N DATETIMEOFFSETN
-                Dim scale = d(p) : p += 1
+                Dim scale = ty.Scale
                 Dim n = d(p) : p += 1
                 If n = 0 Then v.Value = DBNull.Value : Return v
                 Dim tl = If(scale <= 2, 3, If(scale <= 4, 4, 5))
@@ -170,12 +196,10 @@ Public Module TdsIO
                 End If
                 p += n
             Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD ' (n)(var)char, (var)binary
-                Dim maxLen = U16At(d, p) : p += 2
                 Dim isChar = t <> &HA5 AndAlso t <> &HAD
                 Dim cp = 1252
-                If isChar Then p += 5
                 Dim raw() As Byte
-                If maxLen = &HFFFF Then
+                If ty.MaxLen = &HFFFF Then
                     raw = ReadPlp(d, p)
                 Else
                     Dim n = U16At(d, p) : p += 2
@@ -186,17 +210,15 @@ Public Module TdsIO
                         Array.Copy(d, p, raw, 0, n) : p += n
                     End If
                 End If
+                v.IsString = isChar
                 If raw Is Nothing Then
                     v.Value = DBNull.Value
                 ElseIf Not isChar Then
                     v.Value = raw
                 Else
-                    v.IsString = True
                     If t = &HE7 OrElse t = &HEF Then v.Value = Encoding.Unicode.GetString(raw) Else v.Value = Encoding.GetEncoding(cp).GetString(raw)
                 End If
             Case &H23, &H63, &H22 ' TEXT NTEXT IMAGE
-                p += 4
-                If t <> &H22 Then p += 5
                 Dim n = BitConverter.ToInt32(d, p) : p += 4
                 If n = -1 Then v.Value = DBNull.Value : Return v
                 Dim raw(n - 1) As Byte
@@ -207,8 +229,6 @@ Public Module TdsIO
                     v.IsString = True
                     v.Value = If(t = &H63, Encoding.Unicode.GetString(raw), Encoding.GetEncoding(1252).GetString(raw))
                 End If
-            Case Else
-                Throw New NotSupportedException("TDS parameter type 0x" & Hex(t) & " is not supported")
         End Select
         Return v
     End Function

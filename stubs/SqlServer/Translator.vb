@@ -5,6 +5,7 @@ Public Class Translator
     Public VarRef As Func(Of String, String)
     Public IsStringVar As Func(Of String, Boolean) = Function(n) False
     Public Skip As New HashSet(Of Integer)
+    Public EmptyAsZero As Boolean ' '' literals written as '0' (SQL Server converts '' to 0 for numeric columns)
 
     ' Words PostgreSQL reserves that may be table/column names: such names are written quoted, lower case.
     Shared ReadOnly Reserved As New HashSet(Of String)(("all analyse analyze and any array as asc asymmetric both case cast check collate column constraint create " &
@@ -151,8 +152,8 @@ Public Class Translator
                 If (name.ToLowerInvariant() = "dbo" OrElse name.ToLowerInvariant() = "sys") AndAlso nx >= 0 AndAlso T(nx).TokenType = TSqlTokenType.Dot Then Return nx + 1
                 sb.Append(Ident(name))
                 Return i + 1
-            Case TSqlTokenType.UnicodeStringLiteral
-                sb.Append(tk.Text.Substring(1))
+            Case TSqlTokenType.UnicodeStringLiteral, TSqlTokenType.AsciiStringLiteral
+                sb.Append(If(EmptyAsZero AndAlso tk.Text.TrimStart("N"c, "n"c) = "''", "'0'", tk.Text.Substring(If(tt = TSqlTokenType.UnicodeStringLiteral, 1, 0))))
                 Return i + 1
             Case TSqlTokenType.Variable
                 sb.Append(VarRef(tk.Text))
