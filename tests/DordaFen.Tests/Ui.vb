@@ -19,6 +19,15 @@ Public Module Ui
         Next
     End Sub
 
+    ' Types into a control as a user does and leaves the field: the text goes into the control and its
+    ' bindings write it to the data source (on Mono, ContainerControl.Validate does not do it for them).
+    Public Sub Type(box As Control, text As String)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
     ' Runs the message loop for the given time, or until the condition holds.
     Public Function Pump(seconds As Double, Optional until As Func(Of Boolean) = Nothing) As Boolean
         Dim stopAt = DateTime.Now.AddSeconds(seconds)
