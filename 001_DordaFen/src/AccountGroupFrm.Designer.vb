@@ -268,7 +268,7 @@ Partial Class AccountGroupFrm
         '
         'GroupActTextBox
         '
-        Me.GroupActTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountGroupHeadBindingSource, "GroupAct", True))
+        Me.GroupActTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountGroupHeadBindingSource, "GroupAct", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.GroupActTextBox.Location = New System.Drawing.Point(100, 85)
         Me.GroupActTextBox.Name = "GroupActTextBox"
         Me.GroupActTextBox.Size = New System.Drawing.Size(62, 20)
@@ -276,7 +276,7 @@ Partial Class AccountGroupFrm
         '
         'GrupUnderTextBox
         '
-        Me.GrupUnderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountGroupHeadBindingSource, "GrupUnder", True))
+        Me.GrupUnderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountGroupHeadBindingSource, "GrupUnder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.GrupUnderTextBox.Location = New System.Drawing.Point(86, 59)
         Me.GrupUnderTextBox.Name = "GrupUnderTextBox"
         Me.GrupUnderTextBox.Size = New System.Drawing.Size(100, 20)
@@ -284,7 +284,7 @@ Partial Class AccountGroupFrm
         '
         'GroupNameTextBox
         '
-        Me.GroupNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountGroupHeadBindingSource, "GroupName", True))
+        Me.GroupNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountGroupHeadBindingSource, "GroupName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.GroupNameTextBox.Location = New System.Drawing.Point(86, 27)
         Me.GroupNameTextBox.Name = "GroupNameTextBox"
         Me.GroupNameTextBox.Size = New System.Drawing.Size(100, 20)

@@ -234,6 +234,9 @@ Public Class AccountGroupFrm
                     ' hidden bound text boxes fills that row and does not overwrite an existing
                     ' group. Validate pushes the text into the row, EndEdit commits it, and
                     ' UpdateAll writes it to the database.
+                    ' The name filter may have emptied the list; Mono's CurrencyManager then keeps
+                    ' position 0 and the EndEdit inside AddNew fails, so the filter goes first.
+                    Me.AccountGroupHeadBindingSource.RemoveFilter()
                     Me.AccountGroupHeadBindingSource.AddNew()
                     GroupNameTextBox.Text = AcgroupTxt.Text
                     GrupUnderTextBox.Text = UnderCmb.Text
@@ -309,6 +312,9 @@ Public Class AccountGroupFrm
                     MsgBox("Please fill compleatly")
                 Else
 
+                    ' The name filter may have emptied the list; Mono's CurrencyManager then keeps
+                    ' position 0 and the EndEdit inside AddNew fails, so the filter goes first.
+                    Me.AccountGroupHeadBindingSource.RemoveFilter()
                     Me.AccountGroupHeadBindingSource.AddNew()
                     GroupNameTextBox.Text = AcgroupTxt.Text
                     GrupUnderTextBox.Text = UnderCmb.Text

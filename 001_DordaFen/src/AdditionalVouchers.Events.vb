@@ -82,6 +82,8 @@ Partial Class AdditionalVouchers
                 Dim num2 As Integer = 1
                 While num2 < Val(num)
                     VoucherSettingTBLBindingSource.AddNew()
+                    ' Mono's grid leaves its current row behind on AddNew; rebuilt, it stands on the new row.
+                    VoucherSettingTBLBindingSource.ResetBindings(False)
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = VoucherTypeCombo.Text
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = VoucherName.Text
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(3).Value = (BranchHeadTblDataGridView.CurrentRow.Cells(0).Value)
@@ -96,6 +98,8 @@ Partial Class AdditionalVouchers
                 UserAcc2BindingSource.MoveFirst()
                 For num4 As Integer = 1 To Val(num3) - 1
                     UsrPrmissBindingSource.AddNew()
+                    ' Mono's grid leaves its current row behind on AddNew; rebuilt, it stands on the new row.
+                    UsrPrmissBindingSource.ResetBindings(False)
                     UsrPrmissDataGridView.CurrentRow.Cells(0).Value = VoucherName.Text
                     If VoucherTypeCombo.Text = "Receipt" Or VoucherTypeCombo.Text = "Payment" Or VoucherTypeCombo.Text = "Contra" Or VoucherTypeCombo.Text = "Opening" Or VoucherTypeCombo.Text = "Journal" Then
                         UsrPrmissDataGridView.CurrentRow.Cells(1).Value = "Journal"

@@ -8,8 +8,12 @@ Partial Public Class Form1
         For Each cloudlbl As Label In {cloudip, cloudlogin, cloudpass, cloud2ip, cloud2login, cloud2pass, cloud3ip, cloud3login, cloud3pass, cloud4ip, cloud4login, cloud4pass}
             CloudSetting(cloudlbl)
         Next
-        ' Login runs once the form is up, so that it can hide this form.
-        BeginInvoke(New EventHandler(AddressOf LoginBtn_Click), Me, EventArgs.Empty)
+    End Sub
+
+    ' Login runs once the form is up, so that it can hide this form. (Not BeginInvoke from Load: the
+    ' framework pumps messages in Load while the splash shows, so Hide would run before the Show.)
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        LoginBtn_Click(sender, e)
     End Sub
 
     ''' <summary>

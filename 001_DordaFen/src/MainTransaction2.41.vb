@@ -64,6 +64,11 @@ Partial Public Class MainTransaction2
             Exit Sub
         End If
 
+        If TransactionsTBLDataGridView.RowCount = 0 Then
+            MsgBox("Cant Save without entries.")
+            Exit Sub
+        End If
+
         ' Totals are recalculated first so the amount checks below read current figures.
         BillTotalCalc_Click(sender, e)
 

@@ -224,4 +224,15 @@ L0:
         End If
         Return New Converter(num, Converter.ConvertStyle.English).Convert()
     End Function
+
+    ' Mono's grid moves its current cell when the binding position changes, before it adds the
+    ' row of TransactionsTBLBindingSource.AddNew, and adds a second row when the pending new row is
+    ' committed. The rows are rebuilt from the list here, as .NET shows them, so the CurrentRow
+    ' writes that follow AddNew reach the new line.
+    Private Sub TransactionsTBLBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TransactionsTBLBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Exit Sub
+        If TransactionsTBLDataGridView.RowCount <> TransactionsTBLBindingSource.Count OrElse TransactionsTBLDataGridView.CurrentRow Is Nothing OrElse TransactionsTBLDataGridView.CurrentRow.Index <> TransactionsTBLBindingSource.Position Then
+            TransactionsTBLBindingSource.ResetBindings(False)
+        End If
+    End Sub
 End Class

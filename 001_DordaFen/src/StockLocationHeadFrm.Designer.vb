@@ -316,7 +316,7 @@ Partial Class StockLocationHeadFrm
         '
         'StockLocBranchTextBox
         '
-        Me.StockLocBranchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StockLocationHeadBindingSource, "StockLocBranch", True))
+        Me.StockLocBranchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StockLocationHeadBindingSource, "StockLocBranch", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.StockLocBranchTextBox.Location = New System.Drawing.Point(622, 299)
         Me.StockLocBranchTextBox.Name = "StockLocBranchTextBox"
         Me.StockLocBranchTextBox.Size = New System.Drawing.Size(100, 20)
@@ -324,7 +324,7 @@ Partial Class StockLocationHeadFrm
         '
         'StockLocationNameTextBox
         '
-        Me.StockLocationNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StockLocationHeadBindingSource, "StockLocationName", True))
+        Me.StockLocationNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StockLocationHeadBindingSource, "StockLocationName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.StockLocationNameTextBox.Location = New System.Drawing.Point(622, 325)
         Me.StockLocationNameTextBox.Name = "StockLocationNameTextBox"
         Me.StockLocationNameTextBox.Size = New System.Drawing.Size(100, 20)

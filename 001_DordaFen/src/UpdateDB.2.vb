@@ -13,7 +13,7 @@ Partial Public Class UpdateDB
     ''' be changed while the connection is closed; setting it on an open connection throws
     ''' InvalidOperationException.
     ''' </summary>
-    Dim myConnection As New OleDbConnection
+    Dim myConnection As OleDbConnection
     ''' <summary>
     ''' upcon and upcmd form a pair of their own, outside the numbered series. Declaring them does
     ''' not attach upcmd to upcon. Before ExecuteNonQuery, ExecuteScalar or ExecuteReader, upcmd

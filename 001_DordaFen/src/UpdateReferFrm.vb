@@ -26,8 +26,9 @@ Public Class UpdateReferFrm
         TransactionSingleTBLBindingSource.MoveFirst()
         For i As Integer = 1 To Val(RwCnt) - 1
             ' Cells 0 to 3 follow the grid's column order: voucher name, type, branch and invoice
-            ' number. Quotes are doubled so an apostrophe stays inside the literal.
-            LedgerMainTBLBindingSource.Filter = "LedVoucherName = '" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and LedVoucherType ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and LedBranch ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value).Replace("'", "''") & "'and LedVoucherNumber ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value).Replace("'", "''") & "'"
+            ' number. Quotes are doubled so an apostrophe stays inside the literal; the number column
+            ' is compared as a number.
+            LedgerMainTBLBindingSource.Filter = "LedVoucherName = '" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and LedVoucherType ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and LedBranch ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value).Replace("'", "''") & "'and LedVoucherNumber =" & Val(Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value))
             Dim RwleCnt As Integer
             RwleCnt = LedgerMainTBLDataGridView.RowCount + 1
             LedgerMainTBLBindingSource.MoveFirst()

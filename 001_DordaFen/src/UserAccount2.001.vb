@@ -73,81 +73,81 @@ Partial Public Class UserAccount2
     End Sub
 
     ''' <summary>
-    ''' Each category maps to one tab and one binding source. Vouchers use tab 0 with
-    ''' UsrPrmissBindingSource, and Journal uses tab 2 with source 1. Head uses tab 5 with source 3,
-    ''' and every other category shares tab 3 and source 2. The list texts must match these literals
+    ''' Each category maps to one tab and one binding source. Vouchers use the Vouchers page with
+    ''' UsrPrmissBindingSource, and Journal the Journals page with source 1. Head uses the Heads page
+    ''' with source 3, and every other category shares the DashBoard page and source 2. The list texts must match these literals
     ''' exactly. Any other text leaves the tab and filters as they were.
     ''' </summary>
     Private Sub UserAcc2DataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles UserAcc2DataGridView.CellEnter
         If ListBox1.Text = "Voucher Permissions" Then
-            Me.TabControl1.SelectedIndex = 0
+            Me.TabControl1.SelectedTab = Me.TabPage1
             UsrPrmissBindingSource.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Vouchers" & "'"
 
         End If
         If ListBox1.Text = "Journal Permissions" Then
-            Me.TabControl1.SelectedIndex = 2
+            Me.TabControl1.SelectedTab = Me.TabPage3
             UsrPrmissBindingSource1.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Journal" & "'"
 
         End If
         If ListBox1.Text = "DashBoard Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "DashBoard" & "'"
 
         End If
         If ListBox1.Text = "Other Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             ' Shared tab: the list text and the PerType value differ for several categories, for
             ' example "Report Permissions" filters on "Reports".
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Other Permissions" & "'"
 
         End If
         If ListBox1.Text = "Report Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Reports" & "'"
 
         End If
         If ListBox1.Text = "Analysis Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Analysis" & "'"
 
         End If
         If ListBox1.Text = "Tax Report Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Tax Report" & "'"
 
         End If
         If ListBox1.Text = "Accounts Report Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Accounts" & "'"
 
         End If
         If ListBox1.Text = "Tools Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Tools" & "'"
 
         End If
         If ListBox1.Text = "Apps Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Apps" & "'"
 
         End If
         If ListBox1.Text = "Head Permissions" Then
-            Me.TabControl1.SelectedIndex = 5
+            Me.TabControl1.SelectedTab = Me.TabPage6
             UsrPrmissBindingSource3.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Head Permissions" & "'"
 
         End If
         If ListBox1.Text = "Project Management Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Project Management" & "'"
 
         End If
         If ListBox1.Text = "Net Profit Analysis" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Net Profit Analysis" & "'"
 
         End If
         If ListBox1.Text = "Supervisory Permissions" Then
-            Me.TabControl1.SelectedIndex = 3
+            Me.TabControl1.SelectedTab = Me.TabPage4
             UsrPrmissBindingSource2.Filter = "PerUserName = '" & Replace(UserAcc2DataGridView.CurrentRow.Cells(0).Value & "", "'", "''") & "'" & "and PerType ='" & "Supervisory Permissions" & "'"
 
         End If

@@ -21,7 +21,7 @@ Partial Public Class UserAccount2
     End Sub
 
     Private Sub PermiBtn_Click(sender As Object, e As EventArgs) Handles PermiBtn.Click
-        TabControl1.SelectedIndex = 4
+        TabControl2.SelectedTab = TabPage9
         ' The exact text "Allow to login any computer" is stored as the marker for no computer
         ' restriction, and any other value is read as a computer name. This string must match the
         ' combo box items and the handlers below.
@@ -35,7 +35,7 @@ Partial Public Class UserAccount2
     End Sub
 
     Private Sub NewUsr_Click(sender As Object, e As EventArgs) Handles NewUsr.Click
-        TabControl1.SelectedIndex = 1
+        TabControl3.SelectedTab = TabPage10
         ComboBox2.Text = "Allow to login any computer"
     End Sub
 
@@ -142,109 +142,109 @@ Partial Public Class UserAccount2
     End Sub
 
     ''' <summary>
-    ''' Each entry opens a tab and filters one permission source to the selected grid user (column
-    ''' 0) and a single PerType. The entry text and the PerType value can differ, for example
-    ''' "Report Permissions" filters on "Reports". This needs a current grid row. Entries without a
+    ''' Each entry opens a tab and filters one permission source to the selected group (column
+    ''' 0 of the group grid beside the list) and a single PerType. The entry text and the PerType value can differ, for example
+    ''' "Report Permissions" filters on "Reports". This needs a current group row. Entries without a
     ''' matching branch do nothing.
     ''' </summary>
     Private Sub ListBox1_Click(sender As Object, e As EventArgs) Handles ListBox1.Click
         If ListBox1.Text = "Voucher Permissions" Then
-            TabControl1.SelectedIndex = 0
-            UsrPrmissBindingSource.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Vouchers" + "'"
+            TabControl1.SelectedTab = TabPage1
+            UsrPrmissBindingSource.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Vouchers" + "'"
 
         End If
 
         If ListBox1.Text = "Journal Permissions" Then
-            TabControl1.SelectedIndex = 2
-            UsrPrmissBindingSource1.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Journal" + "'"
+            TabControl1.SelectedTab = TabPage3
+            UsrPrmissBindingSource1.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Journal" + "'"
 
 
         End If
 
         If ListBox1.Text = "DashBoard Permissions" Then
 
-            ' Most entries share tab 3 and UsrPrmissBindingSource2, so their rows are saved by
+            ' Most entries share the DashBoard page and UsrPrmissBindingSource2, so their rows are saved by
             ' DashSaveBtn.
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "DashBoard" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "DashBoard" + "'"
 
         End If
 
         If ListBox1.Text = "Other Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Other Permissions" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Other Permissions" + "'"
 
         End If
         If ListBox1.Text = "Report Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Reports" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Reports" + "'"
 
         End If
 
         If ListBox1.Text = "Analysis Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Analysis" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Analysis" + "'"
 
         End If
 
         If ListBox1.Text = "Tax Report Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Tax Report" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Tax Report" + "'"
 
         End If
 
         If ListBox1.Text = "Accounts Report Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Accounts" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Accounts" + "'"
 
         End If
 
         If ListBox1.Text = "Tools Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Tools" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Tools" + "'"
 
         End If
         If ListBox1.Text = "Apps Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Apps" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Apps" + "'"
 
         End If
         If ListBox1.Text = "Head Permissions" Then
 
-            TabControl1.SelectedIndex = 5
-            UsrPrmissBindingSource3.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Head Permissions" + "'"
+            TabControl1.SelectedTab = TabPage6
+            UsrPrmissBindingSource3.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Head Permissions" + "'"
 
         End If
 
         If ListBox1.Text = "Project Management Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Project Management" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Project Management" + "'"
 
         End If
         If ListBox1.Text = "Net Profit Analysis" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Net Profit Analysis" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Net Profit Analysis" + "'"
 
         End If
         If ListBox1.Text = "Supervisory Permissions" Then
 
-            TabControl1.SelectedIndex = 3
-            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Supervisory Permissions" + "'"
+            TabControl1.SelectedTab = TabPage4
+            UsrPrmissBindingSource2.Filter = "PerUserName = '" & UserGroup_TBLDataGridView.CurrentRow.Cells(0).Value & "'" + "and PerType ='" + "Supervisory Permissions" + "'"
 
         End If
     End Sub
 
     ''' <summary>
-    ''' Saves through UsrPrmissBindingSource3, the source used for Head Permissions on tab 5.
+    ''' Saves through UsrPrmissBindingSource3, the source used for Head Permissions on the Heads page.
     ''' </summary>
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Me.Validate()

@@ -474,7 +474,7 @@ Partial Public Class VoucherDefault
     ''' the branch button and "Voucher" shows only the voucher button. Any other value leaves their
     ''' visibility unchanged.
     ''' </summary>
-    Private Sub VoucherDefault_Activated(sender As Object, e As EventArgs)
+    Private Sub VoucherDefault_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         BranchBTN.Enabled = True
 
         VoucherBTN.Enabled = True

@@ -21,7 +21,7 @@ Partial Public Class VoucherDefault
     ''' Each table adapter has its own connection, so both are given the main window's connection
     ''' string.
     ''' </summary>
-    Private Sub VoucherDefault_Load(sender As Object, e As EventArgs)
+    Private Sub VoucherDefault_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection string must be set before Fill, because Fill opens the connection with
         ' it.
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

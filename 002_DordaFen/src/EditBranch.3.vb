@@ -6,7 +6,7 @@ Partial Public Class EditBranch
     ''' Each adapter gets the connection string before it fills its table. BranchIDTXT must already
     ''' hold the branch ID when the form loads, because the filters below depend on it.
     ''' </summary>
-    Private Sub NewBranch_Load(sender As Object, e As EventArgs)
+    Private Sub NewBranch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
 
@@ -64,7 +64,7 @@ Partial Public Class EditBranch
     ''' The rectangle is resized to the whole form on every activation, so it also covers the form
     ''' after a resize.
     ''' </summary>
-    Private Sub NewBranch_Activated(sender As Object, e As EventArgs)
+    Private Sub NewBranch_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
         RectangleShape2.Left = 0

@@ -2754,7 +2754,9 @@ Partial Class MdiMainFrm
         '
         'ComLogoPictureBox
         '
-        Me.ComLogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "ComLogo", True))
+        ' Mono's Binding constructor drops formattingEnabled; set again so a NULL logo, QR code or date
+        ' is skipped for this control instead of stopping the push to every CompanyTBL control.
+        Me.ComLogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "ComLogo", True) With {.FormattingEnabled = True})
         Me.ComLogoPictureBox.Location = New System.Drawing.Point(6, 195)
         Me.ComLogoPictureBox.Size = New System.Drawing.Size(60, 40)
         Me.ComLogoPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -2795,7 +2797,7 @@ Partial Class MdiMainFrm
         '
         'ComFinancialYearStartDateTimePicker
         '
-        Me.ComFinancialYearStartDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CompanyTBLBindingSource, "ComFinancialYearStart", True))
+        Me.ComFinancialYearStartDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CompanyTBLBindingSource, "ComFinancialYearStart", True) With {.FormattingEnabled = True})
         Me.ComFinancialYearStartDateTimePicker.Location = New System.Drawing.Point(6, 305)
         Me.ComFinancialYearStartDateTimePicker.Size = New System.Drawing.Size(180, 20)
         Me.ComFinancialYearStartDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
@@ -2804,7 +2806,7 @@ Partial Class MdiMainFrm
         '
         'ComFinancialYearEndDateTimePicker
         '
-        Me.ComFinancialYearEndDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CompanyTBLBindingSource, "ComFinancialYearEnd", True))
+        Me.ComFinancialYearEndDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CompanyTBLBindingSource, "ComFinancialYearEnd", True) With {.FormattingEnabled = True})
         Me.ComFinancialYearEndDateTimePicker.Location = New System.Drawing.Point(6, 327)
         Me.ComFinancialYearEndDateTimePicker.Size = New System.Drawing.Size(180, 20)
         Me.ComFinancialYearEndDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
@@ -3594,7 +3596,7 @@ Partial Class MdiMainFrm
         '
         'BankPaymetnQRPictureBox
         '
-        Me.BankPaymetnQRPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "BankPaymetnQR", True))
+        Me.BankPaymetnQRPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "BankPaymetnQR", True) With {.FormattingEnabled = True})
         Me.BankPaymetnQRPictureBox.Location = New System.Drawing.Point(6, 41)
         Me.BankPaymetnQRPictureBox.Size = New System.Drawing.Size(60, 40)
         Me.BankPaymetnQRPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom

@@ -11,6 +11,10 @@ Partial Public Class MdiMainFrm
     ''' </summary>
     Private Shared ReadOnly navigationViewPath As String = Path.Combine(My.Application.Info.DirectoryPath, "NavigationView.dll")
 
+    ' The user32 calls (paint buffering, redraw, thread window list) exist only on Windows; Mono
+    ' draws its own windows and has none of them.
+    Private Shared ReadOnly nativeWindows As Boolean = Environment.OSVersion.Platform = PlatformID.Win32NT
+
     Private Sub ClassicViewButton_Click(sender As Object, e As EventArgs) Handles ClassicViewButton.Click
         SaveNavigationView(True)
     End Sub

@@ -43,6 +43,7 @@ Partial Public Class MdiMainFrm
     End Sub
 
     Private Shared Sub BufferControlPaint(surface As Control)
+        If Not nativeWindows Then Return
         Dim surfaceHandle As IntPtr = surface.Handle
         ' The current extended style is read back and the flag is ORed in, so existing bits stay.
         ' Calling it again changes nothing.
@@ -223,7 +224,7 @@ Partial Public Class MdiMainFrm
         End If
         ' EnumThreadWindows returns False when the callback stops it early. The callback stops
         ' only at a visible Form other than this one, so non-WinForms windows never count.
-        Return Not EnumThreadWindows(GetCurrentThreadId(), New ThreadWindowCallback(AddressOf ContinuePastBackgroundWindow), IntPtr.Zero)
+        Return nativeWindows AndAlso Not EnumThreadWindows(GetCurrentThreadId(), New ThreadWindowCallback(AddressOf ContinuePastBackgroundWindow), IntPtr.Zero)
     End Function
 
     Private Function ContinuePastBackgroundWindow(windowHandle As IntPtr, state As IntPtr) As Boolean
@@ -277,7 +278,7 @@ Partial Public Class MdiMainFrm
             modernHome.MdiParent = Me
         End If
         Dim workspaceHandle As IntPtr = navigationWorkspace.Handle
-        SendMessage(workspaceHandle, 11, IntPtr.Zero, IntPtr.Zero)
+        If nativeWindows Then SendMessage(workspaceHandle, 11, IntPtr.Zero, IntPtr.Zero)
         Try
             ' A minimized home is restored before Show so it doesn't stay as an icon.
             If modernHome.WindowState = FormWindowState.Minimized Then modernHome.WindowState = FormWindowState.Normal
@@ -290,7 +291,7 @@ Partial Public Class MdiMainFrm
         Finally
             ' The paired message is sent only to the handle captured above. A recreated workspace
             ' handle never received the first one.
-            If navigationWorkspace.IsHandleCreated AndAlso navigationWorkspace.Handle = workspaceHandle Then
+            If nativeWindows AndAlso navigationWorkspace.IsHandleCreated AndAlso navigationWorkspace.Handle = workspaceHandle Then
                 SendMessage(workspaceHandle, 11, New IntPtr(1), IntPtr.Zero)
                 RedrawWindow(workspaceHandle, IntPtr.Zero, IntPtr.Zero, 1157UI)
             End If

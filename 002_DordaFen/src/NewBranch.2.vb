@@ -30,7 +30,7 @@ Partial Public Class NewBranch
         Me.Close()
     End Sub
 
-    Private Sub NewBranch_Load(sender As Object, e As EventArgs)
+    Private Sub NewBranch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Every adapter is pointed at the connection string held in Form1.DTConText before
         ' filling. Filling before that would use the connection string set in the designer.
         Me.VoucherNamesTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text 'to change connection
@@ -61,7 +61,7 @@ Partial Public Class NewBranch
         DutyAndTaxesPostingComboBox.Text = "Enable"
     End Sub
 
-    Private Sub NewBranch_Activated(sender As Object, e As EventArgs)
+    Private Sub NewBranch_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Stretches the border shape to cover the whole form each time it is activated.
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
@@ -200,6 +200,9 @@ Partial Public Class NewBranch
 
                 ' Insert ''
 
+                ' The name filter above leaves no row; under Mono the grid then gets no current
+                ' row for the added one, so the filter goes first.
+                BranchHeadTblBindingSource.RemoveFilter()
                 BranchHeadTblBindingSource.AddNew()
                 BranchHeadTblDataGridView.CurrentRow.Cells(0).Value = BranchIDTXT.Text
                 BranchHeadTblDataGridView.CurrentRow.Cells(1).Value = BackColorCmb.Text ' inserting color

@@ -23,9 +23,11 @@
    - E_Invoice_Header, E_Invoice_Items, E_Invoice_VATBreakdown (without _V1): older 002 adapters
      that nothing uses, superseded by the _V1 tables.
 
-   No rows. The start ends at the login screen, which only needs the tables to exist; licence rows
-   (ERG, keys, PaymentFileTBL) are deliberately absent, and no other row is plainly known to have
-   been in the original empty database. */
+   Rows: the database version in DBverTBL and the account sections in AccountUndersTbl (see the
+   INSERTs below those tables). The start ends at the
+   login screen, which only needs the tables and the version row; licence rows (ERG, keys, PaymentFileTBL)
+   are deliberately absent, and no other row is plainly known to have been in the original empty
+   database. */
 
 CREATE TABLE [dbo].[AccountGroupHead] (
     [AcGroupID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -39,6 +41,11 @@ CREATE TABLE [dbo].[AccountUndersTbl] (
     [AccountUnderName] VARCHAR(50) NULL,
     [UnderAct] VARCHAR(50) NULL
 );
+
+-- The sections an account group is placed under (AccountGroupFrm lists only these rows; no code
+-- inserts any). Names as the statements (TBFrm, AccountHeadRptFrm, FinanceReportFrm) read GrupUnder,
+-- side as their Dr/Cr totals take LedAct.
+INSERT INTO [dbo].[AccountUndersTbl] ([AccountUnderName], [UnderAct]) VALUES ('Assets', 'Dr'), ('Liabilities', 'Cr'), ('Capital', 'Cr'), ('Direct Expenses', 'Dr'), ('Indirect Expenses', 'Dr'), ('Direct Income', 'Cr'), ('Indirect Income', 'Cr');
 
 CREATE TABLE [dbo].[AccTBtbl] (
     [TBId] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -223,6 +230,14 @@ CREATE TABLE [dbo].[DBverTBL] (
     [DBUpdStatus] VARCHAR(50) NULL,
     [UpdatingNumber] VARCHAR(50) NULL
 );
+
+-- The one row the original empty database held. No code ever inserts into DBverTBL: UpdateDB and
+-- Update2Frm only update the current row (UPDATE DBverTBL SET ... without WHERE, and the bound text
+-- boxes in Update2Frm.EndBtn_Click), and Form1 opens UpdateDB whenever DBVer is not 1265, so an empty
+-- table would send every start to the update screen for good. The values are those Update2Frm writes
+-- once the 789 steps are done (UpdateDB's last step is 789): this script already creates the tables
+-- in the shape of the last step.
+INSERT INTO [dbo].[DBverTBL] ([DBVer], [DBLastUpd], [DBUpdStatus]) VALUES ('1265', '789', 'Updated');
 
 CREATE TABLE [dbo].[ERG] (
     [SysErgID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,

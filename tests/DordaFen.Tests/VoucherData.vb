@@ -1,0 +1,120 @@
+' Rows the sales, purchase and inventory vouchers need besides TestData's company: one voucher
+' setting per title for branch Main with the defaults NewBranch and VoucherDefault give a new
+' branch (print mode "Save Without Print" so no preview opens), and a permission row per title.
+Public Module VoucherData
+    Public ReadOnly VoucherTitles As String() = {
+        "Sales", "POS", "Cash Memo", "Service Register", "Sales Return", "Quotation", "Proforma Invoice",
+        "Sales Order", "Delivery Note", "Job Card", "Purchase", "Local Purchase", "Purchase Return",
+        "Purchase Order", "Receipt Note", "Opening Stock", "Stock Adjustment IN", "Stock Adjustment OUT",
+        "Physical Stock", "Production", "Stock Transfer", "Location Transfer"}
+
+    Private seeded As Boolean
+
+    ' The base voucher type of a title (VoucherNamesTBL: POS, Cash Memo, Service Register are Sales;
+    ' Local Purchase is Purchase).
+    Public Function VoucherBaseType(title As String) As String
+        Select Case title
+            Case "POS", "Cash Memo", "Service Register" : Return "Sales"
+            Case "Local Purchase" : Return "Purchase"
+            Case Else : Return title
+        End Select
+    End Function
+
+    Public Sub EnsureVoucherTitles()
+        EnsureCompany()
+        If seeded Then Return
+        For Each t In VoucherTitles
+            Dim base = VoucherBaseType(t)
+            Dim sales = {"Sales", "Job Card", "Sales Return", "Delivery Note", "Sales Order", "Quotation", "Proforma Invoice"}.Contains(base)
+            Dim mop = If({"Sales", "Purchase", "Sales Return", "Purchase Return"}.Contains(base), "Cash", "None")
+            VExec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p2) INSERT INTO VoucherSettingTBL " &
+                  "(VoucherName, VoucherType, VoucherBranch, WSno, WItem, WDefLang, WItemCode, WBarCode, WMode, WUnit, WCategory, WManufacurer, WRack, WBatchCode, WExpDate, WTaxClass, WTaxPer, WQty, WRate, WDiscPerPerQty, WDiscAmtPerQty, WTaxablePerQty, WTaxPerQty, WWithTaxPerQty, WSGSTPer, WSGSTAmt, WCGSTPer, WCGSTAmt, WIGSTPer, WIGSTAmt, WCESSPer, WCESSAmt, WGrandTotal, WDiscTotal, WTaxableTotal, WTaxTotal, WNetAmt, " &
+                  "WItemDescription, WImportingReference, WPartyItemReference, WWarranty, WCountryOfOrigin, WCustomize1, WCustomize2, WCustomize3, " &
+                  "BillDiscount, ItemDiscountPer, ItemDiscountAmt, ZeroValueVoucherProcess, ChaingeVCDateAndTime, Costing, EditRate, NegativeStockProcess, MinMaxPriceVouchers, PriceListSelection, HoldTransaction, ItemwisePrintSelection, " &
+                  "PrintMode, VoucherHead, VCToHead, VCNoHead, DefPriceList, DefTAXCatShortNo, DefEmployee, TaxCalcMode, DefaultStkLocation, DefaultItemSearchMode, DefaultSearchFocus, DefMOP, LastINVNo, Prefix, Suffix, WSearchItemName, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES " &
+                  "(@p0, @p1, @p2, '40', '140', '0', '90', '0', '0', '40', '0', '0', '0', '0', '0', '0', '40', '60', '60', '45', '45', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '80', '80', '80', '80', '80', " &
+                  "'0', '0', '0', '0', '0', '0', '0', '0', " &
+                  "'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Auto Update As New Cost', 'Allow', 'Reject', 'Allow', 'Enable', 'Enable', 'Disable', " &
+                  "'Save Without Print', @p3, '', '', @p4, @p5, 'Employee', 'Rate Excluded Tax', '<Default>', 'Item Name Search', 'Item Search', @p6, '0', '', '', '250', '0', '0', '0')",
+                  t, base, Branch, t.ToUpper(), If(sales, "Retail Price", "Cost Price"), If(sales, "Standard Rated Sales", "Standard Rated Domestic Purchases"), mop)
+            ' The voucher options screen (VoucherOptionsFrm) gives these two their defaults.
+            VExec("UPDATE VoucherSettingTBL SET CompulsoryEmployeeSelect = 'No', SummarizeItemsOnBarcodeScan = 'Disable' WHERE VoucherName = @p0 AND VoucherBranch = @p1 AND CompulsoryEmployeeSelect IS NULL", t, Branch)
+            VExec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = @p1) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, @p1, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User, t)
+        Next
+        VExec("IF NOT EXISTS (SELECT 1 FROM StockLocationHead WHERE StockLocBranch = @p0 AND StockLocationName = '<Default>') INSERT INTO StockLocationHead (StockLocBranch, StockLocationName) VALUES (@p0, '<Default>')", Branch)
+        seeded = True
+    End Sub
+
+    Public Sub VExec(sql As String, ParamArray values As Object())
+        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function VTable(sql As String, ParamArray values As Object()) As DataTable
+        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim t As New DataTable()
+            Using da As New SqlDataAdapter(cmd)
+                da.Fill(t)
+            End Using
+            Return t
+        End Using
+    End Function
+End Module
+
+' Items and parties with unique names, and the voucher screen opened as the main menu opens it.
+Public Module VoucherHelpers
+    ' A stock item (GOODS, no unit conversion, continued) with the given cost and sale rate; returns its name.
+    Public Function NewItem(cost As Decimal, sale As Decimal) As String
+        Dim code = "T" & Guid.NewGuid().ToString("N").Substring(0, 10)
+        Dim name = "Item " & code
+        VExec("INSERT INTO ItemHeadTbl (ItemName, ItemNameOthLang, ItemCode, ItemBarcode, ItemMode, ItemUnit, ItemUnitConv, ItemCategory, ItemManufacturer, ItemRack, ItemCostRate, ItemSaleRate, ItemWholesaleRate, ItemMRPRate, ItemTAXClass, ItemTotalVatPer, ItemPurchaseVatPer, ItemSalesVatPer, ItemSGSTPer, ItemCGSTPer, ItemIGSTPer, ItemCESSPer, ItemDescription, ItemReOrderLevel, ItemDeActive, ItemDiscountPer, ItemBatchStatus, ItemContinuation, ItemAnywareSearch, PriceList01, PriceList02, PriceList03, PriceList04, PriceList05, ItemLastCost, ItemAverageCost, ItemLandingCost, ItemSection, ItemServiceReminder, ItemServiceRemindDays, ItemDueTittle, ItemWarranty, ItemCountryOfOrigin, ItemAddons, ItemSupplier, ItemRebatePer, ItemMinMaxStatus, ItemMinRate, ItemMaxRate) " &
+              "VALUES (@p0, @p0, @p1, @p1, 'GOODS', 'Nos', 'Conversion Disabled', 'General', 'General', 'General', @p2, @p3, @p3, @p3, 'Standard', 0, 0, 0, 0, 0, 0, 0, '', 0, 'Active', 0, 'Disable', 'Continue', @p0, @p3, @p3, @p3, @p3, @p3, @p2, @p2, @p2, '', 'Disabled', '0', '', '', '', 'Disable', '', 0, 'Disable', 0, 0)",
+              name, code, cost, sale)
+        Return name
+    End Function
+
+    ' A party ledger (customer or supplier); returns its name.
+    Public Function NewParty(kind As String) As String
+        Dim name = kind & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim under = If(kind = "Customer", "Sundry Debtors", "Sundry Creditors")
+        VExec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAccountSpecific, LedAct, LedStatementLockStatus, LedCreditLimitAmt, LedCreditLimitAmtPermission, LedCreditDaysLimit, LedCreditDaysPermission) VALUES (@p0, @p1, @p2, @p1, 'Active', '', 0, 'Allow', 0, 'Allow')", name, kind, under)
+        Return name
+    End Function
+
+    ' Opens MainTransaction2 from the main menu item (as a user clicks Transactions > title) and
+    ' waits until its settings timer has filtered this title's voucher setting.
+    Public Function OpenVoucher(menuItem As Func(Of MdiMainFrm, ToolStripMenuItem), title As String) As MainTransaction2
+        EnsureVoucherTitles()
+        Dim main = MainWindow.Open()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        ' The classic home screen (MenueFrm) opens the Sales voucher itself and hides the main window.
+        Pump(2, Function() forms.MainTransaction2.Visible)
+        If forms.MainTransaction2.Visible Then forms.MainTransaction2.Close() : Pump(0.5)
+        main.Show()
+        Messages.Clear()
+        menuItem(main).PerformClick()
+        Dim frm = forms.MainTransaction2
+        Pump(5, Function() frm.TittleHead.Text = title AndAlso frm.VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing AndAlso CStr(frm.VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value) = title)
+        Pump(0.5)
+        Return frm
+    End Function
+
+    ' Types the item's name in the search box and clicks Add, as a user picks an item.
+    Public Sub AddLine(frm As MainTransaction2, item As String, qty As Decimal)
+        frm.ItemSearchModeComboBox.Text = "Item Name Search"
+        frm.SearchText2.Text = item
+        Pump(0.3)
+        frm.AddBtn.PerformClick()
+        Pump(0.3)
+        frm.TransactionsTBLDataGridView.CurrentRow.Cells(28).Value = qty
+        Pump(0.2)
+    End Sub
+End Module
