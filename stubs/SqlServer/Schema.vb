@@ -149,6 +149,8 @@ EXCEPTION WHEN duplicate_function THEN NULL; END $$;
                         res.Add("ALTER TABLE " & tname & " ADD " & If(u.IsPrimaryKey, "PRIMARY KEY (", "UNIQUE (") & Cols(u.Columns) & ")")
                     End If
                 Next
+            Case TypeOf st Is InsertStatement
+                res.Add(tr.Range(st.FirstTokenIndex, st.LastTokenIndex))
             Case TypeOf st Is CreateIndexStatement
                 Dim ci = DirectCast(st, CreateIndexStatement)
                 res.Add("CREATE " & If(ci.Unique, "UNIQUE ", "") & "INDEX ON " & Translator.Ident(ci.OnName.BaseIdentifier.Value) & " (" & Cols(ci.Columns) & ")")
