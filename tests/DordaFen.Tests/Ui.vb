@@ -2,11 +2,15 @@
 ' message boxes (modal on Mono too) by closing them, keeping their texts for the test to check.
 Public Module Ui
     Public ReadOnly Messages As New List(Of String)
+    ' Exceptions thrown by the program's handlers while the loop runs (Mono raises a timer tick's
+    ' exception out of DoEvents; the program's own message loop would report it and go on).
+    Public ReadOnly Errors As New List(Of Exception)
     Private WithEvents catcher As Timer
 
     ' Starts answering message boxes; each box is closed with its default button.
     Public Sub CatchMessages()
         Messages.Clear()
+        Errors.Clear()
         If catcher Is Nothing Then catcher = New Timer() With {.Interval = 50}
         catcher.Start()
     End Sub
@@ -32,7 +36,11 @@ Public Module Ui
     Public Function Pump(seconds As Double, Optional until As Func(Of Boolean) = Nothing) As Boolean
         Dim stopAt = DateTime.Now.AddSeconds(seconds)
         While DateTime.Now < stopAt
-            Application.DoEvents()
+            Try
+                Application.DoEvents()
+            Catch ex As Exception
+                Errors.Add(ex)
+            End Try
             If until IsNot Nothing AndAlso until() Then Return True
             Threading.Thread.Sleep(10)
         End While
