@@ -34,6 +34,15 @@ Partial Public Class Journalfrm3
         LedgerHeadTblTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         UsrPrmissTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
 
+        ' Mono binds a control only if a binding context reaches it when the binding is added; the
+        ' boxes of GroupBox1 got their bindings inside the group before it joined the form, so
+        ' they are added again here.
+        For Each c As Control In GroupBox1.Controls
+            Dim bindings = c.DataBindings.Cast(Of Binding)().ToList()
+            c.DataBindings.Clear()
+            bindings.ForEach(AddressOf c.DataBindings.Add)
+        Next
+
         Me.VoucherSettingTBLTableAdapter.Fill(Me.DordaFenDBDataSet.VoucherSettingTBL)
         Me.LedgerHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.LedgerHeadTbl)
         Me.UsrPrmissTableAdapter.Fill(Me.DordaFenDBDataSet.UsrPrmiss)
@@ -127,6 +136,8 @@ Partial Public Class Journalfrm3
                                     ' AddNew makes the new row current, and every CurrentRow write
                                     ' below depends on that.
                                     LedgerVoucherTBLBindingSource.AddNew()
+                                    ' Mono's grid does not follow the new position when it had no current row before.
+                                    LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(8)
 
                                     LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
 
@@ -240,6 +251,8 @@ Partial Public Class Journalfrm3
                                 MsgBox("Error , Dr and Cr are same.")
                             Else
                                 LedgerVoucherTBLBindingSource.AddNew()
+                                ' Mono's grid does not follow the new position when it had no current row before.
+                                LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(8)
 
                                 LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
 

@@ -111,7 +111,7 @@ Public Module TestData
         Using con As New SqlConnection(ConnectionString)
             con.Open()
             Run(con, "IF NOT EXISTS (SELECT 1 FROM BranchHeadTbl WHERE BranchName = @b) INSERT INTO BranchHeadTbl (BranchName) VALUES (@b)")
-            Run(con, "IF NOT EXISTS (SELECT 1 FROM CompanyTBL WHERE ComBranch = @b) INSERT INTO CompanyTBL (ComName, ComBranch, ComSymbol, ComDesimalPls, ComState, ComTaxType, ComFinancialYearStart, ComFinancialYearEnd, CompBasicSettings) VALUES ('Test Company', @b, 'BD', '3', 'Capital', 'VAT', '2026-01-01', '2026-12-31', 'Done')")
+            Run(con, "IF NOT EXISTS (SELECT 1 FROM CompanyTBL WHERE ComBranch = @b) INSERT INTO CompanyTBL (ComName, ComBranch, ComSymbol, ComDesimalPls, ComState, ComTaxType, ComFinancialYearStart, ComFinancialYearEnd, CompBasicSettings) VALUES ('Test Company', @b, 'BD', 'n3', 'Capital', 'VAT', '2026-01-01', '2026-12-31', 'Done')")
             Run(con, "IF NOT EXISTS (SELECT 1 FROM UserAcc2 WHERE UserName = @u) INSERT INTO UserAcc2 (UserName, Password, UserRoll, UsrBranch, AllowedPC, BranchAccess) VALUES (@u, @u, 'Admin', @b, 'Allow to login any computer', 'All Branches')")
             For Each name In PermissionNames
                 Using cmd As New SqlCommand("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = @p) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@u, @p, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", con)
