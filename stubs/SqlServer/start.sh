@@ -25,7 +25,7 @@ if ! as_pg "$PGBIN/pg_ctl" -D "$PGDATA" status >/dev/null 2>&1; then
   PGPORT=${DORDAFEN_PG_PORT:-5432}
   while port_open "$PGPORT"; do PGPORT=$((PGPORT + 1)); done
   as_pg "$PGBIN/pg_ctl" -D "$PGDATA" -l "$ROOT/postgres.log" -w \
-    -o "-c listen_addresses=127.0.0.1 -p $PGPORT -k $ROOT" start >/dev/null
+    -o "-c listen_addresses=127.0.0.1 -c max_connections=500 -p $PGPORT -k $ROOT" start >/dev/null
   echo "$PGPORT" >"$ROOT/pg.port"
   head -1 "$PGDATA/postmaster.pid" >"$ROOT/pg.pid"
 fi
