@@ -36,15 +36,20 @@ Public Class ShiftFrm
         ' Load fills only this user's Open shifts, so an empty grid means no shift is open yet.
         If ShiftsDataGridView.RowCount = "0" Then
             ShiftsBindingSource.AddNew()
+            ' Mono's grid leaves its current row behind on AddNew; rebuilt, it stands on the new row.
+            ShiftsBindingSource.ResetBindings(False)
             ShiftsDataGridView.CurrentRow.Cells(1).Value = MdiMainFrm.UserLBL.Text
-            ' The dates are written as text in dd/MM/yyyy HH:mm:ss form.
-            ShiftsDataGridView.CurrentRow.Cells(2).Value = DateTime.Now.ToString("dd/MM/yyyy HH:mm:ss")
+            ' The date goes in as a date: as dd/MM/yyyy text it parses only where the culture's short
+            ' date is dd/MM/yyyy, which Mono does not take from the registry setting.
+            ShiftsDataGridView.CurrentRow.Cells(2).Value = DateTime.Now
             ShiftsDataGridView.CurrentRow.Cells(4).Value = "Open"
             Me.Validate()
             Me.ShiftsBindingSource.EndEdit()
             ' The new shift row is saved before Addtender, which reads the shift ID from
             ' ShiftIDLabel1.
             Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
+            ' Mono's bound labels do not follow the saved row's new ShiftID by themselves.
+            ShiftsBindingSource.ResetBindings(False)
             Label1.Text = "Opening Balance"
             ContinueBtn.Text = "Open Shift"
             ' The X button stays disabled until Continue saves the opening balances.
@@ -82,6 +87,9 @@ Public Class ShiftFrm
         While C < Val(DaySumCatDGVRC)
 
             ShiftTenderTblBindingSource.AddNew()
+            ' Mono's grid leaves its current row behind on AddNew; rebuilt and moved, it stands on the new row.
+            ShiftTenderTblBindingSource.ResetBindings(False)
+            ShiftTenderTblBindingSource.MoveLast()
             ShiftTenderTblDataGridView.CurrentRow.Cells(0).Value = ShiftIDLabel1.Text
             ShiftTenderTblDataGridView.CurrentRow.Cells(1).Value = UserNameLabel1.Text
             ' Takes the ledger name from the current ledger row, which the MoveNext below advances
@@ -131,7 +139,7 @@ Public Class ShiftFrm
 
     Private Sub CloseShiftBtn_Click(sender As Object, e As EventArgs) Handles CloseShiftBtn.Click
 
-        ShiftsDataGridView.CurrentRow.Cells(3).Value = DateTime.Now.ToString("dd/MM/yyyy HH:mm:ss")
+        ShiftsDataGridView.CurrentRow.Cells(3).Value = DateTime.Now
         ShiftsDataGridView.CurrentRow.Cells(4).Value = "Closed"
         Me.Validate()
         Me.ShiftsBindingSource.EndEdit()
@@ -310,7 +318,7 @@ Public Class ShiftFrm
         If Label1.Text = "Closing Balance" Then
 
             ' The shift is marked Closed and saved before the counted balances are saved.
-            ShiftsDataGridView.CurrentRow.Cells(3).Value = DateTime.Now.ToString("dd/MM/yyyy HH:mm:ss")
+            ShiftsDataGridView.CurrentRow.Cells(3).Value = DateTime.Now
             ShiftsDataGridView.CurrentRow.Cells(4).Value = "Closed"
             Me.Validate()
             Me.ShiftsBindingSource.EndEdit()
