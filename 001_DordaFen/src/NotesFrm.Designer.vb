@@ -254,7 +254,7 @@ Partial Class NotesFrm
         '
         'NoteBranchTextBox
         '
-        Me.NoteBranchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NotesTBLBindingSource, "NoteBranch", True))
+        Me.NoteBranchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NotesTBLBindingSource, "NoteBranch", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NoteBranchTextBox.Location = New System.Drawing.Point(880, 65)
         Me.NoteBranchTextBox.Name = "NoteBranchTextBox"
         Me.NoteBranchTextBox.Size = New System.Drawing.Size(100, 20)
@@ -262,7 +262,7 @@ Partial Class NotesFrm
         '
         'NoteHeadTextBox
         '
-        Me.NoteHeadTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NotesTBLBindingSource, "NoteHead", True))
+        Me.NoteHeadTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NotesTBLBindingSource, "NoteHead", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NoteHeadTextBox.Location = New System.Drawing.Point(843, 133)
         Me.NoteHeadTextBox.Name = "NoteHeadTextBox"
         Me.NoteHeadTextBox.Size = New System.Drawing.Size(337, 20)
@@ -272,7 +272,7 @@ Partial Class NotesFrm
         '
         Me.NoteDescriptionTextBox.BackColor = System.Drawing.SystemColors.Control
         Me.NoteDescriptionTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.NoteDescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NotesTBLBindingSource, "NoteDescription", True))
+        Me.NoteDescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NotesTBLBindingSource, "NoteDescription", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NoteDescriptionTextBox.Location = New System.Drawing.Point(362, 95)
         Me.NoteDescriptionTextBox.Multiline = True
         Me.NoteDescriptionTextBox.Name = "NoteDescriptionTextBox"

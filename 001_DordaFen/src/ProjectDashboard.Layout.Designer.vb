@@ -439,39 +439,39 @@ Partial Class ProjectDashboard
         Me.ProjectHeadDataGridView.Size = New System.Drawing.Size(900, 300)
         Me.Controls.Add(Me.ProjectHeadDataGridView)
         Me.FinishedPerLabel1.Name = "FinishedPerLabel1"
-        Me.FinishedPerLabel1.Text = "FinishedPerLabel1"
+        Me.FinishedPerLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "FinishedPer", True))
         Me.FinishedPerLabel1.Location = New System.Drawing.Point(0, 395)
         Me.Controls.Add(Me.FinishedPerLabel1)
         Me.ProjectReferenceLabel1.Name = "ProjectReferenceLabel1"
-        Me.ProjectReferenceLabel1.Text = "ProjectReferenceLabel1"
+        Me.ProjectReferenceLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectReference", True))
         Me.ProjectReferenceLabel1.Location = New System.Drawing.Point(160, 395)
         Me.Controls.Add(Me.ProjectReferenceLabel1)
         Me.ProjectSupervaisorLabel1.Name = "ProjectSupervaisorLabel1"
-        Me.ProjectSupervaisorLabel1.Text = "ProjectSupervaisorLabel1"
+        Me.ProjectSupervaisorLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectSupervaisor", True))
         Me.ProjectSupervaisorLabel1.Location = New System.Drawing.Point(320, 395)
         Me.Controls.Add(Me.ProjectSupervaisorLabel1)
         Me.ProjectEstimatedAmountLabel1.Name = "ProjectEstimatedAmountLabel1"
-        Me.ProjectEstimatedAmountLabel1.Text = "ProjectEstimatedAmountLabel1"
+        Me.ProjectEstimatedAmountLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectEstimatedAmount", True))
         Me.ProjectEstimatedAmountLabel1.Location = New System.Drawing.Point(480, 395)
         Me.Controls.Add(Me.ProjectEstimatedAmountLabel1)
         Me.ProjectActulDateLabel1.Name = "ProjectActulDateLabel1"
-        Me.ProjectActulDateLabel1.Text = "ProjectActulDateLabel1"
+        Me.ProjectActulDateLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectActulDate", True))
         Me.ProjectActulDateLabel1.Location = New System.Drawing.Point(640, 395)
         Me.Controls.Add(Me.ProjectActulDateLabel1)
         Me.ProjectEndDateLabel1.Name = "ProjectEndDateLabel1"
-        Me.ProjectEndDateLabel1.Text = "ProjectEndDateLabel1"
+        Me.ProjectEndDateLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectEndDate", True))
         Me.ProjectEndDateLabel1.Location = New System.Drawing.Point(800, 395)
         Me.Controls.Add(Me.ProjectEndDateLabel1)
         Me.ProjectStartDateLabel1.Name = "ProjectStartDateLabel1"
-        Me.ProjectStartDateLabel1.Text = "ProjectStartDateLabel1"
+        Me.ProjectStartDateLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectStartDate", True))
         Me.ProjectStartDateLabel1.Location = New System.Drawing.Point(0, 425)
         Me.Controls.Add(Me.ProjectStartDateLabel1)
         Me.ProjectLocationLabel1.Name = "ProjectLocationLabel1"
-        Me.ProjectLocationLabel1.Text = "ProjectLocationLabel1"
+        Me.ProjectLocationLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectLocation", True))
         Me.ProjectLocationLabel1.Location = New System.Drawing.Point(160, 425)
         Me.Controls.Add(Me.ProjectLocationLabel1)
         Me.ProjectCustomerAddressLabel1.Name = "ProjectCustomerAddressLabel1"
-        Me.ProjectCustomerAddressLabel1.Text = "ProjectCustomerAddressLabel1"
+        Me.ProjectCustomerAddressLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectCustomerAddress", True))
         Me.ProjectCustomerAddressLabel1.Location = New System.Drawing.Point(320, 425)
         Me.Controls.Add(Me.ProjectCustomerAddressLabel1)
         Me.Button1.Name = "Button1"
@@ -536,7 +536,7 @@ Partial Class ProjectDashboard
         Me.NewBtn.Location = New System.Drawing.Point(160, 485)
         Me.Controls.Add(Me.NewBtn)
         Me.ProjectDetailsLabel1.Name = "ProjectDetailsLabel1"
-        Me.ProjectDetailsLabel1.Text = "ProjectDetailsLabel1"
+        Me.ProjectDetailsLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectDetails", True))
         Me.ProjectDetailsLabel1.Location = New System.Drawing.Point(320, 485)
         Me.Controls.Add(Me.ProjectDetailsLabel1)
         Me.Button7.Name = "Button7"
@@ -681,7 +681,7 @@ Partial Class ProjectDashboard
         Me.FinPerLink.Location = New System.Drawing.Point(480, 605)
         Me.Controls.Add(Me.FinPerLink)
         Me.ProjectStatusLabel1.Name = "ProjectStatusLabel1"
-        Me.ProjectStatusLabel1.Text = "ProjectStatusLabel1"
+        Me.ProjectStatusLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectStatus", True))
         Me.ProjectStatusLabel1.Location = New System.Drawing.Point(640, 605)
         Me.Controls.Add(Me.ProjectStatusLabel1)
         Me.statusupdlink.Name = "statusupdlink"
@@ -697,7 +697,7 @@ Partial Class ProjectDashboard
         Me.refreshBtn.Location = New System.Drawing.Point(160, 635)
         Me.Controls.Add(Me.refreshBtn)
         Me.ProjectAssignedPersonsLabel1.Name = "ProjectAssignedPersonsLabel1"
-        Me.ProjectAssignedPersonsLabel1.Text = "ProjectAssignedPersonsLabel1"
+        Me.ProjectAssignedPersonsLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectAssignedPersons", True))
         Me.ProjectAssignedPersonsLabel1.Location = New System.Drawing.Point(320, 635)
         Me.Controls.Add(Me.ProjectAssignedPersonsLabel1)
         Me.qotview.Name = "qotview"
@@ -798,23 +798,23 @@ Partial Class ProjectDashboard
         Me.BalanceAmt.Location = New System.Drawing.Point(800, 725)
         Me.Controls.Add(Me.BalanceAmt)
         Me.ProjectCustom1Label1.Name = "ProjectCustom1Label1"
-        Me.ProjectCustom1Label1.Text = "ProjectCustom1Label1"
+        Me.ProjectCustom1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectCustom1", True))
         Me.ProjectCustom1Label1.Location = New System.Drawing.Point(0, 755)
         Me.Controls.Add(Me.ProjectCustom1Label1)
         Me.ProjectCustom2Label1.Name = "ProjectCustom2Label1"
-        Me.ProjectCustom2Label1.Text = "ProjectCustom2Label1"
+        Me.ProjectCustom2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectCustom2", True))
         Me.ProjectCustom2Label1.Location = New System.Drawing.Point(160, 755)
         Me.Controls.Add(Me.ProjectCustom2Label1)
         Me.ProjectCustom3Label1.Name = "ProjectCustom3Label1"
-        Me.ProjectCustom3Label1.Text = "ProjectCustom3Label1"
+        Me.ProjectCustom3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectCustom3", True))
         Me.ProjectCustom3Label1.Location = New System.Drawing.Point(320, 755)
         Me.Controls.Add(Me.ProjectCustom3Label1)
         Me.ProjectCustom4Label1.Name = "ProjectCustom4Label1"
-        Me.ProjectCustom4Label1.Text = "ProjectCustom4Label1"
+        Me.ProjectCustom4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectCustom4", True))
         Me.ProjectCustom4Label1.Location = New System.Drawing.Point(480, 755)
         Me.Controls.Add(Me.ProjectCustom4Label1)
         Me.ProjectCustom5Label1.Name = "ProjectCustom5Label1"
-        Me.ProjectCustom5Label1.Text = "ProjectCustom5Label1"
+        Me.ProjectCustom5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjectCustom5", True))
         Me.ProjectCustom5Label1.Location = New System.Drawing.Point(640, 755)
         Me.Controls.Add(Me.ProjectCustom5Label1)
         Me.LinkLabel1.Name = "LinkLabel1"

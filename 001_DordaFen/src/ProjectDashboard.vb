@@ -29,18 +29,17 @@ Partial Public Class ProjectDashboard
 
     ''' <summary>
     ''' Dim at class level makes these Private fields, not locals. Each connection and command keeps
-    ''' whatever was last assigned to it, across calls and across every method of the form. They
-    ''' start as Nothing, so any use before an assignment throws NullReferenceException.
+    ''' whatever was last assigned to it, across calls and across every method of the form.
     ''' </summary>
-    Dim cndcon As SqlConnection
-    Dim cndcmd As SqlCommand
+    Dim cndcon As New SqlConnection
+    Dim cndcmd As New SqlCommand
     ''' <summary>
     ''' This is a separate connection and command pair from cndcon/cndcmd and con/cmd. Assigning or
     ''' closing one pair leaves the other two untouched.
     ''' </summary>
-    Dim con21 As SqlConnection
-    Dim cmd21 As SqlCommand
-    Dim con As SqlConnection
-    Dim cmd As SqlCommand
+    Dim con21 As New SqlConnection
+    Dim cmd21 As New SqlCommand
+    Dim con As New SqlConnection
+    Dim cmd As New SqlCommand
 
 End Class

@@ -112,10 +112,10 @@ Partial Class PurchaseProcessDashboard
     Friend WithEvents MProcessStatus As DataGridViewTextBoxColumn
     Friend WithEvents BackBtn As Button
     Friend WithEvents journalpnl As Panel
-    Private cndcon As System.Data.SqlClient.SqlConnection
-    Private cndcmd As System.Data.SqlClient.SqlCommand
-    Private con21 As Data.SqlClient.SqlConnection
-    Private cmd21 As Data.SqlClient.SqlCommand
+    Private cndcon As New System.Data.SqlClient.SqlConnection
+    Private cndcmd As New System.Data.SqlClient.SqlCommand
+    Private con21 As New Data.SqlClient.SqlConnection
+    Private cmd21 As New Data.SqlClient.SqlCommand
     Friend WithEvents Button1 As Button
     Friend WithEvents Panel2 As Panel
     Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn

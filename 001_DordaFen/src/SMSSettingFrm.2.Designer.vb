@@ -404,7 +404,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetAPI1TextBox
         '
-        Me.SMSSetAPI1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI1", True))
+        Me.SMSSetAPI1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetAPI1TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetAPI1TextBox.Location = New System.Drawing.Point(122, 45)
         Me.SMSSetAPI1TextBox.Name = "SMSSetAPI1TextBox"
@@ -413,7 +413,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetUserNameTextBox
         '
-        Me.SMSSetUserNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetUserName", True))
+        Me.SMSSetUserNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetUserName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetUserNameTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetUserNameTextBox.Location = New System.Drawing.Point(122, 71)
         Me.SMSSetUserNameTextBox.Name = "SMSSetUserNameTextBox"
@@ -422,7 +422,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetAPI2TextBox
         '
-        Me.SMSSetAPI2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI2", True))
+        Me.SMSSetAPI2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetAPI2TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetAPI2TextBox.Location = New System.Drawing.Point(122, 97)
         Me.SMSSetAPI2TextBox.Name = "SMSSetAPI2TextBox"
@@ -431,7 +431,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetPasswordTextBox
         '
-        Me.SMSSetPasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetPassword", True))
+        Me.SMSSetPasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetPassword", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetPasswordTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetPasswordTextBox.Location = New System.Drawing.Point(122, 123)
         Me.SMSSetPasswordTextBox.Name = "SMSSetPasswordTextBox"
@@ -440,7 +440,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetAPI3TextBox
         '
-        Me.SMSSetAPI3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI3", True))
+        Me.SMSSetAPI3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetAPI3TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetAPI3TextBox.Location = New System.Drawing.Point(122, 149)
         Me.SMSSetAPI3TextBox.Name = "SMSSetAPI3TextBox"
@@ -449,7 +449,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetAPI4TextBox
         '
-        Me.SMSSetAPI4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI4", True))
+        Me.SMSSetAPI4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetAPI4TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetAPI4TextBox.Location = New System.Drawing.Point(122, 175)
         Me.SMSSetAPI4TextBox.Name = "SMSSetAPI4TextBox"
@@ -458,7 +458,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetAPI5TextBox
         '
-        Me.SMSSetAPI5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI5", True))
+        Me.SMSSetAPI5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetAPI5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetAPI5TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetAPI5TextBox.Location = New System.Drawing.Point(122, 201)
         Me.SMSSetAPI5TextBox.Name = "SMSSetAPI5TextBox"
@@ -467,7 +467,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSetWebsiteTextBox
         '
-        Me.SMSSetWebsiteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetWebsite", True))
+        Me.SMSSetWebsiteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSetWebsite", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSetWebsiteTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SMSSetWebsiteTextBox.Location = New System.Drawing.Point(122, 19)
         Me.SMSSetWebsiteTextBox.Name = "SMSSetWebsiteTextBox"
@@ -632,7 +632,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSenderCodeTextBox
         '
-        Me.SMSSenderCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSenderCode", True))
+        Me.SMSSenderCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSenderCode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSenderCodeTextBox.Location = New System.Drawing.Point(122, 308)
         Me.SMSSenderCodeTextBox.Name = "SMSSenderCodeTextBox"
         Me.SMSSenderCodeTextBox.Size = New System.Drawing.Size(206, 20)
@@ -640,7 +640,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSenderTextBox
         '
-        Me.SMSSenderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSender", True))
+        Me.SMSSenderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSender", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSenderTextBox.Location = New System.Drawing.Point(122, 276)
         Me.SMSSenderTextBox.Name = "SMSSenderTextBox"
         Me.SMSSenderTextBox.Size = New System.Drawing.Size(206, 20)
@@ -648,7 +648,7 @@ Partial Class SMSSettingFrm
         '
         'SMSSettCountryCodeTextBox
         '
-        Me.SMSSettCountryCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSettCountryCode", True))
+        Me.SMSSettCountryCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SMSSettingsTBLBindingSource, "SMSSettCountryCode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SMSSettCountryCodeTextBox.Location = New System.Drawing.Point(122, 241)
         Me.SMSSettCountryCodeTextBox.Name = "SMSSettCountryCodeTextBox"
         Me.SMSSettCountryCodeTextBox.Size = New System.Drawing.Size(206, 20)

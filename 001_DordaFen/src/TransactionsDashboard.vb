@@ -50,17 +50,15 @@ Partial Public Class TransactionsDashboard
     Friend WithEvents productionbtn As Button
 
     ''' <summary>
-    ''' Dim at class level makes these fields Private to the form. They are declared without New, so
-    ''' each one stays Nothing until it is assigned. Calling a member on one before that throws a
-    ''' NullReferenceException.
+    ''' Dim at class level makes these fields Private to the form.
     ''' </summary>
-    Dim con As SqlConnection
-    Dim cmd As SqlCommand
+    Dim con As New SqlConnection
+    Dim cmd As New SqlCommand
     ''' <summary>
     ''' This is a second, independent connection and command pair. A command runs on whichever
     ''' connection its Connection property names. Pairing cndcmd with con, or cmd with cndcon, would
     ''' send the query through the other connection.
     ''' </summary>
-    Dim cndcon As SqlConnection
-    Dim cndcmd As SqlCommand
+    Dim cndcon As New SqlConnection
+    Dim cndcmd As New SqlCommand
 End Class

@@ -8,19 +8,19 @@ Partial Public Class SalesProcessDashboard
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Class-level Dim fields are Private and are Nothing until assigned. An open SqlConnection
+    ''' Class-level Dim fields are Private. An open SqlConnection
     ''' keeps its pooled connection until it is closed or disposed. Declaring it here does not
     ''' register it with components, so the code that opens it is the one that must close it.
     ''' </summary>
-    Dim con21 As SqlConnection
-    Dim cmd21 As SqlCommand
+    Dim con21 As New SqlConnection
+    Dim cmd21 As New SqlCommand
 
     ''' <summary>
     ''' This is a second connection and command pair. Two queries can be prepared at once without
     ''' one overwriting the other's command text or connection state.
     ''' </summary>
-    Dim cndcon As SqlConnection
-    Dim cndcmd As SqlCommand
+    Dim cndcon As New SqlConnection
+    Dim cndcmd As New SqlCommand
 
 End Class
 End Namespace

@@ -1206,6 +1206,7 @@ CREATE TABLE [dbo].[SMSSettingsTBL] (
     [SMSSender] VARCHAR(50) NULL,
     [SMSSenderCode] VARCHAR(100) NULL
 );
+INSERT INTO [dbo].[SMSSettingsTBL] ([SMSSetWebsite]) VALUES ('');
 
 CREATE TABLE [dbo].[SMSStoreTBL] (
     [SMSStrID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -2038,6 +2039,7 @@ CREATE TABLE [dbo].[FTP_Tbl] (
     [FTPPassword] VARCHAR(200) NOT NULL,
     [BaseFolder] VARCHAR(300) NOT NULL
 );
+INSERT INTO [dbo].[FTP_Tbl] ([FTPHost], [FTPPort], [FTPUsername], [FTPPassword], [BaseFolder]) VALUES ('', 21, '', '', '');
 
 CREATE TABLE [dbo].[WIPStages] (
     [WIPID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
