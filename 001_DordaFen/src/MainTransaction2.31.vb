@@ -142,7 +142,8 @@ SkipRemoving:
             Dim innerLoop As Integer
             For innerLoop = rowccounter1 - 1 To 0 Step -1
                 If TaxSummaryTBLDataGridView.Rows(rowccounter1).Cells(9).Value = TaxSummaryTBLDataGridView.Rows(innerLoop).Cells(9).Value Then
-                    TaxSummaryTBLDataGridView.Rows.RemoveAt(rowccounter1)
+                    ' Through the binding source: Mono's grid takes a bound row out of its view only.
+                    TaxSummaryTBLBindingSource.RemoveAt(rowccounter1)
                     Exit For
                 End If
             Next

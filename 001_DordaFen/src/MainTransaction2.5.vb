@@ -539,8 +539,9 @@ Partial Public Class MainTransaction2
                                         ' kept in serial order, the removed line is the one this
                                         ' call just added. Example: an existing line at quantity 2
                                         ' plus one scan with WeightOrQty 1 ends as a single line
-                                        ' at 3.
-                                        TransactionsTBLDataGridView.Rows.Remove(foundRows(foundRows.Count - 1))
+                                        ' at 3. Through the binding source: Mono's grid takes a
+                                        ' bound row out of its view only.
+                                        TransactionsTBLBindingSource.Remove(foundRows(foundRows.Count - 1).DataBoundItem)
                                     End If
                                     For Each row As DataGridViewRow In TransactionsTBLDataGridView.Rows
                                         If Not row.IsNewRow AndAlso _
@@ -1090,8 +1091,8 @@ Partial Public Class MainTransaction2
                                     If foundRows.Count > 1 Then
                                         ' Same merge rule as the other branch: the last match in
                                         ' display order is dropped and the first match keeps the
-                                        ' quantity.
-                                        TransactionsTBLDataGridView.Rows.Remove(foundRows(foundRows.Count - 1))
+                                        ' quantity. Through the binding source, as above.
+                                        TransactionsTBLBindingSource.Remove(foundRows(foundRows.Count - 1).DataBoundItem)
                                     End If
                                     For Each row As DataGridViewRow In TransactionsTBLDataGridView.Rows
                                         If Not row.IsNewRow AndAlso _

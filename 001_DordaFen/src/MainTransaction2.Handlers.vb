@@ -225,14 +225,20 @@ L0:
         Return New Converter(num, Converter.ConvertStyle.English).Convert()
     End Function
 
-    ' Mono's grid moves its current cell when the binding position changes, before it adds the
-    ' row of TransactionsTBLBindingSource.AddNew, and adds a second row when the pending new row is
-    ' committed. The rows are rebuilt from the list here, as .NET shows them, so the CurrentRow
-    ' writes that follow AddNew reach the new line.
-    Private Sub TransactionsTBLBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TransactionsTBLBindingSource.ListChanged
+    ' Mono's grid adds a second row when the pending new row of its BindingSource is committed,
+    ' and BindingSource.AddNew leaves the position on the old row. The rows are rebuilt from the
+    ' list and the new row made current, as .NET does, so the CurrentRow writes that follow
+    ' AddNew reach the new row.
+    Private Sub BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TransactionsTBLBindingSource.ListChanged, TaxSummaryTBLBindingSource.ListChanged
         If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Exit Sub
-        If TransactionsTBLDataGridView.RowCount <> TransactionsTBLBindingSource.Count OrElse TransactionsTBLDataGridView.CurrentRow Is Nothing OrElse TransactionsTBLDataGridView.CurrentRow.Index <> TransactionsTBLBindingSource.Position Then
-            TransactionsTBLBindingSource.ResetBindings(False)
+        Dim source = CType(sender, BindingSource)
+        Dim grid = If(source Is TaxSummaryTBLBindingSource, TaxSummaryTBLDataGridView, TransactionsTBLDataGridView)
+        If grid.RowCount <> source.Count Then source.ResetBindings(False)
+        Dim added = TryCast(source(e.NewIndex), DataRowView)
+        If added Is Nothing OrElse Not added.IsNew Then Exit Sub
+        source.Position = e.NewIndex
+        If grid.CurrentRow Is Nothing OrElse grid.CurrentRow.Index <> e.NewIndex Then
+            grid.CurrentCell = grid.Rows(e.NewIndex).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
         End If
     End Sub
 End Class

@@ -41,6 +41,8 @@ Public Module VoucherData
             VExec("UPDATE VoucherSettingTBL SET CompulsoryEmployeeSelect = 'No', SummarizeItemsOnBarcodeScan = 'Disable' WHERE VoucherName = @p0 AND VoucherBranch = @p1 AND CompulsoryEmployeeSelect IS NULL", t, Branch)
             VExec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = @p1) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, @p1, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User, t)
         Next
+        ' The cash account the payment panel offers (a Cash ledger shown for payment).
+        VExec("IF NOT EXISTS (SELECT 1 FROM LedgerHeadTbl WHERE LedName = 'Cash') INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAccountSpecific, LedAct, LedStatementLockStatus, LedCreditLimitAmt, LedCreditLimitAmtPermission, LedCreditDaysLimit, LedCreditDaysPermission, DisplayMOP) VALUES ('Cash', 'Cash', 'Cash-in-Hand', 'CashOrBank', 'Active', '', 0, 'Allow', 0, 'Allow', 'Enable')")
         VExec("IF NOT EXISTS (SELECT 1 FROM StockLocationHead WHERE StockLocBranch = @p0 AND StockLocationName = '<Default>') INSERT INTO StockLocationHead (StockLocBranch, StockLocationName) VALUES (@p0, '<Default>')", Branch)
         seeded = True
     End Sub
@@ -107,14 +109,55 @@ Public Module VoucherHelpers
         Return frm
     End Function
 
-    ' Types the item's name in the search box and clicks Add, as a user picks an item.
+    ' Types the item's name in the search box and clicks Add, as a user picks an item, then types the quantity.
     Public Sub AddLine(frm As MainTransaction2, item As String, qty As Decimal)
         frm.ItemSearchModeComboBox.Text = "Item Name Search"
         frm.SearchText2.Text = item
-        Pump(0.3)
+        Pump(3, Function() frm.ItemHeadTblDataGridView.CurrentRow IsNot Nothing AndAlso CStr(frm.ItemHeadTblDataGridView.CurrentRow.Cells(1).Value) = item)
+        Dim before = frm.TransactionsTBLDataGridView.RowCount
         frm.AddBtn.PerformClick()
-        Pump(0.3)
-        frm.TransactionsTBLDataGridView.CurrentRow.Cells(28).Value = qty
+        Pump(3, Function() frm.TransactionsTBLDataGridView.RowCount > before)
+        ' The quantity is typed into the line's Qty cell, as a user edits the grid.
+        Dim grid = frm.TransactionsTBLDataGridView
+        grid.CurrentCell = grid.CurrentRow.Cells(28)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = qty.ToString()
+        grid.EndEdit()
         Pump(0.2)
+    End Sub
+
+    ' Clicks Save and then, in the payment panel, the save button of the payment mode (Cash for
+    ' sales and purchases; vouchers without payment save with None).
+    Public Sub SaveVoucher(frm As MainTransaction2)
+        frm.SaveButn.PerformClick()
+        Pump(1)
+        If frm.MOPCashBtn.Enabled Then frm.CashSaveBtn.PerformClick() Else frm.NoneSaveBtn.PerformClick()
+        Pump(2)
+    End Sub
+
+    ' The lines a voucher of this title saved for the party, in line order.
+    Public Function SavedLines(title As String, party As String) As DataTable
+        Return VTable("SELECT MItemName, MQty, MRate, MQtyIN, MQtyOUT, MNetTotal, MInvNo, MStkLocation FROM TransactionsTBL WHERE MParty = @p0 AND MVoucherName = @p1 AND MBranch = @p2 ORDER BY MSlNo", party, title, Branch)
+    End Function
+
+    ' The header rows a voucher of this title saved for the party.
+    Public Function SavedHeads(title As String, party As String) As DataTable
+        Return VTable("SELECT MSInvNo, MSModeOfPayment, MSNetTotal FROM TransactionSingleTBL WHERE MSParyt = @p0 AND MSVoucherName = @p1 AND MSBranch = @p2", party, title, Branch)
+    End Function
+
+    ' The ledger rows a voucher posted: ledger name -> (Dr, Cr).
+    Public Function LedgerRows(title As String, number As Integer) As Dictionary(Of String, Tuple(Of Decimal, Decimal))
+        Dim rows As New Dictionary(Of String, Tuple(Of Decimal, Decimal))
+        For Each r As DataRow In VTable("SELECT LedLedgerName, LedDr, LedCr FROM LedgerMainTBL WHERE LedVoucherName = @p0 AND LedVoucherNumber = @p1 AND LedBranch = @p2", title, number, Branch).Rows
+            rows(CStr(r(0))) = Tuple.Create(CDec(r(1)), CDec(r(2)))
+        Next
+        Return rows
+    End Function
+
+    ' Stock on hand for an item at the default location of branch Main (an opening stock line).
+    Public Sub StockIn(item As String, qty As Decimal)
+        VExec("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MInvNo, MBranch, MItemName, MItemCode, MStkLocation, MQty, MQtyIN, MQtyOUT, MDate) " &
+              "SELECT 'Opening Stock', 'Opening Stock', 0, @p0, ItemName, ItemCode, '<Default>', @p2, @p2, 0, @p3 FROM ItemHeadTbl WHERE ItemName = @p1",
+              Branch, item, qty, Date.Today)
     End Sub
 End Module
