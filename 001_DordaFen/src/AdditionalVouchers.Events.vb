@@ -81,9 +81,7 @@ Partial Class AdditionalVouchers
                 BranchHeadTblBindingSource.MoveFirst()
                 Dim num2 As Integer = 1
                 While num2 < Val(num)
-                    VoucherSettingTBLBindingSource.AddNew()
-                    ' Mono's grid leaves its current row behind on AddNew; rebuilt, it stands on the new row.
-                    VoucherSettingTBLBindingSource.ResetBindings(False)
+                    SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = VoucherTypeCombo.Text
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = VoucherName.Text
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(3).Value = (BranchHeadTblDataGridView.CurrentRow.Cells(0).Value)
@@ -97,9 +95,7 @@ Partial Class AdditionalVouchers
                 Dim num3 As Integer = (UserAcc2DataGridView.RowCount + 1)
                 UserAcc2BindingSource.MoveFirst()
                 For num4 As Integer = 1 To Val(num3) - 1
-                    UsrPrmissBindingSource.AddNew()
-                    ' Mono's grid leaves its current row behind on AddNew; rebuilt, it stands on the new row.
-                    UsrPrmissBindingSource.ResetBindings(False)
+                    SelectNewRow(UsrPrmissDataGridView, UsrPrmissBindingSource.AddNew())
                     UsrPrmissDataGridView.CurrentRow.Cells(0).Value = VoucherName.Text
                     If VoucherTypeCombo.Text = "Receipt" Or VoucherTypeCombo.Text = "Payment" Or VoucherTypeCombo.Text = "Contra" Or VoucherTypeCombo.Text = "Opening" Or VoucherTypeCombo.Text = "Journal" Then
                         UsrPrmissDataGridView.CurrentRow.Cells(1).Value = "Journal"
@@ -139,6 +135,8 @@ Partial Class AdditionalVouchers
                     VcTypeTextBox.Text = "Vouchers"
                 End If
                 Validate()
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
+                For Each b As Binding In BindingContext(VoucherNamesTBLBindingSource).Bindings : b.WriteValue() : Next
                 VoucherNamesTBLBindingSource.EndEdit()
                 VoucherNamesTBLTableAdapter.Update(DordaFenDBDataSet)
                 VoucherDefault.ActionTypeTXT.Text = "Voucher"

@@ -75,9 +75,7 @@ Public Class CurrencyHead2
 
             ' AddNew makes the new row current, so CurrentRow below is that row. It reaches the
             ' database only when Save calls UpdateAll.
-            CurrencyHeadBindingSource.AddNew()
-            ' Mono's grid does not follow the new position when it had no current row before.
-            CurrencyHeadDataGridView.CurrentCell = CurrencyHeadDataGridView.Rows(CurrencyHeadBindingSource.Position).Cells(0)
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             ' Cells are set by column position, not name: 0 Currency, 1 CurrAmount (rate), 2
             ' CurrInwMajor, 3 CurrInwMinor, 4 CurrDecimalPlace. Reordering grid columns in the
             ' designer shifts these writes.

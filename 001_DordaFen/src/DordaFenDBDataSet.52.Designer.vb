@@ -366,6 +366,11 @@ Partial Public Class DordaFenDBDataSet
             Me.columnWAverageCost.MaxLength = 50
             Me.columnWLastCost.MaxLength = 50
             Me.columnCompulsoryEmployeeSelect.MaxLength = 50
+            ' No screen that adds a settings row sets these three search-grid widths, so a new row
+            ' takes width 0 (column hidden) instead of failing the NOT NULL check.
+            Me.columnWSearchLastPCost.DefaultValue = CType("0", Object)
+            Me.columnWSearchAvgCost.DefaultValue = CType("0", Object)
+            Me.columnWSearchLandedCost.DefaultValue = CType("0", Object)
             Me.columnWSearchLastPCost.AllowDBNull = false
             Me.columnWSearchLastPCost.MaxLength = 50
             Me.columnWSearchAvgCost.AllowDBNull = false

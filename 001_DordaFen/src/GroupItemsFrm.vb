@@ -117,7 +117,7 @@ Public Class GroupItemsFrm
             ' The new component row copies name, code, unit and cost from the catalogue row and
             ' starts at quantity 1, so TotalRate (cell 6) equals the cost rate. Cell 5 links it to
             ' the selected bundle's ItemCode.
-            ItemGroupTblBindingSource.AddNew()
+            SelectNewRow(ItemGroupTblDataGridView, ItemGroupTblBindingSource.AddNew())
             ItemGroupTblDataGridView.CurrentRow.Cells(0).Value = DataGridView1.CurrentRow.Cells(0).Value
             ItemGroupTblDataGridView.CurrentRow.Cells(1).Value = DataGridView1.CurrentRow.Cells(2).Value
             ItemGroupTblDataGridView.CurrentRow.Cells(2).Value = 1

@@ -435,6 +435,8 @@ err3:
                 MdiMainFrm.Show()
                 MdiMainFrm.DTConText.Text = DTConText.Text
                 MdiMainFrm.UserLBL.Text = TextBox1.Text
+                ' The screens of the newer version look permissions up by UsergroupLBL.
+                MdiMainFrm.UsergroupLBL.Text = TextBox1.Text
                 MdiMainFrm.PassLBL.Text = TextBox2.Text
                 MdiMainFrm.branchlbl.Text = BranchCombo.Text
                 MdiMainFrm.UserRollLbl.Text = UserRollTextBox1.Text
@@ -462,6 +464,8 @@ err3:
                 MdiMainFrm.Show()
                 MdiMainFrm.DTConText.Text = DTConText.Text
                 MdiMainFrm.UserLBL.Text = TextBox1.Text
+                ' The screens of the newer version look permissions up by UsergroupLBL.
+                MdiMainFrm.UsergroupLBL.Text = TextBox1.Text
                 MdiMainFrm.PassLBL.Text = TextBox2.Text
                 MdiMainFrm.branchlbl.Text = BranchCombo.Text
                 MdiMainFrm.UserRollLbl.Text = UserRollTextBox1.Text

@@ -389,6 +389,8 @@ Partial Public Class VoucherDefault
                 ' have changes to write. Calling Update first would leave the current row's edit
                 ' unsaved.
                 Me.Validate()
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
+                For Each b As Binding In BindingContext(VoucherSettingTBLBindingSource).Bindings : b.WriteValue() : Next
                 Me.VoucherSettingTBLBindingSource.EndEdit()
 
                 ' Each branch is written to the database before the filter moves to the next one.
@@ -446,6 +448,8 @@ Partial Public Class VoucherDefault
                 VCNoHeadTextBox.Text = "Voucher No. "
 
                 Me.Validate()
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
+                For Each b As Binding In BindingContext(VoucherSettingTBLBindingSource).Bindings : b.WriteValue() : Next
                 Me.VoucherSettingTBLBindingSource.EndEdit()
 
                 Me.VoucherSettingTBLTableAdapter.Update(Me.DordaFenDBDataSet)
