@@ -18,7 +18,7 @@ Partial Public Class KOT_OrderTaking
 
     End Sub
 
-    Private Sub KOT_OrderTaking_Load(sender As Object, e As EventArgs)
+    Private Sub KOT_OrderTaking_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Every adapter is pointed at the connection string from Form1 before its Fill. Without
         ' this, the designer default would be used.
         Me.SectionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
@@ -62,7 +62,7 @@ Partial Public Class KOT_OrderTaking
 
         ' Closes the text file
         FileReader1.Close()
-L0:
+L0: On Error GoTo -1
 
         On Error GoTo L1
         Dim TextPath1 As String = My.Application.Info.DirectoryPath & "\Section1Printer.dll"
@@ -77,7 +77,7 @@ L0:
 
         ' Closes the text file
         FileReader11.Close()
-L1:
+L1: On Error GoTo -1
 
         On Error GoTo L2
         Dim TextPath2 As String = My.Application.Info.DirectoryPath & "\Section2Template.dll"
@@ -92,7 +92,7 @@ L1:
 
         ' Closes the text file
         FileReader2.Close()
-L2:
+L2: On Error GoTo -1
 
         On Error GoTo L3
         Dim TextPath12 As String = My.Application.Info.DirectoryPath & "\Section2Printer.dll"
@@ -107,7 +107,7 @@ L2:
 
         ' Closes the text file
         FileReader12.Close()
-L3:
+L3: On Error GoTo -1
 
         On Error GoTo L4
         Dim TextPath3 As String = My.Application.Info.DirectoryPath & "\Section3Template.dll"
@@ -122,7 +122,7 @@ L3:
 
         ' Closes the text file
         FileReader3.Close()
-L4:
+L4: On Error GoTo -1
 
         On Error GoTo L5
         Dim TextPath13 As String = My.Application.Info.DirectoryPath & "\Section3Printer.dll"
@@ -137,7 +137,7 @@ L4:
 
         ' Closes the text file
         FileReader13.Close()
-L5:
+L5: On Error GoTo -1
 
         On Error GoTo L6
         Dim TextPath4 As String = My.Application.Info.DirectoryPath & "\Section4Template.dll"
@@ -152,7 +152,7 @@ L5:
 
         ' Closes the text file
         FileReader4.Close()
-L6:
+L6: On Error GoTo -1
         On Error GoTo L7
         Dim TextPath14 As String = My.Application.Info.DirectoryPath & "\Section4Printer.dll"
 
@@ -166,7 +166,7 @@ L6:
 
         ' Closes the text file
         FileReader14.Close()
-L7:
+L7: On Error GoTo -1
         On Error GoTo L8
         Dim TextPath55 As String = My.Application.Info.DirectoryPath & "\SectionChk1.dll"
 
@@ -186,7 +186,7 @@ L7:
 
         ' Closes the text file
         FileReader15.Close()
-L8:
+L8: On Error GoTo -1
         On Error GoTo L9
         Dim TextPath5 As String = My.Application.Info.DirectoryPath & "\SectionChk2.dll"
 
@@ -204,7 +204,7 @@ L8:
 
         ' Closes the text file
         FileReader5.Close()
-L9:
+L9: On Error GoTo -1
 
         On Error GoTo L10
         Dim TextPath6 As String = My.Application.Info.DirectoryPath & "\SectionChk3.dll"
@@ -223,7 +223,7 @@ L9:
 
         ' Closes the text file
         FileReader6.Close()
-L10:
+L10: On Error GoTo -1
 
         On Error GoTo L11
         Dim TextPath7 As String = My.Application.Info.DirectoryPath & "\SectionChk4.dll"
@@ -242,7 +242,7 @@ L10:
 
         ' Closes the text file
         FileReader7.Close()
-L11:
+L11: On Error GoTo -1
 
 
         ' This runs after all settings have loaded, so the form opens on HomeTab with the panel
@@ -517,8 +517,9 @@ L11:
         Additemtolist()
     End Sub
     Private Sub Additemtolist()
-        ' AddNew makes the new row current, and every CurrentRow write below targets that new row.
-        Me.KOT_ItemsBindingSource.AddNew()
+        ' The new row is made current (Mono's grid does not follow AddNew's position by itself), and
+        ' every CurrentRow write below targets that new row.
+        SelectNewRow(KOT_ItemsDataGridView, Me.KOT_ItemsBindingSource.AddNew())
         KOT_ItemsDataGridView.CurrentRow.Cells(1).Value = DateTime.Now
         KOT_ItemsDataGridView.CurrentRow.Cells(2).Value = 1
         KOT_ItemsDataGridView.CurrentRow.Cells(3).Value = 1
@@ -545,6 +546,7 @@ L11:
         KOT_ItemsDataGridView.CurrentRow.Cells(22).Value = "Customer make later"
         KOT_ItemsDataGridView.CurrentRow.Cells(23).Value = "Customer address make later"
         KOT_ItemsDataGridView.CurrentRow.Cells(24).Value = "note make later"
+        CalculateTotals()
 
     End Sub
     Private Sub GenOrderNo()

@@ -192,6 +192,10 @@ Partial Public Class KOT_OrderTaking
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(120).Value = MainTransaction2.ItemHeadTblDataGridView.CurrentRow.Cells(43).Value
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(121).Value = 0
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(122).Value = MainTransaction2.ItemHeadTblDataGridView.CurrentRow.Cells(42).Value
+            ' The line's last, average and landing cost columns, which the save requires, take the item's last cost.
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(123).Value = MainTransaction2.ItemHeadTblDataGridView.CurrentRow.Cells(11).Value
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(125).Value = MainTransaction2.ItemHeadTblDataGridView.CurrentRow.Cells(11).Value
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(127).Value = MainTransaction2.ItemHeadTblDataGridView.CurrentRow.Cells(11).Value
             MainTransaction2.TransactionsTBLDataGridView.Focus()
             ' CalculateValues runs with column 28 of the new line, copied from KOT column 16, as
             ' the current cell.

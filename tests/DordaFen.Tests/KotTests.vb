@@ -1,0 +1,147 @@
+' Area I (restaurant): KOT orders taken on 002's order screen with 001's take-away and billing
+' pieces, and billed into a POS voucher, driven through the program's own forms.
+Public Class KotTests
+
+    Private Shared ReadOnly Property Forms As Global.DordaFen.My.MyProject.MyForms
+        Get
+            Return Global.DordaFen.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' A take-away counter (a KOT section head, as KOT_OrderSectionFrm saves it) for branch Main; returns its SN.
+    Private Shared Function NewTakeawayCounter(name As String) As Integer
+        VExec("INSERT INTO KOT_OrderSectionHead (OrderType, Location, Idendifier, PriceList, Branch, Employee, Status) VALUES ('TAKEAWAY', 'Counter', @p0, 'Retail Price', @p1, '', 'Vacant')", name, Branch)
+        Return CInt(VTable("SELECT SN FROM KOT_OrderSectionHead WHERE Idendifier = @p0", name).Rows(0)(0))
+    End Function
+
+    ' An item of its own menu category (so its button is among the category's first buttons); returns the item name.
+    Private Shared Function NewMenuItem(sale As Decimal, category As String) As String
+        Dim item = NewItem(sale / 2, sale)
+        VExec("UPDATE ItemHeadTbl SET ItemCategory = @p1 WHERE ItemName = @p0", item, category)
+        VExec("INSERT INTO CategoryHead (CategoryName, CategoryDefTaxClass, CategorySection, CategorySort, IsEnable) VALUES (@p0, 'Standard', '', 0, 'Enable')", category)
+        Return item
+    End Function
+
+    Private Shared Function ItemCode(item As String) As String
+        Return CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", item).Rows(0)(0))
+    End Function
+
+    ' From the home tab (its tab header clicked), clicks the take-away button and then the counter's
+    ' button, as the cashier picks the counter.
+    Private Shared Sub PickCounter(kot As KOT_OrderTaking, sn As Integer)
+        kot.TabControl1.SelectedTab = kot.HomeTab
+        Pump(0.3)
+        kot.takeawaybtn.PerformClick()
+        Pump(0.5)
+        kot.TakeawayFlowLayoutPanel.Controls.OfType(Of Button)().First(Function(b) CStr(b.Tag) = CStr(sn)).PerformClick()
+        Pump(0.5)
+    End Sub
+
+    ' Issue 12 / I5, I6: a take-away order is taken on the KOT screen (category, item button, waiter,
+    ' Start Order), then billed from the same counter into the open POS voucher and saved.
+    <Fact>
+    Public Sub TakeawayOrderIsTakenAndBilledInPos()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim category = "Menu " & suffix
+        Dim item = NewMenuItem(12, category)
+        StockIn(item, 5)
+        Dim waiter = NewParty("Employee")
+        Dim sn = NewTakeawayCounter("TA " & suffix)
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Dim main = MainWindow.Open()
+        Dim kot As KOT_OrderTaking = Nothing
+        Try
+            CatchMessages()
+            main.ItemsearchToolStripMenuItem.PerformClick()
+            Pump(1)
+            kot = Forms.KOT_OrderTaking
+            Assert.True(kot.Visible)
+            PickCounter(kot, sn)
+            Assert.Same(kot.OrderingTab, kot.TabControl2.SelectedTab)
+
+            Dim cat = kot.CategoryHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = category)
+            kot.CategoryHeadDataGridView.CurrentCell = cat.Cells(0)
+            Pump(0.3)
+            kot.FlowLayoutPanel2.Controls.OfType(Of Button)().First(Function(b) b.Name = ItemCode(item)).PerformClick()
+            Pump(0.3)
+            Assert.Equal(1, kot.KOT_ItemsDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            kot.EmployeeComboBox.SelectedIndex = kot.EmployeeComboBox.FindStringExact(waiter)
+            kot.OrderStartBtn.PerformClick()
+            Pump(1)
+
+            Dim order = VTable("SELECT OrderNo, OrderType, Waiter, OrderStatus FROM KOT_OrdersV2 WHERE OrderMainNo = @p0", CStr(sn))
+            Assert.Equal(1, order.Rows.Count)
+            Assert.Equal("TAKEAWAY", CStr(order.Rows(0)("OrderType")))
+            Assert.Equal(waiter, CStr(order.Rows(0)("Waiter")))
+            Dim lines = VTable("SELECT ItemName, Qty, Rate, Total, Status, OrderNo FROM KOT_Items WHERE OrderMainNo = @p0", CStr(sn))
+            Assert.Equal(1, lines.Rows.Count)
+            Assert.Equal(item, CStr(lines.Rows(0)("ItemName")))
+            Assert.Equal(12D, CDec(lines.Rows(0)("Rate")))
+            Assert.Equal(12D, CDec(lines.Rows(0)("Total")))
+            Assert.Equal("Serving", CStr(lines.Rows(0)("Status")))
+            Assert.Equal(CStr(order.Rows(0)("OrderNo")), CStr(lines.Rows(0)("OrderNo")))
+            Assert.Equal("Serving", CStr(VTable("SELECT Status FROM KOT_OrderSectionHead WHERE SN = @p0", sn).Rows(0)(0)))
+
+            ' Billing: the counter now has an open order; Bill takes its items into the POS voucher.
+            PickCounter(kot, sn)
+            Assert.Same(kot.GetStartTab, kot.TabControl2.SelectedTab)
+            kot.KOT_OrdersV2DataGridView.CurrentCell = kot.KOT_OrdersV2DataGridView.Rows(0).Cells(1)
+            Pump(0.3)
+            Assert.True(kot.BilltoSelectedBtn.Visible)
+            Assert.Equal("12.000", kot.Total2LBL.Text)
+            kot.BilltoSelectedBtn.PerformClick()
+            Pump(3, Function() Not kot.Visible AndAlso frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(15).Value) = item))
+            Pump(1)
+            Dim line = frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(15).Value) = item)
+            Assert.Equal(1D, CDec(line.Cells(28).Value))
+            Assert.Equal(12D, CDec(line.Cells(31).Value))
+            Assert.Equal(CStr(order.Rows(0)("OrderNo")), frm.OrderIDTxt.Text)
+            SaveVoucher(frm)
+            Dim saved = VTable("SELECT MQty, MRate, MInvNo FROM TransactionsTBL WHERE MItemName = @p0 AND MVoucherName = 'POS' AND MBranch = @p1", item, Branch)
+            Assert.Equal(1, saved.Rows.Count)
+            Assert.Equal(12D, CDec(saved.Rows(0)("MRate")))
+            Assert.Empty(Errors)
+        Finally
+            If kot IsNot Nothing AndAlso kot.Visible Then kot.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
+    ' I7 (configure KOT printing): a kitchen section is chosen for the first KOT slot on the KOT
+    ' screen's settings tab and saved into the file the screen reads back when it opens. No printer
+    ' is installed here, so the slot's printer list is empty and its printer is saved blank.
+    <Fact>
+    Public Sub KitchenSectionPrintersAreSavedAndReadBack()
+        Dim kitchen = "Kitchen " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        VExec("INSERT INTO SectionsTBL (SectionName) VALUES (@p0)", kitchen)
+        Dim main = MainWindow.Open()
+        CatchMessages()
+        main.ItemsearchToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim kot = Forms.KOT_OrderTaking
+        Try
+            kot.TabControl1.SelectedTab = kot.SettingsTab
+            kot.TabControl3.SelectedTab = kot.KotSettingsTab
+            Pump(0.3)
+            kot.Section1.SelectedIndex = kot.Section1.FindStringExact(kitchen)
+            Assert.Equal(0, kot.Section1Printer.Items.Count)
+            kot.SaveBtn.PerformClick()
+            Pump(0.5)
+            Assert.Contains("Saved", Messages)
+            Dim dir = IO.Path.GetDirectoryName(GetType(KOT_OrderTaking).Assembly.Location)
+            Assert.Equal(kitchen, IO.File.ReadAllText(IO.Path.Combine(dir, "Section1Template.dll")).Trim())
+            Assert.Equal("", IO.File.ReadAllText(IO.Path.Combine(dir, "Section1Printer.dll")).Trim())
+            kot.Close()
+            Pump(0.3)
+            main.ItemsearchToolStripMenuItem.PerformClick()
+            Pump(1)
+            kot = Forms.KOT_OrderTaking
+            Assert.Equal(kitchen, kot.Section1.Text)
+        Finally
+            If kot.Visible Then kot.Close()
+            Pump(0.3)
+        End Try
+    End Sub
+
+End Class
