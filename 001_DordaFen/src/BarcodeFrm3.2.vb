@@ -198,7 +198,7 @@ louDone2:
 
         ' This reads from the application folder, so it finds the file written by SaveJPEG only
         ' when the working directory is that folder.
-        Dim FullPath = DirPath & "\SavedBarcode.Jpeg"
+        Dim FullPath = IO.Path.Combine(DirPath, "SavedBarcode.Jpeg")
         ' Image.FromFile throws if the file is missing and keeps the file locked until the image
         ' is disposed.
         PictureBox2.Image = System.Drawing.Image.FromFile(FullPath)

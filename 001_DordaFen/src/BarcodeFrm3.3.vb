@@ -426,6 +426,7 @@ L0:
         ComboBox2.Text = line1
         k1.Close()
 L0:
+        On Error GoTo -1
 
         On Error GoTo L1
 
@@ -440,6 +441,7 @@ L0:
         PrintWidthTextBox.Text = line4
         k4.Close()
 L1:
+        On Error GoTo -1
 
         On Error GoTo L2
 

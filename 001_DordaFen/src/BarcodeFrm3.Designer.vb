@@ -751,6 +751,7 @@ Partial Class BarcodeFrm3
         Me.BatchHeadDataGridView.AutoGenerateColumns = False
         Me.BatchHeadDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BatchHeadDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52})
+        Me.BatchHeadDataGridView.AllowUserToAddRows = False
         Me.BatchHeadDataGridView.DataSource = Me.BatchHeadBindingSource
         Me.BatchHeadDataGridView.Location = New System.Drawing.Point(128, 355)
         Me.BatchHeadDataGridView.Name = "BatchHeadDataGridView"
@@ -841,6 +842,7 @@ Partial Class BarcodeFrm3
         Me.CompanyTBLDataGridView.AutoGenerateColumns = False
         Me.CompanyTBLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.CompanyTBLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn53, Me.DataGridViewTextBoxColumn54, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewTextBoxColumn57, Me.DataGridViewTextBoxColumn58, Me.DataGridViewImageColumn2, Me.DataGridViewTextBoxColumn59, Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.DataGridViewTextBoxColumn62, Me.DataGridViewTextBoxColumn63, Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewTextBoxColumn66})
+        Me.CompanyTBLDataGridView.AllowUserToAddRows = False
         Me.CompanyTBLDataGridView.DataSource = Me.CompanyTBLBindingSource
         Me.CompanyTBLDataGridView.Location = New System.Drawing.Point(251, 355)
         Me.CompanyTBLDataGridView.Name = "CompanyTBLDataGridView"

@@ -220,6 +220,7 @@ Partial Public Class BulkBarcodPrintFrm
                 ComboBox2.Items.Add(System.IO.Path.GetFileNameWithoutExtension(foundFile))
             Next
 L0:
+            On Error GoTo -1
             'select the barcode template last printed from Barcode.dll template
 
             On Error GoTo L1
@@ -233,6 +234,7 @@ L0:
             ComboBox2.Text = templateText
             BarcodeTemplateInPrintDLL.Close()
 L1:
+            On Error GoTo -1
         End If
 
         If BatchCodePrintRDO.Checked = True Then
@@ -246,6 +248,7 @@ L1:
                 ComboBox2.Items.Add(System.IO.Path.GetFileNameWithoutExtension(foundFile))
             Next
 L2:
+            On Error GoTo -1
             'set the combo2 text to last selected batchcode template in BatchCodes.dll
 
             On Error GoTo L3
@@ -257,6 +260,7 @@ L2:
             ComboBox2.Text = templateText
             BarcodeTemplateInPrintDLL.Close()
 L3:
+            On Error GoTo -1
 
         End If
 
@@ -281,6 +285,7 @@ L3:
         PageSizeTemplateComboBox.Text = PageText     ' sets template page size combobox dropdown to last selected value of page height /width
         PageSizeInPrintDLL.Close()
 L4:
+        On Error GoTo -1
         'load custom page size
 
         If PageSizeTemplateComboBox.Text = "Custom" Then
@@ -294,6 +299,7 @@ L4:
             PrintWidthTextBox.Text = printwidthx
             Printwidth.Close()
 L5:
+            On Error GoTo -1
             'if custom, read page height from BarcodeHeight.dll
             'update text box with last selected value
 
@@ -305,6 +311,7 @@ L5:
             PrintHeightTextBox.Text = PrintHeightx
             PrintHeight.Close()
 L6:
+            On Error GoTo -1
         End If
 
 
