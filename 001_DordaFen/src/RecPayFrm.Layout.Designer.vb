@@ -622,8 +622,19 @@ Partial Class RecPayFrm
         Me.Panel4.Controls.AddRange(New System.Windows.Forms.Control() {Me.LedgerMainTBLDataGridView1})
         Me.DataGridView1.Location = New System.Drawing.Point(6, 6)
         Me.DataGridView1.Size = New System.Drawing.Size(130, 28)
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.Location = New System.Drawing.Point(142, 6)
         Me.DataGridView2.Size = New System.Drawing.Size(130, 28)
+        Me.DataGridViewTextBoxColumn176.DataPropertyName = "BWID"
+        Me.DataGridViewTextBoxColumn177.DataPropertyName = "MasterVoucher"
+        Me.DataGridViewTextBoxColumn178.DataPropertyName = "MasterVCNo"
+        Me.DataGridViewTextBoxColumn179.DataPropertyName = "SettledVCType"
+        Me.DataGridViewTextBoxColumn180.DataPropertyName = "SettledVCNo"
+        Me.DataGridViewTextBoxColumn181.DataPropertyName = "SettleAmount"
+        Me.DataGridViewTextBoxColumn182.DataPropertyName = "Branch"
+        Me.SetleVCDate.DataPropertyName = "SetleVCDate"
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn176, Me.DataGridViewTextBoxColumn177, Me.DataGridViewTextBoxColumn178, Me.DataGridViewTextBoxColumn179, Me.DataGridViewTextBoxColumn180, Me.DataGridViewTextBoxColumn181, Me.DataGridViewTextBoxColumn182, Me.SetleVCDate})
         Me.DataGridView3.Location = New System.Drawing.Point(278, 6)
         Me.DataGridView3.Size = New System.Drawing.Size(130, 28)
         Me.VoucherSettingTBLDataGridView.Location = New System.Drawing.Point(414, 6)
@@ -697,6 +708,7 @@ Partial Class RecPayFrm
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.PrintModeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherSettingTBLBindingSource, "PrintMode", True))
+        Me.VoucherTypeLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherSettingTBLBindingSource, "VoucherType", True))
         Me.LedLedgerTypeTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LedgerHeadTblBindingSource1, "LedLedgerType", True))
         Me.LedgerUnderTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LedgerHeadTblBindingSource1, "LedgerUnder", True))
         Me.LedStatementLockStatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LedgerHeadTblBindingSource, "LedStatementLockStatus", True))

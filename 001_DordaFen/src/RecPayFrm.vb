@@ -82,6 +82,8 @@ Partial Public Class RecPayFrm
             MsgBox("Please Select A Leadger")
         Else
             LedgerVoucherTBLBindingSource.AddNew()
+            ' Mono's grid does not follow the new position when it had no current row before.
+            LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(12)
 
 
             LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text

@@ -33,6 +33,8 @@ Partial Public Class RecPayPartyFrm
             Exit Sub
         End If
         LedgerVoucherTBLBindingSource.AddNew()
+        ' Mono's grid does not follow the new position when it had no current row before.
+        LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(12)
         LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
         LedgerVoucherTBLDataGridView.CurrentRow.Cells(2).Value = MdiMainFrm.VoucherTypeTextBox.Text
         LedgerVoucherTBLDataGridView.CurrentRow.Cells(3).Value = MdiMainFrm.branchlbl.Text

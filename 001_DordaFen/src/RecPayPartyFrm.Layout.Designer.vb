@@ -803,6 +803,7 @@ Partial Class RecPayPartyFrm
         Me.Panel2.Controls.AddRange(New System.Windows.Forms.Control() {Me.LedgerMainTBLDataGridView})
         Me.DataGridView1.Location = New System.Drawing.Point(6, 6)
         Me.DataGridView1.Size = New System.Drawing.Size(130, 28)
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView3.Location = New System.Drawing.Point(142, 6)
         Me.DataGridView3.Size = New System.Drawing.Size(130, 28)
         Me.UsrPrmissDataGridView.Location = New System.Drawing.Point(278, 6)
@@ -896,6 +897,7 @@ Partial Class RecPayPartyFrm
         Me.ComboBox2.DataSource = Me.LedgerHeadTblBindingSource2
         Me.ComboBox2.DisplayMember = "LedName"
         Me.PrintModeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherSettingTBLBindingSource, "PrintMode", True))
+        Me.VoucherTypeLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherSettingTBLBindingSource, "VoucherType", True))
         Me.LedLedgerTypeTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LedgerHeadTblBindingSource1, "LedLedgerType", True))
         Me.LedgerUnderTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LedgerHeadTblBindingSource1, "LedgerUnder", True))
         Me.LedStatementLockStatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LedgerHeadTblBindingSource, "LedStatementLockStatus", True))

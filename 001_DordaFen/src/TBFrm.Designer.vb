@@ -450,6 +450,7 @@ Partial Class TBFrm
         Me.LedgerHeadTblDataGridView.AutoGenerateColumns = False
         Me.LedgerHeadTblDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LedgerHeadTblDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn12, Me.LedLedgerType, Me.LedStatementBalance, Me.LedgerUnder, Me.TotalDebit, Me.TotalCredit, Me.LedAct, Me.DataGridViewTextBoxColumn2, Me.PreviousPeriodDR, Me.PreviousPeriodCR, Me.PreviousPeriodTotal})
+        Me.LedgerHeadTblDataGridView.AllowUserToAddRows = False
         Me.LedgerHeadTblDataGridView.DataSource = Me.LedgerHeadTblBindingSource
         Me.LedgerHeadTblDataGridView.Location = New System.Drawing.Point(6, 50)
         Me.LedgerHeadTblDataGridView.Size = New System.Drawing.Size(240, 150)
@@ -526,6 +527,7 @@ Partial Class TBFrm
         Me.AccTBtblDataGridView.AutoGenerateColumns = False
         Me.AccTBtblDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.AccTBtblDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TBId, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn13, Me.LedGroup, Me.PreviousPeriod, Me.CurrentPeriod, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.AccLedgerName})
+        Me.AccTBtblDataGridView.AllowUserToAddRows = False
         Me.AccTBtblDataGridView.DataSource = Me.AccTBtblBindingSource
         Me.AccTBtblDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AccTBtblDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
@@ -592,6 +594,7 @@ Partial Class TBFrm
         Me.AccountGroupHeadDataGridView.AutoGenerateColumns = False
         Me.AccountGroupHeadDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.AccountGroupHeadDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7})
+        Me.AccountGroupHeadDataGridView.AllowUserToAddRows = False
         Me.AccountGroupHeadDataGridView.DataSource = Me.AccountGroupHeadBindingSource
         Me.AccountGroupHeadDataGridView.Location = New System.Drawing.Point(6, 70)
         Me.AccountGroupHeadDataGridView.Size = New System.Drawing.Size(240, 150)

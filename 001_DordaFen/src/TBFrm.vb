@@ -123,7 +123,7 @@ Public Class TBFrm
     End Function
 
     Private Sub AddHeading(caption As String)
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = caption
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
@@ -131,7 +131,7 @@ Public Class TBFrm
 
     Private Sub AddGroupLine(amount As String)
         If CheckBox1.Checked = True Or Val(tempanswer.Text) <> 0 Then
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "      " + AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + amount + "]"
         End If
     End Sub
@@ -141,7 +141,7 @@ Public Class TBFrm
         Dim H As String = Strings.Left(amount, 1)
         Dim LEDN As String = amount
         If H = "-" Then LEDN = Replace(LEDN, "-", "")
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "            " + LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
         AccTBtblDataGridView.CurrentRow.Cells(8).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
         If withPeriods Then
@@ -201,7 +201,7 @@ Public Class TBFrm
             AccountGroupHeadBindingSource.MoveNext()
         Next
         AccountGroupHeadBindingSource.MoveFirst()
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
     End Sub
 
