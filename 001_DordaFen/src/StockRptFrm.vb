@@ -73,10 +73,10 @@ Partial Public Class StockRptFrm
     Private _reportData As DataTable
     Private _operationCancellation As CancellationTokenSource
     ''' <summary>
-    ''' ReadOnly fixes only the reference once the constructor sets it; entries can still be added
+    ''' ReadOnly fixes only the reference; entries can still be added
     ''' and removed. Keys are controls, so each control has at most one stored flag.
     ''' </summary>
-    Private ReadOnly _enabledBeforeOperation As Dictionary(Of Control, Boolean)
+    Private ReadOnly _enabledBeforeOperation As New Dictionary(Of Control, Boolean)
     ''' <summary>
     ''' Standard Open XML namespace URIs; a part written with any other value, even one character
     ''' off, is not read as a spreadsheet part.
