@@ -17,5 +17,5 @@ read -r total errors failed skipped < <(grep -oE "Total: [0-9]+, Errors: [0-9]+,
 rm -f "$log"
 total=${total:-0}; errors=${errors:-1}; failed=${failed:-0}; skipped=${skipped:-0}
 failed=$((failed + errors))
-echo "$((total - failed - skipped)) passed, $failed failed"
+echo "$((total - failed - skipped)) passed, $failed failed$([ "$skipped" -gt 0 ] && echo ", $skipped skipped")"
 [ "$total" -gt 0 ] && [ "$failed" -eq 0 ]
