@@ -64,7 +64,7 @@ Public Class StandInJobsTests
         frm.DateTimePicker2.Value = Date.Today
         frm.PartyCmb.Text = cash
         frm.ViewReport.PerformClick()
-        Pump(0.5)
+        Pump(10, Function() frm.LedgerVoucherTBLDataGridView.Rows.Count > 0)
         Dim grid = frm.LedgerVoucherTBLDataGridView
         Assert.Equal(1, grid.Rows.Count)
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("receipts").Replace(" ", "") & ".xlsx")
