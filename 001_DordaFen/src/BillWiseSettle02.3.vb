@@ -119,7 +119,7 @@ Partial Public Class BillWiseSettle02
                 LedgerMainTBLDataGridView.CurrentRow.Cells(16).Value = "Non Settled"
             End If
 
-            BVSettleBindingSource.AddNew()
+            SelectNewRow(BVSettleDataGridView, BVSettleBindingSource.AddNew())
             BVSettleDataGridView.CurrentRow.Cells(0).Value = backvouchername.Text
             BVSettleDataGridView.CurrentRow.Cells(1).Value = backvoucherno.Text
             BVSettleDataGridView.CurrentRow.Cells(2).Value = LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value
@@ -430,7 +430,7 @@ L0:
                 LedgerMainTBLDataGridView.CurrentRow.Cells(16).Value = "Non Settled"
             End If
 
-            BVSettleBindingSource.AddNew()
+            SelectNewRow(BVSettleDataGridView, BVSettleBindingSource.AddNew())
             BVSettleDataGridView.CurrentRow.Cells(0).Value = backvouchername.Text
             BVSettleDataGridView.CurrentRow.Cells(1).Value = backvoucherno.Text
             BVSettleDataGridView.CurrentRow.Cells(2).Value = LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value

@@ -68,6 +68,9 @@ Partial Public Class ExpiryReportFrm
 
             ' Return to the first row before the new filter replaces the list.
             Me.BatchHeadBindingSource.MoveFirst()
+            ' With a single batch no move commits its row, so its stock values are committed here
+            ' for the filter below to see them.
+            Me.BatchHeadBindingSource.EndEdit()
 
             If StockClassCmb.Text = "Expiry Date" Then
                 ' Keeps only batches whose BatchMRP equals '1'.

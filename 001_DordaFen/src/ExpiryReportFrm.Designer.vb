@@ -776,6 +776,7 @@ Partial Class ExpiryReportFrm
         Me.TransactionsTBLDataGridView.AutoGenerateColumns = False
         Me.TransactionsTBLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TransactionsTBLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewButtonColumn1, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52, Me.DataGridViewTextBoxColumn53, Me.DataGridViewTextBoxColumn54, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewTextBoxColumn57, Me.DataGridViewTextBoxColumn58, Me.DataGridViewTextBoxColumn59, Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.MBatchStatus, Me.MUnitConvStatus, Me.MDestinationBranch, Me.MTransactionBranch, Me.MProcessStatus, Me.MBatchPackingDt, Me.MItemDescription, Me.MImportingReference, Me.MPartyItemReference, Me.MWarranty, Me.MCountryOfOrigin, Me.MCustomize1, Me.MCustomize2, Me.MCustomize3, Me.MImportVoucher, Me.MImportVoucherNo, Me.MImportVoucherReference, Me.MImportVoucherDate, Me.MStkLocation})
+        Me.TransactionsTBLDataGridView.AllowUserToAddRows = False
         Me.TransactionsTBLDataGridView.DataSource = Me.TransactionsTBLBindingSource
         Me.TransactionsTBLDataGridView.Location = New System.Drawing.Point(6, 19)
         Me.TransactionsTBLDataGridView.Name = "TransactionsTBLDataGridView"
@@ -1211,8 +1212,6 @@ Partial Class ExpiryReportFrm
         Me.NewDate.Size = New System.Drawing.Size(157, 20)
         Me.NewDate.TabIndex = 381
         'BranchCmb
-        Me.BranchCmb.DataSource = Me.BranchHeadTblBindingSource
-        Me.BranchCmb.DisplayMember = "BranchName"
         Me.BranchCmb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.BranchCmb.FormattingEnabled = True
         Me.BranchCmb.Location = New System.Drawing.Point(102, 368)

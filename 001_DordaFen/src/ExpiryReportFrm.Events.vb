@@ -1,5 +1,24 @@
 Partial Class ExpiryReportFrm
 
+    Private Sub ExpiryReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BatchHeadTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        BranchHeadTblTableAdapter.Fill(DordaFenDBDataSet.BranchHeadTbl)
+        BatchHeadTableAdapter.Fill(DordaFenDBDataSet.BatchHead)
+        TransactionsTBLTableAdapter.Fill(DordaFenDBDataSet.TransactionsTBL)
+        ' Bound here, once the form has its binding context: on Mono a combo bound in
+        ' InitializeComponent before it has one never lists the branches.
+        BranchCmb.DisplayMember = "BranchName"
+        BranchCmb.DataSource = BranchHeadTblBindingSource
+        ItemSearchModeComboBox.Text = "Batch Code Search"
+        BranchCmb.Text = MdiMainFrm.branchlbl.Text
+        If MdiMainFrm.branchlbl.Enabled = True Then BranchCmb.Enabled = True Else BranchCmb.Enabled = False
+        StockClassCmb.Text = "Expiry Date"
+        ' One tick of Timer1 loads the report.
+        Timer1.Enabled = True
+    End Sub
+
     Private Sub BatchHeadBindingNavigatorSaveItem_Click(sender As Object, e As System.EventArgs) Handles BatchHeadBindingNavigatorSaveItem.Click
         Validate()
         BatchHeadBindingSource.EndEdit()

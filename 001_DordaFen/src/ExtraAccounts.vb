@@ -60,7 +60,7 @@ Public Class ExtraAccounts
             ' AddNew makes the new row current, so the CurrentRow writes below fill it. Indexes
             ' follow the designer column order: 8 credit ledger, 9 debit ledger, 13 amount and 19
             ' landing-cost flag. Cells 5, 7 and 18 are left unset.
-            LedgerVoucherTBLBindingSource.AddNew()
+            SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
             Me.LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = MainTransaction2.TittleHead.Text
             Me.LedgerVoucherTBLDataGridView.CurrentRow.Cells(2).Value = MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
             Me.LedgerVoucherTBLDataGridView.CurrentRow.Cells(3).Value = MdiMainFrm.branchlbl.Text

@@ -502,7 +502,7 @@ Partial Public Class ItemWiseTransactionReport
 
         '=---------------Total Summary--------------------------------------------------------------"
         '-------------------------- Stock Movement TOTAL ----------------------
-        If CLTraItmRptDataGridView.CurrentRow.Cells(56).Value = "Show" Then
+        If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso CLTraItmRptDataGridView.CurrentRow.Cells(56).Value = "Show" Then
             ' Stock movement is loaded only when column 56 of the current row in
             ' CLTraItmRptDataGridView reads "Show".
             StockBtn_Click(sender, e) 'To Load Stock Movement_Report

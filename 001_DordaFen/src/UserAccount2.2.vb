@@ -7,7 +7,7 @@ Partial Public Class UserAccount2
 
 
         If UnameTxt.Text <> "" And PassTxt.Text <> "" And BranchTxt.Text <> "" And RollTxt.Text <> "" And pintxt.Text <> "" Then
-            UserAcc2BindingSource.AddNew()
+            SelectNewRow(UserAcc2DataGridView, UserAcc2BindingSource.AddNew())
             UserAcc2DataGridView.CurrentRow.Cells(0).Value = UnameTxt.Text.Trim
             UserAcc2DataGridView.CurrentRow.Cells(1).Value = PassTxt.Text
             UserAcc2DataGridView.CurrentRow.Cells(2).Value = RollTxt.Text

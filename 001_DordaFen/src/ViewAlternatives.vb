@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Shows the alternative (substitute) items that AssignAlternative stored for one item, with
 ''' their stock and sales rate. MainTransaction2 (Alt+V) fills itemname and ittemcode from the
-''' current line before showing the form.
+''' current line before showing the form; the list follows ittemcode while the form stays open.
 ''' </summary>
 Public Class ViewAlternatives
 
@@ -28,7 +28,7 @@ Public Class ViewAlternatives
         Me.Close()
     End Sub
 
-    Private Sub ViewAlternatives_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ViewAlternatives_Load(sender As Object, e As EventArgs) Handles MyBase.Load, ittemcode.TextChanged
         itemname.ReadOnly = True
         ittemcode.ReadOnly = True
         Dim Alternatives As New DataTable

@@ -389,7 +389,9 @@ Partial Public Class VoucherDefault
                 ' have changes to write. Calling Update first would leave the current row's edit
                 ' unsaved.
                 Me.Validate()
-                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+                ' is put in edit first, or Mono refreshes every box from it on the first value written.
+                TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
                 For Each b As Binding In BindingContext(VoucherSettingTBLBindingSource).Bindings : b.WriteValue() : Next
                 Me.VoucherSettingTBLBindingSource.EndEdit()
 
@@ -448,7 +450,9 @@ Partial Public Class VoucherDefault
                 VCNoHeadTextBox.Text = "Voucher No. "
 
                 Me.Validate()
-                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+                ' is put in edit first, or Mono refreshes every box from it on the first value written.
+                TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
                 For Each b As Binding In BindingContext(VoucherSettingTBLBindingSource).Bindings : b.WriteValue() : Next
                 Me.VoucherSettingTBLBindingSource.EndEdit()
 

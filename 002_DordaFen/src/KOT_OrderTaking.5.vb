@@ -7,8 +7,8 @@ Partial Public Class KOT_OrderTaking
 
     ''' <summary>
     ''' Copies every row of KOT_ItemsDataGridView1 into MainTransaction2 as a new transaction line,
-    ''' then closes this form. As an Async Sub it returns to its caller at the first Await, and the
-    ''' remaining rows are added later on the UI thread.
+    ''' marks it Completed, frees the table and closes this form. As an Async Sub it returns to its
+    ''' caller at the first Await, and the remaining rows are added later on the UI thread.
     ''' </summary>
     Private Async Sub AddToSales()
         ' The form stays hidden while rows are added and is closed only after the last one.
@@ -20,7 +20,7 @@ Partial Public Class KOT_OrderTaking
             ' 10 is entered with "Item Code Search" selected.
             MainTransaction2.ItemSearchModeComboBox.Text = "Item Code Search"
             MainTransaction2.SearchText2.Text = KOT_ItemsDataGridView1.Rows(k).Cells(10).Value
-            MainTransaction2.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(MainTransaction2.TransactionsTBLDataGridView, MainTransaction2.TransactionsTBLBindingSource.AddNew())
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(118).Value = "Yes"
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(119).Value = "Yes"
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = MainTransaction2.TittleHead.Text
@@ -201,6 +201,20 @@ Partial Public Class KOT_OrderTaking
             ' the current cell.
             MainTransaction2.TransactionsTBLDataGridView.CurrentCell = MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(28)
             MainTransaction2.CalculateValues()
+            ' The item is now on the bill, so it is marked Completed (as 001's AddToSales did), and
+            ' its OrderMainNo is kept for MakeTableVaccant.
+            Using con As New System.Data.SqlClient.SqlConnection(Form1.DTConText.Text)
+                con.Open()
+                Using cmd As New System.Data.SqlClient.SqlCommand("UPDATE KOT_Items SET Status = @Status WHERE Branch = @Branch AND OrderNo = @OrderNo AND OrderMainNo = @OrderMainNo AND SN = @SN", con)
+                    cmd.Parameters.AddWithValue("@Status", "Completed")
+                    cmd.Parameters.AddWithValue("@Branch", KOT_ItemsDataGridView1.Rows(k).Cells(1).Value)
+                    cmd.Parameters.AddWithValue("@OrderNo", KOT_ItemsDataGridView1.Rows(k).Cells(3).Value)
+                    cmd.Parameters.AddWithValue("@OrderMainNo", KOT_ItemsDataGridView1.Rows(k).Cells(4).Value)
+                    cmd.Parameters.AddWithValue("@SN", KOT_ItemsDataGridView1.Rows(k).Cells(0).Value)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            ordernotemp = KOT_ItemsDataGridView1.Rows(k).Cells(4).Value.ToString
             ' The Await lets the message loop run for 200 ms between rows before the next AddNew.
             ' Ten KOT rows therefore take at least two seconds.
             Await System.Threading.Tasks.Task.Delay(200)
@@ -208,6 +222,8 @@ Partial Public Class KOT_OrderTaking
         Next
         ' Clearing the box means the last row's item code is not left behind after the loop.
         MainTransaction2.SearchText2.Text = ""
+        ' With every billed item Completed, the table is freed when none of its items is still serving.
+        If k > 0 Then MakeTableVaccant()
 
         Me.Close()
 

@@ -138,7 +138,7 @@ Partial Public Class NewBranch
 
                 ' The new row becomes the grid's current row, and each cell index below must match
                 ' the column order of CompanyTBL.
-                CompanyTBLBindingSource.AddNew()
+                SelectNewRow(CompanyTBLDataGridView, CompanyTBLBindingSource.AddNew())
                 CompanyTBLDataGridView.CurrentRow.Cells(0).Value = BranchIDTXT.Text
                 CompanyTBLDataGridView.CurrentRow.Cells(1).Value = CompanyNameTXT.Text
                 CompanyTBLDataGridView.CurrentRow.Cells(2).Value = TAXNumberTXT.Text
@@ -203,7 +203,7 @@ Partial Public Class NewBranch
                 ' The name filter above leaves no row; under Mono the grid then gets no current
                 ' row for the added one, so the filter goes first.
                 BranchHeadTblBindingSource.RemoveFilter()
-                BranchHeadTblBindingSource.AddNew()
+                SelectNewRow(BranchHeadTblDataGridView, BranchHeadTblBindingSource.AddNew())
                 BranchHeadTblDataGridView.CurrentRow.Cells(0).Value = BranchIDTXT.Text
                 BranchHeadTblDataGridView.CurrentRow.Cells(1).Value = BackColorCmb.Text ' inserting color
                 BranchHeadTblDataGridView.CurrentRow.Cells(2).Value = "Enable"
@@ -212,7 +212,7 @@ Partial Public Class NewBranch
                 Me.BranchHeadTblBindingSource.EndEdit()
                 Me.BranchHeadTblTableAdapter.Update(Me.DordaFenDBDataSet)
                 '  Insert ''
-                StockLocationHeadBindingSource.AddNew()
+                SelectNewRow(StockLocationHeadDataGridView, StockLocationHeadBindingSource.AddNew())
                 StockLocationHeadDataGridView.CurrentRow.Cells(0).Value = BranchIDTXT.Text
                 ' Every new branch starts with one stock location named "<Default>".
                 StockLocationHeadDataGridView.CurrentRow.Cells(1).Value = "<Default>"
@@ -221,7 +221,7 @@ Partial Public Class NewBranch
                 Me.StockLocationHeadBindingSource.EndEdit()
                 Me.StockLocationHeadTableAdapter.Update(Me.DordaFenDBDataSet)
 
-                ReportTittleBindingSource.AddNew()
+                SelectNewRow(ReportTittleDataGridView, ReportTittleBindingSource.AddNew())
                 ReportTittleDataGridView.CurrentRow.Cells(0).Value = BranchIDTXT.Text
 
                 Me.Validate()
@@ -232,7 +232,7 @@ Partial Public Class NewBranch
                 Dim ctr As Integer = VoucherNamesTBLDataGridView.RowCount + 1
                 VoucherNamesTBLBindingSource.MoveFirst()
                 For x As Integer = 1 To Val(ctr) - 1
-                    VoucherSettingTBLBindingSource.AddNew()
+                    SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                     ' Copies the first two cells of the current voucher name, then zeroes the
                     ' three numeric settings for this branch.
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = VoucherNamesTBLDataGridView.CurrentRow.Cells(0).Value

@@ -108,6 +108,76 @@ Public Class KotTests
         End Try
     End Sub
 
+    ' Issue 12 / I5, I6: a dine-in order is taken at a table (Dine In, the table's button, the
+    ' Ordering tab), then billed from the same table (View All Orders, Bill All Orders) into the open
+    ' POS voucher; billing marks the order's items Completed and frees the table, as 001's did.
+    <Fact>
+    Public Sub DineInOrderBilledInPosCompletesItemsAndFreesTable()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim category = "Menu " & suffix
+        Dim item = NewMenuItem(9, category)
+        StockIn(item, 5)
+        Dim waiter = NewParty("Employee")
+        VExec("INSERT INTO KOT_OrderSectionHead (OrderType, Location, Idendifier, PriceList, Branch, Employee, Status) VALUES ('DINE IN', 'Hall', @p0, 'Retail Price', @p1, '', 'Vacant')", "T " & suffix, Branch)
+        Dim sn = CInt(VTable("SELECT SN FROM KOT_OrderSectionHead WHERE Idendifier = @p0", "T " & suffix).Rows(0)(0))
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Dim main = MainWindow.Open()
+        Dim kot As KOT_OrderTaking = Nothing
+        Try
+            CatchMessages()
+            main.ItemsearchToolStripMenuItem.PerformClick()
+            Pump(1)
+            kot = Forms.KOT_OrderTaking
+            PickTable(kot, sn)
+            kot.TabControl2.SelectedTab = kot.OrderingTab
+            Pump(0.3)
+            Dim cat = kot.CategoryHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = category)
+            kot.CategoryHeadDataGridView.CurrentCell = cat.Cells(0)
+            Pump(0.3)
+            kot.FlowLayoutPanel2.Controls.OfType(Of Button)().First(Function(b) b.Name = ItemCode(item)).PerformClick()
+            Pump(0.3)
+            kot.EmployeeComboBox.SelectedIndex = kot.EmployeeComboBox.FindStringExact(waiter)
+            kot.OrderStartBtn.PerformClick()
+            Pump(1)
+            Assert.Equal("DINE IN", CStr(VTable("SELECT OrderType FROM KOT_OrdersV2 WHERE OrderMainNo = @p0", CStr(sn)).Rows(0)(0)))
+            Assert.Equal("Serving", CStr(VTable("SELECT Status FROM KOT_Items WHERE OrderMainNo = @p0", CStr(sn)).Rows(0)(0)))
+            Assert.Equal("Serving", CStr(VTable("SELECT Status FROM KOT_OrderSectionHead WHERE SN = @p0", sn).Rows(0)(0)))
+
+            ' Billing: the table's open order, all its orders viewed, billed into the POS voucher.
+            PickTable(kot, sn)
+            kot.TabControl2.SelectedTab = kot.GetStartTab
+            Pump(0.3)
+            kot.KOT_OrdersV2DataGridView.CurrentCell = kot.KOT_OrdersV2DataGridView.Rows(0).Cells(1)
+            kot.RadioButton1.PerformClick()
+            Pump(0.3)
+            Assert.Equal("9.000", kot.Total2LBL.Text)
+            kot.BilltoAll.PerformClick()
+            Pump(3, Function() Not kot.Visible AndAlso frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(15).Value) = item))
+            Pump(1)
+            Dim line = frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(15).Value) = item)
+            Assert.Equal(9D, CDec(line.Cells(31).Value))
+            Assert.Equal(New String() {"Completed"}, VTable("SELECT Status FROM KOT_Items WHERE OrderMainNo = @p0", CStr(sn)).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+            Assert.Equal("Vacant", CStr(VTable("SELECT Status FROM KOT_OrderSectionHead WHERE SN = @p0", sn).Rows(0)(0)))
+            SaveVoucher(frm)
+            Assert.Equal(1, VTable("SELECT MQty FROM TransactionsTBL WHERE MItemName = @p0 AND MVoucherName = 'POS' AND MBranch = @p1", item, Branch).Rows.Count)
+            Assert.Empty(Errors)
+        Finally
+            If kot IsNot Nothing AndAlso kot.Visible Then kot.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
+    ' From the home tab, clicks Dine In and then the table's button, as the waiter picks the table.
+    Private Shared Sub PickTable(kot As KOT_OrderTaking, sn As Integer)
+        kot.TabControl1.SelectedTab = kot.HomeTab
+        Pump(0.3)
+        kot.dineinbtn.PerformClick()
+        Pump(0.5)
+        kot.DineinLayoutPanel1.Controls.OfType(Of Button)().First(Function(b) CStr(b.Tag) = CStr(sn)).PerformClick()
+        Pump(0.5)
+    End Sub
+
     ' I7 (configure KOT printing): a kitchen section is chosen for the first KOT slot on the KOT
     ' screen's settings tab and saved into the file the screen reads back when it opens. No printer
     ' is installed here, so the slot's printer list is empty and its printer is saved blank.

@@ -64,7 +64,7 @@ Public Class MainWindowTests
 
     ' The main window for the branch is the company's: its title holds the company database, the
     ' branch and the financial year of the branch's CompanyTBL row, and the first-run wizard stays shut.
-    <Fact(Skip:="Order-dependent in the full run on a fresh database (passes alone and in some full runs); cause not found yet.")>
+    <Fact>
     Public Sub MainWindowShowsTheCompanyOfItsBranch()
         Dim main = OpenFresh(Branch)
         Dim yearStart = CDate(Scalar("SELECT ComFinancialYearStart FROM CompanyTBL WHERE ComBranch = @p0", Branch))
@@ -284,7 +284,7 @@ Public Class MainWindowTests
     ' A7: the menu strip's Modern View item turns to the sidebar with the dashboard home, the
     ' sidebar's Classic View button back to the menu strip with the classic home; each writes the
     ' choice to NavigationView.dll beside the program, which the next start reads.
-    <Fact(Skip:="Order-dependent in the full run on a fresh database (passes alone and in some full runs); cause not found yet.")>
+    <Fact>
     Public Sub ViewButtonsSwitchBetweenMenuAndSidebar()
         Dim main = MainWindow.Open()
         Dim viewFile = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MdiMainFrm).Assembly.Location), "NavigationView.dll")
@@ -297,7 +297,7 @@ Public Class MainWindowTests
             Assert.False(main.MenuStrip1.Visible)
             Assert.True(main.SideHeadCreationButton.Visible)
             Assert.Equal(14, main.MenuStrip1.Items.Count)
-            Assert.True(Pump(3, Function() main.MdiChildren.Any(Function(f) TypeOf f Is ModernDashboardFrm AndAlso f.Visible)))
+            Assert.True(Pump(10, Function() main.MdiChildren.Any(Function(f) TypeOf f Is ModernDashboardFrm AndAlso f.Visible)))
             Assert.DoesNotContain(main.MdiChildren, Function(f) TypeOf f Is MenueFrm)
 
             ' The next start reads the choice.

@@ -206,7 +206,7 @@ Public Class MasterData2Tests
 
     ' B20: an additional voucher based on Sales gets a settings row per branch (with the defaults
     ' VoucherDefault writes), a permission row per user and its VoucherNamesTBL row.
-    <Fact(Skip:="Fails on a freshly created company database (passes on one that earlier runs filled): the settings row of the new voucher is read back empty; cause not found yet.")>
+    <Fact>
     Public Sub B20_AdditionalVoucherIsDefined()
         Dim main = OpenMain()
         main.VoucherHeadToolStripMenuItem.PerformClick()
@@ -229,7 +229,7 @@ Public Class MasterData2Tests
         Assert.Equal("Vouchers", CStr(Scalar("SELECT VcType FROM VoucherNamesTBL WHERE VoucherName = @p0 AND VoucherTypeVC = 'Sales'", name)))
         Assert.Equal("Allow", CStr(Scalar("SELECT PView FROM UsrPrmiss WHERE PVoucher = @p0 AND PerUserName = @p1", name, User)))
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl")), CInt(Scalar("SELECT COUNT(*) FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherType = 'Sales'", name)))
-        Assert.Equal("140", CStr(Scalar("SELECT WItem FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p1", name, Branch)))
+        Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl")), CInt(Scalar("SELECT COUNT(*) FROM VoucherSettingTBL WHERE VoucherName = @p0 AND WItem = '140'", name)))
 
         ' The same name again is refused.
         main.VoucherHeadToolStripMenuItem.PerformClick()
@@ -346,7 +346,7 @@ Public Class MasterData2Tests
 
     ' B16: a customer is created from the customer list and classified under trade receivables;
     ' the same name again is refused.
-    <Fact(Skip:="Fails on a freshly created company database (passes on one that earlier runs filled): the customer is not saved; cause not found yet.")>
+    <Fact>
     Public Sub B16_CustomerIsCreatedAndSafelyKept()
         Dim main = OpenMain()
         ' Login02 gives the party screens their user in UsergroupLBL; MainWindow.Open does not yet.

@@ -332,6 +332,8 @@ Public Class MasterDataTests
         Assert.Equal("n3", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComBranch = @p0", branchId))
         Assert.Equal("Khaki", Scalar("SELECT BranchBackColor FROM BranchHeadTbl WHERE BranchName = @p0", branchId))
         Assert.Equal("<Default>", Scalar("SELECT StockLocationName FROM StockLocationHead WHERE StockLocBranch = @p0", branchId))
+        ' The rows of the other branches stay as they were.
+        Assert.Equal("Test Company", Scalar("SELECT ComName FROM CompanyTBL WHERE ComBranch = @p0", Branch))
         Assert.False(frm.Visible)
     End Sub
 

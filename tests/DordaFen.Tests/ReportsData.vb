@@ -14,6 +14,8 @@ Public MustInherit Class ReportsData
         If forms.MainTransaction2.Visible Then forms.MainTransaction2.Close()
         If Not forms.MdiMainFrm.Visible Then forms.MdiMainFrm.Show()
         EnsureReportTitle()
+        ' The report screens list the branch's voucher titles (VoucherSettingTBL).
+        AccountsData.EnsureVoucherSettings()
         Pump(0.3)
         Messages.Clear()
         Return forms.MdiMainFrm

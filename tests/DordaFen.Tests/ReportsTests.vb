@@ -5,7 +5,7 @@ Public Class ReportsTests
 
     ' F1: Reports > Sales Report, bill-wise: the bills of the period with their totals, then the
     ' MainBill template printed through the report viewer.
-    <Fact(Skip:="Order-dependent in the full run on a fresh database (passes alone and in some full runs); cause not found yet.")>
+    <Fact>
     Public Sub F1_SalesBillWiseReportListsTheBillsAndPrintsThem()
         Dim main = OpenMain()
         Dim party = Unique("F1 Party")
@@ -40,7 +40,7 @@ Public Class ReportsTests
     End Sub
 
     ' F2: Reports > Receipt Report: the receipts of the period, narrowed to one debit ledger.
-    <Fact(Skip:="Order-dependent in the full run on a fresh database (passes alone and in some full runs); cause not found yet.")>
+    <Fact>
     Public Sub F2_ReceiptReportListsTheReceiptsOfALedger()
         Dim main = OpenMain()
         Dim cash = Unique("F2 Cash")

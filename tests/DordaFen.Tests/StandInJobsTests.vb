@@ -51,7 +51,7 @@ Public Class StandInJobsTests
     ' F2 with Excel: the Receipt Report's To Excel writes the grid's visible columns through Excel
     ' (the stand-in) to the file chosen in the save dialog; the .xlsx holds the header row and the
     ' receipt.
-    <Fact(Skip:="Order-dependent in the full run on a fresh database (passes alone and in some full runs); cause not found yet.")>
+    <Fact>
     Public Sub F2_ReceiptReportExportsToExcel()
         Dim main = OpenMain()
         Dim cash = Unique("XL Cash")

@@ -27,7 +27,7 @@ Public Class VoucherTests
     ' Issue 8 / C1: a Sales voucher with two item lines and a customer, paid in cash: the lines
     ' take the retail price and go out of stock, the header holds the net amount, and the ledger
     ' credits Sales and debits the cash side.
-    <Fact(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Fact>
     Public Sub SalesVoucherWithTwoLinesAndPartyIsSavedAndPosted()
         Dim item1 = NewItem(40, 100)
         Dim item2 = NewItem(10, 25)
@@ -48,8 +48,10 @@ Public Class VoucherTests
         Dim ledger = LedgerRows("Sales", CInt(head.Rows(0)("MSInvNo")))
         Assert.Equal(275D, ledger("Sales").Item2)
         Assert.Equal(275D, ledger(party).Item1)
-        ' The cash side: one more row debiting the bill.
-        Assert.Contains(ledger, Function(r) r.Key <> party AndAlso r.Value.Item1 = 275D AndAlso r.Value.Item2 = 0D)
+        ' The cash side: the seeded cash ledger "Cash" chosen in the payment panel debits the bill.
+        Assert.True(ledger.ContainsKey("Cash"), "no ledger row for Cash: " & String.Join(", ", ledger.Keys))
+        Assert.Equal(275D, ledger("Cash").Item1)
+        Assert.Equal(0D, ledger("Cash").Item2)
     End Sub
 
     ' Issue 8: saving a voucher without lines is refused with the program's own message.
@@ -69,7 +71,7 @@ Public Class VoucherTests
 
     ' C1: with negative stock set to Reject, a sale of more than the stock on hand is refused
     ' and nothing is saved.
-    <Fact(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Fact>
     Public Sub SaleBeyondStockIsRefused()
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Customer")
@@ -81,7 +83,7 @@ Public Class VoucherTests
 
     ' C9: a Purchase from a supplier, paid in cash: the line takes the cost price and comes into
     ' stock, and the ledger debits Purchase and credits the cash side.
-    <Fact(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Fact>
     Public Sub PurchaseIsSavedIntoStock()
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Supplier")
@@ -100,7 +102,7 @@ Public Class VoucherTests
     End Sub
 
     ' C3: a Sales Return takes the goods back into stock at the retail price.
-    <Fact(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Fact>
     Public Sub SalesReturnIsSavedIntoStock()
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Customer")
@@ -113,7 +115,7 @@ Public Class VoucherTests
     End Sub
 
     ' C10: a Purchase Return sends the goods back out of stock at cost.
-    <Fact(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Fact>
     Public Sub PurchaseReturnIsSavedOutOfStock()
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Supplier")
@@ -127,7 +129,7 @@ Public Class VoucherTests
 
     ' C4, C5, C6, C11: quotation, proforma invoice, sales order and purchase order are saved
     ' with their lines but move no stock and post no ledger rows.
-    <Theory(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Theory>
     <InlineData("QuotationToolStripMenuItem", "Quotation", "Customer")>
     <InlineData("ProformaInvoiceToolStripMenuItem", "Proforma Invoice", "Customer")>
     <InlineData("SalesOrderToolStripMenuItem", "Sales Order", "Customer")>
@@ -147,7 +149,7 @@ Public Class VoucherTests
     End Sub
 
     ' C7, C8: a delivery note and a job card take the goods out of stock.
-    <Theory(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Theory>
     <InlineData("DeliveryNoteToolStripMenuItem", "Delivery Note")>
     <InlineData("JobCardToolStripMenuItem", "Job Card")>
     Public Sub DocumentIssuingGoodsIsSavedOutOfStock(menu As String, title As String)
@@ -162,7 +164,7 @@ Public Class VoucherTests
     End Sub
 
     ' C12: a receipt note brings the goods into stock at cost.
-    <Fact(Skip:="On a freshly created company database the item line of a voucher reaches CalculateValues with empty cells (DBNull) unless an additional voucher was defined first (B20); passes on a database that earlier runs filled. Cause not found yet.")>
+    <Fact>
     Public Sub ReceiptNoteIsSavedIntoStock()
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Supplier")

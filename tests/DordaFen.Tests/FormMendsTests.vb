@@ -1,0 +1,83 @@
+' Issue 10, the small form mends: the expiry report loads its data when it opens, the statement
+' selector offers its branches, and the item-wise transaction report runs its Button3.
+Public Class FormMendsTests
+    Inherits ReportsData
+
+    ' Reports > Expiry Report: opening it loads the batches, and a batch in stock that expires
+    ' today is listed without any other click.
+    <Fact>
+    Public Sub ExpiryReportListsAnExpiringBatchWhenItOpens()
+        Dim main = OpenMain()
+        Dim item = Unique("EXP Item"), batch = Unique("EXPB")
+        Exec("INSERT INTO BatchHead (BatchCode, BatchPackingDate, BatchExpiry, BatchItemName, BatchItemCode, BatchItemBarcode, BatchCost, BatchRetail, BatchWholsale, BatchMRP, BatchAvailableQty) VALUES (@c, @p, @e, @i, @i, @i, 10, 12, 11, 0, 0)",
+             "@c", batch, "@p", Date.Today.AddDays(-30), "@e", Date.Today, "@i", item)
+        AddBill("Purchase", "Purchase", Unique("EXP Party"), item, Date.Today.AddDays(-30), 5D, 10D, 0D, 10D, batch:=batch, expiry:=Date.Today)
+        main.ExpiryReportToolStripMenuItem.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.ExpiryReportFrm
+        Dim listed = Function() frm.BatchHeadDataGridView.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(2).Value) = batch)
+        Pump(20, Function() Not frm.Timer1.Enabled AndAlso listed())
+        Assert.DoesNotContain(Errors, Function(x) x.StackTrace.Contains("ExpiryReportFrm"))
+        Dim row = frm.BatchHeadDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = batch)
+        Assert.Equal(item, CStr(row.Cells(0).Value))
+        Assert.Equal(5D, CDec(row.Cells(6).Value))
+        frm.Close()
+    End Sub
+
+    ' Reports > Account Head Report: the selector offers branch Main, and the statement it opens
+    ' for that branch has the ledger's earlier entry as its opening balance.
+    <Fact>
+    Public Sub StatementSelectorOffersTheBranchAndRunsTheStatement()
+        Dim main = OpenMain()
+        Dim ledger = NewLedger("SOA Ledger", "Customer", "Sundry Debtors")
+        AddLedgerLine("Sales", "Sales", 1, Date.Today.AddDays(-5), ledger, 250D, 0D)
+        main.AccountHeadReportToolStripMenuItem.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.StatementOfAccSelectorFRm
+        Pump(1)
+        Dim offered = frm.BranchCombo.Items.Cast(Of Object)().Select(Function(o) frm.BranchCombo.GetItemText(o)).ToList()
+        Assert.Contains(Branch, offered)
+        Assert.Equal(Branch, frm.BranchCombo.Text)
+        frm.LrdSrchTxt.Text = ledger
+        Pump(0.5)
+        Assert.Equal(ledger, CStr(frm.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value))
+        frm.Button1.PerformClick()
+        Dim st = Global.DordaFen.My.MyProject.Forms.StandardStatement
+        Assert.True(Pump(10, Function() Not st.showtimer.Enabled), String.Join("|", Messages))
+        Pump(5, Function() Val(st.OpBal.Text.Replace(",", "")) = 250)
+        Assert.DoesNotContain(Errors, Function(x) x.StackTrace.Contains("StatementOfAccSelectorFRm") OrElse x.StackTrace.Contains("StandardStatement"))
+        Assert.Equal(Branch, st.BranchCombo.Text)
+        Assert.Equal(250D, CDec(Val(st.OpBal.Text.Replace(",", ""))))
+        st.Close()
+        frm.Close()
+        ' The statement reads FinalAccountsFrm (StandardStatement.Validate), which makes that form with its timer running.
+        Global.DordaFen.My.MyProject.Forms.FinalAccountsFrm = Nothing
+    End Sub
+
+    ' Reports > Sales Report, item-wise by item: Button3 lists the item's lines of the day and
+    ' totals them.
+    <Fact>
+    Public Sub ItemWiseReportButton3ListsTheItemsLines()
+        Dim main = OpenMain()
+        Dim item = Unique("IWR Item")
+        AddBill("Sales", "Sales", Unique("IWR Party"), item, Date.Today, 2D, 50D, 10D, 30D)
+        main.SalesReportToolStripMenuItem.PerformClick()
+        Dim selector = Global.DordaFen.My.MyProject.Forms.TransactionReportSelector
+        Pump(1)
+        selector.ListBox1.SelectedItem = "By Item"
+        selector.SaveBtn.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.ItemWiseTransactionReport
+        Pump(3, Function() Not frm.Timer1.Enabled)
+        Assert.Equal("By Item", frm.ConditionCmb.Text)
+        frm.DateTimePicker1.Value = Date.Today
+        frm.DateTimePicker2.Value = Date.Today
+        frm.ItemCombo.Text = item
+        frm.Button3.PerformClick()
+        Pump(1)
+        Assert.DoesNotContain(Errors, Function(x) x.StackTrace.Contains("ItemWiseTransactionReport"))
+        Dim rows = frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+        Assert.Single(rows)
+        Assert.Equal(2D, CDec(frm.qtytxt.Text))
+        Assert.Equal(110D, CDec(frm.netamt.Text))
+        frm.Close()
+        selector.Close()
+    End Sub
+End Class
