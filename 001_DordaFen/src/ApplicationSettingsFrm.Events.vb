@@ -1,5 +1,32 @@
 Partial Class ApplicationSettingsFrm
 
+    Private Sub ApplicationSettingsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        StateListTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        CountryListTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        StateListTBLTableAdapter.Fill(DordaFenDBDataSet.StateListTBL)
+        CountryListTBLTableAdapter.Fill(DordaFenDBDataSet.CountryListTBL)
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
+        CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        CompanyTBLTableAdapter.Fill(DordaFenDBDataSet.CompanyTBL)
+        BranchCmb.Text = MdiMainFrm.branchlbl.Text
+        MdiMainFrm.VoucherSettingTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        MdiMainFrm.CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+        MdiMainFrm.CompanyTBLTableAdapter.Fill(MdiMainFrm.DordaFenDBDataSet.CompanyTBL)
+        MdiMainFrm.VoucherSettingTBLTableAdapter.Fill(MdiMainFrm.DordaFenDBDataSet.VoucherSettingTBL)
+        Try
+            Dim directoryPath As String = My.Application.Info.DirectoryPath
+            Dim Path As String = directoryPath + "\DocumentsLink.dll"
+            Dim reader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            PathTxt.Text = reader.ReadLine()
+            reader.Close()
+        Catch exception As Exception
+        End Try
+        If ComDesimalPlsTextBox.Text = "n2" Then CmbDesimal.Text = "00"
+        If ComDesimalPlsTextBox.Text = "n3" Then CmbDesimal.Text = "000"
+        If ComDesimalPlsTextBox.Text = "n4" Then CmbDesimal.Text = "0000"
+        If ComDesimalPlsTextBox.Text = "n5" Then CmbDesimal.Text = "00000"
+    End Sub
+
     Private Sub BranchCmb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles BranchCmb.SelectedIndexChanged
     End Sub
 

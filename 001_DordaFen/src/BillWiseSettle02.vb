@@ -101,25 +101,25 @@ Partial Public Class BillWiseSettle02
 
     ''' <summary>
     ''' Class-level Dim is Private, so con and cmd stay visible only inside this form and keep their
-    ''' values between events. Both start as Nothing, and a command runs only on the connection set
+    ''' values between events. Each form gets its own connection, and a command runs only on the connection set
     ''' in its Connection property. Without MARS, a SqlConnection allows only one open data reader
     ''' at a time, so two overlapping readers need separate connections.
     ''' </summary>
-    Dim con As SqlConnection
+    Dim con As New SqlConnection
     Dim cmd As SqlCommand
 
     ''' <summary>
     ''' This second pair is separate from con and cmd. One can be open or reading while the other is
     ''' in use without tripping the one-open-reader limit.
     ''' </summary>
-    Dim con2 As SqlConnection
+    Dim con2 As New SqlConnection
     Dim cmd2 As SqlCommand
 
     ''' <summary>
     ''' This third pair follows the same rule. Whoever assigns a connection here owns closing it,
     ''' because nothing in these declarations disposes it.
     ''' </summary>
-    Dim con5 As SqlConnection
+    Dim con5 As New SqlConnection
     Dim cmd5 As SqlCommand
 
 End Class

@@ -508,7 +508,7 @@ Partial Class InvoiceFrm
 
     End Sub
 
-    Private Sub previewtimer_Tick(sender As Object, e As EventArgs)
+    Private Sub previewtimer_Tick(sender As Object, e As EventArgs) Handles previewtimer.Tick
         Call Button3_Click(sender, e)
         ViewReport.Enabled = False
         If PageSizeTemplateComboBox.Text = "A4" Then A4Radio.Checked = True

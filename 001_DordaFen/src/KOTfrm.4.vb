@@ -362,7 +362,9 @@ L0:
     Private Sub AddNewBtn_Click(sender As Object, e As EventArgs) Handles AddNewBtn.Click
 
         ' Dine In and Split Dine open the table form with different captions. Take Away and
-        ' Delivery open the customer picker. Any other title does nothing.
+        ' Delivery open the party list, which saves the customer's order of the kind named in its
+        ' SubNoteLBL (this build's PartySelection no longer writes orders). Any other title does
+        ' nothing.
         If SelectionTittle.Text = "Dine In" Then
             KotNewTable.Show()
             KotNewTable.TopMost = True
@@ -376,14 +378,14 @@ L0:
             KotNewTable.TableLBL.Text = OrderFloorCmb.Text
         End If
         If SelectionTittle.Text = "Take Away" Then
-            PartySelection.MoveLbl.Text = "Customer"
-            PartySelection.Show()
-            PartySelection.TopMost = True
+            PartyList.SubNoteLBL.Text = SelectionTittle.Text
+            PartyList.Show()
+            PartyList.TopMost = True
         End If
         If SelectionTittle.Text = "Delivery" Then
-            PartySelection.MoveLbl.Text = "Customer"
-            PartySelection.Show()
-            PartySelection.TopMost = True
+            PartyList.SubNoteLBL.Text = SelectionTittle.Text
+            PartyList.Show()
+            PartyList.TopMost = True
         End If
     End Sub
 

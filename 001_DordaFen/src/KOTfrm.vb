@@ -16,7 +16,7 @@ Partial Public Class KOTfrm
     ''' Each adapter has its own connection, so each needs the connection string from Form1 before
     ''' its Fill.
     ''' </summary>
-    Private Sub ImportingFrm_Load(sender As Object, e As EventArgs)
+    Private Sub ImportingFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.KOTStatusTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         ' The transaction tables are not filled here; they load later from the search buttons and
         ' from choosing a header row.

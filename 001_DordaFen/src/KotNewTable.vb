@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Adds a table (Dine In) or a chair / location (Split Dine) to the floor shown in TableLBL, as
-''' an order row of KOTfrm's kind with no status, which KOTfrm shows as a free table. KOTfrm sets
+''' an order row of KOTfrm's kind with status Vacant, which KOTfrm shows as a free table. KOTfrm sets
 ''' the caption (Button1) and the floor before the form is used.
 ''' </summary>
 Public Class KotNewTable
@@ -60,7 +60,7 @@ Public Class KotNewTable
                 Exit Sub
             End If
 
-            cmd.CommandText = "INSERT INTO OrderMgmt (OrderName, OrderType, OrderBranch, OrderFloor) VALUES (@OrderName, @OrderType, @OrderBranch, @OrderFloor)"
+            cmd.CommandText = "INSERT INTO OrderMgmt (OrderName, OrderType, OrderBranch, OrderFloor, OrderStatus) VALUES (@OrderName, @OrderType, @OrderBranch, @OrderFloor, 'Vacant')"
             cmd.ExecuteNonQuery()
         End Using
 

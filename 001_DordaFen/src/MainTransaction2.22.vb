@@ -282,8 +282,8 @@ lastFF:
             'DAYDIFFER CALCULATION
             Dim Daydifference As Integer
             Dim EndDate, StartDate As Date
-            StartDate = Convert.ToDateTime(DateLimitPicker.Text)
-            EndDate = Convert.ToDateTime(TodayPiicker.Text)
+            StartDate = DateLimitPicker.Value.Date
+            EndDate = TodayPiicker.Value.Date
 
             ' A start date after today leaves DaysDifr with its previous text.
             If EndDate >= StartDate Then

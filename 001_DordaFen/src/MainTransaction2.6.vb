@@ -28,7 +28,7 @@ Partial Public Class MainTransaction2
         If MdiMainFrm.CompolsoryTenderTxt.Text = "Allow" And MdiMainFrm.ShiftTXT.Text = "" And ZReportPOS.Visible = False Then
 
             ZReportPOS.Show()
-            ZReportFrm.TopMost = True
+            ZReportPOS.TopMost = True
             Exit Sub
 
         End If

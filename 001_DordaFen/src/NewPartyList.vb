@@ -148,10 +148,10 @@ values(
             Cursor = Cursors.Default
             If KOTfrm.Visible Then
                 If PartyList.SubNoteLBL.Text = "Delivery" Then
-                    ' AddNew makes the new row current, so the CurrentRow writes below fill that
-                    ' row. Columns: 0 name, 3 status, 4 order type, 6 mobile, 7 tax number, 8
+                    ' The new row is made the grid's current row, so the CurrentRow writes below fill
+                    ' that row. Columns: 0 name, 3 status, 4 order type, 6 mobile, 7 tax number, 8
                     ' address, 9 branch, 10 delivery date, 11 notes.
-                    KOTfrm.OrderMgmtBindingSource.AddNew()
+                    SelectNewRow(KOTfrm.OrderMgmtDataGridView, KOTfrm.OrderMgmtBindingSource.AddNew())
                     KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(0).Value = LedNameTxt.Text
                     KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(3).Value = "Serving"
                     KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(4).Value = "Delivery"
@@ -173,7 +173,7 @@ values(
                     Me.Close()
                 End If
                 If PartyList.SubNoteLBL.Text = "Take Away" Then
-                    KOTfrm.OrderMgmtBindingSource.AddNew()
+                    SelectNewRow(KOTfrm.OrderMgmtDataGridView, KOTfrm.OrderMgmtBindingSource.AddNew())
                     KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(0).Value = LedNameTxt.Text
                     KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(3).Value = "Serving"
                     KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(4).Value = "Take Away"

@@ -107,9 +107,9 @@ Public Class PartyList
         ' copied.
         If Not KOTfrm.Visible = False Then
             If SubNoteLBL.Text = "Delivery" Then
-                ' AddNew makes the new order row current, so every CurrentRow write below lands on
-                ' that new row.
-                KOTfrm.OrderMgmtBindingSource.AddNew()
+                ' The new order row is made the grid's current row, so every CurrentRow write below
+                ' lands on that new row.
+                SelectNewRow(KOTfrm.OrderMgmtDataGridView, KOTfrm.OrderMgmtBindingSource.AddNew())
                 KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(0).Value = PartyDataDataGridView.CurrentRow.Cells(1).Value
                 KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(3).Value = "Serving"
                 KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(4).Value = "Delivery"
@@ -127,7 +127,7 @@ Public Class PartyList
             End If
 
             If SubNoteLBL.Text = "Take Away" Then
-                KOTfrm.OrderMgmtBindingSource.AddNew()
+                SelectNewRow(KOTfrm.OrderMgmtDataGridView, KOTfrm.OrderMgmtBindingSource.AddNew())
                 KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(0).Value = PartyDataDataGridView.CurrentRow.Cells(1).Value
                 KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(3).Value = "Serving"
                 KOTfrm.OrderMgmtDataGridView.CurrentRow.Cells(4).Value = "Take Away"

@@ -28,7 +28,7 @@ Partial Public Class Update2Frm
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 ' AddNew makes the new row current in the grid, so CurrentRow below is that new
                 ' row. The cell indexes follow the grid's column order.
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Production"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Production"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -44,7 +44,7 @@ Partial Public Class Update2Frm
             ' This block repeats the same check-then-add pattern for the next voucher type.
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Physical Stock'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Physical Stock"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Physical Stock"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -57,7 +57,7 @@ Partial Public Class Update2Frm
 
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Proforma Invoice'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Proforma Invoice"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Proforma Invoice"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -69,7 +69,7 @@ Partial Public Class Update2Frm
             End If
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Project'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Project"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Project"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -81,7 +81,7 @@ Partial Public Class Update2Frm
             End If
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Location Transfer'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Location Transfer"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -93,7 +93,7 @@ Partial Public Class Update2Frm
             End If
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='JournalAdv'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "JournalAdv"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "JournalAdv"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -107,7 +107,7 @@ Partial Public Class Update2Frm
             ' voucher types fill only the name and branch.
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Receipt (Customers)'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Receipt (Customers)"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Receipt (Customers)"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -123,7 +123,7 @@ Partial Public Class Update2Frm
 
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Payment (Suppliers)'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Payment (Suppliers)"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Payment (Suppliers)"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -139,7 +139,7 @@ Partial Public Class Update2Frm
 
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Journal'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Journal"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Journal"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -154,7 +154,7 @@ Partial Public Class Update2Frm
             ' "<Default>" location is added. Cell 0 is not set here.
             StockLocationHeadBindingSource.Filter = "StockLocBranch ='" & BranchNameTextBox.Text & "'"
             If StockLocBranchTextBox.Text = "" Then
-                StockLocationHeadBindingSource.AddNew()
+                SelectNewRow(StockLocationHeadDataGridView, StockLocationHeadBindingSource.AddNew())
                 StockLocationHeadDataGridView.CurrentRow.Cells(1).Value = BranchNameTextBox.Text
                 StockLocationHeadDataGridView.CurrentRow.Cells(2).Value = "<Default>"
 
@@ -192,6 +192,7 @@ Partial Public Class Update2Frm
             UsrBranchTextBox.Text = "Main Branch"
 
             Validate()
+            For Each b As Binding In BindingContext(UserAcc2BindingSource).Bindings : b.WriteValue() : Next
             UserAcc2BindingSource.EndEdit()
             UserAcc2TableAdapter.Update(DordaFenDBDataSet)
         End If

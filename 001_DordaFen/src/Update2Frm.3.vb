@@ -31,7 +31,7 @@ Partial Public Class Update2Frm
             ' branch name only when this voucher already exists for the branch.
             If (BranchNameTextBox.Text = VoucherBranchTextBox.Text) Then
             Else
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 ' Cells are written by grid column position, so reordering the grid columns
                 ' changes which fields receive these values.
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Production"
@@ -47,7 +47,7 @@ Partial Public Class Update2Frm
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Physical Stock'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If (BranchNameTextBox.Text = VoucherBranchTextBox.Text) Then
             Else
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Physical Stock"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Physical Stock"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -58,7 +58,7 @@ Partial Public Class Update2Frm
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Proforma Invoice'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If (BranchNameTextBox.Text = VoucherBranchTextBox.Text) Then
             Else
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Proforma Invoice"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Proforma Invoice"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -69,7 +69,7 @@ Partial Public Class Update2Frm
             VoucherSettingTBLBindingSource.Filter = "VoucherName ='Project'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If (BranchNameTextBox.Text = VoucherBranchTextBox.Text) Then
             Else
-                VoucherSettingTBLBindingSource.AddNew()
+                SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Project"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Project"
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = BranchNameTextBox.Text
@@ -85,6 +85,7 @@ Partial Public Class Update2Frm
                 StockLocBranchTextBox.Text = BranchNameTextBox.Text
                 StockLocationNameTextBox.Text = "<Default>"
                 Me.Validate()
+                For Each b As Binding In BindingContext(StockLocationHeadBindingSource).Bindings : b.WriteValue() : Next
                 StockLocationHeadBindingSource.EndEdit()
                 StockLocationHeadTableAdapter.Update(Me.DordaFenDBDataSet)
             Else
@@ -109,6 +110,7 @@ Partial Public Class Update2Frm
             PartyAreaNameTextBox.Text = "<Default>"
             PartyAreaDelDriverTextBox.Text = "Employee"
             Me.Validate()
+            For Each b As Binding In BindingContext(AreaPartyTBLBindingSource).Bindings : b.WriteValue() : Next
             AreaPartyTBLBindingSource.EndEdit()
             AreaPartyTBLTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -124,6 +126,7 @@ Partial Public Class Update2Frm
             ' "No" records this data update as not yet run.
             StatusTextBox.Text = "No"
             Me.Validate()
+            For Each b As Binding In BindingContext(DataEntryUpdBindingSource).Bindings : b.WriteValue() : Next
             DataEntryUpdBindingSource.EndEdit()
             DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -134,6 +137,7 @@ Partial Public Class Update2Frm
             UpdNameTextBox.Text = "Update AccountSpecification"
             StatusTextBox.Text = "No"
             Me.Validate()
+            For Each b As Binding In BindingContext(DataEntryUpdBindingSource).Bindings : b.WriteValue() : Next
             DataEntryUpdBindingSource.EndEdit()
             DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -144,6 +148,7 @@ Partial Public Class Update2Frm
             UpdNameTextBox.Text = "TransactionUpdV2"
             StatusTextBox.Text = "No"
             Me.Validate()
+            For Each b As Binding In BindingContext(DataEntryUpdBindingSource).Bindings : b.WriteValue() : Next
             DataEntryUpdBindingSource.EndEdit()
             DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -155,7 +160,7 @@ Partial Public Class Update2Frm
         ' A row is added only when the SMS grid is empty, so this never adds a second settings
         ' row. The string "0" is converted to a number for the comparison.
         If SMSSettingsTBLDataGridView.RowCount = "0" Then
-            SMSSettingsTBLBindingSource.AddNew()
+            SelectNewRow(SMSSettingsTBLDataGridView, SMSSettingsTBLBindingSource.AddNew())
             ' Cell 0 is not set here.
             SMSSettingsTBLDataGridView.CurrentRow.Cells(1).Value = "Default"
             SMSSettingsTBLDataGridView.CurrentRow.Cells(2).Value = "Default"

@@ -23,7 +23,7 @@ Partial Public Class Update2Frm
         If TAXCatShorNameTextBox.Text = "" Then
             ' AddNew makes the new row the current one, so CurrentRow in the lines below is that
             ' new row and not an existing category.
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             ' Cells are set by position, not by name. Reordering or inserting grid columns changes
             ' which fields get these values. Column 0 is never set here and keeps whatever default
             ' the new row gets.
@@ -50,7 +50,7 @@ Partial Public Class Update2Frm
         ' have it doubled ('') there.
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Sales To Registered Tax Payers In Other GCC States'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Sales To Registered Tax Payers In Other GCC States"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Sales To Registered Tax Payers In Other GCC States"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "OUTPUT"
@@ -63,7 +63,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Sales Subject To Domestic Reverse Charge Mechanism'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Sales Subject To Domestic Reverse Charge Mechanism"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Sales Subject To Domestic Reverse Charge Mechanism"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "OUTPUT"
@@ -76,7 +76,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Zero Rated Domestic Sales'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Zero Rated Domestic Sales"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Zero Rated Domestic Sales"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "OUTPUT"
@@ -89,7 +89,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Exports'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Exports"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Exports"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "OUTPUT"
@@ -102,7 +102,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Exempt Sales'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Exempt Sales"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Exempt Sales"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "OUTPUT"
@@ -116,7 +116,7 @@ Partial Public Class Update2Frm
         ' From here the categories are written with the "INPUT" group.
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Standard Rated Domestic Purchases'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Standard Rated Domestic Purchases"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Standard Rated Domestic Purchases"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -129,7 +129,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Imports Subject To VAT Either Paid At Customs Or Deferred'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Imports Subject To VAT Either Paid At Customs Or Deferred"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Imports Subject To VAT Either Paid At Customs Or Deferred"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -142,7 +142,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Imports Subject To VAT Accounted For Through Reverse Charge Mechanism"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Imports Subject To VAT Accounted For Through Reverse Charge Mechanism"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -155,7 +155,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Purchases Subject To Domestic Reverse Charge Mechanism'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Purchases Subject To Domestic Reverse Charge Mechanism"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Purchases Subject To Domestic Reverse Charge Mechanism"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -168,7 +168,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Zero Rated Purchases'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Zero Rated Purchases"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Zero Rated Purchases"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -181,7 +181,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Exempt Purchases'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Exempt Purchases"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Exempt Purchases"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -194,7 +194,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Purchases From Non Registered Supplier'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Purchases From Non Registered Supplier"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Purchases From Non Registered Supplier"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "INPUT"
@@ -208,7 +208,7 @@ Partial Public Class Update2Frm
         ' From here the categories are written with the "Payment" group.
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Out Of Scope'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Out of Scope"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Out of Scope"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -221,7 +221,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Standard Rated Domestic'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Standard Rated Domestic"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Standard Rated Domestic"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -234,7 +234,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Standard Rated Import'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Standard Rated Import"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Standard Rated Import"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -247,7 +247,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Zero Rated Demestic'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Zero Rated Demestic"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Zero Rated Demestic"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -260,7 +260,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Zero Rated Import'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Zero Rated Import"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Zero Rated Import"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -273,7 +273,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Exempted'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Exempted"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Exempted"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -287,7 +287,7 @@ Partial Public Class Update2Frm
         ' From here the categories are written with the "Total" group.
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Total VAT Due For Current Period'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Total VAT Due For Current Period"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Total VAT Due For Current Period"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Total"
@@ -300,7 +300,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Corrections From Previous Period'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Corrections From Previous Period"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Corrections From Previous Period"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Total"
@@ -313,7 +313,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'VAT Credit Carried Forward From Previous Periods'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "VAT Credit Carried Forward From Previous Periods"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "VAT Credit Carried Forward From Previous Periods"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Total"
@@ -326,7 +326,7 @@ Partial Public Class Update2Frm
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Net VAT Due Or Reclaimed'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Net VAT Due Or Reclaimed"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Net VAT Due Or Reclaimed"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "Total"
@@ -340,7 +340,7 @@ Partial Public Class Update2Frm
         ' This category comes after the totals but is written with the "OUTPUT" group.
         TaxCategoryHeadBindingSource.Filter = "TAXCatShorName = 'Profit Margin Scheme'"
         If TAXCatShorNameTextBox.Text = "" Then
-            TaxCategoryHeadBindingSource.AddNew()
+            SelectNewRow(TaxCategoryHeadDataGridView, TaxCategoryHeadBindingSource.AddNew())
             TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = "Profit Margin Scheme"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(2).Value = "Profit Margin Scheme"
             TaxCategoryHeadDataGridView.CurrentRow.Cells(3).Value = "OUTPUT"
@@ -363,7 +363,7 @@ Partial Public Class Update2Frm
         CurrencyHeadBindingSource.Filter = "Currency = 'AED-Emirati Dirham'"
         ' An empty box means the filter above matched no currency row.
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "AED-Emirati Dirham"
             ' Column 2 gets "0" for every currency in this method except "Home Currency".
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
@@ -376,7 +376,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'USD-US Dollar'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "USD-US Dollar"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -386,7 +386,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'SAR-Saudi Arabian Riyal'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "SAR-Saudi Arabian Riyal"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -396,7 +396,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'QAR-Qatari Riyal'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "QAR-Qatari Riyal"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -406,7 +406,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'OMR-Omani Rial'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "OMR-Omani Rial"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -416,7 +416,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'BHD-Bahraini Dinar'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "BHD-Bahraini Dinar"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -426,7 +426,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'KWD-Kuwaiti Dinar'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "KWD-Kuwaiti Dinar"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -436,7 +436,7 @@ Partial Public Class Update2Frm
 
         CurrencyHeadBindingSource.Filter = "Currency = 'EUR-Euro'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "EUR-Euro"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "0"
             Me.Validate()
@@ -448,7 +448,7 @@ Partial Public Class Update2Frm
         ' "Home Currency" is the only entry in this method written with "1" in column 2.
         CurrencyHeadBindingSource.Filter = "Currency = 'Home Currency'"
         If CurrencyTextBox.Text = "" Then
-            CurrencyHeadBindingSource.AddNew()
+            SelectNewRow(CurrencyHeadDataGridView, CurrencyHeadBindingSource.AddNew())
             CurrencyHeadDataGridView.CurrentRow.Cells(1).Value = "Home Currency"
             CurrencyHeadDataGridView.CurrentRow.Cells(2).Value = "1"
             Me.Validate()

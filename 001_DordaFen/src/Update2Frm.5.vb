@@ -35,7 +35,7 @@ Partial Public Class Update2Frm
         ' name containing an apostrophe would need it doubled.
         AccountGroupHeadBindingSource.Filter = "GroupName = 'Loan Receivables'"
         If GroupNameTextBox.Text = "" Then
-            AccountGroupHeadBindingSource.AddNew()
+            SelectNewRow(AccountGroupHeadDataGridView, AccountGroupHeadBindingSource.AddNew())
             AccountGroupHeadDataGridView.CurrentRow.Cells(1).Value = "Loan Receivables"
             AccountGroupHeadDataGridView.CurrentRow.Cells(2).Value = "Assets"
             AccountGroupHeadDataGridView.CurrentRow.Cells(3).Value = "Dr"
@@ -53,7 +53,7 @@ Partial Public Class Update2Frm
         ' this name.
         AccountGroupHeadBindingSource.Filter = "GroupName = 'Loan Payables'"
         If GroupNameTextBox.Text = "" Then
-            AccountGroupHeadBindingSource.AddNew()
+            SelectNewRow(AccountGroupHeadDataGridView, AccountGroupHeadBindingSource.AddNew())
             AccountGroupHeadDataGridView.CurrentRow.Cells(1).Value = "Loan Payables"
             AccountGroupHeadDataGridView.CurrentRow.Cells(2).Value = "Liabilities"
             AccountGroupHeadDataGridView.CurrentRow.Cells(3).Value = "Cr"
@@ -64,7 +64,7 @@ Partial Public Class Update2Frm
 
         AccountGroupHeadBindingSource.Filter = "GroupName = 'Long Term Liabilities'"
         If GroupNameTextBox.Text = "" Then
-            AccountGroupHeadBindingSource.AddNew()
+            SelectNewRow(AccountGroupHeadDataGridView, AccountGroupHeadBindingSource.AddNew())
             AccountGroupHeadDataGridView.CurrentRow.Cells(1).Value = "Long Term Liabilities"
             AccountGroupHeadDataGridView.CurrentRow.Cells(2).Value = "Liabilities"
             AccountGroupHeadDataGridView.CurrentRow.Cells(3).Value = "Cr"
@@ -84,7 +84,7 @@ Partial Public Class Update2Frm
         ' The column name is spelled TaxSpecifcID here and must match the DataSet column exactly.
         TaxHeadTblBindingSource.Filter = "TaxSpecifcID = 'PROFIT MARGIN 21'"
         If TaxSpecifcIDTextBox.Text = "" Then
-            TaxHeadTblBindingSource.AddNew()
+            SelectNewRow(TaxHeadTblDataGridView, TaxHeadTblBindingSource.AddNew())
             TaxHeadTblDataGridView.CurrentRow.Cells(1).Value = "PROFIT MARGIN 21"
             TaxHeadTblDataGridView.CurrentRow.Cells(2).Value = "0"
             TaxHeadTblDataGridView.CurrentRow.Cells(3).Value = "0"
@@ -99,7 +99,7 @@ Partial Public Class Update2Frm
 
         TaxHeadTblBindingSource.Filter = "TaxSpecifcID = 'PROFIT MARGIN 10%'"
         If TaxSpecifcIDTextBox.Text = "" Then
-            TaxHeadTblBindingSource.AddNew()
+            SelectNewRow(TaxHeadTblDataGridView, TaxHeadTblBindingSource.AddNew())
             TaxHeadTblDataGridView.CurrentRow.Cells(1).Value = "PROFIT MARGIN 10%"
             TaxHeadTblDataGridView.CurrentRow.Cells(2).Value = "0"
             TaxHeadTblDataGridView.CurrentRow.Cells(3).Value = "0"
@@ -114,7 +114,7 @@ Partial Public Class Update2Frm
 
         TaxHeadTblBindingSource.Filter = "TaxSpecifcID = 'EXEMPT'"
         If TaxSpecifcIDTextBox.Text = "" Then
-            TaxHeadTblBindingSource.AddNew()
+            SelectNewRow(TaxHeadTblDataGridView, TaxHeadTblBindingSource.AddNew())
             TaxHeadTblDataGridView.CurrentRow.Cells(1).Value = "EXEMPT"
             TaxHeadTblDataGridView.CurrentRow.Cells(2).Value = "0"
             TaxHeadTblDataGridView.CurrentRow.Cells(3).Value = "0"
@@ -129,7 +129,7 @@ Partial Public Class Update2Frm
 
         TaxHeadTblBindingSource.Filter = "TaxSpecifcID = 'VAT 10%'"
         If TaxSpecifcIDTextBox.Text = "" Then
-            TaxHeadTblBindingSource.AddNew()
+            SelectNewRow(TaxHeadTblDataGridView, TaxHeadTblBindingSource.AddNew())
             TaxHeadTblDataGridView.CurrentRow.Cells(1).Value = "VAT 10%"
             ' Only the VAT classes get non-zero values, 10 and 10 in cells 2 and 3. Every other
             ' class has 0 in all six cells.
@@ -146,7 +146,7 @@ Partial Public Class Update2Frm
 
         TaxHeadTblBindingSource.Filter = "TaxSpecifcID = 'VAT 15%'"
         If TaxSpecifcIDTextBox.Text = "" Then
-            TaxHeadTblBindingSource.AddNew()
+            SelectNewRow(TaxHeadTblDataGridView, TaxHeadTblBindingSource.AddNew())
             TaxHeadTblDataGridView.CurrentRow.Cells(1).Value = "VAT 15%"
             TaxHeadTblDataGridView.CurrentRow.Cells(2).Value = "15"
             TaxHeadTblDataGridView.CurrentRow.Cells(3).Value = "15"
@@ -191,7 +191,7 @@ Partial Public Class Update2Frm
         If LedNameTextBox.Text = "" Then
             ' New ledgers get the same text in cells 1, 2 and 3, so their display name is never
             ' blank.
-            LedgerHeadTblBindingSource.AddNew()
+            SelectNewRow(LedgerHeadTblDataGridView, LedgerHeadTblBindingSource.AddNew())
             LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Discount Allowed"
             LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = "Discount Allowed"
             LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Discount Allowed"
@@ -211,7 +211,7 @@ Partial Public Class Update2Frm
 
         LedgerHeadTblBindingSource.Filter = "LedName ='Write Off'"
         If LedNameTextBox.Text = "" Then
-            LedgerHeadTblBindingSource.AddNew()
+            SelectNewRow(LedgerHeadTblDataGridView, LedgerHeadTblBindingSource.AddNew())
             LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Write Off"
             LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = "Write Off"
             LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Write Off"
@@ -229,7 +229,7 @@ Partial Public Class Update2Frm
 
         LedgerHeadTblBindingSource.Filter = "LedName ='Discount Received'"
         If LedNameTextBox.Text = "" Then
-            LedgerHeadTblBindingSource.AddNew()
+            SelectNewRow(LedgerHeadTblDataGridView, LedgerHeadTblBindingSource.AddNew())
             LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Discount Received"
             LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = "Discount Received"
             LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Discount Received"
@@ -247,7 +247,7 @@ Partial Public Class Update2Frm
 
         LedgerHeadTblBindingSource.Filter = "LedName ='Inventory'"
         If LedNameTextBox.Text = "" Then
-            LedgerHeadTblBindingSource.AddNew()
+            SelectNewRow(LedgerHeadTblDataGridView, LedgerHeadTblBindingSource.AddNew())
             LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Inventory"
             LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = "Inventory"
             LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Inventory"
@@ -266,7 +266,7 @@ Partial Public Class Update2Frm
 
         LedgerHeadTblBindingSource.Filter = "LedName ='Customs Duty'"
         If LedNameTextBox.Text = "" Then
-            LedgerHeadTblBindingSource.AddNew()
+            SelectNewRow(LedgerHeadTblDataGridView, LedgerHeadTblBindingSource.AddNew())
             LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Customs Duty"
             LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = "Customs Duty"
             LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Customs Duty"
@@ -292,7 +292,7 @@ Partial Public Class Update2Frm
         If SerialsTBLDataGridView.RowCount = "0" Then
             ' Only cells 1, 4 and 5 are set. The other columns keep whatever value AddNew gives
             ' them.
-            SerialsTBLBindingSource.AddNew()
+            SelectNewRow(SerialsTBLDataGridView, SerialsTBLBindingSource.AddNew())
             SerialsTBLDataGridView.CurrentRow.Cells(1).Value = "Disable"
             SerialsTBLDataGridView.CurrentRow.Cells(4).Value = "Reject Special Characters"
             SerialsTBLDataGridView.CurrentRow.Cells(5).Value = "Disable"
@@ -306,7 +306,7 @@ Partial Public Class Update2Frm
     Private Sub PricePercent_Click(sender As Object, e As EventArgs) Handles PricePercent.Click
         ' Same single-row rule as the serial settings. All five pricing values start at 0.
         If ItemHeadSettingsDataGridView.RowCount = "0" Then
-            ItemHeadSettingsBindingSource.AddNew()
+            SelectNewRow(ItemHeadSettingsDataGridView, ItemHeadSettingsBindingSource.AddNew())
             ItemHeadSettingsDataGridView.CurrentRow.Cells(1).Value = 0
             ItemHeadSettingsDataGridView.CurrentRow.Cells(2).Value = 0
             ItemHeadSettingsDataGridView.CurrentRow.Cells(3).Value = 0
@@ -323,7 +323,7 @@ Partial Public Class Update2Frm
     Private Sub SerialLedBtn_Click(sender As Object, e As EventArgs) Handles SerialLedBtn.Click
         ' Same single-row rule. Only cell 1 is set on the new row.
         If SerialsLedTBLDataGridView.RowCount = "0" Then
-            SerialsLedTBLBindingSource.AddNew()
+            SelectNewRow(SerialsLedTBLDataGridView, SerialsLedTBLBindingSource.AddNew())
             SerialsLedTBLDataGridView.CurrentRow.Cells(1).Value = "Disable"
             Me.Validate()
             SerialsLedTBLBindingSource.EndEdit()

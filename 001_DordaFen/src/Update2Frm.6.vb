@@ -22,7 +22,7 @@ Partial Public Class Update2Frm
 
             ' AddNew appends a blank row to the filtered view and makes it current, so the grid's
             ' CurrentRow below is the new row.
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             ' Cells are addressed by position: 1 is the name, 2 the group, 3 the voucher type.
             ' Reordering the grid's columns or inserting one before them shifts these, and values
             ' land in the wrong fields. Cell 0 is never set by this step.
@@ -57,7 +57,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Cash Memo'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Cash Memo"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Sales"
@@ -72,7 +72,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Service Register'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Service Register"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Sales"
@@ -87,7 +87,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'POS'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "POS"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Sales"
@@ -102,7 +102,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Sales Return'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Sales Return"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Sales Return"
@@ -117,7 +117,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Purchase'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Purchase"
@@ -133,7 +133,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Local Purchase'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Local Purchase"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Purchase"
@@ -148,7 +148,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Purchase Return'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Return"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Purchase Return"
@@ -163,7 +163,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Stock Transfer'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Stock Transfer"
@@ -179,7 +179,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Quotation'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Quotation"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Quotation"
@@ -194,7 +194,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Delivery Note'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Delivery Note"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Delivery Note"
@@ -209,7 +209,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Receipt Note'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Receipt Note"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Receipt Note"
@@ -224,7 +224,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Job Card'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Job Card"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Job Card"
@@ -239,7 +239,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Sales Order'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Sales Order"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Sales Order"
@@ -254,7 +254,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Purchase Order'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Order"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Purchase Order"
@@ -269,7 +269,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Opening Stock'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Opening Stock"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Opening Stock"
@@ -284,7 +284,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Stock Adjustment IN'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Adjustment IN"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Stock Adjustment IN"
@@ -299,7 +299,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Stock Adjustment OUT'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Adjustment OUT"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Stock Adjustment OUT"
@@ -315,7 +315,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Production'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Production"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Production"
@@ -330,7 +330,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Physical Stock'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Physical Stock"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Physical Stock"
@@ -344,7 +344,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Proforma Invoice'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Proforma Invoice"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Proforma Invoice"
@@ -359,7 +359,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Project'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Project"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Project"
@@ -373,7 +373,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Location Transfer'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Vouchers"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Location Transfer"
@@ -389,7 +389,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Receipt'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Receipt"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Receipt"
@@ -405,7 +405,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Payment'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Payment"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Payment"
@@ -422,7 +422,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Journal'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Journal"
@@ -437,7 +437,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Contra'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Contra"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Contra"
@@ -452,7 +452,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Opening'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Opening"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Opening"
@@ -470,7 +470,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'JournalAdv'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "JournalAdv"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "JournalAdv"
@@ -487,7 +487,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Receipt (Customers)'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Receipt (Customers)"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Receipt (Customers)"
@@ -503,7 +503,7 @@ Partial Public Class Update2Frm
         VoucherNamesTBLBindingSource.Filter = "VoucherName = 'Payment (Suppliers)'"
         If VoucherNameTextBox.Text = "" Then
 
-            VoucherNamesTBLBindingSource.AddNew()
+            SelectNewRow(VoucherNamesTBLDataGridView, VoucherNamesTBLBindingSource.AddNew())
             VoucherNamesTBLDataGridView.CurrentRow.Cells(1).Value = "Payment (Suppliers)"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(2).Value = "Journal"
             VoucherNamesTBLDataGridView.CurrentRow.Cells(3).Value = "Payment (Suppliers)"

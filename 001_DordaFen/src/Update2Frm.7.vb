@@ -13,7 +13,7 @@ Partial Public Class Update2Frm
             ' AddNew makes the new row current, and the grid follows the binding source. Because
             ' of that, CurrentRow below is the row just added. This holds only while the grid
             ' stays bound to this binding source.
-            SectionsTBLBindingSource.AddNew()
+            SelectNewRow(SectionsTBLDataGridView, SectionsTBLBindingSource.AddNew())
             ' Values are written by column position, not by name. Cell 0 is left alone, and
             ' reordering the grid's columns in the designer changes which field receives each
             ' value.
@@ -32,7 +32,7 @@ Partial Public Class Update2Frm
 
     Private Sub ProjectLBLBtn_Click(sender As Object, e As EventArgs) Handles ProjectLBLBtn.Click
         If ProjectLabelsTBLDataGridView.RowCount = "0" Then
-            ProjectLabelsTBLBindingSource.AddNew()
+            SelectNewRow(ProjectLabelsTBLDataGridView, ProjectLabelsTBLBindingSource.AddNew())
             ProjectLabelsTBLDataGridView.CurrentRow.Cells(1).Value = "Custom 01"
             Me.Validate()
             Me.ProjectLabelsTBLBindingSource.EndEdit()
@@ -45,7 +45,7 @@ Partial Public Class Update2Frm
         ' When the table is empty, one row is seeded with the ten heading texts in cells 1 to 10.
         ' The per-voucher rows added below set only cell 11.
         If VCRefHeadDataGridView.RowCount = "0" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(1).Value = "Reference1"
             VCRefHeadDataGridView.CurrentRow.Cells(2).Value = "Reference2"
             VCRefHeadDataGridView.CurrentRow.Cells(3).Value = "Reference3"
@@ -67,7 +67,7 @@ Partial Public Class Update2Frm
         ' pattern repeats for each type below.
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Sales'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             ' This text must match the filter string above exactly, or a second row is added on
             ' every run.
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Sales"
@@ -80,7 +80,7 @@ Partial Public Class Update2Frm
         ' apostrophe would have to double it.
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Sales Return'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Sales Return"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -89,7 +89,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Purchase'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Purchase"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -98,7 +98,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Purchase Return'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Purchase Return"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -107,7 +107,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Stock Transfer'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Stock Transfer"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -116,7 +116,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Quotation'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Quotation"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -125,7 +125,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Delivery Note'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Delivery Note"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -134,7 +134,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Receipt Note'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Receipt Note"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -143,7 +143,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Job Card'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Job Card"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -152,7 +152,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Sales Order'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Sales Order"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -161,7 +161,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Purchase Order'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Purchase Order"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -170,7 +170,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Opening Stock'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Opening Stock"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -179,7 +179,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Stock Adjustment IN'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Stock Adjustment IN"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -188,7 +188,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Stock Adjustment OUT'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Stock Adjustment OUT"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -197,7 +197,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Production'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Production"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -206,7 +206,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Physical Stock'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Physical Stock"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -215,7 +215,7 @@ Partial Public Class Update2Frm
 
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Proforma Invoice'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Proforma Invoice"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -226,7 +226,7 @@ Partial Public Class Update2Frm
         ' Transfer' rows after this method.
         VCRefHeadBindingSource.Filter = "RefVoucher = 'Location Transfer'"
         If RefVoucherTextBox.Text = "" Then
-            VCRefHeadBindingSource.AddNew()
+            SelectNewRow(VCRefHeadDataGridView, VCRefHeadBindingSource.AddNew())
             VCRefHeadDataGridView.CurrentRow.Cells(11).Value = "Location Transfer"
             Me.Validate()
             Me.VCRefHeadBindingSource.EndEdit()
@@ -240,7 +240,7 @@ Partial Public Class Update2Frm
         ' Each column-visibility table gets one row, with "Show" in every column from 1 to 41. A
         ' new report column needs its own assignment here, or that column starts out empty.
         If CLTraSingleRptDataGridView.RowCount = "0" Then
-            CLTraSingleRptBindingSource.AddNew()
+            SelectNewRow(CLTraSingleRptDataGridView, CLTraSingleRptBindingSource.AddNew())
             CLTraSingleRptDataGridView.CurrentRow.Cells(1).Value = "Show"
             CLTraSingleRptDataGridView.CurrentRow.Cells(2).Value = "Show"
             CLTraSingleRptDataGridView.CurrentRow.Cells(3).Value = "Show"
@@ -295,7 +295,7 @@ Partial Public Class Update2Frm
 
         ' The item report row covers columns 1 to 52, all set to "Show".
         If CLTraItmRptDataGridView.RowCount = "0" Then
-            CLTraItmRptBindingSource.AddNew()
+            SelectNewRow(CLTraItmRptDataGridView, CLTraItmRptBindingSource.AddNew())
             CLTraItmRptDataGridView.CurrentRow.Cells(1).Value = "Show"
             CLTraItmRptDataGridView.CurrentRow.Cells(2).Value = "Show"
             CLTraItmRptDataGridView.CurrentRow.Cells(3).Value = "Show"
@@ -365,7 +365,7 @@ Partial Public Class Update2Frm
     Private Sub StkReptShow_Click(sender As Object, e As EventArgs) Handles StkReptShow.Click
         ' The stock report row covers columns 1 to 21, all set to "Show".
         If StkRptWidthRpDataGridView.RowCount = "0" Then
-            StkRptWidthRpBindingSource.AddNew()
+            SelectNewRow(StkRptWidthRpDataGridView, StkRptWidthRpBindingSource.AddNew())
             StkRptWidthRpDataGridView.CurrentRow.Cells(1).Value = "Show"
             StkRptWidthRpDataGridView.CurrentRow.Cells(2).Value = "Show"
             StkRptWidthRpDataGridView.CurrentRow.Cells(3).Value = "Show"
@@ -407,7 +407,7 @@ Partial Public Class Update2Frm
         ' and the table.
         InquiryStatusTblBindingSource.Filter = "inqTittle = 'Inquiries'"
         If InqTittleTextBox.Text = "" Then
-            InquiryStatusTblBindingSource.AddNew()
+            SelectNewRow(InquiryStatusTblDataGridView, InquiryStatusTblBindingSource.AddNew())
             ' The title goes in cell 1 and must match the filter text exactly, so the check finds
             ' it next time.
             InquiryStatusTblDataGridView.CurrentRow.Cells(1).Value = "Inquiries"
@@ -418,7 +418,7 @@ Partial Public Class Update2Frm
 
         InquiryStatusTblBindingSource.Filter = "inqTittle = 'In Progress'"
         If InqTittleTextBox.Text = "" Then
-            InquiryStatusTblBindingSource.AddNew()
+            SelectNewRow(InquiryStatusTblDataGridView, InquiryStatusTblBindingSource.AddNew())
             InquiryStatusTblDataGridView.CurrentRow.Cells(1).Value = "In Progress"
             Me.Validate()
             Me.InquiryStatusTblBindingSource.EndEdit()
@@ -427,7 +427,7 @@ Partial Public Class Update2Frm
 
         InquiryStatusTblBindingSource.Filter = "inqTittle = 'In Progress'"
         If InqTittleTextBox.Text = "" Then
-            InquiryStatusTblBindingSource.AddNew()
+            SelectNewRow(InquiryStatusTblDataGridView, InquiryStatusTblBindingSource.AddNew())
             InquiryStatusTblDataGridView.CurrentRow.Cells(1).Value = "In Progress"
             Me.Validate()
             Me.InquiryStatusTblBindingSource.EndEdit()
@@ -436,7 +436,7 @@ Partial Public Class Update2Frm
 
         InquiryStatusTblBindingSource.Filter = "inqTittle = 'Delivered'"
         If InqTittleTextBox.Text = "" Then
-            InquiryStatusTblBindingSource.AddNew()
+            SelectNewRow(InquiryStatusTblDataGridView, InquiryStatusTblBindingSource.AddNew())
             InquiryStatusTblDataGridView.CurrentRow.Cells(1).Value = "Delivered"
             Me.Validate()
             Me.InquiryStatusTblBindingSource.EndEdit()
@@ -445,7 +445,7 @@ Partial Public Class Update2Frm
 
         InquiryStatusTblBindingSource.Filter = "inqTittle = 'Cancelled'"
         If InqTittleTextBox.Text = "" Then
-            InquiryStatusTblBindingSource.AddNew()
+            SelectNewRow(InquiryStatusTblDataGridView, InquiryStatusTblBindingSource.AddNew())
             InquiryStatusTblDataGridView.CurrentRow.Cells(1).Value = "Cancelled"
             Me.Validate()
             Me.InquiryStatusTblBindingSource.EndEdit()
@@ -459,7 +459,7 @@ Partial Public Class Update2Frm
         ' Cell 1 starts as "Disable". Cells 2 and 3 are set to empty strings rather than left
         ' unset.
         If BatchAutoGenDataGridView.RowCount = "0" Then
-            BatchAutoGenBindingSource.AddNew()
+            SelectNewRow(BatchAutoGenDataGridView, BatchAutoGenBindingSource.AddNew())
             BatchAutoGenDataGridView.CurrentRow.Cells(1).Value = "Disable"
             BatchAutoGenDataGridView.CurrentRow.Cells(2).Value = ""
             BatchAutoGenDataGridView.CurrentRow.Cells(3).Value = ""
@@ -485,6 +485,7 @@ Partial Public Class Update2Frm
         DBLastUpdTextBox.Text = "789"
         DBUpdStatusTextBox.Text = "Updated"
         Me.Validate()
+        For Each b As Binding In BindingContext(Me.DBverTBLBindingSource).Bindings : b.WriteValue() : Next
         Me.DBverTBLBindingSource.EndEdit()
         ' UpdateAll saves every pending change in the dataset across its table adapters, including
         ' the version row.

@@ -27,11 +27,11 @@ Partial Class Update2Frm
     Private Sub PermissionBtn_Click(sender As Object, e As EventArgs) Handles PermissionBtn.Click
         For Each vn As DataRow In DordaFenDBDataSet.VoucherNamesTBL.Rows
             If vn.RowState = DataRowState.Deleted Then Continue For
-            If DordaFenDBDataSet.UsrPrmiss.Select("PerUserName = 'admin' AND PVoucher = '" & vn(0).ToString().Replace("'", "''") & "'").Length = 0 Then
+            If DordaFenDBDataSet.UsrPrmiss.Select("PerUserName = 'admin' AND PVoucher = '" & vn("VoucherName").ToString().Replace("'", "''") & "'").Length = 0 Then
                 Dim r As DataRow = DordaFenDBDataSet.UsrPrmiss.NewRow()
                 r("PerUserName") = "admin"
-                r("PVoucher") = vn(0)
-                r("PerType") = vn(1)
+                r("PVoucher") = vn("VoucherName")
+                r("PerType") = vn("VcType")
                 For Each c As String In {"PView", "PNew", "PEdit", "PDelete", "PViewPrevious", "PPrint", "POptions", "PImport", "PAttach", "PExtraAcc", "PShowProfit", "PBillWiseSettle", "PDateEdit", "PItemDiscPer", "PItemDiscAmt", "PBillDiscAmt", "PBillDiscPer"}
                     r(c) = "Allow"
                 Next
@@ -39,6 +39,7 @@ Partial Class Update2Frm
             End If
         Next
         UsrPrmissTableAdapter.Update(DordaFenDBDataSet.UsrPrmiss)
+        PartyAreaBtn_Click(sender, e)
     End Sub
 
 End Class

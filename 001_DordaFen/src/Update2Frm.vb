@@ -56,7 +56,7 @@ Partial Public Class Update2Frm
     ''' Fills the dataset tables this screen binds to, all from the same connection text. If any
     ''' Fill throws, the later tables stay empty and Button1 is not enabled.
     ''' </summary>
-    Private Sub Update2Frm_Load(sender As Object, e As EventArgs)
+    Private Sub Update2Frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each adapter's connection string is set from Form1.DTConText.Text before its Fill.
         ' Otherwise Fill would use the adapter's built-in connection string and read from a
         ' different database.
@@ -122,6 +122,24 @@ Partial Public Class Update2Frm
         ' on a partly loaded dataset.
         Button1.Enabled = True
 
+    End Sub
+
+    ''' <summary>
+    ''' Each step reads an empty bound box as "no such row yet". When a filter empties the list,
+    ''' Mono's CurrencyManager keeps its old position and the boxes keep the last row's text, where
+    ''' .NET shows them blank; this blanks them.
+    ''' </summary>
+    Private Sub BlankBoxesOfEmptyList(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles _
+            VoucherSettingTBLBindingSource.ListChanged, StockLocationHeadBindingSource.ListChanged, _
+            UserAcc2BindingSource.ListChanged, AreaPartyTBLBindingSource.ListChanged, _
+            DataEntryUpdBindingSource.ListChanged, TaxCategoryHeadBindingSource.ListChanged, _
+            CurrencyHeadBindingSource.ListChanged, AccountGroupHeadBindingSource.ListChanged, _
+            TaxHeadTblBindingSource.ListChanged, LedgerHeadTblBindingSource.ListChanged, _
+            VoucherNamesTBLBindingSource.ListChanged, InquiryStatusTblBindingSource.ListChanged
+        Dim bs As BindingSource = sender
+        If bs.Count = 0 Then
+            For Each b As Binding In BindingContext(bs).Bindings : b.Control.Text = "" : Next
+        End If
     End Sub
 
     ''' <summary>

@@ -48,6 +48,7 @@ Partial Public Class ZReportPOS
             templates.Items.Add(Path.GetFileNameWithoutExtension(templateFile))
         Next
 L0:
+        On Error GoTo -1
         'THIS TO GET LAST SAVED TEMPLATE USED
         On Error GoTo L1
         Dim appPath As String = My.Application.Info.DirectoryPath
@@ -62,6 +63,7 @@ L0:
         End If
         gen.Close()
 L1:
+        On Error GoTo -1
         'TO SHOW CURRENCY AS SELECTED PREFERENCES
         On Error GoTo L2
         Dim paths As String = My.Application.Info.DirectoryPath
@@ -162,6 +164,7 @@ L1:
         Currency12.Text = dscs12
         gens12.Close()
 L2:
+        On Error GoTo -1
         ' "Save" on these labels marks that part of the shift as already saved, so its amounts are
         ' locked against editing.
         If ZOpeningSaveLabel1.Text = "Save" Then
@@ -252,7 +255,7 @@ L2:
         Else
 
             ' AddNew makes the new row current, so the cell writes below go to it.
-            Me.ZPOSReportBindingSource.AddNew()
+            SelectNewRow(ZPOSReportDataGridView, Me.ZPOSReportBindingSource.AddNew())
 
             ' Cells are addressed by index, so this relies on the grid order date, user, shift,
             ' branch. Reordering the columns would write values to the wrong fields.

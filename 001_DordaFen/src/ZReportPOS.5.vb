@@ -193,6 +193,9 @@ Partial Public Class ZReportPOS
                 ' row written here. Validate commits the focused control, EndEdit pushes it into
                 ' the current row, and Update sends changed ZPOSReport rows to the database.
                 Me.Validate()
+                For Each b As Binding In BindingContext(ZPOSReportBindingSource).Bindings
+                    If b.Control.Parent Is TabPage2 AndAlso b.Control.Text <> "" Then b.WriteValue()
+                Next
                 Me.ZPOSReportBindingSource.EndEdit()
                 Me.ZPOSReportTableAdapter.Update(Me.DordaFenDBDataSet)
 

@@ -38,7 +38,7 @@ Partial Public Class ZReportPOS
     ''' the code that opens the connection owns closing it. The command must have its Connection set
     ''' to an open connection before it executes.
     ''' </summary>
-    Private conRT As SqlConnection
+    Private conRT As New SqlConnection
     Private cmdRT As SqlCommand
 
 End Class

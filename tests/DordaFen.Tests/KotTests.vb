@@ -214,4 +214,93 @@ Public Class KotTests
         End Try
     End Sub
 
+    ' Issue 9/10 (Transactions > Orders, KOTfrm): Dine In on a floor of its own, then Add New opens
+    ' the new-table form (KotNewTable); the saved table is an OrderMgmt row of this branch and floor,
+    ' listed back on the Orders screen as a free (dark green) table button.
+    <Fact>
+    Public Sub OrdersScreenAddsNewTableThroughKotNewTable()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim floor = "Floor " & suffix
+        Dim table = "Table " & suffix
+        Dim main = MainWindow.Open()
+        Dim kot = Forms.KOTfrm
+        Try
+            main.OrdersToolStripMenuItem.PerformClick()
+            Pump(1)
+            Assert.True(kot.Visible)
+            kot.OrderFloorCmb.Text = floor
+            kot.dineinbtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal("Dine In", kot.SelectionTittle.Text)
+            kot.AddNewBtn.PerformClick()
+            Pump(0.5)
+            Dim nt = Forms.KotNewTable
+            Assert.True(nt.Visible)
+            Assert.Equal(floor, nt.TableLBL.Text)
+            Type(nt.TableTxt, table)
+            nt.SaveBtn.PerformClick()
+            Pump(1, Function() Not nt.Visible)
+            Dim saved = VTable("SELECT OrderType, OrderBranch, OrderFloor FROM OrderMgmt WHERE OrderName = @p0", table)
+            Assert.Equal(1, saved.Rows.Count)
+            Assert.Equal("Dine In", CStr(saved.Rows(0)("OrderType")))
+            Assert.Equal(Branch, CStr(saved.Rows(0)("OrderBranch")))
+            Assert.Equal(floor, CStr(saved.Rows(0)("OrderFloor")))
+            Dim btn = kot.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Name = table)
+            Assert.Equal(System.Drawing.Color.DarkGreen, btn.BackColor)
+            Assert.Empty(Errors)
+        Finally
+            If Forms.KotNewTable.Visible Then Forms.KotNewTable.Close()
+            If kot.Visible Then kot.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
+    ' Issue 9/10 (Transactions > Orders, KOTfrm): Take Away and Add New open the party list
+    ' (PartyList); the customer found by mobile number is taken with a note, and the order is saved
+    ' into OrderMgmt as a serving take-away order of this branch, then listed as the customer's button.
+    <Fact>
+    Public Sub OrdersScreenTakesTakeAwayOrderForParty()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim customer = "Guest " & suffix
+        Dim mobile = "9" & suffix
+        VExec("INSERT INTO PartyData (PartyName, PartyTAXNo, PartyContactNo, PartyAddress) VALUES (@p0, '', @p1, @p2)", customer, mobile, "Street " & suffix)
+        Dim main = MainWindow.Open()
+        Dim kot = Forms.KOTfrm
+        Dim pl = Forms.PartyList
+        Try
+            main.OrdersToolStripMenuItem.PerformClick()
+            Pump(1)
+            Assert.True(kot.Visible)
+            kot.takeawaybtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal("Take Away", kot.SelectionTittle.Text)
+            kot.AddNewBtn.PerformClick()
+            Pump(1, Function() pl.Visible)
+            Assert.True(pl.notesTxt.Visible)
+            Type(pl.SearchText2, mobile)
+            Pump(0.3)
+            Assert.Equal(customer, CStr(pl.PartyDataDataGridView.CurrentRow.Cells(1).Value))
+            Type(pl.notesTxt, "No onion")
+            pl.OkBtn.PerformClick()
+            Pump(1, Function() Not pl.Visible)
+            Dim saved = VTable("SELECT OrderStatus, OrderType, OrderBranch, OrderPhoneNo, OrderAddress, OrderNotes FROM OrderMgmt WHERE OrderName = @p0", customer)
+            Assert.Equal(1, saved.Rows.Count)
+            Assert.Equal("Serving", CStr(saved.Rows(0)("OrderStatus")))
+            Assert.Equal("Take Away", CStr(saved.Rows(0)("OrderType")))
+            Assert.Equal(Branch, CStr(saved.Rows(0)("OrderBranch")))
+            Assert.Equal(mobile, CStr(saved.Rows(0)("OrderPhoneNo")))
+            Assert.Equal("Street " & suffix, CStr(saved.Rows(0)("OrderAddress")))
+            Assert.Equal("No onion", CStr(saved.Rows(0)("OrderNotes")))
+            kot.takeawaybtn.PerformClick()
+            Pump(0.5)
+            Dim btn = kot.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Name = customer)
+            Assert.Equal(System.Drawing.Color.DarkRed, btn.BackColor)
+            Assert.Empty(Errors)
+        Finally
+            If pl.Visible Then pl.Close()
+            If kot.Visible Then kot.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
 End Class

@@ -86,4 +86,129 @@ Public Class PosTests
         End Try
     End Sub
 
+    ' C2: a sale at the POS counter (Transactions > POS): an item line and a customer, paid in cash;
+    ' the line goes out of stock at the retail price and the bill is saved as a cash sale.
+    <Fact>
+    Public Sub PosSaleIsSavedWithLineAndCashPayment()
+        Dim item = NewItem(40, 100)
+        Dim party = NewParty("Customer")
+        StockIn(item, 10)
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Try
+            AddLine(frm, item, 2)
+            Assert.Equal(1, frm.TransactionsTBLDataGridView.RowCount)
+            frm.PartyMain.Text = party
+            SaveVoucher(frm)
+        Finally
+            frm.Close()
+            Pump(0.5)
+        End Try
+        Dim lines = SavedLines("POS", party)
+        Assert.Equal(1, lines.Rows.Count)
+        Assert.Equal(item, CStr(lines.Rows(0)("MItemName")))
+        Assert.Equal(100D, CDec(lines.Rows(0)("MRate")))
+        Assert.Equal(2D, CDec(lines.Rows(0)("MQtyOUT")))
+        Dim head = SavedHeads("POS", party)
+        Assert.Equal(1, head.Rows.Count)
+        Assert.Equal(200D, CDec(head.Rows(0)("MSNetTotal")))
+        Assert.Equal("Cash", CStr(head.Rows(0)("MSModeOfPayment")))
+    End Sub
+
+    ' C2 / I1: with Compulsory Tender allowed and no shift open, Add on the POS voucher opens the
+    ' tender screen (ZReportPOS) instead of adding the item; the cashier picks Shift 1, opens it,
+    ' counts the notes of the opening tender, enters the bank amount and saves: the shift row holds
+    ' the opening tender and the shift is the one in use. Later the shift is closed on the same
+    ' screen with its closing tender, which the row then holds too.
+    <Fact>
+    Public Sub CompulsoryTenderOpensShiftWithOpeningTender()
+        VExec("DELETE FROM ZPOSReport WHERE ZUser = @p0 AND ZBranch = @p1 AND Zdate = @p2", User, Branch, Date.Today)
+        Dim item = NewItem(40, 100)
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Dim main = Forms.MdiMainFrm
+        Dim tender = main.CompolsoryTenderTxt.Text
+        Dim shiftRule = main.CompolsoryShiftTxt.Text
+        Dim z As ZReportPOS = Nothing
+        Try
+            main.CompolsoryTenderTxt.Text = "Allow"
+            main.CompolsoryShiftTxt.Text = ""
+            main.ShiftTXT.Text = ""
+            frm.ItemSearchModeComboBox.Text = "Item Name Search"
+            frm.SearchText2.Text = item
+            frm.AddBtn.PerformClick()
+            Assert.True(Pump(3, Function() Forms.ZReportPOS.Visible))
+            z = Forms.ZReportPOS
+            Assert.Equal(0, frm.TransactionsTBLDataGridView.RowCount)
+            Assert.Equal(User, z.ComboBox1.Text)
+
+            z.Shift1Btn.PerformClick()
+            Pump(0.3)
+            Assert.Equal("Shift 1", z.ShiftLBL.Text)
+            z.Button3.PerformClick()
+            Pump(0.3)
+            Assert.Same(z.TabPage2, z.TabControl1.SelectedTab)
+            Assert.True(z.Openradio.Checked)
+
+            z.Currency01.Text = "100"
+            z.Qty01.Text = "2"
+            z.Currency02.Text = "50"
+            z.Qty02.Text = "1"
+            Assert.Equal(250D, CDec(z.ZOpeningCashTextBox.Text))
+            z.ZOpeningBankTextBox.Text = "30"
+            Messages.Clear()
+            Using AnswerYes()
+                z.doneBtn.PerformClick()
+                Pump(2, Function() Not z.Visible)
+            End Using
+            Assert.Contains("are you sure? ", Messages)
+            Assert.False(z.Visible)
+            Assert.Equal("Shift 1", main.ShiftTXT.Text)
+            Dim row = VTable("SELECT ZShift, ZOpeningCash, ZOpeningBank, ZOpeningSave, ZClosingSave FROM ZPOSReport WHERE ZUser = @p0 AND ZBranch = @p1 AND Zdate = @p2", User, Branch, Date.Today)
+            Assert.Equal(1, row.Rows.Count)
+            Assert.Equal("Shift 1", CStr(row.Rows(0)("ZShift")))
+            Assert.Equal(250D, CDec(row.Rows(0)("ZOpeningCash")))
+            Assert.Equal(30D, CDec(row.Rows(0)("ZOpeningBank")))
+            Assert.Equal("Save", CStr(row.Rows(0)("ZOpeningSave")))
+            Assert.True(IsDBNull(row.Rows(0)("ZClosingSave")) OrElse CStr(row.Rows(0)("ZClosingSave")) = "")
+
+            ' Closing: the Z-report button of the voucher opens the screen again; Shift 1 is closed
+            ' with its counted closing tender and the Z-report is worked out.
+            frm.ZrptBtn.PerformClick()
+            Assert.True(Pump(3, Function() Forms.ZReportPOS.Visible))
+            z = Forms.ZReportPOS
+            z.Shift1Btn.PerformClick()
+            Pump(0.3)
+            Assert.Equal("Save", z.ZOpeningSaveLabel1.Text)
+            z.Button1.PerformClick()
+            Pump(0.3)
+            Assert.True(z.CloseRadio.Checked)
+            z.Currency01.Text = "100"
+            z.Qty01.Text = "3"
+            Assert.Equal(300D, CDec(z.ZClosingCashTextBox.Text))
+            z.ZClosingBankTextBox.Text = "40"
+            Using AnswerYes()
+                z.doneBtn.PerformClick()
+                Pump(1)
+            End Using
+            Assert.Equal(2, z.TabControl1.SelectedIndex)
+            row = VTable("SELECT ZOpeningCash, ZClosingCash, ZClosingBank, ZClosingSave, ZClosingTime FROM ZPOSReport WHERE ZUser = @p0 AND ZBranch = @p1 AND Zdate = @p2", User, Branch, Date.Today)
+            Assert.Equal(1, row.Rows.Count)
+            Assert.Equal(250D, CDec(row.Rows(0)("ZOpeningCash")))
+            Assert.Equal(300D, CDec(row.Rows(0)("ZClosingCash")))
+            Assert.Equal(40D, CDec(row.Rows(0)("ZClosingBank")))
+            Assert.Equal("Save", CStr(row.Rows(0)("ZClosingSave")))
+            Assert.NotEqual("", CStr(row.Rows(0)("ZClosingTime")))
+            z.CloseBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal("", main.ShiftTXT.Text)
+            Assert.Empty(Errors)
+        Finally
+            main.CompolsoryTenderTxt.Text = tender
+            main.CompolsoryShiftTxt.Text = shiftRule
+            main.ShiftTXT.Text = ""
+            If z IsNot Nothing AndAlso z.Visible Then z.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
 End Class

@@ -23,6 +23,22 @@ Public Module Ui
         Next
     End Sub
 
+    ' Answers the program's questions with Yes while in use, as a user does (a box without Yes is
+    ' closed); the catcher, which closes boxes with their default button, is paused meanwhile.
+    Public Function AnswerYes() As IDisposable
+        catcher.Stop()
+        Dim t As New Timer() With {.Interval = 20}
+        AddHandler t.Tick, Sub()
+                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                   Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                   Dim yes = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                                   If yes IsNot Nothing Then yes.PerformClick() Else box.Close()
+                               Next
+                           End Sub
+        AddHandler t.Disposed, Sub() catcher.Start()
+        t.Start()
+        Return t
+    End Function
     ' Types into a control as a user does and leaves the field: the text goes into the control and its
     ' bindings write it to the data source (on Mono, ContainerControl.Validate does not do it for them).
     Public Sub Type(box As Control, text As String)

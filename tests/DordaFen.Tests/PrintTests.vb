@@ -1,0 +1,94 @@
+' Job C17 (issue 10): printing a voucher. The voucher setting's print mode decides which print form
+' the voucher screen opens after saving; the form's report viewer shows the saved bill.
+Public Class PrintTests
+
+    ' C17: a Sales voucher saved with print mode "Show Print Preview" opens the preview
+    ' (InvoiceFrm); with the Standard template chosen, its report holds the saved bill and line.
+    <Fact>
+    Public Sub SalesVoucherWithPreviewModeShowsTheSavedBill()
+        EnsureVoucherTitles()
+        Dim item = NewItem(40, 100)
+        Dim party = NewParty("Customer")
+        StockIn(item, 10)
+        ' The print mode as the voucher options screen saves it for the title.
+        VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Show Print Preview' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Try
+            Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+            Try
+                Assert.Equal("Show Print Preview", frm.PrintModeTextBox1.Text)
+                AddLine(frm, item, 2)
+                frm.PartyMain.Text = party
+                SaveVoucher(frm)
+                Dim number = CInt(SavedHeads("Sales", party).Rows(0)("MSInvNo"))
+                Dim preview = forms.InvoiceFrm
+                Pump(5, Function() preview.Visible AndAlso Not preview.previewtimer.Enabled)
+                Assert.True(preview.Visible, "the print preview did not open")
+                Assert.Equal(CStr(number), preview.VcNoTxt.Text)
+                ' The user picks the Standard template and clicks Show.
+                preview.ComboBox2.Text = "Standard"
+                preview.Button3.PerformClick()
+                Pump(0.5)
+                Dim bill = Assert.Single(ReportsData.Exported(preview.ReportViewer3.LocalReport, "TransactionSingle"))
+                Assert.Equal(party, bill("MSParyt"))
+                Assert.Equal(CDbl(number), CDbl(bill("MSInvNo")))
+                Assert.Equal(200D, CDec(bill("MSNetTotal")))
+                Dim line = Assert.Single(ReportsData.Exported(preview.ReportViewer3.LocalReport, "TransactionItem"))
+                Assert.Equal(item, line("MItemName"))
+                Assert.Equal(2D, CDec(line("MQty")))
+                preview.Button4.PerformClick()
+                Pump(0.5)
+            Finally
+                If forms.InvoiceFrm.Visible Then forms.InvoiceFrm.Close()
+                frm.Close()
+                Pump(0.5)
+            End Try
+        Finally
+            VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
+        End Try
+    End Sub
+
+    ' C17: a Sales voucher saved with print mode "Quick Window Print" opens the quick print form
+    ' (InvoiceQPFrm). With design mode ticked on the voucher screen it does not print at once; with
+    ' the Standard template chosen and shown, its report holds the saved bill.
+    <Fact>
+    Public Sub SalesVoucherWithQuickWindowPrintShowsTheSavedBill()
+        EnsureVoucherTitles()
+        Dim item = NewItem(30, 80)
+        Dim party = NewParty("Customer")
+        StockIn(item, 10)
+        VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Quick Window Print' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Try
+            Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+            Try
+                Assert.Equal("Quick Window Print", frm.PrintModeTextBox1.Text)
+                AddLine(frm, item, 3)
+                frm.PartyMain.Text = party
+                frm.DesignModeChk.Checked = True
+                SaveVoucher(frm)
+                Dim number = CInt(SavedHeads("Sales", party).Rows(0)("MSInvNo"))
+                Dim quick = forms.InvoiceQPFrm
+                Pump(5, Function() quick.Visible AndAlso Not quick.Timer1.Enabled AndAlso Not quick.AutoPrintClickTimer.Enabled)
+                Assert.True(quick.Visible, "the quick print form did not open")
+                Assert.Equal(CStr(number), quick.VcNoTxt.Text)
+                quick.ComboBox2.Text = "Standard"
+                quick.Button3.PerformClick()
+                Pump(0.5)
+                Dim bill = Assert.Single(ReportsData.Exported(quick.ReportViewer3.LocalReport, "TransactionSingle"))
+                Assert.Equal(party, bill("MSParyt"))
+                Assert.Equal(240D, CDec(bill("MSNetTotal")))
+                Dim line = Assert.Single(ReportsData.Exported(quick.ReportViewer3.LocalReport, "TransactionItem"))
+                Assert.Equal(item, line("MItemName"))
+                quick.Closse.PerformClick()
+                Pump(0.5)
+            Finally
+                If forms.InvoiceQPFrm.Visible Then forms.InvoiceQPFrm.Close()
+                frm.Close()
+                Pump(0.5)
+            End Try
+        Finally
+            VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
+        End Try
+    End Sub
+End Class
