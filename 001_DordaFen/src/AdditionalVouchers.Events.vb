@@ -135,8 +135,7 @@ Partial Class AdditionalVouchers
                     VcTypeTextBox.Text = "Vouchers"
                 End If
                 Validate()
-                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
-                For Each b As Binding In BindingContext(VoucherNamesTBLBindingSource).Bindings : b.WriteValue() : Next
+                WriteBoundBoxes(Me, VoucherNamesTBLBindingSource)
                 VoucherNamesTBLBindingSource.EndEdit()
                 VoucherNamesTBLTableAdapter.Update(DordaFenDBDataSet)
                 VoucherDefault.ActionTypeTXT.Text = "Voucher"

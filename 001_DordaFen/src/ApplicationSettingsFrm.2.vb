@@ -370,7 +370,7 @@ skipma2:
         MsgBox("Saved, Please Re-Open DordaFen")
         RestartBtn_Click(sender, e)
     End Sub
-    Private Sub QRLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub QRLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles QRLink.LinkClicked
         Try
             Dim ofd As FileDialog = New OpenFileDialog
             'opf for image
@@ -395,7 +395,7 @@ skipma2:
         End Try
     End Sub
 
-    Private Sub Button53_Click(sender As Object, e As EventArgs)
+    Private Sub Button53_Click(sender As Object, e As EventArgs) Handles Button53.Click
         Me.Validate()
         Me.CompanyTBLBindingSource.EndEdit()
 

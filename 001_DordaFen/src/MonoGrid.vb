@@ -9,4 +9,10 @@ Module MonoGrid
             End If
         Next
     End Sub
+
+    ' Mono's EndEdit does not pull the bound boxes' text into the row, as .NET's does, so screens
+    ' write the boxes bound to a source before they end its edit.
+    Sub WriteBoundBoxes(form As Form, source As Object)
+        For Each b As Binding In form.BindingContext(source).Bindings : b.WriteValue() : Next
+    End Sub
 End Module

@@ -192,7 +192,7 @@ Partial Public Class Update2Frm
             UsrBranchTextBox.Text = "Main Branch"
 
             Validate()
-            For Each b As Binding In BindingContext(UserAcc2BindingSource).Bindings : b.WriteValue() : Next
+            WriteBoundBoxes(Me, UserAcc2BindingSource)
             UserAcc2BindingSource.EndEdit()
             UserAcc2TableAdapter.Update(DordaFenDBDataSet)
         End If

@@ -85,7 +85,7 @@ Partial Public Class Update2Frm
                 StockLocBranchTextBox.Text = BranchNameTextBox.Text
                 StockLocationNameTextBox.Text = "<Default>"
                 Me.Validate()
-                For Each b As Binding In BindingContext(StockLocationHeadBindingSource).Bindings : b.WriteValue() : Next
+                WriteBoundBoxes(Me, StockLocationHeadBindingSource)
                 StockLocationHeadBindingSource.EndEdit()
                 StockLocationHeadTableAdapter.Update(Me.DordaFenDBDataSet)
             Else
@@ -110,7 +110,7 @@ Partial Public Class Update2Frm
             PartyAreaNameTextBox.Text = "<Default>"
             PartyAreaDelDriverTextBox.Text = "Employee"
             Me.Validate()
-            For Each b As Binding In BindingContext(AreaPartyTBLBindingSource).Bindings : b.WriteValue() : Next
+            WriteBoundBoxes(Me, AreaPartyTBLBindingSource)
             AreaPartyTBLBindingSource.EndEdit()
             AreaPartyTBLTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -126,7 +126,7 @@ Partial Public Class Update2Frm
             ' "No" records this data update as not yet run.
             StatusTextBox.Text = "No"
             Me.Validate()
-            For Each b As Binding In BindingContext(DataEntryUpdBindingSource).Bindings : b.WriteValue() : Next
+            WriteBoundBoxes(Me, DataEntryUpdBindingSource)
             DataEntryUpdBindingSource.EndEdit()
             DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -137,7 +137,7 @@ Partial Public Class Update2Frm
             UpdNameTextBox.Text = "Update AccountSpecification"
             StatusTextBox.Text = "No"
             Me.Validate()
-            For Each b As Binding In BindingContext(DataEntryUpdBindingSource).Bindings : b.WriteValue() : Next
+            WriteBoundBoxes(Me, DataEntryUpdBindingSource)
             DataEntryUpdBindingSource.EndEdit()
             DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
         Else
@@ -148,7 +148,7 @@ Partial Public Class Update2Frm
             UpdNameTextBox.Text = "TransactionUpdV2"
             StatusTextBox.Text = "No"
             Me.Validate()
-            For Each b As Binding In BindingContext(DataEntryUpdBindingSource).Bindings : b.WriteValue() : Next
+            WriteBoundBoxes(Me, DataEntryUpdBindingSource)
             DataEntryUpdBindingSource.EndEdit()
             DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
         Else

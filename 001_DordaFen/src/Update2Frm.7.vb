@@ -485,7 +485,7 @@ Partial Public Class Update2Frm
         DBLastUpdTextBox.Text = "789"
         DBUpdStatusTextBox.Text = "Updated"
         Me.Validate()
-        For Each b As Binding In BindingContext(Me.DBverTBLBindingSource).Bindings : b.WriteValue() : Next
+        WriteBoundBoxes(Me, Me.DBverTBLBindingSource)
         Me.DBverTBLBindingSource.EndEdit()
         ' UpdateAll saves every pending change in the dataset across its table adapters, including
         ' the version row.

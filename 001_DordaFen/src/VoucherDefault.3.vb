@@ -392,7 +392,7 @@ Partial Public Class VoucherDefault
                 ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
                 ' is put in edit first, or Mono refreshes every box from it on the first value written.
                 TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
-                For Each b As Binding In BindingContext(VoucherSettingTBLBindingSource).Bindings : b.WriteValue() : Next
+                WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
                 Me.VoucherSettingTBLBindingSource.EndEdit()
 
                 ' Each branch is written to the database before the filter moves to the next one.
@@ -453,7 +453,7 @@ Partial Public Class VoucherDefault
                 ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
                 ' is put in edit first, or Mono refreshes every box from it on the first value written.
                 TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
-                For Each b As Binding In BindingContext(VoucherSettingTBLBindingSource).Bindings : b.WriteValue() : Next
+                WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
                 Me.VoucherSettingTBLBindingSource.EndEdit()
 
                 Me.VoucherSettingTBLTableAdapter.Update(Me.DordaFenDBDataSet)
