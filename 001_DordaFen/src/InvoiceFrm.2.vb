@@ -17,7 +17,7 @@ Partial Public Class InvoiceFrm
     End Sub
 
 
-    Private Sub InvoiceFrm_Activated(sender As Object, e As EventArgs)
+    Private Sub InvoiceFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
     End Sub
 
@@ -30,7 +30,7 @@ Partial Public Class InvoiceFrm
 
     End Sub
 
-    Private Sub InvoiceFrm_Closed(sender As Object, e As EventArgs)
+    Private Sub InvoiceFrm_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
 
     End Sub
 

@@ -446,7 +446,7 @@ Partial Class InvoiceFrm
         ' Button3_Click affect every one of them.
         Button3_Click(sender, e)
     End Sub
-    Private Sub PageSize_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PageSize_CheckedChanged(sender As Object, e As EventArgs) Handles PageSize.CheckedChanged
         If PageSize.Checked = True Then
             Panel3.Height = 150
         Else
@@ -455,7 +455,7 @@ Partial Class InvoiceFrm
 
     End Sub
 
-    Private Sub PrintTools_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PrintTools_CheckedChanged(sender As Object, e As EventArgs) Handles PrintTools.CheckedChanged
         If PrintTools.Checked = True Then
             ReportViewer3.ShowToolBar = True
         Else
@@ -463,7 +463,7 @@ Partial Class InvoiceFrm
         End If
     End Sub
 
-    Private Sub tancchk_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub tancchk_CheckedChanged(sender As Object, e As EventArgs) Handles tancchk.CheckedChanged
         If tancchk.Checked = True Then
             Panel4.Visible = True
             ' The adapter takes the connection string from the main form each time, before it
@@ -476,7 +476,7 @@ Partial Class InvoiceFrm
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' The terms form is shown before this form closes, with the main form as its MDI parent.
         TearmsAndConditionsCustomFrm.MdiParent = MdiMainFrm
         TearmsAndConditionsCustomFrm.Show()
@@ -486,7 +486,7 @@ Partial Class InvoiceFrm
         SqlConnection.ClearAllPools()
     End Sub
 
-    Private Sub InvoiceFrm_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub InvoiceFrm_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' F6 opens the report view only after a save has enabled ViewReport.
         If e.KeyCode = Keys.F6 And ViewReport.Enabled = True Then
             Call ViewReport_Click(sender, e)
@@ -497,7 +497,7 @@ Partial Class InvoiceFrm
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Access depends on the exact text "Admin" in the main form's role label; any other value,
         ' including a different letter case, is refused.
         If MdiMainFrm.UserRollLbl.Text = "Admin" Then
@@ -523,7 +523,7 @@ Partial Class InvoiceFrm
         previewtimer.Enabled = False
     End Sub
 
-    Private Sub ReportViewer3_Load_2(sender As Object, e As EventArgs)
+    Private Sub ReportViewer3_Load_2(sender As Object, e As EventArgs) Handles ReportViewer3.Load
 
     End Sub
 

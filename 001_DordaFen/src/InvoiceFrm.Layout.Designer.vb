@@ -147,6 +147,9 @@ Partial Class InvoiceFrm
         Me.StockLocationtxt = New TextBox()
         Me.PrintPageSizeComboBox = New ComboBox()
         Me.DataPanel = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.FillByVoucherNameVoucherBranchToolStrip = New System.Windows.Forms.ToolStrip()
         Me.FillByBranchToolStrip = New System.Windows.Forms.ToolStrip()
         Me.FillByEqlLedNameToolStrip = New System.Windows.Forms.ToolStrip()
@@ -175,6 +178,7 @@ Partial Class InvoiceFrm
         CType(Me.VoucherSettingTBLDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TransactionSingleTBLDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel3.SuspendLayout()
+        Me.Panel7.SuspendLayout()
         Me.DataPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -249,19 +253,31 @@ Partial Class InvoiceFrm
         Me.ReportViewer2.Name = "ReportViewer2"
         Me.ReportViewer2.Visible = False
         '
-        'Panel3: template, page size and the form's buttons
+        'Panel7: template, the form's buttons and the page size, tool bar and terms boxes
         '
-        Me.Panel3.Controls.Add(Me.ComboBox2)
-        Me.Panel3.Controls.Add(Me.Button3)
-        Me.Panel3.Controls.Add(Me.LinkLabel2)
+        Me.Panel7.Controls.Add(Me.ComboBox2)
+        Me.Panel7.Controls.Add(Me.Button3)
+        Me.Panel7.Controls.Add(Me.LinkLabel2)
+        Me.Panel7.Controls.Add(Me.ViewReport)
+        Me.Panel7.Controls.Add(Me.send)
+        Me.Panel7.Controls.Add(Me.Button4)
+        Me.Panel7.Controls.Add(Me.Button1)
+        Me.Panel7.Controls.Add(Me.PageSize)
+        Me.Panel7.Controls.Add(Me.PrintTools)
+        Me.Panel7.Controls.Add(Me.tancchk)
+        Me.Panel7.Controls.Add(Me.Panel4)
+        Me.Panel7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(1000, 64)
+        Me.Panel7.TabIndex = 3
+        '
+        'Panel3: page size settings; PageSize opens it to 150 and closes it to 5
+        '
         Me.Panel3.Controls.Add(Me.PageSizeTemplateComboBox)
         Me.Panel3.Controls.Add(Me.PrintPageSizeComboBox)
         Me.Panel3.Controls.Add(Me.PrintWidthTextBox)
         Me.Panel3.Controls.Add(Me.PrintHeightTextBox)
         Me.Panel3.Controls.Add(Me.savebttn)
-        Me.Panel3.Controls.Add(Me.ViewReport)
-        Me.Panel3.Controls.Add(Me.send)
-        Me.Panel3.Controls.Add(Me.Button4)
         Me.Panel3.Controls.Add(Me.A4Radio)
         Me.Panel3.Controls.Add(Me.LetterRadio)
         Me.Panel3.Controls.Add(Me.A5Btn)
@@ -269,13 +285,9 @@ Partial Class InvoiceFrm
         Me.Panel3.Controls.Add(Me.A5VerticalBtn)
         Me.Panel3.Controls.Add(Me.Roll)
         Me.Panel3.Controls.Add(Me.Custom)
-        Me.Panel3.Controls.Add(Me.PageSize)
-        Me.Panel3.Controls.Add(Me.PrintTools)
-        Me.Panel3.Controls.Add(Me.tancchk)
-        Me.Panel3.Controls.Add(Me.Panel4)
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(1000, 64)
+        Me.Panel3.Size = New System.Drawing.Size(1000, 5)
         Me.Panel3.TabIndex = 1
         '
         'ComboBox2: the templates in Templates\Invoices
@@ -297,44 +309,49 @@ Partial Class InvoiceFrm
         Me.LinkLabel2.Text = "Templates"
         Me.PageSizeTemplateComboBox.FormattingEnabled = True
         Me.PageSizeTemplateComboBox.Items.AddRange(New Object() {"A4", "Letter", "A5", "A5 Vertical", "A5 Letter", "ThermalRoll", "Custom"})
-        Me.PageSizeTemplateComboBox.Location = New System.Drawing.Point(310, 6)
+        Me.PageSizeTemplateComboBox.Location = New System.Drawing.Point(6, 6)
         Me.PageSizeTemplateComboBox.Name = "PageSizeTemplateComboBox"
         Me.PageSizeTemplateComboBox.Size = New System.Drawing.Size(110, 21)
         Me.PageSizeTemplateComboBox.TabIndex = 3
-        Me.PrintPageSizeComboBox.Location = New System.Drawing.Point(310, 6)
+        Me.PrintPageSizeComboBox.Location = New System.Drawing.Point(6, 6)
         Me.PrintPageSizeComboBox.Name = "PrintPageSizeComboBox"
         Me.PrintPageSizeComboBox.Size = New System.Drawing.Size(110, 21)
         Me.PrintPageSizeComboBox.Visible = False
-        Me.PrintWidthTextBox.Location = New System.Drawing.Point(426, 6)
+        Me.PrintWidthTextBox.Location = New System.Drawing.Point(122, 6)
         Me.PrintWidthTextBox.Name = "PrintWidthTextBox"
         Me.PrintWidthTextBox.Size = New System.Drawing.Size(50, 20)
         Me.PrintWidthTextBox.TabIndex = 4
         Me.PrintWidthTextBox.Text = "8.27"
-        Me.PrintHeightTextBox.Location = New System.Drawing.Point(480, 6)
+        Me.PrintHeightTextBox.Location = New System.Drawing.Point(176, 6)
         Me.PrintHeightTextBox.Name = "PrintHeightTextBox"
         Me.PrintHeightTextBox.Size = New System.Drawing.Size(50, 20)
         Me.PrintHeightTextBox.TabIndex = 5
         Me.PrintHeightTextBox.Text = "11.69"
-        Me.savebttn.Location = New System.Drawing.Point(540, 5)
+        Me.savebttn.Location = New System.Drawing.Point(236, 5)
         Me.savebttn.Name = "savebttn"
         Me.savebttn.Size = New System.Drawing.Size(60, 23)
         Me.savebttn.TabIndex = 6
         Me.savebttn.Text = "Save"
-        Me.ViewReport.Location = New System.Drawing.Point(606, 5)
+        Me.ViewReport.Location = New System.Drawing.Point(310, 5)
         Me.ViewReport.Name = "ViewReport"
         Me.ViewReport.Size = New System.Drawing.Size(80, 23)
         Me.ViewReport.TabIndex = 7
         Me.ViewReport.Text = "Print (F6)"
-        Me.send.Location = New System.Drawing.Point(692, 5)
+        Me.send.Location = New System.Drawing.Point(396, 5)
         Me.send.Name = "send"
         Me.send.Size = New System.Drawing.Size(80, 23)
         Me.send.TabIndex = 8
         Me.send.Text = "WhatsApp"
-        Me.Button4.Location = New System.Drawing.Point(778, 5)
+        Me.Button4.Location = New System.Drawing.Point(482, 5)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(60, 23)
         Me.Button4.TabIndex = 9
         Me.Button4.Text = "Close"
+        Me.Button1.Location = New System.Drawing.Point(548, 5)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(70, 23)
+        Me.Button1.TabIndex = 10
+        Me.Button1.Text = "Settings"
         '
         'Page size radios
         '
@@ -367,28 +384,34 @@ Partial Class InvoiceFrm
         Me.Custom.Name = "Custom"
         Me.Custom.Text = "Custom"
         Me.PageSize.AutoSize = True
-        Me.PageSize.Location = New System.Drawing.Point(520, 36)
+        Me.PageSize.Location = New System.Drawing.Point(6, 36)
         Me.PageSize.Name = "PageSize"
         Me.PageSize.Text = "Page Size"
         Me.PrintTools.AutoSize = True
-        Me.PrintTools.Location = New System.Drawing.Point(610, 36)
+        Me.PrintTools.Location = New System.Drawing.Point(96, 36)
         Me.PrintTools.Name = "PrintTools"
         Me.PrintTools.Text = "Print Tools"
         Me.tancchk.AutoSize = True
-        Me.tancchk.Location = New System.Drawing.Point(700, 36)
+        Me.tancchk.Location = New System.Drawing.Point(186, 36)
         Me.tancchk.Name = "tancchk"
         Me.tancchk.Text = "Terms"
         '
         'Panel4: terms and conditions
         '
         Me.Panel4.Controls.Add(Me.CusTandCLabel1)
-        Me.Panel4.Location = New System.Drawing.Point(780, 32)
+        Me.Panel4.Controls.Add(Me.LinkLabel1)
+        Me.Panel4.Location = New System.Drawing.Point(266, 32)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(200, 28)
+        Me.Panel4.Size = New System.Drawing.Size(300, 28)
         Me.Panel4.Visible = False
         Me.CusTandCLabel1.AutoSize = True
         Me.CusTandCLabel1.Location = New System.Drawing.Point(3, 6)
         Me.CusTandCLabel1.Name = "CusTandCLabel1"
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(200, 6)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "Edit Terms"
         '
         'DataPanel: the voucher keys handed over by the opener and the grids the code reads
         '
@@ -535,6 +558,7 @@ Partial Class InvoiceFrm
         Me.Controls.Add(Me.ReportViewer1)
         Me.Controls.Add(Me.ReportViewer2)
         Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.DataPanel)
         Me.Controls.Add(Me.TransactionsTBLBindingNavigator)
         Me.Controls.Add(Me.FillByLedSinVoucherNameLedSinBranchLedSinVoucherNoToolStrip)
@@ -544,6 +568,7 @@ Partial Class InvoiceFrm
         Me.Controls.Add(Me.FillByVoucherNameVoucherBranchToolStrip)
         Me.Controls.Add(Me.FillByBranchToolStrip)
         Me.Controls.Add(Me.FillByEqlLedNameToolStrip)
+        Me.KeyPreview = True
         Me.Name = "InvoiceFrm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Invoice"
@@ -561,6 +586,8 @@ Partial Class InvoiceFrm
         CType(Me.TransactionSingleTBLDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel7.PerformLayout()
         Me.DataPanel.ResumeLayout(False)
         Me.DataPanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -568,6 +595,9 @@ Partial Class InvoiceFrm
     End Sub
 
     Friend WithEvents DataPanel As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents FillByVoucherNameVoucherBranchToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents FillByBranchToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents FillByEqlLedNameToolStrip As System.Windows.Forms.ToolStrip

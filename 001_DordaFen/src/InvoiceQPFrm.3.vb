@@ -10,7 +10,7 @@ Partial Public Class InvoiceQPFrm
     Friend WithEvents ProjBranchToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
 
-    Private Sub InvoiceFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InvoiceFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         SqlConnection.ClearAllPools()
     End Sub
 

@@ -32,7 +32,7 @@ Partial Public Class InvoiceQPFrm
     ''' A height of 150 expands Panel3 and 5 collapses it to a thin strip, so the panel never fully
     ''' disappears.
     ''' </summary>
-    Private Sub PageSize_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PageSize_CheckedChanged(sender As Object, e As EventArgs) Handles PageSize.CheckedChanged
         If PageSize.Checked = True Then
             Panel3.Height = 150
         Else
@@ -40,7 +40,7 @@ Partial Public Class InvoiceQPFrm
         End If
     End Sub
 
-    Private Sub PrintTools_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PrintTools_CheckedChanged(sender As Object, e As EventArgs) Handles PrintTools.CheckedChanged
         If PrintTools.Checked = True Then
             ReportViewer3.ShowToolBar = True
         Else
@@ -48,7 +48,7 @@ Partial Public Class InvoiceQPFrm
         End If
     End Sub
 
-    Private Sub tancchk_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub tancchk_CheckedChanged(sender As Object, e As EventArgs) Handles tancchk.CheckedChanged
         If tancchk.Checked = True Then
             Panel4.Visible = True
         Else
@@ -56,13 +56,13 @@ Partial Public Class InvoiceQPFrm
         End If
     End Sub
 
-    Private Sub InvoiceFrm_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub InvoiceFrm_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then
             Button4_Click(sender, e)
         End If
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Access depends on the role label text being exactly "Admin", case included.
         If MdiMainFrm.UserRollLbl.Text = "Admin" Then
             TransactionsPrintSettings.ShowDialog()
@@ -79,7 +79,7 @@ Partial Public Class InvoiceQPFrm
         previewtimer.Enabled = False
     End Sub
 
-    Private Sub EditContentsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EditContentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditContentsToolStripMenuItem.Click
         If MdiMainFrm.UserRollLbl.Text = "Admin" Then
             TransactionsPrintSettings.ShowDialog()
         Else
@@ -92,7 +92,7 @@ Partial Public Class InvoiceQPFrm
     ''' CheckedChanged fires both when a radio is checked and when it is unchecked, so switching
     ''' presets runs two of these handlers, and each one saves.
     ''' </summary>
-    Private Sub A4Radio_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub A4Radio_CheckedChanged(sender As Object, e As EventArgs) Handles A4Radio.CheckedChanged
 
         PageSize.Checked = False
         ' Setting Text to an item's name selects that item, which raises SelectedIndexChanged and
@@ -101,7 +101,7 @@ Partial Public Class InvoiceQPFrm
         savebttn_Click(sender, e)
     End Sub
 
-    Private Sub LetterRadio_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub LetterRadio_CheckedChanged(sender As Object, e As EventArgs) Handles LetterRadio.CheckedChanged
 
         PageSize.Checked = False
         PageSizeTemplateComboBox.Text = "Letter"

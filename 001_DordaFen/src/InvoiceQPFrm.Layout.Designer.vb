@@ -146,6 +146,9 @@ Partial Class InvoiceQPFrm
         Me.PrintbtnenableTmr = New Timer(Me.components)
         Me.A5VerticalBtn = New RadioButton()
         Me.DataPanel = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.EditContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FillByProjVcNoProjBranchEquelToolStrip = New System.Windows.Forms.ToolStrip()
         Me.VcSetIDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.VoucherTypeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -162,6 +165,7 @@ Partial Class InvoiceQPFrm
         CType(Me.ProjectHeadBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.VoucherSettingTBLDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel3.SuspendLayout()
+        Me.Panel7.SuspendLayout()
         Me.DataPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -236,21 +240,33 @@ Partial Class InvoiceQPFrm
         Me.ReportViewer2.Name = "ReportViewer2"
         Me.ReportViewer2.Visible = False
         '
-        'Panel3: template, page size and the form's buttons
+        'Panel7: template, the form's buttons, the printers and the page size, tool bar and terms boxes
         '
-        Me.Panel3.Controls.Add(Me.ComboBox2)
-        Me.Panel3.Controls.Add(Me.Button3)
-        Me.Panel3.Controls.Add(Me.LinkLabel2)
+        Me.Panel7.Controls.Add(Me.ComboBox2)
+        Me.Panel7.Controls.Add(Me.Button3)
+        Me.Panel7.Controls.Add(Me.LinkLabel2)
+        Me.Panel7.Controls.Add(Me.Button4)
+        Me.Panel7.Controls.Add(Me.RefreshPrintBtn)
+        Me.Panel7.Controls.Add(Me.Closse)
+        Me.Panel7.Controls.Add(Me.SettingBtn)
+        Me.Panel7.Controls.Add(Me.Button1)
+        Me.Panel7.Controls.Add(Me.Panel14)
+        Me.Panel7.Controls.Add(Me.PageSize)
+        Me.Panel7.Controls.Add(Me.PrintTools)
+        Me.Panel7.Controls.Add(Me.tancchk)
+        Me.Panel7.Controls.Add(Me.Panel4)
+        Me.Panel7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(1400, 64)
+        Me.Panel7.TabIndex = 3
+        '
+        'Panel3: page size settings; PageSize opens it to 150 and closes it to 5
+        '
         Me.Panel3.Controls.Add(Me.PageSizeTemplateComboBox)
         Me.Panel3.Controls.Add(Me.PrintPageSizeComboBox)
         Me.Panel3.Controls.Add(Me.PrintWidthTextBox)
         Me.Panel3.Controls.Add(Me.PrintHeightTextBox)
         Me.Panel3.Controls.Add(Me.savebttn)
-        Me.Panel3.Controls.Add(Me.Button4)
-        Me.Panel3.Controls.Add(Me.RefreshPrintBtn)
-        Me.Panel3.Controls.Add(Me.Closse)
-        Me.Panel3.Controls.Add(Me.SettingBtn)
-        Me.Panel3.Controls.Add(Me.Panel14)
         Me.Panel3.Controls.Add(Me.A4Radio)
         Me.Panel3.Controls.Add(Me.LetterRadio)
         Me.Panel3.Controls.Add(Me.A5Btn)
@@ -258,13 +274,9 @@ Partial Class InvoiceQPFrm
         Me.Panel3.Controls.Add(Me.A5VerticalBtn)
         Me.Panel3.Controls.Add(Me.Roll)
         Me.Panel3.Controls.Add(Me.Custom)
-        Me.Panel3.Controls.Add(Me.PageSize)
-        Me.Panel3.Controls.Add(Me.PrintTools)
-        Me.Panel3.Controls.Add(Me.tancchk)
-        Me.Panel3.Controls.Add(Me.Panel4)
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(1400, 64)
+        Me.Panel3.Size = New System.Drawing.Size(1400, 5)
         Me.Panel3.TabIndex = 1
         '
         'ComboBox2: the templates in Templates\Invoices
@@ -286,50 +298,55 @@ Partial Class InvoiceQPFrm
         Me.LinkLabel2.Text = "Templates"
         Me.PageSizeTemplateComboBox.FormattingEnabled = True
         Me.PageSizeTemplateComboBox.Items.AddRange(New Object() {"A4", "Letter", "A5", "A5 Vertical", "A5 Letter", "ThermalRoll", "Custom"})
-        Me.PageSizeTemplateComboBox.Location = New System.Drawing.Point(310, 6)
+        Me.PageSizeTemplateComboBox.Location = New System.Drawing.Point(6, 6)
         Me.PageSizeTemplateComboBox.Name = "PageSizeTemplateComboBox"
         Me.PageSizeTemplateComboBox.Size = New System.Drawing.Size(110, 21)
         Me.PageSizeTemplateComboBox.TabIndex = 3
-        Me.PrintPageSizeComboBox.Location = New System.Drawing.Point(310, 6)
+        Me.PrintPageSizeComboBox.Location = New System.Drawing.Point(6, 6)
         Me.PrintPageSizeComboBox.Name = "PrintPageSizeComboBox"
         Me.PrintPageSizeComboBox.Size = New System.Drawing.Size(110, 21)
         Me.PrintPageSizeComboBox.Visible = False
-        Me.PrintWidthTextBox.Location = New System.Drawing.Point(426, 6)
+        Me.PrintWidthTextBox.Location = New System.Drawing.Point(122, 6)
         Me.PrintWidthTextBox.Name = "PrintWidthTextBox"
         Me.PrintWidthTextBox.Size = New System.Drawing.Size(50, 20)
         Me.PrintWidthTextBox.TabIndex = 4
         Me.PrintWidthTextBox.Text = "8.27"
-        Me.PrintHeightTextBox.Location = New System.Drawing.Point(480, 6)
+        Me.PrintHeightTextBox.Location = New System.Drawing.Point(176, 6)
         Me.PrintHeightTextBox.Name = "PrintHeightTextBox"
         Me.PrintHeightTextBox.Size = New System.Drawing.Size(50, 20)
         Me.PrintHeightTextBox.TabIndex = 5
         Me.PrintHeightTextBox.Text = "11.69"
-        Me.savebttn.Location = New System.Drawing.Point(540, 5)
+        Me.savebttn.Location = New System.Drawing.Point(236, 5)
         Me.savebttn.Name = "savebttn"
         Me.savebttn.Size = New System.Drawing.Size(60, 23)
         Me.savebttn.TabIndex = 6
         Me.savebttn.Text = "Save"
-        Me.Button4.Location = New System.Drawing.Point(778, 5)
+        Me.Button4.Location = New System.Drawing.Point(482, 5)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(60, 23)
         Me.Button4.TabIndex = 9
         Me.Button4.Text = "Close"
         Me.Button4.Visible = False
-        Me.RefreshPrintBtn.Location = New System.Drawing.Point(606, 5)
+        Me.RefreshPrintBtn.Location = New System.Drawing.Point(310, 5)
         Me.RefreshPrintBtn.Name = "RefreshPrintBtn"
         Me.RefreshPrintBtn.Size = New System.Drawing.Size(80, 23)
         Me.RefreshPrintBtn.TabIndex = 7
         Me.RefreshPrintBtn.Text = "Print"
-        Me.Closse.Location = New System.Drawing.Point(692, 5)
+        Me.Closse.Location = New System.Drawing.Point(396, 5)
         Me.Closse.Name = "Closse"
         Me.Closse.Size = New System.Drawing.Size(60, 23)
         Me.Closse.TabIndex = 8
         Me.Closse.Text = "Close"
-        Me.SettingBtn.Location = New System.Drawing.Point(758, 5)
+        Me.SettingBtn.Location = New System.Drawing.Point(462, 5)
         Me.SettingBtn.Name = "SettingBtn"
         Me.SettingBtn.Size = New System.Drawing.Size(70, 23)
         Me.SettingBtn.TabIndex = 9
         Me.SettingBtn.Text = "Settings"
+        Me.Button1.Location = New System.Drawing.Point(538, 5)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(90, 23)
+        Me.Button1.TabIndex = 10
+        Me.Button1.Text = "Print Settings"
         '
         'Panel14: the printers the voucher type prints on, shown in design mode or by Settings
         '
@@ -340,7 +357,7 @@ Partial Class InvoiceQPFrm
         Me.Panel14.Controls.Add(Me.SavePrinter)
         Me.Panel14.Controls.Add(Me.PictureBox1)
         Me.Panel14.Controls.Add(Me.Button41)
-        Me.Panel14.Location = New System.Drawing.Point(834, 2)
+        Me.Panel14.Location = New System.Drawing.Point(634, 2)
         Me.Panel14.Name = "Panel14"
         Me.Panel14.Size = New System.Drawing.Size(560, 30)
         Me.Panel14.Visible = False
@@ -400,21 +417,21 @@ Partial Class InvoiceQPFrm
         Me.Custom.Name = "Custom"
         Me.Custom.Text = "Custom"
         Me.PageSize.AutoSize = True
-        Me.PageSize.Location = New System.Drawing.Point(520, 36)
+        Me.PageSize.Location = New System.Drawing.Point(6, 36)
         Me.PageSize.Name = "PageSize"
         Me.PageSize.Text = "Page Size"
         Me.PrintTools.AutoSize = True
-        Me.PrintTools.Location = New System.Drawing.Point(610, 36)
+        Me.PrintTools.Location = New System.Drawing.Point(96, 36)
         Me.PrintTools.Name = "PrintTools"
         Me.PrintTools.Text = "Print Tools"
         Me.tancchk.AutoSize = True
-        Me.tancchk.Location = New System.Drawing.Point(700, 36)
+        Me.tancchk.Location = New System.Drawing.Point(186, 36)
         Me.tancchk.Name = "tancchk"
         Me.tancchk.Text = "Terms"
         '
         'Panel4: terms and conditions
         '
-        Me.Panel4.Location = New System.Drawing.Point(780, 32)
+        Me.Panel4.Location = New System.Drawing.Point(266, 32)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(200, 28)
         Me.Panel4.Visible = False
@@ -472,7 +489,7 @@ Partial Class InvoiceQPFrm
         '
         'ContextMenuStrip1: the template menu LinkLabel2 opens for Admin
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportNewTemplatesFromStoreToolStripMenuItem, Me.ImportTemplatesFromFileToolStripMenuItem, Me.CopyTemplateToolStripMenuItem, Me.DeleteTemplateToolStripMenuItem, Me.ReDesignTemplateToolStripMenuItem, Me.RefreshTemplateToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportNewTemplatesFromStoreToolStripMenuItem, Me.ImportTemplatesFromFileToolStripMenuItem, Me.CopyTemplateToolStripMenuItem, Me.DeleteTemplateToolStripMenuItem, Me.ReDesignTemplateToolStripMenuItem, Me.RefreshTemplateToolStripMenuItem, Me.EditContentsToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ImportNewTemplatesFromStoreToolStripMenuItem.Text = "Import New Templates From Store"
         Me.ImportTemplatesFromFileToolStripMenuItem.Text = "Import Templates From File"
@@ -480,6 +497,7 @@ Partial Class InvoiceQPFrm
         Me.DeleteTemplateToolStripMenuItem.Text = "Delete Template"
         Me.ReDesignTemplateToolStripMenuItem.Text = "ReDesign Template"
         Me.RefreshTemplateToolStripMenuItem.Text = "Refresh Template"
+        Me.EditContentsToolStripMenuItem.Text = "Edit Contents"
         '
         'Fill tool strips of the table adapters (not shown)
         '
@@ -519,12 +537,14 @@ Partial Class InvoiceQPFrm
         Me.Controls.Add(Me.ReportViewer1)
         Me.Controls.Add(Me.ReportViewer2)
         Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.DataPanel)
         Me.Controls.Add(Me.TransactionsTBLBindingNavigator)
         Me.Controls.Add(Me.FillByLedSinVoucherNameLedSinBranchLedSinVoucherNoToolStrip)
         Me.Controls.Add(Me.FillByProjVcNoProjBranchToolStrip)
         Me.Controls.Add(Me.FillByVBToolStrip)
         Me.Controls.Add(Me.FillByProjVcNoProjBranchEquelToolStrip)
+        Me.KeyPreview = True
         Me.Name = "InvoiceQPFrm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Quick Print"
@@ -541,6 +561,8 @@ Partial Class InvoiceQPFrm
         CType(Me.VoucherSettingTBLDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel7.PerformLayout()
         Me.DataPanel.ResumeLayout(False)
         Me.DataPanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -548,6 +570,9 @@ Partial Class InvoiceQPFrm
     End Sub
 
     Friend WithEvents DataPanel As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents EditContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FillByProjVcNoProjBranchEquelToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents VcSetIDColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents VoucherTypeColumn As System.Windows.Forms.DataGridViewTextBoxColumn

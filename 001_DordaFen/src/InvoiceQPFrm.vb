@@ -31,7 +31,7 @@ Partial Public Class InvoiceQPFrm
     Friend WithEvents PrintbtnenableTmr As Timer
     Friend WithEvents A5VerticalBtn As RadioButton
 
-    Private Sub InvoiceFrm_Load(sender As Object, e As EventArgs)
+    Private Sub InvoiceFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -91,4 +91,85 @@ Public Class PrintTests
             VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         End Try
     End Sub
+    ' C17: in the preview opened after a Sales save, F6 (the form previews keys) runs Print: the
+    ' print dialog opens, and when it is closed the preview closes.
+    <Fact>
+    Public Sub F6InThePreviewOpensThePrintDialog()
+        Dim dialogs As New List(Of String)
+        WithPreview(Sub(preview)
+                        Assert.True(preview.ViewReport.Enabled)
+                        Dim known = Application.OpenForms.Cast(Of Form)().ToList()
+                        Dim closer As New Timer() With {.Interval = 100}
+                        AddHandler closer.Tick, Sub()
+                                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso Not known.Contains(x) AndAlso x.GetType().Name <> "MessageBoxForm").ToList()
+                                                        dialogs.Add(f.GetType().Name)
+                                                        f.Close()
+                                                    Next
+                                                End Sub
+                        closer.Start()
+                        Try
+                            PressKey(preview.ComboBox2, Keys.F6)
+                            Pump(3, Function() Not preview.Visible)
+                        Finally
+                            closer.Dispose()
+                        End Try
+                        Assert.False(preview.Visible, "the preview did not close after printing")
+                    End Sub)
+        ' Mono shows the print dialog (a CommonDialog) in its DialogForm.
+        Assert.Equal({"DialogForm"}, dialogs)
+    End Sub
+
+    ' C17: in the preview, Page Size opens and closes the page size panel, Print Tools shows and
+    ' hides the report's tool bar, and Esc closes the preview.
+    <Fact>
+    Public Sub PreviewPageSizeAndPrintToolsBoxesAndEsc()
+        WithPreview(Sub(preview)
+                        preview.PageSize.Checked = True
+                        Assert.Equal(150, preview.Panel3.Height)
+                        preview.PageSize.Checked = False
+                        Assert.Equal(5, preview.Panel3.Height)
+                        preview.PrintTools.Checked = True
+                        Assert.True(preview.ReportViewer3.ShowToolBar)
+                        preview.PrintTools.Checked = False
+                        Assert.False(preview.ReportViewer3.ShowToolBar)
+                        PressKey(preview.ComboBox2, Keys.Escape)
+                        Pump(2, Function() Not preview.Visible)
+                        Assert.False(preview.Visible, "Esc did not close the preview")
+                    End Sub)
+    End Sub
+
+    ' Saves a Sales bill with print mode "Show Print Preview" and runs the action on the preview.
+    Private Shared Sub WithPreview(action As Action(Of Global.DordaFen.InvoiceFrm))
+        EnsureVoucherTitles()
+        Dim item = NewItem(40, 100)
+        Dim party = NewParty("Customer")
+        StockIn(item, 10)
+        VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Show Print Preview' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Try
+            Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+            Try
+                AddLine(frm, item, 1)
+                frm.PartyMain.Text = party
+                SaveVoucher(frm)
+                Dim preview = forms.InvoiceFrm
+                Pump(5, Function() preview.Visible AndAlso Not preview.previewtimer.Enabled)
+                Assert.True(preview.Visible, "the print preview did not open")
+                action(preview)
+            Finally
+                If forms.InvoiceFrm.Visible Then forms.InvoiceFrm.Close()
+                frm.Close()
+                Pump(0.5)
+            End Try
+        Finally
+            VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
+        End Try
+    End Sub
+
+    ' A key pressed while a control of the form has the focus: the control hands the key message to
+    ' its form first (key preview), as the message loop does.
+    Private Shared Sub PressKey(target As Control, key As Keys)
+        Dim msg = Message.Create(target.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {msg})
+    End Sub
 End Class
