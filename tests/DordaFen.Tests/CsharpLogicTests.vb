@@ -1,0 +1,93 @@
+' Issue #10 item 4: members both languages have where the C# copy shows logic; each test does the
+' job that logic serves through the program's own forms and reads the result back.
+Public Class CsharpLogicTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ' EditItemFrm.SaveBtn2_Click: an item whose code and name are edited keeps its alternative
+    ' links (AlternativeItems) pointing at it, on both sides, under its new code and name.
+    <Fact>
+    Public Sub EditedItemKeepsItsAlternatives()
+        Dim main = MainWindow.Open()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Dim unit = Unique("U"), tax = Unique("TX")
+        VExec("INSERT INTO UnitTbl (UnitName) VALUES (@p0)", unit)
+        VExec("INSERT INTO TaxHeadTbl (TaxSpecifcID, PurchaseVATPer, SalesVatPer, SGSTPer, CGSTPer, IGSTPer, CessPer) VALUES (@p0, 0, 0, 0, 0, 0, 0)", tax)
+        Dim master = NewItem(10, 12), alt = NewItem(20, 25)
+        Dim masterCode = CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", master).Rows(0)(0))
+        Dim altCode = CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", alt).Rows(0)(0))
+        ' The alternative is linked both ways: as the master's alternative and as a master itself.
+        VExec("INSERT INTO AlternativeItems (AlMasterItemCode, AlItemCode, AlItemName) VALUES (@p0, @p1, @p2)", masterCode, altCode, alt)
+        VExec("INSERT INTO AlternativeItems (AlMasterItemCode, AlItemCode, AlItemName) VALUES (@p0, @p1, @p2)", altCode, masterCode, master)
+
+        ' The item list opens the edit form with the item's values in its boxes.
+        Dim frm = forms.EditItemFrm
+        frm.itemcodeedit.Text = altCode
+        frm.barcodeedit.Text = altCode
+        frm.ItmNameTmpTxt.Text = alt
+        frm.Show()
+        Pump(1)
+        Dim newCode = Unique("N"), newName = "Item " & newCode
+        frm.ItemNameTxt.Text = newName
+        frm.ItemNameDefLangTxt.Text = newName
+        frm.ItemCodeTxt.Text = newCode
+        frm.BarCodeTxt.Text = altCode
+        frm.ItemModeCmb.Text = "GOODS"
+        frm.UnitCmb.Text = unit
+        frm.CategoryCmb.Text = "General"
+        frm.ManufactCmb.Text = "General"
+        frm.RackCmb.Text = "General"
+        frm.TaxClassCmb.Text = tax
+        frm.CostRateTxt.Text = "20"
+        frm.SalesRateTxt.Text = "25"
+        frm.MinRateTxt.Text = "0"
+        frm.MaxRateTxt.Text = "0"
+        frm.RebatePer.Text = "0"
+        frm.SaveBtn2.PerformClick()
+        Dim saved = Pump(10, Function() Not frm.Visible)
+        Dim shown = forms.MsgForm.MsgLabel.Text
+        If frm.Visible Then frm.Close()
+        Pump(0.5)
+        Assert.True(saved, "the form stayed open: " & shown & String.Join("; ", Messages))
+
+        Assert.Equal(newCode, VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", newName).Rows(0)(0))
+        Dim asAlternative = VTable("SELECT AlItemCode, AlItemName FROM AlternativeItems WHERE AlMasterItemCode = @p0", masterCode)
+        Assert.Equal(1, asAlternative.Rows.Count)
+        Assert.Equal(newCode, asAlternative.Rows(0)(0))
+        Assert.Equal(newName, asAlternative.Rows(0)(1))
+        Assert.Equal(1, VTable("SELECT AlID FROM AlternativeItems WHERE AlMasterItemCode = @p0 AND AlItemCode = @p1", newCode, masterCode).Rows.Count)
+        Assert.Equal(0, VTable("SELECT AlID FROM AlternativeItems WHERE AlMasterItemCode = @p0 OR AlItemCode = @p0", altCode).Rows.Count)
+    End Sub
+
+    ' EditItemFrm.Button8_Click (the C# picks modal or MDI child by InterFaceTxt; the VB shows the
+    ' form on top in either interface): the unit button beside the unit box opens NewUnit, and the
+    ' unit saved there is stored and becomes the item's unit on the edit form.
+    <Fact>
+    Public Sub UnitButtonOnItemEditAddsTheUnitItShows()
+        Dim main = MainWindow.Open()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Dim item = NewItem(10, 12)
+        Dim frm = forms.EditItemFrm
+        frm.itemcodeedit.Text = CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", item).Rows(0)(0))
+        frm.Show()
+        Pump(1)
+        frm.Button8.PerformClick()
+        Dim opened = Pump(3, Function() forms.NewUnit.Visible)
+        Dim unit = Unique("U")
+        If opened Then
+            forms.NewUnit.UnitNewText.Text = unit
+            forms.NewUnit.SaveAndNew.PerformClick()
+            Pump(3, Function() Not forms.NewUnit.Visible)
+        End If
+        Dim shown = frm.UnitCmb.Text
+        If forms.NewUnit.Visible Then forms.NewUnit.Close()
+        frm.Close()
+        Pump(0.5)
+
+        Assert.True(opened)
+        Assert.Equal(1, VTable("SELECT UnitID FROM UnitTbl WHERE UnitName = @p0", unit).Rows.Count)
+        Assert.Equal(unit, shown)
+    End Sub
+End Class
