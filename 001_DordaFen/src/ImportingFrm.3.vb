@@ -295,9 +295,9 @@ Partial Public Class ImportingFrm
                                 ' red set by the stock check, keeps the row out of the
                                 ' transaction.
                                 If TransactionsTBLDataGridView1.CurrentRow.Cells(62).Value = "Imported" And TransactionsTBLDataGridView1.CurrentRow.DefaultCellStyle.BackColor = Color.White Then
-                                    ' AddNew makes the new row current in the main grid, so every
+                                    ' The new row is made current in the main grid, so every
                                     ' CurrentRow write below goes to that new row.
-                                    MainTransaction2.TransactionsTBLBindingSource.AddNew()
+                                    SelectNewRow(MainTransaction2.TransactionsTBLDataGridView, MainTransaction2.TransactionsTBLBindingSource.AddNew())
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = MainTransaction2.TittleHead.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = MdiMainFrm.VoucherTypeTextBox.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(3).Value = MainTransaction2.VcNoTxt.Text

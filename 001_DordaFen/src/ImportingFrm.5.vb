@@ -163,9 +163,9 @@ Partial Public Class ImportingFrm
 
                             For j = 1 To Val(d) - 1 Step 1
                                 If TransactionsTBLDataGridView1.CurrentRow.Cells(62).Value = "Imported" Then
-                                    ' AddNew makes the new row current in the target grid, so
+                                    ' The new row is made current in the target grid, so
                                     ' every CurrentRow write below goes to that row.
-                                    MainTransaction2.TransactionsTBLBindingSource.AddNew()
+                                    SelectNewRow(MainTransaction2.TransactionsTBLDataGridView, MainTransaction2.TransactionsTBLBindingSource.AddNew())
                                     ' Header fields come from the target voucher, not the source,
                                     ' so the copied line belongs to the open voucher.
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(1).Value = MainTransaction2.TittleHead.Text

@@ -138,11 +138,10 @@ Partial Public Class ImportingFrm
     Friend WithEvents ConvLandingCostTextBox As TextBox
 
     ''' <summary>
-    ''' Fields declared with Dim at class level are Private to the form and start as Nothing. Using
-    ''' con or cmd before they are assigned throws a NullReferenceException. Both types implement
-    ''' IDisposable, so whichever code assigns them must also close and dispose them.
+    ''' Fields declared with Dim at class level are Private to the form. The connection is created
+    ''' with the form; cmd starts as Nothing until con.CreateCommand assigns it.
     ''' </summary>
-    Dim con As SqlConnection
+    Dim con As New SqlConnection
     Dim cmd As SqlCommand
 
     ''' <summary>

@@ -37,7 +37,7 @@ Partial Public Class SearchVoucherFrm
 
     End Sub
 
-    Private Sub SearchVoucherFrm_Load(sender As Object, e As EventArgs)
+    Private Sub SearchVoucherFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The adapter's connection string comes from a text box on Form1 and is re-applied before
         ' every fill in this form. A fill that skips this uses whatever string the adapter already
         ' holds.
