@@ -28,6 +28,7 @@ Partial Class ProductListFrm
         Me.ItemSearchModeComboBox = New System.Windows.Forms.ComboBox()
         Me.SearchText2 = New System.Windows.Forms.TextBox()
         Me.NewBtn = New System.Windows.Forms.Button()
+        Me.EditBtn = New System.Windows.Forms.Button()
         Me.TrackingBtn = New System.Windows.Forms.Button()
         Me.BranchStockBtn = New System.Windows.Forms.Button()
         Me.LocationStockBtn = New System.Windows.Forms.Button()
@@ -102,7 +103,7 @@ Partial Class ProductListFrm
         Me.SearchText2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
         Me.SearchText2.Location = New System.Drawing.Point(168, 44)
         Me.SearchText2.Name = "SearchText2"
-        Me.SearchText2.Size = New System.Drawing.Size(331, 22)
+        Me.SearchText2.Size = New System.Drawing.Size(154, 22)
         Me.SearchText2.TabIndex = 0
         '
         'PictureBtn
@@ -178,12 +179,28 @@ Partial Class ProductListFrm
         Me.NewBtn.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
         Me.NewBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.NewBtn.ForeColor = System.Drawing.Color.White
-        Me.NewBtn.Location = New System.Drawing.Point(442, 42)
+        Me.NewBtn.Location = New System.Drawing.Point(332, 42)
         Me.NewBtn.Name = "NewBtn"
         Me.NewBtn.Size = New System.Drawing.Size(106, 26)
         Me.NewBtn.TabIndex = 3
         Me.NewBtn.Text = "New Item"
         Me.NewBtn.UseVisualStyleBackColor = False
+        '
+        'EditBtn
+        '
+        Me.EditBtn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.EditBtn.BackColor = System.Drawing.Color.Teal
+        Me.EditBtn.FlatAppearance.BorderSize = 0
+        Me.EditBtn.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive
+        Me.EditBtn.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Olive
+        Me.EditBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.EditBtn.ForeColor = System.Drawing.Color.White
+        Me.EditBtn.Location = New System.Drawing.Point(442, 42)
+        Me.EditBtn.Name = "EditBtn"
+        Me.EditBtn.Size = New System.Drawing.Size(106, 26)
+        Me.EditBtn.TabIndex = 8
+        Me.EditBtn.Text = "Edit Item"
+        Me.EditBtn.UseVisualStyleBackColor = False
         '
         'ItemHeadTblDataGridView
         '
@@ -313,6 +330,7 @@ Partial Class ProductListFrm
         Me.ClientSize = New System.Drawing.Size(1000, 560)
         Me.Controls.Add(Me.ItemHeadTblDataGridView)
         Me.Controls.Add(Me.NewBtn)
+        Me.Controls.Add(Me.EditBtn)
         Me.Controls.Add(Me.TrackingBtn)
         Me.Controls.Add(Me.BranchStockBtn)
         Me.Controls.Add(Me.LocationStockBtn)
@@ -340,6 +358,7 @@ Partial Class ProductListFrm
     Friend WithEvents ItemSearchModeComboBox As ComboBox
     Friend WithEvents SearchText2 As TextBox
     Friend WithEvents NewBtn As Button
+    Friend WithEvents EditBtn As Button
     Friend WithEvents TrackingBtn As Button
     Friend WithEvents BranchStockBtn As Button
     Friend WithEvents LocationStockBtn As Button

@@ -94,6 +94,51 @@ Public Class ProductListFrm
         NewItemFrm.Show()
     End Sub
 
+    ''' <summary>
+    ''' Opens EditItemFrm with the chosen item's values in its boxes. itemcodeedit, barcodeedit and
+    ''' ItmNameTmpTxt keep the code, barcode and name the item has now, which its save matches
+    ''' on. The boxes are filled after Show, because the form's Load sets its own defaults. The
+    ''' unit is set last: for "Unit Conversion" it loads the conversions of itemcodeedit.
+    ''' </summary>
+    Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
+        If ItemHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim Item As DataRow = CType(ItemHeadTblDataGridView.CurrentRow.DataBoundItem, DataRowView).Row
+        EditItemFrm.MdiParent = MdiMainFrm
+        EditItemFrm.Show()
+        EditItemFrm.itemcodeedit.Text = Item("ItemCode").ToString
+        EditItemFrm.barcodeedit.Text = Item("ItemBarcode").ToString
+        EditItemFrm.ItmNameTmpTxt.Text = Item("ItemName").ToString
+        EditItemFrm.ItemNameTxt.Text = Item("ItemName").ToString
+        EditItemFrm.ItemNameDefLangTxt.Text = Item("ItemNameOthLang").ToString
+        EditItemFrm.ItemCodeTxt.Text = Item("ItemCode").ToString
+        EditItemFrm.BarCodeTxt.Text = Item("ItemBarcode").ToString
+        EditItemFrm.ItemModeCmb.Text = Item("ItemMode").ToString
+        EditItemFrm.CategoryCmb.Text = Item("ItemCategory").ToString
+        EditItemFrm.ManufactCmb.Text = Item("ItemManufacturer").ToString
+        EditItemFrm.RackCmb.Text = Item("ItemRack").ToString
+        EditItemFrm.SectionCmb.Text = Item("ItemSection").ToString
+        EditItemFrm.TaxClassCmb.Text = Item("ItemTAXClass").ToString
+        EditItemFrm.SupplierCMB.Text = Item("ItemSupplier").ToString
+        EditItemFrm.CountryofOrgintxt.Text = Item("ItemCountryOfOrigin").ToString
+        EditItemFrm.DescriptionTxt.Text = Item("ItemDescription").ToString
+        EditItemFrm.CostRateTxt.Text = Item("ItemCostRate").ToString
+        EditItemFrm.SalesRateTxt.Text = Item("ItemSaleRate").ToString
+        EditItemFrm.WholeSaleRateTxt.Text = Item("ItemWholesaleRate").ToString
+        EditItemFrm.MRPTxt.Text = Item("ItemMRPRate").ToString
+        EditItemFrm.MinRateTxt.Text = Item("ItemMinRate").ToString
+        EditItemFrm.MaxRateTxt.Text = Item("ItemMaxRate").ToString
+        EditItemFrm.MinMaxStatusCmb.Text = Item("ItemMinMaxStatus").ToString
+        EditItemFrm.ReOrderLevelTxt.Text = Item("ItemReOrderLevel").ToString
+        EditItemFrm.DiscountPerTxt.Text = Item("ItemDiscountPer").ToString
+        EditItemFrm.RebatePer.Text = Item("ItemRebatePer").ToString
+        EditItemFrm.ExpiryCmb.Text = Item("ItemBatchStatus").ToString
+        EditItemFrm.DueTittleCmb.Text = Item("ItemDueTittle").ToString
+        EditItemFrm.SrvRemindercmb.Text = Item("ItemServiceReminder").ToString
+        EditItemFrm.SrvReminderTxt.Text = Item("ItemServiceRemindDays").ToString
+        EditItemFrm.UnitCmb.Text = Item("ItemUnit").ToString
+        EditItemFrm.MoreConverChk.Checked = EditItemFrm.UnitName3rd.Text <> ""
+    End Sub
+
     Private Sub TrackingBtn_Click(sender As Object, e As EventArgs) Handles TrackingBtn.Click
         If ItemHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         TrackingFrm.MdiParent = MdiMainFrm

@@ -6,6 +6,26 @@ Public Class CsharpLogicTests
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
+    ' Head Creation > Item Head opens the item list; the user finds the item by its code, selects
+    ' it and presses Edit, which opens EditItemFrm with the item's values in its boxes.
+    Private Shared Function EditFromItemList(main As MdiMainFrm, code As String) As EditItemFrm
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        If forms.MainTransaction2.Visible Then forms.MainTransaction2.Close()
+        If forms.ProductListFrm.Visible Then forms.ProductListFrm.Close()
+        If Not main.Visible Then main.Show()
+        Pump(0.3)
+        main.ItemHeadToolStripMenuItem.PerformClick()
+        Dim list = forms.ProductListFrm
+        Pump(3, Function() list.Visible)
+        list.ItemSearchModeComboBox.Text = "Item Code Search"
+        list.SearchText2.Text = code
+        Pump(2, Function() list.ItemHeadTblDataGridView.Rows.Count = 1)
+        list.ItemHeadTblDataGridView.CurrentCell = list.ItemHeadTblDataGridView.Rows(0).Cells(0)
+        list.EditBtn.PerformClick()
+        Pump(3, Function() forms.EditItemFrm.Visible)
+        Return forms.EditItemFrm
+    End Function
+
     ' EditItemFrm.SaveBtn2_Click: an item whose code and name are edited keeps its alternative
     ' links (AlternativeItems) pointing at it, on both sides, under its new code and name.
     <Fact>
@@ -22,33 +42,21 @@ Public Class CsharpLogicTests
         VExec("INSERT INTO AlternativeItems (AlMasterItemCode, AlItemCode, AlItemName) VALUES (@p0, @p1, @p2)", masterCode, altCode, alt)
         VExec("INSERT INTO AlternativeItems (AlMasterItemCode, AlItemCode, AlItemName) VALUES (@p0, @p1, @p2)", altCode, masterCode, master)
 
-        ' The item list opens the edit form with the item's values in its boxes.
-        Dim frm = forms.EditItemFrm
-        frm.itemcodeedit.Text = altCode
-        frm.barcodeedit.Text = altCode
-        frm.ItmNameTmpTxt.Text = alt
-        frm.Show()
+        ' The item's unit and tax class are ones the edit form lists.
+        VExec("UPDATE ItemHeadTbl SET ItemUnit = @p0, ItemTAXClass = @p1 WHERE ItemCode = @p2", unit, tax, altCode)
+
+        ' The item list opens the edit form with the item's values in its boxes; the user changes
+        ' the name and the code.
+        Dim frm = EditFromItemList(main, altCode)
         Pump(1)
         Dim newCode = Unique("N"), newName = "Item " & newCode
         frm.ItemNameTxt.Text = newName
-        frm.ItemNameDefLangTxt.Text = newName
         frm.ItemCodeTxt.Text = newCode
-        frm.BarCodeTxt.Text = altCode
-        frm.ItemModeCmb.Text = "GOODS"
-        frm.UnitCmb.Text = unit
-        frm.CategoryCmb.Text = "General"
-        frm.ManufactCmb.Text = "General"
-        frm.RackCmb.Text = "General"
-        frm.TaxClassCmb.Text = tax
-        frm.CostRateTxt.Text = "20"
-        frm.SalesRateTxt.Text = "25"
-        frm.MinRateTxt.Text = "0"
-        frm.MaxRateTxt.Text = "0"
-        frm.RebatePer.Text = "0"
         frm.SaveBtn2.PerformClick()
         Dim saved = Pump(10, Function() Not frm.Visible)
         Dim shown = forms.MsgForm.MsgLabel.Text
         If frm.Visible Then frm.Close()
+        forms.ProductListFrm.Close()
         Pump(0.5)
         Assert.True(saved, "the form stayed open: " & shown & String.Join("; ", Messages))
 
@@ -69,9 +77,7 @@ Public Class CsharpLogicTests
         Dim main = MainWindow.Open()
         Dim forms = Global.DordaFen.My.MyProject.Forms
         Dim item = NewItem(10, 12)
-        Dim frm = forms.EditItemFrm
-        frm.itemcodeedit.Text = CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", item).Rows(0)(0))
-        frm.Show()
+        Dim frm = EditFromItemList(main, CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", item).Rows(0)(0)))
         Pump(1)
         frm.Button8.PerformClick()
         Dim opened = Pump(3, Function() forms.NewUnit.Visible)
@@ -84,6 +90,7 @@ Public Class CsharpLogicTests
         Dim shown = frm.UnitCmb.Text
         If forms.NewUnit.Visible Then forms.NewUnit.Close()
         frm.Close()
+        forms.ProductListFrm.Close()
         Pump(0.5)
 
         Assert.True(opened)
