@@ -67,7 +67,7 @@ Partial Public Class BarcodeFrm4
     End Sub
 
 
-    Private Sub BarcodeFrm4_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub BarcodeFrm4_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Each adapter gets the connection string before its Fill, because Fill opens that
         ' connection.
         Me.BatchHeadTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
@@ -91,9 +91,10 @@ Partial Public Class BarcodeFrm4
         ' 118.
         PerTax = Val(ItemSalesVatPerTextBox.Text) + Val(ItemSGSTPerTextBox.Text) + Val(ItemCGSTPerTextBox.Text)
         SummTax = Val(ItemSaleRateTextBox.Text) * Val(PerTax) / 100
-        ' The item filter must leave a current row in the grid. This runs before any On Error
-        ' handler, so a failure here is not caught by the labels below.
-        ItemHeadTblDataGridView.CurrentRow.Cells(49).Value = (Val(ItemSaleRateTextBox.Text) + Val(SummTax))
+        ' The item filter must leave a current row (the binding source's: Mono's grid has none
+        ' before it is shown). This runs before any On Error handler, so a failure here is not
+        ' caught by the labels below.
+        ItemHeadTblBindingSource.Current("ItemRetailPlusTax") = (Val(ItemSaleRateTextBox.Text) + Val(SummTax))
         '''''''''''''''''Barcode Style load'''''''''''''''''''''''''''''
 On Error GoTo L0
         Me.ComboBox2.Items.Clear()
@@ -104,6 +105,7 @@ On Error GoTo L0
             ComboBox2.Items.Add(Path.GetFileNameWithoutExtension(strFile))
         Next
 L0:
+        On Error GoTo -1
         ''''''''''''''''''''''' printer settingts ''''''''''''''''''''''''''''''
 
         ' Populate the ComboBox with the list of printers available for this computer
@@ -124,6 +126,7 @@ On Error GoTo L1
         ComboBox2.Text = textLine
         myFileReader.Close()
 L1:
+        On Error GoTo -1
         '''''''''''''''''''''' printer page size'''''''''''''''''''''''''''''
 On Error GoTo L2
         Dim currentFolderPath2 As String = My.Application.Info.DirectoryPath
@@ -134,6 +137,7 @@ On Error GoTo L2
         PageSizeTemplateComboBox.Text = textline2
         myFileReader2.Close()
 L2:
+        On Error GoTo -1
 
         ' Width and height are restored only when the saved page size reads back as Custom, so the
         ' page size file must be read first.
@@ -147,6 +151,7 @@ On Error GoTo L3
             PrintWidthTextBox.Text = textline3
             myFileReader3.Close()
 L3:
+            On Error GoTo -1
 On Error GoTo L4
             Dim currentFolderPath4 As String = My.Application.Info.DirectoryPath
             Dim Fullfilepath4 As String = currentFolderPath4 & "\BarcodeHeight.dll"
@@ -156,6 +161,7 @@ On Error GoTo L4
             PrintHeightTextBox.Text = textline4
             myFileReader4.Close()
 L4:
+            On Error GoTo -1
 
         End If
 On Error GoTo L5

@@ -63,7 +63,7 @@ Partial Public Class ItemWiseTransactonsShow
     ''' Loads the saved settings into the check boxes. The settings grid's column positions are the
     ''' contract: box n reads cell n-1, and cells 53 to 56 feed the four named check boxes.
     ''' </summary>
-    Private Sub ItemWiseTransactonsShow_Load(sender As Object, e As EventArgs)
+    Private Sub ItemWiseTransactonsShow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The connection string must be set before Fill. Otherwise Fill would use whatever
         ' connection string the adapter already had.

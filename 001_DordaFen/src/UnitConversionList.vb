@@ -528,8 +528,7 @@ L0:
         ' This save inserts the single row added above.
         Me.BarcodeImageTblTableAdapter.Update(Me.DordaFenDBDataSet)
 
-        ' Cell 0 of the item grid is the ItemName column.
-        BarcodeConversion.ItemCodeTxt.Text = ItemHeadTblDataGridView.CurrentRow.Cells(0).Value
+        BarcodeConversion.ItemCodeTxt.Text = ItemHeadTblDataGridView.CurrentRow.Cells(1).Value
         BarcodeConversion.ConversionBarcodeTXT.Text = ConvBarcodeLabel1.Text
         BarcodeConversion.Show()
         BarcodeConversion.TopMost = True
