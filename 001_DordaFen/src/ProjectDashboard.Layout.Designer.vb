@@ -559,6 +559,7 @@ Partial Class ProjectDashboard
         Me.Viewinventorybtn.Text = "Viewinventorybtn"
         Me.Viewinventorybtn.Location = New System.Drawing.Point(160, 515)
         Me.Controls.Add(Me.Viewinventorybtn)
+        Me.ProjVcNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProjectHeadBindingSource, "ProjVcNo", True))
         Me.ProjVcNoTextBox.Name = "ProjVcNoTextBox"
         Me.ProjVcNoTextBox.Location = New System.Drawing.Point(320, 515)
         Me.Controls.Add(Me.ProjVcNoTextBox)
@@ -936,24 +937,38 @@ Partial Class ProjectDashboard
         Me.ProjectRefNoTextBox.Name = "ProjectRefNoTextBox"
         Me.ProjectRefNoTextBox.Location = New System.Drawing.Point(320, 935)
         Me.Controls.Add(Me.ProjectRefNoTextBox)
+        Me.DataGridViewTextBoxColumn26.DataPropertyName = "ProjVcNo"
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         Me.ProjectHeadDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn26)
+        Me.ProjectRefNo.DataPropertyName = "ProjectRefNo"
         Me.ProjectRefNo.Name = "ProjectRefNo"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectRefNo)
+        Me.ProjectDescription.DataPropertyName = "ProjectDescription"
         Me.ProjectDescription.Name = "ProjectDescription"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectDescription)
+        Me.ProjectCustomer.DataPropertyName = "ProjectCustomer"
         Me.ProjectCustomer.Name = "ProjectCustomer"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectCustomer)
+        Me.ProjectCustomerMobile.DataPropertyName = "ProjectCustomerMobile"
         Me.ProjectCustomerMobile.Name = "ProjectCustomerMobile"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectCustomerMobile)
+        Me.ProjectReference.DataPropertyName = "ProjectReference"
         Me.ProjectReference.Name = "ProjectReference"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectReference)
+        Me.ProjectSupervaisor.DataPropertyName = "ProjectSupervaisor"
         Me.ProjectSupervaisor.Name = "ProjectSupervaisor"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectSupervaisor)
+        Me.ProjectAssignedPersons.DataPropertyName = "ProjectAssignedPersons"
         Me.ProjectAssignedPersons.Name = "ProjectAssignedPersons"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectAssignedPersons)
+        Me.ProjectStatus.DataPropertyName = "ProjectStatus"
         Me.ProjectStatus.Name = "ProjectStatus"
         Me.ProjectHeadDataGridView.Columns.Add(Me.ProjectStatus)
+        Me.ProjectHeadDataGridView.AllowUserToAddRows = False
+        Me.ProjectHeadDataGridView.AllowUserToDeleteRows = False
+        Me.ProjectHeadDataGridView.ReadOnly = True
+        Me.ProjectHeadDataGridView.AutoGenerateColumns = False
+        Me.ProjectHeadDataGridView.DataSource = Me.ProjectHeadBindingSource
         Me.FillByProjectRefNoToolStrip.Name = "FillByProjectRefNoToolStrip"
         Me.FillByProjectRefNoToolStrip.Location = New System.Drawing.Point(480, 935)
         Me.Controls.Add(Me.FillByProjectRefNoToolStrip)
@@ -1279,6 +1294,7 @@ Partial Class ProjectDashboard
         Me.Controls.Add(Me.purchasevalue)
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(980, 640)
+        Me.Timer1.Enabled = True
         Me.Name = "ProjectDashboard"
         Me.Text = "ProjectDashboard"
         Me.ResumeLayout(False)

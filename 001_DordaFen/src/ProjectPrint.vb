@@ -54,7 +54,7 @@ Partial Public Class ProjectPrint
 #End Region
 #Region "Form Loading"
 
-    Private Sub ProjectPrint_Load(sender As Object, e As EventArgs)
+    Private Sub ProjectPrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each adapter gets the connection string from Form1 before its Fill. All project data is
         ' scoped to the branch in MdiMainFrm.branchlbl.
         Me.ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
@@ -87,6 +87,7 @@ Partial Public Class ProjectPrint
         ' ReportTittle binding, Update writes them, and the refill reloads the table from the
         ' database.
         Me.Validate()
+        WriteBoundBoxes(Me, ReportTittleBindingSource)
         Me.ReportTittleBindingSource.EndEdit()
         Me.ReportTittleTableAdapter.Update(Me.DordaFenDBDataSet)
         Me.ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

@@ -560,6 +560,7 @@ Namespace Global.DordaFen
             Me.FinancialYearTBLDataGridView.Location = New System.Drawing.Point(0, 1125)
             Me.FinancialYearTBLDataGridView.Size = New System.Drawing.Size(900, 300)
             Me.Controls.Add(Me.FinancialYearTBLDataGridView)
+            Me.DataGridViewTextBoxColumn1.DataPropertyName = "FYID"
             Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
             Me.FinancialYearTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn1)
             Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
@@ -584,6 +585,9 @@ Namespace Global.DordaFen
             Me.FinancialYearTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn24)
             Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
             Me.FinancialYearTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn25)
+            Me.FinancialYearTBLDataGridView.AllowUserToAddRows = False
+            Me.FinancialYearTBLDataGridView.AutoGenerateColumns = False
+            Me.FinancialYearTBLDataGridView.DataSource = Me.FinancialYearTBLBindingSource
             Me.YearEndBalanceTBLBindingSource.DataMember = "YearEndBalanceTBL"
             Me.YearEndBalanceTBLBindingSource.DataSource = Me.DordaFenDBDataSet
             Me.YearEndBalanceTBLTableAdapter.ClearBeforeFill = True
