@@ -43,7 +43,7 @@ Partial Public Class CashClosingReport
 
     End Sub
 
-    Private Sub CashClosingReport_Load(sender As Object, e As EventArgs)
+    Private Sub CashClosingReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Writes the current user's short date format to the registry, so it affects other
         ' programs too. The filters below compare dates as text taken from the date pickers, so

@@ -36,42 +36,47 @@ Partial Public Class DaySummary
         count = 0
         ' An empty source grid gives an upper bound of -1, so no rows are added for it.
         For count = 0 To (SalesGrid.RowCount - 1)
-            ' AddNew moves the binding position to the new item, so the CurrentRow writes below
+            ' AddNew's row is made the grid's current row, so the CurrentRow writes below
             ' land on that row. The writes must follow AddNew.
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             MOPSummaryDataGridView.CurrentRow.Cells(0).Value = SalesGrid.Rows(count).Cells(18).Value
             ' This copied amount only seeds the row. The totals pass overwrites column 1 with the
             ' summed sales figure.
-            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = SalesGrid.Rows(count).Cells(19).Value
+            ' Mono reads an empty amount from a bound cell as Nothing, which the summary row refuses.
+            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = If(SalesGrid.Rows(count).Cells(19).Value, DBNull.Value)
         Next
         'repair
         cnt2 = 0
         For cnt2 = 0 To (DataGridView1.RowCount - 1)
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(cnt2).Cells(18).Value
-            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(cnt2).Cells(19).Value
+            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView1.Rows(cnt2).Cells(19).Value, DBNull.Value)
         Next
         'Quote
         cnt3 = 0
         For cnt3 = 0 To (DataGridView2.RowCount - 1)
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView2.Rows(cnt3).Cells(18).Value
-            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView2.Rows(cnt3).Cells(19).Value
+            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView2.Rows(cnt3).Cells(19).Value, DBNull.Value)
         Next
         'Multi
         cnt4 = 0
         For cnt4 = 0 To (DataGridView3.RowCount - 1)
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView3.Rows(cnt4).Cells(18).Value
-            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView3.Rows(cnt4).Cells(19).Value
+            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView3.Rows(cnt4).Cells(19).Value, DBNull.Value)
         Next
         ' Duplicate keys are removed so each key keeps only its first row. Example: keys Cash,
         ' Card, Cash leave Cash and Card, and the Cash at index 0 survives. The walk goes from the
         ' bottom so RemoveAt never shifts a row that has not been checked yet.
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPSummaryBindingSource.EndEdit()
+        MOPSummaryBindingSource.ResetBindings(False)
         For cnt5 = (MOPSummaryDataGridView.Rows.Count - 1) To 0 Step -1
             For cnt6 = cnt5 - 1 To 0 Step -1
-                If MOPSummaryDataGridView.Rows(cnt5).Cells(0).Value = MOPSummaryDataGridView.Rows(cnt6).Cells(0).Value Then
-                    MOPSummaryDataGridView.Rows.RemoveAt(cnt5)
+                ' Equals lets an empty key (a bill with no such account) match another empty key; '=' fails on it.
+                If Equals(MOPSummaryDataGridView.Rows(cnt5).Cells(0).Value, MOPSummaryDataGridView.Rows(cnt6).Cells(0).Value) Then
+                    MOPSummaryBindingSource.RemoveAt(cnt5)
                     ' Row cnt5 is gone, so comparing it further would read the wrong row.
                     Exit For
                 End If
@@ -90,7 +95,7 @@ Partial Public Class DaySummary
             ' type with no matching rows shows 0.
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
-                If SalesGrid.Rows(cnt9).Cells(18).Value = MOPSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(SalesGrid.Rows(cnt9).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totsal += SalesGrid.Rows(cnt9).Cells(19).Value
                 End If
             Next
@@ -98,7 +103,7 @@ Partial Public Class DaySummary
             MOPSummaryDataGridView.CurrentRow.Cells(1).Value = totsal
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
-                If DataGridView1.Rows(cnt9).Cells(18).Value = MOPSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView1.Rows(cnt9).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totrep += DataGridView1.Rows(cnt9).Cells(19).Value
                 End If
             Next
@@ -106,7 +111,7 @@ Partial Public Class DaySummary
 
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
-                If DataGridView2.Rows(cnt9).Cells(18).Value = MOPSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView2.Rows(cnt9).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totqo += DataGridView2.Rows(cnt9).Cells(19).Value
                 End If
             Next
@@ -114,7 +119,7 @@ Partial Public Class DaySummary
 
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
-                If DataGridView3.Rows(cnt10).Cells(18).Value = MOPSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView3.Rows(cnt10).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totmult += DataGridView3.Rows(cnt10).Cells(19).Value
                 End If
             Next
@@ -153,38 +158,41 @@ Partial Public Class DaySummary
         ''sales
         count = 0
         For count = 0 To (SalesGrid.RowCount - 1)
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             ' Bank key and amount come from columns 20 and 21 of every source grid.
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = SalesGrid.Rows(count).Cells(20).Value
-            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = SalesGrid.Rows(count).Cells(21).Value
+            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = If(SalesGrid.Rows(count).Cells(21).Value, DBNull.Value)
         Next
         'repair
         cnt2 = 0
         For cnt2 = 0 To (DataGridView1.RowCount - 1)
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(cnt2).Cells(20).Value
-            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(cnt2).Cells(21).Value
+            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView1.Rows(cnt2).Cells(21).Value, DBNull.Value)
         Next
         'Quote
         cnt3 = 0
         For cnt3 = 0 To (DataGridView2.RowCount - 1)
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView2.Rows(cnt3).Cells(20).Value
-            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView2.Rows(cnt3).Cells(21).Value
+            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView2.Rows(cnt3).Cells(21).Value, DBNull.Value)
         Next
         'Multi
         cnt4 = 0
         For cnt4 = 0 To (DataGridView3.RowCount - 1)
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView3.Rows(cnt4).Cells(20).Value
-            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView3.Rows(cnt4).Cells(21).Value
+            MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView3.Rows(cnt4).Cells(21).Value, DBNull.Value)
         Next
         ' Keeps the first row for each bank key and walks bottom-up so removals do not shift
         ' unchecked rows.
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPBankSummaryBindingSource.EndEdit()
+        MOPBankSummaryBindingSource.ResetBindings(False)
         For cnt5 = (MOPBankSummaryDataGridView.Rows.Count - 1) To 0 Step -1
             For cnt6 = cnt5 - 1 To 0 Step -1
-                If MOPBankSummaryDataGridView.Rows(cnt5).Cells(0).Value = MOPBankSummaryDataGridView.Rows(cnt6).Cells(0).Value Then
-                    MOPBankSummaryDataGridView.Rows.RemoveAt(cnt5)
+                If Equals(MOPBankSummaryDataGridView.Rows(cnt5).Cells(0).Value, MOPBankSummaryDataGridView.Rows(cnt6).Cells(0).Value) Then
+                    MOPBankSummaryBindingSource.RemoveAt(cnt5)
                     Exit For
                 End If
             Next
@@ -200,7 +208,7 @@ Partial Public Class DaySummary
             ' column 20 matches this row's key.
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
-                If SalesGrid.Rows(cnt9).Cells(20).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(SalesGrid.Rows(cnt9).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totsal += SalesGrid.Rows(cnt9).Cells(21).Value
                 End If
             Next
@@ -208,7 +216,7 @@ Partial Public Class DaySummary
 
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
-                If DataGridView1.Rows(cnt9).Cells(20).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView1.Rows(cnt9).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totrep += DataGridView1.Rows(cnt9).Cells(21).Value
                 End If
             Next
@@ -216,7 +224,7 @@ Partial Public Class DaySummary
 
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
-                If DataGridView2.Rows(cnt9).Cells(20).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView2.Rows(cnt9).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totqo += DataGridView2.Rows(cnt9).Cells(21).Value
                 End If
             Next
@@ -224,7 +232,7 @@ Partial Public Class DaySummary
 
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
-                If DataGridView3.Rows(cnt10).Cells(20).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView3.Rows(cnt10).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totmult += DataGridView3.Rows(cnt10).Cells(21).Value
                 End If
             Next
@@ -263,38 +271,41 @@ Partial Public Class DaySummary
         ''sales
         count = 0
         For count = 0 To (SalesGrid.RowCount - 1)
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             ' Credit key and amount come from columns 22 and 23 of every source grid.
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = SalesGrid.Rows(count).Cells(22).Value
-            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = SalesGrid.Rows(count).Cells(23).Value
+            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = If(SalesGrid.Rows(count).Cells(23).Value, DBNull.Value)
         Next
         'repair
         cnt2 = 0
         For cnt2 = 0 To (DataGridView1.RowCount - 1)
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(cnt2).Cells(22).Value
-            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(cnt2).Cells(23).Value
+            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView1.Rows(cnt2).Cells(23).Value, DBNull.Value)
         Next
         'Quote
         cnt3 = 0
         For cnt3 = 0 To (DataGridView2.RowCount - 1)
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView2.Rows(cnt3).Cells(22).Value
-            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView2.Rows(cnt3).Cells(23).Value
+            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView2.Rows(cnt3).Cells(23).Value, DBNull.Value)
         Next
         'Multi
         cnt4 = 0
         For cnt4 = 0 To (DataGridView3.RowCount - 1)
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView3.Rows(cnt4).Cells(22).Value
-            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView3.Rows(cnt4).Cells(23).Value
+            MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView3.Rows(cnt4).Cells(23).Value, DBNull.Value)
         Next
         ' Keeps the first row for each credit key and walks bottom-up so removals do not shift
         ' unchecked rows.
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPCreditSummaryBindingSource.EndEdit()
+        MOPCreditSummaryBindingSource.ResetBindings(False)
         For cnt5 = (MOPCreditSummaryDataGridView.Rows.Count - 1) To 0 Step -1
             For cnt6 = cnt5 - 1 To 0 Step -1
-                If MOPCreditSummaryDataGridView.Rows(cnt5).Cells(0).Value = MOPCreditSummaryDataGridView.Rows(cnt6).Cells(0).Value Then
-                    MOPCreditSummaryDataGridView.Rows.RemoveAt(cnt5)
+                If Equals(MOPCreditSummaryDataGridView.Rows(cnt5).Cells(0).Value, MOPCreditSummaryDataGridView.Rows(cnt6).Cells(0).Value) Then
+                    MOPCreditSummaryBindingSource.RemoveAt(cnt5)
                     Exit For
                 End If
             Next
@@ -310,7 +321,7 @@ Partial Public Class DaySummary
             ' amount in column 1.
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
-                If SalesGrid.Rows(cnt9).Cells(22).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(SalesGrid.Rows(cnt9).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totsal += SalesGrid.Rows(cnt9).Cells(23).Value
                 End If
             Next
@@ -318,7 +329,7 @@ Partial Public Class DaySummary
 
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
-                If DataGridView1.Rows(cnt9).Cells(22).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView1.Rows(cnt9).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totrep += DataGridView1.Rows(cnt9).Cells(23).Value
                 End If
             Next
@@ -326,7 +337,7 @@ Partial Public Class DaySummary
 
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
-                If DataGridView2.Rows(cnt9).Cells(22).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView2.Rows(cnt9).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totqo += DataGridView2.Rows(cnt9).Cells(23).Value
                 End If
             Next
@@ -334,7 +345,7 @@ Partial Public Class DaySummary
 
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
-                If DataGridView3.Rows(cnt10).Cells(22).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView3.Rows(cnt10).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totmult += DataGridView3.Rows(cnt10).Cells(23).Value
                 End If
             Next
@@ -373,38 +384,41 @@ Partial Public Class DaySummary
         ''sales
         count = 0
         For count = 0 To (SalesGrid.RowCount - 1)
-            MOPEmployeeSummaryBindingSource.AddNew()
+            SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
             ' Employee key and amount come from columns 6 and 16 of every source grid.
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = SalesGrid.Rows(count).Cells(6).Value
-            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = SalesGrid.Rows(count).Cells(16).Value
+            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = If(SalesGrid.Rows(count).Cells(16).Value, DBNull.Value)
         Next
         'repair
         cnt2 = 0
         For cnt2 = 0 To (DataGridView1.RowCount - 1)
-            MOPEmployeeSummaryBindingSource.AddNew()
+            SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(cnt2).Cells(6).Value
-            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(cnt2).Cells(16).Value
+            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView1.Rows(cnt2).Cells(16).Value, DBNull.Value)
         Next
         'Quote
         cnt3 = 0
         For cnt3 = 0 To (DataGridView2.RowCount - 1)
-            MOPEmployeeSummaryBindingSource.AddNew()
+            SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView2.Rows(cnt3).Cells(6).Value
-            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView2.Rows(cnt3).Cells(16).Value
+            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView2.Rows(cnt3).Cells(16).Value, DBNull.Value)
         Next
         'Multi
         cnt4 = 0
         For cnt4 = 0 To (DataGridView3.RowCount - 1)
-            MOPEmployeeSummaryBindingSource.AddNew()
+            SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView3.Rows(cnt4).Cells(6).Value
-            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView3.Rows(cnt4).Cells(16).Value
+            MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView3.Rows(cnt4).Cells(16).Value, DBNull.Value)
         Next
         ' Keeps the first row for each employee key and walks bottom-up so removals do not shift
         ' unchecked rows.
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPEmployeeSummaryBindingSource.EndEdit()
+        MOPEmployeeSummaryBindingSource.ResetBindings(False)
         For cnt5 = (MOPEmployeeSummaryDataGridView.Rows.Count - 1) To 0 Step -1
             For cnt6 = cnt5 - 1 To 0 Step -1
-                If MOPEmployeeSummaryDataGridView.Rows(cnt5).Cells(0).Value = MOPEmployeeSummaryDataGridView.Rows(cnt6).Cells(0).Value Then
-                    MOPEmployeeSummaryDataGridView.Rows.RemoveAt(cnt5)
+                If Equals(MOPEmployeeSummaryDataGridView.Rows(cnt5).Cells(0).Value, MOPEmployeeSummaryDataGridView.Rows(cnt6).Cells(0).Value) Then
+                    MOPEmployeeSummaryBindingSource.RemoveAt(cnt5)
                     Exit For
                 End If
             Next
@@ -419,7 +433,7 @@ Partial Public Class DaySummary
             ' The per-type totals match on column 6 and sum column 16.
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
-                If SalesGrid.Rows(cnt9).Cells(6).Value = MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(SalesGrid.Rows(cnt9).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totsal += SalesGrid.Rows(cnt9).Cells(16).Value
                 End If
             Next
@@ -427,7 +441,7 @@ Partial Public Class DaySummary
 
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
-                If DataGridView1.Rows(cnt9).Cells(6).Value = MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView1.Rows(cnt9).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totrep += DataGridView1.Rows(cnt9).Cells(16).Value
                 End If
             Next
@@ -435,7 +449,7 @@ Partial Public Class DaySummary
 
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
-                If DataGridView2.Rows(cnt9).Cells(6).Value = MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView2.Rows(cnt9).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totqo += DataGridView2.Rows(cnt9).Cells(16).Value
                 End If
             Next
@@ -443,7 +457,7 @@ Partial Public Class DaySummary
 
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
-                If DataGridView3.Rows(cnt10).Cells(6).Value = MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView3.Rows(cnt10).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
                     totmult += DataGridView3.Rows(cnt10).Cells(16).Value
                 End If
             Next

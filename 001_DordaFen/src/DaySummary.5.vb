@@ -32,10 +32,11 @@ Partial Public Class DaySummary
 
             ' Seeds one row per source row. Only cell 0 matters afterwards, since the totals pass
             ' overwrites cell 1.
-            MOPUserSummaryBindingSource.AddNew()
+            SelectNewRow(MOPUserSummaryDataGridView, MOPUserSummaryBindingSource.AddNew())
 
             MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value = SalesGrid.Rows(j).Cells(7).Value
-            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = SalesGrid.Rows(j).Cells(16).Value
+            ' Mono reads an empty amount from a bound cell as Nothing, which the summary row refuses.
+            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = If(SalesGrid.Rows(j).Cells(16).Value, DBNull.Value)
 
 
         Next
@@ -43,10 +44,10 @@ Partial Public Class DaySummary
         For l = 0 To DataGridView1.RowCount - 1
 
 
-            MOPUserSummaryBindingSource.AddNew()
+            SelectNewRow(MOPUserSummaryDataGridView, MOPUserSummaryBindingSource.AddNew())
 
             MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(l).Cells(7).Value
-            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(l).Cells(16).Value
+            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView1.Rows(l).Cells(16).Value, DBNull.Value)
 
 
         Next
@@ -54,10 +55,10 @@ Partial Public Class DaySummary
         For e33 = 0 To DataGridView2.RowCount - 1
 
 
-            MOPUserSummaryBindingSource.AddNew()
+            SelectNewRow(MOPUserSummaryDataGridView, MOPUserSummaryBindingSource.AddNew())
 
             MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView2.Rows(e33).Cells(7).Value
-            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView2.Rows(e33).Cells(16).Value
+            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView2.Rows(e33).Cells(16).Value, DBNull.Value)
 
 
         Next
@@ -65,10 +66,10 @@ Partial Public Class DaySummary
         For rr = 0 To DataGridView3.RowCount - 1
 
 
-            MOPUserSummaryBindingSource.AddNew()
+            SelectNewRow(MOPUserSummaryDataGridView, MOPUserSummaryBindingSource.AddNew())
 
             MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView3.Rows(rr).Cells(7).Value
-            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView3.Rows(rr).Cells(16).Value
+            MOPUserSummaryDataGridView.CurrentRow.Cells(1).Value = If(DataGridView3.Rows(rr).Cells(16).Value, DBNull.Value)
 
 
         Next
@@ -76,13 +77,17 @@ Partial Public Class DaySummary
         ' Removes repeated users so each key in cell 0 appears once, keeping its first occurrence.
         ' Scanning from the end means RemoveAt(i) never shifts rows still to be visited. For keys
         ' A, B, A, C the third row is removed, leaving A, B, C.
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPUserSummaryBindingSource.EndEdit()
+        MOPUserSummaryBindingSource.ResetBindings(False)
         For i = MOPUserSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             Dim j1 As Integer = i - 1
             While (j1 >= 0)
                 ' Keys are compared with =, as in the totals pass below, so the same equality
                 ' decides both grouping and summing.
-                If MOPUserSummaryDataGridView.Rows(i).Cells(0).Value = MOPUserSummaryDataGridView.Rows(j1).Cells(0).Value Then
-                    MOPUserSummaryDataGridView.Rows.RemoveAt(i)
+                ' Equals lets an empty key (a bill with no such account) match another empty key; '=' fails on it.
+                If Equals(MOPUserSummaryDataGridView.Rows(i).Cells(0).Value, MOPUserSummaryDataGridView.Rows(j1).Cells(0).Value) Then
+                    MOPUserSummaryBindingSource.RemoveAt(i)
                     Exit While
                 End If
                 j1 = j1 - 1
@@ -101,7 +106,7 @@ Partial Public Class DaySummary
             ' key copied into cell 0.
             Dim Tcreditcustcmb As String = 0
             For i = 0 To SalesGrid.RowCount - 1
-                If SalesGrid.Rows(i).Cells(7).Value = MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(SalesGrid.Rows(i).Cells(7).Value, MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value) Then
 
                     Tcreditcustcmb += SalesGrid.Rows(i).Cells(16).Value
                 End If
@@ -110,7 +115,7 @@ Partial Public Class DaySummary
 
             Dim Tcreditcustcmb1 As String = 0
             For i = 0 To DataGridView1.RowCount - 1
-                If DataGridView1.Rows(i).Cells(7).Value = MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView1.Rows(i).Cells(7).Value, MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value) Then
 
                     Tcreditcustcmb1 += DataGridView1.Rows(i).Cells(16).Value
                 End If
@@ -121,7 +126,7 @@ Partial Public Class DaySummary
 
             Dim Tcreditcustcmb2 As String = 0
             For i = 0 To DataGridView2.RowCount - 1
-                If DataGridView2.Rows(i).Cells(7).Value = MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView2.Rows(i).Cells(7).Value, MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value) Then
 
                     Tcreditcustcmb2 += DataGridView2.Rows(i).Cells(16).Value
                 End If
@@ -130,7 +135,7 @@ Partial Public Class DaySummary
 
             Dim Tcreditcustcmb3 As String = 0
             For i = 0 To DataGridView3.RowCount - 1
-                If DataGridView3.Rows(i).Cells(7).Value = MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value Then
+                If Equals(DataGridView3.Rows(i).Cells(7).Value, MOPUserSummaryDataGridView.CurrentRow.Cells(0).Value) Then
 
                     Tcreditcustcmb3 += DataGridView3.Rows(i).Cells(16).Value
                 End If

@@ -69,8 +69,8 @@ Partial Public Class DaySummary
 
         Dim i As Integer = 0
         For i = 0 To TransactionsTBLDataGridView.RowCount - 1
-            ' AddNew makes the new row current, so the CurrentRow writes below fill that row.
-            DaySummaryItemBindingSource.AddNew()
+            ' AddNew's row is made current, so the CurrentRow writes below fill that row.
+            SelectNewRow(DaySummaryItemDataGridView, DaySummaryItemBindingSource.AddNew())
             DaySummaryItemDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i).Cells(0).Value
             DaySummaryItemDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(i).Cells(1).Value
             DaySummaryItemDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(i).Cells(2).Value
@@ -81,6 +81,9 @@ Partial Public Class DaySummary
 
 
         Next i
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        DaySummaryItemBindingSource.EndEdit()
+        DaySummaryItemBindingSource.ResetBindings(False)
 
 
         ' Walks from the bottom and removes row h when any earlier row has the same item key in
@@ -88,7 +91,7 @@ Partial Public Class DaySummary
         For h = DaySummaryItemDataGridView.Rows.Count - 1 To 0 Step -1
             For g = h - 1 To 0 Step -1
                 If DaySummaryItemDataGridView.Rows(h).Cells(1).Value = DaySummaryItemDataGridView.Rows(g).Cells(1).Value Then
-                    DaySummaryItemDataGridView.Rows.RemoveAt(h)
+                    DaySummaryItemBindingSource.RemoveAt(h)
                     Exit For
                 End If
             Next g
@@ -188,7 +191,7 @@ Partial Public Class DaySummary
 
         Dim a As Integer = 0
         For a = 0 To TransactionsTBLDataGridView.RowCount - 1
-            DaySummaryCategoryBindingSource.AddNew()
+            SelectNewRow(DaySummaryCategoryDataGridView, DaySummaryCategoryBindingSource.AddNew())
             DaySummaryCategoryDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(a).Cells(7).Value
             DaySummaryCategoryDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(a).Cells(3).Value
             DaySummaryCategoryDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(a).Cells(4).Value
@@ -196,12 +199,14 @@ Partial Public Class DaySummary
             DaySummaryCategoryDataGridView.CurrentRow.Cells(4).Value = TransactionsTBLDataGridView.Rows(a).Cells(6).Value
 
         Next a
+        DaySummaryCategoryBindingSource.EndEdit()
+        DaySummaryCategoryBindingSource.ResetBindings(False)
 
         ' Keeps the first row of each category and removes later rows with the same cell 0 value.
         For h = DaySummaryCategoryDataGridView.Rows.Count - 1 To 0 Step -1
             For g = h - 1 To 0 Step -1
                 If DaySummaryCategoryDataGridView.Rows(h).Cells(0).Value = DaySummaryCategoryDataGridView.Rows(g).Cells(0).Value Then
-                    DaySummaryCategoryDataGridView.Rows.RemoveAt(h)
+                    DaySummaryCategoryBindingSource.RemoveAt(h)
                     Exit For
                 End If
             Next g

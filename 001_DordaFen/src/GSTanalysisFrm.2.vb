@@ -37,7 +37,7 @@ Partial Public Class GSTanalysisFrm
 
     End Sub
 
-    Private Sub GSTanalysisFrm_Load(sender As Object, e As EventArgs)
+    Private Sub GSTanalysisFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection string must be set before Fill, so each adapter reads from the database
         ' named in Form1's connection text.
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

@@ -338,7 +338,7 @@ Partial Public Class NetProfitAnalysisFrm
     ''' replaces the last one, so afterwards the transaction grid shows sales returns and the ledger
     ''' grid shows employee rows.
     ''' </summary>
-    Private Sub ViewReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ViewReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewReport.Click
         Me.TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         ' The database load uses DateTimePicker Value, while the row filters use the pickers'
         ' Text.

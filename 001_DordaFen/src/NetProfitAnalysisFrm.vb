@@ -85,7 +85,7 @@ Partial Class NetProfitAnalysisFrm
     ''' the same connection and command. Nothing here assigns them, so each stays Nothing until some
     ''' code sets it.
     ''' </summary>
-    Dim con21 As SqlConnection
+    Dim con21 As New SqlConnection
     Dim cmd21 As SqlCommand
     ''' <summary>
     ''' The drag flag starts False, and mousex and mousey start at 0, until code sets them.
