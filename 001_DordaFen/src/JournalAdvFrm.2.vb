@@ -11,7 +11,7 @@ Partial Public Class JournalAdvFrm
     ''' and branch. Edited vouchers (Alter checked) keep their number and have their old ledger rows
     ''' replaced.
     ''' </summary>
-    Private Sub SaveBtn2_Click(sender As Object, e As EventArgs)
+    Private Sub SaveBtn2_Click(sender As Object, e As EventArgs) Handles SaveBtn2.Click
         MenueFrm.VouvhrTemp.Text = TittleHead.Text
 
         ' The POS package cannot use this feature, so the form closes before anything is written.
@@ -216,11 +216,10 @@ values(
 
 
             ' Each pass reads the grid's current row, which follows the binding source position,
-            ' and then moves to the next record. The loop runs RowCount + 1 times, for example 4
-            ' passes for 3 grid rows.
+            ' and then moves to the next record, once per grid row.
             Dim Limit As Integer = LedgerVoucherTBLDataGridView.RowCount + 1
             LedgerVoucherTBLBindingSource.MoveFirst()
-            For A = 1 To Val(Limit)
+            For A = 1 To Val(Limit) - 1
 
                 ' LedgerVoucherTBL keeps one row per voucher line, holding both the debit and the
                 ' credit ledger names.
@@ -319,7 +318,7 @@ values(
             Dim Limit78 As Integer = LedgerVoucherTBLDataGridView.RowCount + 1
 
             Me.LedgerVoucherTBLBindingSource.MoveFirst()
-            For A2 = 1 To Val(Limit78)
+            For A2 = 1 To Val(Limit78) - 1
 
                 ' Credit pass. Each line posts to the cell 8 ledger with Cr set to the line amount
                 ' and Dr set to 0. Ledger2 names the opposite ledger from cell 9.
@@ -424,7 +423,7 @@ values(
             Dim Limit79 As Integer = LedgerVoucherTBLDataGridView.RowCount + 1
 
             Me.LedgerVoucherTBLBindingSource.MoveFirst()
-            For A3 = 1 To Val(Limit79)
+            For A3 = 1 To Val(Limit79) - 1
 
                 ' Debit pass. The same lines are posted to the cell 9 ledger with Dr set to the
                 ' amount and Cr set to 0, using that ledger's group cells 16/17. Together with the

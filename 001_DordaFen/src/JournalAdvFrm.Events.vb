@@ -27,6 +27,15 @@ Partial Class JournalAdvFrm
         LedgerHeadTblTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         UsrPrmissTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
 
+        ' Mono binds a control only if a binding context reaches it when the binding is added; the
+        ' boxes of GroupBox1 and GroupBox4 got their bindings inside the group before it joined the
+        ' form, so they are added again here.
+        For Each c As Control In GroupBox1.Controls.Cast(Of Control)().Concat(GroupBox4.Controls.Cast(Of Control)())
+            Dim bindings = c.DataBindings.Cast(Of Binding)().ToList()
+            c.DataBindings.Clear()
+            bindings.ForEach(AddressOf c.DataBindings.Add)
+        Next
+
         Me.VoucherSettingTBLTableAdapter.Fill(Me.DordaFenDBDataSet.VoucherSettingTBL)
         Me.LedgerHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.LedgerHeadTbl)
         Me.UsrPrmissTableAdapter.Fill(Me.DordaFenDBDataSet.UsrPrmiss)

@@ -55,7 +55,7 @@ Partial Public Class JournalPrintFrm
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
 
     End Sub
-    Private Sub JournalPrintFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JournalPrintFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Binding
         Me.VoucherSettingTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text

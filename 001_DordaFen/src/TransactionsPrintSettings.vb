@@ -78,7 +78,7 @@ Partial Public Class TransactionsPrintSettings
     End Sub
 
 
-    Private Sub TransactionsPrintSettings_Load(sender As Object, e As EventArgs)
+    Private Sub TransactionsPrintSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The connection string is copied from the main form before Fill, so both tables load from
         ' that connection.
         Me.VoucherSettingTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

@@ -45,7 +45,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
     End Sub
 
-    Private Sub VoucherSettingsFrm_Load(sender As Object, e As EventArgs)
+    Private Sub VoucherSettingsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         ' The connection string must be set before Fill, or the adapter reads from whatever
         ' database it was built with.

@@ -1,0 +1,217 @@
+' Issue #10 forms around the journals: the advanced journal voucher, the journal print window, and
+' the print and column-width settings of the vouchers, each driven as a user opens it.
+Public Class JournalFormsTests
+
+    Private Shared Function Forms() As Global.DordaFen.My.MyProject.MyForms
+        Return Global.DordaFen.My.MyProject.Forms
+    End Function
+
+    Private Shared Sub Pick(combo As ComboBox, text As String)
+        combo.SelectedIndex = combo.FindStringExact(text)
+        combo.Text = text
+    End Sub
+
+    ' The advanced journal's voucher setting and permission row, named "JournalAdv" as the menu and
+    ' Update2Frm name it.
+    Private Shared Sub EnsureJournalAdv()
+        EnsureVoucherSettings()
+        Exec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = 'JournalAdv' AND VoucherBranch = @p0) INSERT INTO VoucherSettingTBL (VoucherName, VoucherType, VoucherBranch, PrintMode, LastINVNo, VoucherHead, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES ('JournalAdv', 'JournalAdv', @p0, 'Save Without Print', '0', 'JournalAdv', '0', '0', '0')", Branch)
+        Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = 'JournalAdv') INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, 'JournalAdv', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User)
+    End Sub
+
+    Private Shared Function OpenJournalAdv(main As MdiMainFrm) As JournalAdvFrm
+        If Forms.JournalAdvFrm.Visible Then Forms.JournalAdvFrm.Close()
+        main.JournalAdvacedToolStripMenuItem.PerformClick()
+        Dim frm = Forms.JournalAdvFrm
+        Assert.True(Pump(10, Function() frm.Visible AndAlso Not frm.Timer1.Enabled), "journal setup did not run: " & String.Join("|", Messages) & String.Join("|", Errors.Select(Function(x) x.ToString())))
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub AdvancedJournalIsSavedAndReadBack()
+        EnsureJournalAdv()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim capital = NewLedger("Capital", "Capital", "Capital Account")
+        Dim main = AccountingTests.OpenMain()
+        Dim frm = OpenJournalAdv(main)
+        Assert.Equal("JournalAdv", frm.TittleHead.Text)
+        Dim vcNo = frm.VcNoTxt.Text
+        Pick(frm.PayFromCombo, capital)
+        Pick(frm.LedgerCombo, rent)
+        frm.AmountTxt.Text = "75.25"
+        frm.DescriptionTxt.Text = "Rent for April"
+        frm.AddBtn.PerformClick()
+        Pump(0.5)
+        Assert.Equal(1, frm.LedgerVoucherTBLDataGridView.RowCount)
+        Assert.Equal("75.250", frm.BillAmountNet.Text)
+        frm.SaveBtn2.PerformClick()
+        Assert.True(Pump(10, Function() Not frm.Visible), String.Join("|", Messages) & String.Join("|", Errors.Select(Function(x) x.ToString())))
+
+        Dim v = Table("SELECT LedSinDebitLedger, LedSinAmount, LedSinNarration FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'JournalAdv' AND LedSinVoucherNo = @p0 AND LedSinCreditLedger = @p1", vcNo, capital)
+        Assert.Equal(1, v.Rows.Count)
+        Assert.Equal(rent, CStr(v.Rows(0)("LedSinDebitLedger")))
+        Assert.Equal(75.25D, CDec(v.Rows(0)("LedSinAmount")))
+        Dim m = Table("SELECT LedLedgerName, LedDr, LedCr FROM LedgerMainTBL WHERE LedVoucherName = 'JournalAdv' AND LedVoucherNumber = @p0 AND LedLedgerName IN (@p1, @p2) ORDER BY LedDr", vcNo, rent, capital)
+        Assert.Equal(2, m.Rows.Count)
+        Assert.Equal(capital, CStr(m.Rows(0)("LedLedgerName"))) : Assert.Equal(75.25D, CDec(m.Rows(0)("LedCr")))
+        Assert.Equal(rent, CStr(m.Rows(1)("LedLedgerName"))) : Assert.Equal(75.25D, CDec(m.Rows(1)("LedDr")))
+
+        ' Opened again with the saved number, the voucher loads its line from the database.
+        frm = OpenJournalAdv(main)
+        frm.VcNoTxt.Text = vcNo
+        frm.LoadBtn.PerformClick()
+        Pump(0.5)
+        Assert.True(frm.Alter.Checked)
+        Assert.Equal(1, frm.LedgerVoucherTBLDataGridView.RowCount)
+        Assert.Equal(rent, CStr(frm.LedgerVoucherTBLDataGridView.Rows(0).Cells(9).Value))
+        Assert.Equal("75.250", frm.BillAmountNet.Text)
+        frm.Close()
+    End Sub
+    ' Saves a Capital-to-Rent journal on the Journal voucher, opens it again and clicks Print (menu,
+    ' then Print); runs the given action in the journal print window once it has set itself up, then
+    ' closes that window. Returns the voucher number; the Journal setting's template is kept.
+    Private Shared Function PrintSavedJournal(rent As String, capital As String, amount As String, inPrint As Action(Of JournalPrintFrm)) As String
+        EnsureVoucherSettings()
+        Dim template = Table("SELECT DefaultPrintTemplate FROM VoucherSettingTBL WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch).Rows(0)(0)
+        Dim main = AccountingTests.OpenMain()
+        If Forms.Journalfrm3.Visible Then Forms.Journalfrm3.Close()
+        main.JournalToolStripMenuItem.PerformClick()
+        Dim frm = Forms.Journalfrm3
+        Assert.True(Pump(10, Function() Not frm.Timer1.Enabled), String.Join("|", Messages))
+        Dim vcNo = frm.VcNoTxt.Text
+        Pick(frm.PayFromCombo, capital)
+        Pick(frm.LedgerCombo, rent)
+        frm.AmountTxt.Text = amount
+        frm.DescriptionTxt.Text = "Printed rent"
+        frm.AddBtn.PerformClick()
+        frm.SaveBtn2.PerformClick()
+        Assert.True(Pump(10, Function() Not frm.Visible), String.Join("|", Messages))
+
+        main.JournalToolStripMenuItem.PerformClick()
+        frm = Forms.Journalfrm3
+        Assert.True(Pump(10, Function() Not frm.Timer1.Enabled), String.Join("|", Messages))
+        frm.VcNoTxt.Text = vcNo
+        frm.LoadBtn.PerformClick()
+        Pump(0.5)
+        Assert.True(frm.Alter.Checked)
+        Dim ran = False
+        Dim failure As Exception = Nothing
+        Dim printer As New Timer() With {.Interval = 100}
+        AddHandler printer.Tick, Sub()
+                                     Dim p = Application.OpenForms.OfType(Of JournalPrintFrm)().FirstOrDefault()
+                                     If p Is Nothing OrElse Not p.Visible OrElse p.Timer1.Enabled Then Return
+                                     printer.Stop()
+                                     Try
+                                         inPrint(p)
+                                         ran = True
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
+                                     p.Button4.PerformClick()
+                                 End Sub
+        Try
+            printer.Start()
+            frm.MenuBtn.PerformClick()
+            frm.Button9.PerformClick()
+            Pump(1, Function() Not frm.Visible)
+        Finally
+            printer.Dispose()
+            Exec("UPDATE VoucherSettingTBL SET DefaultPrintTemplate = @p1 WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch, template)
+            If Not frm.IsDisposed Then frm.Close()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception("in the journal print window", failure)
+        Assert.True(ran, "the journal print did not show: " & String.Join("|", Messages) & String.Join("|", Errors.Select(Function(x) x.ToString())))
+        Return vcNo
+    End Function
+
+    ' The print button of a saved journal opens the journal print window; with the Standard
+    ' template shown, its report holds the saved journal line.
+    <Fact>
+    Public Sub JournalPrintShowsTheSavedJournal()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim capital = NewLedger("Capital", "Capital", "Capital Account")
+        Dim shown = ""
+        Dim lines As List(Of IDictionary(Of String, Object)) = Nothing
+        Dim vcNo = PrintSavedJournal(rent, capital, "42", Sub(p)
+                                                              shown = p.VcNoTxt.Text
+                                                              p.ComboBox2.Text = "Standard"
+                                                              p.Button3.PerformClick()
+                                                              lines = ReportsData.Exported(p.ReportViewer1.LocalReport, "Table")
+                                                          End Sub)
+        Assert.Equal(vcNo, shown)
+        Dim line = Assert.Single(lines)
+        Assert.Equal(rent, line("LedSinDebitLedger"))
+        Assert.Equal(capital, line("LedSinCreditLedger"))
+        Assert.Equal(42D, CDec(line("LedSinAmount")))
+    End Sub
+
+    ' In the journal print window, Edit Contents (Admin) opens the print settings; the voucher head
+    ' and terms typed there are saved to the journal's voucher setting.
+    <Fact>
+    Public Sub PrintSettingsSaveTheVoucherHeadAndTerms()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim capital = NewLedger("Capital", "Capital", "Capital Account")
+        EnsureVoucherSettings()
+        Dim before = Table("SELECT VoucherHead, TandC FROM VoucherSettingTBL WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch).Rows(0)
+        Dim head = "Journal Voucher " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim shownHead = ""
+        Try
+            PrintSavedJournal(rent, capital, "10", Sub(p)
+                                                       Dim editor As New Timer() With {.Interval = 100}
+                                                       AddHandler editor.Tick, Sub()
+                                                                                   Dim s = Application.OpenForms.OfType(Of TransactionsPrintSettings)().FirstOrDefault()
+                                                                                   If s Is Nothing OrElse Not s.Visible Then Return
+                                                                                   editor.Stop()
+                                                                                   shownHead = s.VoucherHeadTextBox.Text
+                                                                                   Type(s.VoucherHeadTextBox, head)
+                                                                                   Type(s.TandCTextBox, "Paid by transfer")
+                                                                                   s.ViewReport.PerformClick()
+                                                                               End Sub
+                                                       Try
+                                                           editor.Start()
+                                                           p.EditContentsToolStripMenuItem.PerformClick()
+                                                       Finally
+                                                           editor.Dispose()
+                                                       End Try
+                                                   End Sub)
+            Assert.Equal(CStr(before("VoucherHead")), shownHead)
+            Dim after = Table("SELECT VoucherHead, TandC FROM VoucherSettingTBL WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch).Rows(0)
+            Assert.Equal(head, CStr(after("VoucherHead")))
+            Assert.Equal("Paid by transfer", CStr(after("TandC")))
+        Finally
+            Exec("UPDATE VoucherSettingTBL SET VoucherHead = @p1, TandC = @p2 WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch, before("VoucherHead"), before("TandC"))
+        End Try
+    End Sub
+
+    ' From the Sales voucher's menu, Enable/Disable Columns opens the column width settings; a width
+    ' typed there is saved to the Sales setting and shown again (with its column ticked) on reopening.
+    <Fact>
+    Public Sub ColumnWidthSettingsSaveAWidthAndShowItAgain()
+        EnsureVoucherTitles()
+        Dim before = VTable("SELECT WSno FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)
+        Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+        Try
+            frm.EnableDisableColumnsToolStripMenuItem.PerformClick()
+            Dim settings = Forms.TransactionsColumnWidthSettings
+            Assert.True(Pump(5, Function() settings.Visible), String.Join("|", Messages))
+            Type(settings.WSnoTextBox, "57")
+            settings.ColumnWidthSave.PerformClick()
+            Assert.True(Pump(2, Function() Messages.Contains("Saved")), String.Join("|", Messages) & String.Join("|", Errors.Select(Function(x) x.ToString())))
+            Assert.Equal("57", CStr(VTable("SELECT WSno FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)))
+            settings.Close()
+            Pump(0.3)
+
+            frm.EnableDisableColumnsToolStripMenuItem.PerformClick()
+            settings = Forms.TransactionsColumnWidthSettings
+            Assert.True(Pump(5, Function() settings.Visible), String.Join("|", Messages))
+            Assert.Equal("57", settings.WSnoTextBox.Text)
+            Assert.True(settings.SerialNochk.Checked)
+            settings.Close()
+        Finally
+            VExec("UPDATE VoucherSettingTBL SET WSno = @p1 WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch, before)
+            If Forms.TransactionsColumnWidthSettings.Visible Then Forms.TransactionsColumnWidthSettings.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+End Class
