@@ -61,7 +61,7 @@ Partial Public Class JournalAdvFrm
         End If
     End Sub
 
-    Private Sub MenuBtn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MenuBtn_Click(sender As System.Object, e As System.EventArgs) Handles MenuBtn.Click
         If FormStrip.Visible = True Then
             FormStrip.Visible = False
         Else
@@ -82,7 +82,7 @@ Partial Public Class JournalAdvFrm
         FormStrip.Visible = False
     End Sub
 
-    Private Sub RefreshBtn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RefreshBtn_Click(sender As System.Object, e As System.EventArgs) Handles RefreshBtn.Click
         Me.Close()
         SqlConnection.ClearAllPools()
         MenueFrm.Timer1.Enabled = True

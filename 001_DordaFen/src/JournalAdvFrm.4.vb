@@ -35,7 +35,7 @@ Partial Public Class JournalAdvFrm
     ''' A non-empty edit turns the timer on, and disabling it right after the load means each arm
     ''' triggers only one load.
     ''' </summary>
-    Private Sub loadclictimer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub loadclictimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles loadclictimer.Tick
         LoadBtn_Click(sender, e)
         loadclictimer.Enabled = False
     End Sub
@@ -47,7 +47,7 @@ Partial Public Class JournalAdvFrm
         End If
     End Sub
 
-    Private Sub VCActivity_Click(sender As Object, e As EventArgs)
+    Private Sub VCActivity_Click(sender As Object, e As EventArgs) Handles VCActivity.Click
         ' The parent is set before Show so the window opens inside the main window.
         VoucherActivity.MdiParent = MdiMainFrm
         VoucherActivity.Show()

@@ -126,7 +126,7 @@ last:
     End Sub
 
 
-    Private Sub JournalPrintFrm_Closed(sender As Object, e As EventArgs)
+    Private Sub JournalPrintFrm_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         ' Hands the voucher name back to MenueFrm and restarts its timer when this form closes.
         MenueFrm.VCTypeTemp.Text = VcNameTxt.Text
         ' Closes all pooled SQL connections.
