@@ -11,7 +11,7 @@ Partial Public Class BillWiseTransactionShow
     ''' cell counts as shown only when its text equals "Show". DBNull, "Hide" or any other text
     ''' leaves the box unticked.
     ''' </summary>
-    Private Sub BillWiseTransactionShow_Load(sender As Object, e As EventArgs)
+    Private Sub BillWiseTransactionShow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The adapter's connection string is taken from the text of Form1.DTConText on each load,
         ' so it follows whatever that control holds at this moment. It must be set before Fill, or

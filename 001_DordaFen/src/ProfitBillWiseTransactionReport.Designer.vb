@@ -269,6 +269,6 @@ Partial Class ProfitBillWiseTransactionReport
     Friend WithEvents Button19 As Button
     Friend WithEvents CostingCmb As ComboBox
 
-    Dim con21 As SqlConnection
+    Dim con21 As New SqlConnection
     Dim cmd21 As SqlCommand
 End Class
