@@ -175,6 +175,8 @@ comp:
             ' Rows(Y) is the row AddNew just appended only when this grid starts empty. Rows
             ' already in it would be overwritten by index.
             CounterClossingBindingSource.AddNew()
+            ' Mono's grid adds the committed row again on the next AddNew; rebuilt, it matches the list.
+            CounterClossingBindingSource.ResetBindings(False)
 
 
             CounterClossingDataGridView.Rows(Y).Cells(0).Value = LedgerMainTBLDataGridView.Rows(Y).Cells(6).Value
@@ -193,7 +195,8 @@ comp:
         For i1 = maxRows1 To 0 Step -1
             For cnt1 = i1 - 1 To 0 Step -1
                 If CounterClossingDataGridView.Rows(i1).Cells(0).Value = CounterClossingDataGridView.Rows(cnt1).Cells(0).Value Then
-                    CounterClossingDataGridView.Rows.RemoveAt(i1)
+                    ' Through the binding source: Mono's bound grid drops only its own row, not the list's.
+                    CounterClossingBindingSource.RemoveAt(i1)
                     Exit For
                 End If
             Next
@@ -235,6 +238,9 @@ comp:
         ' The opening balance row is added after the per-key loop, so that loop never touches it.
         ' Its value goes in the debit column so the debit total below includes it.
         CounterClossingBindingSource.AddNew()
+        ' Mono's grid leaves its current row behind on AddNew; rebuilt and moved, it stands on the new row.
+        CounterClossingBindingSource.ResetBindings(False)
+        CounterClossingBindingSource.MoveLast()
 
         CounterClossingDataGridView.CurrentRow.Cells(0).Value = "Opening Balance"
         CounterClossingDataGridView.CurrentRow.Cells(2).Value = Val(OpBal.Text)
@@ -293,6 +299,8 @@ comp:
             ' totalled per key, and cell 1 keeps the first row's value. Rows(Y) matches the new
             ' row only when the grid starts empty.
             CounterTrSummaryBindingSource.AddNew()
+            ' Mono's grid adds the committed row again on the next AddNew; rebuilt, it matches the list.
+            CounterTrSummaryBindingSource.ResetBindings(False)
 
 
             CounterTrSummaryDataGridView.Rows(Y).Cells(0).Value = TransactionSingleTBLDataGridView.Rows(Y).Cells(0).Value
@@ -310,7 +318,8 @@ comp:
         For i1 = maxRows1 To 0 Step -1
             For cnt1 = i1 - 1 To 0 Step -1
                 If CounterTrSummaryDataGridView.Rows(i1).Cells(0).Value = CounterTrSummaryDataGridView.Rows(cnt1).Cells(0).Value Then
-                    CounterTrSummaryDataGridView.Rows.RemoveAt(i1)
+                    ' Through the binding source: Mono's bound grid drops only its own row, not the list's.
+                    CounterTrSummaryBindingSource.RemoveAt(i1)
                     Exit For
                 End If
             Next
