@@ -32,7 +32,7 @@ Partial Public Class NewProject
         Me.Refresh()
     End Sub
 
-    Private Sub NewProject_Load(sender As Object, e As EventArgs)
+    Private Sub NewProject_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each adapter gets the current connection string before its Fill. Without it, Fill would
         ' use the design-time connection.
         Me.WIPCategoryHeadTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
@@ -141,7 +141,7 @@ Partial Public Class NewProject
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Close()
     End Sub
-    Private Sub NewProject_Activated(sender As Object, e As EventArgs)
+    Private Sub NewProject_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Stretches the shape over the whole form from its top-left corner every time the form is
         ' activated.
         RectangleShape2.Width = Me.Width

@@ -51,23 +51,19 @@ Partial Public Class NewProject
     Friend WithEvents WIPCategoryHeadBindingSource As BindingSource
     Friend WithEvents WIPCategoryHeadTableAdapter As DordaFenDBDataSetTableAdapters.WIPCategoryHeadTableAdapter
 
-    ''' <summary>
-    ''' Dim at class level declares Private fields. Each connection and command stays Nothing until
-    ''' it is assigned, so every use must create it first.
-    ''' </summary>
-    Dim con As SqlConnection
+    Dim con As New SqlConnection
     Dim cmd As SqlCommand
 
-    Dim con2 As SqlConnection
+    Dim con2 As New SqlConnection
     Dim cmd2 As SqlCommand
 
-    Dim con23 As SqlConnection
+    Dim con23 As New SqlConnection
     Dim cmd23 As SqlCommand
 
-    Dim con16 As SqlConnection
+    Dim con16 As New SqlConnection
     Dim cmd16 As SqlCommand
 
-    Dim conpro As SqlConnection
+    Dim conpro As New SqlConnection
     Dim cmdpro As SqlCommand
 
     ''' <summary>

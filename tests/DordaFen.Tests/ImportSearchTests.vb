@@ -101,7 +101,7 @@ Public Class ImportSearchTests
             search.AllBttn.PerformClick()
             Dim grid = search.TransactionSingleTBLDataGridView
             Pump(3, Function() grid.RowCount > 0)
-            Dim row = grid.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CInt(r.Cells(1).Value) = number)
+            Dim row = grid.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Not IsDBNull(r.Cells(1).Value) AndAlso CInt(r.Cells(1).Value) = number)
             Assert.True(row IsNot Nothing, "voucher not listed: " & String.Join(" | ", Messages))
             grid.CurrentCell = row.Cells(1)
             search.OpenBtn.PerformClick()

@@ -2,9 +2,8 @@
 ' opened from the main window as a user does.
 Public Class ProjectFinanceTests
 
-    ' A project of branch Main, In Progress, as NewProject's save leaves it in ProjectHead (the built
-    ' NewProject cannot save yet: its connections are declared without New), with a cash sale of 110
-    ' and a receipt of 40 linked to it; returns its project number.
+    ' A project of branch Main, In Progress, as NewProject's save leaves it in ProjectHead, with a
+    ' cash sale of 110 and a receipt of 40 linked to it; returns its project number.
     Private Shared Function NewProjectWithSaleAndReceipt(customer As String) As Integer
         Dim no = New Random().Next(100000, 999999999)
         ReportsData.Exec("INSERT INTO ProjectHead (ProjVcNo, ProjBranch, ProjectDescription, ProjectCustomer, ProjectCustomerAddress, ProjectCustomerMobile, ProjectStatus, ProjectEstimatedAmount, ProjectStartDate, ProjectEndDate) VALUES (@n, @b, @d, @c, 'Site Road 1', '555', 'In Progress', 500, @t, @t)",

@@ -1,0 +1,45 @@
+' Issue 10: the new-project form (NewProject), opened from Tools > Project Management > New as a
+' user does.
+Public Class NewProjectTests
+
+    ' J5: the user fills in a new project and saves it; the project is written to ProjectHead under
+    ' the number the form proposed, as a pending project of the branch.
+    <Fact>
+    Public Sub J5_NewProjectSavesTheProjectUnderTheProposedNumber()
+        Dim main = ReportsData.OpenMain()
+        ReportsData.Exec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = 'Project' AND VoucherBranch = @b) INSERT INTO VoucherSettingTBL (VoucherName, VoucherType, VoucherBranch, PrintMode, LastINVNo, VoucherHead, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES ('Project', 'Project', @b, 'Save Without Print', '0', 'Project', '0', '0', '0')", "@b", Branch)
+        Dim name = ReportsData.Unique("J5N Works")
+        Dim customer = ReportsData.Unique("J5N Customer")
+        main.ProjectManagementToolStripMenuItem.PerformClick()
+        Dim dash = Global.DordaFen.My.MyProject.Forms.ProjectDashboard
+        Pump(5, Function() Not dash.Timer1.Enabled)
+        dash.NewBtn.PerformClick()
+        Dim form = Global.DordaFen.My.MyProject.Forms.NewProject
+        Pump(5, Function() form.Visible AndAlso form.ProjectNoTxt.Text <> "")
+        Dim proposed = CInt(form.ProjectNoTxt.Text)
+        Assert.Equal(CInt(ReportsData.Scalar("SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = 'Project' AND VoucherBranch = @b", "@b", Branch)) + 1, proposed)
+        Type(form.ProjectNameTxt, name)
+        Type(form.CustomerNameTxt, customer)
+        Type(form.CustomerAddress, "Site Road 7")
+        Type(form.CustomerContactTxt, "555 0107")
+        Type(form.ProjectLocationTxt, "North Yard")
+        Type(form.EstimatedAmtTxt, "1250.5")
+        Type(form.SupervoicerTxt, "Sam")
+        Type(form.ProjectDescripTxt, "Fence and gate")
+        form.SaveAndClose.PerformClick()
+        Pump(5, Function() Not form.Visible)
+        Dim row = VTable("SELECT ProjVcNo, ProjectCustomer, ProjectCustomerAddress, ProjectCustomerMobile, ProjectLocation, ProjectStatus, ProjectEstimatedAmount, ProjectSupervaisor, ProjectDetails FROM ProjectHead WHERE ProjectDescription = @p0 AND ProjBranch = @p1", name, Branch).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(proposed, CInt(row("ProjVcNo")))
+        Assert.Equal(customer, row("ProjectCustomer"))
+        Assert.Equal("Site Road 7", row("ProjectCustomerAddress"))
+        Assert.Equal("555 0107", row("ProjectCustomerMobile"))
+        Assert.Equal("North Yard", row("ProjectLocation"))
+        Assert.Equal("Pending", row("ProjectStatus"))
+        Assert.Equal(1250.5D, CDec(row("ProjectEstimatedAmount")))
+        Assert.Equal("Sam", row("ProjectSupervaisor"))
+        Assert.Equal("Fence and gate", row("ProjectDetails"))
+        Assert.Empty(Messages)
+        Assert.DoesNotContain(Errors, Function(x) Convert.ToString(x.StackTrace).Contains("NewProject") OrElse Convert.ToString(x.StackTrace).Contains("ActivateChild"))
+        dash.Close()
+    End Sub
+End Class
