@@ -10,7 +10,7 @@ Partial Public Class RebateAnalysisReport
     Friend WithEvents OldDt As DateTimePicker
     Friend WithEvents LedgerHeadTblDataGridView As DataGridView
 
-    Private Sub StockBtn_Click(sender As Object, e As EventArgs)
+    Private Sub StockBtn_Click(sender As Object, e As EventArgs) Handles StockBtn.Click
         Dim rowCount As Integer = TransactionsTBLDataGridView.RowCount
         ' Every pass reads CurrentRow, so the binding position must start at the first row and
         ' advance exactly once per pass. Cell 56 of each row receives inward minus outward
@@ -83,7 +83,7 @@ Partial Public Class RebateAnalysisReport
             TransactionsTBLBindingSource.MoveNext()
         Next
     End Sub
-    Private Sub ToExcel_Click(sender As Object, e As EventArgs)
+    Private Sub ToExcel_Click(sender As Object, e As EventArgs) Handles ToExcel.Click
         ExportVisibleColumnsToExcel(TransactionsTBLDataGridView)
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class RebateAnalysisReport
     ''' clears the summary grid, copies every row, keeps one row per column 25 value, totals the
     ''' amount and tax columns per class, then sorts by column 27.
     ''' </summary>
-    Private Sub ByTaxClassSummarizedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ByTaxClassSummarizedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByTaxClassSummarizedToolStripMenuItem.Click
 
         ' The summary form is shown and brought to the front before its grid is filled.
         SummariseItemWiseTransactions.Show()
@@ -39,7 +39,7 @@ Partial Public Class RebateAnalysisReport
         For K = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new item current, and the assignments below rely on CurrentRow
             ' being that new row.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(K).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(K).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(K).Cells(2).Value
@@ -101,10 +101,13 @@ Partial Public Class RebateAnalysisReport
         ' Walk from the last row up so that RemoveAt(i) only shifts rows already visited. A row is
         ' dropped when any earlier row has the same column 25 value, so the first row of each tax
         ' class survives. For example, classes A, B, A, C, B become A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For i As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For j As Integer = i - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(i).Cells(25).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(25).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(i)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(i)
                     ' Row i no longer exists, so stop comparing it and move to the next i.
                     Exit For
                 End If

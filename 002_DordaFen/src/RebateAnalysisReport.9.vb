@@ -10,7 +10,7 @@ Partial Public Class RebateAnalysisReport
     ''' 53 and 54 with the totals over all source rows of the same rack, sorts by cell 27 descending
     ''' and sets the titles.
     ''' </summary>
-    Private Sub ByRackSummarizedToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ByRackSummarizedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ByRackSummarizedToolStripMenuItem.Click
         ' The summary form is shown and kept on top before it is filled, so its grid and binding
         ' source are used in their displayed state.
         SummariseItemWiseTransactions.Show()
@@ -40,7 +40,7 @@ Partial Public Class RebateAnalysisReport
             ' AddNew makes the new item current, so the CurrentRow writes below land in the new
             ' row. Cells are matched by index, so both grids must have the same column order and
             ' at least 56 columns.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(j).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(j).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(j).Cells(2).Value
@@ -101,10 +101,13 @@ Partial Public Class RebateAnalysisReport
         ' Walks from the last row up, so removing row n never shifts a row still to be visited. A
         ' row is dropped when any earlier row has the same rack, so only the first occurrence
         ' survives. Racks A, B, A, C, B become A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For n As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For m As Int32 = n - 1 To 0 Step -1
                 If (SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(n).Cells(20).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(m).Cells(20).Value) Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(n)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(n)
                     ' Row n is gone, so comparing it with further earlier rows must stop here.
                     Exit For
                 End If

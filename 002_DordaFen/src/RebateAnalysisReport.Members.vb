@@ -70,10 +70,6 @@ Partial Public Class RebateAnalysisReport
 
     Public Sub New()
         InitializeComponent()
-        AddHandler ByRackSummarizedToolStripMenuItem.Click, AddressOf ByRackSummarizedToolStripMenuItem_Click
-        AddHandler ByTaxClassSummarizedToolStripMenuItem.Click, AddressOf ByTaxClassSummarizedToolStripMenuItem_Click
-        AddHandler StockBtn.Click, AddressOf StockBtn_Click
-        AddHandler ToExcel.Click, AddressOf ToExcel_Click
     End Sub
 
     ''' <summary>
