@@ -38,7 +38,7 @@ Partial Public Class ItemWiseTransactionReport
         For i4 = 0 To TransactionsTBLDataGridView.RowCount - 1
 
             ' AddNew makes the new row current, so the CurrentRow writes that follow land in it.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             ' Cells 0 to 55 are copied by position, so both grids need at least 56 columns in the
             ' same order.
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i4).Cells(0).Value
@@ -107,11 +107,14 @@ Partial Public Class ItemWiseTransactionReport
         ' column-21 value. Only the first row of each section survives, and going backward means a
         ' removal never shifts a row still to be checked. For sections A, B, A, C, B the grid ends
         ' as A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For x = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             Dim y As Integer
             For y = x - 1 To 0 Step -1
                 If (SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(x).Cells(21).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(y).Cells(21).Value) Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(x)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(x)
                     Exit For
                 End If
             Next

@@ -36,7 +36,7 @@ Partial Public Class ItemWiseTransactionReport
         ' column order and at least 56 columns.
         For i = 0 To TransactionsTBLDataGridView.RowCount - 1
 
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(i).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(i).Cells(2).Value
@@ -101,6 +101,9 @@ Partial Public Class ItemWiseTransactionReport
         ' Walking j up from the bottom means a removal shifts only rows already checked, so the
         ' rows still to visit keep their indexes. With cell 5 values A, B, A, C, B, rows 2 and 4
         ' go and A, B, C remain.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For j = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
 
             ' Any earlier match is enough. Exit For stops the search once row j is removed,
@@ -109,7 +112,7 @@ Partial Public Class ItemWiseTransactionReport
 
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(5).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(k).Cells(5).Value Then
 
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(j)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(j)
                     Exit For
                 End If
             Next

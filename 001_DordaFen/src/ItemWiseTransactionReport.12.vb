@@ -36,7 +36,7 @@ Partial Public Class ItemWiseTransactionReport
         For Counter = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new row current, so the CurrentRow assignments below fill that row
             ' and not an older one.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(Counter).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(Counter).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(Counter).Cells(2).Value
@@ -101,11 +101,14 @@ Partial Public Class ItemWiseTransactionReport
         ' Removes later rows whose rack (column 20) matches an earlier row, so the first row of
         ' each rack is kept. The walk goes from the last row down, so each RemoveAt only shifts
         ' rows that have already been checked. For example, racks A, B, A, C, B become A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For i As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For j As Integer = i - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(i).Cells(20).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(20).Value Then
                     ' same
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(i)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(i)
                     ' Row i no longer exists, so the inner scan must stop here.
                     Exit For
                 End If

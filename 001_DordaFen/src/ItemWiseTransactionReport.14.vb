@@ -31,7 +31,7 @@ Partial Public Class ItemWiseTransactionReport
             ' AddNew makes the new item current, so each write below goes to CurrentRow and lands
             ' on the row just added. Cells 0 to 55 are copied by position, so both grids need at
             ' least 56 columns in the same order.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(X).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(X).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(X).Cells(2).Value
@@ -92,10 +92,13 @@ Partial Public Class ItemWiseTransactionReport
 
         ' Walking backwards means RemoveAt only shifts rows that have already been visited. The
         ' earliest row for each cell 0 value survives. For example, items A, B, A become A, B.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For RowCounter = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For RowCounter2 = RowCounter - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(RowCounter).Cells(0).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(RowCounter2).Cells(0).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(RowCounter)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(RowCounter)
                     ' The row at RowCounter is gone, so comparing it against further rows would
                     ' read a different row.
                     Exit For

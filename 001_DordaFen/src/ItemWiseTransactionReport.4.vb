@@ -39,7 +39,7 @@ Partial Public Class ItemWiseTransactionReport
         For mi = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the added row the current one, which is why the lines below can write
             ' through CurrentRow. The order of AddNew and the cell writes must stay as it is.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             ' Columns are copied by position, 0 to 55, so both grids need at least 56 columns in
             ' the same order.
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(mi).Cells(0).Value
@@ -105,6 +105,9 @@ Partial Public Class ItemWiseTransactionReport
         '-------------------------------------------------------------------
         Dim irowe As Int32
         ' For proceeding from the last row to the first row
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For irowe = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             ' compare it with each row above it
             For irowf = irowe - 1 To 0 Step -1
@@ -114,7 +117,7 @@ Partial Public Class ItemWiseTransactionReport
                     ' Removing the lower row keeps the first row for each column 14 value. Walking
                     ' from the bottom means a removal shifts only rows that have already been
                     ' checked, so the outer index stays valid.
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(irowe)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(irowe)
                     ' The row at irowe is gone, so further comparisons would read a different row;
                     ' one match is enough to drop it.
                     Exit For ' escape by the break

@@ -34,7 +34,7 @@ Partial Public Class ItemWiseTransactionReport
             ' AddNew appends a row and makes it current, so the Cells writes that follow land on
             ' the new row. Both grids must have at least 56 columns in the same order, because
             ' cells are copied by index.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(count).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(count).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(count).Cells(2).Value
@@ -96,10 +96,13 @@ Partial Public Class ItemWiseTransactionReport
         ' column 18 value, so the first occurrence of each key survives. Removing row r does not
         ' shift rows above it, so the inner index stays valid. Example: keys A, B, A, C, B lose
         ' rows 4 and 2, leaving A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For r = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For rr = r - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(r).Cells(18).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(rr).Cells(18).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(r)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(r)
                     Exit For
                 End If
             Next

@@ -38,7 +38,7 @@ Partial Public Class ItemWiseTransactionReport
         ' order and have at least 56 of them.
         For counter = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new row current, so CurrentRow below is the row being filled.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(counter).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(counter).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(counter).Cells(2).Value
@@ -98,13 +98,16 @@ Partial Public Class ItemWiseTransactionReport
         Next
 
         'Removing Duplicate Records
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For h As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             ' Row h is removed if any earlier row has the same column 19 value, so the first row
             ' for each value survives. Walking h from the bottom up means a removal never shifts
             ' rows that are still to be checked. For example, A, B, A, C, B leaves A, B, C.
             For i As Integer = h - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(h).Cells(19).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(i).Cells(19).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(h)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(h)
                     Exit For
                 End If
             Next

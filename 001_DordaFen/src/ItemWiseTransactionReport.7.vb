@@ -29,7 +29,7 @@ Partial Public Class ItemWiseTransactionReport
         ' just added. Columns 0 to 55 are copied by index, so both grids need at least 56 columns
         ' in the same order.
         For Loop1 = 0 To TransactionsTBLDataGridView.RowCount - 1
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
 
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(Loop1).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(Loop1).Cells(1).Value
@@ -93,10 +93,13 @@ Partial Public Class ItemWiseTransactionReport
         ' Remove duplicate employees (column 9), keeping the first row listed for each. The outer
         ' loop runs bottom-up, so RemoveAt only shifts rows that were already checked. For
         ' example, employees A, B, A, C become A, B, C, with the second A removed.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For Loop1 = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For Loop2 = Loop1 - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(Loop1).Cells(9).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(Loop2).Cells(9).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(Loop1)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(Loop1)
                     Exit For
                 End If
             Next

@@ -31,7 +31,7 @@ Partial Public Class ItemWiseTransactionReport
         ' Each source row is appended through the binding source. Its cells are then written
         ' through the grid's CurrentRow, which relies on AddNew making the new row current.
         For R = 0 To TransactionsTBLDataGridView.RowCount - 1
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(R).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(R).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(R).Cells(2).Value
@@ -93,12 +93,15 @@ Partial Public Class ItemWiseTransactionReport
         ' still to be visited. A row is dropped when any row above it has the same column 11
         ' value, so the topmost row for each item survives. For example, items A, B, A, C, B leave
         ' A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For row2 As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For row As Integer = row2 - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(row2).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(row).Cells(11).Value Then
                     ' Exit For stops comparing once row2 is gone, because its index now refers to
                     ' a different row.
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(row2)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(row2)
                     Exit For
                 End If
             Next

@@ -40,7 +40,7 @@ Partial Public Class ItemWiseTransactionReport
         Do While i <= TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new item current, which is why each cell is written through
             ' CurrentRow rather than by row index.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(i).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(i).Cells(2).Value
@@ -105,13 +105,16 @@ Partial Public Class ItemWiseTransactionReport
         Dim j As Integer
         ' Walking from the last row means a removal only shifts rows that were already visited.
         ' Rows at indexes below j, still to be checked, keep their positions.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         j = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1
         Do While j >= 0
             Dim c As Integer
             c = j - 1
             Do While c >= 0
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(25).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(c).Cells(25).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(j)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(j)
                     ' One match is enough to drop row j, so the inner scan stops there.
                     Exit Do
                 End If

@@ -40,7 +40,7 @@ Partial Public Class RebateAnalysisReport
         For Cnt = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new item current, which is why the cell writes below go through
             ' CurrentRow rather than a row index.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(Cnt).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(Cnt).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(Cnt).Cells(2).Value
@@ -102,12 +102,15 @@ Partial Public Class RebateAnalysisReport
         ' Walks from the bottom so that RemoveAt never shifts a row that is still to be checked.
         ' Row A is dropped when any row above it has the same column 14 value, so the first row of
         ' each item is kept. For example, items X, Y, X, X become X, Y.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For A As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             ' Exit For is needed because row A is gone once it is removed, and comparing it again
             ' would read a different row.
             For B As Integer = A - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(A).Cells(14).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(B).Cells(14).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(A)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(A)
                     Exit For
                 End If
             Next

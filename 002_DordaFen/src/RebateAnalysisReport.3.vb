@@ -37,7 +37,7 @@ Partial Public Class RebateAnalysisReport
         ' just added. Cells are copied by index 0 to 55, so both grids need at least 56 columns in
         ' the same order.
         For i = 0 To TransactionsTBLDataGridView.RowCount - 1
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(i).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(i).Cells(2).Value
@@ -102,10 +102,13 @@ Partial Public Class RebateAnalysisReport
         ' already been visited. A row is dropped when any earlier row has the same column 18
         ' value, so the first row of each category survives. For example, categories A, B, A, C, B
         ' keep rows 0, 1 and 3.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For i = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For j = i - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(i).Cells(18).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(18).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(i)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(i)
                     ' Row i no longer exists after removal, so the inner scan must stop here.
                     Exit For
                 End If

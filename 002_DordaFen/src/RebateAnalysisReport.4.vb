@@ -40,7 +40,7 @@ Partial Public Class RebateAnalysisReport
         ' least 56 columns in the same order. AddNew makes the added row current, which is why the
         ' values are written through CurrentRow.
         For i = 0 To TransactionsTBLDataGridView.RowCount - 1
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(i).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(i).Cells(2).Value
@@ -108,10 +108,13 @@ Partial Public Class RebateAnalysisReport
         ' up from the last row and drops a row as soon as any row above it has the same value.
         ' Walking upward means RemoveAt only shifts rows already visited. Example: values A, B, A,
         ' C, B keep rows 0, 1 and 3.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For a As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For aa As Integer = a - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(a).Cells(19).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(aa).Cells(19).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(a)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(a)
                     Exit For
                 End If
             Next

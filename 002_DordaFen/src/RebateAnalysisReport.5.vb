@@ -40,7 +40,7 @@ Partial Public Class RebateAnalysisReport
         For i = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new item current, so CurrentRow in the lines below refers to the
             ' row just added.
-            Call SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(i).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(i).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(i).Cells(2).Value
@@ -104,10 +104,13 @@ Partial Public Class RebateAnalysisReport
         ' is removed when any earlier row has the same column 9 value. Removing row i leaves rows
         ' 0 to i-1 at the same indexes, so the rest of the walk stays valid. For example, keys A,
         ' B, A, C, B lose rows 4 and 2 and leave A, B, C.
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For i = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For j = i - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(i).Cells(9).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(9).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(i)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(i)
                     ' Row i is gone, so no further comparison for it is needed.
                     Exit For
                 End If

@@ -45,7 +45,7 @@ Partial Public Class RebateAnalysisReport
             ' AddNew makes the new row current, so the copy below writes through CurrentRow. Cells
             ' are copied by index 0 to 55, so both grids need the same column order and at least
             ' 56 columns.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
 
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(coun).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(coun).Cells(1).Value
@@ -108,10 +108,13 @@ Partial Public Class RebateAnalysisReport
 
         Next
 
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For I = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             For j = I - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(I).Cells(21).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(21).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(I)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(I)
                     Exit For
                 End If
             Next

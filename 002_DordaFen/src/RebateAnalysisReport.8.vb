@@ -33,7 +33,7 @@ Partial Public Class RebateAnalysisReport
         For a = 0 To TransactionsTBLDataGridView.RowCount - 1
             ' AddNew makes the new item current, so CurrentRow in the lines below is the row just
             ' added.
-            SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+            SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(a).Cells(0).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(a).Cells(1).Value
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(a).Cells(2).Value
@@ -93,13 +93,16 @@ Partial Public Class RebateAnalysisReport
         Next
 
         ''IF PARTY IS SAME THEN REMOVING IT
+        ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
         For aaa = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
             ' Each row is compared only with the rows above it. Walking from the bottom means
             ' RemoveAt only shifts rows that have already been visited. For each party, only the
             ' row with the lowest index, which is the first one copied, is kept.
             For aa = aaa - 1 To 0 Step -1
                 If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(aaa).Cells(5).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(aa).Cells(5).Value Then
-                    SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(aaa)
+                    SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(aaa)
                     Exit For
                 End If
             Next

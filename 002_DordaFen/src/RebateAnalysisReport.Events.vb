@@ -36,7 +36,7 @@ Namespace Global.DordaFen
                 Next
             End If
             For a As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew()
+                SelectNewRow(SummariseItemWiseTransactions.TransactionsTBLDataGridView, SummariseItemWiseTransactions.TransactionsTBLBindingSource.AddNew())
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(0).Value = TransactionsTBLDataGridView.Rows(a).Cells(0).Value
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(1).Value = TransactionsTBLDataGridView.Rows(a).Cells(1).Value
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(2).Value = TransactionsTBLDataGridView.Rows(a).Cells(2).Value
@@ -94,10 +94,13 @@ Namespace Global.DordaFen
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(54).Value = TransactionsTBLDataGridView.Rows(a).Cells(54).Value
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(55).Value = TransactionsTBLDataGridView.Rows(a).Cells(55).Value
             Next
+            ' Mono's grid gains extra rows while rows are added, so they are re-read from the list.
+            SummariseItemWiseTransactions.TransactionsTBLBindingSource.EndEdit()
+            SummariseItemWiseTransactions.TransactionsTBLBindingSource.ResetBindings(False)
             For l As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.Count - 1 To 0 Step -1
                 For j As Integer = l - 1 To 0 Step -1
                     If SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(l).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows(j).Cells(11).Value Then
-                        SummariseItemWiseTransactions.TransactionsTBLDataGridView.Rows.RemoveAt(l)
+                        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveAt(l)
                         Exit For
                     End If
                 Next
