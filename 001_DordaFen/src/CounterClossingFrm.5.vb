@@ -326,6 +326,10 @@ comp:
         Next
         Dim rownumber As Integer = CounterTrSummaryDataGridView.RowCount + 1
         Dim rowcurrent As Integer = 1
+        ' Mono's grid scrolls to each row it moves to, and fails when its height shows no rows; the
+        ' panel around it, 0 high, still hides it.
+        CounterTrSummaryDataGridView.Dock = DockStyle.None
+        CounterTrSummaryDataGridView.Height = 200
         CounterTrSummaryBindingSource.MoveFirst()
         While rowcurrent < Val(rownumber)
             Dim billnumber As String = 0
