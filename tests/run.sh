@@ -13,12 +13,13 @@ cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* "$out/"
 classes=$(grep -ohE "^Public Class [A-Za-z0-9]+Tests\b" tests/DordaFen.Tests/*.vb | awk '{print $3}' | sort)
 log=$(mktemp)
 # One Mono process per test class, as the program runs once per user session: each class starts with
-# the program's forms new. A class whose process the Mono runtime itself aborts (no summary) runs again once.
+# the program's forms new. A class whose process the Mono runtime itself aborts (no summary), or that hangs
+# in its crash report for 10 minutes, runs again once.
 export classes log
 (cd "$out" && MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" bash -c '
   for c in $classes; do
     for try in 1 2; do
-      mono --debug xunit.console.exe DordaFen.Tests.dll -noshadow -noappdomain -parallel none -class "DordaFen.Tests.$c" > "$log.$c" 2>&1
+      timeout -k 10 600 mono --debug xunit.console.exe DordaFen.Tests.dll -noshadow -noappdomain -parallel none -class "DordaFen.Tests.$c" > "$log.$c" 2>&1
       cat "$log.$c"
       grep -qE "Total: [0-9]+, Errors" "$log.$c" && break
       echo "== $c: the Mono process ended without a summary; running the class again"
