@@ -15,8 +15,8 @@ Public Class ImportSearchTests
 
     ' C13: a Sales Order with two lines is saved; a new Sales voucher for the same customer opens
     ' "Import From Other Transactions", lists the customer's open orders, takes all lines of this
-    ' order and processes them: the lines arrive in the grid, are saved with the Sales voucher,
-    ' and the order is marked Imported.
+    ' order and processes them: the lines arrive in the grid, are saved with the Sales voucher at
+    ' its stock location, and the order is marked Imported.
     <Fact>
     Public Sub SalesOrderLinesAreImportedIntoSalesVoucher()
         Dim item1 = NewItem(40, 100)
@@ -71,6 +71,8 @@ Public Class ImportSearchTests
         Assert.Equal(2D, CDec(lines.Rows(0)("MQtyOUT")))
         Assert.Equal(item2, CStr(lines.Rows(1)("MItemName")))
         Assert.Equal(3D, CDec(lines.Rows(1)("MQtyOUT")))
+        ' The imported lines take the voucher's stock location, as lines added by hand do.
+        Assert.Equal({"<Default>", "<Default>"}, lines.Rows.Cast(Of DataRow)().Select(Function(r) r("MStkLocation").ToString()).ToArray())
         Assert.Equal(275D, CDec(SavedHeads("Sales", party).Rows(0)("MSNetTotal")))
         Assert.Equal("Imported", CStr(VTable("SELECT MSProcessStatus FROM TransactionSingleTBL WHERE MSParyt = @p0 AND MSVoucherName = 'Sales Order' AND MSBranch = @p1", party, Branch).Rows(0)(0)))
     End Sub
