@@ -543,7 +543,9 @@ Partial Public Class MainTransaction2
         ' Mono's combo drops its selection when its list is reloaded or filtered; show the binding
         ' source's current ledger again, as .NET does.
         Me.MOPCashAccCombo.SelectedIndex = LedgerHeadTblBindingSource.Position
-        If Alter.Checked = True Then
+        ' A recalled held bill was saved with the "<Default>" placeholder as its cash account, so it
+        ' keeps the ledger the panel offers, as a new bill does.
+        If Alter.Checked = True And HoldTempTxt.Text <> "Unhold" Then
             ' If there is no current row or its cell 25 cannot be read, the account is left as it
             ' is and the amount is still filled.
             On Error GoTo L0

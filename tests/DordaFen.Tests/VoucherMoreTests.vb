@@ -118,7 +118,7 @@ Public Class VoucherMoreTests
 
     ' C15: a bill is held from the payment panel (Hold, then the Hold button) and saved with mode
     ' Hold; on a new voucher UnHold lists it, recalling it loads its lines, and saving it in cash
-    ' turns the same voucher into a cash bill.
+    ' turns the same voucher into a cash bill paid into a cash ledger.
     <Fact>
     Public Sub HeldBillIsRecalledAndSaved()
         Dim item = NewItem(40, 100)
@@ -157,7 +157,13 @@ Public Class VoucherMoreTests
             Assert.False(unhold.Visible)
             Assert.Equal(number.ToString(), frm.VcNoTxt.Text)
             Assert.Equal(1, frm.TransactionsTBLDataGridView.RowCount)
-            SaveVoucher(frm)
+            ' The recalled bill opens on the Hold tab: the user clicks Cash, then saves.
+            frm.SaveButn.PerformClick()
+            Pump(1)
+            frm.MOPCashBtn.PerformClick()
+            Pump(0.5)
+            frm.CashSaveBtn.PerformClick()
+            Pump(2)
         Finally
             If unhold.Visible Then unhold.Close()
             frm.Close()
@@ -171,6 +177,9 @@ Public Class VoucherMoreTests
         Dim lines = SavedLines("Sales", party)
         Assert.Equal(1, lines.Rows.Count)
         Assert.Equal(2D, CDec(lines.Rows(0)("MQtyOUT")))
+        ' The cash is debited to the cash ledger the payment panel offers.
+        Dim cash = LedgerRows("Sales", number).First(Function(l) l.Key <> party AndAlso l.Value.Item1 = 200D).Key
+        Assert.Equal({"Cash"}, VTable("SELECT LedLedgerType FROM LedgerHeadTbl WHERE LedName = @p0", cash).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
     ' Clicks Save and saves the bill on credit from the payment panel.
