@@ -3,10 +3,13 @@
 Public Class PrintTests
 
     ' C17: a Sales voucher saved with print mode "Show Print Preview" opens the preview
-    ' (InvoiceFrm); with the Standard template chosen, its report holds the saved bill and line.
+    ' (InvoiceFrm); on a new install its report shows the saved bill and line with the Standard template.
     <Fact>
     Public Sub SalesVoucherWithPreviewModeShowsTheSavedBill()
         EnsureVoucherTitles()
+        ' The template settings file as shipped beside the program (other tests save their choice in it).
+        Dim dir = IO.Path.GetDirectoryName(GetType(Global.DordaFen.InvoiceFrm).Assembly.Location)
+        IO.File.Copy(IO.Path.Combine(dir, "..", "..", "..", "..", "..", "001_DordaFen", "src", "Settings", "SalesTemplate.dll"), IO.Path.Combine(dir, "SalesTemplate.dll"), True)
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Customer")
         StockIn(item, 10)
@@ -25,10 +28,7 @@ Public Class PrintTests
                 Pump(5, Function() preview.Visible AndAlso Not preview.previewtimer.Enabled)
                 Assert.True(preview.Visible, "the print preview did not open")
                 Assert.Equal(CStr(number), preview.VcNoTxt.Text)
-                ' The user picks the Standard template and clicks Show.
-                preview.ComboBox2.Text = "Standard"
-                preview.Button3.PerformClick()
-                Pump(0.5)
+                Assert.Equal("Standard", preview.ComboBox2.Text)
                 Dim bill = Assert.Single(ReportsData.Exported(preview.ReportViewer3.LocalReport, "TransactionSingle"))
                 Assert.Equal(party, bill("MSParyt"))
                 Assert.Equal(CDbl(number), CDbl(bill("MSInvNo")))
