@@ -284,6 +284,9 @@ Partial Public Class Session
                 Return
             Catch ex As PostgresException
                 If Tx IsNot Nothing Then Tx.Rollback("tds_sp")
+                ' a client's '' that PostgreSQL reads into a number (the parameter the error names) is 0, as SQL Server reads it
+                Dim n = CInt("0" & Text.RegularExpressions.Regex.Match(If(ex.Where, ""), "parameter \$(\d+)").Groups(1).Value)
+                If ex.SqlState = "22P02" AndAlso n > 0 AndAlso "".Equals(slots(n - 1).Value) Then slots(n - 1) = New VarSlot With {.Value = 0} : attempt -= 1 : Continue For
                 If attempt = 1 AndAlso firstError IsNot Nothing AndAlso firstError.SqlState <> "42P18" AndAlso firstError.SqlState <> "42P08" Then Throw firstError
                 If attempt = 1 OrElse Not {"42P18", "42P08", "42725", "42883", "42804", "22P02", "22007", "22008"}.Contains(ex.SqlState) Then Throw
                 firstError = ex
