@@ -57,7 +57,7 @@ CREATE OR REPLACE AGGREGATE public.sum(integer) (SFUNC = int4pl, STYPE = integer
 CREATE OR REPLACE AGGREGATE public.avg(integer) (SFUNC = int4_avg_accum, STYPE = bigint[], FINALFUNC = tsql_avg_int, INITCOND = '{0,0}', COMBINEFUNC = int4_avg_combine, PARALLEL = SAFE);
 CREATE OR REPLACE FUNCTION tsql_like(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS $$ SELECT $1::text ILIKE $2 $$;
 CREATE OR REPLACE FUNCTION tsql_notlike(numeric, text) RETURNS boolean LANGUAGE sql IMMUTABLE AS $$ SELECT $1::text NOT ILIKE $2 $$;
-CREATE OR REPLACE VIEW databases AS SELECT datname::text AS name, oid::int AS database_id FROM pg_database WHERE NOT datistemplate;
+CREATE OR REPLACE VIEW databases AS SELECT coalesce(shobj_description(oid, 'pg_database'), datname)::text AS name, oid::int AS database_id FROM pg_database WHERE NOT datistemplate;
 DO $$ BEGIN
   CREATE OPERATOR ~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = tsql_like);
   CREATE OPERATOR !~~ (LEFTARG = numeric, RIGHTARG = text, FUNCTION = tsql_notlike);
@@ -70,10 +70,12 @@ EXCEPTION WHEN duplicate_function THEN NULL; END $$;
 
     Sub CreateDatabase(name As String, schemaPath As String, replace As Boolean)
         Dim pgName = name.ToLowerInvariant()
+        Dim named = "COMMENT ON DATABASE """ & pgName & """ IS '" & name.Replace("'", "''") & "';" ' sys.databases shows the name as given
         Using admin = Pg.Open("postgres")
+            Call New NpgsqlCommand(HelperSql & "COMMENT ON DATABASE postgres IS 'master';", admin).ExecuteNonQuery() ' "master" lists the databases too
             Dim exists = New NpgsqlCommand("SELECT 1 FROM pg_database WHERE datname = '" & pgName.Replace("'", "''") & "'", admin).ExecuteScalar() IsNot Nothing
             If exists AndAlso Not replace Then
-                Using c = Pg.Open(pgName) : Call New NpgsqlCommand(HelperSql, c).ExecuteNonQuery() : End Using ' helpers of a newer stand-in
+                Using c = Pg.Open(pgName) : Call New NpgsqlCommand(HelperSql & named, c).ExecuteNonQuery() : End Using ' helpers of a newer stand-in
                 Console.WriteLine("database " & name & " exists") : Return
             End If
             If exists Then Call New NpgsqlCommand("DROP DATABASE """ & pgName & """ WITH (FORCE)", admin).ExecuteNonQuery()
@@ -87,7 +89,7 @@ EXCEPTION WHEN duplicate_function THEN NULL; END $$;
         Dim tr As New Translator(script.ScriptTokenStream)
         Dim names As New Dictionary(Of String, String)
         Using c = Pg.Open(pgName)
-            Call New NpgsqlCommand(HelperSql, c).ExecuteNonQuery()
+            Call New NpgsqlCommand(HelperSql & named, c).ExecuteNonQuery()
             Dim count = 0
             For Each b In script.Batches
                 For Each st In b.Statements
