@@ -24,7 +24,7 @@ Partial Public Class MainTransaction2
   End Sub
 
   ''' <summary>
-  ''' All reference tables are loaded here, and nine SqlConnections are opened and left open.
+  ''' All reference tables are loaded here, and nine SqlConnections are opened (closed again in Closed).
   ''' CategoryColor runs only after the category grid has been filled, filtered and sorted.
   ''' </summary>
   Private Sub MainTransaction2_Load(sender As Object, e As EventArgs) Handles MyBase.Load

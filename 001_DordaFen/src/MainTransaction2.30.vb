@@ -131,7 +131,8 @@ Partial Public Class MainTransaction2
     ''' whether LineCombo is "Two Lines" or "One Line".
     ''' </summary>
     Private Sub MainTransaction2_Closed(sender As Object, e As EventArgs) Handles Me.Closed
-
+        ' The connections Load opened go back to the pool, or each opening of the form keeps nine.
+        For Each c In {con5, con7, avgcon, conbv, con18, con19, con20, con21, conassignraw} : c.Close() : Next
 
         TempVcno.Text = ""
 
