@@ -1549,6 +1549,9 @@ Partial Class BarcodeConversion
         '
         Me.ItemRetailPlusTaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemHeadTblBindingSource, "ItemRetailPlusTax", True))
         Me.ItemRetailPlusTaxTextBox.Enabled = False
+        ' Mono validates every bound box on closing, disabled ones too, and can't parse this box's
+        ' empty text back into the item's NULL amount, which kept the form open (.NET skips it).
+        Me.ItemRetailPlusTaxTextBox.CausesValidation = False
         Me.ItemRetailPlusTaxTextBox.Location = New System.Drawing.Point(1222, 556)
         Me.ItemRetailPlusTaxTextBox.Name = "ItemRetailPlusTaxTextBox"
         Me.ItemRetailPlusTaxTextBox.Size = New System.Drawing.Size(100, 20)

@@ -19,7 +19,7 @@ Partial Public Class BarcodeConversion
         ContextMenuStrip1.Show(MousePosition.X, MousePosition.Y)
     End Sub
 
-    Private Sub ReDesignTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ReDesignTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReDesignTemplateToolStripMenuItem.Click
         If ComboBox2.Text = "" Then
             MsgForm.MsgLabel.Text = "Please Select A Template"
             MsgForm.Show()
@@ -63,7 +63,7 @@ Partial Public Class BarcodeConversion
 10:     Exit Sub
     End Sub
 
-    Private Sub CopyTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CopyTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyTemplateToolStripMenuItem.Click
         TemplateCopyFrm.TittleHead.Text = "Copy CBarcode Templates"
         TemplateCopyFrm.PrecentName.Text = ComboBox2.Text
         TemplateCopyFrm.Show()
@@ -72,7 +72,7 @@ Partial Public Class BarcodeConversion
 
     End Sub
 
-    Private Sub DeleteTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DeleteTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteTemplateToolStripMenuItem.Click
 
         If ComboBox2.Text = "" Then
             MsgForm.MsgLabel.Text = "Please Select A Template"
@@ -99,7 +99,7 @@ Partial Public Class BarcodeConversion
 
     End Sub
 
-    Private Sub RefreshTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RefreshTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RefreshTemplateToolStripMenuItem.Click
         If ComboBox2.Text = "" Then
             MsgForm.MsgLabel.Text = "Please Select A Template"
             MsgForm.Show()
@@ -121,7 +121,7 @@ Partial Public Class BarcodeConversion
 
     End Sub
 
-    Private Sub ImportTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ImportTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImportTemplateToolStripMenuItem.Click
         ' The import form is hosted inside the main MDI frame.
         TemplateImportFrm.MdiParent = MdiMainFrm
         TemplateImportFrm.Show()
@@ -135,7 +135,7 @@ Partial Public Class BarcodeConversion
     ''' lock both boxes. Custom unlocks them but keeps the last values. Any other text leaves the
     ''' boxes unchanged.
     ''' </summary>
-    Private Sub PageSizeTemplateComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub PageSizeTemplateComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PageSizeTemplateComboBox.SelectedIndexChanged
         If PageSizeTemplateComboBox.Text = "A4" Then
             PrintWidthTextBox.Text = "8.27"
             PrintHeightTextBox.Text = "11.69"
@@ -171,7 +171,7 @@ Partial Public Class BarcodeConversion
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Close()
 
     End Sub
@@ -179,14 +179,14 @@ Partial Public Class BarcodeConversion
     ''' <summary>
     ''' Runs on every activation, so the rectangle follows the current form size.
     ''' </summary>
-    Private Sub BarcodeFrm4_Activated(sender As Object, e As EventArgs)
+    Private Sub BarcodeFrm4_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
         RectangleShape2.Left = 0
         RectangleShape2.Top = 0
     End Sub
 
-    Private Sub PrintTools_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PrintTools_CheckedChanged(sender As Object, e As EventArgs) Handles PrintTools.CheckedChanged
         If PrintTools.Checked = True Then
             ReportViewer3.ShowToolBar = True
         Else
@@ -199,12 +199,12 @@ Partial Public Class BarcodeConversion
     ''' Fires once. The timer is disabled only after Button3_Click returns, so an exception there
     ''' leaves it running.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Button3_Click(sender, e)
         Timer1.Enabled = False
     End Sub
 
-    Private Sub DownloadTemplatesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DownloadTemplatesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DownloadTemplatesToolStripMenuItem.Click
         Process.Start("https://posvendor.example/barcode-templates/")
     End Sub
 End Class

@@ -59,7 +59,7 @@ R02:
     ''' <summary>
     ''' Ctrl+Alt+D reveals the three buttons that delete tax-category rows.
     ''' </summary>
-    Private Sub TaxFrm_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TaxFrm_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.Alt = True AndAlso e.Control = True AndAlso e.KeyCode = Keys.D Then
             Button35.Visible = True
             Button37.Visible = True

@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class TaxFrm
     Inherits System.Windows.Forms.Form
 
-    Private Sub TaxFrm_Load(sender As Object, e As EventArgs)
+    Private Sub TaxFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This changes the Windows short date format for the whole user account, not just this
         ' process, so other programs run by the same user also show dates as dd/MM/yyyy.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")

@@ -26,7 +26,7 @@ Partial Public Class VoucherOptionsFrm
         Me.Refresh()
     End Sub
 
-    Private Sub VoucherSettingsFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VoucherSettingsFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This writes the current user's Windows short-date format as day/month/year on every
         ' load. The change is machine-wide for that user and stays after this form closes.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -75,6 +75,7 @@ Partial Public Class VoucherOptionsFrm
         ' not only this page's fields. "Saved" is reached only if UpdateAll returns without
         ' throwing.
         Me.Validate()
+        WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
         Me.VoucherSettingTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MsgBox("Saved")
@@ -144,7 +145,7 @@ Partial Public Class VoucherOptionsFrm
 
     End Sub
 
-    Private Sub VoucherSettingsFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VoucherSettingsFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' The rectangle is resized to cover the whole form from its top-left corner each time this
         ' runs, so it follows any size change.
         RectangleShape2.Width = Me.Width
@@ -233,6 +234,7 @@ Partial Public Class VoucherOptionsFrm
         ' Same three-step save as SaveBtn, and it saves the whole DataSet regardless of which page
         ' is showing.
         Me.Validate()
+        WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
         Me.VoucherSettingTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MsgBox("Saved")
@@ -240,6 +242,7 @@ Partial Public Class VoucherOptionsFrm
 
     Private Sub PrintSaveBtn_Click(sender As Object, e As EventArgs) Handles PrintSaveBtn.Click
         Me.Validate()
+        WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
         Me.VoucherSettingTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MsgBox("Saved")
@@ -346,6 +349,7 @@ Partial Public Class VoucherOptionsFrm
 
     Private Sub VcDefSaveBtn_Click(sender As Object, e As EventArgs) Handles VcDefSaveBtn.Click
         Me.Validate()
+        WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
         Me.VoucherSettingTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MsgBox("Saved")
@@ -357,6 +361,7 @@ Partial Public Class VoucherOptionsFrm
 
     Private Sub Button80_Click(sender As Object, e As EventArgs) Handles Button80.Click
         Me.Validate()
+        WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
         Me.VoucherSettingTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MsgBox("Saved")

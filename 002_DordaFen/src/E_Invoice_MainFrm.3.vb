@@ -175,7 +175,7 @@ Partial Public Class E_Invoice_MainFrm
         LoadInvoicesButton.PerformClick()
     End Sub
 
-    Private Sub E_Invoice_MainFrm_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub E_Invoice_MainFrm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Invalidates any pending detail load so it does not touch the closed form.
         detailRequest += 1
         reviewConnectionString = Nothing

@@ -9,7 +9,7 @@ Partial Public Class E_Invoice_MainFrm
     ''' Defaults are set while changingView is True so the combo and picker events do not filter or
     ''' change the status text. formReady is only set after that.
     ''' </summary>
-    Private Sub E_Invoice_MainFrm_Load(sender As Object, e As EventArgs)
+    Private Sub E_Invoice_MainFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Me.DesignMode OrElse LicenseManager.UsageMode = LicenseUsageMode.Designtime Then Return
         changingView = True
         ' The default range runs from the first day of the current month to today.

@@ -316,7 +316,7 @@ Partial Public Class NewBranch
         BranchIDTXT.Text = BranchIDTXT.Text.Replace(" ", "") ' to reduce lenght to 10, if click outside with spaces
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         UpdateCountryListFrm.MdiParent = MdiMainFrm
         UpdateCountryListFrm.Show()
         Me.Close()

@@ -85,11 +85,15 @@ Partial Public Class WIP_Dashboard
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
     End Sub
 
-    Private Sub WIP_Dashboard_Load(sender As Object, e As EventArgs)
+    Private Sub WIP_Dashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         WIPCategoryHeadTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.WIPCategoryHeadTableAdapter.Fill(Me.DordaFenDBDataSet.WIPCategoryHead)
         WIPStagesTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.WIPStagesTableAdapter.Fill(Me.DordaFenDBDataSet.WIPStages)
+        ' Bound here, once the form has its binding context: on Mono a combo bound in
+        ' InitializeComponent before it has one never lists the categories.
+        ComboBox1.DisplayMember = "WIPCategory"
+        ComboBox1.DataSource = WIPCategoryHeadBindingSource
         WIPStagesDataGridView.AllowDrop = True
         WIPStagesDataGridView.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         WIPStagesDataGridView.MultiSelect = False
@@ -202,7 +206,7 @@ Partial Public Class WIP_Dashboard
         End If
     End Sub
 
-    Private Sub WIP_Dashboard_Activated(sender As Object, e As EventArgs)
+    Private Sub WIP_Dashboard_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' The rectangle is stretched to the full form size each time the form is activated, so it
         ' follows any resize.
         RectangleShape2.Width = Width

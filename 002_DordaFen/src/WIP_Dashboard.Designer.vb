@@ -795,8 +795,6 @@ Partial Class WIP_Dashboard
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataSource = Me.WIPCategoryHeadBindingSource
-        Me.ComboBox1.DisplayMember = "WIPCategory"
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox1.FormattingEnabled = True
