@@ -45,6 +45,7 @@ Public Class ReLoginFrm
             MsgBox("User permission denied to loging this computer")
         Else
             MdiMainFrm.UserLBL.Text = TextBox1.Text
+            MdiMainFrm.UsergroupLBL.Text = TextBox1.Text
             MdiMainFrm.PassLBL.Text = TextBox2.Text
             MdiMainFrm.UserRollLbl.Text = usertbl.Rows(0)("UserRoll").ToString
             MdiMainFrm.LoginAcivitySaveTimer.Enabled = True
