@@ -167,6 +167,7 @@ Partial Class ApplicationSettingsFrm
         Me.PathBTN = New System.Windows.Forms.Button()
         Me.RestartBtn = New System.Windows.Forms.Button()
         Me.SaveScale = New System.Windows.Forms.Button()
+        Me.FTP_Btn = New System.Windows.Forms.Button()
         CType(Me.DordaFenDBDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CompanyTBLBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CountryListTBLBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -388,6 +389,9 @@ Partial Class ApplicationSettingsFrm
         Me.Button20.Location = New System.Drawing.Point(8, 68)
         Me.Button20.Name = "Button20"
         Me.TabPage3.Controls.Add(Me.Button20)
+        Me.FTP_Btn.Location = New System.Drawing.Point(258, 68)
+        Me.FTP_Btn.Name = "FTP_Btn"
+        Me.TabPage3.Controls.Add(Me.FTP_Btn)
         Me.ASCheck.Location = New System.Drawing.Point(8, 8)
         Me.ASCheck.Name = "ASCheck"
         Me.TabPage4.Controls.Add(Me.ASCheck)
@@ -514,6 +518,7 @@ Partial Class ApplicationSettingsFrm
         Me.ViewReport.Text = "Save"
         Me.PathBTN.Text = "..."
         Me.Button53.Text = "Save"
+        Me.FTP_Btn.Text = "FTP"
         Me.GroupBox1.Visible = False
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)

@@ -47,6 +47,7 @@ Partial Class MenueFrm
         Me.nhrabtn = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.ordermgmtbtn = New System.Windows.Forms.Button()
+        Me.WipBtn = New System.Windows.Forms.Button()
         Me.inquirybtn = New System.Windows.Forms.Button()
         Me.ReminderBtn2 = New System.Windows.Forms.Button()
         Me.NotesBtn2 = New System.Windows.Forms.Button()
@@ -746,6 +747,7 @@ Partial Class MenueFrm
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.ordermgmtbtn)
+        Me.Panel1.Controls.Add(Me.WipBtn)
         Me.Panel1.Controls.Add(Me.inquirybtn)
         Me.Panel1.Controls.Add(Me.ReminderBtn2)
         Me.Panel1.Controls.Add(Me.NotesBtn2)
@@ -780,6 +782,20 @@ Partial Class MenueFrm
         Me.ordermgmtbtn.Text = "Order Management"
         Me.ordermgmtbtn.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.ordermgmtbtn.UseVisualStyleBackColor = False
+        '
+        'WipBtn
+        '
+        Me.WipBtn.BackColor = System.Drawing.Color.DarkGreen
+        Me.WipBtn.FlatAppearance.BorderSize = 0
+        Me.WipBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.WipBtn.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.WipBtn.ForeColor = System.Drawing.Color.White
+        Me.WipBtn.Location = New System.Drawing.Point(403, 133)
+        Me.WipBtn.Name = "WipBtn"
+        Me.WipBtn.Size = New System.Drawing.Size(128, 58)
+        Me.WipBtn.Text = "WIP Jobs"
+        Me.WipBtn.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.WipBtn.UseVisualStyleBackColor = False
         '
         'inquirybtn
         '

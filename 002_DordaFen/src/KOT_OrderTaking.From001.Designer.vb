@@ -2,7 +2,8 @@
 ' KOT_OrderTaking.4.Designer.vb and KOT_OrderTaking.vb declare them), placed in this copy's layout:
 ' the order view and billing strip under the order items on GetStartTab, the order total under the
 ' items being ordered, one button panel on each of the Delivery, Takeaway, Drive-through and
-' Platforms tabs, and the two permission texts with the other data fields on DataTab.
+' Platforms tabs, the two permission texts with the other data fields on DataTab, and the button
+' that opens the tables and counters (KOT_OrderSectionFrm) under Save on KotSettingsTab.
 Namespace Global.DordaFen
 Partial Public Class KOT_OrderTaking
     Inherits System.Windows.Forms.Form
@@ -30,6 +31,7 @@ Partial Public Class KOT_OrderTaking
         Me.PlatformsFlowLayoutPanel = New System.Windows.Forms.FlowLayoutPanel()
         Me.CancelOrderPerText = New System.Windows.Forms.TextBox()
         Me.TableShifPerTxt = New System.Windows.Forms.TextBox()
+        Me.SectionBtn = New System.Windows.Forms.Button()
         Me.GetStartTab.SuspendLayout()
         Me.Panel10.SuspendLayout()
         Me.Panel11.SuspendLayout()
@@ -236,6 +238,20 @@ Partial Public Class KOT_OrderTaking
         Me.TableShifPerTxt.Name = "TableShifPerTxt"
         Me.TableShifPerTxt.Size = New System.Drawing.Size(100, 20)
         Me.TableShifPerTxt.TabIndex = 22491
+        '
+        'SectionBtn
+        '
+        Me.KotSettingsTab.Controls.Add(Me.SectionBtn)
+        Me.SectionBtn.BackColor = System.Drawing.Color.Teal
+        Me.SectionBtn.FlatAppearance.BorderSize = 0
+        Me.SectionBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.SectionBtn.Font = New System.Drawing.Font("Arial", 12.0!)
+        Me.SectionBtn.ForeColor = System.Drawing.Color.White
+        Me.SectionBtn.Location = New System.Drawing.Point(145, 436)
+        Me.SectionBtn.Name = "SectionBtn"
+        Me.SectionBtn.Size = New System.Drawing.Size(260, 29)
+        Me.SectionBtn.Text = "Tables And Counters"
+        Me.SectionBtn.UseVisualStyleBackColor = False
         Me.Panel10.ResumeLayout(False)
         Me.Panel11.ResumeLayout(False)
         Me.Panel12.ResumeLayout(False)
@@ -263,5 +279,6 @@ Partial Public Class KOT_OrderTaking
     Friend WithEvents PlatformsFlowLayoutPanel As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents CancelOrderPerText As System.Windows.Forms.TextBox
     Friend WithEvents TableShifPerTxt As System.Windows.Forms.TextBox
+    Friend WithEvents SectionBtn As System.Windows.Forms.Button
 End Class
 End Namespace

@@ -1,7 +1,8 @@
 ' Members of the KOT screen that only 001's copy of this class has, copied verbatim from it
 ' (001_DordaFen/src/KOT_OrderTaking.vb, .2.vb, .4.vb, .6.vb): the helpers that the KOT billing piece
 ' (001_DordaFen/src/KOT_OrderTaking.5.001.vb) calls, the line and order totals that AddOns and
-' QtyPOSFrm recalculate through CalculateTotals, and the view switch of the two radio buttons.
+' QtyPOSFrm recalculate through CalculateTotals, the view switch of the two radio buttons, and the
+' settings button that opens the tables and counters (.4.vb's SectionBtn).
 ' Their controls are created in KOT_OrderTaking.From001.Designer.vb.
 Namespace Global.DordaFen
 Partial Public Class KOT_OrderTaking
@@ -188,6 +189,11 @@ Partial Public Class KOT_OrderTaking
 
         End If
 
+    End Sub
+
+    Private Sub SectionBtn_Click(sender As Object, e As EventArgs) Handles SectionBtn.Click
+        KOT_OrderSectionFrm.Show()
+        KOT_OrderSectionFrm.TopMost = True
     End Sub
 
     Private Sub VisibleRadio()
