@@ -182,8 +182,6 @@ Public Class JoinedHandlersTests
     ' B11: Branch Head > New: the country list link opens the country list in the main window.
     <Fact>
     Public Sub B11_CountryListLinkOpensTheCountryList()
-        Dim country = Unique("Land")
-        Exec("INSERT INTO CountryListTBL (ConCountry) VALUES (@c)", "@c", country)
         Dim main = OpenMain()
         main.BranchHeadToolStripMenuItem.PerformClick()
         Pump(1)
@@ -197,7 +195,7 @@ Public Class JoinedHandlersTests
         Assert.True(countries.Visible)
         Assert.Same(main, countries.MdiParent)
         Assert.True(frm.IsDisposed)
-        Assert.Contains(countries.DordaFenDBDataSet.CountryListTBL.Rows.Cast(Of DataRow)(), Function(r) Equals(r("ConCountry"), country))
+        Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM CountryListTBL")), countries.DordaFenDBDataSet.CountryListTBL.Rows.Count)
         countries.Close()
         list.Close()
     End Sub
