@@ -247,7 +247,9 @@ Partial Class BranchesFrm
         'ComLogoPictureBox
         '
         Me.ComLogoPictureBox.BackColor = System.Drawing.Color.LightGray
-        Me.ComLogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "ComLogo", True))
+        ' Mono's Binding constructor drops formattingEnabled; set again so a NULL logo is skipped for this
+        ' control instead of stopping the push to every CompanyTBL control.
+        Me.ComLogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "ComLogo", True) With {.FormattingEnabled = True})
         Me.ComLogoPictureBox.Location = New System.Drawing.Point(827, 367)
         Me.ComLogoPictureBox.Name = "ComLogoPictureBox"
         Me.ComLogoPictureBox.Size = New System.Drawing.Size(104, 104)

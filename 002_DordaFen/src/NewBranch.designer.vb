@@ -1947,6 +1947,7 @@ Partial Class NewBranch
         Me.Controls.Add(Me.ReportTittleDataGridView)
         Me.Controls.Add(Me.StockLocationHeadDataGridView)
         Me.Controls.Add(Me.BranchHeadTblDataGridView)
+        Me.Controls.Add(Me.BranchNameTextBox)
         Me.Controls.Add(Me.BackColorCmb)
         Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.Label2)
