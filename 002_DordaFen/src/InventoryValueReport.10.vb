@@ -38,7 +38,8 @@ Partial Public Class InventoryValueReport
             TransactionsTBLBindingSource.Filter =
                 "NOT (Trim(IsNull([MVoucherType], '')) IN ('Delivery Note', 'Receipt Note'))"
             ' MID breaks ties between movements on the same date, so the row order is stable.
-            TransactionsTBLBindingSource.Sort = "[MDate] ASC, [MID] ASC"
+            ' Plain column names: Mono's BindingSource finds no column written in brackets.
+            TransactionsTBLBindingSource.Sort = "MDate ASC, MID ASC"
 
             ' The focused grid exposes the operational uncleared pool. Non-imported notes
             ' may remain, while imported notes are already settled and therefore hidden.
@@ -50,7 +51,7 @@ Partial Public Class InventoryValueReport
             ' sort.
             UnclearedTrackingBindingSource.DataSource = New DataView(table)
             UnclearedTrackingBindingSource.Filter = TrackingUnclearedFilter
-            UnclearedTrackingBindingSource.Sort = "[MDate] ASC, [MID] ASC"
+            UnclearedTrackingBindingSource.Sort = "MDate ASC, MID ASC"
 
             TrackingScopeLabel.Text =
                 "Item: " & itemCode & "   |   " &

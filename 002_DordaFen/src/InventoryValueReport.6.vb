@@ -100,8 +100,9 @@ Partial Public Class InventoryValueReport
         ' grid.
         TransactionsTBLBindingSource.Filter = "NOT (Trim(IsNull([MVoucherType], '')) IN ('Delivery Note', 'Receipt Note'))"
         UnclearedTrackingBindingSource.Filter = TrackingUnclearedFilter
-        TransactionsTBLBindingSource.Sort = "[MDate] ASC, [MID] ASC"
-        UnclearedTrackingBindingSource.Sort = "[MDate] ASC, [MID] ASC"
+        ' Plain column names: Mono's BindingSource finds no column written in brackets.
+        TransactionsTBLBindingSource.Sort = "MDate ASC, MID ASC"
+        UnclearedTrackingBindingSource.Sort = "MDate ASC, MID ASC"
         inventoryTrackingInitialized = True
         RefreshInventoryTrackingValues()
     End Sub

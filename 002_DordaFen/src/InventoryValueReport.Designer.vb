@@ -1419,7 +1419,9 @@ Partial Class InventoryValueReport
         'ComLogoPictureBox
         '
         Me.ComLogoPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ComLogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "ComLogo", True))
+        ' Mono's Binding constructor drops formattingEnabled; set again so a NULL logo is skipped for this
+        ' control instead of stopping the push to every CompanyTBL control.
+        Me.ComLogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.CompanyTBLBindingSource, "ComLogo", True) With {.FormattingEnabled = True})
         Me.ComLogoPictureBox.Location = New System.Drawing.Point(20, 21)
         Me.ComLogoPictureBox.Name = "ComLogoPictureBox"
         Me.ComLogoPictureBox.Size = New System.Drawing.Size(118, 108)
