@@ -257,6 +257,9 @@ Public Class ExpiryDashboard
                 row.Cells(6).Value = stockIn - stockOut ' column index 6: BatchAvailableQty
             End If
         Next
+        ' Mono's grid keeps its current row in edit after the write, and the filtered views below
+        ' leave a row in edit out; it is committed here.
+        BatchHeadBindingSource.EndEdit()
         ' Opening on the expired view makes the first result shown after a recalculation the stock
         ' that is already past expiry.
         ExpiredBtn_Click(Nothing, Nothing)

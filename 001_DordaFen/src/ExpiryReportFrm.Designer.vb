@@ -498,7 +498,9 @@ Partial Class ExpiryReportFrm
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "GroupBox1"
         'BatchPackingDateDateTimePicker
-        Me.BatchPackingDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BatchHeadBindingSource, "BatchPackingDate", True))
+        ' Mono's Binding constructor drops formattingEnabled; set again so a NULL date is skipped for this
+        ' control instead of stopping the push to every BatchHead control.
+        Me.BatchPackingDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BatchHeadBindingSource, "BatchPackingDate", True) With {.FormattingEnabled = True})
         Me.BatchPackingDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.BatchPackingDateDateTimePicker.Location = New System.Drawing.Point(153, 210)
         Me.BatchPackingDateDateTimePicker.Name = "BatchPackingDateDateTimePicker"
@@ -535,7 +537,9 @@ Partial Class ExpiryReportFrm
         Me.BatchItemNameTextBox.Size = New System.Drawing.Size(200, 20)
         Me.BatchItemNameTextBox.TabIndex = 7
         'BatchExpiryDateTimePicker
-        Me.BatchExpiryDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BatchHeadBindingSource, "BatchExpiry", True))
+        ' Mono's Binding constructor drops formattingEnabled; set again so a NULL date is skipped for this
+        ' control instead of stopping the push to every BatchHead control.
+        Me.BatchExpiryDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BatchHeadBindingSource, "BatchExpiry", True) With {.FormattingEnabled = True})
         Me.BatchExpiryDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.BatchExpiryDateTimePicker.Location = New System.Drawing.Point(153, 79)
         Me.BatchExpiryDateTimePicker.Name = "BatchExpiryDateTimePicker"
