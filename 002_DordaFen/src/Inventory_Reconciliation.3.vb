@@ -119,6 +119,10 @@ Partial Public Class Inventory_Reconciliation
 
         InValue.DataPropertyName = "ReconciliationValueIn"
         OutValue.DataPropertyName = "ReconciliationValueOut"
+        ' Mono's grid maps its columns to the list's fields only when it is bound, so it is bound
+        ' again for the two columns to show the computed values.
+        Me.TransactionsTBLDataGridView.DataSource = Nothing
+        Me.TransactionsTBLDataGridView.DataSource = Me.TransactionsTBLBindingSource
     End Sub
 
     Private Sub ConfigureTotals()
