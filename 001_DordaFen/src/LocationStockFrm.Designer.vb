@@ -345,6 +345,7 @@ Partial Class LocationStockFrm
         Me.TransactionsTBLDataGridView.AutoGenerateColumns = False
         Me.TransactionsTBLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TransactionsTBLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.MUnit})
+        Me.TransactionsTBLDataGridView.AllowUserToAddRows = False
         Me.TransactionsTBLDataGridView.DataSource = Me.TransactionsTBLBindingSource
         Me.TransactionsTBLDataGridView.Location = New System.Drawing.Point(17, 46)
         Me.TransactionsTBLDataGridView.Name = "TransactionsTBLDataGridView"
