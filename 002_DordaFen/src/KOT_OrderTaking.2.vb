@@ -547,6 +547,9 @@ L11: On Error GoTo -1
         KOT_ItemsDataGridView.CurrentRow.Cells(23).Value = "Customer address make later"
         KOT_ItemsDataGridView.CurrentRow.Cells(24).Value = "note make later"
         CalculateTotals()
+        ' Mono's grid adds a committed new row a second time; rebuilt, it matches the list.
+        KOT_ItemsBindingSource.EndEdit()
+        KOT_ItemsBindingSource.ResetBindings(False)
 
     End Sub
     Private Sub GenOrderNo()

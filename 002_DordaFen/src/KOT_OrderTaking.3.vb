@@ -191,7 +191,8 @@ Partial Public Class KOT_OrderTaking
             ' every insert succeeded. A failure jumps to the Catch and leaves the grid filled.
             For i As Integer = KOT_ItemsDataGridView.Rows.Count - 1 To 0 Step -1
                 If Not KOT_ItemsDataGridView.Rows(i).IsNewRow Then
-                    KOT_ItemsDataGridView.Rows.RemoveAt(i)
+                    ' Through the binding source: Mono's grid takes a bound row out of its view only.
+                    KOT_ItemsBindingSource.RemoveAt(i)
                 End If
             Next
 
