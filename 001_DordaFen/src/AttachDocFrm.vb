@@ -112,8 +112,9 @@ L0:     TopMost = True
                 If NewImportImg.Text <> "" Then
                     ' AllDialogs shows the Windows copy progress and any overwrite prompt.
                     ' DoNothing makes a user cancel return quietly instead of throwing. Any other
-                    ' failure jumps to L0 with no message.
-                    My.Computer.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    ' failure jumps to L0 with no message. FileIO.FileSystem copies (and makes the
+                    ' folders) under Mono too, where My.Computer.FileSystem takes the file for a folder.
+                    FileIO.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                     ' The list is rebuilt from disk after the copy, so it shows the file as it was
                     ' actually written, including a renamed or overwritten one.
                     ListBox1.Items.Clear()
@@ -147,7 +148,7 @@ L0:     TopMost = True
                 Fullname = FileName.Text
                 NewPath = Dir & Fullname
                 If NewImportImg.Text <> "" Then
-                    My.Computer.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                     ListBox1.Items.Clear()
                     For Each storefile As String In IO.Directory.GetFiles(MdiMainFrm.PathTxt.Text + "\" + MdiMainFrm.branchlbl.Text + "\Projects\" & DocNoTxt.Text)
                         ListBox1.Items.Add(IO.Path.GetFileName(storefile))
@@ -179,7 +180,7 @@ L0:     TopMost = True
                 Fullname = FileName.Text
                 NewPath = Dir & Fullname
                 If NewImportImg.Text <> "" Then
-                    My.Computer.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                     ListBox1.Items.Clear()
                     For Each storefile As String In IO.Directory.GetFiles(MdiMainFrm.PathTxt.Text + "\" + MdiMainFrm.branchlbl.Text + "\Ledgers\" & DocNoTxt.Text)
                         ListBox1.Items.Add(IO.Path.GetFileName(storefile))
@@ -210,7 +211,7 @@ L0:     TopMost = True
                 Fullname = FileName.Text
                 NewPath = Dir & Fullname
                 If NewImportImg.Text <> "" Then
-                    My.Computer.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(NewImportImg.Text, NewPath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                     ListBox1.Items.Clear()
                     For Each storefile As String In IO.Directory.GetFiles(MdiMainFrm.PathTxt.Text + "\" + MdiMainFrm.branchlbl.Text + "\Items\" & DocNoTxt.Text)
                         ListBox1.Items.Add(IO.Path.GetFileName(storefile))

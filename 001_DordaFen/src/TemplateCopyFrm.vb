@@ -84,8 +84,9 @@ Public Class TemplateCopyFrm
                 Dim targetPath As String = path & "\Templates\Invoices\" & newnametxt.Text & ".rdlc"
                 ' AllDialogs hands the copy to the Windows shell, which shows progress and errors
                 ' and asks before replacing an existing target. With UICancelOption.DoNothing,
-                ' cancelling that dialog returns without an exception.
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                ' cancelling that dialog returns without an exception. FileIO.FileSystem copies here
+                ' under Mono too, where My.Computer.FileSystem takes this overload's file for a folder.
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 ' Closing does not leave this handler, so the later If blocks are still tested.
                 ' Every heading must therefore stay distinct, so that only one copy runs per
@@ -97,7 +98,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Vouchers\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Vouchers\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -107,7 +108,7 @@ Public Class TemplateCopyFrm
                 ' folders chosen by different headings.
                 Dim sourcePath As String = path & "\Templates\Reports\StatementOfAccountsStd\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\StatementOfAccountsStd\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -115,7 +116,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\StockReport\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\StockReport\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -124,7 +125,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\MainBill\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\MainBill\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -132,7 +133,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\MainItem\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\MainItem\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -140,7 +141,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Barcodes\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Barcodes\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -148,7 +149,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\BatchCodes\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\BatchCodes\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -157,7 +158,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\BillWiseStatement\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\BillWiseStatement\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -166,7 +167,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\AccountsReport\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\AccountsReport\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -176,7 +177,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\GCCvat\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\GCCvat\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -184,7 +185,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\GCCvatPV\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\GCCvatPV\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -192,7 +193,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\GCCvatProfitMargin\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\GCCvatProfitMargin\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -200,7 +201,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\GCCvatSummary\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\GCCvatSummary\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -211,7 +212,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Projects\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Projects\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -219,7 +220,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\SalesProfitItem\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\SalesProfitItem\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -227,7 +228,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\SaleProfitBill\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\SaleProfitBill\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -235,7 +236,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\DailySummary\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\DailySummary\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -243,7 +244,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\StatementOfAccountsAll\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\StatementOfAccountsAll\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -253,7 +254,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\POSSummary\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\POSSummary\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -261,7 +262,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\Z-Report\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\Z-Report\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -269,7 +270,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\KOT\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\KOT\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
@@ -277,7 +278,7 @@ Public Class TemplateCopyFrm
                 Dim path As String = My.Application.Info.DirectoryPath
                 Dim sourcePath As String = path & "\Templates\Reports\AccountsSummary\" & PrecentName.Text & ".rdlc"
                 Dim targetPath As String = path & "\Templates\Reports\AccountsSummary\" & newnametxt.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 MsgBox("Successfully Copied")
                 Me.Close()
             End If
