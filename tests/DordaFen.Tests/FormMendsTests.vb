@@ -4,11 +4,13 @@ Public Class FormMendsTests
     Inherits ReportsData
 
     ' Reports > Expiry Report: opening it loads the batches, and a batch in stock that expires
-    ' today is listed without any other click.
+    ' today is listed without any other click, also after a batch without dates.
     <Fact>
     Public Sub ExpiryReportListsAnExpiringBatchWhenItOpens()
         Dim main = OpenMain()
         Dim item = Unique("EXP Item"), batch = Unique("EXPB")
+        ' A batch saved without expiry (NewBatch leaves its dates NULL) comes first.
+        Exec("INSERT INTO BatchHead (BatchCode, BatchItemName, BatchItemCode, BatchItemBarcode, BatchCost, BatchRetail, BatchWholsale, BatchMRP) VALUES (@c, @i, @i, @i, 10, 12, 11, 0)", "@c", batch & "N", "@i", item)
         Exec("INSERT INTO BatchHead (BatchCode, BatchPackingDate, BatchExpiry, BatchItemName, BatchItemCode, BatchItemBarcode, BatchCost, BatchRetail, BatchWholsale, BatchMRP, BatchAvailableQty) VALUES (@c, @p, @e, @i, @i, @i, 10, 12, 11, 0, 0)",
              "@c", batch, "@p", Date.Today.AddDays(-30), "@e", Date.Today, "@i", item)
         AddBill("Purchase", "Purchase", Unique("EXP Party"), item, Date.Today.AddDays(-30), 5D, 10D, 0D, 10D, batch:=batch, expiry:=Date.Today)

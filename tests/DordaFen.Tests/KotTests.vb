@@ -108,6 +108,47 @@ Public Class KotTests
         End Try
     End Sub
 
+    ' I5, I7: a take-away order of two items saves just those two lines and makes the kitchen ticket
+    ' of their section; the next counter's order saves only its own item.
+    <Fact>
+    Public Sub TwoItemOrderSavesItsLinesAndMakesTheKitchenTicket()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim category = "Menu " & suffix, kitchen = "Grill " & suffix
+        Dim items = {NewMenuItem(12, category), NewItem(3, 5)}
+        VExec("UPDATE ItemHeadTbl SET ItemCategory = @p1, ItemSection = @p2 WHERE ItemName IN (@p0, @p3)", items(0), category, kitchen, items(1))
+        VExec("INSERT INTO SectionsTBL (SectionName) VALUES (@p0)", kitchen)
+        Dim waiter = NewParty("Employee")
+        Dim counters = {NewTakeawayCounter("TA " & suffix), NewTakeawayCounter("TB " & suffix)}
+        Dim main = MainWindow.Open()
+        CatchMessages()
+        main.ItemsearchToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim kot = Forms.KOT_OrderTaking
+        Try
+            kot.Section1.SelectedIndex = kot.Section1.FindStringExact(kitchen)
+            For Each sn In counters
+                PickCounter(kot, sn)
+                kot.CategoryHeadDataGridView.CurrentCell = kot.CategoryHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = category).Cells(0)
+                Pump(0.3)
+                For Each item In If(sn = counters(0), items, {items(1)})
+                    kot.FlowLayoutPanel2.Controls.OfType(Of Button)().First(Function(b) b.Name = ItemCode(item)).PerformClick()
+                    Pump(0.3)
+                Next
+                kot.EmployeeComboBox.SelectedIndex = kot.EmployeeComboBox.FindStringExact(waiter)
+                kot.OrderStartBtn.PerformClick()
+                Pump(1)
+                If sn = counters(0) Then Assert.True(items.All(Function(i) kot.KOT1RTBox.Text.Contains(i)), kot.KOT1RTBox.Text)
+            Next
+            Dim saved = Function(sn As Integer) VTable("SELECT ItemName FROM KOT_Items WHERE OrderMainNo = @p0 ORDER BY ItemName", CStr(sn)).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
+            Assert.Equal(items.OrderBy(Function(i) i, StringComparer.Ordinal).ToArray(), saved(counters(0)))
+            Assert.Equal({items(1)}, saved(counters(1)))
+            Assert.Empty(Messages)
+        Finally
+            If kot.Visible Then kot.Close()
+            Pump(0.3)
+        End Try
+    End Sub
+
     ' Issue 12 / I5, I6: a dine-in order is taken at a table (Dine In, the table's button, the
     ' Ordering tab), then billed from the same table (View All Orders, Bill All Orders) into the open
     ' POS voucher; billing marks the order's items Completed and frees the table, as 001's did.

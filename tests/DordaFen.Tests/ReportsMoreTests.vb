@@ -67,10 +67,9 @@ Public Class ReportsMoreTests
         frm.Btn7D.PerformClick()
         Pump(0.5)
         Dim listed = frm.BatchHeadBindingSource.List.Cast(Of DataRowView)().ToList()
-        ' The recalculated stock is held in the loaded batches (the grid's last edited row stays in
-        ' edit, so the filtered list is not read for it).
-        Dim batch = frm.DordaFenDBDataSet.BatchHead.Select("BatchCode = '" & soon & "'").Single()
-        Assert.Equal(7D, CDec(batch("BatchAvailableQty")))
+        Assert.Equal(7D, CDec(listed.Single(Function(r) CStr(r("BatchCode")) = soon)("BatchAvailableQty")))
+        ' No recalculated batch is left in edit, out of the filtered views.
+        Assert.DoesNotContain(frm.DordaFenDBDataSet.BatchHead, Function(r) r.HasVersion(DataRowVersion.Proposed))
         Assert.Equal("BatchAvailableQty <> '0'and BatchExpiry >= '" & frm.TodayPicker.Text & "'and BatchExpiry <='" & frm.DateTimePicker2.Text & "'", frm.BatchHeadBindingSource.Filter)
         Assert.Equal(Date.Today.AddDays(7), frm.DateTimePicker2.Value.Date)
         Assert.DoesNotContain(listed, Function(r) CStr(r("BatchCode")) = gone)
