@@ -1384,6 +1384,16 @@ Partial Class DaySummary
         Me.DataGridView3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.DataGridView3})
         Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("Company", Me.CompanyTBLBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("ReportTittle", Me.ReportTittleBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("MOP_Cash", Me.MOPSummaryBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("MOP_Bank", Me.MOPBankSummaryBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("MOP_Credit", Me.MOPCreditSummaryBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("MOP_Summary", Me.MOPEmployeeSummaryBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("MOP_User", Me.MOPUserSummaryBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DaySummaryItem", Me.DaySummaryItemBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DaySummaryCategory", Me.DaySummaryCategoryBindingSource))
+        Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("ShiftTender", Me.ShiftTenderTblBindingSource))
         Me.Panel6.Controls.AddRange(New System.Windows.Forms.Control() {Me.ReportViewer1})
         Me.Panel6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabPage6.Controls.AddRange(New System.Windows.Forms.Control() {Me.Panel6})
@@ -1553,6 +1563,7 @@ Partial Class DaySummary
         Me.UserNameLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShiftsBindingSource, "UserName", True))
         Me.OpeningDateLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShiftsBindingSource, "OpeningDate", True))
         Me.ClosingDateLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShiftsBindingSource, "ClosingDate", True))
+        Me.StatusLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShiftsBindingSource, "Status", True))
         Me.StatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShiftsBindingSource, "Status", True))
         Me.ClientSize = New System.Drawing.Size(1200, 700)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
