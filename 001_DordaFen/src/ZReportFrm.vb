@@ -57,10 +57,9 @@ Partial Public Class ZReportFrm
     Friend WithEvents ZClosingdateDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
 
     ''' <summary>
-    ''' conRT and cmdRT have no initializer, so they stay Nothing until some handler assigns them.
-    ''' Any use before that raises a NullReferenceException rather than a SQL error.
+    ''' cmdRT has no initializer; SummaryBTN_Click makes it from conRT before each update.
     ''' </summary>
-    Private conRT As SqlConnection
+    Private conRT As New SqlConnection
     Private cmdRT As SqlCommand
 
     ''' <summary>
