@@ -135,9 +135,9 @@ Public Class EditArea
                     con.Open()
                     cmd = con.CreateCommand
                     cmd.CommandType = CommandType.Text
-                    cmd.CommandText = "Update AreaPartyTBL SET PartyAreaDelDriver = @Driver where PartyAreaName = @OldArea"
+                    cmd.CommandText = "Update AreaPartyTBL SET PartyAreaDelDriver = @Driver where PartyAreaName = @NewArea"
                     cmd.Parameters.AddWithValue("@Driver", ComboBox1.Text)
-                    cmd.Parameters.AddWithValue("@OldArea", oldarea.Text)
+                    cmd.Parameters.AddWithValue("@NewArea", TextBox1.Text)
                     cmd.ExecuteNonQuery()
                     con.Close()
 
