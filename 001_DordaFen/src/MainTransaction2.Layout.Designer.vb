@@ -6062,7 +6062,7 @@ Partial Class MainTransaction2
         Me.GSTTType.Location = New System.Drawing.Point(20, 60)
         Me.GSTTType.Size = New System.Drawing.Size(90, 20)
         Me.GSTTType.Name = "GSTTType"
-        Me.GSTTType.Text = "GSTTType"
+        Me.GSTTType.Text = "INTRASTATE - SAME STATE"
         Me.GSTTType.AutoSize = True
         Me.GSTTType.Visible = False
         '
@@ -6071,7 +6071,7 @@ Partial Class MainTransaction2
         Me.GSTBusType.Location = New System.Drawing.Point(20, 60)
         Me.GSTBusType.Size = New System.Drawing.Size(90, 20)
         Me.GSTBusType.Name = "GSTBusType"
-        Me.GSTBusType.Text = "GSTBus Type"
+        Me.GSTBusType.Text = "B to C"
         Me.GSTBusType.AutoSize = True
         Me.GSTBusType.Visible = False
         '
