@@ -117,7 +117,7 @@ Partial Public Class FinanceReportFrm
                             ' after so the caption and colours land on that new row. Another
                             ' AddNew or a change of current row in between would send the writes
                             ' to a different row.
-                            PandLVerticalTBLBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                             ' Get the currently added row (the new row)
                             Dim newRow As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
@@ -163,7 +163,7 @@ Partial Public Class FinanceReportFrm
 
                             Dim ComType = TreeView4.SelectedNode.Tag
                             If ComType.TypeCode >= 1 AndAlso ComType.TypeCode <= 4 Then
-                                PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                 ' Get the currently added row (the new row)
                                 Dim newRow As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
@@ -240,7 +240,7 @@ Partial Public Class FinanceReportFrm
                                 If inclzerovaluechk.Checked = True Then
 
                                     ' Add a new row to the destination DataGridView manually
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                     ' Set values for the new row in the destination DataGridView
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -270,7 +270,7 @@ Partial Public Class FinanceReportFrm
                                     ' passes and is added.
                                     If row.Cells(2).Value <> "0" Then
                                         ' Add a new row to the destination DataGridView manually
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                         ' Set values for the new row in the destination DataGridView
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -326,7 +326,7 @@ Partial Public Class FinanceReportFrm
                                 End If
                                 If inclzerovaluechk.Checked = True Then
 
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                     ' Set values for the new row in the destination DataGridView
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -346,7 +346,7 @@ Partial Public Class FinanceReportFrm
                                 Else
                                     If row.Cells(2).Value <> "0" Then
 
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                         ' Set values for the new row in the destination DataGridView
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -402,7 +402,7 @@ Partial Public Class FinanceReportFrm
                                 If inclzerovaluechk.Checked = True Then
 
                                     ' Add a new row to the destination DataGridView manually
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                     ' Set values for the new row in the destination DataGridView
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -422,7 +422,7 @@ Partial Public Class FinanceReportFrm
                                 Else
                                     If row.Cells(2).Value <> "0" Then
                                         ' Add a new row to the destination DataGridView manually
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                         ' Set values for the new row in the destination DataGridView
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -477,7 +477,7 @@ Partial Public Class FinanceReportFrm
                                 If inclzerovaluechk.Checked = True Then
 
                                     ' Add a new row to the destination DataGridView manually
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                     ' Set values for the new row in the destination DataGridView
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -497,7 +497,7 @@ Partial Public Class FinanceReportFrm
                                 Else
                                     If row.Cells(2).Value <> "0" Then
                                         ' Add a new row to the destination DataGridView manually
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                         ' Set values for the new row in the destination DataGridView
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value ' Ledger head code
@@ -593,7 +593,7 @@ Partial Public Class FinanceReportFrm
 
                         Dim ComType = TreeView4.SelectedNode.Tag
                         If ComType.TypeCode >= 1 AndAlso ComType.TypeCode <= 4 Then
-                            PandLVerticalTBLBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                             ' Get the currently added row (the new row)
                             Dim newRow As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
@@ -672,7 +672,7 @@ Partial Public Class FinanceReportFrm
 
                             Dim ComType = TreeView4.SelectedNode.Tag
                             If ComType.TypeCode >= 1 AndAlso ComType.TypeCode <= 4 Then
-                                PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
 
                                 ' Get the currently added row (the new row)
                                 Dim newRow As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow

@@ -35,19 +35,19 @@ Partial Public Class FinanceReportFrm
 
         ' AddNew moves the position to the new row, so each CurrentRow write labels the row just
         ' added, in call order.
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "Net Indirect Income"
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(CrTotal)
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(Drtotal)
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (Val(CrTotal) - Val(Drtotal))
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
 

@@ -126,7 +126,7 @@ Partial Public Class FinanceReportFrm
                                 ' AddNew moves the binding position to the new item, which makes
                                 ' CurrentRow the row just added. Every write that follows goes
                                 ' through that row.
-                                PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                 Dim row = PandLVerticalTBLDataGridView.CurrentRow
 
                                 ' Depth 1 gets a fixed caption with no total. Depths 2, 3 and 4
@@ -162,7 +162,7 @@ Partial Public Class FinanceReportFrm
 
                             With TreeView5.SelectedNode.Tag
                                 If .TypeCode >= 1 AndAlso .TypeCode <= 4 Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Dim row = PandLVerticalTBLDataGridView.CurrentRow
 
                                     If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
@@ -218,7 +218,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     ' The name is indented by 21 spaces, deeper than any heading.
                                     ' Cell 8 keeps the unpadded name and cell 9 the root title.
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
@@ -243,7 +243,7 @@ Partial Public Class FinanceReportFrm
                                     ' A ledger head is left out only when its balance cell equals
                                     ' the text "0".
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -287,7 +287,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -305,7 +305,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -347,7 +347,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -365,7 +365,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -405,7 +405,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -423,7 +423,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -521,7 +521,7 @@ Partial Public Class FinanceReportFrm
                         ' Same TypeCode rule as the detailed branch: only codes 1 to 4 add a row.
                         With TreeView5.SelectedNode.Tag
                             If .TypeCode >= 1 AndAlso .TypeCode <= 4 Then
-                                PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                 Dim row = PandLVerticalTBLDataGridView.CurrentRow
 
                                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
@@ -585,7 +585,7 @@ Partial Public Class FinanceReportFrm
 
                             With TreeView5.SelectedNode.Tag
                                 If .TypeCode >= 1 AndAlso .TypeCode <= 4 Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Dim row = PandLVerticalTBLDataGridView.CurrentRow
 
                                     If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then

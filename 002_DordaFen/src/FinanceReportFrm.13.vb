@@ -31,26 +31,26 @@ Partial Public Class FinanceReportFrm
         IndirectExpCrTxt.Text = tempcrfinalTot
 
         ' Each AddNew makes the new row current, so CurrentRow is the row just added.
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "Net Indirect Expenses"
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(tempDRfinalTot)
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(tempcrfinalTot)
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         ' Net is Dr minus Cr. Example: 2500 - 300 = 2200.
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (Val(tempDRfinalTot) - Val(tempcrfinalTot))
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
         ' This must be set before NetProfit runs, since it reads this box.
@@ -66,26 +66,26 @@ Partial Public Class FinanceReportFrm
     ''' - 2200 = 3300.
     ''' </summary>
     Private Sub NetProfit()
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         With PandLVerticalTBLDataGridView.CurrentRow
             .Cells(2).Value = "NET PROFIT"
             .DefaultCellStyle.BackColor = Teal
             .DefaultCellStyle.ForeColor = White
         End With
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Gross Profit"
         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = GrossProfitTxt.Text
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Add: Indirect Income"
         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = IndirectIncTxt.Text
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Less: Indirect Expenses"
         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = IndirectExpTxt.Text
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Net Profit"
         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = Val(GrossProfitTxt.Text) + Val(IndirectIncTxt.Text) - Val(IndirectExpTxt.Text)
         NetProfitTxt.Text = Val(PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value)

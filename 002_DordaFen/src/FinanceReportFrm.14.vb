@@ -118,7 +118,7 @@ Partial Public Class FinanceReportFrm
                                 ' AddNew must come before CurrentRow is read. The code relies on
                                 ' the new item becoming the grid's current row, so every write
                                 ' that follows goes to the row just added.
-                                Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                 Dim newRow As DataGridViewRow = Me.BalanceSheetVerticalTBLDataGridView.CurrentRow
 
@@ -154,7 +154,7 @@ Partial Public Class FinanceReportFrm
                             formattedAmount = String.Format("{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}", mTOTAL_AMOUNT).Replace(",", "")
                             Select Case TreeView6.SelectedNode.Tag.TypeCode
                                 Case 1 To 4
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     Dim newRow As DataGridViewRow = Me.BalanceSheetVerticalTBLDataGridView.CurrentRow
 
@@ -207,7 +207,7 @@ Partial Public Class FinanceReportFrm
                                 ' With the zero-value box checked, every ledger at this depth is
                                 ' listed, including zero balances.
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     ' Ledger names are indented 21 spaces, deeper than any
                                     ' heading, so they sit under the deepest heading style. Column
                                     ' 8 keeps the bare, unpadded ledger name and column 9 the root
@@ -227,7 +227,7 @@ Partial Public Class FinanceReportFrm
                                     ' Only a balance whose text is exactly "0" is skipped. A
                                     ' balance stored as "0.00" or an empty text still gets a row.
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -256,7 +256,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -267,7 +267,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -296,7 +296,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -307,7 +307,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -336,7 +336,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -347,7 +347,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -428,7 +428,7 @@ Partial Public Class FinanceReportFrm
                         formattedAmount = String.Format("{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}", mTOTAL_AMOUNT).Replace(",", "")
                         Select Case TreeView6.SelectedNode.Tag.TypeCode
                             Case 1 To 4
-                                Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                 Dim newRow As DataGridViewRow = Me.BalanceSheetVerticalTBLDataGridView.CurrentRow
 
@@ -485,7 +485,7 @@ Partial Public Class FinanceReportFrm
                             formattedAmount = String.Format("{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}", mTOTAL_AMOUNT).Replace(",", "")
                             Select Case TreeView6.SelectedNode.Tag.TypeCode
                                 Case 1 To 4
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     Dim newRow As DataGridViewRow = Me.BalanceSheetVerticalTBLDataGridView.CurrentRow
 

@@ -21,25 +21,25 @@ Partial Public Class FinanceReportFrm
         Next
         AssetCrTxt.Text = AssetCrBal
         '***************************************************************************************
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' Each label goes into column 2 of CurrentRow, so AddNew has to leave the grid on the row
         ' it just added. This blank row and the last one are spacers.
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
         '***************************************************************************************
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "TOTAL ASSETS"
         '***************************************************************************************
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & VB.Val(AssetDrBal)
         '***************************************************************************************
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & VB.Val(AssetCrBal)
         '***************************************************************************************
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' Net asset total is debit minus credit, e.g. Dr 500 and Cr 200 show "Total : 300".
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (VB.Val(AssetDrBal) - VB.Val(AssetCrBal))
         '***************************************************************************************
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
         ScrollTreeViewNodes7()
     End Sub

@@ -97,7 +97,7 @@ Partial Public Class FinanceReportFrm
                                 ' Lines are only appended. Nothing in this handler clears the
                                 ' balance sheet grid, so selecting the same node again adds its
                                 ' lines a second time.
-                                Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                 ' AddNew makes the new item current, and the grid's CurrentRow
                                 ' then points at it. That is why the cells must be written right
@@ -137,7 +137,7 @@ Partial Public Class FinanceReportFrm
                             Dim formattedNumber As String = (String.Format("{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}", ledgerheadsum6)).Replace(",", "")
                             If TreeView7.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView7.SelectedNode.Tag.TypeCode <= 4 Then
                                 With Me
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     Dim row As DataGridViewRow = BalanceSheetVerticalTBLDataGridView.CurrentRow
                                     If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
@@ -197,7 +197,7 @@ Partial Public Class FinanceReportFrm
                                     val2 = Replace(str1, "-", "")
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     ' Cell 2 holds the indented display name. Cell 8 keeps the
                                     ' bare head name and cell 9 the root title, so these lines can
                                     ' be matched back without trimming spaces.
@@ -228,7 +228,7 @@ Partial Public Class FinanceReportFrm
                                     ' With zero values excluded, a head is skipped only when its
                                     ' amount compares equal to "0".
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -264,7 +264,7 @@ Partial Public Class FinanceReportFrm
                                     val2 = Replace(str1, "-", "")
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -283,7 +283,7 @@ Partial Public Class FinanceReportFrm
 
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -321,7 +321,7 @@ Partial Public Class FinanceReportFrm
                                     val2 = Replace(str1, "-", "")
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -339,7 +339,7 @@ Partial Public Class FinanceReportFrm
                                     End If
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -377,7 +377,7 @@ Partial Public Class FinanceReportFrm
                                     val2 = Replace(str1, "-", "")
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -396,7 +396,7 @@ Partial Public Class FinanceReportFrm
 
                                 Else
                                     If row.Cells(2).Value <> "0" Then
-                                        Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -486,7 +486,7 @@ Partial Public Class FinanceReportFrm
                         ' in summary mode.
                         If TreeView7.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView7.SelectedNode.Tag.TypeCode <= 4 Then
                             With Me
-                                Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                 Dim row As DataGridViewRow = BalanceSheetVerticalTBLDataGridView.CurrentRow
                                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
@@ -543,7 +543,7 @@ Partial Public Class FinanceReportFrm
                             Dim formattedNumber As String = (String.Format("{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}", ledgerheadsum6)).Replace(",", "")
                             If TreeView7.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView7.SelectedNode.Tag.TypeCode <= 4 Then
                                 With Me
-                                    Me.BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(Me.BalanceSheetVerticalTBLDataGridView, Me.BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     Dim row As DataGridViewRow = BalanceSheetVerticalTBLDataGridView.CurrentRow
                                     If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then

@@ -9,14 +9,14 @@ Partial Public Class FinanceReportFrm
 
     Private Sub BSEquity()
         ' AddNew makes the new row current, so the CurrentRow writes after it fill that row.
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                   PROFIT AND LOSS ACCOUNT - CURRENT PERIOD"
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(6).Value = 0
         ' Val returns 0 for blank or non-numeric text, so the profit line then adds nothing to
@@ -24,10 +24,10 @@ Partial Public Class FinanceReportFrm
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(7).Value = Val(NetProfitTxt.Text)
 
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
         Dim EquityCr As String
@@ -53,23 +53,23 @@ Partial Public Class FinanceReportFrm
         EquityCr = Sum1
         EquityCrTxt.Text = (Val(EquityCr) - Val(AssetCrTxt.Text))
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "TOTAL EQUITY / CAPITAL"
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(EquityDrTxt.Text)
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(EquityCrTxt.Text)
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' Debit minus credit, e.g. 2000 - 1500 gives 500.
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (Val(EquityDrTxt.Text) - Val(EquityCrTxt.Text))
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
         ScrollTreeViewNodes8()

@@ -120,7 +120,7 @@ Partial Public Class FinanceReportFrm
                             ' AddNew moves the binding position to the new item, so the grid's
                             ' CurrentRow read below is that new row. The row must be created
                             ' before any cell is written.
-                            BalanceSheetVerticalTBLBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                             Dim dr = BalanceSheetVerticalTBLDataGridView.CurrentRow
 
@@ -157,7 +157,7 @@ Partial Public Class FinanceReportFrm
                             Dim CurrentObj = TreeView8.SelectedNode.Tag
                             If CurrentObj.TypeCode >= 1 AndAlso
                                     CurrentObj.TypeCode <= 4 Then
-                                BalanceSheetVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
                                 ' This row comes from the AddNew just above, so every branch below
                                 ' writes into the newly added row.
                                 Dim dr = BalanceSheetVerticalTBLDataGridView.CurrentRow
@@ -212,7 +212,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     ' Ledger lines are indented 21 spaces, past the deepest
                                     ' heading. Cell 8 keeps the bare ledger name, cell 9 the
@@ -247,7 +247,7 @@ Partial Public Class FinanceReportFrm
                                     ' other text is listed.
                                     If dr.Cells(2).Value <> "0" Then
 
-                                        BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -287,7 +287,7 @@ Partial Public Class FinanceReportFrm
                                     po = strnew
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -311,7 +311,7 @@ Partial Public Class FinanceReportFrm
 
                                     If dr.Cells(2).Value <> "0" Then
 
-                                        BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -350,7 +350,7 @@ Partial Public Class FinanceReportFrm
                                     po = strnew
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -372,7 +372,7 @@ Partial Public Class FinanceReportFrm
 
                                     If dr.Cells(2).Value <> "0" Then
 
-                                        BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -412,7 +412,7 @@ Partial Public Class FinanceReportFrm
                                     po = strnew
                                 End If
                                 If inclzerovaluechk.Checked = True Then
-                                    BalanceSheetVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                     BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -434,7 +434,7 @@ Partial Public Class FinanceReportFrm
 
                                     If dr.Cells(2).Value <> "0" Then
 
-                                        BalanceSheetVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + dr.Cells(0).Value
                                         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(8).Value = dr.Cells(0).Value
@@ -541,7 +541,7 @@ Partial Public Class FinanceReportFrm
 
                         If CurrentObj.TypeCode >= 1 AndAlso
                                 CurrentObj.TypeCode <= 4 Then
-                            BalanceSheetVerticalTBLBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
 
                             Dim dr = BalanceSheetVerticalTBLDataGridView.CurrentRow
 
@@ -601,7 +601,7 @@ Partial Public Class FinanceReportFrm
                             Dim CurrentObj = TreeView8.SelectedNode.Tag
                             If CurrentObj.TypeCode >= 1 AndAlso
                                     CurrentObj.TypeCode <= 4 Then
-                                BalanceSheetVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
                                 ' This row comes from the AddNew just above, so every branch below
                                 ' writes into the newly added row.
                                 Dim dr = BalanceSheetVerticalTBLDataGridView.CurrentRow

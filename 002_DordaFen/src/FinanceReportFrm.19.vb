@@ -32,21 +32,21 @@ Partial Public Class FinanceReportFrm
 
         ' Each AddNew makes the new row current, so CurrentRow.Cells(2) writes into the row just
         ' added.
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "TOTAL LIABILITIES"
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(Me.LiabilityDrTxt.Text)
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(Me.LiabilityCrTxt.Text)
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' & binds more loosely than -, so the difference is computed first and then appended. For
         ' example, Dr 250 and Cr 400 give "     Total : -150".
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & Val(Me.LiabilityDrTxt.Text) - Val(Me.LiabilityCrTxt.Text)
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
         BalanceTotal()
     End Sub
@@ -70,16 +70,16 @@ Partial Public Class FinanceReportFrm
 
         ' The TOTAL row stores the column sums as strings in cells 6 and 7. These are the same
         ' cells summed above.
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                         TOTAL"
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(6).Value = x
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(7).Value = y
 
-        BalanceSheetVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
         ' The CellEnter drill-down handlers only act while Panel2 is enabled, so drilling into
         ' ledgers becomes available once the grand total has been added.

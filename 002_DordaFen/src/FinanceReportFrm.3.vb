@@ -34,9 +34,11 @@ Partial Public Class FinanceReportFrm
     End Sub
 
     ''' <summary>
-    ''' Each checked option refills its own report table and builds its report.
+    ''' The chart's trees are refilled first; then each checked option refills its own report table
+    ''' and builds its report.
     ''' </summary>
     Private Sub ClearTbl()
+        LoadTrees()
         If TbRadio.Checked = True Then
             AccTBtblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             Me.AccTBtblTableAdapter.Fill(DordaFenDBDataSet.AccTBtbl)

@@ -125,7 +125,7 @@ Partial Public Class FinanceReportFrm
                         ' AddNew moves the binding position to the new item, which makes it the
                         ' grid's CurrentRow. The row has to be read after this call and filled
                         ' before the next AddNew.
-                        AccTBtblBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                         Dim Currentrow10 = AccTBtblDataGridView.CurrentRow
 
@@ -174,7 +174,7 @@ Partial Public Class FinanceReportFrm
 
                         If TreeView1.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView1.SelectedNode.Tag.TypeCode <= 4 Then
 
-                            AccTBtblBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                             Dim Currentrow10 = AccTBtblDataGridView.CurrentRow
 
@@ -245,7 +245,7 @@ Partial Public Class FinanceReportFrm
 
                             If inclzerovaluechk.Checked = True Then
 
-                                AccTBtblBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                 ' Cell 8 gets the ledger name without the indent, and cell 9 gets
                                 ' the root title of the selected path.
@@ -298,7 +298,7 @@ Partial Public Class FinanceReportFrm
                                 ' such as "0.00" still produces a row.
                                 If Row8.Cells(2).Value <> "0" Then
 
-                                    AccTBtblBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row8.Cells(0).Value
                                     AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row8.Cells(0).Value
@@ -379,7 +379,7 @@ Partial Public Class FinanceReportFrm
                             End If
 
                             If inclzerovaluechk.Checked = True Then
-                                AccTBtblBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row9.Cells(0).Value
                                 AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row9.Cells(0).Value
@@ -425,7 +425,7 @@ Partial Public Class FinanceReportFrm
 
                                 If Row9.Cells(2).Value <> "0" Then
 
-                                    AccTBtblBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row9.Cells(0).Value
                                     AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row9.Cells(0).Value
@@ -506,7 +506,7 @@ Partial Public Class FinanceReportFrm
 
                             If inclzerovaluechk.Checked = True Then
 
-                                AccTBtblBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row10.Cells(0).Value
                                 AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row10.Cells(0).Value
@@ -552,7 +552,7 @@ Partial Public Class FinanceReportFrm
 
                                 If Row10.Cells(2).Value <> "0" Then
 
-                                    AccTBtblBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row10.Cells(0).Value
                                     AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row10.Cells(0).Value
@@ -634,7 +634,7 @@ Partial Public Class FinanceReportFrm
 
                             If inclzerovaluechk.Checked = True Then
 
-                                AccTBtblBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row11.Cells(0).Value
                                 AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row11.Cells(0).Value
@@ -680,7 +680,7 @@ Partial Public Class FinanceReportFrm
 
                                 If Row11.Cells(2).Value <> "0" Then
 
-                                    AccTBtblBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                     " + Row11.Cells(0).Value
                                     AccTBtblDataGridView.CurrentRow.Cells(8).Value = Row11.Cells(0).Value
@@ -812,7 +812,7 @@ Partial Public Class FinanceReportFrm
 
                     If TreeView1.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView1.SelectedNode.Tag.TypeCode <= 4 Then
 
-                        AccTBtblBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                         Dim Currentrow20 = AccTBtblDataGridView.CurrentRow
 
@@ -917,7 +917,7 @@ Partial Public Class FinanceReportFrm
 
                         If TreeView1.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView1.SelectedNode.Tag.TypeCode <= 4 Then
 
-                            AccTBtblBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
                             Dim Currentrow20 = AccTBtblDataGridView.CurrentRow
 

@@ -42,7 +42,7 @@ Partial Public Class FinanceReportFrm
 
         ' AddNew makes the new row current, which is how CurrentRow reaches it below and in the
         ' later AddNew calls.
-        AccTBtblBindingSource.AddNew()
+        MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         Dim DiffRow As DataGridViewRow
         DiffRow = AccTBtblDataGridView.CurrentRow
 
@@ -67,7 +67,7 @@ Partial Public Class FinanceReportFrm
         ' and Cr 700 give a difference of -200, so 200 goes in the debit column and both totals
         ' become 700. When the difference is zero, no row is added.
         If Not Val(diffbaltxt.Text) = 0 Then
-            AccTBtblBindingSource.AddNew()
+            MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "            " & "Difference"
 
             If FirstChar = "-" Then
@@ -79,7 +79,7 @@ Partial Public Class FinanceReportFrm
             End If
         End If
 
-        AccTBtblBindingSource.AddNew()
+        MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
 
         ' This must run after the balancing row is added, so the TOTAL row includes it.
@@ -111,7 +111,7 @@ Partial Public Class FinanceReportFrm
         Dim CrTotal As String
         CrTotal = CrSum
 
-        AccTBtblBindingSource.AddNew()
+        MonoGrid.SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
 
 
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "                   " & "TOTAL"

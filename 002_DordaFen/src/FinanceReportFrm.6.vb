@@ -101,7 +101,7 @@ Partial Public Class FinanceReportFrm
                                 ' AddNew must come before CurrentRow. It appends a row and makes
                                 ' it current, so the next line picks up the new row rather than
                                 ' the previously current one.
-                                PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                 Dim row As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
                                 ' The header's indent and colour follow depth. Level 1 has no
                                 ' indent and white text on teal. Level 2 has five spaces and red
@@ -140,7 +140,7 @@ Partial Public Class FinanceReportFrm
                             If levelid.TypeCode >= 1 Then
                                 If levelid.TypeCode <= 4 Then
 
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Dim row As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
                                     If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                                         ' In this branch the top-level header carries a fixed
@@ -197,7 +197,7 @@ Partial Public Class FinanceReportFrm
                                 ' With inclzerovaluechk ticked, every matching ledger is listed.
                                 ' Otherwise only those whose balance is not "0" are listed.
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     ' Cell 2 gets the ledger name indented 21 spaces, so ledgers
                                     ' sit below the deepest headers. Cell 8 keeps the unpadded
                                     ' name and cell 9 the top-level title.
@@ -224,7 +224,7 @@ Partial Public Class FinanceReportFrm
                                     ' The zero test compares against "0". It is the only zero
                                     ' check on individual ledger rows.
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -268,7 +268,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -286,7 +286,7 @@ Partial Public Class FinanceReportFrm
                                 Else
 
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -330,7 +330,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -348,7 +348,7 @@ Partial Public Class FinanceReportFrm
                                 Else
 
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -392,7 +392,7 @@ Partial Public Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                     Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -410,7 +410,7 @@ Partial Public Class FinanceReportFrm
                                 Else
 
                                     If row.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = row.Cells(0).Value
                                         Me.PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -492,7 +492,7 @@ Partial Public Class FinanceReportFrm
                         If levelid.TypeCode >= 1 Then
                             If levelid.TypeCode <= 4 Then
 
-                                PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                 Dim row As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
                                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                                     row.Cells(2).Value = e.Node.Text & "  [" & Formatted & "]"
@@ -548,7 +548,7 @@ Partial Public Class FinanceReportFrm
                             Dim levelid = TreeView2.SelectedNode.Tag
                             If levelid.TypeCode >= 1 Then
                                 If levelid.TypeCode <= 4 Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     Dim row As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
                                     If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                                         row.Cells(2).Value = "DIRECT INCOME / REVENUE"

@@ -26,31 +26,31 @@ Partial Public Class FinanceReportFrm
 
         ' AddNew makes the new row current, so each following CurrentRow write fills the row just
         ' added.
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "Net Direct Income"
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(CreditTot)
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(DiffTot)
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         ' & binds looser than -, so the difference is formed first: Cr 1500 and Dr 400 give "Total
         ' : 1100".
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & Val(CreditTot) - Val(DiffTot)
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
         'Direct Income Ends
 
         'Direct expenses
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         ' The teal and white styling marks this row as a section header.
         With PandLVerticalTBLDataGridView.CurrentRow
             .Cells(2).Value = "DIRECT EXPENSES (COST OF SALES)"

@@ -105,7 +105,7 @@ Partial Class FinanceReportFrm
                             ' the grid's current row onto the new item, and every cell write below
                             ' goes to that row. Reading CurrentRow first would overwrite whichever
                             ' sheet row was current.
-                            Me.PandLVerticalTBLBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(Me.PandLVerticalTBLDataGridView, Me.PandLVerticalTBLBindingSource.AddNew())
                             Dim rw = PandLVerticalTBLDataGridView.CurrentRow
 
                             ' Header rows are indented by depth: 0, 5, 10 and 15 spaces for levels
@@ -153,7 +153,7 @@ Partial Class FinanceReportFrm
                             Dim newbalance2 As String = String.Format(newbalance, CDbl(totalbalance)).Replace(",", "")
                             If TreeView3.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView3.SelectedNode.Tag.TypeCode <= 4 Then
 
-                                Me.PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(Me.PandLVerticalTBLDataGridView, Me.PandLVerticalTBLBindingSource.AddNew())
                                 Dim rw = PandLVerticalTBLDataGridView.CurrentRow
 
                                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
@@ -217,7 +217,7 @@ Partial Class FinanceReportFrm
                                 If inclzerovaluechk.Checked = True Then
                                     ' Each ledger line is written through CurrentRow, so the
                                     ' writes must follow their own AddNew, as with the header row.
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     ' Column 2 holds the padded display name, while column 8 keeps
                                     ' the bare ledger name without the 21-space prefix, and column
                                     ' 9 holds the root title.
@@ -248,7 +248,7 @@ Partial Class FinanceReportFrm
                                     ' balance compares equal to "0". Any other value, negative
                                     ' ones included, is listed.
                                     If rw.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -298,7 +298,7 @@ Partial Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -317,7 +317,7 @@ Partial Class FinanceReportFrm
                                     End If
                                 Else
                                     If rw.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -365,7 +365,7 @@ Partial Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -384,7 +384,7 @@ Partial Class FinanceReportFrm
                                     End If
                                 Else
                                     If rw.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -431,7 +431,7 @@ Partial Class FinanceReportFrm
                                 End If
 
                                 If inclzerovaluechk.Checked = True Then
-                                    PandLVerticalTBLBindingSource.AddNew()
+                                    MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                     PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -449,7 +449,7 @@ Partial Class FinanceReportFrm
                                     End If
                                 Else
                                     If rw.Cells(2).Value <> "0" Then
-                                        PandLVerticalTBLBindingSource.AddNew()
+                                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "                     " + rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(8).Value = rw.Cells(0).Value
                                         PandLVerticalTBLDataGridView.CurrentRow.Cells(9).Value = TextBox1.Text
@@ -544,7 +544,7 @@ Partial Class FinanceReportFrm
                         Dim newbalance2 As String = String.Format(newbalance, CDbl(totalbalance)).Replace(",", "")
                         If TreeView3.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView3.SelectedNode.Tag.TypeCode <= 4 Then
 
-                            Me.PandLVerticalTBLBindingSource.AddNew()
+                            MonoGrid.SelectNewRow(Me.PandLVerticalTBLDataGridView, Me.PandLVerticalTBLBindingSource.AddNew())
                             Dim rw = PandLVerticalTBLDataGridView.CurrentRow
 
                             If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
@@ -615,7 +615,7 @@ Partial Class FinanceReportFrm
                             Dim newbalance2 As String = String.Format(newbalance, CDbl(totalbalance)).Replace(",", "")
                             If TreeView3.SelectedNode.Tag.TypeCode >= 1 AndAlso TreeView3.SelectedNode.Tag.TypeCode <= 4 Then
 
-                                Me.PandLVerticalTBLBindingSource.AddNew()
+                                MonoGrid.SelectNewRow(Me.PandLVerticalTBLDataGridView, Me.PandLVerticalTBLBindingSource.AddNew())
                                 Dim rw = PandLVerticalTBLDataGridView.CurrentRow
 
                                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then

@@ -49,9 +49,9 @@ Partial Public Class FinanceReportFrm
 
                         ' The first new row is a blank spacer. Each AddNew makes the new row
                         ' current, so the cell writes must follow it directly.
-                        PandLVerticalTBLBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
-                        PandLVerticalTBLBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Opening Stock"
                         ' Cell 2 is the label, cell 6 the Dr column and cell 7 the Cr column.
                         ' NetDirectExpenses sums cells 6 and 7 by these positions.
@@ -94,9 +94,9 @@ Partial Public Class FinanceReportFrm
 
                         SqlConnection.Close()
 
-                        PandLVerticalTBLBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
-                        PandLVerticalTBLBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Opening Stock"
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = openingStock
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(7).Value = 0
@@ -147,7 +147,7 @@ Partial Public Class FinanceReportFrm
                         SqlConnection.Close()
 
                         ' Add to DataGridView (right side)
-                        PandLVerticalTBLBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Closing Stock"
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = 0
                         ' Closing stock goes on the Cr side with 0 on Dr, opposite to opening
@@ -191,7 +191,7 @@ Partial Public Class FinanceReportFrm
                         SqlConnection.Close()
 
                         ' Add to DataGridView (right side)
-                        PandLVerticalTBLBindingSource.AddNew()
+                        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "          Closing Stock"
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(6).Value = 0
                         PandLVerticalTBLDataGridView.CurrentRow.Cells(7).Value = exCloseStock
@@ -233,30 +233,30 @@ Partial Public Class FinanceReportFrm
         TotalCrxc = TotalCr - Val(DirectIncCrTXT.Text)
         DirectExpCrTxt.Text = TotalCrxc
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "Total Direct Expenses"
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(TotalDrxc)
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(TotalCrxc)
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         ' Arithmetic binds tighter than &, so the subtraction happens before the text is joined.
         ' For example, 1000 - 400 shows "Total : 600".
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & Val(TotalDrxc) - Val(TotalCrxc)
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
         '-----------------------------------
         '   GROSS PROFIT AND LOSS
         '-----------------------------------
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         ' Gross profit uses the raw column totals, not the figures net of direct income. For
         ' example, Cr 1800 - Dr 1200 = 600. It differs from the Total line by DirectIncCr -
         ' DirectIncDr.
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Gross Profit : " & Val(TotalCr) - Val(TotalDr)
-        PandLVerticalTBLBindingSource.AddNew()
+        MonoGrid.SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         PandLVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
 
         ' Same figure as the gross profit row, repeated in the text box.

@@ -411,28 +411,42 @@ Namespace Global.DordaFen
             Me.PandLPreviousPeriod.Text = "PandLPreviousPeriod"
             Me.PandLPreviousPeriod.Location = New System.Drawing.Point(320, 700)
             Me.Controls.Add(Me.PandLPreviousPeriod)
+            Me.DataGridViewTextBoxColumn12.DataPropertyName = "LedName"
             Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
-            Me.AccTBtblDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn12)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn12)
+            Me.LedLedgerType.DataPropertyName = "LedLedgerType"
             Me.LedLedgerType.Name = "LedLedgerType"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LedLedgerType)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LedLedgerType)
+            Me.LedStatementBalance.DataPropertyName = "LedStatementBalance"
             Me.LedStatementBalance.Name = "LedStatementBalance"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LedStatementBalance)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LedStatementBalance)
+            Me.LedgerUnder.DataPropertyName = "LedgerUnder"
             Me.LedgerUnder.Name = "LedgerUnder"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LedgerUnder)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LedgerUnder)
+            Me.TotalDebit.DataPropertyName = "TotalDebit"
             Me.TotalDebit.Name = "TotalDebit"
-            Me.AccTBtblDataGridView.Columns.Add(Me.TotalDebit)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.TotalDebit)
+            Me.TotalCredit.DataPropertyName = "TotalCredit"
             Me.TotalCredit.Name = "TotalCredit"
-            Me.AccTBtblDataGridView.Columns.Add(Me.TotalCredit)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.TotalCredit)
+            Me.LedAct.DataPropertyName = "LedAct"
             Me.LedAct.Name = "LedAct"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LedAct)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LedAct)
+            Me.LED_TITTLE.DataPropertyName = "LED_TITTLE"
             Me.LED_TITTLE.Name = "LED_TITTLE"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LED_TITTLE)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LED_TITTLE)
+            Me.LED_MAINGROUP.DataPropertyName = "LED_MAINGROUP"
             Me.LED_MAINGROUP.Name = "LED_MAINGROUP"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LED_MAINGROUP)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LED_MAINGROUP)
+            Me.LED_GROUP.DataPropertyName = "LED_GROUP"
             Me.LED_GROUP.Name = "LED_GROUP"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LED_GROUP)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LED_GROUP)
+            Me.LED_SUBGROUP.DataPropertyName = "LED_SUBGROUP"
             Me.LED_SUBGROUP.Name = "LED_SUBGROUP"
-            Me.AccTBtblDataGridView.Columns.Add(Me.LED_SUBGROUP)
+            Me.LedgerHeadTblDataGridView.Columns.Add(Me.LED_SUBGROUP)
+            Me.LedgerHeadTblDataGridView.AllowUserToAddRows = False
+            Me.LedgerHeadTblDataGridView.AutoGenerateColumns = False
+            Me.LedgerHeadTblDataGridView.DataSource = Me.LedgerHeadTblBindingSource
             Me.TreeView1.Name = "TreeView1"
             Me.TreeView1.Location = New System.Drawing.Point(480, 700)
             Me.Controls.Add(Me.TreeView1)
@@ -530,26 +544,38 @@ Namespace Global.DordaFen
             Me.Panel6.Name = "Panel6"
             Me.Panel6.Location = New System.Drawing.Point(320, 1095)
             Me.Controls.Add(Me.Panel6)
+            Me.TBId.DataPropertyName = "TBId"
             Me.TBId.Name = "TBId"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.TBId)
+            Me.AccTBtblDataGridView.Columns.Add(Me.TBId)
+            Me.DataGridViewTextBoxColumn5.DataPropertyName = "TBDate"
             Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn5)
+            Me.AccTBtblDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn5)
+            Me.DataGridViewTextBoxColumn13.DataPropertyName = "TBParticulars"
             Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn13)
+            Me.AccTBtblDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn13)
+            Me.LedGroup.DataPropertyName = "LedGroup"
             Me.LedGroup.Name = "LedGroup"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.LedGroup)
+            Me.AccTBtblDataGridView.Columns.Add(Me.LedGroup)
+            Me.PreviousPeriod.DataPropertyName = "PreviousPeriod"
             Me.PreviousPeriod.Name = "PreviousPeriod"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.PreviousPeriod)
+            Me.AccTBtblDataGridView.Columns.Add(Me.PreviousPeriod)
+            Me.CurrentPeriod.DataPropertyName = "CurrentPeriod"
             Me.CurrentPeriod.Name = "CurrentPeriod"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.CurrentPeriod)
+            Me.AccTBtblDataGridView.Columns.Add(Me.CurrentPeriod)
+            Me.DataGridViewTextBoxColumn14.DataPropertyName = "TBDr"
             Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn14)
+            Me.AccTBtblDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn14)
+            Me.DataGridViewTextBoxColumn15.DataPropertyName = "TBCr"
             Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn15)
+            Me.AccTBtblDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn15)
+            Me.AccLedgerName.DataPropertyName = "AccLedgerName"
             Me.AccLedgerName.Name = "AccLedgerName"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.AccLedgerName)
+            Me.AccTBtblDataGridView.Columns.Add(Me.AccLedgerName)
             Me.Tittle.Name = "Tittle"
-            Me.LedgerMainTBLDataGridView.Columns.Add(Me.Tittle)
+            Me.AccTBtblDataGridView.Columns.Add(Me.Tittle)
+            Me.AccTBtblDataGridView.AllowUserToAddRows = False
+            Me.AccTBtblDataGridView.AutoGenerateColumns = False
+            Me.AccTBtblDataGridView.DataSource = Me.AccTBtblBindingSource
             Me.PandLEndDate.Name = "PandLEndDate"
             Me.PandLEndDate.Location = New System.Drawing.Point(480, 1095)
             Me.Controls.Add(Me.PandLEndDate)
@@ -822,26 +848,38 @@ Namespace Global.DordaFen
             Me.IndirectExpTxt.Name = "IndirectExpTxt"
             Me.IndirectExpTxt.Location = New System.Drawing.Point(320, 2770)
             Me.Controls.Add(Me.IndirectExpTxt)
+            Me.DataGridViewTextBoxColumn87.DataPropertyName = "PnlTBId"
             Me.DataGridViewTextBoxColumn87.Name = "DataGridViewTextBoxColumn87"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn87)
+            Me.DataGridViewTextBoxColumn88.DataPropertyName = "PnlTBDate"
             Me.DataGridViewTextBoxColumn88.Name = "DataGridViewTextBoxColumn88"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn88)
+            Me.DataGridViewTextBoxColumn89.DataPropertyName = "PnlTBParticulars"
             Me.DataGridViewTextBoxColumn89.Name = "DataGridViewTextBoxColumn89"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn89)
+            Me.DataGridViewTextBoxColumn93.DataPropertyName = "PnlLedGroup"
             Me.DataGridViewTextBoxColumn93.Name = "DataGridViewTextBoxColumn93"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn93)
+            Me.DataGridViewTextBoxColumn95.DataPropertyName = "PnlPreviousPeriod"
             Me.DataGridViewTextBoxColumn95.Name = "DataGridViewTextBoxColumn95"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn95)
+            Me.DataGridViewTextBoxColumn96.DataPropertyName = "PnlCurrentPeriod"
             Me.DataGridViewTextBoxColumn96.Name = "DataGridViewTextBoxColumn96"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn96)
+            Me.DataGridViewTextBoxColumn90.DataPropertyName = "PnlTBDr"
             Me.DataGridViewTextBoxColumn90.Name = "DataGridViewTextBoxColumn90"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn90)
+            Me.DataGridViewTextBoxColumn91.DataPropertyName = "PnlTBCr"
             Me.DataGridViewTextBoxColumn91.Name = "DataGridViewTextBoxColumn91"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn91)
+            Me.DataGridViewTextBoxColumn94.DataPropertyName = "PnlAccLedgerName"
             Me.DataGridViewTextBoxColumn94.Name = "DataGridViewTextBoxColumn94"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn94)
             Me.Tittle2.Name = "Tittle2"
             Me.PandLVerticalTBLDataGridView.Columns.Add(Me.Tittle2)
+            Me.PandLVerticalTBLDataGridView.AllowUserToAddRows = False
+            Me.PandLVerticalTBLDataGridView.AutoGenerateColumns = False
+            Me.PandLVerticalTBLDataGridView.DataSource = Me.PandLVerticalTBLBindingSource
             Me.TabControl2.Name = "TabControl2"
             Me.TabControl2.Location = New System.Drawing.Point(480, 2770)
             Me.Controls.Add(Me.TabControl2)
@@ -995,26 +1033,38 @@ Namespace Global.DordaFen
             Me.NetProfitTxt.Name = "NetProfitTxt"
             Me.NetProfitTxt.Location = New System.Drawing.Point(480, 3255)
             Me.Controls.Add(Me.NetProfitTxt)
+            Me.DataGridViewTextBoxColumn77.DataPropertyName = "BSTBId"
             Me.DataGridViewTextBoxColumn77.Name = "DataGridViewTextBoxColumn77"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn77)
+            Me.DataGridViewTextBoxColumn78.DataPropertyName = "BSTBDate"
             Me.DataGridViewTextBoxColumn78.Name = "DataGridViewTextBoxColumn78"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn78)
+            Me.DataGridViewTextBoxColumn79.DataPropertyName = "BSTBParticulars"
             Me.DataGridViewTextBoxColumn79.Name = "DataGridViewTextBoxColumn79"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn79)
+            Me.DataGridViewTextBoxColumn83.DataPropertyName = "BSLedGroup"
             Me.DataGridViewTextBoxColumn83.Name = "DataGridViewTextBoxColumn83"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn83)
+            Me.DataGridViewTextBoxColumn85.DataPropertyName = "BSPreviousPeriod"
             Me.DataGridViewTextBoxColumn85.Name = "DataGridViewTextBoxColumn85"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn85)
+            Me.DataGridViewTextBoxColumn86.DataPropertyName = "BSCurrentPeriod"
             Me.DataGridViewTextBoxColumn86.Name = "DataGridViewTextBoxColumn86"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn86)
+            Me.DataGridViewTextBoxColumn80.DataPropertyName = "BSTBDr"
             Me.DataGridViewTextBoxColumn80.Name = "DataGridViewTextBoxColumn80"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn80)
+            Me.DataGridViewTextBoxColumn81.DataPropertyName = "BSTBCr"
             Me.DataGridViewTextBoxColumn81.Name = "DataGridViewTextBoxColumn81"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn81)
+            Me.DataGridViewTextBoxColumn84.DataPropertyName = "BSAccLedgerName"
             Me.DataGridViewTextBoxColumn84.Name = "DataGridViewTextBoxColumn84"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.DataGridViewTextBoxColumn84)
             Me.BSTittle2.Name = "BSTittle2"
             Me.BalanceSheetVerticalTBLDataGridView.Columns.Add(Me.BSTittle2)
+            Me.BalanceSheetVerticalTBLDataGridView.AllowUserToAddRows = False
+            Me.BalanceSheetVerticalTBLDataGridView.AutoGenerateColumns = False
+            Me.BalanceSheetVerticalTBLDataGridView.DataSource = Me.BalanceSheetVerticalTBLBindingSource
             Me.ReportViewer3.Name = "ReportViewer3"
             Me.ReportViewer3.Location = New System.Drawing.Point(640, 3255)
             Me.Controls.Add(Me.ReportViewer3)
