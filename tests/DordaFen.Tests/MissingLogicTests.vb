@@ -1,0 +1,235 @@
+' Issue 22: jobs whose logic was missing or slipped, each run from the main window's menu.
+Public Class MissingLogicTests
+
+    Private Shared ReadOnly Property Forms As Global.DordaFen.My.MyProject.MyForms
+        Get
+            Return Global.DordaFen.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Rows(source As BindingSource) As List(Of DataRowView)
+        Return source.List.Cast(Of DataRowView)().ToList()
+    End Function
+
+    ' A shift of the user, open, with its Cash tender opened at 100 and a cash sale of 115 in it;
+    ' the user's other open shifts are closed first. Returns the shift id.
+    Private Shared Function OpenShiftWithSale(party As String) As Integer
+        VExec("UPDATE Shifts SET Status = 'Closed', ClosingDate = OpeningDate WHERE UserName = @p0 AND Status = 'Open'", User)
+        VExec("INSERT INTO Shifts (UserName, OpeningDate, Status) VALUES (@p0, @p1, 'Open')", User, Date.Now)
+        Dim shift = CInt(VTable("SELECT MAX(ShiftID) FROM Shifts WHERE UserName = @p0", User).Rows(0)(0))
+        VExec("INSERT INTO ShiftTenderTbl (TShiftID, TShiftUser, TMopAccounts, TOpening, TCounted) VALUES (@p0, @p1, 'Cash', 100, 0)", shift, User)
+        Dim no = ReportsData.AddBill("POS", "Sales", party, ReportsData.Unique("Item"), Date.Today, 1D, 115D, 0D, 50D)
+        VExec("UPDATE TransactionSingleTBL SET MSShift = @p0 WHERE MSVoucherName = 'POS' AND MSInvNo = @p1", CStr(shift), no)
+        Return shift
+    End Function
+
+    ' I3: Day Summary's Close opens the shift's closing count; the counted cash closes the shift,
+    ' and the report then shows the tender's cash in hand and its variation.
+    <Fact>
+    Public Sub I3_ShiftIsClosedFromDaySummaryWithCountAndVariation()
+        Dim main = ReportsData.OpenMain()
+        Dim shift = OpenShiftWithSale(NewParty("Customer"))
+        main.DaySummaryPOSToolStripMenuItem.PerformClick()
+        Dim frm = Forms.DaySummary
+        Pump(1)
+        frm.RadioButton2.Checked = True
+        Assert.Equal(CStr(shift), frm.ShiftIDLabel1.Text)
+        Assert.Equal("Close Shift", frm.CloseAndShowBtn.Text)
+        frm.CloseAndShowBtn.PerformClick()
+        Pump(1)
+        Dim count = Forms.ShiftFrm
+        Assert.Equal("Closing Balance", count.Label1.Text)
+        count.ShiftTenderTblDataGridView.CurrentCell = count.ShiftTenderTblDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Cash").Cells(4)
+        For Each k In {"2", "0", "0"}
+            count.NumberPadPanel.Controls.OfType(Of Button)().First(Function(b) b.Text = k).PerformClick()
+        Next
+        count.ContinueBtn.PerformClick()
+        Pump(1)
+        Assert.Equal("Closed", CStr(VTable("SELECT Status FROM Shifts WHERE ShiftID = @p0", shift).Rows(0)(0)))
+        frm.CloseAndShowBtn.PerformClick()
+        Pump(1)
+        Dim tender = VTable("SELECT TCounted, TCashinHand, TVariation FROM ShiftTenderTbl WHERE TShiftID = @p0", shift).Rows(0)
+        Assert.Equal(200D, CDec(tender(0)))
+        Assert.Equal(215D, CDec(tender(1)))
+        Assert.Equal(-15D, CDec(tender(2)))
+        Assert.Empty(Errors)
+        frm.Close()
+    End Sub
+
+    ' K2: the Day Summary shared as PDF holds the day's figures.
+    <Fact>
+    Public Sub K2_SharedDaySummaryPdfHoldsTheDaysFigures()
+        Dim main = ReportsData.OpenMain()
+        Dim item = ReportsData.Unique("Item")
+        ReportsData.AddBill("POS", "Sales", NewParty("Customer"), item, Date.Today, 3D, 41D, 0D, 20D)
+        main.DaySummaryPOSToolStripMenuItem.PerformClick()
+        Dim frm = Forms.DaySummary
+        Pump(1)
+        frm.RadioButton1.Checked = True
+        frm.StartDate.Value = Date.Today
+        frm.EndDate.Value = Date.Today
+        frm.AllCheck.Checked = False
+        frm.BranchCombo.Text = Branch
+        frm.UserallChk.Checked = True
+        frm.Button4.PerformClick()
+        Pump(5, Function() Rows(frm.DaySummaryItemBindingSource).Any(Function(r) CStr(r("DyItmName")) = item))
+        frm.pvtemplatescmb.Text = "Standard"
+        frm.PrintBtn.PerformClick()
+        Pump(1)
+        Dim pdf = IO.Path.Combine(Application.StartupPath, "Documents", "Rebate Analysis", "Day Summary  " & Date.Today.ToString("dd-MM-yyyy") & " To " & Date.Today.ToString("dd-MM-yyyy") & ".pdf")
+        If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
+        frm.WhatsAppSend.PerformClick()
+        Pump(1)
+        Dim text = IO.File.ReadAllText(pdf)
+        Assert.Contains("(" & item & ")", text)
+        Assert.Contains("123", text)
+        frm.Close()
+    End Sub
+
+    ' G6: a payment from a bank account whose statement is locked is refused.
+    <Fact>
+    Public Sub G6_PaymentOnALockedBankAccountIsRefused()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim bank = NewLedger("Bank", "Bank", "Bank Accounts", "CashOrBank")
+        AccountsData.Exec("UPDATE LedgerHeadTbl SET LedStatementLockStatus = 'Locked', LedStatementLockDate = @p1 WHERE LedName = @p0", bank, Date.Today.AddDays(5))
+        Dim main = AccountingTests.OpenMain()
+        If Forms.RecPayFrm.Visible Then Forms.RecPayFrm.Close()
+        main.PaymentToolStripMenuItem1.PerformClick()
+        Dim frm = Forms.RecPayFrm
+        Assert.True(Pump(10, Function() frm.Visible AndAlso Not frm.Timer1.Enabled))
+        frm.Accounts.SelectedIndex = frm.Accounts.FindStringExact(bank)
+        frm.SearchText2.Text = rent
+        Pump(0.2)
+        frm.AddBtn.PerformClick()
+        Dim grid = frm.LedgerVoucherTBLDataGridView
+        grid.CurrentCell = grid.CurrentRow.Cells(16)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "55"
+        grid.EndEdit()
+        Pump(0.2)
+        frm.SaveBtn2.PerformClick()
+        frm.SaveBtnn.PerformClick()
+        Pump(1)
+        Assert.Contains("Cant save on this date, Statement locked on this account.", Messages)
+        Assert.Equal(0, AccountsData.Table("SELECT * FROM LedgerMainTBL WHERE LedLedgerName IN (@p0, @p1)", rent, bank).Rows.Count)
+        If Not frm.IsDisposed Then frm.Close()
+    End Sub
+
+    ' I2: Reports > Tenders & Z-Report: choosing a past Z-report builds its summary.
+    <Fact>
+    Public Sub I2_PastZReportOpens()
+        Dim main = ReportsData.OpenMain()
+        Dim shift = ReportsData.Unique("Shift")
+        Dim no = ReportsData.AddBill("POS", "Sales", NewParty("Customer"), ReportsData.Unique("Item"), Date.Today, 1D, 77D, 0D, 30D)
+        VExec("UPDATE TransactionSingleTBL SET MSShift = @p0 WHERE MSVoucherName = 'POS' AND MSInvNo = @p1", shift, no)
+        VExec("INSERT INTO ZPOSReport (Zdate, ZUser, ZShift, ZBranch, ZOpeningCash, ZClosingCash) VALUES (@p0, @p1, @p2, @p3, 100, 177)", Date.Today, User, shift, Branch)
+        main.TendersZReportToolStripMenuItem.PerformClick()
+        Dim frm = Forms.ZReportFrm
+        Pump(1)
+        frm.FromDT.Value = Date.Today
+        frm.ToDT.Value = Date.Today
+        frm.AllCheck.Checked = True
+        frm.CheckBox1.Checked = True
+        frm.SearchBtn.PerformClick()
+        Pump(0.5)
+        Dim grid = frm.ZPOSReportDataGridView
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = shift).Cells(1)
+        Pump(1)
+        Assert.Empty(Errors)
+        Assert.Equal(1, frm.TransactionSingleTBLBindingSource.Count)
+        Assert.Equal("RptBranch = 'Main'", frm.ReportTittleBindingSource.Filter)
+        frm.Close()
+    End Sub
+
+    ' B18: renaming an area and changing its driver in one edit keeps both.
+    <Fact>
+    Public Sub B18_RenameWithDriverChangeKeepsBoth()
+        Dim area = ReportsData.Unique("Area")
+        Dim driver1 = NewLedger("Driver", "Employee", "Employees"), driver2 = NewLedger("Driver", "Employee", "Employees")
+        VExec("INSERT INTO AreaPartyTBL (PartyAreaName, PartyAreaDelDriver) VALUES (@p0, @p1)", area, driver1)
+        Dim main = ReportsData.OpenMain()
+        main.AreaOfPartyToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim list = Forms.AreaList
+        list.TextBox1.Text = area
+        Pump(0.5)
+        list.AreaPartyTBLDataGridView.CurrentCell = list.AreaPartyTBLDataGridView.Rows(0).Cells(0)
+        list.EditBtn.PerformClick()
+        Pump(1)
+        Forms.EditArea.TextBox1.Text = area & "X"
+        Forms.EditArea.ComboBox1.SelectedIndex = Forms.EditArea.ComboBox1.FindStringExact(driver2)
+        Forms.EditArea.SaveAndNew.PerformClick()
+        Pump(1)
+        Dim row = VTable("SELECT PartyAreaDelDriver FROM AreaPartyTBL WHERE PartyAreaName = @p0", area & "X")
+        Assert.Equal(1, row.Rows.Count)
+        Assert.Equal(driver2, CStr(row.Rows(0)(0)))
+        list.Close()
+    End Sub
+
+    ' A chart of accounts node under parent (0 for a title), made once; returns its serial.
+    Private Shared Function ChartNode(name As String, parent As Decimal) As Decimal
+        VExec("IF NOT EXISTS (SELECT 1 FROM ChartOfAccounts WHERE COAAccount = @p0 AND COAParantSerial = @p1) INSERT INTO ChartOfAccounts (COASerial, COAType, COAParantSerial, COAAccount, COAAct) SELECT ISNULL(MAX(COASerial), 0) + 1, 'SUB GROUP', @p1, @p0, 'Cr' FROM ChartOfAccounts", name, parent)
+        Return CDec(VTable("SELECT COASerial FROM ChartOfAccounts WHERE COAAccount = @p0 AND COAParantSerial = @p1", name, parent).Rows(0)(0))
+    End Function
+
+    ' A ledger placed in the chart at the given path, with one posting today.
+    Private Shared Function ChartLedger(path As String(), dr As Decimal, cr As Decimal) As String
+        Dim name = NewLedger("Ledger", "General", path(0))
+        AccountsData.Exec("UPDATE LedgerHeadTbl SET LED_TITTLE = @p1, LED_MAINGROUP = @p2, LED_GROUP = @p3, LED_SUBGROUP = '' WHERE LedName = @p0", name, path(0), path(1), path(2))
+        ReportsData.AddLedgerLine("Journal", "Journal", 1, Date.Today, name, dr, cr)
+        Return name
+    End Function
+
+    Private Shared Function Shows(source As BindingSource, text As String) As Boolean
+        Return Rows(source).Any(Function(r) String.Join("|", r.Row.ItemArray).Contains(text))
+    End Function
+
+    ' G4: Accounts > Trial Balance New: the trial balance and balance sheet list the chart's groups
+    ' with their ledgers' totals. (The P&L, PLRadio, shows "<sales>  [-300..." once its heading row
+    ' in PL_ShowReport gets the Mono mend of issue 19.)
+    <Fact>
+    Public Sub G4_NewStatementsShowTheLedgersTotals()
+        Dim bank = ReportsData.Unique("Bank"), sales = ReportsData.Unique("Sales")
+        ChartNode(bank, ChartNode("ASSETS", 0))
+        ChartNode(sales, ChartNode("Operating Revenue", ChartNode("INCOME / REVENUE", 0)))
+        Dim asset = ChartLedger({"ASSETS", bank, ""}, 300D, 0D)
+        ChartLedger({"INCOME / REVENUE", "Operating Revenue", sales}, 0D, 300D)
+        Dim main = AccountingTests.OpenMain()
+        main.TrialBalanceNewBetaReleaseToolStripMenuItem.PerformClick()
+        Dim frm = Forms.FinanceReportFrm
+        Pump(1)
+        frm.StartDate.Value = Date.Today
+        frm.EndDate.Value = Date.Today
+        frm.BranchCombo.Text = Branch
+        frm.TbRadio.Checked = True
+        Assert.True(Pump(60, Function() Shows(frm.AccTBtblBindingSource, bank & "  [300")), String.Join("|", Errors))
+        Assert.True(Shows(frm.AccTBtblBindingSource, asset))
+        frm.BSRadio.Checked = True
+        Assert.True(Pump(60, Function() Shows(frm.BalanceSheetVerticalTBLBindingSource, bank & "  [300")), String.Join("|", Errors))
+        frm.Close()
+    End Sub
+
+    ' On a GST branch a line is added before any customer is chosen, with the item's SGST and CGST.
+    <Fact>
+    Public Sub GstLineIsAddedBeforeTheCustomer()
+        Dim item = NewItem(40, 100)
+        VExec("UPDATE ItemHeadTbl SET ItemSGSTPer = 9, ItemCGSTPer = 9, ItemIGSTPer = 18 WHERE ItemName = @p0", item)
+        StockIn(item, 10)
+        VExec("UPDATE CompanyTBL SET ComTaxType = 'GST' WHERE ComBranch = @p0", Branch)
+        Dim main = MainWindow.Open()
+        main.CompanyTBLTableAdapter.Fill(main.DordaFenDBDataSet.CompanyTBL)
+        Try
+            Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+            AddLine(frm, item, 2)
+            Dim line = frm.TransactionsTBLDataGridView.CurrentRow
+            Assert.Empty(Errors)
+            Assert.Equal(9D, CDec(line.Cells(37).Value))
+            Assert.Equal(18D, CDec(line.Cells(38).Value))
+            frm.Close()
+            Pump(0.5)
+        Finally
+            VExec("UPDATE CompanyTBL SET ComTaxType = 'VAT' WHERE ComBranch = @p0", Branch)
+            main.CompanyTBLTableAdapter.Fill(main.DordaFenDBDataSet.CompanyTBL)
+        End Try
+    End Sub
+End Class
