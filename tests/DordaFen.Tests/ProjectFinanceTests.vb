@@ -115,6 +115,7 @@ Public Class ProjectFinanceTests
         tb.StartDate.Value = Date.Today
         tb.EndDate.Value = Date.Today
         tb.BranchCombo.Text = Branch
+        tb.pvtemplatescmb.Text = "Standard"
         tb.TbRadio.Checked = True
         Pump(2)
         Assert.Equal("Trial Balance", tb.pvtittle.Text)
