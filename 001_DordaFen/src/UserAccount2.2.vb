@@ -15,6 +15,7 @@ Partial Public Class UserAccount2
             UserAcc2DataGridView.CurrentRow.Cells(4).Value = PcnameTXT.Text
             UserAcc2DataGridView.CurrentRow.Cells(5).Value = BranchAccCmb.Text
             UserAcc2DataGridView.CurrentRow.Cells(6).Value = pintxt.Text
+            UserAcc2DataGridView.CurrentRow.Cells(8).Value = UserGroupLBL.Text
             Me.Validate()
             UserAcc2BindingSource.EndEdit()
 
@@ -52,6 +53,8 @@ Partial Public Class UserAccount2
                     PBillDiscPerTextBox.Text = "Allow"
                     PerTypeTextBox.Text = "Vouchers"
                     Me.Validate()
+                    ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
+                    WriteBoundBoxes(Me, UsrPrmissBindingSource)
                     UsrPrmissBindingSource.EndEdit()
                     UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
                 End If
@@ -80,6 +83,7 @@ Partial Public Class UserAccount2
                     PBillDiscPerTextBox.Text = "Allow"
                     PerTypeTextBox.Text = "Journal"
                     Me.Validate()
+                    WriteBoundBoxes(Me, UsrPrmissBindingSource)
                     UsrPrmissBindingSource.EndEdit()
                     UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
                 End If
@@ -100,6 +104,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -110,6 +115,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -119,6 +125,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -128,6 +135,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -137,6 +145,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -146,6 +155,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -155,6 +165,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -164,6 +175,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -173,6 +185,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -182,6 +195,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -191,6 +205,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'PERMI TO SEE CASH BOARD
@@ -200,6 +215,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -210,6 +226,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -220,6 +237,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "DashBoard"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -230,6 +248,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -240,6 +259,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -250,6 +270,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -260,6 +281,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -270,6 +292,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             '''INSERT REPORT PERMISSIONS
@@ -280,6 +303,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'Stock REPORT
@@ -289,6 +313,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'Sales REPORT
@@ -298,6 +323,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -308,6 +334,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -318,6 +345,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -328,6 +356,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -338,6 +367,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -348,6 +378,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -358,6 +389,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -368,6 +400,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -378,6 +411,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -388,6 +422,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -398,6 +433,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -408,6 +444,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -418,6 +455,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -428,6 +466,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -438,6 +477,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -448,6 +488,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -458,6 +499,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -468,6 +510,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -478,6 +521,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -488,6 +532,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Reports"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -499,6 +544,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Analysis"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -509,6 +555,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Analysis"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'end of analysis
@@ -519,6 +566,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tax Report"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -529,6 +577,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Accounts"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             'accounts p/l
@@ -538,6 +587,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Accounts"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -548,6 +598,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Accounts"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -558,6 +609,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Accounts"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             ''PERMI TO PRICE UPDATER
@@ -567,6 +619,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             ''permi to attach
@@ -576,6 +629,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -586,6 +640,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
             ''''Permissiom to Reminders
@@ -595,6 +650,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -606,6 +662,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -616,6 +673,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -626,6 +684,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -636,6 +695,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -647,6 +707,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -657,6 +718,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -667,6 +729,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -677,6 +740,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -687,6 +751,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -698,6 +763,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -709,6 +775,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -720,6 +787,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -731,6 +799,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -741,6 +810,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -751,6 +821,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Tools"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -762,6 +833,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Analysis"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -772,6 +844,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Apps"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -782,6 +855,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Apps"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -793,6 +867,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Apps"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -804,6 +879,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -814,6 +890,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Block"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -824,6 +901,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Block"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -834,6 +912,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Block"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -848,6 +927,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -861,6 +941,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -874,6 +955,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -888,6 +970,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -902,6 +985,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -916,6 +1000,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -929,6 +1014,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -942,6 +1028,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -955,6 +1042,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -968,6 +1056,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -981,6 +1070,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -994,6 +1084,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1007,6 +1098,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1020,6 +1112,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1034,6 +1127,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1047,6 +1141,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1060,6 +1155,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1073,6 +1169,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1087,6 +1184,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1100,6 +1198,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1113,6 +1212,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1126,6 +1226,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1139,6 +1240,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1152,6 +1254,7 @@ Partial Public Class UserAccount2
             PDeleteTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Head Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1163,6 +1266,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1172,6 +1276,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1181,6 +1286,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1191,6 +1297,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1201,6 +1308,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1211,6 +1319,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1221,6 +1330,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1230,6 +1340,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1239,6 +1350,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1249,6 +1361,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1259,6 +1372,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1268,6 +1382,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1277,6 +1392,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1287,6 +1403,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1296,6 +1413,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1306,6 +1424,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1315,6 +1434,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1325,6 +1445,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1334,6 +1455,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1344,6 +1466,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1354,6 +1477,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1363,6 +1487,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1373,6 +1498,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1383,6 +1509,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1393,6 +1520,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1403,6 +1531,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1413,6 +1542,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1423,6 +1553,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1433,6 +1564,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1443,6 +1575,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1453,6 +1586,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1463,6 +1597,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1473,6 +1608,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1483,6 +1619,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1495,6 +1632,7 @@ Partial Public Class UserAccount2
             Me.Validate()
 
 
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissBindingSource.AddNew()
             PerUserNameTextBox.Text = UnameTxt.Text
@@ -1502,6 +1640,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1512,6 +1651,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1522,6 +1662,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1532,6 +1673,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1542,6 +1684,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1552,6 +1695,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1562,6 +1706,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1572,6 +1717,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1582,6 +1728,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Project Management"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1594,6 +1741,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Net Profit Analysis"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1604,6 +1752,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Net Profit Analysis"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1614,6 +1763,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Net Profit Analysis"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1624,6 +1774,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Net Profit Analysis"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1634,6 +1785,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Net Profit Analysis"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1644,6 +1796,7 @@ Partial Public Class UserAccount2
             PerTypeTextBox.Text = "Reports"
             PViewTextBox.Text = "Allow"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1655,6 +1808,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Block"
             PerTypeTextBox.Text = "Other Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1665,6 +1819,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Supervisory Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1675,6 +1830,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Supervisory Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1685,6 +1841,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Supervisory Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1695,6 +1852,7 @@ Partial Public Class UserAccount2
             PViewTextBox.Text = "Allow"
             PerTypeTextBox.Text = "Supervisory Permissions"
             Me.Validate()
+            WriteBoundBoxes(Me, UsrPrmissBindingSource)
             UsrPrmissBindingSource.EndEdit()
             UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 

@@ -51,7 +51,8 @@ Partial Public Class UserAccount2
             MsgBox("Please Fill Compleatly.")
             Exit Sub
         End If
-        CType(Me.UserGroupTBLBindingSource.AddNew(), DataRowView)("GroupName") = GroupNameTxt.Text.Trim
+        SelectNewRow(UserGroup_TBLDataGridView, Me.UserGroupTBLBindingSource.AddNew())
+        CType(Me.UserGroupTBLBindingSource.Current, DataRowView)("GroupName") = GroupNameTxt.Text.Trim
         Me.Validate()
         Me.UserGroupTBLBindingSource.EndEdit()
         Me.UserGroup_TBLTableAdapter.Update(Me.DordaFenDBDataSet)

@@ -64,7 +64,9 @@ Partial Public Class UserAccount2
                 ' values into the current row, EndEdit commits that row to the table, and Update
                 ' writes the pending insert to the database. If these three are reordered or one
                 ' is dropped, the values stay in the controls or a half-filled row is saved.
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does.
                 Me.Validate()
+                WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
                 Me.UsrPrmissBindingSource.EndEdit()
                 ' Update sends every pending change of the permission table, not only the row just
                 ' added.
@@ -99,6 +101,7 @@ Partial Public Class UserAccount2
                 ' and that is what keeps journal records apart from voucher records.
                 Me.PerTypeTextBox.Text = "Journal"
                 Me.Validate()
+                WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
                 Me.UsrPrmissBindingSource.EndEdit()
                 Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -123,6 +126,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -132,6 +136,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -141,6 +146,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -150,6 +156,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -159,6 +166,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -168,6 +176,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -177,6 +186,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -186,6 +196,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -196,6 +207,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -206,6 +218,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -217,6 +230,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -230,6 +244,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -241,6 +256,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -251,6 +267,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "DashBoard"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -263,6 +280,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -273,6 +291,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -283,6 +302,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -293,6 +313,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -304,6 +325,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -318,6 +340,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -328,6 +351,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -338,6 +362,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -348,6 +373,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -359,6 +385,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -369,6 +396,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -379,6 +407,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -389,6 +418,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -399,6 +429,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -409,6 +440,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -419,6 +451,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -429,6 +462,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -439,6 +473,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -449,6 +484,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -460,6 +496,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -471,6 +508,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -481,6 +519,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -491,6 +530,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -501,6 +541,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -511,6 +552,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -521,6 +563,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -532,6 +575,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Reports"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -546,6 +590,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Analysis"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -556,6 +601,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Analysis"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -567,6 +613,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tax Report"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -579,6 +626,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Accounts"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -590,6 +638,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Accounts"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -601,6 +650,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Accounts"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -612,6 +662,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Accounts"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -625,6 +676,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -635,6 +687,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -646,6 +699,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -657,6 +711,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -667,6 +722,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -678,6 +734,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -688,6 +745,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -698,6 +756,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -709,6 +768,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -719,6 +779,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -729,6 +790,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -739,6 +801,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -749,6 +812,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -759,6 +823,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -769,6 +834,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -779,6 +845,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -789,6 +856,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -800,6 +868,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -810,6 +879,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Tools"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -823,6 +893,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Analysis"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -835,6 +906,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Apps"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -845,6 +917,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Apps"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -855,6 +928,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Apps"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -867,6 +941,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -879,6 +954,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Block"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -889,6 +965,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Block"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -899,6 +976,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Block"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -916,6 +994,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -929,6 +1008,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -943,6 +1023,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -956,6 +1037,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -969,6 +1051,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -982,6 +1065,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -995,6 +1079,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1008,6 +1093,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1022,6 +1108,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1035,6 +1122,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1048,6 +1136,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1061,6 +1150,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1074,6 +1164,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1087,6 +1178,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1100,6 +1192,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1113,6 +1206,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1126,6 +1220,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1139,6 +1234,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1152,6 +1248,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1165,6 +1262,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1178,6 +1276,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1192,6 +1291,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1205,6 +1305,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1218,6 +1319,7 @@ Partial Public Class UserAccount2
         Me.PDeleteTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Head Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1232,6 +1334,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1241,6 +1344,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1250,6 +1354,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1259,6 +1364,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1268,6 +1374,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1277,6 +1384,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1286,6 +1394,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1295,6 +1404,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1305,6 +1415,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1315,6 +1426,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1324,6 +1436,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1333,6 +1446,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1343,6 +1457,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1352,6 +1467,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1362,6 +1478,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1372,6 +1489,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1382,6 +1500,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1392,6 +1511,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1402,6 +1522,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1412,6 +1533,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1422,6 +1544,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1432,6 +1555,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1442,6 +1566,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1451,6 +1576,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1461,6 +1587,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1471,6 +1598,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1481,6 +1609,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1491,6 +1620,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1501,6 +1631,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1511,6 +1642,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1521,6 +1653,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1531,6 +1664,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1541,6 +1675,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1551,6 +1686,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1561,6 +1697,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
 
         Me.UsrPrmissBindingSource.AddNew()
@@ -1569,6 +1706,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1579,6 +1717,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1589,6 +1728,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1599,6 +1739,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1608,6 +1749,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1618,6 +1760,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1628,6 +1771,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1638,6 +1782,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1648,6 +1793,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Project Management"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1660,6 +1806,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Net Profit Analysis"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1669,6 +1816,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Net Profit Analysis"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1678,6 +1826,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Net Profit Analysis"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1688,6 +1837,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Net Profit Analysis"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1697,6 +1847,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Net Profit Analysis"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1708,6 +1859,7 @@ Partial Public Class UserAccount2
         Me.PerTypeTextBox.Text = "Reports"
         Me.PViewTextBox.Text = "Allow"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1720,6 +1872,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Block"
         Me.PerTypeTextBox.Text = "Other Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1730,6 +1883,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Supervisory Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1740,6 +1894,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Supervisory Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1749,6 +1904,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Supervisory Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -1758,6 +1914,7 @@ Partial Public Class UserAccount2
         Me.PViewTextBox.Text = "Allow"
         Me.PerTypeTextBox.Text = "Supervisory Permissions"
         Me.Validate()
+        WriteBoundBoxes(Me, Me.UsrPrmissBindingSource)
         Me.UsrPrmissBindingSource.EndEdit()
         Me.UsrPrmissTableAdapter.Update(Me.DordaFenDBDataSet)
 
