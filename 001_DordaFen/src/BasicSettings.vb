@@ -99,6 +99,10 @@ Public Class BasicSettings
         ' Validate and EndEdit push the last edit into the row; without them UpdateAll may miss
         ' it.
         Me.Validate()
+        ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+        ' is put in edit first, or Mono refreshes every box from it on the first value written.
+        TryCast(CompanyTBLBindingSource.Current, DataRowView)?.BeginEdit()
+        WriteBoundBoxes(Me, CompanyTBLBindingSource)
         Me.CompanyTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MsgBox("Saved, Please Re-Open DordaFen")

@@ -226,7 +226,7 @@ Public Class MainWindowTests
 
     ' A6: a branch whose company row has no basic settings yet (as NewBranch saves it) opens the
     ' first-run wizard BasicSettings inside the main window; its steps save what the user enters into
-    ' that branch's CompanyTBL row.
+    ' that branch's CompanyTBL row, and Finish marks the row done.
     <Fact>
     Public Sub NewBranchOpensBasicSettingsWhichSavesItsSteps()
         Dim branchName = "Branch " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -275,6 +275,11 @@ Public Class MainWindowTests
                     Assert.Equal({"12 Harbour Road", "TRN-778", "Dinar", "Fils"}, {r(0), r(1), r(2), r(3)}.Select(Function(v) Convert.ToString(v)).ToArray())
                 End Using
             End Using
+            ' Finish marks the settings done, so the wizard no longer opens (its restart finds no program here).
+            wizard.CmbDesimal.Text = "00"
+            Record.Exception(Sub() wizard.ViewReport.PerformClick())
+            Assert.Equal("Done", Scalar("SELECT CompBasicSettings FROM CompanyTBL WHERE ComBranch = @p0", branchName))
+            Assert.Equal("n2", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComBranch = @p0", branchName))
             wizard.Close()
         Finally
             OpenFresh(Branch)
