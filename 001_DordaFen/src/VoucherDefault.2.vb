@@ -340,6 +340,10 @@ Partial Public Class VoucherDefault
                 ' MoveNext, means each row is stored before the next row loads into the same text
                 ' boxes.
                 Me.Validate()
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+                ' is put in edit first, or Mono refreshes every box from it on the first value written.
+                TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
+                WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
                 Me.VoucherSettingTBLBindingSource.EndEdit()
                 Me.VoucherSettingTBLTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -397,6 +401,10 @@ Partial Public Class VoucherDefault
                 VCToHeadTextBox.Text = "To :"
                 VCNoHeadTextBox.Text = "Voucher No. "
                 Me.Validate()
+                ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+                ' is put in edit first, or Mono refreshes every box from it on the first value written.
+                TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
+                WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
                 Me.VoucherSettingTBLBindingSource.EndEdit()
                 ' The same commit sequence as in the inventory block, so this row is stored before
                 ' the binding source moves on.

@@ -12,6 +12,10 @@ Partial Public Class TransactionsColumnWidthSettings
     ''' </summary>
     Private Sub ColumnWidthSave_Click(sender As Object, e As EventArgs) Handles ColumnWidthSave.Click
         Validate()
+        ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+        ' is put in edit first, or Mono refreshes every box from it on the first value written.
+        TryCast(VoucherSettingTBLBindingSource.Current, DataRowView)?.BeginEdit()
+        WriteBoundBoxes(Me, VoucherSettingTBLBindingSource)
         Me.VoucherSettingTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         ' The message appears only if UpdateAll returns without throwing.

@@ -183,32 +183,35 @@ Public Class JournalFormsTests
         End Try
     End Sub
 
-    ' From the Sales voucher's menu, Enable/Disable Columns opens the column width settings; a width
-    ' typed there is saved to the Sales setting and shown again (with its column ticked) on reopening.
+    ' From the Sales voucher's menu, Enable/Disable Columns opens the column width settings; a column
+    ' ticked there is saved with its width to the Sales setting and shown again ticked on reopening.
     <Fact>
     Public Sub ColumnWidthSettingsSaveAWidthAndShowItAgain()
         EnsureVoucherTitles()
-        Dim before = VTable("SELECT WSno FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)
+        Dim before = VTable("SELECT WBarCode FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)
+        VExec("UPDATE VoucherSettingTBL SET WBarCode = '0' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
         Try
             frm.EnableDisableColumnsToolStripMenuItem.PerformClick()
             Dim settings = Forms.TransactionsColumnWidthSettings
             Assert.True(Pump(5, Function() settings.Visible), String.Join("|", Messages))
-            Type(settings.WSnoTextBox, "57")
+            settings.BarcodeChk.Checked = True
+            Dim width = settings.WBarCodeTextBox.Text
+            Assert.NotEqual("0", width)
             settings.ColumnWidthSave.PerformClick()
             Assert.True(Pump(2, Function() Messages.Contains("Saved")), String.Join("|", Messages) & String.Join("|", Errors.Select(Function(x) x.ToString())))
-            Assert.Equal("57", CStr(VTable("SELECT WSno FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)))
+            Assert.Equal(width, CStr(VTable("SELECT WBarCode FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)))
             settings.Close()
             Pump(0.3)
 
             frm.EnableDisableColumnsToolStripMenuItem.PerformClick()
             settings = Forms.TransactionsColumnWidthSettings
             Assert.True(Pump(5, Function() settings.Visible), String.Join("|", Messages))
-            Assert.Equal("57", settings.WSnoTextBox.Text)
-            Assert.True(settings.SerialNochk.Checked)
+            Assert.Equal(width, settings.WBarCodeTextBox.Text)
+            Assert.True(settings.BarcodeChk.Checked)
             settings.Close()
         Finally
-            VExec("UPDATE VoucherSettingTBL SET WSno = @p1 WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch, before)
+            VExec("UPDATE VoucherSettingTBL SET WBarCode = @p1 WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch, before)
             If Forms.TransactionsColumnWidthSettings.Visible Then Forms.TransactionsColumnWidthSettings.Close()
             frm.Close()
             Pump(0.5)

@@ -292,10 +292,14 @@ Public Class MasterDataTests
 
     ' B11: Head Creation > Branch Head, New: the branch with its company details is saved with its
     ' colour, a "<Default>" stock location and its report title; the voucher defaults screen then
-    ' opens modally (its button restarts the program, so it is only closed here).
+    ' opens modally and its Re-Open writes the new branch's voucher defaults.
     <Fact>
     Public Sub B11_CreateBranch()
         Dim main = OpenMain()
+        ' The branch gets a voucher setting per voucher name; Re-Open writes their defaults.
+        For Each v In {"Sales", "Receipt"}
+            Exec("IF NOT EXISTS (SELECT 1 FROM VoucherNamesTBL WHERE VoucherName = @p0) INSERT INTO VoucherNamesTBL (VoucherName, VoucherTypeVC, VcType) VALUES (@p0, @p0, @p1)", v, If(v = "Sales", "Vouchers", "Journal"))
+        Next
         main.BranchHeadToolStripMenuItem.PerformClick()
         Pump(1)
         Dim list = Global.DordaFen.My.MyProject.Forms.BranchesFrm
@@ -321,7 +325,13 @@ Public Class MasterDataTests
         Dim closer As New Timer() With {.Interval = 200}
         AddHandler closer.Tick, Sub()
                                     Dim vd = Global.DordaFen.My.MyProject.Forms.VoucherDefault
-                                    If vd.Visible Then closer.Stop() : vd.Close()
+                                    If Not vd.Visible Then Return
+                                    closer.Stop()
+                                    ' Without a window manager the dialog is not activated; its Activated handler shows Re-Open.
+                                    GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vd, {EventArgs.Empty})
+                                    ' Re-Open then restarts the program, which is not found here.
+                                    Record.Exception(Sub() vd.BranchBTN.PerformClick())
+                                    vd.Close()
                                 End Sub
         closer.Start()
         frm.NextBtn.PerformClick()
@@ -332,6 +342,8 @@ Public Class MasterDataTests
         Assert.Equal("n3", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComBranch = @p0", branchId))
         Assert.Equal("Khaki", Scalar("SELECT BranchBackColor FROM BranchHeadTbl WHERE BranchName = @p0", branchId))
         Assert.Equal("<Default>", Scalar("SELECT StockLocationName FROM StockLocationHead WHERE StockLocBranch = @p0", branchId))
+        Assert.Equal("140", Scalar("SELECT WItem FROM VoucherSettingTBL WHERE VoucherBranch = @p0 AND VoucherName = 'Sales'", branchId))
+        Assert.Equal("Receipt", Scalar("SELECT VoucherHead FROM VoucherSettingTBL WHERE VoucherBranch = @p0 AND VoucherName = 'Receipt'", branchId))
         ' The rows of the other branches stay as they were.
         Assert.Equal("Test Company", Scalar("SELECT ComName FROM CompanyTBL WHERE ComBranch = @p0", Branch))
         Assert.False(frm.Visible)
