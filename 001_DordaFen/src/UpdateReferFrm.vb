@@ -36,6 +36,8 @@ Public Class UpdateReferFrm
                 ' An empty reference leaves the ledger row's cheque number as it was.
                 If MSReferenceTextBox.Text <> "" Then
                     LedChqNoTextBox.Text = MSReferenceTextBox.Text
+                    ' Mono does not pull a bound box into its row when the position moves, as .NET does.
+                    WriteBoundBoxes(Me, LedgerMainTBLBindingSource)
                 End If
 
 

@@ -32,4 +32,26 @@ Public Class MonoSettingsTests
         Next
         Global.DordaFen.My.MyProject.Forms.UserAccount2.Close()
     End Sub
+
+    ' L14: Administration > Update Data Entry > Update Statement Refer copies each voucher's
+    ' reference into its ledger lines.
+    <Fact>
+    Public Sub L14_VoucherReferencesGoIntoTheirLedgerLines()
+        Dim main = OpenMain()
+        Dim no = New Random().Next(800000, 899999)
+        Dim refs = {Unique("PO"), Unique("PO")}
+        For i = 0 To 1
+            Exec("INSERT INTO TransactionSingleTBL (MSVoucherName, MSVoucherType, MSBranch, MSInvNo, MSReference) VALUES ('Sales', 'Sales', @b, @n, @r)", "@b", Branch, "@n", no + i, "@r", refs(i))
+            For Each ledger In {"Cash", "Sales"}
+                Exec("INSERT INTO LedgerMainTBL (LedVoucherName, LedVoucherType, LedBranch, LedVoucherNumber, LedLedgerName) VALUES ('Sales', 'Sales', @b, @n, @l)", "@b", Branch, "@n", no + i, "@l", ledger)
+            Next
+        Next
+        main.UpdateStatementReferToolStripMenuItem1.PerformClick()
+        Pump(1)
+        Global.DordaFen.My.MyProject.Forms.UpdateReferFrm.Button2.PerformClick()
+        Assert.Contains("Updated", Messages)
+        For i = 0 To 1
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Sales' AND LedVoucherNumber = @n AND LedChqNo = @r", "@n", no + i, "@r", refs(i))))
+        Next
+    End Sub
 End Class
