@@ -188,7 +188,7 @@ L6:
         B = (Me.BranchHeadTblDataGridView.RowCount) + 1
         Me.BranchHeadTblBindingSource.MoveFirst()
         For xx As Integer = 1 To Val(B)
-            Me.ReportTittleBindingSource.AddNew()
+            SelectNewRow(Me.ReportTittleDataGridView, Me.ReportTittleBindingSource.AddNew())
             ' AddNew makes the new heading row current, and this copies the current branch's
             ' BranchName into RptBranch.
             Me.ReportTittleDataGridView.CurrentRow.Cells(0).Value = Me.BranchHeadTblDataGridView.CurrentRow.Cells(0).Value

@@ -54,4 +54,55 @@ Public Class MonoSettingsTests
             Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Sales' AND LedVoucherNumber = @n AND LedChqNo = @r", "@n", no + i, "@r", refs(i))))
         Next
     End Sub
+
+    ' L8: Administration > Repair DordaFen rebuilds a report title row for every branch, says so and
+    ' ends the program. The end is kept from running: while the message is up (the catcher paused)
+    ' a timer's exception stops the click. A timer whose tick threw ticks no more, and the handler's
+    ' On Error runs the rebuild once more, so each throw arms a new timer first. The option files the
+    ' repair rewrites are put back for the other tests.
+    <Fact>
+    Public Sub L8_RepairRebuildsTheReportTitles()
+        Dim main = OpenMain()
+        Dim other = Unique("Branch")
+        Exec("INSERT INTO BranchHeadTbl (BranchName) VALUES (@b)", "@b", other)
+        main.RepairDordaFenToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim options = ("MultiKOT EditableCost ByVoucher SectionChk1 SectionChk2 SectionChk3 SectionChk4 Section1Template Section1Printer Section2Template " &
+                       "Section2Printer Section3Template Section3Printer Section4Template Section4Printer AccountsSummary").Split(" "c).
+                      Select(Function(f) IO.Path.Combine(Global.DordaFen.My.MyProject.Application.Info.DirectoryPath, f & ".dll")).
+                      ToDictionary(Function(f) f, Function(f) If(IO.File.Exists(f), IO.File.ReadAllText(f), Nothing))
+        Dim answering = CType(AnswerYes(), Timer)
+        answering.Stop()
+        Dim boxes = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+        Dim timers As New List(Of Timer)
+        Dim arm As Action = Nothing
+        arm = Sub()
+                  Dim t As New Timer With {.Interval = 50}
+                  timers.Add(t)
+                  AddHandler t.Tick, Sub()
+                                         Dim box = boxes().LastOrDefault()
+                                         If box Is Nothing Then Return
+                                         t.Stop()
+                                         arm()
+                                         Throw New OperationCanceledException(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                     End Sub
+                  t.Start()
+              End Sub
+        arm()
+        Dim ex As Exception
+        Try
+            ex = Record.Exception(Sub() Global.DordaFen.My.MyProject.Forms.RepairDordafen.Button1.PerformClick())
+        Finally
+            timers.ForEach(Sub(x) x.Dispose())
+            boxes().ForEach(Sub(b) b.Close())
+            answering.Dispose()
+            For Each o In options
+                If o.Value Is Nothing Then IO.File.Delete(o.Key) Else IO.File.WriteAllText(o.Key, o.Value)
+            Next
+        End Try
+        Assert.Equal("Successfully Repaird.", Assert.IsType(Of OperationCanceledException)(ex).Message)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl b WHERE NOT EXISTS (SELECT 1 FROM ReportTittle r WHERE r.RptBranch = b.BranchName)")))
+        Assert.NotEqual(0, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @b", "@b", other)))
+        Global.DordaFen.My.MyProject.Forms.RepairDordafen.Close()
+    End Sub
 End Class
