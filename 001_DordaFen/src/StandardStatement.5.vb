@@ -157,6 +157,10 @@ L0:
         ' Validate and EndEdit push the title, date range, branch and opening balance text into
         ' the current ReportTittle row. Update then writes the row before the report is refreshed.
         Me.Validate()
+        ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+        ' is put in edit first, or Mono refreshes every box from it on the first value written.
+        TryCast(ReportTittleBindingSource.Current, DataRowView)?.BeginEdit()
+        WriteBoundBoxes(Me, ReportTittleBindingSource)
         Me.ReportTittleBindingSource.EndEdit()
         Me.ReportTittleTableAdapter.Update(Me.DordaFenDBDataSet)
         ReportTittleBindingSource.Filter = "RptBranch = '" & BranchCombo.Text & "'"

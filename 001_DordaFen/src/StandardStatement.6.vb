@@ -61,6 +61,10 @@ Partial Public Class StandardStatement
         ' then saves them, so the report data holds the title, dates, branch and opening balance
         ' just set.
         Me.Validate()
+        ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+        ' is put in edit first, or Mono refreshes every box from it on the first value written.
+        TryCast(ReportTittleBindingSource.Current, DataRowView)?.BeginEdit()
+        WriteBoundBoxes(Me, ReportTittleBindingSource)
         Me.ReportTittleBindingSource.EndEdit()
         Me.ReportTittleTableAdapter.Update(Me.DordaFenDBDataSet)
         ' The branch filter is applied again after the save and before the report is refreshed.

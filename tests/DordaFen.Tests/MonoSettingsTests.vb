@@ -105,4 +105,33 @@ Public Class MonoSettingsTests
         Assert.NotEqual(0, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @b", "@b", other)))
         Global.DordaFen.My.MyProject.Forms.RepairDordafen.Close()
     End Sub
+
+    ' F3: Reports > Statement Of Accounts printed with the Standard template: the printed title
+    ' and period are those of the statement shown, for one ledger and then for a second.
+    <Fact>
+    Public Sub F3_PrintedStatementHasItsOwnTitleAndPeriod()
+        Dim main = OpenMain()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        For n = 1 To 2
+            Dim ledger = NewLedger("SOA Ledger", "Customer", "Sundry Debtors")
+            AddLedgerLine("Sales", "Sales", n, Date.Today.AddDays(-n), ledger, 100D * n, 0D)
+            main.AccountHeadReportToolStripMenuItem.PerformClick()
+            Dim frm = forms.StatementOfAccSelectorFRm
+            Pump(1)
+            frm.LrdSrchTxt.Text = ledger
+            frm.StartDate.Value = Date.Today.AddDays(-10 * n)
+            Pump(0.5)
+            frm.Button1.PerformClick()
+            Dim st = forms.StandardStatement
+            Assert.True(Pump(10, Function() Not st.showtimer.Enabled))
+            st.TemplateCmb.Text = "Standard"
+            st.PrintBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @b AND RptTittle = @t AND RptDateFrmAndTo = @d", "@b", Branch,
+                                        "@t", st.MoveLbl.Text & " (Head : " & ledger & ")", "@d", st.StartDate.Text & " To " & st.EndDate.Text)))
+            st.Close()
+            frm.Close()
+        Next
+        forms.FinalAccountsFrm = Nothing
+    End Sub
 End Class
