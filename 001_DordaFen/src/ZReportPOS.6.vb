@@ -19,7 +19,7 @@ Partial Public Class ZReportPOS
         'For Payment Type Summary
         For k As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
             'Transfer data to datagridveiw
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             ' AddNew makes the new row current, so CurrentRow here is the row just added. Column 7
             ' of a transaction gives the payment type and column 4 gives its amount. The amount
             ' written now is replaced by the total worked out below.
@@ -31,12 +31,15 @@ Partial Public Class ZReportPOS
         'For Credit Card  Summary
         For i As Integer = 0 To DataGridView1.RowCount - 1
             'Transfer data to datagridveiw
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(i).Cells(4).Value
             MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(i).Cells(7).Value
         Next
 
         'remove duplicate rows
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPSummaryBindingSource.EndEdit()
+        MOPSummaryBindingSource.ResetBindings(False)
         For b As Integer = MOPSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             For y As Integer = b - 1 To 0 Step -1
                 ' Going backwards and comparing only with earlier rows keeps the first row for
@@ -44,7 +47,7 @@ Partial Public Class ZReportPOS
                 ' it, so the inner indexes stay valid. For example, names Cash, Card, Cash become
                 ' Cash, Card.
                 If MOPSummaryDataGridView.Rows(b).Cells(0).Value = MOPSummaryDataGridView.Rows(y).Cells(0).Value Then
-                    MOPSummaryDataGridView.Rows.RemoveAt(b)
+                    MOPSummaryBindingSource.RemoveAt(b)
                     Exit For
                 End If
             Next
@@ -99,7 +102,7 @@ Partial Public Class ZReportPOS
         ' transaction.
         For k As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
             'Transfer data to datagridveiw
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = TransactionSingleTBLDataGridView.Rows(k).Cells(8).Value
             MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = TransactionSingleTBLDataGridView.Rows(k).Cells(5).Value
         Next
@@ -108,16 +111,19 @@ Partial Public Class ZReportPOS
         'For Credit Card  Summary
         For i As Integer = 0 To DataGridView1.RowCount - 1
             'Transfer data to datagridveiw
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(i).Cells(8).Value
             MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(i).Cells(5).Value
         Next
 
         'remove duplicate rows
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPBankSummaryBindingSource.EndEdit()
+        MOPBankSummaryBindingSource.ResetBindings(False)
         For b As Integer = MOPBankSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             For y As Integer = b - 1 To 0 Step -1
                 If MOPBankSummaryDataGridView.Rows(b).Cells(0).Value = MOPBankSummaryDataGridView.Rows(y).Cells(0).Value Then
-                    MOPBankSummaryDataGridView.Rows.RemoveAt(b)
+                    MOPBankSummaryBindingSource.RemoveAt(b)
                     Exit For
                 End If
             Next
@@ -169,7 +175,7 @@ Partial Public Class ZReportPOS
         ' each transaction.
         For k As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
             'Transfer data to datagridveiw
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = TransactionSingleTBLDataGridView.Rows(k).Cells(9).Value
             MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = TransactionSingleTBLDataGridView.Rows(k).Cells(6).Value
         Next
@@ -178,17 +184,20 @@ Partial Public Class ZReportPOS
         'For Credit Card  Summary
         For i As Integer = 0 To DataGridView1.RowCount - 1
             'Transfer data to datagridveiw
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(i).Cells(9).Value
             MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(i).Cells(6).Value
         Next
 
 
         'remove duplicate rows
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        MOPCreditSummaryBindingSource.EndEdit()
+        MOPCreditSummaryBindingSource.ResetBindings(False)
         For b As Integer = MOPCreditSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             For y As Integer = b - 1 To 0 Step -1
                 If MOPCreditSummaryDataGridView.Rows(b).Cells(0).Value = MOPCreditSummaryDataGridView.Rows(y).Cells(0).Value Then
-                    MOPCreditSummaryDataGridView.Rows.RemoveAt(b)
+                    MOPCreditSummaryBindingSource.RemoveAt(b)
                     Exit For
                 End If
             Next
@@ -245,7 +254,7 @@ Partial Public Class ZReportPOS
 
                 ' AddNew moves the combined grid's position to the new row. This is why the source
                 ' grid is read through its own binding source, which advances separately.
-                MOPEmployeeSummaryBindingSource.AddNew()
+                SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = MOPSummaryDataGridView.CurrentRow.Cells(0).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = MOPSummaryDataGridView.CurrentRow.Cells(1).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = MOPSummaryDataGridView.CurrentRow.Cells(2).Value
@@ -262,7 +271,7 @@ Partial Public Class ZReportPOS
             ' Banks named "<Default>" are skipped in the same way.
             If MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value <> "<Default>" Then
 
-                MOPEmployeeSummaryBindingSource.AddNew()
+                SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(2).Value
@@ -281,7 +290,7 @@ Partial Public Class ZReportPOS
             If MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value <> "<Default>" Then
 
 
-                MOPEmployeeSummaryBindingSource.AddNew()
+                SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(2).Value

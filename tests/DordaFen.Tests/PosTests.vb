@@ -118,10 +118,11 @@ Public Class PosTests
     ' tender screen (ZReportPOS) instead of adding the item; the cashier picks Shift 1, opens it,
     ' counts the notes of the opening tender, enters the bank amount and saves: the shift row holds
     ' the opening tender and the shift is the one in use. Later the shift is closed on the same
-    ' screen with its closing tender, which the row then holds too.
+    ' screen with its closing tender, which the row then holds too, and the Z summary totals the shift's sales.
     <Fact>
     Public Sub CompulsoryTenderOpensShiftWithOpeningTender()
         VExec("DELETE FROM ZPOSReport WHERE ZUser = @p0 AND ZBranch = @p1 AND Zdate = @p2", User, Branch, Date.Today)
+        VExec("DELETE FROM TransactionSingleTBL WHERE MSUser = @p0 AND MSMOPCashAccount LIKE 'Till %'", User)
         Dim item = NewItem(40, 100)
         Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
         Dim main = Forms.MdiMainFrm
@@ -169,6 +170,12 @@ Public Class PosTests
             Assert.Equal(30D, CDec(row.Rows(0)("ZOpeningBank")))
             Assert.Equal("Save", CStr(row.Rows(0)("ZOpeningSave")))
             Assert.True(IsDBNull(row.Rows(0)("ZClosingSave")) OrElse CStr(row.Rows(0)("ZClosingSave")) = "")
+            ' Two cash sales of the shift, paid into one till account.
+            Dim till = "Till " & Guid.NewGuid().ToString("N").Substring(0, 8)
+            For Each amount In {100D, 15D}
+                VExec("INSERT INTO TransactionSingleTBL (MSVoucherName, MSVoucherType, MSBranch, MSUser, MSShift, MSDate, MSNetTotal, MSMOPCashAmt, MSMOPBankAmt, MSMOPCreditAmt, MSMOPCashAccount, MSMOPBankAccount, MSMOPCreditAccount) " &
+                      "VALUES ('POS', 'Sales', @p0, @p1, 'Shift 1', @p2, @p3, @p3, 0, 0, @p4, '<Default>', '<Default>')", Branch, User, Date.Today, amount, till)
+            Next
 
             ' Closing: the Z-report button of the voucher opens the screen again; Shift 1 is closed
             ' with its counted closing tender and the Z-report is worked out.
@@ -197,6 +204,9 @@ Public Class PosTests
             Assert.Equal(40D, CDec(row.Rows(0)("ZClosingBank")))
             Assert.Equal("Save", CStr(row.Rows(0)("ZClosingSave")))
             Assert.NotEqual("", CStr(row.Rows(0)("ZClosingTime")))
+            ' The Z summary totals the shift's sales per payment account.
+            Dim tillRow = z.MOPSummaryDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Equals(r.Cells(0).Value, till))
+            Assert.Equal(115D, CDec(tillRow.Cells(1).Value))
             z.CloseBtn.PerformClick()
             Pump(0.5)
             Assert.Equal("", main.ShiftTXT.Text)
