@@ -1,0 +1,137 @@
+' Issue 20: settings, admin and report screens whose code writes bound boxes or grid rows, run
+' from their menus under Mono (users and permissions, statement references, repair, statement print).
+Public Class MonoSettingsTests
+    Inherits ReportsData
+
+    ' L1: Administration > User Accounts: a new group and a new user of that group each get the
+    ' default permission list under their own name, and the user keeps the group chosen for it.
+    <Fact>
+    Public Sub L1_NewGroupAndUserGetTheirPermissions()
+        Dim main = OpenMain()
+        Dim group = Unique("Group"), user = Unique("clerk")
+        main.UserAccountsToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.UserAccount2
+        frm.UserGrpBtn.PerformClick()
+        frm.GroupNameTxt.Text = group
+        frm.GroupSaveBtn.PerformClick()
+        frm.NewUsr.PerformClick()
+        frm.NewUserBtn.PerformClick()
+        frm.UnameTxt.Text = user
+        frm.PassTxt.Text = "k2pw"
+        frm.pintxt.Text = "3333"
+        frm.BranchTxt.Text = Branch
+        frm.RollTxt.SelectedItem = "User"
+        frm.BranchAccCmb.Text = "All Branches"
+        frm.UserGroupLBL.SelectedIndex = frm.UserGroupLBL.FindStringExact(group)
+        frm.SvBtn.PerformClick()
+        Assert.Equal(group, Scalar("SELECT UserGroup FROM UserAcc2 WHERE UserName = @u", "@u", user))
+        For Each name In {group, user}
+            Assert.Equal("Allow", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Cash On Hand' AND PerType = 'DashBoard'", "@u", name))
+            Assert.Equal("Block", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Show Fake Cost Instead of Cost Price'", "@u", name))
+        Next
+        Global.DordaFen.My.MyProject.Forms.UserAccount2.Close()
+    End Sub
+
+    ' L14: Administration > Update Data Entry > Update Statement Refer copies each voucher's
+    ' reference into its ledger lines.
+    <Fact>
+    Public Sub L14_VoucherReferencesGoIntoTheirLedgerLines()
+        Dim main = OpenMain()
+        Dim no = New Random().Next(800000, 899999)
+        Dim refs = {Unique("PO"), Unique("PO")}
+        For i = 0 To 1
+            Exec("INSERT INTO TransactionSingleTBL (MSVoucherName, MSVoucherType, MSBranch, MSInvNo, MSReference) VALUES ('Sales', 'Sales', @b, @n, @r)", "@b", Branch, "@n", no + i, "@r", refs(i))
+            For Each ledger In {"Cash", "Sales"}
+                Exec("INSERT INTO LedgerMainTBL (LedVoucherName, LedVoucherType, LedBranch, LedVoucherNumber, LedLedgerName) VALUES ('Sales', 'Sales', @b, @n, @l)", "@b", Branch, "@n", no + i, "@l", ledger)
+            Next
+        Next
+        main.UpdateStatementReferToolStripMenuItem1.PerformClick()
+        Pump(1)
+        Global.DordaFen.My.MyProject.Forms.UpdateReferFrm.Button2.PerformClick()
+        Assert.Contains("Updated", Messages)
+        For i = 0 To 1
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Sales' AND LedVoucherNumber = @n AND LedChqNo = @r", "@n", no + i, "@r", refs(i))))
+        Next
+    End Sub
+
+    ' L8: Administration > Repair DordaFen rebuilds a report title row for every branch, says so and
+    ' ends the program. The end is kept from running: while the message is up (the catcher paused)
+    ' a timer's exception stops the click. A timer whose tick threw ticks no more, and the handler's
+    ' On Error runs the rebuild once more, so each throw arms a new timer first. The option files the
+    ' repair rewrites are put back for the other tests.
+    <Fact>
+    Public Sub L8_RepairRebuildsTheReportTitles()
+        Dim main = OpenMain()
+        Dim other = Unique("Branch")
+        Exec("INSERT INTO BranchHeadTbl (BranchName) VALUES (@b)", "@b", other)
+        main.RepairDordaFenToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim options = ("MultiKOT EditableCost ByVoucher SectionChk1 SectionChk2 SectionChk3 SectionChk4 Section1Template Section1Printer Section2Template " &
+                       "Section2Printer Section3Template Section3Printer Section4Template Section4Printer AccountsSummary").Split(" "c).
+                      Select(Function(f) IO.Path.Combine(Global.DordaFen.My.MyProject.Application.Info.DirectoryPath, f & ".dll")).
+                      ToDictionary(Function(f) f, Function(f) If(IO.File.Exists(f), IO.File.ReadAllText(f), Nothing))
+        Dim answering = CType(AnswerYes(), Timer)
+        answering.Stop()
+        Dim boxes = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+        Dim timers As New List(Of Timer)
+        Dim arm As Action = Nothing
+        arm = Sub()
+                  Dim t As New Timer With {.Interval = 50}
+                  timers.Add(t)
+                  AddHandler t.Tick, Sub()
+                                         Dim box = boxes().LastOrDefault()
+                                         If box Is Nothing Then Return
+                                         t.Stop()
+                                         arm()
+                                         Throw New OperationCanceledException(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                     End Sub
+                  t.Start()
+              End Sub
+        arm()
+        Dim ex As Exception
+        Try
+            ex = Record.Exception(Sub() Global.DordaFen.My.MyProject.Forms.RepairDordafen.Button1.PerformClick())
+        Finally
+            timers.ForEach(Sub(x) x.Dispose())
+            boxes().ForEach(Sub(b) b.Close())
+            answering.Dispose()
+            For Each o In options
+                If o.Value Is Nothing Then IO.File.Delete(o.Key) Else IO.File.WriteAllText(o.Key, o.Value)
+            Next
+        End Try
+        Assert.Equal("Successfully Repaird.", Assert.IsType(Of OperationCanceledException)(ex).Message)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl b WHERE NOT EXISTS (SELECT 1 FROM ReportTittle r WHERE r.RptBranch = b.BranchName)")))
+        Assert.NotEqual(0, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @b", "@b", other)))
+        Global.DordaFen.My.MyProject.Forms.RepairDordafen.Close()
+    End Sub
+
+    ' F3: Reports > Statement Of Accounts printed with the Standard template: the printed title
+    ' and period are those of the statement shown, for one ledger and then for a second.
+    <Fact>
+    Public Sub F3_PrintedStatementHasItsOwnTitleAndPeriod()
+        Dim main = OpenMain()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        For n = 1 To 2
+            Dim ledger = NewLedger("SOA Ledger", "Customer", "Sundry Debtors")
+            AddLedgerLine("Sales", "Sales", n, Date.Today.AddDays(-n), ledger, 100D * n, 0D)
+            main.AccountHeadReportToolStripMenuItem.PerformClick()
+            Dim frm = forms.StatementOfAccSelectorFRm
+            Pump(1)
+            frm.LrdSrchTxt.Text = ledger
+            frm.StartDate.Value = Date.Today.AddDays(-10 * n)
+            Pump(0.5)
+            frm.Button1.PerformClick()
+            Dim st = forms.StandardStatement
+            Assert.True(Pump(10, Function() Not st.showtimer.Enabled))
+            st.TemplateCmb.Text = "Standard"
+            st.PrintBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @b AND RptTittle = @t AND RptDateFrmAndTo = @d", "@b", Branch,
+                                        "@t", st.MoveLbl.Text & " (Head : " & ledger & ")", "@d", st.StartDate.Text & " To " & st.EndDate.Text)))
+            st.Close()
+            frm.Close()
+        Next
+        forms.FinalAccountsFrm = Nothing
+    End Sub
+End Class
