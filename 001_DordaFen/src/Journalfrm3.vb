@@ -135,9 +135,8 @@ Partial Public Class Journalfrm3
                                 Else
                                     ' AddNew makes the new row current, and every CurrentRow write
                                     ' below depends on that.
-                                    LedgerVoucherTBLBindingSource.AddNew()
-                                    ' Mono's grid does not follow the new position when it had no current row before.
-                                    LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(8)
+                                    EndNewRow(LedgerVoucherTBLDataGridView)
+                                    SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
 
                                     LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
 
@@ -250,9 +249,8 @@ Partial Public Class Journalfrm3
                             If PayFromCombo.Text = LedgerCombo.Text Then
                                 MsgBox("Error , Dr and Cr are same.")
                             Else
-                                LedgerVoucherTBLBindingSource.AddNew()
-                                ' Mono's grid does not follow the new position when it had no current row before.
-                                LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(8)
+                                EndNewRow(LedgerVoucherTBLDataGridView)
+                                SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
 
                                 LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
 

@@ -10,6 +10,15 @@ Module MonoGrid
         Next
     End Sub
 
+    ' Mono's grid shows a new row of its list twice once the row is committed (by the next AddNew or a
+    ' move), the second copy unbound at the end. Screens that loop over the grid's rows commit the new
+    ' row here, before the next AddNew and before they save, and the rows are built again from the list.
+    Sub EndNewRow(grid As DataGridView)
+        Dim source = CType(grid.DataSource, BindingSource)
+        source.EndEdit()
+        source.ResetBindings(False)
+    End Sub
+
     ' Mono's EndEdit does not pull the bound boxes' text into the row, as .NET's does, so screens
     ' write the boxes bound to a source before they end its edit.
     Sub WriteBoundBoxes(form As Form, source As Object)

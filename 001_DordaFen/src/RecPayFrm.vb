@@ -81,9 +81,8 @@ Partial Public Class RecPayFrm
         If SearchText2.Text = "" Then
             MsgBox("Please Select A Leadger")
         Else
-            LedgerVoucherTBLBindingSource.AddNew()
-            ' Mono's grid does not follow the new position when it had no current row before.
-            LedgerVoucherTBLDataGridView.CurrentCell = LedgerVoucherTBLDataGridView.Rows(LedgerVoucherTBLBindingSource.Position).Cells(12)
+            EndNewRow(LedgerVoucherTBLDataGridView)
+            SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
 
 
             LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text

@@ -39,26 +39,28 @@ Public Class AccountingTests
         Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
         Dim capital = NewLedger("Capital", "Capital", "Capital Account")
         Dim frm = OpenJournal(Nothing)
+        Pump(3, Function() Not frm.loadclicktimer.Enabled)
         Dim vcNo = frm.VcNoTxt.Text
-        Pick(frm.PayFromCombo, capital)
-        Pick(frm.LedgerCombo, rent)
-        frm.AmountTxt.Text = "125.5"
-        frm.DescriptionTxt.Text = "Rent for March"
-        frm.AddBtn.PerformClick()
-        Pump(0.5)
-        Assert.Equal(1, frm.LedgerVoucherTBLDataGridView.RowCount)
-        Assert.Equal("125.500", frm.BillAmountNet.Text)
+        For Each amount In {"125.5", "20", "4.5"}
+            Pick(frm.PayFromCombo, capital)
+            Pick(frm.LedgerCombo, rent)
+            frm.AmountTxt.Text = amount
+            frm.DescriptionTxt.Text = "Rent for March"
+            frm.AddBtn.PerformClick()
+            Pump(0.5)
+        Next
+        Assert.Equal(3, frm.LedgerVoucherTBLDataGridView.RowCount)
+        Assert.Equal("150.000", frm.BillAmountNet.Text)
         frm.SaveBtn2.PerformClick()
         Pump(1)
 
-        Dim v = Table("SELECT LedSinDebitLedger, LedSinCreditLedger, LedSinAmount, LedSinVoucherType FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'Journal' AND LedSinVoucherNo = @p0 AND LedSinCreditLedger = @p1", vcNo, capital)
-        Assert.Equal(1, v.Rows.Count)
-        Assert.Equal(rent, CStr(v.Rows(0)("LedSinDebitLedger")))
-        Assert.Equal(125.5D, CDec(v.Rows(0)("LedSinAmount")))
-        Dim m = Table("SELECT LedLedgerName, LedDr, LedCr FROM LedgerMainTBL WHERE LedLedgerName IN (@p0, @p1) ORDER BY LedDr", rent, capital)
+        Dim v = Table("SELECT LedSinDebitLedger, LedSinAmount FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'Journal' AND LedSinVoucherNo = @p0 AND LedSinCreditLedger = @p1 ORDER BY LedSinSNo", vcNo, capital)
+        Assert.Equal({125.5D, 20D, 4.5D}, v.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("LedSinAmount"))))
+        Assert.Equal(rent, CStr(v.Rows(2)("LedSinDebitLedger")))
+        Dim m = Table("SELECT LedLedgerName, SUM(LedDr), SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName IN (@p0, @p1) GROUP BY LedLedgerName ORDER BY 2", rent, capital)
         Assert.Equal(2, m.Rows.Count)
-        Assert.Equal(capital, CStr(m.Rows(0)("LedLedgerName"))) : Assert.Equal(125.5D, CDec(m.Rows(0)("LedCr")))
-        Assert.Equal(rent, CStr(m.Rows(1)("LedLedgerName"))) : Assert.Equal(125.5D, CDec(m.Rows(1)("LedDr")))
+        Assert.Equal(capital, CStr(m.Rows(0)(0))) : Assert.Equal(150D, CDec(m.Rows(0)(2)))
+        Assert.Equal(rent, CStr(m.Rows(1)(0))) : Assert.Equal(150D, CDec(m.Rows(1)(1)))
         If Not frm.IsDisposed Then frm.Close()
     End Sub
 

@@ -34,27 +34,29 @@ Public Class JournalFormsTests
         Dim capital = NewLedger("Capital", "Capital", "Capital Account")
         Dim main = AccountingTests.OpenMain()
         Dim frm = OpenJournalAdv(main)
+        Pump(3, Function() Not frm.loadclictimer.Enabled)
         Assert.Equal("JournalAdv", frm.TittleHead.Text)
         Dim vcNo = frm.VcNoTxt.Text
-        Pick(frm.PayFromCombo, capital)
-        Pick(frm.LedgerCombo, rent)
-        frm.AmountTxt.Text = "75.25"
-        frm.DescriptionTxt.Text = "Rent for April"
-        frm.AddBtn.PerformClick()
-        Pump(0.5)
-        Assert.Equal(1, frm.LedgerVoucherTBLDataGridView.RowCount)
-        Assert.Equal("75.250", frm.BillAmountNet.Text)
+        For Each amount In {"75.25", "4.75"}
+            Pick(frm.PayFromCombo, capital)
+            Pick(frm.LedgerCombo, rent)
+            frm.AmountTxt.Text = amount
+            frm.DescriptionTxt.Text = "Rent for April"
+            frm.AddBtn.PerformClick()
+            Pump(0.5)
+        Next
+        Assert.Equal(2, frm.LedgerVoucherTBLDataGridView.RowCount)
+        Assert.Equal("80.000", frm.BillAmountNet.Text)
         frm.SaveBtn2.PerformClick()
         Assert.True(Pump(10, Function() Not frm.Visible), String.Join("|", Messages) & String.Join("|", Errors.Select(Function(x) x.ToString())))
 
-        Dim v = Table("SELECT LedSinDebitLedger, LedSinAmount, LedSinNarration FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'JournalAdv' AND LedSinVoucherNo = @p0 AND LedSinCreditLedger = @p1", vcNo, capital)
-        Assert.Equal(1, v.Rows.Count)
-        Assert.Equal(rent, CStr(v.Rows(0)("LedSinDebitLedger")))
-        Assert.Equal(75.25D, CDec(v.Rows(0)("LedSinAmount")))
-        Dim m = Table("SELECT LedLedgerName, LedDr, LedCr FROM LedgerMainTBL WHERE LedVoucherName = 'JournalAdv' AND LedVoucherNumber = @p0 AND LedLedgerName IN (@p1, @p2) ORDER BY LedDr", vcNo, rent, capital)
+        Dim v = Table("SELECT LedSinDebitLedger, LedSinAmount, LedSinNarration FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'JournalAdv' AND LedSinVoucherNo = @p0 AND LedSinCreditLedger = @p1 ORDER BY LedSinSNo", vcNo, capital)
+        Assert.Equal({75.25D, 4.75D}, v.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("LedSinAmount"))))
+        Assert.Equal(rent, CStr(v.Rows(1)("LedSinDebitLedger")))
+        Dim m = Table("SELECT LedLedgerName, SUM(LedDr), SUM(LedCr) FROM LedgerMainTBL WHERE LedVoucherName = 'JournalAdv' AND LedVoucherNumber = @p0 AND LedLedgerName IN (@p1, @p2) GROUP BY LedLedgerName ORDER BY 2", vcNo, rent, capital)
         Assert.Equal(2, m.Rows.Count)
-        Assert.Equal(capital, CStr(m.Rows(0)("LedLedgerName"))) : Assert.Equal(75.25D, CDec(m.Rows(0)("LedCr")))
-        Assert.Equal(rent, CStr(m.Rows(1)("LedLedgerName"))) : Assert.Equal(75.25D, CDec(m.Rows(1)("LedDr")))
+        Assert.Equal(capital, CStr(m.Rows(0)(0))) : Assert.Equal(80D, CDec(m.Rows(0)(2)))
+        Assert.Equal(rent, CStr(m.Rows(1)(0))) : Assert.Equal(80D, CDec(m.Rows(1)(1)))
 
         ' Opened again with the saved number, the voucher loads its line from the database.
         frm = OpenJournalAdv(main)
@@ -62,9 +64,9 @@ Public Class JournalFormsTests
         frm.LoadBtn.PerformClick()
         Pump(0.5)
         Assert.True(frm.Alter.Checked)
-        Assert.Equal(1, frm.LedgerVoucherTBLDataGridView.RowCount)
-        Assert.Equal(rent, CStr(frm.LedgerVoucherTBLDataGridView.Rows(0).Cells(9).Value))
-        Assert.Equal("75.250", frm.BillAmountNet.Text)
+        Assert.Equal(2, frm.LedgerVoucherTBLBindingSource.Count)
+        Assert.Equal(rent, CStr(frm.LedgerVoucherTBLDataGridView.Rows(1).Cells(9).Value))
+        Assert.Equal("80.000", frm.BillAmountNet.Text)
         frm.Close()
     End Sub
     ' Saves a Capital-to-Rent journal on the Journal voucher, opens it again and clicks Print (menu,
