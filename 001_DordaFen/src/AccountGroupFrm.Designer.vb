@@ -192,6 +192,7 @@ Partial Class AccountGroupFrm
         '
         'AccountGroupHeadDataGridView
         '
+        Me.AccountGroupHeadDataGridView.AllowUserToAddRows = False
         Me.AccountGroupHeadDataGridView.AutoGenerateColumns = False
         Me.AccountGroupHeadDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.AccountGroupHeadDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.GroupAct})

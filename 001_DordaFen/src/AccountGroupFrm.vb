@@ -237,7 +237,7 @@ Public Class AccountGroupFrm
                     ' The name filter may have emptied the list; Mono's CurrencyManager then keeps
                     ' position 0 and the EndEdit inside AddNew fails, so the filter goes first.
                     Me.AccountGroupHeadBindingSource.RemoveFilter()
-                    Me.AccountGroupHeadBindingSource.AddNew()
+                    Me.AccountGroupHeadBindingSource.Position = Me.AccountGroupHeadBindingSource.IndexOf(Me.AccountGroupHeadBindingSource.AddNew())
                     GroupNameTextBox.Text = AcgroupTxt.Text
                     GrupUnderTextBox.Text = UnderCmb.Text
                     GroupActTextBox.Text = ComboBox1.Text
@@ -273,6 +273,8 @@ Public Class AccountGroupFrm
                         ' permissions and resizes the border, leaving an empty form for the next
                         ' group. The new PermissionTimer starts enabled, so the view check runs
                         ' again.
+                        ' Mono paints the removed simple-style ComboBox1 without a parent and fails.
+                        ComboBox1.Dispose()
                         Me.Controls.Clear()
                         Me.InitializeComponent()
                         AccountGroupFrm_Load(e, e)

@@ -126,7 +126,7 @@ Partial Class AdditionalVouchers
                     UserAcc2BindingSource.MoveNext()
                 Next
                 UserAcc2BindingSource.MoveFirst()
-                VoucherNamesTBLBindingSource.AddNew()
+                VoucherNamesTBLBindingSource.Position = VoucherNamesTBLBindingSource.IndexOf(VoucherNamesTBLBindingSource.AddNew())
                 VoucherNameTextBox1.Text = VoucherName.Text
                 VoucherTypeVCTextBox.Text = VoucherTypeCombo.Text
                 If VoucherTypeCombo.Text = "Receipt" Or VoucherTypeCombo.Text = "Payment" Or VoucherTypeCombo.Text = "Contra" Or VoucherTypeCombo.Text = "Opening" Or VoucherTypeCombo.Text = "Journal" Then

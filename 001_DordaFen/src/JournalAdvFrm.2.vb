@@ -217,7 +217,7 @@ values(
 
             ' Each pass reads the grid's current row, which follows the binding source position,
             ' and then moves to the next record, once per grid row.
-            EndNewRow(LedgerVoucherTBLDataGridView)
+            RebuildRows(LedgerVoucherTBLDataGridView)
             Dim Limit As Integer = LedgerVoucherTBLDataGridView.RowCount + 1
             LedgerVoucherTBLBindingSource.MoveFirst()
             For A = 1 To Val(Limit) - 1

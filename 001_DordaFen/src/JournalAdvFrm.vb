@@ -54,7 +54,7 @@ Partial Public Class JournalAdvFrm
                 Else
 
                     ' AddNew makes the new row current, so the cell writes below fill that row.
-                    EndNewRow(LedgerVoucherTBLDataGridView)
+                    RebuildRows(LedgerVoucherTBLDataGridView)
                     SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
                     LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
                     LedgerVoucherTBLDataGridView.CurrentRow.Cells(2).Value = MdiMainFrm.VoucherTypeTextBox.Text

@@ -66,7 +66,7 @@ Partial Public Class Journalfrm3
             Me.Close()
             Exit Sub
         End If
-        EndNewRow(LedgerVoucherTBLDataGridView)
+        RebuildRows(LedgerVoucherTBLDataGridView)
         ' RowCount is compared with the string "0", which VB converts to a number. A voucher with
         ' no grid rows is refused before anything is written.
         If LedgerVoucherTBLDataGridView.RowCount = "0" Then

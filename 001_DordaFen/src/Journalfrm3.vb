@@ -135,7 +135,7 @@ Partial Public Class Journalfrm3
                                 Else
                                     ' AddNew makes the new row current, and every CurrentRow write
                                     ' below depends on that.
-                                    EndNewRow(LedgerVoucherTBLDataGridView)
+                                    RebuildRows(LedgerVoucherTBLDataGridView)
                                     SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
 
                                     LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text
@@ -249,7 +249,7 @@ Partial Public Class Journalfrm3
                             If PayFromCombo.Text = LedgerCombo.Text Then
                                 MsgBox("Error , Dr and Cr are same.")
                             Else
-                                EndNewRow(LedgerVoucherTBLDataGridView)
+                                RebuildRows(LedgerVoucherTBLDataGridView)
                                 SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
 
                                 LedgerVoucherTBLDataGridView.CurrentRow.Cells(1).Value = TittleHead.Text

@@ -11,9 +11,9 @@ Module MonoGrid
     End Sub
 
     ' Mono's grid shows a new row of its list twice once the row is committed (by the next AddNew or a
-    ' move), the second copy unbound at the end. Screens that loop over the grid's rows commit the new
-    ' row here, before the next AddNew and before they save, and the rows are built again from the list.
-    Sub EndNewRow(grid As DataGridView)
+    ' move), the second copy unbound at the end. Screens that loop over the grid's rows call this
+    ' before AddNew and before they save: the new row is committed and the rows built again from the list.
+    Sub RebuildRows(grid As DataGridView)
         Dim source = CType(grid.DataSource, BindingSource)
         source.EndEdit()
         source.ResetBindings(False)

@@ -46,7 +46,7 @@ Public Class NotesFrm
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("Please Fill Compleatly")
         Else
-            Me.NotesTBLBindingSource.AddNew()
+            SelectNewRow(NotesTBLDataGridView, Me.NotesTBLBindingSource.AddNew())
             NoteBranchTextBox.Text = MdiMainFrm.branchlbl.Text
             NoteHeadTextBox.Text = TextBox1.Text
             NoteDescriptionTextBox.Text = TextBox2.Text

@@ -31,7 +31,7 @@ Partial Public Class RecPayFrm
         End If
         'NEW OR EDIT----------------------------
 
-        EndNewRow(LedgerVoucherTBLDataGridView)
+        RebuildRows(LedgerVoucherTBLDataGridView)
         If LedgerVoucherTBLDataGridView.RowCount = "0" Then
             ' With no lines nothing would be written, and every loop below would run zero times.
             MsgBox("Cant process without entries.")

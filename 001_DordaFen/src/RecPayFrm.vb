@@ -81,7 +81,7 @@ Partial Public Class RecPayFrm
         If SearchText2.Text = "" Then
             MsgBox("Please Select A Leadger")
         Else
-            EndNewRow(LedgerVoucherTBLDataGridView)
+            RebuildRows(LedgerVoucherTBLDataGridView)
             SelectNewRow(LedgerVoucherTBLDataGridView, LedgerVoucherTBLBindingSource.AddNew())
 
 

@@ -152,7 +152,7 @@ Public Class StockLocationHeadFrm
                 Else
                     ' The bound text boxes must be filled after AddNew. Validate then pushes their
                     ' values into the new row before EndEdit commits it.
-                    Me.StockLocationHeadBindingSource.AddNew()
+                    Me.StockLocationHeadBindingSource.Position = Me.StockLocationHeadBindingSource.IndexOf(Me.StockLocationHeadBindingSource.AddNew())
                     Me.StockLocBranchTextBox.Text = MdiMainFrm.branchlbl.Text
                     Me.StockLocationNameTextBox.Text = BranchTxt.Text
                     Me.Validate()

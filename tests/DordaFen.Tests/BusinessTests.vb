@@ -185,12 +185,17 @@ Public Class BusinessTests
         main.BusinessNotesToolStripMenuItem.PerformClick()
         Pump(1)
         Dim frm = Global.DordaFen.My.MyProject.Forms.NotesFrm
-        frm.Button5.PerformClick()
-        frm.TextBox1.Text = head
-        frm.TextBox2.Text = "Bring samples"
-        frm.AddBtn.PerformClick()
-        Pump(0.3)
-        Assert.Equal("Bring samples", Scalar("SELECT NoteDescription FROM NotesTBL WHERE NoteHead = @p0 AND NoteBranch = @p1", head, Branch))
+        Dim before = CInt(Scalar("SELECT COUNT(*) FROM NotesTBL"))
+        For Each note In {"Bring samples", "Pay the loan"}
+            frm.Button5.PerformClick()
+            frm.TextBox1.Text = head
+            frm.TextBox2.Text = note
+            frm.AddBtn.PerformClick()
+            Pump(0.3)
+        Next
+        Assert.Equal(before + 2, CInt(Scalar("SELECT COUNT(*) FROM NotesTBL")))
+        Assert.Equal("Bring samples", Scalar("SELECT MIN(NoteDescription) FROM NotesTBL WHERE NoteHead = @p0 AND NoteBranch = @p1", head, Branch))
+        Assert.Equal("Pay the loan", Scalar("SELECT MAX(NoteDescription) FROM NotesTBL WHERE NoteHead = @p0 AND NoteBranch = @p1", head, Branch))
         Assert.False(frm.Panel1.Visible)
         Assert.Empty(Errors)
         frm.Close()

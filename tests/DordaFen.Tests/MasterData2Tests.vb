@@ -226,6 +226,19 @@ Public Class MasterData2Tests
                                      End Sub)
         frm.SaveBtn2.PerformClick()
         Pump(1)
+        ' A second voucher, based on Purchase, gets its own VoucherNamesTBL row.
+        main.VoucherHeadToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim second = Unique("Purchase")
+        Forms.AdditionalVouchers.VoucherName.Text = second
+        Forms.AdditionalVouchers.VoucherTypeCombo.SelectedItem = "Purchase"
+        WhenShown(Of VoucherDefault)(Sub(d)
+                                         GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {EventArgs.Empty})
+                                         d.VoucherBTN.PerformClick()
+                                     End Sub)
+        Forms.AdditionalVouchers.SaveBtn2.PerformClick()
+        Pump(1)
+        Assert.Equal("Vouchers", CStr(Scalar("SELECT VcType FROM VoucherNamesTBL WHERE VoucherName = @p0 AND VoucherTypeVC = 'Purchase'", second)))
         Assert.Equal("Vouchers", CStr(Scalar("SELECT VcType FROM VoucherNamesTBL WHERE VoucherName = @p0 AND VoucherTypeVC = 'Sales'", name)))
         Assert.Equal("Allow", CStr(Scalar("SELECT PView FROM UsrPrmiss WHERE PVoucher = @p0 AND PerUserName = @p1", name, User)))
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl")), CInt(Scalar("SELECT COUNT(*) FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherType = 'Sales'", name)))

@@ -345,12 +345,17 @@ Public Class MasterDataTests
         Pump(1)
         Dim frm = Global.DordaFen.My.MyProject.Forms.StockLocationHeadFrm
         Assert.True(frm.Visible)
-        Dim name = Unique("Store")
-        frm.BranchTxt.Text = name
-        frm.SaveBtn2.PerformClick()
-        Pump(0.5)
+        Dim before = CInt(Scalar("SELECT COUNT(*) FROM StockLocationHead"))
+        Dim names = {Unique("Store"), Unique("Store")}
+        For Each name In names
+            frm.BranchTxt.Text = name
+            frm.SaveBtn2.PerformClick()
+            Pump(0.5)
+        Next
         Assert.Contains("Successfully created", Messages)
-        Assert.Equal(Branch, Scalar("SELECT StockLocBranch FROM StockLocationHead WHERE StockLocationName = @p0", name))
+        Assert.Equal(before + 2, CInt(Scalar("SELECT COUNT(*) FROM StockLocationHead")))
+        Assert.Equal(Branch, Scalar("SELECT StockLocBranch FROM StockLocationHead WHERE StockLocationName = @p0", names(0)))
+        Assert.Equal(Branch, Scalar("SELECT StockLocBranch FROM StockLocationHead WHERE StockLocationName = @p0", names(1)))
         frm.Close()
     End Sub
 
@@ -362,14 +367,20 @@ Public Class MasterDataTests
         Pump(1)
         Dim frm = Global.DordaFen.My.MyProject.Forms.AccountGroupFrm
         Assert.True(frm.Visible)
-        Dim name = Unique("Group")
-        frm.AcgroupTxt.Text = name
-        frm.UnderCmb.Text = "Liabilities"
-        frm.saveclose.PerformClick()
-        Pump(0.5)
+        Dim before = CInt(Scalar("SELECT COUNT(*) FROM AccountGroupHead"))
+        Dim names = {Unique("Group"), Unique("Group")}
+        For Each name In names
+            frm.AcgroupTxt.Text = name
+            frm.UnderCmb.Text = "Liabilities"
+            frm.saveclose.PerformClick()
+            Pump(0.5)
+        Next
         Assert.Contains("Saved", Messages)
-        Assert.Equal("Liabilities", Scalar("SELECT GrupUnder FROM AccountGroupHead WHERE GroupName = @p0", name))
-        Assert.Equal("Cr", Scalar("SELECT GroupAct FROM AccountGroupHead WHERE GroupName = @p0", name))
+        Assert.Equal(before + 2, CInt(Scalar("SELECT COUNT(*) FROM AccountGroupHead")))
+        For Each name In names
+            Assert.Equal("Liabilities", Scalar("SELECT GrupUnder FROM AccountGroupHead WHERE GroupName = @p0", name))
+            Assert.Equal("Cr", Scalar("SELECT GroupAct FROM AccountGroupHead WHERE GroupName = @p0", name))
+        Next
         frm.Close()
     End Sub
 
