@@ -73,7 +73,7 @@ x:
             MsgBox("Please Select A Ledger")
             Return
         End If
-        BudgetAssignBindingSource.AddNew()
+        SelectNewRow(BudgetAssignDataGridView, BudgetAssignBindingSource.AddNew())
         ' AddNew makes the new row current, so these cells fill that row. A budget row must be
         ' selected, since its cell 0 gives the assignment name.
         BudgetAssignDataGridView.CurrentRow.Cells(0).Value = BudgetMainDataGridView.CurrentRow.Cells(0).Value

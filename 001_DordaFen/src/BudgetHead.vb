@@ -42,7 +42,7 @@ Public Class BudgetHead
             MsgBox("Please Fill Compleatly")
             Exit Sub
         End If
-        BudgetMainBindingSource.AddNew()
+        SelectNewRow(BudgetMainDataGridView, BudgetMainBindingSource.AddNew())
         ' Cell indexes follow the hidden grid's column order: 1 name, 2 description, 3 start, 4
         ' end, 5 amount, 6 branch. Reordering its columns breaks this. AddNew made the new row
         ' current.

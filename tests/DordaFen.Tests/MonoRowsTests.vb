@@ -1,0 +1,56 @@
+' Issue 19: jobs that add several rows through a grid's new row or bound boxes (budgets, year
+' closing, the final accounts and the accounts summary), each run from its menu with two rows.
+Public Class MonoRowsTests
+
+    Private Shared ReadOnly Property Forms As Global.DordaFen.My.MyProject.MyForms
+        Get
+            Return Global.DordaFen.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' E11: Budget And Controlling, Create Budget: a budget is added beside the branch's others, and
+    ' two ledgers assigned to it keep their own amounts.
+    <Fact>
+    Public Sub E11_BudgetIsCreatedAndTwoLedgersAssigned()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim power = NewLedger("Power", "Expense", "Indirect Expenses")
+        Exec("INSERT INTO BudgetMain (BudgetName, BudgetAmt, BudMainBranch) VALUES (@p0, 1, @p1)", "Old " & Guid.NewGuid().ToString("N"), Branch)
+        Dim before = CInt(Table("SELECT COUNT(*) FROM BudgetMain").Rows(0)(0))
+        Dim budget = "Bud " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim main = AccountingTests.OpenMain()
+        main.BudgetAndControllingToolStripMenuItem.PerformClick()
+        Dim assign = Forms.BudgetAssign
+        Assert.True(Pump(3, Function() assign.Visible))
+        assign.CreateBudgetBtn.PerformClick()
+        Dim head = Forms.BudgetHead
+        Pump(0.5)
+        head.NewBtn.PerformClick()
+        head.BudName.Text = budget
+        head.BudAmount.Text = "900"
+        head.SaveBtn2.PerformClick()
+        Pump(0.5)
+        Assert.Contains("Saved", Messages)
+        Assert.Equal(before + 1, CInt(Table("SELECT COUNT(*) FROM BudgetMain").Rows(0)(0)))
+        Assert.Equal(900D, CDec(Table("SELECT BudgetAmt FROM BudgetMain WHERE BudgetName = @p0 AND BudMainBranch = @p1", budget, Branch).Rows(0)(0)))
+        head.Close()
+
+        Dim row = assign.BudgetMainDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = budget)
+        assign.BudgetMainDataGridView.CurrentCell = row.Cells(0)
+        Pump(0.3)
+        For Each line In {({rent, "600"}), ({power, "300"})}
+            assign.SearchText2.Text = line(0)
+            Pump(0.2)
+            assign.AddBtn.PerformClick()
+            assign.BudgetAssignDataGridView.CurrentRow.Cells(2).Value = line(1)
+        Next
+        assign.SaveBtn2.PerformClick()
+        assign.ShowBtn.PerformClick()
+        Pump(0.3)
+        Assert.Equal("900", assign.AssignedTot.Text)
+        Dim lines = Table("SELECT BudgetAssiLedger, BudgetAssiAssignedAmt FROM BudgetAssign WHERE BudgetAssignName = @p0 AND BudAssignBranch = @p1 ORDER BY BudgetAssiAssignedAmt DESC", budget, Branch)
+        Assert.Equal({rent, power}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal({600D, 300D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(1))))
+        assign.Close()
+    End Sub
+
+End Class
