@@ -299,7 +299,7 @@ Public Class EndOfTheYear
         ' otherwise the current row is overwritten.
         If FinancialYearTBLDataGridView.RowCount = 0 Then
 
-            FinancialYearTBLBindingSource.AddNew()
+            SelectNewRow(FinancialYearTBLDataGridView, FinancialYearTBLBindingSource.AddNew())
             If AllCheck.Checked = True Then
                 FinancialYearTBLDataGridView.CurrentRow.Cells(1).Value = "All"
             Else
@@ -376,7 +376,7 @@ Public Class EndOfTheYear
                 Continue For
             End If
 
-            YearEndBalanceTBLBindingSource.AddNew()
+            SelectNewRow(YearEndBalanceTBLDataGridView, YearEndBalanceTBLBindingSource.AddNew())
             With YearEndBalanceTBLDataGridView.CurrentRow
                 .Cells(1).Value = valu
                 If AllCheck.Checked = True Then
@@ -396,7 +396,7 @@ Public Class EndOfTheYear
         ' case when PNLAdd found no P&L ledger among the shown balances. A positive difference is
         ' stored with a leading minus, so 150.00 becomes "-150.00".
         If Val(TotalLBL.Text) > 0 Then
-            YearEndBalanceTBLBindingSource.AddNew()
+            SelectNewRow(YearEndBalanceTBLDataGridView, YearEndBalanceTBLBindingSource.AddNew())
             YearEndBalanceTBLDataGridView.CurrentRow.Cells(1).Value = FinancialYearTBLDataGridView.CurrentRow.Cells(0).Value
             If AllCheck.Checked = True Then
                 YearEndBalanceTBLDataGridView.CurrentRow.Cells(2).Value = "All"
@@ -410,7 +410,7 @@ Public Class EndOfTheYear
 
         ' A negative difference is stored as its text unchanged, for example "-150.00".
         If Val(TotalLBL.Text) < 0 Then
-            YearEndBalanceTBLBindingSource.AddNew()
+            SelectNewRow(YearEndBalanceTBLDataGridView, YearEndBalanceTBLBindingSource.AddNew())
             YearEndBalanceTBLDataGridView.CurrentRow.Cells(1).Value = FinancialYearTBLDataGridView.CurrentRow.Cells(0).Value
             If AllCheck.Checked = True Then
                 YearEndBalanceTBLDataGridView.CurrentRow.Cells(2).Value = "All"

@@ -53,4 +53,34 @@ Public Class MonoRowsTests
         assign.Close()
     End Sub
 
+    ' G5: End Of The Year: the closing balances of a year are generated and the year closed. Close
+    ' ends with End (the program stops), so its three steps before that are run as its handler runs
+    ' them. The year row and one balance row per ledger with a balance are kept, the P&L result too.
+    <Fact>
+    Public Sub G5_YearCloseKeepsEachLedgersClosingBalance()
+        Dim year = New Random().Next(2200, 2900)
+        Dim bank = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 8), loan = "Loan " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Exec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LED_TITTLE, LedAct) VALUES (@p0, 'Bank', 'Bank Accounts', 'ASSETS', 'Active'), (@p1, 'Loan', 'Loans', 'LIABILITIES', 'Active')", bank, loan)
+        Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch) VALUES (@p0, @p2, 500, 0, @p3), (@p1, @p2, 0, 200, @p3)", bank, loan, New Date(year, 6, 1), Branch)
+        Dim main = AccountingTests.OpenMain()
+        main.EndOfTheYearToolStripMenuItem.PerformClick()
+        Dim frm = Forms.EndOfTheYear
+        Assert.True(Pump(3, Function() frm.Visible))
+        frm.NextFyStart.Value = New Date(year + 1, 1, 1)
+        frm.NextFyEnd.Value = New Date(year + 1, 12, 31)
+        frm.PandLPreviousPeriod.PerformClick()
+        Pump(0.3)
+        Assert.Equal(300D, CDec(frm.TotalLBL.Text))
+        For Each [step] In {"FYClose", "FYDelete", "FYAdd"}
+            GetType(EndOfTheYear).GetMethod([step], Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, Nothing)
+        Next
+        Dim fy = Table("SELECT FYID, IsClosed FROM FinancialYearTBL WHERE StartDate = @p0 AND Branch = @p1", New Date(year, 1, 1), Branch)
+        Assert.Equal(1, fy.Rows.Count)
+        Assert.Equal("Yes", CStr(fy.Rows(0)(1)))
+        Dim kept = Table("SELECT Ledger, ClosingBalance FROM YearEndBalanceTBL WHERE FYID = @p0 ORDER BY ClosingBalance", fy.Rows(0)(0))
+        Assert.Equal({"PROFIT AND LOSS ACCOUNT", loan, bank}, kept.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal({-300D, -200D, 500D}, kept.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(1))))
+        frm.Close()
+    End Sub
+
 End Class
