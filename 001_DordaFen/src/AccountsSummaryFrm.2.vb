@@ -32,6 +32,10 @@ Partial Public Class AccountsSummaryFrm
 
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
+        ' The combo is bound here, once the form has its binding context: on Mono a combo bound in
+        ' InitializeComponent before it has one never lists the branches.
+        BranchCombo.DisplayMember = "BranchName"
+        BranchCombo.DataSource = BranchHeadTblBindingSource
 
         Me.LedgerHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.LedgerHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.LedgerHeadTbl)

@@ -213,11 +213,11 @@ L2:
             ' Each account's block starts with a separator row. This is followed by an opening row
             ' whose balance sits in cell 10, the same column that receives each entry's running
             ' balance.
-            LedgerAllMainBindingSource.AddNew()
+            SelectNewRow(LedgerAllMainDataGridView, LedgerAllMainBindingSource.AddNew())
             LedgerAllMainDataGridView.CurrentRow.Cells(1).Value = ""
             LedgerAllMainDataGridView.CurrentRow.Cells(5).Value = "_____ NEXT _____"
 
-            LedgerAllMainBindingSource.AddNew()
+            SelectNewRow(LedgerAllMainDataGridView, LedgerAllMainBindingSource.AddNew())
             LedgerAllMainDataGridView.CurrentRow.Cells(5).Value = "Opening - " + LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
             LedgerAllMainDataGridView.CurrentRow.Cells(10).Value = Val(OpBal.Text)
 
@@ -232,7 +232,7 @@ L2:
             ' set by MoveFirst.
             For ii = 1 To Val(Rws) - 1 Step 1
 
-                LedgerAllMainBindingSource.AddNew()
+                SelectNewRow(LedgerAllMainDataGridView, LedgerAllMainBindingSource.AddNew())
                 LedgerAllMainDataGridView.CurrentRow.Cells(0).Value = LedgerMainTBLDataGridView.CurrentRow.Cells(0).Value
                 LedgerAllMainDataGridView.CurrentRow.Cells(1).Value = LedgerMainTBLDataGridView.CurrentRow.Cells(6).Value
                 LedgerAllMainDataGridView.CurrentRow.Cells(2).Value = LedgerMainTBLDataGridView.CurrentRow.Cells(17).Value

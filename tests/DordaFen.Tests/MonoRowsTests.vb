@@ -83,4 +83,26 @@ Public Class MonoRowsTests
         frm.Close()
     End Sub
 
+    ' F10: Reports > Accounts Summary lists each cash or bank account's entries of the period under an
+    ' opening line, with the running balance of each.
+    <Fact>
+    Public Sub F10_AccountsSummaryListsEachEntryWithItsBalance()
+        Dim year = New Random().Next(2200, 2900)
+        Dim bank = NewLedger("Bank", "Bank", "Bank Accounts", "CashOrBank")
+        Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch, LedNarration) VALUES (@p0, @p1, 500, 0, @p3, 'in'), (@p0, @p2, 0, 120, @p3, 'out')", bank, New Date(year, 3, 1), New Date(year, 4, 1), Branch)
+        Dim main = AccountingTests.OpenMain()
+        main.AccountsSummaryToolStripMenuItem.PerformClick()
+        Dim frm = Forms.AccountsSummaryFrm
+        Assert.True(Pump(3, Function() frm.Visible))
+        frm.StartDate.Value = New Date(year, 1, 1)
+        frm.EndDate.Value = New Date(year, 12, 31)
+        frm.Button4.PerformClick()
+        Pump(0.3)
+        Dim lines = frm.LedgerAllMainBindingSource.Cast(Of DataRowView)().Select(Function(r) r("LedAllLedgerName").ToString() & "=" & Val(r("LedAllBalance").ToString())).ToList()
+        Dim at = lines.IndexOf("Opening - " & bank & "=0")
+        Assert.True(at > 0, String.Join("|", lines))
+        Assert.Equal({"=500", "=380"}, lines.Skip(at + 1).Take(2).Select(Function(l) l.Substring(l.IndexOf("="))))
+        frm.Close()
+    End Sub
+
 End Class
