@@ -513,8 +513,6 @@ Partial Class FinalAccountsFrm
         Me.BranchCombo.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.BranchCombo.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.BranchCombo.BackColor = System.Drawing.Color.White
-        Me.BranchCombo.DataSource = Me.BranchHeadTblBindingSource
-        Me.BranchCombo.DisplayMember = "BranchName"
         Me.BranchCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.BranchCombo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.BranchCombo.ForeColor = System.Drawing.Color.Black

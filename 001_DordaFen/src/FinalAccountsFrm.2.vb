@@ -38,6 +38,10 @@ Partial Public Class FinalAccountsFrm
         ' load from the same database.
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
+        ' The combo is bound here, once the form has its binding context: on Mono a combo bound in
+        ' InitializeComponent before it has one never lists the branches.
+        BranchCombo.DisplayMember = "BranchName"
+        BranchCombo.DataSource = BranchHeadTblBindingSource
         Me.AccTBtblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.AccTBtblTableAdapter.Fill(Me.DordaFenDBDataSet.AccTBtbl)
         Me.ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

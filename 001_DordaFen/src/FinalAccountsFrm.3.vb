@@ -10,7 +10,7 @@ Partial Public Class FinalAccountsFrm
         ' Removes every row except the last one, which is the grid's uncommitted new row and
         ' cannot be removed. Any error jumps to L0 and the build continues.
         For a As Integer = 0 To AccTBtblDataGridView.Rows.Count - 2
-            AccTBtblDataGridView.Rows.RemoveAt(0)
+            AccTBtblBindingSource.RemoveAt(0)
         Next
 L0:
         AccTBtblDataGridView.Columns(6).Visible = True
@@ -42,7 +42,7 @@ L0:
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
 
 
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If Test = "-" Then
@@ -56,7 +56,7 @@ L0:
             End If
             LedgerHeadTblBindingSource.MoveNext()
         Next
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
         AccTBtblDataGridView.CurrentRow.Cells(5).Value = NetProfitTxt.Text
@@ -74,9 +74,9 @@ L0:
         Next
         Credit_Sum = Credit_Amt1
 
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Total Liabilities"
 
         AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(Debit_Amt1)
@@ -87,7 +87,7 @@ L0:
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
 
 
@@ -107,7 +107,7 @@ L0:
             End If
             If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Assets" Then
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If Test3 = "-" Then
@@ -122,7 +122,7 @@ L0:
             LedgerHeadTblBindingSource.MoveNext()
         Next
 
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
         AccTBtblDataGridView.CurrentRow.Cells(4).Value = ClosingStk.Text
         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
@@ -141,9 +141,9 @@ L0:
         Next
         Credit_Sum = Credit_Amt2
 
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
-        AccTBtblBindingSource.AddNew()
+        SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Total Assets"
 
         ' Debit_Amt2 sums every row in the grid, so it includes the liability rows and the Total

@@ -19,7 +19,7 @@ Partial Class FinalAccountsFrm
         Try
             Dim num As Integer = ((AccTBtblDataGridView.Rows.Count - 2))
             For i As Integer = 0 To num
-                AccTBtblDataGridView.Rows.RemoveAt(0)
+                AccTBtblBindingSource.RemoveAt(0)
             Next
             AccTBtblDataGridView.Columns(6).Visible = True
             Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
@@ -33,7 +33,7 @@ Partial Class FinalAccountsFrm
                     value = Replace(value2, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text2 = "-" Then
@@ -45,7 +45,7 @@ Partial Class FinalAccountsFrm
                     End If
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text2 = "-" Then
@@ -58,11 +58,11 @@ Partial Class FinalAccountsFrm
                 End If
                 LedgerHeadTblBindingSource.MoveNext()
             Next
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Opening Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = OpeningStk.Text
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
@@ -76,21 +76,21 @@ Partial Class FinalAccountsFrm
             For j As Integer = 0 To num4
                 text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(text3)
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(text5)
             AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(text5) - Val(text3)
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             LedgerHeadTblBindingSource.MoveFirst()
             Dim value3 As String = CStr(Val(text5) - Val(text3))
             If Val(value3) > 0.0 Then
-                AccTBtblBindingSource.AddNew()
+                SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = 0
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
@@ -101,7 +101,7 @@ Partial Class FinalAccountsFrm
                 If text8 = "-" Then
                     grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
                 End If
-                AccTBtblBindingSource.AddNew()
+                SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val((grossLossValue))
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
@@ -117,7 +117,7 @@ Partial Class FinalAccountsFrm
                     value5 = Replace(value6, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text8 = "-" Then
@@ -129,7 +129,7 @@ Partial Class FinalAccountsFrm
                     End If
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text8 = "-" Then
@@ -152,9 +152,9 @@ Partial Class FinalAccountsFrm
             For j As Integer = 0 To num7
                 text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(text10) - Val(text3) - Val(text3))
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(text12) - Val(text5) - Val(text5))
@@ -178,7 +178,7 @@ Partial Class FinalAccountsFrm
                     value = Replace(value2, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text2 = "-" Then
@@ -190,7 +190,7 @@ Partial Class FinalAccountsFrm
                     End If
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text2 = "-" Then
@@ -203,11 +203,11 @@ Partial Class FinalAccountsFrm
                 End If
                 LedgerHeadTblBindingSource.MoveNext()
             Next
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Opening Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = OpeningStk.Text
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
@@ -221,21 +221,21 @@ Partial Class FinalAccountsFrm
             For j As Integer = 0 To num4
                 text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(text3)
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(text5)
             AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(text5) - Val(text3)
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             LedgerHeadTblBindingSource.MoveFirst()
             Dim value3 As String = CStr(Val(text5) - Val(text3))
             If Val(value3) > 0.0 Then
-                AccTBtblBindingSource.AddNew()
+                SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = 0
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
@@ -246,7 +246,7 @@ Partial Class FinalAccountsFrm
                 If text8 = "-" Then
                     grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
                 End If
-                AccTBtblBindingSource.AddNew()
+                SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val((grossLossValue))
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
@@ -262,7 +262,7 @@ Partial Class FinalAccountsFrm
                     value5 = Replace(value6, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text8 = "-" Then
@@ -274,7 +274,7 @@ Partial Class FinalAccountsFrm
                     End If
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
-                    AccTBtblBindingSource.AddNew()
+                    SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
                     If text8 = "-" Then
@@ -297,9 +297,9 @@ Partial Class FinalAccountsFrm
             For j As Integer = 0 To num7
                 text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
-            AccTBtblBindingSource.AddNew()
+            SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(text10) - Val(text3) - Val(text3))
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(text12) - Val(text5) - Val(text5))
@@ -335,7 +335,7 @@ Partial Class FinalAccountsFrm
             Dim i As Integer = Nothing
             Dim loopTo = CInt(AccTBtblDataGridView.Rows.Count - 2)
             For i = 0 To loopTo
-                AccTBtblDataGridView.Rows.RemoveAt(0)
+                AccTBtblBindingSource.RemoveAt(0)
             Next
             DRBtn_Click((sender), e)
             CompanyTBLBindingSource.Filter = "ComBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"

@@ -1823,8 +1823,6 @@ Partial Class PandL
         Me.BranchCombo.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.BranchCombo.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.BranchCombo.BackColor = System.Drawing.Color.White
-        Me.BranchCombo.DataSource = Me.BranchHeadTblBindingSource
-        Me.BranchCombo.DisplayMember = "BranchName"
         Me.BranchCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.BranchCombo.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BranchCombo.ForeColor = System.Drawing.Color.Black

@@ -21,6 +21,10 @@ Partial Public Class PandL
         Me.PhysicalInventoryRegisterTableAdapter.Fill(Me.DordaFenDBDataSet.PhysicalInventoryRegister)
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
+        ' The combo is bound here, once the form has its binding context: on Mono a combo bound in
+        ' InitializeComponent before it has one never lists the branches.
+        BranchCombo.DisplayMember = "BranchName"
+        BranchCombo.DataSource = BranchHeadTblBindingSource
 
     End Sub
     Private Sub ShowBttnn_Click(sender As Object, e As EventArgs) Handles ShowBttnn.Click
@@ -314,7 +318,7 @@ Partial Public Class PandL
         If OPeningStockTxt.Text <> "" Then
             ' The cells are set through CurrentRow, which relies on AddNew leaving the new row
             ' current.
-            Me.TradingAccountBindingSource.AddNew()
+            SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
             ' Column 0 holds the row label and column 2 holds the amount. Changing the grid's
             ' column order changes which fields receive these values.
             TradingAccountDataGridView.CurrentRow.Cells(0).Value = "Opening Stock"

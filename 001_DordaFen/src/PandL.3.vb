@@ -39,19 +39,19 @@ Partial Public Class PandL
         ' Grid columns are: 0 debit label, 1 debit detail, 2 debit total, 3 credit label, 4 credit
         ' detail, 5 credit total. Only columns 2 and 5 are summed later, so amounts placed in 1 or
         ' 4 are shown but not counted twice.
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(0).Value = "      Purchase"
         TradingAccountDataGridView.CurrentRow.Cells(1).Value = Val(PurchaseTxt.Text)
         TradingAccountDataGridView.CurrentRow.Cells(3).Value = "      Sales"
         TradingAccountDataGridView.CurrentRow.Cells(4).Value = Val(SalesTxt.Text)
 
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(0).Value = "      Purchase Return"
         TradingAccountDataGridView.CurrentRow.Cells(1).Value = Val(purchaseRtnTxt.Text)
         TradingAccountDataGridView.CurrentRow.Cells(3).Value = "      Sales Return"
         TradingAccountDataGridView.CurrentRow.Cells(4).Value = Val(SalesRtnTxt.Text)
 
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(0).Value = "Net Purchase"
         TradingAccountDataGridView.CurrentRow.Cells(1).Value = Val(NetPurchaseTxt.Text)
         ' The net figure goes into the total column as well, because only columns 2 and 5 enter
@@ -78,14 +78,14 @@ Partial Public Class PandL
         Me.DirectIncomeTxt.Text = sum
         Me.DirectIncomeTxt.Text = DirectIncomeTxt.Text.Replace("-", "")
 
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
 
         TradingAccountDataGridView.CurrentRow.Cells(3).Value = ""
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(3).Value = "Direct Incomes"
         TradingAccountDataGridView.CurrentRow.Cells(5).Value = Val(DirectIncomeTxt.Text)
 
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(3).Value = "Clossing Stock"
         TradingAccountDataGridView.CurrentRow.Cells(5).Value = Val(ClossingStockTxt.Text)
 
@@ -143,7 +143,7 @@ Partial Public Class PandL
             ' A group heading is shown only when the group's total is nonzero. The total appears
             ' in brackets after the group name.
             If Val(tempanstxtt.Text) <> 0 Then
-                Me.TradingAccountBindingSource.AddNew()
+                SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
                 TradingAccountDataGridView.CurrentRow.Cells(0).Value = "      " + Me.AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + tempanstxtt.Text + "]"
 
             End If
@@ -156,7 +156,7 @@ Partial Public Class PandL
             While x1 < Val(p)
                 ' Ledgers whose balance text is exactly "0" are not listed.
                 If Me.LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value <> "0" Then
-                    Me.TradingAccountBindingSource.AddNew()
+                    SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
                     TradingAccountDataGridView.CurrentRow.Cells(0).Value = "            " + Me.LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                     Dim AssetBalance As String = Me.LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value
                     AssetBalance = AssetBalance.Replace("-", "")
@@ -173,12 +173,12 @@ Partial Public Class PandL
         ' The group list is put back at its first row before later steps read it.
         Me.AccountGroupHeadBindingSource.MoveFirst()
 
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(0).Value = "Total Direct Expenses"
         TradingAccountDataGridView.CurrentRow.Cells(1).Value = Val(TotalDirectExp.Text)
         TradingAccountDataGridView.CurrentRow.Cells(2).Value = Val(TotalDirectExp.Text)
 
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(0).Value = ""
 
         Dim sum2 As String
@@ -222,22 +222,22 @@ Partial Public Class PandL
 
             ' A gross loss balances the credit side of the trading account and is carried to the
             ' debit side of the profit-and-loss account.
-            Me.TradingAccountBindingSource.AddNew()
+            SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
             TradingAccountDataGridView.CurrentRow.Cells(3).Value = "Gross Loss C/O"
             TradingAccountDataGridView.CurrentRow.Cells(5).Value = Val(BalToProfileInt)
 
-            Me.PandLAccountBindingSource.AddNew()
+            SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
             PandLAccountDataGridView.CurrentRow.Cells(0).Value = "Gross Loss C/F"
             PandLAccountDataGridView.CurrentRow.Cells(2).Value = Val(BalToProfileInt)
 
         Else
             ' A gross profit balances the debit side here and is carried to the credit side of the
             ' profit-and-loss account.
-            Me.TradingAccountBindingSource.AddNew()
+            SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
             TradingAccountDataGridView.CurrentRow.Cells(0).Value = "Gross Profit C/O"
             TradingAccountDataGridView.CurrentRow.Cells(2).Value = Val(baltoal.Text)
 
-            Me.PandLAccountBindingSource.AddNew()
+            SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
             PandLAccountDataGridView.CurrentRow.Cells(3).Value = "Gross Profit C/F"
             PandLAccountDataGridView.CurrentRow.Cells(5).Value = Val(baltoal.Text)
 
@@ -245,7 +245,7 @@ Partial Public Class PandL
 
         ' The closing row holds both side totals, taken after the profit or loss row is added, so
         ' the two sides match. For example, 9000 + 3000 = 12000 on each side.
-        Me.TradingAccountBindingSource.AddNew()
+        SelectNewRow(TradingAccountDataGridView, Me.TradingAccountBindingSource.AddNew())
         TradingAccountDataGridView.CurrentRow.Cells(0).Value = ""
 
         Dim sum4 As String
@@ -288,7 +288,7 @@ Partial Public Class PandL
 
         ' This heading row comes after the gross profit or loss row that the previous step added
         ' to this grid.
-        Me.PandLAccountBindingSource.AddNew()
+        SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
         PandLAccountDataGridView.CurrentRow.Cells(3).Value = "Indirect Incomes"
 
         Dim x, y, p, x1 As Integer
@@ -316,7 +316,7 @@ Partial Public Class PandL
             Me.tempanstxtt.Text = Me.tempanstxtt.Text.Replace("-", "")
 
             If Val(tempanstxtt.Text) <> 0 Then
-                Me.PandLAccountBindingSource.AddNew()
+                SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
                 PandLAccountDataGridView.CurrentRow.Cells(3).Value = "      " + Me.AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + tempanstxtt.Text + "]"
 
             End If
@@ -326,7 +326,7 @@ Partial Public Class PandL
             x1 = 1
             While x1 < Val(p)
                 If Me.LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value <> "0" Then
-                    Me.PandLAccountBindingSource.AddNew()
+                    SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
                     PandLAccountDataGridView.CurrentRow.Cells(3).Value = "            " + Me.LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                     Dim AssetBalance As String = Me.LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value
                     AssetBalance = AssetBalance.Replace("-", "")
@@ -344,7 +344,7 @@ Partial Public Class PandL
 
         ' Only the amount is kept, so the total shows as a positive credit figure.
         Me.IndirectIncomeTxt.Text = IndirectIncomeTxt.Text.Replace("-", "")
-        Me.PandLAccountBindingSource.AddNew()
+        SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
         PandLAccountDataGridView.CurrentRow.Cells(3).Value = "Total Indirect Incomes"
         ' The figure goes in both the detail and total columns; only column 5 enters the
         ' credit-side sum.
@@ -369,7 +369,7 @@ Partial Public Class PandL
         Me.TotalIndirectExt.Text = sum
 
         ' Indirect expenses go on the debit side, in columns 0 to 2.
-        Me.PandLAccountBindingSource.AddNew()
+        SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
         PandLAccountDataGridView.CurrentRow.Cells(0).Value = "Indirect Expenses"
 
         Dim x, y, p, x1 As Integer
@@ -397,7 +397,7 @@ Partial Public Class PandL
             Me.tempanstxtt.Text = Me.tempanstxtt.Text.Replace("-", "")
 
             If Val(tempanstxtt.Text) <> 0 Then
-                Me.PandLAccountBindingSource.AddNew()
+                SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
                 PandLAccountDataGridView.CurrentRow.Cells(0).Value = "      " + Me.AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + tempanstxtt.Text + "]"
 
             End If
@@ -407,7 +407,7 @@ Partial Public Class PandL
             x1 = 1
             While x1 < Val(p)
                 If Me.LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value <> "0" Then
-                    Me.PandLAccountBindingSource.AddNew()
+                    SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
                     PandLAccountDataGridView.CurrentRow.Cells(0).Value = "            " + Me.LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                     Dim AssetBalance As String = Me.LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value
                     AssetBalance = AssetBalance.Replace("-", "")
@@ -424,7 +424,7 @@ Partial Public Class PandL
         Me.AccountGroupHeadBindingSource.MoveFirst()
 
         Me.IndirectIncomeTxt.Text = IndirectIncomeTxt.Text.Replace("-", "")
-        Me.PandLAccountBindingSource.AddNew()
+        SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
         PandLAccountDataGridView.CurrentRow.Cells(0).Value = "Total Indirect Expenses"
         ' TotalIndirectExt keeps its sign here, unlike the income total above.
         PandLAccountDataGridView.CurrentRow.Cells(1).Value = Val(TotalIndirectExt.Text)
@@ -469,18 +469,18 @@ Partial Public Class PandL
             BalToProfileInt = str_otp2
 
 
-            Me.PandLAccountBindingSource.AddNew()
+            SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
             PandLAccountDataGridView.CurrentRow.Cells(3).Value = "Net Loss C/O"
             PandLAccountDataGridView.CurrentRow.Cells(5).Value = Val(BalToProfileInt)
         Else
-            Me.PandLAccountBindingSource.AddNew()
+            SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
             PandLAccountDataGridView.CurrentRow.Cells(0).Value = "Net Profit C/O"
             PandLAccountDataGridView.CurrentRow.Cells(2).Value = Val(bal2.Text)
         End If
 
         ' The totals row is added after the net profit or loss row so that the row is counted in
         ' both sums.
-        Me.PandLAccountBindingSource.AddNew()
+        SelectNewRow(PandLAccountDataGridView, Me.PandLAccountBindingSource.AddNew())
         PandLAccountDataGridView.CurrentRow.Cells(0).Value = ""
 
         Dim sum4 As String

@@ -73,7 +73,7 @@ Partial Public Class PandL
 
                 ' Only groups whose total is not zero at the configured places get a header row.
                 ' With N2, a total of 0.004 formats to 0.00 and is skipped.
-                BalanceSheetLiabilitiesBindingSource.AddNew()
+                SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
                 BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = "      " + AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + totaltemptxt.Text + "]"
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                 Dim firstchr As String
@@ -114,7 +114,7 @@ Partial Public Class PandL
                 If Val(lieblinetot.Text) = "0" Then
 
                 Else
-                    BalanceSheetLiabilitiesBindingSource.AddNew()
+                    SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
 
                     ' Ledger names are indented deeper than group headers so that each line sits
                     ' under its group. Opening and current are copied as stored.
@@ -215,7 +215,7 @@ Partial Public Class PandL
             If Val(totaltemptxt.Text) = 0 Then
             Else
 
-                BalanceSheetLiabilitiesBindingSource.AddNew()
+                SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
                 BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = "      " + AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + totaltemptxt.Text + "]"
                 '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
                 Dim firstchr As String
@@ -250,7 +250,7 @@ Partial Public Class PandL
                 If Val(lieblinetot.Text) = "0" Then
 
                 Else
-                    BalanceSheetLiabilitiesBindingSource.AddNew()
+                    SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
 
                     BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = "            " + LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                     BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(1).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(8).Value
@@ -345,7 +345,7 @@ Partial Public Class PandL
 
             If Val(totaltemptxt.Text) = 0 Then
             Else
-                BalanceSheetAssetsBindingSource.AddNew()
+                SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
                 BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = "      " + AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + totaltemptxt.Text + "]"
                 ' Unlike the liabilities side, the sign is not reversed: a group totalling 750 is
                 ' stored as 750.
@@ -367,7 +367,7 @@ Partial Public Class PandL
                 If Val(lieblinetot.Text) = "0" Then
 
                 Else
-                    BalanceSheetAssetsBindingSource.AddNew()
+                    SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
                     BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = "            " + LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                     BalanceSheetAssetsDataGridView.CurrentRow.Cells(1).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(8).Value
                     BalanceSheetAssetsDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(5).Value
@@ -400,9 +400,9 @@ Partial Public Class PandL
     Private Sub BSProfit_Click(sender As Object, e As EventArgs)
 
         ' Blank rows separate the group listing from the summary lines.
-        BalanceSheetLiabilitiesBindingSource.AddNew()
+        SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
         BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = ""
-        BalanceSheetAssetsBindingSource.AddNew()
+        SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
         BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = ""
 
         Dim firstchr As String
@@ -414,18 +414,18 @@ Partial Public Class PandL
         ' side as Net Profit.
         If firstchr = "-" Then
             Runningvaluenametot2 = Replace(Runningvaluenametot2, "-", "")
-            BalanceSheetAssetsBindingSource.AddNew()
+            SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
             BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = "Net Loss C/O"
             BalanceSheetAssetsDataGridView.CurrentRow.Cells(4).Value = Val(Runningvaluenametot2)
         Else
-            BalanceSheetLiabilitiesBindingSource.AddNew()
+            SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
             BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = "Net Profit C/O"
             BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(4).Value = Val(bal2.Text)
         End If
 
-        BalanceSheetAssetsBindingSource.AddNew()
+        SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
         BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = ""
-        BalanceSheetAssetsBindingSource.AddNew()
+        SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
         BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = "Clossing Stock"
         ' Closing stock is always added to the assets side, even when it is zero.
         BalanceSheetAssetsDataGridView.CurrentRow.Cells(4).Value = Val(ClossingStockTxt.Text)
@@ -453,23 +453,23 @@ Partial Public Class PandL
 
         If Val(BDTotal.Text) = 0 Then
         ElseIf Val(BDTotal.Text) < 0 Then
-            BalanceSheetAssetsBindingSource.AddNew()
+            SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
             BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = ""
             BDTotal.Text = BDTotal.Text.Replace("-", "")
-            BalanceSheetAssetsBindingSource.AddNew()
+            SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
             BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = "Difference in opening balance"
             BalanceSheetAssetsDataGridView.CurrentRow.Cells(4).Value = Val(BDTotal.Text)
         Else
-            BalanceSheetLiabilitiesBindingSource.AddNew()
+            SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
             BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = ""
-            BalanceSheetLiabilitiesBindingSource.AddNew()
+            SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
             BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = "Difference in opening balance"
             BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(4).Value = Val(BDTotal.Text)
         End If
 
-        BalanceSheetAssetsBindingSource.AddNew()
+        SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
         BalanceSheetAssetsDataGridView.CurrentRow.Cells(0).Value = ""
-        BalanceSheetLiabilitiesBindingSource.AddNew()
+        SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
         BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(0).Value = ""
 
         ' Each grand total is summed before its own total row is added, so the total row does not
@@ -478,14 +478,14 @@ Partial Public Class PandL
         For i4 = 0 To BalanceSheetAssetsDataGridView.RowCount - 1 Step + 1
             sum4 += BalanceSheetAssetsDataGridView.Rows(i4).Cells(4).Value
         Next
-        BalanceSheetAssetsBindingSource.AddNew()
+        SelectNewRow(BalanceSheetAssetsDataGridView, BalanceSheetAssetsBindingSource.AddNew())
         BalanceSheetAssetsDataGridView.CurrentRow.Cells(4).Value = sum4
 
         Dim sum3 As String = 0
         For i3 = 0 To BalanceSheetLiabilitiesDataGridView.RowCount - 1 Step + 1
             sum3 += BalanceSheetLiabilitiesDataGridView.Rows(i3).Cells(4).Value
         Next
-        BalanceSheetLiabilitiesBindingSource.AddNew()
+        SelectNewRow(BalanceSheetLiabilitiesDataGridView, BalanceSheetLiabilitiesBindingSource.AddNew())
         BalanceSheetLiabilitiesDataGridView.CurrentRow.Cells(4).Value = sum3
 
         ' Shows the finished report and restores the default cursor.

@@ -58,7 +58,7 @@ Public Class MonoRowsTests
     ' them. The year row and one balance row per ledger with a balance are kept, the P&L result too.
     <Fact>
     Public Sub G5_YearCloseKeepsEachLedgersClosingBalance()
-        Dim year = New Random().Next(2200, 2900)
+        Dim year = New Random().Next(2100, 9000)
         Dim bank = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 8), loan = "Loan " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Exec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LED_TITTLE, LedAct) VALUES (@p0, 'Bank', 'Bank Accounts', 'ASSETS', 'Active'), (@p1, 'Loan', 'Loans', 'LIABILITIES', 'Active')", bank, loan)
         Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch) VALUES (@p0, @p2, 500, 0, @p3), (@p1, @p2, 0, 200, @p3)", bank, loan, New Date(year, 6, 1), Branch)
@@ -87,7 +87,7 @@ Public Class MonoRowsTests
     ' opening line, with the running balance of each.
     <Fact>
     Public Sub F10_AccountsSummaryListsEachEntryWithItsBalance()
-        Dim year = New Random().Next(2200, 2900)
+        Dim year = New Random().Next(2100, 9000)
         Dim bank = NewLedger("Bank", "Bank", "Bank Accounts", "CashOrBank")
         Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch, LedNarration) VALUES (@p0, @p1, 500, 0, @p3, 'in'), (@p0, @p2, 0, 120, @p3, 'out')", bank, New Date(year, 3, 1), New Date(year, 4, 1), Branch)
         Dim main = AccountingTests.OpenMain()
@@ -103,6 +103,90 @@ Public Class MonoRowsTests
         Assert.True(at > 0, String.Join("|", lines))
         Assert.Equal({"=500", "=380"}, lines.Skip(at + 1).Take(2).Select(Function(l) l.Substring(l.IndexOf("="))))
         frm.Close()
+    End Sub
+
+    ' Ledgers of each final-accounts section (each type its own account group, named with the tag)
+    ' and their entries in a year of their own: assets 500 = loan 200 + capital 380 - net loss 80
+    ' (rent 60, power 20.5, commission 0.5).
+    Private Shared Sub SeedFinalAccounts(ByRef year As Integer, ByRef tag As String)
+        year = New Random().Next(2100, 9000)
+        tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        ' Ledgers other tests seed by SQL have no group, which the program's ledger screens always
+        ' give; the statements compare every ledger's group as text.
+        Exec("UPDATE LedgerHeadTbl SET LedgerUnder = '' WHERE LedgerUnder IS NULL")
+        ' The horizontal statements read the company's sales and purchase ledgers.
+        For Each name In {"Sales", "Sales Return", "Purchase", "Purchase Return"}
+            Exec("IF NOT EXISTS (SELECT 1 FROM LedgerHeadTbl WHERE LedName = @p0) INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAct) VALUES (@p0, @p0, @p1, 'Active')", name, If(name.StartsWith("Sales"), "Sales Accounts", "Purchase Accounts"))
+        Next
+        For Each l In {({"Rent", "Indirect Expenses", "60", "0"}), ({"Power", "Indirect Expenses", "20.5", "0"}), ({"Commission", "Indirect Income", "0", "0.5"}),
+                       ({"Bank", "Assets", "500", "0"}), ({"Loan", "Liabilities", "0", "200"}), ({"Capital", "Capital", "0", "380"})}
+            Exec("IF NOT EXISTS (SELECT 1 FROM AccountGroupHead WHERE GroupName = @p0) INSERT INTO AccountGroupHead (GroupName, GrupUnder, GroupAct) VALUES (@p0, @p1, 'Dr')", l(1) & " " & tag, l(1))
+            Exec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAct) VALUES (@p0, @p1, @p2, 'Active')", l(0) & " " & tag, l(1) & " " & tag, l(1))
+            Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch) VALUES (@p0, @p1, @p2, @p3, @p4)", l(0) & " " & tag, New Date(year, 6, 1), CDec(l(2)), CDec(l(3)), Branch)
+        Next
+    End Sub
+
+    ' Opens the horizontal statements (PandL) from the given menu item and shows the year.
+    Private Shared Function ShowHorizontal(item As ToolStripMenuItem, year As Integer) As PandL
+        item.PerformClick()
+        Dim frm = Forms.PandL
+        Assert.True(Pump(3, Function() frm.Visible))
+        frm.StartDate.Value = New Date(year, 1, 1)
+        frm.EndDate.Value = New Date(year, 12, 31)
+        frm.ShowBttnn.PerformClick()
+        Pump(0.3)
+        Return frm
+    End Function
+
+    ' Opens the vertical P&L or balance sheet (FinalAccountsFrm) from its menu item for the year, the
+    ' balances of earlier years not carried.
+    Private Shared Function ViewVertical(item As ToolStripMenuItem, year As Integer) As FinalAccountsFrm
+        If Forms.FinalAccountsFrm.Visible Then Forms.FinalAccountsFrm.Close()
+        For Each title In {"Profit And Loss Account", "Balance Sheet"}
+            Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = @p1) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew) VALUES (@p0, @p1, 'Allow', 'Allow')", User, title)
+        Next
+        Forms.MdiMainFrm.UsrPrmissTableAdapter.Fill(Forms.MdiMainFrm.DordaFenDBDataSet.UsrPrmiss)
+        item.PerformClick()
+        Dim frm = Forms.FinalAccountsFrm
+        Assert.True(Pump(3, Function() frm.Visible AndAlso Not frm.Timer1.Enabled))
+        frm.StartDate.Value = New Date(year, 1, 1)
+        frm.EndDate.Value = New Date(year, 12, 31)
+        frm.stockvaluationcmb.Text = "By Vouchers Value"
+        frm.CarryCheck.Checked = False
+        frm.ViewReport.PerformClick()
+        Pump(0.3)
+        Return frm
+    End Function
+
+    ' G2: Profit And Loss Account, Horizontal and Vertical: the net result is that of the ledgers.
+    <Fact>
+    Public Sub G2_ProfitAndLossShowsTheNetResultOfTheLedgers()
+        Dim year As Integer, tag As String = Nothing
+        SeedFinalAccounts(year, tag)
+        Dim main = AccountingTests.OpenMain()
+        Dim frm = ShowHorizontal(main.HorizontalToolStripMenuItem2, year)
+        Assert.Equal(-80D, CDec(Val(frm.bal2.Text)))
+        frm.Close()
+        Dim vertical = ViewVertical(main.VerticalToolStripMenuItem2, year)
+        Assert.Equal(-80D, CDec(Val(vertical.NetProfitTxt.Text)))
+        vertical.Close()
+    End Sub
+
+    ' G3: Balance Sheet, Horizontal: each group of the year's ledgers with its balance; Vertical: each
+    ' side's total is that of its ledgers and the year's result.
+    <Fact>
+    Public Sub G3_BalanceSheetTotalsEachSide()
+        Dim year As Integer, tag As String = Nothing
+        SeedFinalAccounts(year, tag)
+        Dim main = AccountingTests.OpenMain()
+        Dim frm = ShowHorizontal(main.HorizontalToolStripMenuItem3, year)
+        Dim lines = frm.BalanceSheetLiabilitiesBindingSource.Cast(Of DataRowView)().Concat(frm.BalanceSheetAssetsBindingSource.Cast(Of DataRowView)()).Select(Function(r) String.Join(",", r.Row.ItemArray.Skip(1).Select(Function(x) x.ToString().Trim()))).Where(Function(t) t.Contains(tag))
+        Assert.Equal({"Assets #  [500.000],,,,500", "Bank #,0.0000,500.0000,500,", "Capital #  [380.000],,,,380", "Capital #,0.0000,-380.0000,380,", "Liabilities #  [200.000],,,,200", "Loan #,0.0000,-200.0000,200,"}.Select(Function(t) t.Replace("#", tag)), lines.OrderBy(Function(t) t))
+        frm.Close()
+        Dim vertical = ViewVertical(main.VerticalToolStripMenuItem3, year)
+        Dim totals = vertical.AccTBtblBindingSource.Cast(Of DataRowView)().Where(Function(r) r("TBParticulars").ToString().StartsWith("Total ")).Select(Function(r) r("TBParticulars").ToString() & "=" & Val(r("TBTotal").ToString()))
+        Assert.Equal({"Total Liabilities=500", "Total Assets=500"}, totals)
+        vertical.Close()
     End Sub
 
 End Class
