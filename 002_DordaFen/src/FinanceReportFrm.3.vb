@@ -188,7 +188,7 @@ Partial Public Class FinanceReportFrm
 
         ' The code takes CurrentRow as the row just added by AddNew and turns it into the heading
         ' row.
-        PandLVerticalTBLBindingSource.AddNew()
+        SelectNewRow(PandLVerticalTBLDataGridView, PandLVerticalTBLBindingSource.AddNew())
         Dim newRow As DataGridViewRow = PandLVerticalTBLDataGridView.CurrentRow
         newRow.Cells(2).Value = "DIRECT INCOME / REVENUE"
         newRow.DefaultCellStyle.BackColor = Color.Teal
