@@ -60,7 +60,7 @@ Public Class MonoRowsTests
     Public Sub G5_YearCloseKeepsEachLedgersClosingBalance()
         Dim year = New Random().Next(2100, 9000)
         Dim bank = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 8), loan = "Loan " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Exec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LED_TITTLE, LedAct) VALUES (@p0, 'Bank', 'Bank Accounts', 'ASSETS', 'Active'), (@p1, 'Loan', 'Loans', 'LIABILITIES', 'Active')", bank, loan)
+        Exec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LED_TITTLE, LED_MAINGROUP, LED_GROUP, LED_SUBGROUP, LedAct) VALUES (@p0, 'Bank', 'Bank Accounts', 'ASSETS', '', '', '', 'Active'), (@p1, 'Loan', 'Loans', 'LIABILITIES', '', '', '', 'Active')", bank, loan)
         Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch) VALUES (@p0, @p2, 500, 0, @p3), (@p1, @p2, 0, 200, @p3)", bank, loan, New Date(year, 6, 1), Branch)
         Dim main = AccountingTests.OpenMain()
         main.EndOfTheYearToolStripMenuItem.PerformClick()
