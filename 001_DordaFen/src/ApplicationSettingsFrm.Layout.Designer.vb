@@ -496,7 +496,7 @@ Partial Class ApplicationSettingsFrm
         Me.ComStateComboBox.DisplayMember = "StState"
         Me.CmbDesimal.Items.AddRange(New Object() {"00", "000", "0000", "00000"})
         Me.ComCurrencyModeComboBox.Items.AddRange(New Object() {"International", "Asian"})
-        Me.AutBackupCMB.Items.AddRange(New Object() {"Enable", "Disable"})
+        Me.AutBackupCMB.Items.AddRange(New Object() {"Enable", "Disabled"})
         Me.ASCheck.Text = "Allow"
         Me.EditableCost.Text = "Editable Cost"
         Me.PictureBox2.Visible = False
