@@ -7,8 +7,8 @@ Partial Public Class Update2Frm
     Friend WithEvents StockLocBranchTextBox As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' Adds any missing default voucher settings and a default stock location for every branch in
-    ''' the branch grid, then creates the admin account. It is safe to run again because each row is
+    ''' Adds any missing default voucher settings, a default stock location and a report title row
+    ''' for every branch in the branch grid, then creates the admin account. It is safe to run again because each row is
     ''' added only when the filtered lookup finds nothing.
     ''' </summary>
     Private Sub ProductionBtn_Click(sender As Object, e As EventArgs) Handles ProductionBtn.Click
@@ -162,6 +162,15 @@ Partial Public Class Update2Frm
                 StockLocationHeadBindingSource.EndEdit()
                 StockLocationHeadTableAdapter.Update(DordaFenDBDataSet)
             End If
+            ' The branch's report title row, as NewBranch adds it with a new branch: the reports
+            ' update its texts by RptBranch and need it (the first branch gets no other).
+            Using con As New SqlClient.SqlConnection(Form1.DTConText.Text)
+                Using cmd As New SqlClient.SqlCommand("IF NOT EXISTS (SELECT 1 FROM ReportTittle WHERE RptBranch = @RptBranch) INSERT INTO ReportTittle (RptBranch) VALUES (@RptBranch)", con)
+                    cmd.Parameters.AddWithValue("@RptBranch", BranchNameTextBox.Text)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
             ' This moves to the next branch for the next pass. The stock location filter above
             ' also uses BranchNameTextBox, so this move must come last in the loop.
             BranchHeadTblBindingSource.MoveNext()

@@ -293,7 +293,7 @@ Partial Public Class Update2Frm
 
     Private Sub TransactionShowBtn_Click(sender As Object, e As EventArgs) Handles TransactionShowBtn.Click
 
-        ' The item report row covers columns 1 to 52, all set to "Show".
+        ' The item report row covers columns 1 to 57, all set to "Show".
         If CLTraItmRptDataGridView.RowCount = "0" Then
             SelectNewRow(CLTraItmRptDataGridView, CLTraItmRptBindingSource.AddNew())
             CLTraItmRptDataGridView.CurrentRow.Cells(1).Value = "Show"
@@ -353,6 +353,11 @@ Partial Public Class Update2Frm
 
             CLTraItmRptDataGridView.CurrentRow.Cells(51).Value = "Show"
             CLTraItmRptDataGridView.CurrentRow.Cells(52).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(53).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(54).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(55).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(56).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(57).Value = "Show"
 
             Me.Validate()
             Me.CLTraItmRptBindingSource.EndEdit()
@@ -505,7 +510,7 @@ Partial Public Class Update2Frm
             ' DirectoryPath has no trailing separator, so the file name carries the leading
             ' backslash.
             Dim dirpath As String = My.Application.Info.DirectoryPath
-            Dim filename As String = "\ZalviMex.exe"
+            Dim filename As String = "\DordaFen.exe"
             Dim startInfo As New ProcessStartInfo
             Dim oProcess As New Process
             With startInfo

@@ -23,11 +23,12 @@
    - E_Invoice_Header, E_Invoice_Items, E_Invoice_VATBreakdown (without _V1): older 002 adapters
      that nothing uses, superseded by the _V1 tables.
 
-   Rows: the database version in DBverTBL and the account sections in AccountUndersTbl (see the
-   INSERTs below those tables). The start ends at the
-   login screen, which only needs the tables and the version row; licence rows (ERG, keys, PaymentFileTBL)
-   are deliberately absent, and no other row is plainly known to have been in the original empty
-   database. */
+   Rows: the version row of DBverTBL (not yet updated), the account sections in AccountUndersTbl
+   and the title accounts of ChartOfAccounts (see the INSERTs below those tables). The default data
+   of a company (voucher names and settings, account groups, ledgers, tax classes, currencies, the
+   admin user, report layouts, ...) is written by the program itself: the first start opens the
+   update screen (UpdateDB), whose Update2Frm writes it. Licence rows (ERG, keys, PaymentFileTBL)
+   are deliberately absent. */
 
 CREATE TABLE [dbo].[AccountGroupHead] (
     [AcGroupID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -231,13 +232,12 @@ CREATE TABLE [dbo].[DBverTBL] (
     [UpdatingNumber] VARCHAR(50) NULL
 );
 
--- The one row the original empty database held. No code ever inserts into DBverTBL: UpdateDB and
--- Update2Frm only update the current row (UPDATE DBverTBL SET ... without WHERE, and the bound text
--- boxes in Update2Frm.EndBtn_Click), and Form1 opens UpdateDB whenever DBVer is not 1265, so an empty
--- table would send every start to the update screen for good. The values are those Update2Frm writes
--- once the 789 steps are done (UpdateDB's last step is 789): this script already creates the tables
--- in the shape of the last step.
-INSERT INTO [dbo].[DBverTBL] ([DBVer], [DBLastUpd], [DBUpdStatus]) VALUES ('1265', '789', 'Updated');
+-- The one row the database holds. No code ever inserts into DBverTBL: UpdateDB and Update2Frm only
+-- update the current row (UPDATE DBverTBL SET ... without WHERE, and the bound text boxes in
+-- Update2Frm.EndBtn_Click). A new company's row is not yet updated (no version, no step done), so
+-- Form1 opens UpdateDB at the first start; its update hands on to Update2Frm, which writes the
+-- default data, stores DBVer 1265 / DBLastUpd 789 / Updated and restarts the program.
+INSERT INTO [dbo].[DBverTBL] ([DBVer], [DBLastUpd], [DBUpdStatus]) VALUES (NULL, NULL, NULL);
 
 CREATE TABLE [dbo].[ERG] (
     [SysErgID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -1206,7 +1206,6 @@ CREATE TABLE [dbo].[SMSSettingsTBL] (
     [SMSSender] VARCHAR(50) NULL,
     [SMSSenderCode] VARCHAR(100) NULL
 );
-INSERT INTO [dbo].[SMSSettingsTBL] ([SMSSetWebsite]) VALUES ('');
 
 CREATE TABLE [dbo].[SMSStoreTBL] (
     [SMSStrID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -1979,6 +1978,12 @@ CREATE TABLE [dbo].[ChartOfAccounts] (
     [COAAccount] VARCHAR(250) NULL,
     [COAAct] VARCHAR(50) NULL
 );
+
+-- The title accounts, the roots of the chart (parent 0): ChartOfAccounts adds every other account
+-- under a selected node and does not let a title be renamed, and no code inserts a title. Names as
+-- the financial statements (FinanceReportFrm) and the ledger defaults (ChartOfAccounts_Load) read
+-- LED_TITTLE; side as the statements take it (OTHER ACCOUNTS: Dr).
+INSERT INTO [dbo].[ChartOfAccounts] ([COASerial], [COAType], [COAParantSerial], [COAAccount], [COAAct]) VALUES (1, 'TITLE', 0, 'ASSETS', 'Dr'), (2, 'TITLE', 0, 'LIABILITIES', 'Cr'), (3, 'TITLE', 0, 'EQUITY / CAPITAL', 'Cr'), (4, 'TITLE', 0, 'INCOME / REVENUE', 'Cr'), (5, 'TITLE', 0, 'EXPENSES', 'Dr'), (6, 'TITLE', 0, 'OTHER ACCOUNTS', 'Dr');
 
 CREATE TABLE [dbo].[Shifts] (
     [ShiftID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
