@@ -3,11 +3,10 @@
 Public Class NewProjectTests
 
     ' J5: the user fills in a new project and saves it; the project is written to ProjectHead under
-    ' the number the form proposed, as a pending project of the branch.
+    ' the number the form proposed, as a pending project of the branch, whose counter moves on.
     <Fact>
     Public Sub J5_NewProjectSavesTheProjectUnderTheProposedNumber()
         Dim main = ReportsData.OpenMain()
-        ReportsData.Exec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = 'Project' AND VoucherBranch = @b) INSERT INTO VoucherSettingTBL (VoucherName, VoucherType, VoucherBranch, PrintMode, LastINVNo, VoucherHead, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES ('Project', 'Project', @b, 'Save Without Print', '0', 'Project', '0', '0', '0')", "@b", Branch)
         Dim name = ReportsData.Unique("J5N Works")
         Dim customer = ReportsData.Unique("J5N Customer")
         main.ProjectManagementToolStripMenuItem.PerformClick()
@@ -17,7 +16,8 @@ Public Class NewProjectTests
         Dim form = Global.DordaFen.My.MyProject.Forms.NewProject
         Pump(5, Function() form.Visible AndAlso form.ProjectNoTxt.Text <> "")
         Dim proposed = CInt(form.ProjectNoTxt.Text)
-        Assert.Equal(CInt(ReportsData.Scalar("SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = 'Project' AND VoucherBranch = @b", "@b", Branch)) + 1, proposed)
+        Dim counter = Function() Convert.ToString(ReportsData.Scalar("SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = 'Project' AND VoucherBranch = @b", "@b", Branch))
+        Assert.Equal(CInt(Val(counter())) + 1, proposed)
         Type(form.ProjectNameTxt, name)
         Type(form.CustomerNameTxt, customer)
         Type(form.CustomerAddress, "Site Road 7")
@@ -30,6 +30,9 @@ Public Class NewProjectTests
         Pump(5, Function() Not form.Visible)
         Dim row = VTable("SELECT ProjVcNo, ProjectCustomer, ProjectCustomerAddress, ProjectCustomerMobile, ProjectLocation, ProjectStatus, ProjectEstimatedAmount, ProjectSupervaisor, ProjectDetails FROM ProjectHead WHERE ProjectDescription = @p0 AND ProjBranch = @p1", name, Branch).Rows.Cast(Of DataRow)().Single()
         Assert.Equal(proposed, CInt(row("ProjVcNo")))
+        ' The branch's project counter (the 'Project' voucher setting the update wrote) moved on, so
+        ' the next project gets the next number.
+        Assert.Equal(CStr(proposed), counter())
         Assert.Equal(customer, row("ProjectCustomer"))
         Assert.Equal("Site Road 7", row("ProjectCustomerAddress"))
         Assert.Equal("555 0107", row("ProjectCustomerMobile"))

@@ -14,9 +14,6 @@ Public Class RebateTests
     ' supplier lists each line's rebate and their total; By Tax Class and By Rack sum the lines.
     <Fact>
     Public Sub F16_RebateAnalysisShowsTheRebateOfEachSoldItem()
-        ' The report's column settings row that a shipped database holds (all columns shown).
-        Dim cols = String.Join(", ", {"iDate", "iBranch", "iVoucher", "iVoucherType", "iInvNo", "iParty", "iTaxNo", "iReference", "iPriceList", "iEmployee", "iMOP", "iUser", "iItemName", "iItemOthLang", "iItemCode", "iBarcode", "iModeOfItem", "iUnit", "iCategory", "iManufacturer", "iRack", "iSection", "iCountryOfOrigin", "iBatchCode", "iExpiryDate", "iTaxClass", "iTaxPer", "iQty", "iRate", "iDiscountPerPerItem", "iDiscountAmtPerItem", "iTaxableRatePerItem", "iTaxRatePerItem", "iTaxableRateWithTax", "iSGSTPer", "iSGSTAmt", "iCGSTPer", "iCGSTAmt", "iIGSTPer", "iIGSTAmt", "iCessPer", "iCessAmt", "iGrandTotal", "iDiscountTotal", "iTaxableTotal", "iTaxTotal", "iNetTotal", "iLineDescription", "iImportingStatus", "iCostRate", "iProfitPerqty", "iProfitTotal", "iProfitPer", "iFreeQty", "iFreeAmt", "iNonTaxableAmt", "iStockInHand"})
-        VExec("IF NOT EXISTS (SELECT 1 FROM CLTraItmRpt) INSERT INTO CLTraItmRpt (" & cols & ") VALUES (" & String.Join(", ", Enumerable.Repeat("'Show'", 57)) & ")")
         Dim supplier = NewParty("Supplier")
         Dim item1 = RebateItem(50D, supplier), item2 = RebateItem(30D, supplier)
         Dim customer = NewParty("Customer")

@@ -21,7 +21,7 @@ Public Class SettingsFormsTests
     End Function
 
     ' Settings > Application Settings: the weighing scale status changed on its tab is saved into
-    ' the company row (the restart that follows fails here: ZalviMex.exe is not installed).
+    ' the company row (the restart that follows fails here: its exe is set aside).
     <Fact>
     Public Sub ApplicationSettingsSavesTheWeighingScaleStatus()
         Dim main = OpenMain()
@@ -35,7 +35,8 @@ Public Class SettingsFormsTests
             frm.TabControl1.SelectedTab = frm.TabPage5
             Pump(0.3)
             Type(frm.WeighingScaleStatusComboBox, value)
-            Dim ex = Record.Exception(Sub() frm.SaveScale.PerformClick())
+            Dim ex As Exception = Nothing
+            WithoutRestart(Sub() ex = Record.Exception(Sub() frm.SaveScale.PerformClick()))
             Assert.IsType(Of ComponentModel.Win32Exception)(ex)
             Assert.Contains("Saved, Please Re-Open DordaFen", Messages)
             Assert.Equal(value, Scalar("SELECT WeighingScaleStatus FROM CompanyTBL WHERE ComID = @p0", id))
@@ -47,7 +48,7 @@ Public Class SettingsFormsTests
 
     ' Administration > Update DB on a database whose version row is older: the update runs, hands on
     ' to the updater (Update2Frm), whose steps add only the default rows missing and then store this
-    ' program's version (the restart that follows fails here: ZalviMex.exe is not installed).
+    ' program's version (the restart that follows fails here: its exe is set aside).
     <Fact>
     Public Sub UpdateDbRunsTheUpdaterOnAnOlderDatabase()
         Dim forms = Global.DordaFen.My.MyProject.Forms
@@ -60,8 +61,11 @@ Public Class SettingsFormsTests
             Dim main = OpenMain()
             main.UpdateDBToolStripMenuItem.PerformClick()
             Pump(1)
-            forms.UpdateDB.Button1.PerformClick()
-            Assert.True(Pump(120, Function() CStr(Scalar("SELECT TOP 1 DBLastUpd FROM DBverTBL ORDER BY DBVid")) = "789"))
+            WithoutRestart(Sub()
+                               forms.UpdateDB.Button1.PerformClick()
+                               Assert.True(Pump(120, Function() CStr(Scalar("SELECT TOP 1 DBLastUpd FROM DBverTBL ORDER BY DBVid")) = "789"))
+                               Pump(300, Function() Errors.Any())
+                           End Sub)
             Assert.Equal("1265", Scalar("SELECT TOP 1 DBVer FROM DBverTBL ORDER BY DBVid"))
             Assert.Equal("Updated", Scalar("SELECT TOP 1 DBUpdStatus FROM DBverTBL ORDER BY DBVid"))
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM DataEntryUpd WHERE UpdName = 'TransactionUpdV2'")))

@@ -5,12 +5,13 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartReachesLoginWithTheCompanyUsersAndLoginDisabled()
+        EnsureCompany()
         Dim name = "User " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand("INSERT INTO UserAcc2 (UserName, Password, UserRoll, UsrBranch) VALUES (@n, @n, 'Admin', 'Main')", con)
             cmd.Parameters.AddWithValue("@n", name)
             con.Open()
             cmd.ExecuteNonQuery()
-            ' The version row of the schema script; without it the update screen would open (modal).
+            ' The version the first start's update stores; without it the update screen would open (modal).
             cmd.CommandText = "SELECT DBVer FROM DBverTBL"
             Assert.Equal("1265", cmd.ExecuteScalar())
         End Using

@@ -1,7 +1,8 @@
 
-' The rows a company has once its basic settings are done and its administrator exists: branch
-' "Main", its CompanyTBL row, user admin/admin, and every permission the code checks set to "Allow".
-' Added once per database; tests add their own rows besides.
+' The company as the program makes it: branch "Main" with its CompanyTBL row (basic settings done),
+' which only the registration (licence server) would give, then the program's own first-start update
+' (UpdateDB -> Update2Frm) writes the default data and user admin/admin; last, every permission of the
+' admin that no screen gives set to "Allow". Done once per database; tests add their own rows besides.
 Public Module TestData
     Public Const Branch As String = "Main"
     Public Const User As String = "admin"
@@ -112,7 +113,9 @@ Public Module TestData
             con.Open()
             Run(con, "IF NOT EXISTS (SELECT 1 FROM BranchHeadTbl WHERE BranchName = @b) INSERT INTO BranchHeadTbl (BranchName) VALUES (@b)")
             Run(con, "IF NOT EXISTS (SELECT 1 FROM CompanyTBL WHERE ComBranch = @b) INSERT INTO CompanyTBL (ComName, ComBranch, ComSymbol, ComDesimalPls, ComState, ComTaxType, ComFinancialYearStart, ComFinancialYearEnd, CompBasicSettings) VALUES ('Test Company', @b, 'BD', 'n3', 'Capital', 'VAT', '2026-01-01', '2026-12-31', 'Done')")
-            Run(con, "IF NOT EXISTS (SELECT 1 FROM UserAcc2 WHERE UserName = @u) INSERT INTO UserAcc2 (UserName, Password, UserRoll, UsrBranch, AllowedPC, BranchAccess) VALUES (@u, @u, 'Admin', @b, 'Allow to login any computer', 'All Branches')")
+            Using cmd As New SqlCommand("SELECT DBVer FROM DBverTBL", con)
+                If Not "1265".Equals(cmd.ExecuteScalar()) Then RunUpdate()
+            End Using
             For Each name In PermissionNames
                 Using cmd As New SqlCommand("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = @p) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@u, @p, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", con)
                     cmd.Parameters.AddWithValue("@u", User)
@@ -122,6 +125,22 @@ Public Module TestData
             Next
         End Using
         seeded = True
+    End Sub
+
+    ' Administration > Update DB as at a first start: Update DB hands on to Update2Frm, which writes
+    ' the default data and the version, then restarts the program (set aside here, see FirstStartTests).
+    Private Sub RunUpdate()
+        CatchMessages()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        forms.Form1.DTConText.Text = ConnectionString
+        WithoutRestart(Sub()
+                           forms.UpdateDB.Show()
+                           Pump(1)
+                           forms.UpdateDB.Button1.PerformClick()
+                           Pump(300, Function() Errors.Any())
+                           forms.Update2Frm.Close()
+                           forms.UpdateDB.Close()
+                       End Sub)
     End Sub
 
     Private Sub Run(con As SqlConnection, sql As String)

@@ -1,0 +1,147 @@
+' Issue 17: a new company's first start. The schema script leaves DBverTBL not yet updated, so Form1
+' opens the update screen; its update hands on to Update2Frm, which writes the company's default data,
+' stores the version and restarts the program with its own exe (DordaFen.exe). Behind the licence check
+' the jobs then run on that data (TestData.EnsureCompany runs the same update once per database).
+Public Class FirstStartTests
+
+    Friend Shared Function Scalar(sql As String, ParamArray values As Object()) As Object
+        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' A1/L7: the start on a database in the new company's state opens the update screen; its Update
+    ' writes the default data, here the voucher settings, stock location and report title row of a
+    ' branch the registration made, stores the version and restarts the program from its own exe.
+    <Fact>
+    Public Sub FirstStartShowsTheUpdateScreenWhichWritesTheDefaultData()
+        EnsureCompany()
+        Dim branch = "FS" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Scalar("INSERT INTO BranchHeadTbl (BranchName) VALUES (@p0)", branch)
+        Scalar("UPDATE DBverTBL SET DBVer = NULL, DBLastUpd = NULL, DBUpdStatus = NULL")
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        forms.Form1 = Nothing
+        CatchMessages()
+        Dim shown As Boolean
+        Try
+            AddHandler forms.UpdateDB.Shown, Sub()
+                                                 shown = True
+                                                 forms.UpdateDB.Button1.PerformClick()
+                                             End Sub
+            WithoutRestart(Sub()
+                               Dim ex = Record.Exception(Sub() forms.Form1.Show())
+                               If ex IsNot Nothing Then Errors.Add(ex)
+                               Pump(300, Function() Errors.Any())
+                               For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(o) TypeOf o Is Form1 OrElse TypeOf o Is UpdateDB OrElse TypeOf o Is Update2Frm).ToList()
+                                   f.Dispose()
+                               Next
+                           End Sub)
+            Assert.True(shown)
+            ' The restart started the file that stands in for DordaFen.exe (a missing file gives 2).
+            Dim restart = Assert.IsType(Of ComponentModel.Win32Exception)(Assert.Single(Errors))
+            Assert.Contains("Update2Frm.RestartBtn_Click", restart.StackTrace)
+            Assert.Equal(5, restart.NativeErrorCode)
+            Assert.Equal({"1265", "789", "Updated"}, {Scalar("SELECT DBVer FROM DBverTBL"), Scalar("SELECT DBLastUpd FROM DBverTBL"), Scalar("SELECT DBUpdStatus FROM DBverTBL")})
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM VoucherSettingTBL WHERE VoucherName = 'Project' AND VoucherBranch = @p0", branch)))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM StockLocationHead WHERE StockLocationName = '<Default>' AND StockLocBranch = @p0", branch)))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @p0", branch)))
+        Finally
+            forms.Form1 = Nothing
+            forms.UpdateDB = Nothing
+            forms.Update2Frm = Nothing
+            Scalar("UPDATE DBverTBL SET DBVer = '1265', DBLastUpd = '789', DBUpdStatus = 'Updated'")
+            Scalar("DELETE FROM VoucherSettingTBL WHERE VoucherBranch = @p0; DELETE FROM StockLocationHead WHERE StockLocBranch = @p0; DELETE FROM ReportTittle WHERE RptBranch = @p0; DELETE FROM BranchHeadTbl WHERE BranchName = @p0", branch)
+        End Try
+    End Sub
+
+End Class
+
+' Jobs of a new company behind the licence check, on the data the first start's update wrote.
+Public Class NewCompanyTests
+
+    Private Shared Function OpenMain() As MdiMainFrm
+        Dim main = MainWindow.Open()
+        For Each voucher In Application.OpenForms.OfType(Of MainTransaction2)().ToList()
+            voucher.Close()
+        Next
+        If Not main.Visible Then main.Show()
+        Pump(0.5)
+        Return main
+    End Function
+
+    ' B15: a new company's chart of accounts holds its title accounts; Head Creation > Ledgers >
+    ' Ledgers, New under one of them creates a ledger in an account group the update wrote.
+    <Fact>
+    Public Sub LedgerIsCreatedUnderAChartTitleOfANewCompany()
+        Dim main = OpenMain()
+        main.LedgersToolStripMenuItem2.PerformClick()
+        Pump(1)
+        Dim chart = Global.DordaFen.My.MyProject.Forms.ChartOfAccounts
+        Dim title = chart.TreeView1.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "ASSETS")
+        chart.TreeView1.SelectedNode = title
+        chart.NewBtn1.PerformClick()
+        Pump(1)
+        Dim led = Global.DordaFen.My.MyProject.Forms.NewLedgerFrm
+        Dim name = "Loan " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        led.LedNameTxt.Text = name
+        led.LedIdTxt.Text = name.Replace(" ", "")
+        led.AccountGroupCmb.SelectedIndex = led.AccountGroupCmb.FindStringExact("Loan Receivables")
+        led.saveclose.PerformClick()
+        Pump(1)
+        Assert.Equal({"ASSETS", "Loan Receivables", "Assets", "Dr"}, {"LED_TITTLE", "LedLedgerType", "LedgerUnder", "LedAct"}.Select(Function(c) FirstStartTests.Scalar("SELECT " & c & " FROM LedgerHeadTbl WHERE LedName = @p0", name)).ToArray())
+        chart.TreeView1.SelectedNode = chart.TreeView1.Nodes.Cast(Of TreeNode)().First(Function(n) n IsNot title)
+        chart.TreeView1.SelectedNode = title
+        Assert.Contains(chart.LedgerHeadTblDataGridView.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = name)
+        chart.Close()
+    End Sub
+
+    ' L3: Settings > Application Settings, General tab: auto backup switched off is saved under the
+    ' name the main window checks when it closes ("Disabled"), so no backup manager is started.
+    <Fact>
+    Public Sub AutoBackupSwitchedOffIsSavedAsTheMainWindowReadsIt()
+        Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+        Dim files = {"AutoBackup.dll", "ManageItemList.dll", "TransactionsDateSelection.dll", "AppInterface.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
+        Dim main = OpenMain()
+        main.ApplicationSettingsToolStripMenuItem.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
+        Pump(2, Function() frm.Visible)
+        Try
+            frm.TabControl1.SelectedTab = frm.TabPage3
+            Pump(0.3)
+            frm.AutBackupCMB.SelectedItem = frm.AutBackupCMB.Items.Cast(Of String)().Single(Function(i) i <> "Enable")
+            WithoutRestart(Sub() Record.Exception(Sub() frm.Button19.PerformClick()))
+            Assert.Contains("Saved, Please Re-Open DordaFen", Messages)
+            Assert.Equal("Disabled", IO.File.ReadAllLines(files(0))(0))
+            Assert.Equal("Disabled", main.AutoBackupTxt.Text)
+        Finally
+            For i = 0 To files.Length - 1
+                If saved(i) Is Nothing Then IO.File.Delete(files(i)) Else IO.File.WriteAllBytes(files(i), saved(i))
+            Next
+            frm.Close()
+        End Try
+    End Sub
+
+End Class
+
+' A save that ends in a restart starts the program's own exe beside it and ends this process (End). In
+' a test that would start a second program and end the test run, so while such a step runs the exe is
+' set aside and an empty file takes its name: the start then fails with "Access denied" (a missing
+' file: "Cannot find the specified file").
+Public Module ProgramRestart
+    Public Sub WithoutRestart(action As Action)
+        Dim exe = GetType(Form1).Assembly.Location
+        IO.File.Move(exe, exe & ".aside")
+        IO.File.WriteAllBytes(exe, {})
+        Try
+            action()
+        Finally
+            IO.File.Delete(exe)
+            IO.File.Move(exe & ".aside", exe)
+        End Try
+    End Sub
+End Module
