@@ -540,9 +540,9 @@ Partial Public Class MainTransaction2
         Me.HoldMOPBtn.BackColor = System.Drawing.Color.FromArgb(13, 7, 10)
         ' Only cash ledgers flagged for payment display are offered.
         LedgerHeadTblBindingSource.Filter = "LedLedgerType = 'Cash'and DisplayMOP ='Enable'"
-        ' Mono's combo drops its selection when its list is reloaded or filtered; show the binding
-        ' source's current ledger again, as .NET does.
-        Me.MOPCashAccCombo.SelectedIndex = LedgerHeadTblBindingSource.Position
+        ' Mono's combo drops its selection when its list is reloaded or filtered, and keeps the
+        ' unfiltered items; show the binding source's current ledger again by name, as .NET does.
+        Me.MOPCashAccCombo.SelectedIndex = Me.MOPCashAccCombo.FindStringExact(If(LedgerHeadTblBindingSource.Current Is Nothing, "", CType(LedgerHeadTblBindingSource.Current, DataRowView)("LedName")))
         If Alter.Checked = True Then
             ' If there is no current row or its cell 25 cannot be read, the account is left as it
             ' is and the amount is still filled.
