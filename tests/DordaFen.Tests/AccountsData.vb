@@ -18,6 +18,8 @@ Public Module AccountsData
         Exec("UPDATE CompanyTBL SET ComDesimalPls = 'n3' WHERE ComDesimalPls = '3'")
         For Each t In Titles
             Exec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p2) INSERT INTO VoucherSettingTBL (VoucherName, VoucherType, VoucherBranch, PrintMode, LastINVNo, VoucherHead, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES (@p0, @p1, @p2, 'Save Without Print', '0', @p0, '0', '0', '0')", t(0), t(1), Branch)
+            ' The first start's update leaves the Journal's print mode empty; its options screen sets it.
+            Exec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = @p0 AND VoucherBranch = @p1 AND PrintMode IS NULL", t(0), Branch)
             Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = @p1) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, @p1, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User, t(0))
         Next
         seeded = True

@@ -16,6 +16,7 @@ Public Class JournalFormsTests
     Private Shared Sub EnsureJournalAdv()
         EnsureVoucherSettings()
         Exec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = 'JournalAdv' AND VoucherBranch = @p0) INSERT INTO VoucherSettingTBL (VoucherName, VoucherType, VoucherBranch, PrintMode, LastINVNo, VoucherHead, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES ('JournalAdv', 'JournalAdv', @p0, 'Save Without Print', '0', 'JournalAdv', '0', '0', '0')", Branch)
+        Exec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'JournalAdv' AND VoucherBranch = @p0 AND PrintMode IS NULL", Branch)
         Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = 'JournalAdv') INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, 'JournalAdv', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User)
     End Sub
 
@@ -174,7 +175,7 @@ Public Class JournalFormsTests
                                                            editor.Dispose()
                                                        End Try
                                                    End Sub)
-            Assert.Equal(CStr(before("VoucherHead")), shownHead)
+            Assert.Equal(Convert.ToString(before("VoucherHead")), shownHead)
             Dim after = Table("SELECT VoucherHead, TandC FROM VoucherSettingTBL WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch).Rows(0)
             Assert.Equal(head, CStr(after("VoucherHead")))
             Assert.Equal("Paid by transfer", CStr(after("TandC")))

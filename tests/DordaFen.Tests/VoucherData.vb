@@ -27,6 +27,9 @@ Public Module VoucherData
             Dim base = VoucherBaseType(t)
             Dim sales = {"Sales", "Job Card", "Sales Return", "Delivery Note", "Sales Order", "Quotation", "Proforma Invoice"}.Contains(base)
             Dim mop = If({"Sales", "Purchase", "Sales Return", "Purchase Return"}.Contains(base), "Cash", "None")
+            ' The first start's update writes some titles bare (name, type, branch): such a row is
+            ' written anew with the defaults below, as VoucherDefault gives them.
+            VExec("DELETE FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p1 AND WItem IS NULL AND LastINVNo IS NULL", t, Branch)
             VExec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p2) INSERT INTO VoucherSettingTBL " &
                   "(VoucherName, VoucherType, VoucherBranch, WSno, WItem, WDefLang, WItemCode, WBarCode, WMode, WUnit, WCategory, WManufacurer, WRack, WBatchCode, WExpDate, WTaxClass, WTaxPer, WQty, WRate, WDiscPerPerQty, WDiscAmtPerQty, WTaxablePerQty, WTaxPerQty, WWithTaxPerQty, WSGSTPer, WSGSTAmt, WCGSTPer, WCGSTAmt, WIGSTPer, WIGSTAmt, WCESSPer, WCESSAmt, WGrandTotal, WDiscTotal, WTaxableTotal, WTaxTotal, WNetAmt, " &
                   "WItemDescription, WImportingReference, WPartyItemReference, WWarranty, WCountryOfOrigin, WCustomize1, WCustomize2, WCustomize3, " &
