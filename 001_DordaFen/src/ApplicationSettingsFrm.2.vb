@@ -409,7 +409,7 @@ skipma2:
         strExpMgmtPath = My.Application.Info.DirectoryPath
         ' The application is relaunched from the program folder, and End then terminates this
         ' process at once.
-        strExpMgmtPath = strExpMgmtPath & "\DordaFen.exe"
+        strExpMgmtPath = IO.Path.Combine(strExpMgmtPath, "DordaFen.exe")
         Dim processInfo As New ProcessStartInfo()
         Dim newProcess As New Process()
         With processInfo

@@ -161,7 +161,7 @@ Public Class BasicSettings
     Private Sub RestartBtn_Click(sender As Object, e As EventArgs) Handles RestartBtn.Click
         Dim proDir As String
         proDir = My.Application.Info.DirectoryPath
-        Dim strPath As String = proDir & "\DordaFen.exe"
+        Dim strPath As String = IO.Path.Combine(proDir, "DordaFen.exe")
         Dim StartInfo As New ProcessStartInfo()
         Dim pm As New Process
         With StartInfo

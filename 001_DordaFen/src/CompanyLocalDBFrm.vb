@@ -83,7 +83,7 @@ Public Class CompanyLocalDBFrm
 
     Private Sub RestartBtn_Click(sender As Object, e As EventArgs) Handles RestartBtn.Click
         'Getting the path to the EXE to be started
-        Dim EXE As String = My.Application.Info.DirectoryPath & "\DordaFen.exe"
+        Dim EXE As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "DordaFen.exe")
 
         'Starting a new instance of the EXE
         Dim Info As New ProcessStartInfo

@@ -197,7 +197,7 @@ Public Class EditBranch
         MsgBox("Successfully Updated, DordaFen will be Re-Open.")
 
         Dim path As String = My.Application.Info.DirectoryPath
-        Dim exePath As String = path & "\" & "DordaFen.exe"
+        Dim exePath As String = IO.Path.Combine(path, "DordaFen.exe")
         Dim startInfo As New ProcessStartInfo()
         Dim myProcess As New Process()
         With startInfo

@@ -507,10 +507,10 @@ Partial Public Class Update2Frm
     ''' There is no Handles clause, so this runs only when called from EndBtn_Click.
     ''' </summary>
     Private Sub RestartBtn_Click(sender As Object, e As EventArgs)
-            ' DirectoryPath has no trailing separator, so the file name carries the leading
-            ' backslash.
+            ' Path.Combine joins them with the system's separator: Mono starts the exe with
+            ' itself, and a backslash in the path would leave the new program without its folder.
             Dim dirpath As String = My.Application.Info.DirectoryPath
-            Dim filename As String = "\DordaFen.exe"
+            Dim filename As String = "DordaFen.exe"
             Dim startInfo As New ProcessStartInfo
             Dim oProcess As New Process
             With startInfo
@@ -520,7 +520,7 @@ Partial Public Class Update2Frm
             End With
             ' The executable is started from the application's own folder. If the file is not
             ' there, Process.Start throws and the End that follows is never reached.
-            oProcess = Process.Start(dirpath & filename)
+            oProcess = Process.Start(IO.Path.Combine(dirpath, filename))
     End Sub
 
 End Class

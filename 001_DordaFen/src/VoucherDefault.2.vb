@@ -414,7 +414,7 @@ Partial Public Class VoucherDefault
         ' The application is restarted from its own install folder so the new instance loads the
         ' saved settings.
         Dim CompanyFolder As String = My.Application.Info.DirectoryPath
-        Dim file_name As String = CompanyFolder & "\DordaFen.exe"
+        Dim file_name As String = IO.Path.Combine(CompanyFolder, "DordaFen.exe")
         Dim psi = New ProcessStartInfo
         Dim uninstall_process = New Process
         With psi
