@@ -293,7 +293,7 @@ Partial Public Class Update2Frm
 
     Private Sub TransactionShowBtn_Click(sender As Object, e As EventArgs) Handles TransactionShowBtn.Click
 
-        ' The item report row covers columns 1 to 52, all set to "Show".
+        ' The item report row covers columns 1 to 57, all set to "Show".
         If CLTraItmRptDataGridView.RowCount = "0" Then
             SelectNewRow(CLTraItmRptDataGridView, CLTraItmRptBindingSource.AddNew())
             CLTraItmRptDataGridView.CurrentRow.Cells(1).Value = "Show"
@@ -353,6 +353,11 @@ Partial Public Class Update2Frm
 
             CLTraItmRptDataGridView.CurrentRow.Cells(51).Value = "Show"
             CLTraItmRptDataGridView.CurrentRow.Cells(52).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(53).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(54).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(55).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(56).Value = "Show"
+            CLTraItmRptDataGridView.CurrentRow.Cells(57).Value = "Show"
 
             Me.Validate()
             Me.CLTraItmRptBindingSource.EndEdit()
@@ -502,10 +507,10 @@ Partial Public Class Update2Frm
     ''' There is no Handles clause, so this runs only when called from EndBtn_Click.
     ''' </summary>
     Private Sub RestartBtn_Click(sender As Object, e As EventArgs)
-            ' DirectoryPath has no trailing separator, so the file name carries the leading
-            ' backslash.
+            ' Path.Combine joins them with the system's separator: Mono starts the exe with
+            ' itself, and a backslash in the path would leave the new program without its folder.
             Dim dirpath As String = My.Application.Info.DirectoryPath
-            Dim filename As String = "\ZalviMex.exe"
+            Dim filename As String = "DordaFen.exe"
             Dim startInfo As New ProcessStartInfo
             Dim oProcess As New Process
             With startInfo
@@ -515,7 +520,7 @@ Partial Public Class Update2Frm
             End With
             ' The executable is started from the application's own folder. If the file is not
             ' there, Process.Start throws and the End that follows is never reached.
-            oProcess = Process.Start(dirpath & filename)
+            oProcess = Process.Start(IO.Path.Combine(dirpath, filename))
     End Sub
 
 End Class
