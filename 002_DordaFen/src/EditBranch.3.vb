@@ -189,7 +189,7 @@ Partial Public Class EditBranch
             ' The application executable is expected in the same folder as this program.
             Dim utilidaspath As String = My.Application.Info.DirectoryPath
 
-            Dim app As String = utilidaspath + "\MisaLia.exe"
+            Dim app As String = IO.Path.Combine(utilidaspath, "DordaFen.exe")
             Dim psi As New ProcessStartInfo
             Dim procStart As New Process
             With psi

@@ -275,9 +275,9 @@ Public Class MainWindowTests
                     Assert.Equal({"12 Harbour Road", "TRN-778", "Dinar", "Fils"}, {r(0), r(1), r(2), r(3)}.Select(Function(v) Convert.ToString(v)).ToArray())
                 End Using
             End Using
-            ' Finish marks the settings done, so the wizard no longer opens (its restart finds no program here).
+            ' Finish marks the settings done, so the wizard no longer opens (its restart is kept from starting).
             wizard.CmbDesimal.Text = "00"
-            Record.Exception(Sub() wizard.ViewReport.PerformClick())
+            WithoutRestart(Sub() Record.Exception(Sub() wizard.ViewReport.PerformClick()))
             Assert.Equal("Done", Scalar("SELECT CompBasicSettings FROM CompanyTBL WHERE ComBranch = @p0", branchName))
             Assert.Equal("n2", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComBranch = @p0", branchName))
             wizard.Close()

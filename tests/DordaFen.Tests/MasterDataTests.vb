@@ -329,8 +329,8 @@ Public Class MasterDataTests
                                     closer.Stop()
                                     ' Without a window manager the dialog is not activated; its Activated handler shows Re-Open.
                                     GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vd, {EventArgs.Empty})
-                                    ' Re-Open then restarts the program, which is not found here.
-                                    Record.Exception(Sub() vd.BranchBTN.PerformClick())
+                                    ' Re-Open then restarts the program, which is kept from starting.
+                                    WithoutRestart(Sub() Record.Exception(Sub() vd.BranchBTN.PerformClick()))
                                     vd.Close()
                                 End Sub
         closer.Start()
