@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Namespace Global.DordaFen
 ' The statements walk TreeView1 to TreeView8 node by node and pick the nodes of their own titles;
 ' each tree holds the chart of accounts as ChartOfAccounts builds it.
@@ -13,9 +11,9 @@ Partial Public Class FinanceReportFrm
     Private Sub LoadTrees()
         TreeView1.Nodes.Clear()
         Dim nodes As New Dictionary(Of Decimal, TreeNode)
-        Using con As New SqlConnection(Form1.DTConText.Text)
+        Using con As New System.Data.SqlClient.SqlConnection(Form1.DTConText.Text)
             con.Open()
-            Using dr As SqlDataReader = New SqlCommand("SELECT COASerial, COAParantSerial, COAAccount FROM ChartOfAccounts ORDER BY COASerial", con).ExecuteReader()
+            Using dr As System.Data.SqlClient.SqlDataReader = New System.Data.SqlClient.SqlCommand("SELECT COASerial, COAParantSerial, COAAccount FROM ChartOfAccounts ORDER BY COASerial", con).ExecuteReader()
                 While dr.Read()
                     Dim node As New TreeNode(dr("COAAccount").ToString())
                     nodes.Add(Convert.ToDecimal(dr("COASerial")), node)
