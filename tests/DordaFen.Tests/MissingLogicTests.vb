@@ -184,9 +184,8 @@ Public Class MissingLogicTests
         Return Rows(source).Any(Function(r) String.Join("|", r.Row.ItemArray).Contains(text))
     End Function
 
-    ' G4: Accounts > Trial Balance New: the trial balance and balance sheet list the chart's groups
-    ' with their ledgers' totals. (The P&L, PLRadio, shows "<sales>  [-300..." once its heading row
-    ' in PL_ShowReport gets the Mono mend of issue 19.)
+    ' G4: Accounts > Trial Balance New, the branch picked from its list: the trial balance, balance
+    ' sheet and P&L list the chart's groups with their ledgers' totals.
     <Fact>
     Public Sub G4_NewStatementsShowTheLedgersTotals()
         Dim bank = ReportsData.Unique("Bank"), sales = ReportsData.Unique("Sales")
@@ -200,12 +199,14 @@ Public Class MissingLogicTests
         Pump(1)
         frm.StartDate.Value = Date.Today
         frm.EndDate.Value = Date.Today
-        frm.BranchCombo.Text = Branch
+        frm.BranchCombo.SelectedIndex = frm.BranchCombo.FindStringExact(Branch)
         frm.TbRadio.Checked = True
         Assert.True(Pump(60, Function() Shows(frm.AccTBtblBindingSource, bank & "  [300")), String.Join("|", Errors))
         Assert.True(Shows(frm.AccTBtblBindingSource, asset))
         frm.BSRadio.Checked = True
         Assert.True(Pump(60, Function() Shows(frm.BalanceSheetVerticalTBLBindingSource, bank & "  [300")), String.Join("|", Errors))
+        frm.PLRadio.Checked = True
+        Assert.True(Pump(60, Function() Shows(frm.PandLVerticalTBLBindingSource, sales & "  [-300")), String.Join("|", Errors))
         frm.Close()
     End Sub
 
