@@ -317,7 +317,7 @@ Public Class AccountGroupFrm
                     ' The name filter may have emptied the list; Mono's CurrencyManager then keeps
                     ' position 0 and the EndEdit inside AddNew fails, so the filter goes first.
                     Me.AccountGroupHeadBindingSource.RemoveFilter()
-                    Me.AccountGroupHeadBindingSource.AddNew()
+                    Me.AccountGroupHeadBindingSource.Position = Me.AccountGroupHeadBindingSource.IndexOf(Me.AccountGroupHeadBindingSource.AddNew())
                     GroupNameTextBox.Text = AcgroupTxt.Text
                     GrupUnderTextBox.Text = UnderCmb.Text
                     GroupActTextBox.Text = ComboBox1.Text
@@ -335,6 +335,7 @@ Public Class AccountGroupFrm
                         NewLedgerFrm.GrupUnderTextBox.Text = UnderCmb.Text
                         NewLedgerFrm.GroupActTextBox.Text = ComboBox1.Text
 
+                        ComboBox1.Dispose()
                         Me.Controls.Clear()
                         Me.InitializeComponent()
                         AccountGroupFrm_Load(e, e)
@@ -344,6 +345,7 @@ Public Class AccountGroupFrm
                         AccgroupList.LedgerHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                         AccgroupList.AccountGroupHeadTableAdapter.Fill(AccgroupList.DordaFenDBDataSet.AccountGroupHead)
 
+                        ComboBox1.Dispose()
                         Me.Controls.Clear()
                         Me.InitializeComponent()
                         AccountGroupFrm_Load(e, e)
@@ -352,6 +354,7 @@ Public Class AccountGroupFrm
                     Else
 
 
+                        ComboBox1.Dispose()
                         Me.Controls.Clear()
                         Me.InitializeComponent()
                         AccountGroupFrm_Load(e, e)

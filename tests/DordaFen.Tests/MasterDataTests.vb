@@ -371,7 +371,8 @@ Public Class MasterDataTests
         frm.Close()
     End Sub
 
-    ' B13: Head Creation > Account Groups Head: a group under Liabilities takes its Cr side.
+    ' B13: Head Creation > Account Groups Head: groups under Liabilities, made with Save And Close and
+    ' Save And New, take its Cr side.
     <Fact>
     Public Sub B13_CreateAccountGroup()
         Dim main = OpenMain()
@@ -384,7 +385,7 @@ Public Class MasterDataTests
         For Each name In names
             frm.AcgroupTxt.Text = name
             frm.UnderCmb.Text = "Liabilities"
-            frm.saveclose.PerformClick()
+            If name = names(0) Then frm.saveclose.PerformClick() Else frm.SaveAndNew.PerformClick()
             Pump(0.5)
         Next
         Assert.Contains("Saved", Messages)
