@@ -183,11 +183,11 @@ L6:
         ' ClearBeforeFill is True, so this reload drops any old heading rows still held in memory.
         Me.ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
         Dim B As Integer
-        ' The loop runs once more than the branch grid's row count. For example, 3 branches give B
-        ' = 4.
+        ' B is one more than the branch grid's row count and the loop stops before it, so each
+        ' branch gets one row. For example, 3 branches give B = 4.
         B = (Me.BranchHeadTblDataGridView.RowCount) + 1
         Me.BranchHeadTblBindingSource.MoveFirst()
-        For xx As Integer = 1 To Val(B)
+        For xx As Integer = 1 To Val(B) - 1
             SelectNewRow(Me.ReportTittleDataGridView, Me.ReportTittleBindingSource.AddNew())
             ' AddNew makes the new heading row current, and this copies the current branch's
             ' BranchName into RptBranch.

@@ -55,7 +55,7 @@ Public Class MonoSettingsTests
         Next
     End Sub
 
-    ' L8: Administration > Repair DordaFen rebuilds a report title row for every branch, says so and
+    ' L8: Administration > Repair DordaFen rebuilds one report title row for every branch, says so and
     ' ends the program. The end is kept from running: while the message is up (the catcher paused)
     ' a timer's exception stops the click. A timer whose tick threw ticks no more, and the handler's
     ' On Error runs the rebuild once more, so each throw arms a new timer first. The option files the
@@ -101,7 +101,7 @@ Public Class MonoSettingsTests
             Next
         End Try
         Assert.Equal("Successfully Repaird.", Assert.IsType(Of OperationCanceledException)(ex).Message)
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl b WHERE NOT EXISTS (SELECT 1 FROM ReportTittle r WHERE r.RptBranch = b.BranchName)")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM BranchHeadTbl b WHERE (SELECT COUNT(*) FROM ReportTittle r WHERE r.RptBranch = b.BranchName) <> 1")))
         Assert.NotEqual(0, CInt(Scalar("SELECT COUNT(*) FROM ReportTittle WHERE RptBranch = @b", "@b", other)))
         Global.DordaFen.My.MyProject.Forms.RepairDordafen.Close()
     End Sub
