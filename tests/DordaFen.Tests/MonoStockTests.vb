@@ -52,8 +52,8 @@ Public Class MonoStockTests
     Public Sub F13_InventoryValueReportValuesTheBranchItems()
         Dim a = NewItem(10, 15), b = NewItem(4, 6)
         For Each l In {Tuple.Create(a, "Purchase", 5D, 0D, 50D), Tuple.Create(a, "Sales", 0D, 2D, 20D), Tuple.Create(b, "Purchase", 3D, 0D, 12D)}
-            VExec("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MInvNo, MBranch, MItemName, MItemCode, MStkLocation, MQty, MQtyIN, MQtyOUT, MTotalCost, MDate) " &
-                  "SELECT @p1, @p1, 0, @p0, ItemName, ItemCode, '<Default>', @p2 + @p3, @p2, @p3, @p4, @p5 FROM ItemHeadTbl WHERE ItemName = @p6", Branch, l.Item2, l.Item3, l.Item4, l.Item5, Date.Today, l.Item1)
+            VExec("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MInvNo, MBranch, MParty, MMop, MItemName, MItemCode, MCategory, MStkLocation, MQty, MQtyIN, MQtyOUT, MTotalCost, MDate) " &
+                  "SELECT @p1, @p1, 0, @p0, 'Cash', 'Cash', ItemName, ItemCode, ItemCategory, '<Default>', @p2 + @p3, @p2, @p3, @p4, @p5 FROM ItemHeadTbl WHERE ItemName = @p6", Branch, l.Item2, l.Item3, l.Item4, l.Item5, Date.Today, l.Item1)
         Next
         Dim main = OpenMain()
         main.InventoryValueReportForAuditToolStripMenuItem.PerformClick()
