@@ -93,6 +93,7 @@ Public Class MonoStockTests
     ' the transfer goes in at that branch.
     <Fact>
     Public Sub D5_StockTransferTakesTheBranchPickedFromTheList()
+        EnsureCompany()
         Exec("UPDATE BranchHeadTbl SET BranchIsEnable = 'Enable' WHERE BranchName = @b", "@b", Branch)
         Dim other = NewBranchRow()
         Dim a = NewItem(4, 6), b = NewItem(5, 7)
@@ -110,6 +111,7 @@ Public Class MonoStockTests
     ' C18: a sales line's Alt+B and Alt+L lookups show the item's stock per branch and per location.
     <Fact>
     Public Sub C18_BranchAndLocationStockShowTheItemsStock()
+        EnsureCompany()
         Exec("UPDATE BranchHeadTbl SET BranchIsEnable = 'Enable' WHERE BranchName = @b", "@b", Branch)
         Dim other = NewBranchRow()
         Exec("IF NOT EXISTS (SELECT 1 FROM StockLocationHead WHERE StockLocationName = '<Default>' AND StockLocBranch = @b) INSERT INTO StockLocationHead (StockLocationName, StockLocBranch) VALUES ('<Default>', @b)", "@b", Branch)
