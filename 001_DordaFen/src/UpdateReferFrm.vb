@@ -25,13 +25,15 @@ Public Class UpdateReferFrm
         RwCnt = TransactionSingleTBLDataGridView.RowCount + 1
         TransactionSingleTBLBindingSource.MoveFirst()
         For i As Integer = 1 To Val(RwCnt) - 1
+            ' The ledger lines go back to the first before they are filtered: Mono keeps the old
+            ' position when the filter leaves fewer lines, and the move from it fails.
+            LedgerMainTBLBindingSource.MoveFirst()
             ' Cells 0 to 3 follow the grid's column order: voucher name, type, branch and invoice
             ' number. Quotes are doubled so an apostrophe stays inside the literal; the number column
             ' is compared as a number.
             LedgerMainTBLBindingSource.Filter = "LedVoucherName = '" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and LedVoucherType ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and LedBranch ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value).Replace("'", "''") & "'and LedVoucherNumber =" & Val(Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value))
             Dim RwleCnt As Integer
             RwleCnt = LedgerMainTBLDataGridView.RowCount + 1
-            LedgerMainTBLBindingSource.MoveFirst()
             For le As Integer = 1 To Val(RwleCnt) - 1
                 ' An empty reference leaves the ledger row's cheque number as it was.
                 If MSReferenceTextBox.Text <> "" Then

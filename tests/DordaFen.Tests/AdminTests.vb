@@ -176,7 +176,7 @@ Public Class AdminTests
     <Fact>
     Public Sub L15_AnywhereSearchTextRebuilt()
         Dim name = Unique("Widget")
-        Scalar("INSERT INTO ItemHeadTbl (ItemName, ItemCode, ItemBarcode, ItemDescription) VALUES (@p0, 'C1', 'B1', 'Blue')", name)
+        Scalar("INSERT INTO ItemHeadTbl (ItemName, ItemCode, ItemBarcode, ItemDescription, ItemCostRate) VALUES (@p0, 'C1', 'B1', 'Blue', 0)", name)
         Dim main = OpenMain()
         main.UpdateAnywhereSearchToolStripMenuItem.PerformClick()
         Pump(1)

@@ -83,8 +83,8 @@ Public Class MonoRowsTests
         frm.Close()
     End Sub
 
-    ' F10: Reports > Accounts Summary lists each cash or bank account's entries of the period under an
-    ' opening line, with the running balance of each.
+    ' F10: Reports > Accounts Summary lists each cash or bank account's entries of the period in the
+    ' branch picked from its list under an opening line, with the running balance of each.
     <Fact>
     Public Sub F10_AccountsSummaryListsEachEntryWithItsBalance()
         Dim year = New Random().Next(2100, 9000)
@@ -94,6 +94,7 @@ Public Class MonoRowsTests
         main.AccountsSummaryToolStripMenuItem.PerformClick()
         Dim frm = Forms.AccountsSummaryFrm
         Assert.True(Pump(3, Function() frm.Visible))
+        frm.BranchCombo.SelectedIndex = frm.BranchCombo.FindStringExact(Branch)
         frm.StartDate.Value = New Date(year, 1, 1)
         frm.EndDate.Value = New Date(year, 12, 31)
         frm.Button4.PerformClick()
@@ -126,11 +127,13 @@ Public Class MonoRowsTests
         Next
     End Sub
 
-    ' Opens the horizontal statements (PandL) from the given menu item and shows the year.
+    ' Opens the horizontal statements (PandL) from the given menu item and shows the year of the
+    ' branch picked from its list.
     Private Shared Function ShowHorizontal(item As ToolStripMenuItem, year As Integer) As PandL
         item.PerformClick()
         Dim frm = Forms.PandL
         Assert.True(Pump(3, Function() frm.Visible))
+        frm.BranchCombo.SelectedIndex = frm.BranchCombo.FindStringExact(Branch)
         frm.StartDate.Value = New Date(year, 1, 1)
         frm.EndDate.Value = New Date(year, 12, 31)
         frm.ShowBttnn.PerformClick()
@@ -173,7 +176,8 @@ Public Class MonoRowsTests
     End Sub
 
     ' G3: Balance Sheet, Horizontal: each group of the year's ledgers with its balance; Vertical: each
-    ' side's total is that of its ledgers and the year's result.
+    ' side's total is that of its ledgers and the year's result, the assets' with the branch's closing
+    ' stock (of the inventory vouchers other tests leave in the branch).
     <Fact>
     Public Sub G3_BalanceSheetTotalsEachSide()
         Dim year As Integer, tag As String = Nothing
@@ -185,7 +189,7 @@ Public Class MonoRowsTests
         frm.Close()
         Dim vertical = ViewVertical(main.VerticalToolStripMenuItem3, year)
         Dim totals = vertical.AccTBtblBindingSource.Cast(Of DataRowView)().Where(Function(r) r("TBParticulars").ToString().StartsWith("Total ")).Select(Function(r) r("TBParticulars").ToString() & "=" & Val(r("TBTotal").ToString()))
-        Assert.Equal({"Total Liabilities=500", "Total Assets=500"}, totals)
+        Assert.Equal({"Total Liabilities=500", "Total Assets=" & (500 + Val(vertical.ClosingStk.Text))}, totals)
         vertical.Close()
     End Sub
 

@@ -34,7 +34,7 @@ Public Class MonoSettingsTests
     End Sub
 
     ' L14: Administration > Update Data Entry > Update Statement Refer copies each voucher's
-    ' reference into its ledger lines.
+    ' reference into its ledger lines, a cash sale's three and then a credit sale's two.
     <Fact>
     Public Sub L14_VoucherReferencesGoIntoTheirLedgerLines()
         Dim main = OpenMain()
@@ -42,7 +42,7 @@ Public Class MonoSettingsTests
         Dim refs = {Unique("PO"), Unique("PO")}
         For i = 0 To 1
             Exec("INSERT INTO TransactionSingleTBL (MSVoucherName, MSVoucherType, MSBranch, MSInvNo, MSReference) VALUES ('Sales', 'Sales', @b, @n, @r)", "@b", Branch, "@n", no + i, "@r", refs(i))
-            For Each ledger In {"Cash", "Sales"}
+            For Each ledger In {"Sales", "Customer", "Cash"}.Take(3 - i)
                 Exec("INSERT INTO LedgerMainTBL (LedVoucherName, LedVoucherType, LedBranch, LedVoucherNumber, LedLedgerName) VALUES ('Sales', 'Sales', @b, @n, @l)", "@b", Branch, "@n", no + i, "@l", ledger)
             Next
         Next
@@ -51,7 +51,7 @@ Public Class MonoSettingsTests
         Global.DordaFen.My.MyProject.Forms.UpdateReferFrm.Button2.PerformClick()
         Assert.Contains("Updated", Messages)
         For i = 0 To 1
-            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Sales' AND LedVoucherNumber = @n AND LedChqNo = @r", "@n", no + i, "@r", refs(i))))
+            Assert.Equal(3 - i, CInt(Scalar("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Sales' AND LedVoucherNumber = @n AND LedChqNo = @r", "@n", no + i, "@r", refs(i))))
         Next
     End Sub
 
