@@ -540,6 +540,9 @@ Partial Public Class MainTransaction2
         Me.HoldMOPBtn.BackColor = System.Drawing.Color.FromArgb(13, 7, 10)
         ' Only cash ledgers flagged for payment display are offered.
         LedgerHeadTblBindingSource.Filter = "LedLedgerType = 'Cash'and DisplayMOP ='Enable'"
+        ' Mono leaves the bound boxes (the statement lock) showing the row that was current before the
+        ' filter; they read the current ledger again, as .NET's do.
+        LedgerHeadTblBindingSource.ResetCurrentItem()
         ' Mono's combo drops its selection when its list is reloaded or filtered, and keeps the
         ' unfiltered items; show the binding source's current ledger again by name, as .NET does.
         Me.MOPCashAccCombo.SelectedIndex = Me.MOPCashAccCombo.FindStringExact(If(LedgerHeadTblBindingSource.Current Is Nothing, "", CType(LedgerHeadTblBindingSource.Current, DataRowView)("LedName")))

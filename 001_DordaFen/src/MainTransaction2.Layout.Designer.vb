@@ -6297,7 +6297,9 @@ Partial Class MainTransaction2
         Me.LedStatementLockDateDateTimePicker.Name = "LedStatementLockDateDateTimePicker"
         Me.LedStatementLockDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.LedStatementLockDateDateTimePicker.CustomFormat = "dd/MM/yyyy"
-        Me.LedStatementLockDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.LedgerHeadTblBindingSource, "LedStatementLockDate", True))
+        ' Mono's Binding constructor drops formattingEnabled; set again so a NULL lock date is skipped for this
+        ' control instead of stopping the push to the other cash-ledger controls.
+        Me.LedStatementLockDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.LedgerHeadTblBindingSource, "LedStatementLockDate", True) With {.FormattingEnabled = True})
         '
         'LedStatementLockStatusTextBox
         '

@@ -113,6 +113,9 @@ Public Class MissingLogicTests
         Assert.Contains("Cant save on this date, Statement locked on this account.", Messages)
         Assert.Equal(0, AccountsData.Table("SELECT * FROM LedgerMainTBL WHERE LedLedgerName IN (@p0, @p1)", rent, bank).Rows.Count)
         If Not frm.IsDisposed Then frm.Close()
+        ' The lock is taken off again: a reopened voucher of a later class checks the first cash or bank
+        ' ledger of its list, which may be this one.
+        AccountsData.Exec("UPDATE LedgerHeadTbl SET LedStatementLockStatus = NULL WHERE LedName = @p0", bank)
     End Sub
 
     ' I2: Reports > Tenders & Z-Report: choosing a past Z-report builds its summary.
