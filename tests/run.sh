@@ -14,15 +14,15 @@ classes=$(grep -ohE "^Public Class [A-Za-z0-9]+Tests\b" tests/DordaFen.Tests/*.v
 log=$(mktemp)
 # One Mono process per test class, as the program runs once per user session: each class starts with
 # the program's forms new. A class whose process the Mono runtime itself aborts (no summary), or that hangs
-# in its crash report for 10 minutes, runs again once.
+# in its crash report for 10 minutes, or that could not open the virtual display, runs again once.
 export classes log
 (cd "$out" && MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" bash -c '
   for c in $classes; do
     for try in 1 2; do
       timeout -k 10 600 mono --debug xunit.console.exe DordaFen.Tests.dll -noshadow -noappdomain -parallel none -class "DordaFen.Tests.$c" > "$log.$c" 2>&1
       cat "$log.$c"
-      grep -qE "Total: [0-9]+, Errors" "$log.$c" && break
-      echo "== $c: the Mono process ended without a summary; running the class again"
+      grep -qE "Total: [0-9]+, Errors" "$log.$c" && ! grep -q "Could not open display" "$log.$c" && break
+      echo "== $c: the Mono process ended without a summary or a display; running the class again"
     done
     s=$(grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log.$c" | tail -1)
     echo "${s:-Total: 1, Errors: 1, Failed: 0, Skipped: 0}" >> "$log"
