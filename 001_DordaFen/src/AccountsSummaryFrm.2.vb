@@ -172,8 +172,9 @@ Partial Public Class AccountsSummaryFrm
             Dim CpyFile = AppRootPath + "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
             Dim NewFile = AppRootPath + "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdl"
             ' AllDialogs shows the shell's progress and overwrite prompts. With DoNothing, a
-            ' cancelled copy does not raise an exception.
-            My.Computer.FileSystem.CopyFile(CpyFile, NewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ' cancelled copy does not raise an exception. FileIO.FileSystem copies here under
+            ' Mono too, where My.Computer.FileSystem takes this overload's file for a folder.
+            FileIO.FileSystem.CopyFile(CpyFile, NewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim DelFile = CpyFile
             ' Once the .rdlc is removed, the template exists only as .rdl until it is copied back
             ' below or by Refresh Template.
@@ -200,7 +201,7 @@ Partial Public Class AccountsSummaryFrm
 
                 Dim CpyFile2 = AppRootPath2 + "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdl"
                 Dim NewFile2 = AppRootPath2 + "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
-                My.Computer.FileSystem.CopyFile(CpyFile2, NewFile2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(CpyFile2, NewFile2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 Dim DelFile2 = CpyFile2
                 IO.File.Delete(DelFile2)
             End If
@@ -274,7 +275,7 @@ myerror:
             ' is no .rdl, the copy fails and the error jump leaves everything unchanged.
             Dim CpyFile = AppRootPath + "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdl"
             Dim NewFile = AppRootPath + "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
-            My.Computer.FileSystem.CopyFile(CpyFile, NewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(CpyFile, NewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim DelFile = CpyFile
             IO.File.Delete(DelFile)
 myerror:

@@ -33,7 +33,7 @@ Partial Public Class BarcodeConversion
         ImageDestination = dpath + "\Templates\ConversionBarcodes\" + ComboBox2.Text + ".rdl"
         ' With AllDialogs the shell shows its own progress and overwrite prompts. DoNothing means
         ' a user cancel ends the copy without raising an error.
-        My.Computer.FileSystem.CopyFile(ImageSource, ImageDestination, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ImageSource, ImageDestination, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim File_path5 As String = ImageSource
         ' Until the copy-back below runs, this template exists only as the .rdl working copy.
         File.Delete(File_path5)
@@ -57,7 +57,7 @@ Partial Public Class BarcodeConversion
         Dim ImageDestination2 As String
         ImageSource2 = dpath + "\Templates\ConversionBarcodes\" + ComboBox2.Text + ".rdl"
         ImageDestination2 = dpath + "\Templates\ConversionBarcodes\" + ComboBox2.Text + ".rdlc"
-        My.Computer.FileSystem.CopyFile(ImageSource2, ImageDestination2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ImageSource2, ImageDestination2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim File_path3 As String = ImageSource2
         File.Delete(File_path3)
 10:     Exit Sub
@@ -114,7 +114,7 @@ Partial Public Class BarcodeConversion
         ImageDestination = dpath + "\Templates\ConversionBarcodes\" + ComboBox2.Text + ".rdlc"
         ' Restores the .rdlc from the .rdl working copy, then removes the working copy. If no .rdl
         ' exists, the copy fails and the handler exits quietly.
-        My.Computer.FileSystem.CopyFile(ImageSource, ImageDestination, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ImageSource, ImageDestination, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim File_path As String = ImageSource
         File.Delete(File_path)
 3:         Exit Sub

@@ -559,7 +559,7 @@ L2:
         ' associated with that extension.
         Dim copied As String = path1 & "\" & "Templates\Barcodes" & "\" & ComboBox2.Text & ".rdlc"
         Dim newpath As String = path1 & "\" & "Templates\Barcodes" & "\" & ComboBox2.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(copied, newpath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(copied, newpath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         Dim d3 As String = copied
         System.IO.File.Delete(d3)
 
@@ -581,7 +581,7 @@ L2:
         Dim path3 As String = My.Application.Info.DirectoryPath
         Dim ex As String = path3 & "\" & "Templates\Barcodes" & "\" & ComboBox2.Text & ".rdl"
         Dim copyi As String = path3 & "\" & "Templates\Barcodes" & "\" & ComboBox2.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(ex, copyi, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ex, copyi, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim d34 As String = ex
         System.IO.File.Delete(d34)
@@ -628,7 +628,7 @@ L0:
         ' handler ends the method quietly.
         Dim ex As String = path3 & "\" & "Templates\Barcodes" & "\" & ComboBox2.Text & ".rdl"
         Dim copyi As String = path3 & "\" & "Templates\Barcodes" & "\" & ComboBox2.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(ex, copyi, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ex, copyi, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim d34 As String = ex
         System.IO.File.Delete(d34)
@@ -656,7 +656,7 @@ L0:
         Dim copied As String = path1 & "\" & "Templates\BatchCodes" & "\" & ComboBox1.Text & ".rdlc"
         Dim newpath As String = path1 & "\" & "Templates\BatchCodes" & "\" & ComboBox1.Text & ".rdl"
         ' Same redesign round trip as the barcode templates, working in the BatchCodes folder.
-        My.Computer.FileSystem.CopyFile(copied, newpath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(copied, newpath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         Dim d3 As String = copied
         System.IO.File.Delete(d3)
 
@@ -675,7 +675,7 @@ L0:
         Dim path3 As String = My.Application.Info.DirectoryPath
         Dim ex As String = path3 & "\" & "Templates\BatchCodes" & "\" & ComboBox1.Text & ".rdl"
         Dim copyi As String = path3 & "\" & "Templates\BatchCodes" & "\" & ComboBox1.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(ex, copyi, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ex, copyi, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim d34 As String = ex
         System.IO.File.Delete(d34)

@@ -43,7 +43,7 @@ Err1: : Exit Sub
         Dim path2 As String = i & "\Templates\BatchCodes\" & ComboBox1.Text & ".rdlc"
 
         ' A copy error jumps to Err1 before the delete, keeping the .rdl source.
-        My.Computer.FileSystem.CopyFile(path1, path2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(path1, path2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         File.Delete(path1)
 Err1: : Exit Sub

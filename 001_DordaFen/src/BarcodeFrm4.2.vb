@@ -119,7 +119,7 @@ Partial Public Class BarcodeFrm4
         Dim newppath As String = InfoDir & "\Templates\Barcodes\" & ComboBox2.Text & ".rdl"
         ' The template gets the .rdl extension so that Process.Start opens it with the program
         ' associated with .rdl files.
-        My.Computer.FileSystem.CopyFile(path, newppath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(path, newppath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim nomFichier As String = path
         IO.File.Delete(nomFichier)
         Dim mypath As String = newppath
@@ -140,7 +140,7 @@ Partial Public Class BarcodeFrm4
         Dim path2 As String = InfoDir2 & "\Templates\Barcodes\" & ComboBox2.Text & ".rdl"
         ' This restores the .rdlc name, the same step that Refresh performs.
         Dim newppath2 As String = InfoDir2 & "\Templates\Barcodes\" & ComboBox2.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(path2, newppath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(path2, newppath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim nomFichier2 As String = path2
         IO.File.Delete(nomFichier2)
 95:
@@ -189,7 +189,7 @@ Partial Public Class BarcodeFrm4
         ' does not exist, the error handler ends the method silently.
         Dim path As String = InfoDir & "\Templates\Barcodes\" & ComboBox2.Text & ".rdl"
         Dim newppath As String = InfoDir & "\Templates\Barcodes\" & ComboBox2.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(path, newppath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(path, newppath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim nomFichier As String = path
         IO.File.Delete(nomFichier)
 345:

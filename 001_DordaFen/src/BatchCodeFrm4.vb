@@ -119,7 +119,7 @@ L4:
             ' The template is renamed from .rdlc to .rdl by copy then delete, so Process.Start
             ' opens it with whatever program is associated with .rdl. DoNothing means a cancelled
             ' copy dialog raises no error.
-            My.Computer.FileSystem.CopyFile(sFileName, sFileName2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(sFileName, sFileName2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
             Dim DelFILE As [String] = sFileName
             System.IO.File.Delete(DelFILE)
@@ -144,7 +144,7 @@ L4:
 
                 Dim sFileName3 As String = mp & "\Templates\BatchCodes\" & ComboBox2.Text & ".rdl"
                 Dim sFileName4 As String = mp & "\Templates\BatchCodes\" & ComboBox2.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(sFileName3, sFileName4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(sFileName3, sFileName4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
                 Dim DelFILE2 As [String] = sFileName3
                 System.IO.File.Delete(DelFILE2)
@@ -198,7 +198,7 @@ L0:
             ' With no .rdl present, the error jumps to L0 and nothing changes.
             Dim sFileName As String = fp & "\Templates\BatchCodes\" & ComboBox2.Text & ".rdl"
             Dim sFileName2 As String = fp & "\Templates\BatchCodes\" & ComboBox2.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(sFileName, sFileName2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(sFileName, sFileName2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
             Dim DelFILE As [String] = sFileName
             System.IO.File.Delete(DelFILE)

@@ -99,7 +99,7 @@ Partial Public Class BillWisePrintForm
         Dim str2 As String = appPath & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdl"
 
 
-        My.Computer.FileSystem.CopyFile(str1, str2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(str1, str2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFiles As String = str1
         System.IO.File.Delete(DeleteFiles)
@@ -124,7 +124,7 @@ Partial Public Class BillWisePrintForm
         Dim str11 As String = appPath1 & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdl"
         Dim str22 As String = appPath1 & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdlc"
 
-        My.Computer.FileSystem.CopyFile(str11, str22, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(str11, str22, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFiles1 As String = str11
         System.IO.File.Delete(DeleteFiles1)
@@ -191,7 +191,7 @@ L0:
         Dim str2 As String = appPath & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdlc"
 
 
-        My.Computer.FileSystem.CopyFile(str1, str2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(str1, str2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFiles As String = str1
         System.IO.File.Delete(DeleteFiles)

@@ -22,7 +22,7 @@ Partial Public Class BillWiseTransactionReport
 
         ' AllDialogs shows the shell progress and error dialogs; with DoNothing a user cancel
         ' raises no exception, so the next line still runs.
-        My.Computer.FileSystem.CopyFile(templatePath, CopyTemplatePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(templatePath, CopyTemplatePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim DeleteTemplate As String = templatePath
         System.IO.File.Delete(DeleteTemplate)
 
@@ -53,7 +53,7 @@ Partial Public Class BillWiseTransactionReport
         Dim CopyTemplatePath7 As String = apppath7 + "\" + "Templates\Reports\MainBill\" + pvtemplatescmb.Text + ".rdl"
         Dim templatePath7 As String = apppath7 + "\" + "Templates\Reports\MainBill\" + pvtemplatescmb.Text + ".rdlc"
 
-        My.Computer.FileSystem.CopyFile(CopyTemplatePath7, templatePath7, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(CopyTemplatePath7, templatePath7, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim DeleteTemplate7 As String = CopyTemplatePath7
         System.IO.File.Delete(DeleteTemplate7)
 
@@ -113,7 +113,7 @@ ErrHand:
 
         ' This turns the designer's .rdl copy back into the .rdlc the report loads, then removes
         ' the .rdl.
-        My.Computer.FileSystem.CopyFile(CopyTemplatePath, templatePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(CopyTemplatePath, templatePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim DeleteTemplate As String = CopyTemplatePath
         System.IO.File.Delete(DeleteTemplate)
 

@@ -145,7 +145,7 @@ L0:
         Dim fullPathSource = Path.Combine(sourcePath, SourceFileName)
         If NewImportImg.Text <> "" Then
             ' AllDialogs lets Windows ask before overwriting; a cancel there does nothing.
-            My.Computer.FileSystem.CopyFile(
+            FileIO.FileSystem.CopyFile(
                 NewImportImg.Text, fullPathSource, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Else

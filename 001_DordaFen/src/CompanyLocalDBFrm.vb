@@ -57,7 +57,7 @@ Public Class CompanyLocalDBFrm
 
             ' An existing target prompts the user, and cancelling throws nothing, so the steps
             ' below still run.
-            My.Computer.FileSystem.CopyFile(maindatalink.Text, ToDataLink.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(maindatalink.Text, ToDataLink.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
             Dim my_path As String = My.Application.Info.DirectoryPath & "\Company.dll"
 

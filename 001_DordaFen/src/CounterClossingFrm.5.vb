@@ -17,7 +17,7 @@ Partial Public Class CounterClossingFrm
             Dim newFilePath As String = dex & "" & "\Templates\Reports\DailySummary\" & keycode2.ToString & TemplateCmb.Text & ".rdl"
             ' AllDialogs shows the shell's progress and overwrite dialogs. With DoNothing,
             ' cancelling a dialog raises no exception.
-            My.Computer.FileSystem.CopyFile(existFilePath, newFilePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(existFilePath, newFilePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim file As String = existFilePath
             System.IO.File.Delete(file)
             Dim statement As String = newFilePath
@@ -38,7 +38,7 @@ Partial Public Class CounterClossingFrm
                 Dim dex2 As String = My.Application.Info.DirectoryPath
                 Dim existFilePath2 As String = dex2 & "" & "\Templates\Reports\DailySummary\" & keycode2.ToString & TemplateCmb.Text & ".rdl"
                 Dim newFilePath2 As String = dex2 & "" & "\Templates\Reports\DailySummary\" & keycode2.ToString & TemplateCmb.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(existFilePath2, newFilePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(existFilePath2, newFilePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 Dim file2 As String = existFilePath2
                 System.IO.File.Delete(file2)
 comp:
@@ -58,7 +58,7 @@ comp:
             Dim dex As String = My.Application.Info.DirectoryPath
             Dim existFilePath As String = dex & "" & "\Templates\Reports\DailySummary\" & keycode2.ToString & TemplateCmb.Text & ".rdl"
             Dim newFilePath As String = dex & "" & "\Templates\Reports\DailySummary\" & keycode2.ToString & TemplateCmb.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(existFilePath, newFilePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(existFilePath, newFilePath, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim file As String = existFilePath
             System.IO.File.Delete(file)
 comp:

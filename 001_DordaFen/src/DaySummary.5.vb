@@ -506,7 +506,7 @@ loadtemplate:
 
         ' UIOption.AllDialogs may prompt the user, for example when the .rdl already exists.
         ' Errors here are not caught, because the On Error handler only starts further down.
-        My.Computer.FileSystem.CopyFile(ptemplatepath, ptemplatepath1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ptemplatepath, ptemplatepath1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         'delete old rdlc
         Dim myFileforaccesshelp As String = ptemplatepath
         System.IO.File.Delete(myFileforaccesshelp)
@@ -535,7 +535,7 @@ loadtemplate:
         Dim ptemplatepath5 = path1 & "\Templates\Reports\POSSummary\" & pvtemplatescmb.Text & ".rdlc"
 
 
-        My.Computer.FileSystem.CopyFile(ptemplatepath4, ptemplatepath5, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ptemplatepath4, ptemplatepath5, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         'delete old rdl
         Dim myFileforaccesshelp1 As String = ptemplatepath4
         System.IO.File.Delete(myFileforaccesshelp1)
@@ -607,7 +607,7 @@ deleteaccess:
         Dim path = My.Application.Info.DirectoryPath
         Dim ptemplatepath = path & "\Templates\Reports\POSSummary\" & pvtemplatescmb.Text & ".rdl"
         Dim ptemplatepath1 = path & "\Templates\Reports\POSSummary\" & pvtemplatescmb.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(ptemplatepath, ptemplatepath1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(ptemplatepath, ptemplatepath1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         'delete old rdl
         Dim myFileforaccesshelp As String = ptemplatepath
         System.IO.File.Delete(myFileforaccesshelp)

@@ -119,7 +119,7 @@ Partial Public Class EditItemFrm
 
             ' AllDialogs shows the system copy dialogs, including overwrite confirmation. With
             ' DoNothing, a user cancel raises no exception.
-            My.Computer.FileSystem.CopyFile(NewImportImg.Text, fullPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(NewImportImg.Text, fullPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         Else
             MsgForm.MsgLabel.Text = "Please Select File"
             MsgForm.Show()

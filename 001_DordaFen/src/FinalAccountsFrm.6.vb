@@ -366,7 +366,7 @@ Partial Public Class FinalAccountsFrm
             Dim filesource As String = pth & "\" & "Templates" & "\Reports\AccountsReport\" & TemplateCmb.Text & ".rdlc"
             Dim filedestination As String = pth & "\" & "Templates" & "\Reports\AccountsReport\" & TemplateCmb.Text & ".rdl"
             ' AllDialogs shows the progress dialog and any overwrite prompt to the user.
-            My.Computer.FileSystem.CopyFile(filesource, filedestination, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(filesource, filedestination, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             File.Delete(filesource)
             ' Process.Start does not wait for the editor to close. The only pause before the copy
             ' back is the modal message box that follows.
@@ -387,7 +387,7 @@ On Error GoTo err_1
                 Dim filedestination2 As String = pth2 & "\" & "Templates" & "\Reports\AccountsReport\" & TemplateCmb.Text & ".rdlc"
                 ' This is the reverse of the first copy. The .rdl becomes the .rdlc again and the
                 ' .rdl is removed.
-                My.Computer.FileSystem.CopyFile(filesource2, filedestination2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(filesource2, filedestination2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 File.Delete(filesource2)
 err_1:
             End If
@@ -436,7 +436,7 @@ On Error GoTo err_1
             Dim pth As String = My.Application.Info.DirectoryPath
             Dim filesource As String = pth & "\" & "Templates" & "\Reports\AccountsReport\" & TemplateCmb.Text & ".rdl"
             Dim filedestination As String = pth & "\" & "Templates" & "\Reports\AccountsReport\" & TemplateCmb.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(filesource, filedestination, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(filesource, filedestination, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             File.Delete(filesource)
 err_1:
         End If

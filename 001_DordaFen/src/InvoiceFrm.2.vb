@@ -98,7 +98,7 @@ ErrHand:
             ' The .rdl copy is opened by Process.Start below, which starts whatever program the
             ' system associates with that extension. Deleting the .rdlc leaves only the .rdl until
             ' the copy back runs.
-            My.Computer.FileSystem.CopyFile(ImagePath, ImagePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(ImagePath, ImagePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim File = ImagePath
             System.IO.File.Delete(File)
             Dim mystring As String
@@ -123,7 +123,7 @@ ErrHand:
                 ImagePath3 = apath & "\Templates\Invoices\" & ComboBox2.Text & ".rdl"
                 ImagePath4 = apath & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
 
-                My.Computer.FileSystem.CopyFile(ImagePath3, ImagePath4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(ImagePath3, ImagePath4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
                 Dim File2 As String = ImagePath3
                 System.IO.File.Delete(File2)
@@ -148,7 +148,7 @@ ErrHand:
 
             ' AllDialogs shows the system progress and overwrite dialogs. With DoNothing,
             ' cancelling raises no exception, so the delete of the .rdl file still runs.
-            My.Computer.FileSystem.CopyFile(ImagePath, ImagePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(ImagePath, ImagePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
             Dim File As String = ImagePath
             System.IO.File.Delete(File)

@@ -77,7 +77,7 @@ notemplate:
         ' Redesign moves the .rdlc to an .rdl, opens that in its associated app, then copies it
         ' back once the message box below is closed. With UICancelOption.DoNothing, cancelling the
         ' copy dialog raises no error, and the delete below still runs.
-        My.Computer.FileSystem.CopyFile(templateFile, templateFileRDL,
+        FileIO.FileSystem.CopyFile(templateFile, templateFileRDL,
 FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         Dim filepath As String = templateFile
 
@@ -102,7 +102,7 @@ FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
         Dim templateFileRDLC As String = folder2 + "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
         Dim templateFileRDL2 As String = folder2 + "\Templates\Invoices\" & ComboBox2.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(templateFileRDL2, templateFileRDLC,
+        FileIO.FileSystem.CopyFile(templateFileRDL2, templateFileRDLC,
 FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         Dim filepath2 As String = templateFileRDL2
 
@@ -128,7 +128,7 @@ notemplate:
         Dim templateFileRDLC As String = folder + "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
         ' Refresh copies the designer's .rdl back over the .rdlc and removes the .rdl. If no .rdl
         ' exists, the copy fails and the handler exits quietly.
-        My.Computer.FileSystem.CopyFile(templateFileRDL2, templateFileRDLC,
+        FileIO.FileSystem.CopyFile(templateFileRDL2, templateFileRDLC,
 FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         Dim filepath2 As String = templateFileRDL2
 

@@ -92,7 +92,7 @@ Partial Public Class ItemWiseTransactionReport
             ' The template is renamed from .rdlc to .rdl by copying and then deleting the
             ' original. While the edit is pending, only the .rdl exists, so the preview and delete
             ' actions, which look for the .rdlc, will not find this template.
-            My.Computer.FileSystem.CopyFile(p1, wrtf, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(p1, wrtf, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim fwf1 As String = p1
             File.Delete(fwf1)
 
@@ -121,7 +121,7 @@ Partial Public Class ItemWiseTransactionReport
 
                 ' This reverses the earlier rename: the .rdl is copied back over the .rdlc name
                 ' and then removed, so afterwards only the .rdlc remains.
-                My.Computer.FileSystem.CopyFile(wrtf1, p11, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(wrtf1, p11, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 Dim fwf As String = wrtf1
                 File.Delete(fwf)
 L0:
@@ -189,7 +189,7 @@ L0:
             ' This overwrites the .rdlc with the edited .rdl and then deletes the .rdl.
             ' UIOption.AllDialogs shows the Windows copy dialogs, and with
             ' UICancelOption.DoNothing a cancel in those dialogs raises no exception.
-            My.Computer.FileSystem.CopyFile(wrtf, p1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(wrtf, p1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim fwf As String = wrtf
             File.Delete(fwf)
 L0:

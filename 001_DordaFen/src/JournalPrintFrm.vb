@@ -215,7 +215,7 @@ last:
         strTemplateRDLName = strAppDir & "\Templates\Vouchers\" & ComboBox2.Text & ".rdl"
         ' The .rdlc is removed after this copy, so until the copy back below succeeds only the
         ' .rdl exists for this template.
-        My.Computer.FileSystem.CopyFile(strTemplateRDLCName, strTemplateRDLName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(strTemplateRDLCName, strTemplateRDLName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         ' delete file RDLC
         Dim TempDeleteFileC As String = strTemplateRDLCName
         File.Delete(TempDeleteFileC)
@@ -239,7 +239,7 @@ last:
         strAppDir = My.Application.Info.DirectoryPath
         strTemplateRDLCName = strAppDir & "\Templates\Vouchers\" & ComboBox2.Text & ".rdlc"
         strTemplateRDLName = strAppDir & "\Templates\Vouchers\" & ComboBox2.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(strTemplateRDLName, strTemplateRDLCName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(strTemplateRDLName, strTemplateRDLCName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         ' delete file RDL
         Dim TempDeleteFile As String = strTemplateRDLName
         File.Delete(TempDeleteFile)
@@ -262,7 +262,7 @@ last:
         strTemplateRDLCName = strAppDir & "\Templates\Vouchers\" & ComboBox2.Text & ".rdlc"
         ' Puts an edited .rdl back as the .rdlc; if there is no .rdl the error handler ends the
         ' method before anything is deleted.
-        My.Computer.FileSystem.CopyFile(strTemplateRDLName, strTemplateRDLCName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(strTemplateRDLName, strTemplateRDLCName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         ' delete file RDL
         Dim TempDeleteFile As String = strTemplateRDLName

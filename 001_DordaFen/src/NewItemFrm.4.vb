@@ -158,7 +158,7 @@ Partial Public Class NewItemFrm
                     ' The file name comes from the item code, so the photo is stored as
                     ' Items\<code>.jpg. With AllDialogs and DoNothing, a copy or overwrite prompt
                     ' the user cancels returns without raising.
-                    My.Computer.FileSystem.CopyFile(NewImportImg.Text, destinationFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(NewImportImg.Text, destinationFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 End If
             Else
                 MsgForm.MsgLabel.Text = "Please Select File"

@@ -138,7 +138,7 @@ Partial Public Class NewProperty
         If NewImportImg.Text <> "" Then
             ' AllDialogs shows progress and overwrite prompts, and DoNothing makes a user cancel
             ' end the copy without raising an error.
-            My.Computer.FileSystem.CopyFile(NewImportImg.Text, pathString, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(NewImportImg.Text, pathString, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Else
             MsgBox("Please Select File")
 

@@ -16,7 +16,7 @@ Partial Public Class ProfitBillWiseTransactionReport
             ' The template is copied to a .rdl copy and the .rdlc is then deleted, so only the
             ' .rdl exists while it is being edited. AllDialogs shows the shell's progress and
             ' overwrite prompts, and DoNothing means a cancelled copy raises no error.
-            My.Computer.FileSystem.CopyFile(SourceFileName, DestinationFileName,
+            FileIO.FileSystem.CopyFile(SourceFileName, DestinationFileName,
            Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim FileToDelete1 As String = SourceFileName
             File.Delete(FileToDelete1)
@@ -45,7 +45,7 @@ Partial Public Class ProfitBillWiseTransactionReport
                     ' Copies the edited .rdl back to .rdlc and deletes the .rdl. On any error the
                     ' .rdl is left in place and nothing is reported; Refresh Template repeats this
                     ' same step.
-                    My.Computer.FileSystem.CopyFile(SourceFileName2, DestinationFileName2,
+                    FileIO.FileSystem.CopyFile(SourceFileName2, DestinationFileName2,
                     Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                     Dim FileToDelete As String = SourceFileName2
                     File.Delete(FileToDelete)
@@ -113,7 +113,7 @@ x:
                 Dim sourceFilePath As String = My.Application.Info.DirectoryPath
                 Dim SourceFileName = sourceFilePath & "\Templates\Reports\SaleProfitBill\" & pvtemplatescmb.Text & ".rdl"
                 Dim DestinationFileName = sourceFilePath & "\Templates\Reports\SaleProfitBill\" & pvtemplatescmb.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(SourceFileName, DestinationFileName,
+                FileIO.FileSystem.CopyFile(SourceFileName, DestinationFileName,
                 Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
                 Dim FileToDelete As String = SourceFileName

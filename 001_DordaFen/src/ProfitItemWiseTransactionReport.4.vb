@@ -94,7 +94,7 @@ Partial Public Class ProfitItemWiseTransactionReport
             ' .rdl file opens it in whatever program Windows links to that extension. AllDialogs
             ' shows the shell progress and overwrite prompts. DoNothing means a cancelled copy
             ' raises no exception, but the delete on the next lines still runs.
-            My.Computer.FileSystem.CopyFile(vDestinationname, vDestinationspr,
+            FileIO.FileSystem.CopyFile(vDestinationname, vDestinationspr,
             Microsoft.VisualBasic.FileIO.UIOption.AllDialogs,
             Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
@@ -126,7 +126,7 @@ Partial Public Class ProfitItemWiseTransactionReport
 
                 Dim vDestinationrdlc As String = vPath2 & "\Templates\Reports\SalesProfitItem\" & pvtemplatescmb.Text & ".rdlc"
 
-                My.Computer.FileSystem.CopyFile(vSourcespr, vDestinationrdlc,
+                FileIO.FileSystem.CopyFile(vSourcespr, vDestinationrdlc,
                 Microsoft.VisualBasic.FileIO.UIOption.AllDialogs,
                 Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
@@ -194,7 +194,7 @@ l1:
 
             ' This restores name.rdl to name.rdlc and removes the .rdl. It repeats the second half
             ' of the redesign steps for a template left as .rdl.
-            My.Computer.FileSystem.CopyFile(vSourcespr, vDestinationname,
+            FileIO.FileSystem.CopyFile(vSourcespr, vDestinationname,
             Microsoft.VisualBasic.FileIO.UIOption.AllDialogs,
             Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 

@@ -28,7 +28,7 @@ L0:
             Dim sourcePath As String = appPath & "\Templates\Projects\" & ComboBox2.Text & ".rdl"
             Dim targetPath As String = appPath & "\Templates\Projects\" & ComboBox2.Text & ".rdlc"
             ' AllDialogs shows the system copy progress and overwrite dialogs.
-            My.Computer.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(sourcePath, targetPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Dim deletePath As String = sourcePath
             System.IO.File.Delete(deletePath)
 L0:

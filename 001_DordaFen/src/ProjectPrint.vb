@@ -275,7 +275,7 @@ skip:
             ' Process.Start works on the .rdl copy.
             Dim rDestination As String = appdir & "\Templates\Projects\" & ComboBox2.Text & ".rdl"
             ' AllDialogs shows the file system's progress and overwrite prompts during the copy.
-            My.Computer.FileSystem.CopyFile(dSource, rDestination, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(dSource, rDestination, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Dim xxx As String
             xxx = dSource
             System.IO.File.Delete(xxx)
@@ -297,7 +297,7 @@ skip:
                 Dim appdir2 As String = My.Application.Info.DirectoryPath
                 Dim dSource2 As String = appdir2 & "\Templates\Projects\" & ComboBox2.Text & ".rdl"
                 Dim rDestination2 As String = appdir2 & "\Templates\Projects\" & ComboBox2.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(dSource2, rDestination2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(dSource2, rDestination2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 Dim xxx2 As String
                 xxx2 = dSource2
                 System.IO.File.Delete(xxx2)

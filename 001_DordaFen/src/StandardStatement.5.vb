@@ -352,7 +352,7 @@ L0:
             Dim applicationFolder As String = My.Application.Info.DirectoryPath
             Dim tempname As String = applicationFolder & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
             Dim newname1 As String = applicationFolder & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdl"
-            My.Computer.FileSystem.CopyFile(tempname, newname1, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(tempname, newname1, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Dim report_name1 As String = tempname
             File.Delete(report_name1)
             Dim Report As String
@@ -374,7 +374,7 @@ L0:
                 Dim applicationFolder1 As String = My.Application.Info.DirectoryPath
                 Dim tempname1 As String = applicationFolder1 & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdl"
                 Dim newname As String = applicationFolder1 & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(tempname1, newname, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(tempname1, newname, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 Dim report_name As String = tempname1
                 File.Delete(report_name)
 2:
@@ -398,7 +398,7 @@ L0:
             Dim newname As String = applicationFolder & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
             ' With AllDialogs the Windows shell shows its progress and replace prompts. With
             ' DoNothing, a user cancel returns quietly instead of throwing.
-            My.Computer.FileSystem.CopyFile(tempname, newname, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(tempname, newname, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Dim report_name As String = tempname
             File.Delete(report_name)
 2:

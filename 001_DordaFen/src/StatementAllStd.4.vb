@@ -306,7 +306,7 @@ mycatch:
             Dim pth2 = pth & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text & ".rdl"
             ' AllDialogs shows the Windows copy dialogs. With DoNothing, cancelling them does not
             ' raise an error.
-            My.Computer.FileSystem.CopyFile(pth1, pth2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(pth1, pth2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim fil = pth1
             System.IO.File.Delete(fil)
             Dim ObjShl As Process = Process.Start(pth2)
@@ -330,7 +330,7 @@ mycatch:
                 Dim pth4 = My.Application.Info.DirectoryPath
                 Dim pth5 = pth4 & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text & ".rdl"
                 Dim pth3 = pth4 & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(pth5, pth3, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(pth5, pth3, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 Dim fil2 = pth5
                 System.IO.File.Delete(fil2)
 mycatch:
@@ -393,7 +393,7 @@ mycatch:
             Dim pth = My.Application.Info.DirectoryPath
             Dim pth1 = pth & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text & ".rdl"
             Dim pth4 = pth & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(pth1, pth4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(pth1, pth4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             Dim fil = pth1
             System.IO.File.Delete(fil)
 mycatch:

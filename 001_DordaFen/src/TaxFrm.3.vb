@@ -263,7 +263,7 @@ RK:
 
         ' With UICancelOption.DoNothing, cancelling the overwrite prompt does not throw. In that
         ' case the .rdlc is still deleted below.
-        My.Computer.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile As String = Source
         If File.Exists(DeleteFile) Then
@@ -291,7 +291,7 @@ RK:
 
         Dim Source1 As String = str1 & "\Templates\Reports\GCCvat\" & MSTmpCombo.Text & ".rdl"
         Dim Target1 As String = str1 & "\Templates\Reports\GCCvat\" & MSTmpCombo.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile1 As String = Source1
         If File.Exists(DeleteFile1) Then
@@ -367,7 +367,7 @@ R02:
         str1 = My.Application.Info.DirectoryPath
         Dim Source As String = str1 & "\Templates\Reports\GCCvat\" & MSTmpCombo.Text & ".rdl"
         Dim Target As String = str1 & "\Templates\Reports\GCCvat\" & MSTmpCombo.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile As String = Source
         If File.Exists(DeleteFile) Then
@@ -392,7 +392,7 @@ R02:
 
         Dim Source As String = str & "\Templates\Reports\GCCvatPV\" & pvtemplatescmb.Text & ".rdlc"
         Dim Target As String = str & "\Templates\Reports\GCCvatPV\" & pvtemplatescmb.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile As String = Source
         If File.Exists(DeleteFile) Then
@@ -415,7 +415,7 @@ R02:
 
         Dim Source1 As String = str1 & "\Templates\Reports\GCCvatPV\" & pvtemplatescmb.Text & ".rdl"
         Dim Target1 As String = str1 & "\Templates\Reports\GCCvatPV\" & pvtemplatescmb.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile1 As String = Source1
         If File.Exists(DeleteFile1) Then
@@ -463,7 +463,7 @@ RK:
 
         Dim Source As String = str & "\Templates\Reports\GCCvatProfitMargin\" & PMTemplCombo.Text & ".rdlc"
         Dim Target As String = str & "\Templates\Reports\GCCvatProfitMargin\" & PMTemplCombo.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile As String = Source
         If File.Exists(DeleteFile) Then
@@ -486,7 +486,7 @@ RK:
 
         Dim Source1 As String = str1 & "\Templates\Reports\GCCvatProfitMargin\" & PMTemplCombo.Text & ".rdl"
         Dim Target1 As String = str1 & "\Templates\Reports\GCCvatProfitMargin\" & PMTemplCombo.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile1 As String = Source1
         If File.Exists(DeleteFile1) Then
@@ -631,7 +631,7 @@ R02:
 
         Dim Source As String = str & "\Templates\Reports\GCCvatSummary\" & SMRtemplatecmb.Text & ".rdlc"
         Dim Target As String = str & "\Templates\Reports\GCCvatSummary\" & SMRtemplatecmb.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source, Target, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile As String = Source
         If File.Exists(DeleteFile) Then
@@ -654,7 +654,7 @@ R02:
 
         Dim Source1 As String = str1 & "\Templates\Reports\GCCvatSummary\" & SMRtemplatecmb.Text & ".rdl"
         Dim Target1 As String = str1 & "\Templates\Reports\GCCvatSummary\" & SMRtemplatecmb.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(Source1, Target1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
         Dim DeleteFile1 As String = Source1
         If File.Exists(DeleteFile1) Then

@@ -22,7 +22,7 @@ Partial Public Class TaxFrm
             ' Under AllDialogs the shell shows its own progress and overwrite prompts. With
             ' UICancelOption.DoNothing, cancelling raises no error, so execution still reaches the
             ' File.Delete below and the .rdl is removed.
-            My.Computer.FileSystem.CopyFile(fileName, fibName, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(fileName, fibName, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
             Dim filePath As String = fileName
 
@@ -42,7 +42,7 @@ hell:
             Dim appPath As String = My.Application.Info.DirectoryPath
             Dim fileName As String = appPath & "\Templates\Reports\GCCvatProfitMargin\" & PMTemplCombo.Text & ".rdl"
             Dim fibName As String = appPath & "\Templates\Reports\GCCvatProfitMargin\" & PMTemplCombo.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(fileName, fibName, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(fileName, fibName, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
             Dim filePath As String = fileName
 
@@ -62,7 +62,7 @@ hell:
             Dim appPath As String = My.Application.Info.DirectoryPath
             Dim fileName As String = appPath & "\Templates\Reports\GCCvatSummary\" & SMRtemplatecmb.Text & ".rdl"
             Dim fibName As String = appPath & "\Templates\Reports\GCCvatSummary\" & SMRtemplatecmb.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(fileName, fibName, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(fileName, fibName, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
             Dim filePath As String = fileName
 

@@ -456,7 +456,7 @@ Partial Public Class TrialBalanceFrm
             ' With UIOption.AllDialogs the copy shows progress and overwrite prompts.
             ' UICancelOption.DoNothing means a cancelled copy raises no error, so the delete below
             ' still runs.
-            My.Computer.FileSystem.CopyFile(
+            FileIO.FileSystem.CopyFile(
           fileToeditPath, filetoeditPath2,
           FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Dim sPath As [String] = fileToeditPath
@@ -483,7 +483,7 @@ Partial Public Class TrialBalanceFrm
                 fileToeditPath41 = applicationPath4 + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdl"
                 filetoeditPath42 = applicationPath4 + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc"
                 ' Restores the .rdlc from the edited .rdl and then removes the .rdl.
-                My.Computer.FileSystem.CopyFile(
+                FileIO.FileSystem.CopyFile(
              fileToeditPath41, filetoeditPath42,
              FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 Dim sPath4 As [String] = fileToeditPath41
@@ -542,7 +542,7 @@ err:
             applicationPath = My.Application.Info.DirectoryPath
             fileToeditPath = applicationPath + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdl"
             filetoeditPath2 = applicationPath + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc"
-            My.Computer.FileSystem.CopyFile(
+            FileIO.FileSystem.CopyFile(
                fileToeditPath, filetoeditPath2,
                FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Dim sPath As [String] = fileToeditPath

@@ -141,7 +141,7 @@ L14:
             Dim pathname1 = apppath & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
             Dim pathname4 = apppath & "\Templates\Reports\Z-Report\" & templates.Text & ".rdl"
             ' AllDialogs shows progress and asks before overwriting an existing target file.
-            My.Computer.FileSystem.CopyFile(pathname1, pathname4, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(pathname1, pathname4, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             File.Delete(pathname1)
 
             Dim order As String = pathname4
@@ -157,7 +157,7 @@ L14:
                 Dim apppath2 = My.Application.Info.DirectoryPath
                 Dim pathname2 = apppath2 & "\Templates\Reports\Z-Report\" & templates.Text & ".rdl"
                 Dim pathname3 = apppath2 & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
-                My.Computer.FileSystem.CopyFile(pathname2, pathname3, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(pathname2, pathname3, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 File.Delete(pathname2)
 L0:
             End If
@@ -202,7 +202,7 @@ L0:
             Dim apppath = My.Application.Info.DirectoryPath
             Dim pathname1 = apppath & "\Templates\Reports\Z-Report\" & templates.Text & ".rdl"
             Dim pathname4 = apppath & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
-            My.Computer.FileSystem.CopyFile(pathname1, pathname4, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(pathname1, pathname4, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
             Dim order As String = pathname1
             File.Delete(order)

@@ -363,7 +363,7 @@ Partial Public Class ZReportPOS
             ' The .rdlc is copied to .rdl and then removed, so while editing only the .rdl exists
             ' and the viewer cannot load this template. Process.Start opens the .rdl with whatever
             ' program Windows associates with that extension.
-            My.Computer.FileSystem.CopyFile(myfilename, saveAsFilename, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(myfilename, saveAsFilename, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
             IO.File.Delete(myfilename)
             System.Diagnostics.Process.Start(saveAsFilename)
@@ -386,7 +386,7 @@ Partial Public Class ZReportPOS
                 Dim saveAsFilename1 As String = path1 & "\Templates\Reports\Z-Report\" & templates.Text & ".rdl"
                 Dim myfilename1 As String = path1 & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
 
-                My.Computer.FileSystem.CopyFile(saveAsFilename1, myfilename1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(saveAsFilename1, myfilename1, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
                 IO.File.Delete(saveAsFilename1)
 ErrorHandler:
@@ -439,7 +439,7 @@ ErrorHandler:
             Dim myfilename As String = path & "\Templates\Reports\Z-Report\" & templates.Text & ".rdl"
             Dim saveAsFilename As String = path & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
 
-            My.Computer.FileSystem.CopyFile(myfilename, saveAsFilename, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(myfilename, saveAsFilename, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
             IO.File.Delete(myfilename)
 

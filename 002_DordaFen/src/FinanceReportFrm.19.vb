@@ -245,7 +245,7 @@ Partial Public Class FinanceReportFrm
             File1 = path & "\Templates\Reports\ProfitAndLossStatement\" + PanLTemplateCombo.Text + ".rdlc"
 
             File2 = path & "\Templates\Reports\ProfitAndLossStatement\" + PanLTemplateCombo.Text + ".rdl"
-            My.Computer.FileSystem.CopyFile(File1, File2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(File1, File2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             FileZZ = File1
             System.IO.File.Delete(FileZZ)
             ' Process.Start opens the .rdl with whatever program the system associates with that
@@ -269,7 +269,7 @@ Partial Public Class FinanceReportFrm
                 File11 = path1 & "\Templates\Reports\ProfitAndLossStatement\" + PanLTemplateCombo.Text + ".rdl"
 
                 File22 = path1 & "\Templates\Reports\ProfitAndLossStatement\" + PanLTemplateCombo.Text + ".rdlc"
-                My.Computer.FileSystem.CopyFile(File11, File22, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(File11, File22, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 FileZZ1 = File11
                 System.IO.File.Delete(FileZZ1)
 RouteError:
@@ -382,7 +382,7 @@ RouteError:
             File1 = path & "\Templates\Reports\Balance Sheet\" + BSTemplateCombo.Text + ".rdlc"
 
             File2 = path & "\Templates\Reports\Balance Sheet\" + BSTemplateCombo.Text + ".rdl"
-            My.Computer.FileSystem.CopyFile(File1, File2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(File1, File2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             FileZZ = File1
             System.IO.File.Delete(FileZZ)
             System.Diagnostics.Process.Start(File2)
@@ -404,7 +404,7 @@ RouteError:
                 File11 = path1 & "\Templates\Reports\Balance Sheet\" + BSTemplateCombo.Text + ".rdl"
 
                 File22 = path1 & "\Templates\Reports\Balance Sheet\" + BSTemplateCombo.Text + ".rdlc"
-                My.Computer.FileSystem.CopyFile(File11, File22, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                FileIO.FileSystem.CopyFile(File11, File22, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 FileZZ1 = File11
                 System.IO.File.Delete(FileZZ1)
 RouteError:

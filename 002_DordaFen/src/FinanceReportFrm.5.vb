@@ -305,7 +305,7 @@ Partial Public Class FinanceReportFrm
         edit2 = rootPath + "\Templates\Reports\TrialBalance\" + pvtemplatescmb.Text + ".rdl"
         ' AllDialogs shows the shell's progress and overwrite prompts. DoNothing means a cancelled
         ' copy does not throw.
-        My.Computer.FileSystem.CopyFile(edit1, edit2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(edit1, edit2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim filePath As String = edit1
         File.Delete(filePath)
         Dim urlpath As String = edit2
@@ -324,7 +324,7 @@ Partial Public Class FinanceReportFrm
         Dim edit3, edit4 As String
         edit3 = rootPath1 + "\Templates\Reports\TrialBalance\" + pvtemplatescmb.Text + ".rdl"
         edit4 = rootPath1 + "\Templates\Reports\TrialBalance\" + pvtemplatescmb.Text + ".rdlc"
-        My.Computer.FileSystem.CopyFile(edit3, edit4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(edit3, edit4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim filePath2 As String = edit3
         File.Delete(filePath2)
 L1:
@@ -360,7 +360,7 @@ L1:
         Dim edit3, edit4 As String
         edit3 = rootPath1 + "\Templates\Reports\TrialBalance\" + pvtemplatescmb.Text + ".rdl"
         edit4 = rootPath1 + "\Templates\Reports\TrialBalance\" + pvtemplatescmb.Text + ".rdlc"
-        My.Computer.FileSystem.CopyFile(edit3, edit4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(edit3, edit4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim filePath2 As String = edit3
         File.Delete(filePath2)
 L1:

@@ -236,7 +236,7 @@ values(
                 If NewImportImg.Text <> "" Then
                     ' With DoNothing, cancelling the overwrite prompt returns without an
                     ' exception.
-                    My.Computer.FileSystem.CopyFile _
+                    FileIO.FileSystem.CopyFile _
                      (NewImportImg.Text, NewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
 
 

@@ -21,13 +21,13 @@ Partial Public Class RebateAnalysisReport
         Dim folder As String = My.Application.Info.DirectoryPath & "\Templates\Reports\MainItem\"
         Dim rdlc As String = folder & pvtemplatescmb.Text & ".rdlc"
         Dim rdl As String = folder & pvtemplatescmb.Text & ".rdl"
-        My.Computer.FileSystem.CopyFile(rdlc, rdl, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(rdlc, rdl, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         IO.File.Delete(rdlc)
         Process.Start(rdl)
         MsgBox("After finish editing, 1) Select one of another template and click to show. 2) Select new designed template and click to show.")
         ' A failed copy back leaves the files as the failing step left them, without a message.
         Try
-            My.Computer.FileSystem.CopyFile(rdl, rdlc, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(rdl, rdlc, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             IO.File.Delete(rdl)
         Catch ex As Exception
         End Try
@@ -44,7 +44,7 @@ Partial Public Class RebateAnalysisReport
         End If
         Dim folder As String = My.Application.Info.DirectoryPath & "\Templates\Reports\MainItem\"
         Try
-            My.Computer.FileSystem.CopyFile(folder & pvtemplatescmb.Text & ".rdl", folder & pvtemplatescmb.Text & ".rdlc", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(folder & pvtemplatescmb.Text & ".rdl", folder & pvtemplatescmb.Text & ".rdlc", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             IO.File.Delete(folder & pvtemplatescmb.Text & ".rdl")
         Catch ex As Exception
         End Try

@@ -66,7 +66,7 @@ ex:
         Dim sFilePath2 = sPath & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdl"
         ' This copy has no error handler yet, so a failure here raises to the caller rather than
         ' exiting quietly.
-        My.Computer.FileSystem.CopyFile(sFilePath1, sFilePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(sFilePath1, sFilePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim PathFile As String = sFilePath1
         ' From here until the copy back below, the .rdlc is absent, so this template cannot be
         ' previewed.
@@ -84,7 +84,7 @@ ex:
         Dim sPath1 = My.Application.Info.DirectoryPath
         Dim sFilePath3 = sPath1 & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdl"
         Dim sFilePath4 = sPath1 & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(sFilePath3, sFilePath4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(sFilePath3, sFilePath4, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim PathFile1 As String = sFilePath3
         File.Delete(PathFile1)
 ex:
@@ -102,7 +102,7 @@ ex:
         ' is removed.
         Dim sFilePath1 = sPath & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdl"
         Dim sFilePath2 = sPath & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
-        My.Computer.FileSystem.CopyFile(sFilePath1, sFilePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+        FileIO.FileSystem.CopyFile(sFilePath1, sFilePath2, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
         Dim PathFile As String = sFilePath1
         File.Delete(PathFile)
 ex:

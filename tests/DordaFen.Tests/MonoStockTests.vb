@@ -133,12 +133,15 @@ Public Class MonoStockTests
         frm.Close()
     End Sub
 
-    ' L5: Accounts Summary's "Copy Template" copies the chosen report template under a new name.
+    ' L5: Accounts Summary's "Copy Template" copies the chosen report template under a new name;
+    ' "ReDesign" of the copy makes its .rdl and reaches the outside designer's start (no designer
+    ' here: the start fails), and "Refresh" copies the .rdl back to the .rdlc.
     <Fact>
     Public Sub L5_CopyTemplateCopiesTheReportTemplate()
         Dim main = OpenMain()
         Dim name = Unique("L5 Summary")
         Dim target = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TemplateCopyFrm).Assembly.Location), "Templates", "Reports", "AccountsSummary", name & ".rdlc")
+        Dim designed = IO.Path.ChangeExtension(target, ".rdl")
         Try
             main.AccountsSummaryToolStripMenuItem.PerformClick()
             Pump(1)
@@ -150,8 +153,18 @@ Public Class MonoStockTests
             Pump(0.5)
             Assert.Contains("Successfully Copied", Messages)
             Assert.True(IO.File.Exists(target))
+            main.AccountsSummaryToolStripMenuItem.PerformClick()
+            Pump(1)
+            Dim frm = Forms.AccountsSummaryFrm
+            frm.ComboBox2.Text = name
+            Assert.Throws(Of ComponentModel.Win32Exception)(Sub() frm.ReDesignTemplateToolStripMenuItem.PerformClick())
+            Assert.Equal({True, False}, {IO.File.Exists(designed), IO.File.Exists(target)})
+            frm.RefreshTemplateToolStripMenuItem.PerformClick()
+            Assert.Equal({False, True}, {IO.File.Exists(designed), IO.File.Exists(target)})
+            frm.Close()
         Finally
             IO.File.Delete(target)
+            IO.File.Delete(designed)
         End Try
     End Sub
 
