@@ -1414,6 +1414,7 @@ Partial Class AccountsSummaryFrm
         Me.CompanyTBLDataGridView.AutoGenerateColumns = False
         Me.CompanyTBLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.CompanyTBLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewImageColumn1, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn51})
+        Me.CompanyTBLDataGridView.AllowUserToAddRows = False
         Me.CompanyTBLDataGridView.DataSource = Me.CompanyTBLBindingSource
         Me.CompanyTBLDataGridView.Location = New System.Drawing.Point(55, 246)
         Me.CompanyTBLDataGridView.Name = "CompanyTBLDataGridView"

@@ -145,6 +145,10 @@ Partial Public Class AccountsSummaryFrm
             ' Validate and EndEdit push pending control edits into the current ReportTittle row.
             ' That way the Update below writes them to the database.
             Me.Validate()
+            ' Mono's EndEdit does not pull the bound boxes into the row, as .NET's does. The row
+            ' is put in edit first, or Mono refreshes every box from it on the first value written.
+            TryCast(ReportTittleBindingSource.Current, DataRowView)?.BeginEdit()
+            WriteBoundBoxes(Me, ReportTittleBindingSource)
             Me.ReportTittleBindingSource.EndEdit()
             Me.ReportTittleTableAdapter.Update(Me.DordaFenDBDataSet)
 
@@ -320,6 +324,9 @@ myerror:
         RptBranchTextBox.Text = BranchCombo.Text
 
         Me.Validate()
+        ' As in Button12, the bound boxes are written into the row first for Mono.
+        TryCast(ReportTittleBindingSource.Current, DataRowView)?.BeginEdit()
+        WriteBoundBoxes(Me, ReportTittleBindingSource)
         Me.ReportTittleBindingSource.EndEdit()
         Me.ReportTittleTableAdapter.Update(Me.DordaFenDBDataSet)
 

@@ -263,6 +263,9 @@ L2:
             LedgerHeadTblBindingSource.MoveNext()
 
         Next i
+        ' Mono's grid shows each committed summary row a second time, unbound at the end: the
+        ' last row is committed too and the grid's rows are built again from the list.
+        RebuildRows(LedgerAllMainDataGridView)
 
         LedgerHeadTblBindingSource.MoveFirst()
 

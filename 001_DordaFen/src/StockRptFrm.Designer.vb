@@ -1186,6 +1186,7 @@ Partial Class StockRptFrm
         Me.CompanyTBLDataGridView.AutoGenerateColumns = False
         Me.CompanyTBLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.CompanyTBLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewImageColumn1, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn22})
+        Me.CompanyTBLDataGridView.AllowUserToAddRows = False
         Me.CompanyTBLDataGridView.DataSource = Me.CompanyTBLBindingSource
         Me.CompanyTBLDataGridView.Location = New System.Drawing.Point(110, 148)
         Me.CompanyTBLDataGridView.Name = "CompanyTBLDataGridView"

@@ -84,7 +84,9 @@ Public Class MonoRowsTests
     End Sub
 
     ' F10: Reports > Accounts Summary lists each cash or bank account's entries of the period in the
-    ' branch picked from its list under an opening line, with the running balance of each.
+    ' branch picked from its list under an opening line, with the running balance of each (one grid
+    ' row each); Print, and then the template's Show for a shorter period, print that period and
+    ' branch with the branch's company row alone.
     <Fact>
     Public Sub F10_AccountsSummaryListsEachEntryWithItsBalance()
         Dim year = New Random().Next(2100, 9000)
@@ -103,6 +105,16 @@ Public Class MonoRowsTests
         Dim at = lines.IndexOf("Opening - " & bank & "=0")
         Assert.True(at > 0, String.Join("|", lines))
         Assert.Equal({"=500", "=380"}, lines.Skip(at + 1).Take(2).Select(Function(l) l.Substring(l.IndexOf("="))))
+        Assert.Equal(frm.LedgerAllMainBindingSource.Count, frm.LedgerAllMainDataGridView.Rows.Count)
+        frm.ComboBox2.Text = "Standard"
+        For Each show In {frm.PrintBtn, frm.Button12}
+            show.PerformClick()
+            Pump(0.3)
+            Dim title = ReportsData.Exported(frm.ReportViewer1.LocalReport, "ReportTittle").Single()
+            Assert.Equal({frm.StartDate.Text & " To " & frm.EndDate.Text, Branch}, {CStr(title("RptDateFrmAndTo")), CStr(title("RptBranch"))})
+            Assert.Equal({Branch}, ReportsData.Exported(frm.ReportViewer1.LocalReport, "Company").Select(Function(r) CStr(r("ComBranch"))))
+            frm.EndDate.Value = New Date(year, 6, 30)
+        Next
         frm.Close()
     End Sub
 

@@ -13,8 +13,8 @@ Public Class ReportsMoreTests
         Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = @p) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions) VALUES (@u, @p, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", "@u", User, "@p", voucher)
     End Sub
 
-    ' F5: Reports > Stock Report: in minus out of the period per item, valued at cost, and the
-    ' re-order class keeps only items at or below their level.
+    ' F5: Reports > Stock Report: in minus out of the period per item, valued at cost, printed with
+    ' the branch's company row alone; the re-order class keeps only items at or below their level.
     <Fact>
     Public Sub F5_StockReportShowsQuantityAndValuePerItem()
         Dim main = OpenMain()
@@ -36,6 +36,10 @@ Public Class ReportsMoreTests
         Assert.Equal(7D, CDec(row("ItemAvailableQty")))
         Assert.Equal(28D, CDec(row("ItemStockValue")))
         Assert.Equal("YES", CStr(row("ReOrderCalc")))
+        frm.TemplateCmb.Text = "Standard"
+        frm.PrintBtn.PerformClick()
+        Pump(0.3)
+        Assert.Equal({Branch}, Exported(frm.ReportViewer1.LocalReport, "CompanyDetails").Select(Function(r) CStr(r("ComBranch"))))
         frm.StockClassCmb.Text = "Stock Negative Items"
         frm.ViewReport.PerformClick()
         Pump(10, Function() frm.ItemHeadTblBindingSource.List.Cast(Of DataRowView)().All(Function(r) CDec(r("ItemAvailableQty")) < 0))
