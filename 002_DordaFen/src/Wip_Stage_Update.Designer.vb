@@ -68,8 +68,9 @@ Partial Class Wip_Stage_Update
         '
         'WIPStagesBindingSource
         '
-        Me.WIPStagesBindingSource.DataMember = "WIPStages"
+        ' Mono drops a DataMember set before its DataSource (here a BindingSource), so it comes second.
         Me.WIPStagesBindingSource.DataSource = Me.DordaFenDBDataSetBindingSource
+        Me.WIPStagesBindingSource.DataMember = "WIPStages"
         '
         'DordaFenDBDataSetBindingSource
         '

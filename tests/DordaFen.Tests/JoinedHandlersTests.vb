@@ -111,12 +111,15 @@ Public Class JoinedHandlersTests
         frm.Close()
     End Sub
 
-    ' J6: the classic home's WIP button opens the WIP dashboard, which lists a category's stages.
+    ' J6: the classic home's WIP button opens the WIP dashboard, which lists a category's stages; a
+    ' job's stage cell opens the stage update, where the job is moved to the next stage with a note.
     <Fact>
-    Public Sub J6_WipDashboardOpensFromTheHomeAndListsStages()
+    Public Sub J6_WipDashboardOpensFromTheHomeAndMovesAJobsStage()
         Dim category = Unique("WIP")
         Exec("INSERT INTO WIPCategoryHead (WIPCategory) VALUES (@c)", "@c", category)
         Exec("INSERT INTO WIPStages (WIPStage, SortOrder, WIPCategory) VALUES ('Cutting', 1, @c), ('Sewing', 2, @c)", "@c", category)
+        Dim no = New Random().Next(100000, 900000)
+        Exec("INSERT INTO ProjectHead (ProjVcNo, ProjBranch, ProjectDescription, ProjectCustomer, ProjectStatus, ProjectWIPCategory) VALUES (@n, @b, 'Coat', 'Rahim', 'Cutting', @c)", "@n", no, "@b", Branch, "@c", category)
         OpenMain()
         Dim home = Forms.MenueFrm
         Assert.True(Pump(3, Function() home.Visible))
@@ -128,6 +131,30 @@ Public Class JoinedHandlersTests
         frm.ComboBox1.Text = category
         Pump(0.3)
         Assert.Equal({"Cutting", "Sewing"}, frm.WIPStagesBindingSource.List.Cast(Of DataRowView)().Select(Function(r) CStr(r("WIPStage"))).OrderBy(Function(s) s))
+        frm.WIPStagesDataGridView.CurrentCell = frm.WIPStagesDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Cutting").Cells(0)
+        Pump(0.3)
+        Dim job = frm.ProjectHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(0).Value) = CStr(no))
+        frm.ProjectHeadDataGridView.CurrentCell = job.Cells(8)
+        ' The stage update opens modal from the job's stage cell: the user picks the next stage in
+        ' its list and saves.
+        Dim stages As String() = Nothing
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dlg = Forms.Wip_Stage_Update
+                                   If Not dlg.Visible Then Return
+                                   timer.Stop()
+                                   stages = dlg.WIPStagesDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
+                                   Dim sewing = dlg.WIPStagesDataGridView.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CStr(r.Cells(0).Value) = "Sewing")
+                                   If sewing IsNot Nothing Then dlg.WIPStagesDataGridView.CurrentCell = sewing.Cells(0)
+                                   dlg.SaveAndNew.PerformClick()
+                                   If dlg.Visible Then dlg.Close()
+                               End Sub
+        timer.Start()
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.ProjectHeadDataGridView, {New DataGridViewCellEventArgs(8, job.Index)})
+        Assert.Equal({"Cutting", "Sewing"}, stages)
+        Assert.Empty(Messages)
+        Assert.Equal("Sewing", Scalar("SELECT ProjectStatus FROM ProjectHead WHERE ProjVcNo = @n", "@n", no))
+        Assert.Equal("Sewing", Scalar("SELECT WIPNoteDetails FROM WIPNotes WHERE WIPNoteNo = @n AND WIPNoteAction = 'Stage Updated' AND WIPNoteBranch = @b", "@n", CStr(no), "@b", Branch))
         frm.Close()
     End Sub
 
