@@ -38,14 +38,15 @@ Public Class SMSTemplate
     End Sub
 
     Private Sub saveclose_Click(sender As Object, e As EventArgs) Handles saveclose.Click
-        ' AddNew moves the binding to a new row, so the bound ID and text boxes (placed beyond the
-        ' 280-wide form) receive the values typed in TextBox1 and TextBox2.
-        Me.SMSTemplateTBLBindingSource.AddNew()
+        ' AddNew's row is made current (Mono leaves the position on the old row), so the bound ID
+        ' and text boxes (placed beyond the 280-wide form) receive the values typed in TextBox1 and TextBox2.
+        Me.SMSTemplateTBLBindingSource.Position = Me.SMSTemplateTBLBindingSource.IndexOf(Me.SMSTemplateTBLBindingSource.AddNew())
         Me.SMSTemplateIDTextBox.Text = TextBox1.Text
         Me.SMSTemplateTextBox.Text = TextBox2.Text
         ' Validate and EndEdit commit the typed text into the new row; without them UpdateAll
-        ' finds no pending row to save.
+        ' finds no pending row to save. Mono's EndEdit does not pull the boxes, so they are written first.
         Me.Validate()
+        WriteBoundBoxes(Me, Me.SMSTemplateTBLBindingSource)
         Me.SMSTemplateTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         If My.Forms.SMSSettingFrm.Visible Then

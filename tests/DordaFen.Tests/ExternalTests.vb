@@ -15,6 +15,10 @@ Public Class ExternalTests
         End Using
     End Function
 
+    Private Shared Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
     Private Shared Function OpenMain() As MdiMainFrm
         Dim main = MainWindow.Open()
         If Not main.Visible Then main = MainWindow.Open()
@@ -41,7 +45,8 @@ Public Class ExternalTests
     End Function
 
     ' K1: Tools/Settings > SMS And Settings: the gateway account is saved for the chosen provider,
-    ' and a single SMS (the gateway's address pointed at this machine) is built and logged.
+    ' a template is saved with its text, and a single SMS of that text (the gateway's address
+    ' pointed at this machine) is built and logged.
     <Fact>
     Public Sub K1_SmsGatewayIsSavedAndASingleSmsLogged()
         Dim user = "acct" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -62,7 +67,20 @@ Public Class ExternalTests
         frm.SMSBtn.PerformClick()
         frm.SMSSetAPI1TextBox.Text = "http://127.0.0.1:9/api/?username="
         frm.MobnoTxt.Text = "33445566"
-        frm.SMStxt.Text = text
+        ' Two templates, each saved with its own text; the last one's text is taken for the SMS.
+        For Each id In {user & "a", user}
+            ClickLink(frm.LinkLabel1)
+            Dim template = Global.DordaFen.My.MyProject.Forms.SMSTemplate
+            Assert.True(Pump(2, Function() template.Visible))
+            template.TextBox1.Text = id
+            template.TextBox2.Text = "Order ready " & id
+            template.saveclose.PerformClick()
+            Pump(0.3)
+        Next
+        For Each id In {user & "a", user}
+            Assert.Equal("Order ready " & id, Scalar("SELECT SMSTemplate FROM SMSTemplateTBL WHERE SMSTemplateID = @p0", id))
+        Next
+        Assert.Equal(text, frm.SMStxt.Text)
         frm.SendSingleBtn.PerformClick()
         Pump(0.5)
         Assert.Equal("http://127.0.0.1:9/api/?username=" & user & "&password=secret&sms=" & text & "&mobile=97333445566&binary=0", frm.ApiLindSentTxt.Text)
