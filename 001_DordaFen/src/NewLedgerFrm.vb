@@ -153,10 +153,14 @@ Public Class NewLedgerFrm
         Row.LedDashboardDisplay = DashBoardGroupCmb.Text
         Row.LedAccountSpecific = If(AccountGroupCmb.Text = "Cash" Or AccountGroupCmb.Text = "Bank", "CashOrBank", "Normal")
         Row.DisplayMOP = MOPDisplayCmb.Text
-        Row.LED_TITTLE = TextBox1.Text
-        Row.LED_MAINGROUP = TextBox2.Text
-        Row.LED_GROUP = TextBox3.Text
-        Row.LED_SUBGROUP = TextBox4.Text
+        ' With no chart node chosen (e.g. from the classic home's Create New) the path stays NULL,
+        ' which ChartOfAccounts' Load places under OTHER ACCOUNTS.
+        If TextBox1.Text <> "" Then
+            Row.LED_TITTLE = TextBox1.Text
+            Row.LED_MAINGROUP = TextBox2.Text
+            Row.LED_GROUP = TextBox3.Text
+            Row.LED_SUBGROUP = TextBox4.Text
+        End If
         Me.DordaFenDBDataSet.LedgerHeadTbl.AddLedgerHeadTblRow(Row)
         Me.LedgerHeadTblTableAdapter.Update(Me.DordaFenDBDataSet.LedgerHeadTbl)
 

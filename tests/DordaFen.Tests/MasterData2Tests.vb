@@ -311,10 +311,23 @@ Public Class MasterData2Tests
         frm.Close()
     End Sub
 
-    ' B15: a ledger is created under a chart-of-accounts node and shows under that node; a node
-    ' that has ledgers, or child accounts, is not deleted.
+    ' B15: a ledger made from the classic home's Create New, on no chart node, shows under OTHER
+    ' ACCOUNTS in the chart and on the new statements; a ledger is created under a chart-of-accounts
+    ' node and shows under that node; a node that has ledgers, or child accounts, is not deleted.
     <Fact>
     Public Sub B15_LedgerIsCreatedUnderChartNode()
+        Scalar("IF NOT EXISTS (SELECT 1 FROM AccountGroupHead WHERE GroupName = 'Expenses') INSERT INTO AccountGroupHead (GroupName, GrupUnder, GroupAct) VALUES ('Expenses', 'Indirect Expenses', 'Dr')")
+        Dim main = OpenMain()
+        Dim home = Forms.MenueFrm
+        If Not home.Panel2.Visible Then home.createnewbtn.PerformClick()
+        home.newexpbtn.PerformClick()
+        Pump(1)
+        Dim expense = Unique("Exp")
+        Forms.NewLedgerFrm.LedNameTxt.Text = expense
+        Forms.NewLedgerFrm.LedIdTxt.Text = expense
+        Forms.NewLedgerFrm.saveclose.PerformClick()
+        Pump(0.5)
+        Assert.Equal("Expenses", Scalar("SELECT LedLedgerType FROM LedgerHeadTbl WHERE LedName = @p0", expense))
         ' A four-level branch of the chart (title, main group, group, subgroup), with serials above
         ' every existing one, and an account group for the ledger.
         Dim root = Unique("TITLE"), sub4 = Unique("Sub")
@@ -322,10 +335,11 @@ Public Class MasterData2Tests
                "INSERT INTO ChartOfAccounts (COASerial, COAType, COAParantSerial, COAAccount, COAAct) VALUES (@s + 1, 'TITLE', 0, @p0, 'Dr'), (@s + 2, 'MAIN GROUP', @s + 1, @p0 + ' Main', 'Dr'), (@s + 3, 'GROUP', @s + 2, @p0 + ' Group', 'Dr'), (@s + 4, 'SUB GROUP', @s + 3, @p1, 'Dr')", root, sub4)
         Dim group = Unique("Group")
         Scalar("INSERT INTO AccountGroupHead (GroupName, GrupUnder, GroupAct) VALUES (@p0, 'Expenses', 'Dr')", group)
-        Dim main = OpenMain()
         main.LedgersToolStripMenuItem2.PerformClick()
         Pump(1)
         Dim frm = Forms.ChartOfAccounts
+        frm.TreeView1.SelectedNode = frm.TreeView1.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "OTHER ACCOUNTS")
+        Assert.Contains(expense, frm.DordaFenDBDataSet.LedgerHeadTbl.Select(Function(r) r.LedName))
         Dim node = frm.TreeView1.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = root).Nodes(0).Nodes(0).Nodes(0)
         frm.TreeView1.SelectedNode = node
         Assert.Equal(sub4, frm.TextBox4.Text)
@@ -355,6 +369,20 @@ Public Class MasterData2Tests
         Assert.Contains("This account cannot be deleted because it has child accounts.", Messages)
         Assert.Equal(4, CInt(Scalar("SELECT COUNT(*) FROM ChartOfAccounts WHERE COAAccount LIKE @p0 + '%' OR COAAccount = @p1", root, sub4)))
         frm.Close()
+
+        ' The classic home's ledger, posted on a day of its own, makes the new trial balance's
+        ' OTHER ACCOUNTS line.
+        Dim day = New Date(New Random().Next(2100, 9000), 6, 1)
+        ReportsData.AddLedgerLine("Journal", "Journal", 1, day, expense, 777D, 0D)
+        main.TrialBalanceNewBetaReleaseToolStripMenuItem.PerformClick()
+        Dim tb = Forms.FinanceReportFrm
+        Pump(1)
+        tb.StartDate.Value = day
+        tb.EndDate.Value = day
+        tb.BranchCombo.SelectedIndex = tb.BranchCombo.FindStringExact(Branch)
+        tb.TbRadio.Checked = True
+        Assert.True(Pump(60, Function() tb.AccTBtblBindingSource.Cast(Of DataRowView)().Any(Function(r) Convert.ToString(r(2)).StartsWith("OTHER ACCOUNTS  [777"))), String.Join("|", Errors))
+        tb.Close()
     End Sub
 
     ' B16: a customer is created from the customer list and classified under trade receivables;
