@@ -408,7 +408,7 @@ Public Class EndOfTheYear
             YearEndBalanceTBLDataGridView.CurrentRow.Cells(5).Value = "-" + TotalLBL.Text
         End If
 
-        ' A negative difference is stored as its text unchanged, for example "-150.00".
+        ' A negative difference is stored with its minus taken off, so "-150.00" becomes "150.00".
         If Val(TotalLBL.Text) < 0 Then
             SelectNewRow(YearEndBalanceTBLDataGridView, YearEndBalanceTBLBindingSource.AddNew())
             YearEndBalanceTBLDataGridView.CurrentRow.Cells(1).Value = FinancialYearTBLDataGridView.CurrentRow.Cells(0).Value
@@ -419,7 +419,7 @@ Public Class EndOfTheYear
             End If
             YearEndBalanceTBLDataGridView.CurrentRow.Cells(3).Value = "PROFIT AND LOSS ACCOUNT"
             YearEndBalanceTBLDataGridView.CurrentRow.Cells(4).Value = "LIABILITIES"
-            YearEndBalanceTBLDataGridView.CurrentRow.Cells(5).Value = TotalLBL.Text
+            YearEndBalanceTBLDataGridView.CurrentRow.Cells(5).Value = TotalLBL.Text.TrimStart("-"c)
         End If
         Me.Validate()
         YearEndBalanceTBLBindingSource.EndEdit()

@@ -55,13 +55,16 @@ Public Class MonoRowsTests
 
     ' G5: End Of The Year: the closing balances of a year are generated and the year closed. Close
     ' ends with End (the program stops), so its three steps before that are run as its handler runs
-    ' them. The year row and one balance row per ledger with a balance are kept, the P&L result too.
-    <Fact>
-    Public Sub G5_YearCloseKeepsEachLedgersClosingBalance()
+    ' them. The year row and one balance row per ledger with a balance are kept, and the year's
+    ' profit or loss as the P&L row that balances them (the carried rows sum to 0).
+    <Theory>
+    <InlineData(500, 200)>
+    <InlineData(200, 500)>
+    Public Sub G5_YearCloseKeepsEachLedgersClosingBalance(assets As Decimal, loans As Decimal)
         Dim year = New Random().Next(2100, 9000)
         Dim bank = "Bank " & Guid.NewGuid().ToString("N").Substring(0, 8), loan = "Loan " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Exec("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LED_TITTLE, LED_MAINGROUP, LED_GROUP, LED_SUBGROUP, LedAct) VALUES (@p0, 'Bank', 'Bank Accounts', 'ASSETS', '', '', '', 'Active'), (@p1, 'Loan', 'Loans', 'LIABILITIES', '', '', '', 'Active')", bank, loan)
-        Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch) VALUES (@p0, @p2, 500, 0, @p3), (@p1, @p2, 0, 200, @p3)", bank, loan, New Date(year, 6, 1), Branch)
+        Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedCr, LedBranch) VALUES (@p0, @p2, @p4, 0, @p3), (@p1, @p2, 0, @p5, @p3)", bank, loan, New Date(year, 6, 1), Branch, assets, loans)
         Dim main = AccountingTests.OpenMain()
         main.EndOfTheYearToolStripMenuItem.PerformClick()
         Dim frm = Forms.EndOfTheYear
@@ -70,16 +73,16 @@ Public Class MonoRowsTests
         frm.NextFyEnd.Value = New Date(year + 1, 12, 31)
         frm.PandLPreviousPeriod.PerformClick()
         Pump(0.3)
-        Assert.Equal(300D, CDec(frm.TotalLBL.Text))
+        Assert.Equal(assets - loans, CDec(frm.TotalLBL.Text))
         For Each [step] In {"FYClose", "FYDelete", "FYAdd"}
             GetType(EndOfTheYear).GetMethod([step], Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, Nothing)
         Next
         Dim fy = Table("SELECT FYID, IsClosed FROM FinancialYearTBL WHERE StartDate = @p0 AND Branch = @p1", New Date(year, 1, 1), Branch)
         Assert.Equal(1, fy.Rows.Count)
         Assert.Equal("Yes", CStr(fy.Rows(0)(1)))
-        Dim kept = Table("SELECT Ledger, ClosingBalance FROM YearEndBalanceTBL WHERE FYID = @p0 ORDER BY ClosingBalance", fy.Rows(0)(0))
-        Assert.Equal({"PROFIT AND LOSS ACCOUNT", loan, bank}, kept.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
-        Assert.Equal({-300D, -200D, 500D}, kept.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(1))))
+        Dim kept = Table("SELECT Ledger, ClosingBalance FROM YearEndBalanceTBL WHERE FYID = @p0 ORDER BY Ledger", fy.Rows(0)(0))
+        Assert.Equal({bank, loan, "PROFIT AND LOSS ACCOUNT"}, kept.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal({assets, -loans, loans - assets}, kept.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(1))))
         frm.Close()
     End Sub
 
