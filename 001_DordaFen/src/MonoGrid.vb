@@ -24,4 +24,25 @@ Module MonoGrid
     Sub WriteBoundBoxes(form As Form, source As Object)
         For Each b As Binding In form.BindingContext(source).Bindings : b.WriteValue() : Next
     End Sub
+
+    ' Mono's check box cell draws and toggles only Boolean values and writes True/False back, where
+    ' .NET's maps its column's TrueValue/FalseValue (as "Allow"/"Block"); such columns take this cell
+    ' before their grid makes its rows.
+    Sub MapCheckBoxValues(grid As DataGridView)
+        For Each c In grid.Columns.OfType(Of DataGridViewCheckBoxColumn)()
+            c.CellTemplate = New MappedCheckBoxCell With {.TrueValue = c.TrueValue, .FalseValue = c.FalseValue}
+        Next
+    End Sub
+
+    Class MappedCheckBoxCell
+        Inherits DataGridViewCheckBoxCell
+        Protected Overrides Function GetValue(rowIndex As Integer) As Object
+            Dim v = MyBase.GetValue(rowIndex)
+            Return If(Equals(v, TrueValue), True, If(Equals(v, FalseValue), False, v))
+        End Function
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As ComponentModel.TypeConverter, valueTypeConverter As ComponentModel.TypeConverter) As Object
+            Return If(CBool(formattedValue), TrueValue, FalseValue)
+        End Function
+    End Class
 End Module

@@ -40,6 +40,12 @@ Partial Public Class UserAccount2
     End Sub
 
     Private Sub UserAccount2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono's check box cells show and store the permission columns' Allow/Block through MonoGrid.
+        For Each grid In {UsrPrmissDataGridView, DataGridView1, DataGridView2, DataGridView3} : MapCheckBoxValues(grid) : Next
+        ' Mono's grid maps its columns to the list's fields only when it is bound: the rebuilt form's
+        ' voucher list was bound before its source was initialised, so it is bound again.
+        VoucherNamesTBLDataGridView.DataSource = Nothing
+        VoucherNamesTBLDataGridView.DataSource = VoucherNamesTBLBindingSource
         ' Each adapter's connection string must be set before its Fill runs.
         Me.VoucherNamesTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
 

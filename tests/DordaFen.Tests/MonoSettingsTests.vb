@@ -5,6 +5,8 @@ Public Class MonoSettingsTests
 
     ' L1: Administration > User Accounts: a new group and a new user of that group each get the
     ' default permission list under their own name, and the user keeps the group chosen for it.
+    ' The user's Sales View, shown ticked, is unticked on the permission page and saved: after
+    ' Switch User to that user the Sales voucher refuses it.
     <Fact>
     Public Sub L1_NewGroupAndUserGetTheirPermissions()
         Dim main = OpenMain()
@@ -30,7 +32,40 @@ Public Class MonoSettingsTests
             Assert.Equal("Allow", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Cash On Hand' AND PerType = 'DashBoard'", "@u", name))
             Assert.Equal("Block", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Show Fake Cost Instead of Cost Price'", "@u", name))
         Next
-        Global.DordaFen.My.MyProject.Forms.UserAccount2.Close()
+        ' The permission page opens on the first group's list; the user picked in the users list
+        ' after that has its own list there.
+        frm.PermissionsBTN.PerformClick()
+        frm.BackPerBtn.PerformClick()
+        frm.NewUsr.PerformClick()
+        frm.UserAcc2DataGridView.CurrentCell = frm.UserAcc2DataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = user).Cells(0)
+        frm.BackToHome.PerformClick()
+        frm.PermissionsBTN.PerformClick()
+        Dim grid = frm.UsrPrmissDataGridView
+        Dim view = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Sales").Cells(1)
+        Assert.Equal(True, view.FormattedValue)
+        grid.CurrentCell = view
+        grid.Focus()
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, view.RowIndex)})
+        frm.SavBtn.Focus()
+        frm.SavBtn.PerformClick()
+        Assert.Equal("Block", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Sales' AND PerType = 'Vouchers'", "@u", user))
+        frm.Close()
+        Dim labels = {main.UserLBL, main.UsergroupLBL, main.PassLBL, main.UserRollLbl}
+        Dim before = labels.Select(Function(l) l.Text).ToArray()
+        Try
+            main.SwitchUserToolStripMenuItem.PerformClick()
+            Dim relogin = Global.DordaFen.My.MyProject.Forms.ReLoginFrm
+            Assert.True(Pump(3, Function() relogin.Visible))
+            relogin.TextBox1.Text = user
+            relogin.TextBox2.Text = "k2pw"
+            relogin.LoginBTN.PerformClick()
+            Messages.Clear()
+            main.SalesToolStripMenuItem.PerformClick()
+            Assert.True(Pump(3, Function() Messages.Contains("User Permission Blocked")))
+        Finally
+            For i = 0 To labels.Length - 1 : labels(i).Text = before(i) : Next
+            For Each f In Application.OpenForms.OfType(Of MainTransaction2)().ToList() : f.Close() : Next
+        End Try
     End Sub
 
     ' L14: Administration > Update Data Entry > Update Statement Refer copies each voucher's
