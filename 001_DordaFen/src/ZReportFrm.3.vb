@@ -15,6 +15,9 @@ Partial Public Class ZReportFrm
         Dim TranLoopindex, SummaryloopIndex, BankSummaryloopIndex, CreditSummaryloopIndex, EmpSummaryloopIndex As Integer
         Dim TranSRecSRStart, SummaryRecLoopstart, BankSummaryRecLoopstart, CreditSummaryRecLoopstart As Integer
         Dim SummaryGrandCalTotal, SummaryGrandCalTotalBank, SummaryGrandCalTotalCredit As String
+        ' Mono's grid on a tab page not yet shown makes no rows until it has a handle, so the grids
+        ' read here are given theirs first.
+        For Each grid In {TransactionSingleTBLDataGridView, DataGridView1, MOPSummaryDataGridView, MOPBankSummaryDataGridView, MOPCreditSummaryDataGridView, MOPEmployeeSummaryDataGridView} : Dim handle = grid.Handle : Next
         '// Clear MOP Summary datagrid view
         If MOPSummaryDataGridView.RowCount = "0" Then
         Else
@@ -30,7 +33,7 @@ Partial Public Class ZReportFrm
 
         '//Add Data to TranSummary datagrid view
         For TranLoopindex = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             ' AddNew makes the new row current, so both writes land on it. Column 0 takes the key
             ' from cell 7, and column 1 takes a provisional amount from cell 4 that the totals
             ' pass overwrites.
@@ -39,19 +42,21 @@ Partial Public Class ZReportFrm
         Next
 
         For TranSRecSRStart = 0 To DataGridView1.RowCount - 1
-            MOPSummaryBindingSource.AddNew()
+            SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
             MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(TranSRecSRStart).Cells(7).Value
             MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(TranSRecSRStart).Cells(4).Value
         Next
 
         '//Delete Duplicated rows
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        RebuildRows(MOPSummaryDataGridView)
         For DummyCheckIndex = MOPSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             ' Each row is compared with every earlier row and is dropped if one has the same key,
             ' so the first occurrence stays; keys Cash, Card, Cash leave Cash, Card. Exit For is
             ' needed because the row at the outer index is gone after RemoveAt.
             For DummyCheckIndex2 = DummyCheckIndex - 1 To 0 Step -1
                 If MOPSummaryDataGridView.Rows(DummyCheckIndex).Cells(0).Value = MOPSummaryDataGridView.Rows(DummyCheckIndex2).Cells(0).Value Then
-                    MOPSummaryDataGridView.Rows.RemoveAt(DummyCheckIndex)
+                    MOPSummaryBindingSource.RemoveAt(DummyCheckIndex)
                     Exit For
                 End If
             Next
@@ -99,23 +104,25 @@ Partial Public Class ZReportFrm
         ' the credit summary below uses cells 9 and 6.
         For SummaryRecLoopstart = 0 To TransactionSingleTBLDataGridView.RowCount - 1
             '//Add Data to Bank Summary datagrid view
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = TransactionSingleTBLDataGridView.Rows(SummaryRecLoopstart).Cells(8).Value
             MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = TransactionSingleTBLDataGridView.Rows(SummaryRecLoopstart).Cells(5).Value
         Next
 
         For BankSummaryRecLoopstart = 0 To DataGridView1.RowCount - 1
             '//Add Data to Bank Summary datagrid view
-            MOPBankSummaryBindingSource.AddNew()
+            SelectNewRow(MOPBankSummaryDataGridView, MOPBankSummaryBindingSource.AddNew())
             MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(BankSummaryRecLoopstart).Cells(8).Value
             MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(BankSummaryRecLoopstart).Cells(5).Value
         Next
 
         '//Delete Duplicated rows
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        RebuildRows(MOPBankSummaryDataGridView)
         For DummyBankCheckIndex = MOPBankSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             For DummyBankCheckIndex2 = DummyBankCheckIndex - 1 To 0 Step -1
                 If MOPBankSummaryDataGridView.Rows(DummyBankCheckIndex).Cells(0).Value = MOPBankSummaryDataGridView.Rows(DummyBankCheckIndex2).Cells(0).Value Then
-                    MOPBankSummaryDataGridView.Rows.RemoveAt(DummyBankCheckIndex)
+                    MOPBankSummaryBindingSource.RemoveAt(DummyBankCheckIndex)
                     Exit For
                 End If
             Next
@@ -156,23 +163,25 @@ Partial Public Class ZReportFrm
 
 
         For CreditSummaryRecLoopstart = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = TransactionSingleTBLDataGridView.Rows(CreditSummaryRecLoopstart).Cells(9).Value
             MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = TransactionSingleTBLDataGridView.Rows(CreditSummaryRecLoopstart).Cells(6).Value
         Next
 
 
         For CreditSummaryRecLoopstart2 = 0 To DataGridView1.RowCount - 1
-            MOPCreditSummaryBindingSource.AddNew()
+            SelectNewRow(MOPCreditSummaryDataGridView, MOPCreditSummaryBindingSource.AddNew())
             MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(CreditSummaryRecLoopstart2).Cells(9).Value
             MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(CreditSummaryRecLoopstart2).Cells(6).Value
         Next
 
 
+        ' Mono's grid keeps a stray row for each AddNew; it is made to show the source's rows again.
+        RebuildRows(MOPCreditSummaryDataGridView)
         For DummyCreditCheckIndex = MOPCreditSummaryDataGridView.Rows.Count - 1 To 0 Step -1
             For DummyCreditCheckIndex2 = DummyCreditCheckIndex - 1 To 0 Step -1
                 If MOPCreditSummaryDataGridView.Rows(DummyCreditCheckIndex).Cells(0).Value = MOPCreditSummaryDataGridView.Rows(DummyCreditCheckIndex2).Cells(0).Value Then
-                    MOPCreditSummaryDataGridView.Rows.RemoveAt(DummyCreditCheckIndex)
+                    MOPCreditSummaryBindingSource.RemoveAt(DummyCreditCheckIndex)
                     Exit For
                 End If
             Next
@@ -221,7 +230,7 @@ Partial Public Class ZReportFrm
             ' after the three totals passes because it copies their columns 1 and 2 as they stand.
             ' Cash rows go in first, then bank, then credit, all into one grid.
             If MOPSummaryDataGridView.CurrentRow.Cells(0).Value <> "<Default>" Then
-                MOPEmployeeSummaryBindingSource.AddNew()
+                SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = MOPSummaryDataGridView.CurrentRow.Cells(0).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = MOPSummaryDataGridView.CurrentRow.Cells(1).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = MOPSummaryDataGridView.CurrentRow.Cells(2).Value
@@ -233,7 +242,7 @@ Partial Public Class ZReportFrm
         MOPBankSummaryBindingSource.MoveFirst()
         For EmpSummaryloopIndex = 1 To Val(EmpSummartBankColmNo) - 1
             If MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value <> "<Default>" Then
-                MOPEmployeeSummaryBindingSource.AddNew()
+                SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = MOPBankSummaryDataGridView.CurrentRow.Cells(2).Value
@@ -245,7 +254,7 @@ Partial Public Class ZReportFrm
         MOPCreditSummaryBindingSource.MoveFirst()
         For EmpSummaryloopIndex = 1 To Val(EmpSummartCreditColmNo) - 1
             If MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value <> "<Default>" Then
-                MOPEmployeeSummaryBindingSource.AddNew()
+                SelectNewRow(MOPEmployeeSummaryDataGridView, MOPEmployeeSummaryBindingSource.AddNew())
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value
                 MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = MOPCreditSummaryDataGridView.CurrentRow.Cells(2).Value

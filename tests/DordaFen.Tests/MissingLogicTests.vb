@@ -118,13 +118,15 @@ Public Class MissingLogicTests
         AccountsData.Exec("UPDATE LedgerHeadTbl SET LedStatementLockStatus = NULL WHERE LedName = @p0", bank)
     End Sub
 
-    ' I2: Reports > Tenders & Z-Report: choosing a past Z-report builds its summary.
+    ' I2: Reports > Tenders & Z-Report: choosing a past Z-report builds its summary, whose cash
+    ' row holds the shift's cash sale.
     <Fact>
     Public Sub I2_PastZReportOpens()
         Dim main = ReportsData.OpenMain()
         Dim shift = ReportsData.Unique("Shift")
         Dim no = ReportsData.AddBill("POS", "Sales", NewParty("Customer"), ReportsData.Unique("Item"), Date.Today, 1D, 77D, 0D, 30D)
-        VExec("UPDATE TransactionSingleTBL SET MSShift = @p0 WHERE MSVoucherName = 'POS' AND MSInvNo = @p1", shift, no)
+        ' The POS voucher names the default bank and credit accounts on a cash bill.
+        VExec("UPDATE TransactionSingleTBL SET MSShift = @p0, MSMOPBankAccount = '<Default>', MSMOPCreditAccount = '<Default>' WHERE MSVoucherName = 'POS' AND MSInvNo = @p1", shift, no)
         VExec("INSERT INTO ZPOSReport (Zdate, ZUser, ZShift, ZBranch, ZOpeningCash, ZClosingCash) VALUES (@p0, @p1, @p2, @p3, 100, 177)", Date.Today, User, shift, Branch)
         main.TendersZReportToolStripMenuItem.PerformClick()
         Dim frm = Forms.ZReportFrm
@@ -140,7 +142,10 @@ Public Class MissingLogicTests
         Pump(1)
         Assert.Empty(Errors)
         Assert.Equal(1, frm.TransactionSingleTBLBindingSource.Count)
-        Assert.Equal("RptBranch = 'Main'", frm.ReportTittleBindingSource.Filter)
+        Dim cash = frm.MOPSummaryDataGridView.Rows.Cast(Of DataGridViewRow)().Single()
+        Assert.Equal("Cash", CStr(cash.Cells(0).Value))
+        Assert.Equal(77D, CDec(cash.Cells(1).Value))
+        Assert.Equal("RptBranch = '" & Branch & "'", frm.ReportTittleBindingSource.Filter)
         frm.Close()
     End Sub
 
