@@ -108,6 +108,15 @@ Partial Public Class ZReportPOS
         ' Same fill as Shift 1, narrowed to Shift 2. This handler does not move the second report
         ' source or change the button layout.
         ZPOSReportBindingSource.Filter = "ZShift = 'Shift 2'"
+        ' Mono leaves the bound labels showing the row that was current before the filter (Shift 1's),
+        ' also when no Shift 2 row is left, and the Shift 2 row out of edit; the labels read it again,
+        ' as .NET's do, and its edit begins as when Mono makes a row current (or they are blanked).
+        If ZPOSReportBindingSource.Count > 0 Then
+            ZPOSReportBindingSource.ResetCurrentItem()
+            CType(ZPOSReportBindingSource.Current, DataRowView).BeginEdit()
+        Else
+            For Each b As Binding In BindingContext(ZPOSReportBindingSource).Bindings : b.Control.ResetText() : Next
+        End If
 
         RadioButton2.Checked = True
         ShiftLBL.Text = "Shift 2"

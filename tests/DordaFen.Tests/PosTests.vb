@@ -119,6 +119,7 @@ Public Class PosTests
     ' counts the notes of the opening tender, enters the bank amount and saves: the shift row holds
     ' the opening tender and the shift is the one in use. Later the shift is closed on the same
     ' screen with its closing tender, which the row then holds too, and the Z summary totals the shift's sales.
+    ' A second shift of the day then opens and closes with its own count and sales.
     <Fact>
     Public Sub CompulsoryTenderOpensShiftWithOpeningTender()
         VExec("DELETE FROM ZPOSReport WHERE ZUser = @p0 AND ZBranch = @p1 AND Zdate = @p2", User, Branch, Date.Today)
@@ -210,6 +211,51 @@ Public Class PosTests
             z.CloseBtn.PerformClick()
             Pump(0.5)
             Assert.Equal("", main.ShiftTXT.Text)
+
+            ' Shift 2 of the same day (Shift 1 ▸ Shift 2) opens with its own count and closes with
+            ' its own sale, apart from Shift 1's figures.
+            frm.ZrptBtn.PerformClick()
+            Assert.True(Pump(3, Function() Forms.ZReportPOS.Visible))
+            z = Forms.ZReportPOS
+            z.Shift1Btn.PerformClick()
+            z.Shift2Btn.PerformClick()
+            z.Button3.PerformClick()
+            Assert.True(z.Openradio.Checked)
+            z.Currency01.Text = "100"
+            z.Qty01.Text = "1"
+            z.ZOpeningBankTextBox.Text = "20"
+            Using AnswerYes()
+                z.doneBtn.PerformClick()
+                Pump(2, Function() Not z.Visible)
+            End Using
+            Assert.Equal("Shift 2", main.ShiftTXT.Text)
+            Dim till2 = "Till " & Guid.NewGuid().ToString("N").Substring(0, 8)
+            VExec("INSERT INTO TransactionSingleTBL (MSVoucherName, MSVoucherType, MSBranch, MSUser, MSShift, MSDate, MSNetTotal, MSMOPCashAmt, MSMOPBankAmt, MSMOPCreditAmt, MSMOPCashAccount, MSMOPBankAccount, MSMOPCreditAccount) " &
+                  "VALUES ('POS', 'Sales', @p0, @p1, 'Shift 2', @p2, 60, 60, 0, 0, @p3, '<Default>', '<Default>')", Branch, User, Date.Today, till2)
+            frm.ZrptBtn.PerformClick()
+            Assert.True(Pump(3, Function() Forms.ZReportPOS.Visible))
+            z = Forms.ZReportPOS
+            z.Shift1Btn.PerformClick()
+            z.Shift2Btn.PerformClick()
+            z.Button1.PerformClick()
+            Assert.True(z.CloseRadio.Checked)
+            z.Currency01.Text = "100"
+            z.Qty01.Text = "2"
+            z.ZClosingBankTextBox.Text = "20"
+            Using AnswerYes()
+                z.doneBtn.PerformClick()
+                Pump(1)
+            End Using
+            row = VTable("SELECT ZOpeningCash, ZOpeningBank, ZClosingCash, ZClosingBank, ZClosingSave FROM ZPOSReport WHERE ZUser = @p0 AND ZBranch = @p1 AND Zdate = @p2 AND ZShift = 'Shift 2'", User, Branch, Date.Today)
+            Assert.Equal(1, row.Rows.Count)
+            Assert.Equal({100D, 20D, 200D, 20D}, Enumerable.Range(0, 4).Select(Function(i) CDec(row.Rows(0)(i))).ToArray())
+            Assert.Equal("Save", CStr(row.Rows(0)("ZClosingSave")))
+            Assert.Equal(60D, CDec(z.MOPSummaryDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Equals(r.Cells(0).Value, till2)).Cells(1).Value))
+            Assert.DoesNotContain(z.MOPSummaryDataGridView.Rows.Cast(Of DataGridViewRow)(), Function(r) Equals(r.Cells(0).Value, till))
+            ' Opening 100 + bank 20 + the shift's cash sale 60.
+            Assert.Equal(180D, CDec(z.ZCollectionSysLabel1.Text))
+            z.CloseBtn.PerformClick()
+            Pump(0.5)
             Assert.Empty(Errors)
         Finally
             main.CompolsoryTenderTxt.Text = tender
