@@ -23,12 +23,16 @@
    - E_Invoice_Header, E_Invoice_Items, E_Invoice_VATBreakdown (without _V1): older 002 adapters
      that nothing uses, superseded by the _V1 tables.
 
-   Rows: the version row of DBverTBL (not yet updated), the account sections in AccountUndersTbl
-   and the title accounts of ChartOfAccounts (see the INSERTs below those tables). The default data
-   of a company (voucher names and settings, account groups, ledgers, tax classes, currencies, the
-   admin user, report layouts, ...) is written by the program itself: the first start opens the
-   update screen (UpdateDB), whose Update2Frm writes it. Licence rows (ERG, keys, PaymentFileTBL)
-   are deliberately absent. */
+   Rows: what a new company holds that no step of the program writes (see the INSERTs below the
+   tables): the version row of DBverTBL (not yet updated), the account sections in AccountUndersTbl,
+   the chart of accounts' titles and the accounts below them that ledger paths name, the first
+   branch "Main Branch" with its company row (basic settings not yet done), the account groups and
+   default ledgers the ledger screens, vouchers and statements read, and the first branch's voucher
+   settings. The rest of a company's default data (voucher names, the settings the update adds per
+   branch, stock location, report title row, more groups and ledgers, tax classes, currencies, the
+   admin user and his rights, report layouts, ...) is written by the program itself: the first start
+   opens the update screen (UpdateDB), whose Update2Frm writes it. Licence rows (ERG, keys,
+   PaymentFileTBL) are deliberately absent. */
 
 CREATE TABLE [dbo].[AccountGroupHead] (
     [AcGroupID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -36,6 +40,20 @@ CREATE TABLE [dbo].[AccountGroupHead] (
     [GrupUnder] VARCHAR(50) NULL,
     [GroupAct] VARCHAR(50) NULL
 );
+
+-- The account groups the ledger kinds lock their group on (NewLedgerFrm/EditLedgerFrm: Customer,
+-- Supplier, Cash, Bank, Fixed Assets, Capital Account, Current Liabilities, Employee, Expenses,
+-- Income) and the groups of the default ledgers Sales, Purchase Return (Direct Income) and Purchase,
+-- Sales Return (Direct Expenses), which the statements list apart (PandL, TBFrm). Section and side
+-- as the vouchers post them (LLedGroup/LLedUnder) and the party screens save them; Employee under
+-- Indirect Expenses, as LedgerHead files employees under EXPENSES.
+INSERT INTO [dbo].[AccountGroupHead] ([GroupName], [GrupUnder], [GroupAct]) VALUES ('Customer', 'Assets',
+    'Dr'), ('Supplier', 'Liabilities', 'Cr'), ('Cash', 'Assets', 'Dr'), ('Bank', 'Assets', 'Dr'),
+    ('Fixed Assets', 'Assets', 'Dr'), ('Capital Account', 'Capital', 'Cr'), ('Current Liabilities',
+    'Liabilities', 'Cr'), ('Employee', 'Indirect Expenses', 'Dr'), ('Expenses', 'Indirect Expenses', 'Dr'),
+    ('Income', 'Indirect Income', 'Cr'), ('Sales', 'Direct Income', 'Cr'), ('Purchase Return',
+    'Direct Income', 'Cr'), ('Purchase', 'Direct Expenses', 'Dr'), ('Sales Return', 'Direct Expenses',
+    'Dr');
 
 CREATE TABLE [dbo].[AccountUndersTbl] (
     [UnderID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -116,6 +134,11 @@ CREATE TABLE [dbo].[BranchHeadTbl] (
     [CustomsVATPercentage] MONEY NULL,
     [CustomsDutyPercentage] MONEY NULL
 );
+
+-- The company's first branch, "Main Branch" (the branch the update gives admin and the dashboards
+-- read first), enabled with the colour NewBranch gives a new branch. Its stock location and report
+-- title row are the update's.
+INSERT INTO [dbo].[BranchHeadTbl] ([BranchName], [BranchBackColor], [BranchIsEnable]) VALUES ('Main Branch', 'Azure', 'Enable');
 
 CREATE TABLE [dbo].[BudgetAssign] (
     [BDAID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -216,6 +239,11 @@ CREATE TABLE [dbo].[CompanyTBL] (
     [RoomUnit] NVARCHAR(100) NULL,
     [Street] NVARCHAR(200) NULL
 );
+
+-- The first branch's company row with its basic settings not yet done (CompBasicSettings NULL), so
+-- the first login opens BasicSettings; the financial year is the calendar year the company starts in.
+INSERT INTO [dbo].[CompanyTBL] ([ComBranch], [ComFinancialYearStart], [ComFinancialYearEnd])
+    VALUES ('Main Branch', CAST(CAST(YEAR(GETDATE()) AS VARCHAR(4)) + '-01-01' AS DATE), CAST(CAST(YEAR(GETDATE()) AS VARCHAR(4)) + '-12-31' AS DATE));
 
 -- No adapter in any file: types from the DataTable (AutoIncrement key, MaxLength).
 CREATE TABLE [dbo].[CusTAndC] (
@@ -450,6 +478,30 @@ CREATE TABLE [dbo].[LedgerHeadTbl] (
     [RoomUnit] NVARCHAR(100) NULL,
     [Street] NVARCHAR(200) NULL
 );
+
+-- The default ledgers (LedgerHead and ChartOfAccounts refuse to delete them, NewLedgerFrm to make a
+-- second Cash): type, section and side as the vouchers post them, cash or bank and payment display as
+-- the voucher payment panels list them, dashboard group as the ledger screens give it, and a path
+-- of the chart accounts below. The update fills their display names.
+INSERT INTO [dbo].[LedgerHeadTbl] ([LedName], [LedgID], [LedLedgerType], [LedgerUnder], [LedAct],
+    [LedAccountSpecific], [LedDashboardDisplay], [DisplayMOP], [LED_TITTLE], [LED_MAINGROUP], [LED_GROUP],
+    [LED_SUBGROUP]) VALUES
+    ('Cash', 'Cash', 'Cash', 'Assets', 'Dr', 'CashOrBank', 'CASH ON HAND', 'Enable', 'ASSETS', 'Current Assets', '', ''),
+    ('Bank', 'Bank', 'Bank', 'Assets', 'Dr', 'CashOrBank', 'CASH ON BANK', 'Enable', 'ASSETS', 'Current Assets', '', ''),
+    ('Purchase', 'Purchase', 'Purchase', 'Direct Expenses', 'Dr', 'Normal', 'NONE', 'Disable', 'EXPENSES', 'Direct Cost / Cost of Sales', '', ''),
+    ('Purchase Return', 'Purchase Return', 'Purchase Return', 'Direct Income', 'Cr', 'Normal', 'NONE', 'Disable', 'INCOME / REVENUE', 'Operating Revenue', '', ''),
+    ('Sales', 'Sales', 'Sales', 'Direct Income', 'Cr', 'Normal', 'NONE', 'Disable', 'INCOME / REVENUE', 'Operating Revenue', '', ''),
+    ('Sales Return', 'Sales Return', 'Sales Return', 'Direct Expenses', 'Dr', 'Normal', 'NONE', 'Disable', 'EXPENSES', 'Direct Cost / Cost of Sales', '', ''),
+    ('Discount', 'Discount', 'Expenses', 'Indirect Expenses', 'Dr', 'Normal', 'NONE', 'Disable', 'EXPENSES', '', '', ''),
+    ('Round Off', 'Round Off', 'Expenses', 'Indirect Expenses', 'Dr', 'Normal', 'NONE', 'Disable', 'EXPENSES', '', '', ''),
+    ('Opening', 'Opening', 'Opening', 'Opening', 'Cr', 'Normal', 'NONE', 'Disable', 'EQUITY / CAPITAL', '', '', ''),
+    ('Employee', 'Employee', 'Employee', 'Indirect Expenses', 'Dr', 'Normal', 'NONE', 'Disable', 'EXPENSES', '', '', ''),
+    ('Customer', 'Customer', 'Customer', 'Assets', 'Dr', 'Normal', 'RECEIVABLES', 'Disable', 'ASSETS', 'Current Assets', 'Account Receivables', 'Trade Receivables'),
+    ('Supplier', 'Supplier', 'Supplier', 'Liabilities', 'Cr', 'Normal', 'PAYABLES', 'Disable', 'LIABILITIES', 'Current Liabilities', 'Account Payables', 'Trade Payables'),
+    ('Other Expenses', 'Other Expenses', 'Expenses', 'Indirect Expenses', 'Dr', 'Normal', 'NONE', 'Disable', 'EXPENSES', '', '', ''),
+    ('Other Incomes', 'Other Incomes', 'Income', 'Indirect Income', 'Cr', 'Normal', 'NONE', 'Disable', 'INCOME / REVENUE', '', '', ''),
+    ('DUTY AND TAXES', 'DUTY AND TAXES', 'Current Liabilities', 'Liabilities', 'Cr', 'Normal', 'PAYABLES', 'Disable', 'LIABILITIES', 'Current Liabilities', '', ''),
+    ('PROFIT AND LOSS ACCOUNT', 'PROFIT AND LOSS ACCOUNT', 'Current Liabilities', 'Liabilities', 'Cr', 'Normal', 'PAYABLES', 'Disable', 'LIABILITIES', 'Current Liabilities', '', '');
 
 CREATE TABLE [dbo].[LedgerMainTBL] (
     [LedID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -1183,6 +1235,66 @@ CREATE TABLE [dbo].[VoucherSettingTBL] (
     [WSearchAvgCost] VARCHAR(50) NOT NULL,
     [WSearchLandedCost] VARCHAR(50) NOT NULL
 );
+
+-- The first branch's voucher settings as NewBranch makes them for a branch (one row per voucher name
+-- the update writes, with its type and the three search-cost widths 0) and VoucherDefault's branch
+-- path then fills them (VoucherDefault.2.vb): the stock and trading vouchers take its column widths,
+-- rules, headings and defaults (headings left empty there are NULL, as the bound boxes store them),
+-- the accounting vouchers its print settings.
+INSERT INTO [dbo].[VoucherSettingTBL] ([VoucherName], [VoucherType], [VoucherBranch], [WSno], [WItem],
+    [WDefLang], [WItemCode], [WBarCode], [WMode], [WUnit], [WCategory], [WManufacurer], [WRack],
+    [WBatchCode], [WExpDate], [WTaxClass], [WTaxPer], [WQty], [WRate], [WDiscPerPerQty], [WDiscAmtPerQty],
+    [WTaxablePerQty], [WTaxPerQty], [WWithTaxPerQty], [WSGSTPer], [WSGSTAmt], [WCGSTPer], [WCGSTAmt],
+    [WIGSTPer], [WIGSTAmt], [WCESSPer], [WCESSAmt], [WGrandTotal], [WDiscTotal], [WTaxableTotal],
+    [WTaxTotal], [WNetAmt], [WItemDescription], [WImportingReference], [WPartyItemReference], [WWarranty],
+    [WCountryOfOrigin], [WCustomize1], [WCustomize2], [WCustomize3], [BillDiscount], [ItemDiscountPer],
+    [ItemDiscountAmt], [ZeroValueVoucherProcess], [ChaingeVCDateAndTime], [Costing], [EditRate],
+    [NegativeStockProcess], [MinMaxPriceVouchers], [PriceListSelection], [HoldTransaction],
+    [ItemwisePrintSelection], [PrintMode], [DefEmployee], [TaxCalcMode], [DefaultStkLocation],
+    [DefaultItemSearchMode], [DefaultSearchFocus], [WSearchItemName], [WSearchDefLang], [WSearchItemCode],
+    [WSearchBarcode], [WSearchCost], [WSearchRetail], [WSearchWholeSale], [WSearchMRP], [WSearchLastPCost],
+    [WSearchAvgCost], [WSearchLandedCost], [VoucherHead], [VCToHead], [VCNoHead], [DefPriceList],
+    [DefTAXCatShortNo], [DefMOP])
+SELECT [Name], [Type], 'Main Branch', '40', '140', '0', '90', '0', '0', '40', '0', '0', '0', '0', '0', '0',
+    '40', '60', '60', '45', '45', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '80', '80', '80',
+    '80', '80', '0', '0', '0', '0', '0', '0', '0', '0', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow',
+    'Auto Update As New Cost', 'Allow', 'Reject', 'Allow', 'Enable', 'Enable', 'Disable',
+    'Show Print Preview', 'Employee', 'Rate Excluded Tax', '<Default>', 'Item Name Search', 'Item Search',
+    '250', '0', '150', '100', '100', '100', '100', '100', '0', '0', '0', [VoucherHead], [VCToHead],
+    [VCNoHead], [DefPriceList], [DefTAXCatShortNo], [DefMOP]
+FROM (VALUES
+    ('Sales', 'Sales', 'INVOICE', 'To : ', 'Invoice No : ', 'Retail Price', 'Standard Rated Sales', 'Cash'),
+    ('Cash Memo', 'Sales', 'INVOICE', 'To : ', 'Invoice No : ', 'Retail Price', 'Standard Rated Sales', 'Cash'),
+    ('Service Register', 'Sales', 'INVOICE', 'To : ', 'Invoice No : ', 'Retail Price', 'Standard Rated Sales', 'Cash'),
+    ('POS', 'Sales', 'INVOICE', 'To : ', 'Invoice No : ', 'Retail Price', 'Standard Rated Sales', 'Cash'),
+    ('Sales Return', 'Sales Return', 'SALES RETURN', 'From : ', 'Sales Return No : ', 'Retail Price', 'Standard Rated Sales', 'Cash'),
+    ('Purchase', 'Purchase', 'PURCHASE', 'From : ', 'Purchase No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'Cash'),
+    ('Local Purchase', 'Purchase', 'PURCHASE', 'From : ', 'Purchase No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'Cash'),
+    ('Purchase Return', 'Purchase Return', 'PURCHASE RETURN', 'To : ', 'Purchase Return No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'Cash'),
+    ('Stock Transfer', 'Stock Transfer', 'STOCK TRANSFER', NULL, 'Stock Transfer No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Quotation', 'Quotation', 'QUOTATION', 'To : ', 'Quotaion No : ', 'Retail Price', 'Standard Rated Sales', 'None'),
+    ('Delivery Note', 'Delivery Note', 'DELIVERY NOTE', 'To : ', 'Delivery Note No : ', 'Retail Price', 'Standard Rated Sales', 'None'),
+    ('Receipt Note', 'Receipt Note', 'RECEIPT NOTE', 'From : ', 'Receipt Note No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Job Card', 'Job Card', 'JOB CARD', NULL, 'Job Card No : ', 'Retail Price', 'Standard Rated Sales', 'None'),
+    ('Sales Order', 'Sales Order', 'SALES ORDER', NULL, 'Sales Order No : ', 'Retail Price', 'Standard Rated Sales', 'None'),
+    ('Purchase Order', 'Purchase Order', 'PURCHASE ORDER', NULL, 'Purchase Order No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Opening Stock', 'Opening Stock', 'OPENING STOCK', NULL, 'Opening Stock No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Stock Adjustment IN', 'Stock Adjustment IN', 'STOCK ADJUSTMENT IN', NULL, 'Stock IN No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Stock Adjustment OUT', 'Stock Adjustment OUT', 'STOCK ADJUSTMENT OUT', NULL, 'Stock OUT No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Production', 'Production', 'PRODUCTION', NULL, 'Production No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Physical Stock', 'Physical Stock', 'Physical Stock', NULL, 'Physical Stock No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Proforma Invoice', 'Proforma Invoice', 'PROFORMA INVOICE', 'To : ', 'Document No : ', 'Retail Price', 'Standard Rated Sales', 'None'),
+    ('Project', 'Project', 'PROJECT', NULL, 'Project No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None'),
+    ('Location Transfer', 'Location Transfer', 'LOCATION TRANSFER', NULL, 'Location Transfer No : ', 'Cost Price', 'Standard Rated Domestic Purchases', 'None')) AS [Defaults] ([Name], [Type], [VoucherHead], [VCToHead], [VCNoHead], [DefPriceList], [DefTAXCatShortNo], [DefMOP]);
+INSERT INTO [dbo].[VoucherSettingTBL] ([VoucherName], [VoucherType], [VoucherBranch], [PrintMode], [RestrictRePrint], [VoucherHead], [VCToHead], [VCNoHead], [WSearchLastPCost], [WSearchAvgCost], [WSearchLandedCost]) VALUES
+    ('Receipt', 'Receipt', 'Main Branch', 'Show Print Preview', 'Allow', 'Receipt', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('Payment', 'Payment', 'Main Branch', 'Show Print Preview', 'Allow', 'Payment', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('Journal', 'Journal', 'Main Branch', 'Show Print Preview', 'Allow', 'Journal', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('Contra', 'Contra', 'Main Branch', 'Show Print Preview', 'Allow', 'Contra', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('Opening', 'Opening', 'Main Branch', 'Show Print Preview', 'Allow', 'Opening', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('JournalAdv', 'JournalAdv', 'Main Branch', 'Show Print Preview', 'Allow', 'JournalAdv', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('Receipt (Customers)', 'Receipt (Customers)', 'Main Branch', 'Show Print Preview', 'Allow', 'Receipt (Customers)', 'To :', 'Voucher No. ', '0', '0', '0'),
+    ('Payment (Suppliers)', 'Payment (Suppliers)', 'Main Branch', 'Show Print Preview', 'Allow', 'Payment (Suppliers)', 'To :', 'Voucher No. ', '0', '0', '0');
 
 CREATE TABLE [dbo].[DataEntryUpd] (
     [DEntryID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -1984,6 +2096,18 @@ CREATE TABLE [dbo].[ChartOfAccounts] (
 -- the financial statements (FinanceReportFrm) and the ledger defaults (ChartOfAccounts_Load) read
 -- LED_TITTLE; side as the statements take it (OTHER ACCOUNTS: Dr).
 INSERT INTO [dbo].[ChartOfAccounts] ([COASerial], [COAType], [COAParantSerial], [COAAccount], [COAAct]) VALUES (1, 'TITLE', 0, 'ASSETS', 'Dr'), (2, 'TITLE', 0, 'LIABILITIES', 'Cr'), (3, 'TITLE', 0, 'EQUITY / CAPITAL', 'Cr'), (4, 'TITLE', 0, 'INCOME / REVENUE', 'Cr'), (5, 'TITLE', 0, 'EXPENSES', 'Dr'), (6, 'TITLE', 0, 'OTHER ACCOUNTS', 'Dr');
+-- The accounts below the titles that the code names in a ledger's path: the party screens file
+-- customers under Current Assets / Account Receivables / Trade Receivables and suppliers under Current
+-- Liabilities / Account Payables / Trade Payables (NewPartyHead, EditPartyHead, PartyExcelImport),
+-- ChartOfAccounts files a ledger without a path under Other Accounts / Ungrouped Ledgers, and the new
+-- statements (FinanceReportFrm) take Operating Revenue and Direct Cost / Cost of Sales as the direct
+-- incomes and expenses.
+INSERT INTO [dbo].[ChartOfAccounts] ([COASerial], [COAType], [COAParantSerial], [COAAccount],
+    [COAAct]) VALUES (7, 'MAIN GROUP', 1, 'Current Assets', 'Dr'), (8, 'GROUP', 7, 'Account Receivables',
+    'Dr'), (9, 'SUB GROUP', 8, 'Trade Receivables', 'Dr'), (10, 'MAIN GROUP', 2, 'Current Liabilities',
+    'Cr'), (11, 'GROUP', 10, 'Account Payables', 'Cr'), (12, 'SUB GROUP', 11, 'Trade Payables', 'Cr'), (13,
+    'MAIN GROUP', 4, 'Operating Revenue', 'Cr'), (14, 'MAIN GROUP', 5, 'Direct Cost / Cost of Sales', 'Dr'),
+    (15, 'MAIN GROUP', 6, 'Other Accounts', 'Dr'), (16, 'GROUP', 15, 'Ungrouped Ledgers', 'Dr');
 
 CREATE TABLE [dbo].[Shifts] (
     [ShiftID] INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
