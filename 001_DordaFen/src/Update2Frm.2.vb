@@ -8,7 +8,7 @@ Partial Public Class Update2Frm
 
     ''' <summary>
     ''' Adds any missing default voucher settings, a default stock location and a report title row
-    ''' for every branch in the branch grid, then creates the admin account. It is safe to run again because each row is
+    ''' for every branch in the branch grid, then goes on to the party area step. It is safe to run again because each row is
     ''' added only when the filtered lookup finds nothing.
     ''' </summary>
     Private Sub ProductionBtn_Click(sender As Object, e As EventArgs) Handles ProductionBtn.Click
@@ -175,10 +175,10 @@ Partial Public Class Update2Frm
             ' also uses BranchNameTextBox, so this move must come last in the loop.
             BranchHeadTblBindingSource.MoveNext()
         Next
-        ' The branch list is returned to the first row before continuing to the admin account
-        ' step.
+        ' The branch list is returned to the first row before continuing to the party area step
+        ' (the admin account step follows the voucher names, whose rights it gives).
         BranchHeadTblBindingSource.MoveFirst()
-        AdminBtn_Click(sender, e)
+        PartyAreaBtn_Click(sender, e)
     End Sub
 
     ''' <summary>

@@ -4,7 +4,7 @@ Partial Public Class Update2Frm
 
     ''' <summary>
     ''' Setup step that makes sure every standard voucher name has a row, then fills in a missing
-    ''' voucher type on existing rows, then hands over to the section step. Every row is found by
+    ''' voucher type on existing rows, then hands over to the admin account step. Every row is found by
     ''' filtering the binding source and reading the bound text boxes. The grid, both text boxes and
     ''' VoucherNamesTBLBindingSource must therefore all be bound to the same source. Running it
     ''' twice does no harm: a name that already has a row is never added again, and a row whose type
@@ -789,8 +789,9 @@ Partial Public Class Update2Frm
 
         ' The filter is still set to Payment (Suppliers) when the next step starts, so
         ' VoucherNamesTBLBindingSource shows only that name until something resets it. The same
-        ' sender and event args are passed on.
-        SectionBTN_Click(sender, e)
+        ' sender and event args are passed on to the admin account step, which gives the rights on
+        ' these names.
+        AdminBtn_Click(sender, e)
     End Sub
 
 
