@@ -68,7 +68,7 @@ Partial Public Class MainTransaction2
     Private Sub EmployeePOSBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeePOSBtn.Click
         ' Requires a current row in the voucher settings grid. Column 106 decides only whether
         ' Panel1 of the selection form is shown; both branches are otherwise the same.
-        If VoucherSettingTBLDataGridView.CurrentRow.Cells(106).Value = "Yes" Then
+        If VoucherSettingTBLDataGridView.CurrentRow.Cells(106).Value & "" = "Yes" Then
 
             EmployeeSelection.ChoseLBL.Text = "Main"
             EmployeeSelection.Panel1.Visible = True

@@ -497,9 +497,9 @@ Partial Public Class MainTransaction2
 
 
                             ' Merging applies only to "Barcode Scan" when voucher setting cell 100
-                            ' reads "Enable". Every other mode always adds a separate line with
-                            ' quantity WeightOrQty.
-                            If ItemSearchModeComboBox.Text = "Barcode Scan" And VoucherSettingTBLDataGridView.CurrentRow.Cells(100).Value = "Enable" Then
+                            ' reads "Enable" (a new branch's voucher defaults leave it NULL). Every
+                            ' other mode always adds a separate line with quantity WeightOrQty.
+                            If ItemSearchModeComboBox.Text = "Barcode Scan" And VoucherSettingTBLDataGridView.CurrentRow.Cells(100).Value & "" = "Enable" Then
 
                                 TransactionsTBLDataGridView.Focus()
                                 TransactionsTBLDataGridView.CurrentCell = _
@@ -1064,7 +1064,7 @@ Partial Public Class MainTransaction2
                             ' Same merge condition as the other branch. The new line is merged
                             ' into an existing one only for barcode scans with voucher setting
                             ' cell 100 at "Enable".
-                            If ItemSearchModeComboBox.Text = "Barcode Scan" And VoucherSettingTBLDataGridView.CurrentRow.Cells(100).Value = "Enable" Then
+                            If ItemSearchModeComboBox.Text = "Barcode Scan" And VoucherSettingTBLDataGridView.CurrentRow.Cells(100).Value & "" = "Enable" Then
 
                                 TransactionsTBLDataGridView.Focus()
                                 TransactionsTBLDataGridView.CurrentCell = _

@@ -33,9 +33,10 @@ Partial Public Class MainTransaction2
 
         End If
 
-        ' Column 106 of the current settings row switches on employee selection. "Employee" is the
-        ' box's text while no employee is chosen.
-        If VoucherSettingTBLDataGridView.CurrentRow.Cells(106).Value = "Yes" And EmployeeTxt.Text = "Employee" Then
+        ' Column 106 of the current settings row switches on employee selection; the voucher
+        ' defaults of a new branch leave it NULL, which reads as off. "Employee" is the box's text
+        ' while no employee is chosen.
+        If VoucherSettingTBLDataGridView.CurrentRow.Cells(106).Value & "" = "Yes" And EmployeeTxt.Text = "Employee" Then
             EmployeeSelection.ChoseLBL.Text = "Main"
             EmployeeSelection.Panel1.Visible = True
             EmployeeSelection.Show()
