@@ -463,9 +463,9 @@ Public Class ChartOfAccounts
             NewLedgerFrm.TextBox1.Text = TextBox1.Text
             NewLedgerFrm.TextBox2.Text = TextBox2.Text
             NewLedgerFrm.TextBox3.Text = TextBox3.Text
-            ' TextBox4 always gets the selected node's name. For a second-level node, TextBox1 is
-            ' the root, TextBox2 the node, TextBox3 empty, and TextBox4 the node again.
-            NewLedgerFrm.TextBox4.Text = TreeView1.SelectedNode.Text
+            ' The selected node's path, as the chart selector hands it on: a ledger made at a
+            ' second-level node is filed at that level, where the statements list it.
+            NewLedgerFrm.TextBox4.Text = TextBox4.Text
             NewLedgerFrm.AccountGroupCmb.Enabled = True
             NewLedgerFrm.MoveLbl.Text = "Ledgers"
         End If
