@@ -97,8 +97,6 @@ Public Class AccountingMoreTests
     ' Opens RecPayPartyFrm ("Receipt (Customers)" or "Payment (Suppliers)") from its menu item.
     Private Shared Function OpenParty(receipt As Boolean, Optional item As Func(Of MdiMainFrm, ToolStripMenuItem) = Nothing) As RecPayPartyFrm
         Dim main = AccountingTests.OpenMain()
-        ' The party vouchers' settings carry their own title as type, as Update2Frm writes them.
-        Exec("UPDATE VoucherSettingTBL SET VoucherType = VoucherName WHERE VoucherName IN ('Receipt (Customers)', 'Payment (Suppliers)')")
         SkipUsedNumbers(If(receipt, "Receipt (Customers)", "Payment (Suppliers)"))
         If Forms.RecPayPartyFrm.Visible Then Forms.RecPayPartyFrm.Close()
         If item IsNot Nothing Then
@@ -180,10 +178,6 @@ Public Class AccountingMoreTests
         Return m.Rows.Cast(Of DataRow)().Select(Function(r) String.Format("{0}:{1:0.##}:{2:0.##}", r(0), If(IsDBNull(r(1)), 0D, CDec(r(1))), If(IsDBNull(r(2)), 0D, CDec(r(2))))).ToArray()
     End Function
 
-    Private Shared Sub EnsureLedger(name As String, ledgerType As String, under As String)
-        Exec("IF NOT EXISTS (SELECT 1 FROM LedgerHeadTbl WHERE LedName = @p0) INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAccountSpecific, LedAct, LedStatementLockStatus) VALUES (@p0, @p1, @p2, '', 'Active', '')", name, ledgerType, under)
-    End Sub
-
     <Fact>
     Public Sub E4_SupplierPaymentDebitsTheSupplierAndCreditsTheBank()
         Dim supplier = NewLedger("Supplier", "Supplier", "Sundry Creditors")
@@ -196,7 +190,6 @@ Public Class AccountingMoreTests
 
     <Fact>
     Public Sub E3_DiscountAllowedDebitsTheDiscountLedgerOnly()
-        EnsureLedger("Discount Allowed", "Expense", "Indirect Expenses")
         Dim customer = NewLedger("Customer", "Customer", "Sundry Debtors")
         Dim cash = NewLedger("Cash", "Cash", "Cash In Hand", "CashOrBank")
         Dim frm = OpenParty(True, Function(w) w.DiscountAllowedToCustomersToolStripMenuItem)
@@ -212,7 +205,6 @@ Public Class AccountingMoreTests
 
     <Fact>
     Public Sub E5_DiscountReceivedCreditsTheDiscountLedgerAndDebitsTheSupplier()
-        EnsureLedger("Discount Received", "Income", "Indirect Income")
         Dim supplier = NewLedger("Supplier", "Supplier", "Sundry Creditors")
         Dim frm = OpenParty(False, Function(m) m.DiscountReceivedFromSuppliersToolStripMenuItem)
         Assert.Equal("Discount Received", frm.ActLBL.Text)

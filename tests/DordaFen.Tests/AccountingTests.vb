@@ -13,7 +13,6 @@ Public Class AccountingTests
 
     ' The main window as after login, in front of the Sales voucher its classic home opens.
     Friend Shared Function OpenMain() As MdiMainFrm
-        EnsureVoucherSettings()
         Dim main = MainWindow.Open()
         ' The classic home opens the Sales voucher and hides the main window (MenueFrm_Load).
         If Forms.MainTransaction2.Visible Then Forms.MainTransaction2.Close()
@@ -24,7 +23,6 @@ Public Class AccountingTests
 
     ' Opens Journalfrm3 from the given menu item and waits for its one-time setup (number, rights).
     Private Shared Function OpenJournal(item As ToolStripMenuItem) As Journalfrm3
-        EnsureVoucherSettings()
         Dim main = OpenMain()
         If Forms.Journalfrm3.Visible Then Forms.Journalfrm3.Close()
         item = If(item, main.JournalToolStripMenuItem)
@@ -109,7 +107,6 @@ Public Class AccountingTests
 
     <Fact>
     Public Sub E9_OpeningVoucherNeedsTheOpeningLedgerAndTakesOneLine()
-        Exec("IF NOT EXISTS (SELECT 1 FROM LedgerHeadTbl WHERE LedName = 'Opening') INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAct) VALUES ('Opening', 'Capital', 'Capital Account', 'Active')")
         Dim opening = "Opening"
         Dim furniture = NewLedger("Furniture", "Fixed Assets", "Fixed Assets")
         Dim other = NewLedger("Capital", "Capital", "Capital Account")

@@ -36,7 +36,7 @@ Public Class DataLayerTests
         Dim ds As New DordaFenDBDataSet()
         Dim adapter As New TransactionSingleTBLTableAdapter()
         adapter.Connection.ConnectionString = ConnectionString
-        For Each lineBranch In {"Main", "Main", "Second"}
+        For Each lineBranch In {Branch, Branch, "Second"}
             Dim r = ds.TransactionSingleTBL.NewTransactionSingleTBLRow()
             r.MSVoucherName = "Sales" : r.MSVoucherType = "Sales" : r.MSParyt = party : r.MSBranch = lineBranch
             r.MSDate = New Date(2026, 3, 15)
@@ -45,7 +45,7 @@ Public Class DataLayerTests
         Assert.Equal(3, adapter.Update(ds.TransactionSingleTBL))
 
         Dim found As New DordaFenDBDataSet.TransactionSingleTBLDataTable()
-        adapter.FillByMSVoucherTypeMSParytMSBranch(found, "sales", party, "Main")
+        adapter.FillByMSVoucherTypeMSParytMSBranch(found, "sales", party, Branch)
         Assert.Equal(2, found.Count)
         Assert.All(found, Sub(r) Assert.Equal(New Date(2026, 3, 15), r.MSDate))
 

@@ -1,7 +1,8 @@
-' Issue 17: a new company's first start. The schema script leaves DBverTBL not yet updated, so Form1
-' opens the update screen; its update hands on to Update2Frm, which writes the company's default data,
-' stores the version and restarts the program with its own exe (DordaFen.exe). Behind the licence check
-' the jobs then run on that data (TestData.EnsureCompany runs the same update once per database).
+' Issues 17 and 26: a new company's first start. The schema script holds the first branch, its groups,
+' default ledgers and voucher settings, and leaves DBverTBL not yet updated, so Form1 opens the update
+' screen; its update hands on to Update2Frm, which writes the company's default data, stores the version
+' and restarts the program with its own exe (DordaFen.exe). Behind the licence check the jobs then run
+' on that data (TestData.EnsureCompany runs the same update once per database).
 Public Class FirstStartTests
 
     Friend Shared Function Scalar(sql As String, ParamArray values As Object()) As Object
@@ -16,7 +17,7 @@ Public Class FirstStartTests
 
     ' A1/L7: the start on a database in the new company's state opens the update screen; its Update
     ' writes the default data, here the voucher settings, stock location and report title row of a
-    ' branch the registration made, stores the version and restarts the program from its own exe.
+    ' branch that has none yet, stores the version and restarts the program from its own exe.
     <Fact>
     Public Sub FirstStartShowsTheUpdateScreenWhichWritesTheDefaultData()
         EnsureCompany()
@@ -60,7 +61,8 @@ Public Class FirstStartTests
 
 End Class
 
-' Jobs of a new company behind the licence check, on the data the first start's update wrote.
+' Jobs of a new company behind the licence check, on the data the schema and the first start's update
+' give, with no rows seeded by SQL.
 Public Class NewCompanyTests
 
     Private Shared Function OpenMain() As MdiMainFrm
@@ -97,6 +99,85 @@ Public Class NewCompanyTests
         chart.TreeView1.SelectedNode = title
         Assert.Contains(chart.LedgerHeadTblDataGridView.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = name)
         chart.Close()
+    End Sub
+
+    ' A ledger made as Head Creation > Ledgers > Ledgers does it: New at the chart account of the path,
+    ' the name and the account group chosen; returns the name.
+    Private Shared Function NewChartLedger(main As MdiMainFrm, path As String(), group As String) As String
+        main.LedgersToolStripMenuItem2.PerformClick()
+        Pump(1)
+        Dim chart = Global.DordaFen.My.MyProject.Forms.ChartOfAccounts
+        Dim node = chart.TreeView1.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = path(0))
+        For Each name In path.Skip(1)
+            node = node.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = name)
+        Next
+        chart.TreeView1.SelectedNode = node
+        chart.NewBtn1.PerformClick()
+        Pump(1)
+        Dim led = Global.DordaFen.My.MyProject.Forms.NewLedgerFrm
+        Dim ledger = group & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        led.LedNameTxt.Text = ledger
+        led.LedIdTxt.Text = ledger.Replace(" ", "")
+        led.AccountGroupCmb.SelectedIndex = led.AccountGroupCmb.FindStringExact(group)
+        led.saveclose.PerformClick()
+        Pump(1)
+        chart.Close()
+        Return ledger
+    End Function
+
+    ' B14/G4: a Bank ledger made at the chart's Current Assets and an Expenses ledger at EXPENSES take
+    ' their group's section and side; a journal puts 500 into the bank from Opening and pays 40 of
+    ' expenses from it, and the new statements list both ledgers on their lines.
+    <Fact>
+    Public Sub BankAndExpensesLedgersAreShownOnTheNewStatements()
+        Dim main = OpenMain()
+        Dim bank = NewChartLedger(main, {"ASSETS", "Current Assets"}, "Bank")
+        Dim expense = NewChartLedger(main, {"EXPENSES"}, "Expenses")
+        Dim columns = {"LedLedgerType", "LedgerUnder", "LedAct", "LED_TITTLE", "LED_MAINGROUP", "LED_SUBGROUP"}
+        Assert.Equal({"Bank", "Assets", "Dr", "ASSETS", "Current Assets", ""}, columns.Select(Function(c) FirstStartTests.Scalar("SELECT " & c & " FROM LedgerHeadTbl WHERE LedName = @p0", bank)).ToArray())
+        Assert.Equal({"Expenses", "Indirect Expenses", "Dr", "EXPENSES", "", ""}, columns.Select(Function(c) FirstStartTests.Scalar("SELECT " & c & " FROM LedgerHeadTbl WHERE LedName = @p0", expense)).ToArray())
+
+        main.JournalToolStripMenuItem.PerformClick()
+        Dim journal = Global.DordaFen.My.MyProject.Forms.Journalfrm3
+        Pump(10, Function() Not journal.Timer1.Enabled AndAlso Not journal.loadclicktimer.Enabled)
+        For Each line In {({"Opening", bank, "500"}), ({bank, expense, "40"})}
+            journal.PayFromCombo.SelectedIndex = journal.PayFromCombo.FindStringExact(line(0))
+            journal.LedgerCombo.SelectedIndex = journal.LedgerCombo.FindStringExact(line(1))
+            journal.AmountTxt.Text = line(2)
+            journal.AddBtn.PerformClick()
+            Pump(0.5)
+        Next
+        journal.SaveBtn2.PerformClick()
+        Pump(1)
+        If Not journal.IsDisposed Then journal.Close()
+
+        main.TrialBalanceNewBetaReleaseToolStripMenuItem.PerformClick()
+        Dim statements = Global.DordaFen.My.MyProject.Forms.FinanceReportFrm
+        Pump(1)
+        statements.StartDate.Value = Date.Today
+        statements.EndDate.Value = Date.Today
+        statements.BranchCombo.SelectedIndex = statements.BranchCombo.FindStringExact(Branch)
+        Dim shows = Function(source As BindingSource, text As String) source.List.Cast(Of DataRowView)().Any(Function(r) String.Join("|", r.Row.ItemArray).Contains(text))
+        statements.BSRadio.Checked = True
+        Assert.True(Pump(60, Function() shows(statements.BalanceSheetVerticalTBLBindingSource, bank)), String.Join("|", Errors))
+        statements.PLRadio.Checked = True
+        Assert.True(Pump(60, Function() shows(statements.PandLVerticalTBLBindingSource, expense)), String.Join("|", Errors))
+        statements.Close()
+    End Sub
+
+    ' J4: the modern view's dashboard opens on the signed-in branch, which the new company holds
+    ' enabled.
+    <Fact>
+    Public Sub ModernDashboardShowsTheBranch()
+        Dim main = OpenMain()
+        Dim viewFile = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MdiMainFrm).Assembly.Location), "NavigationView.dll")
+        Try
+            main.ModernViewButton.PerformClick()
+            Assert.True(Pump(10, Function() main.MdiChildren.OfType(Of ModernDashboardFrm)().Any(Function(f) f.BranchCombo.Text = Branch)), String.Join("|", Errors))
+        Finally
+            main.ClassicViewButton.PerformClick()
+            IO.File.Delete(viewFile)
+        End Try
     End Sub
 
     ' L3: Settings > Application Settings, General tab: auto backup switched off is saved under the

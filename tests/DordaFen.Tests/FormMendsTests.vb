@@ -25,7 +25,7 @@ Public Class FormMendsTests
         frm.Close()
     End Sub
 
-    ' Reports > Account Head Report: the selector offers branch Main, and the statement it opens
+    ' Reports > Account Head Report: the selector offers the branch, and the statement it opens
     ' for that branch has the ledger's earlier entry as its opening balance.
     <Fact>
     Public Sub StatementSelectorOffersTheBranchAndRunsTheStatement()

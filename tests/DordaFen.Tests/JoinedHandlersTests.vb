@@ -72,7 +72,7 @@ Public Class JoinedHandlersTests
     <Fact>
     Public Sub VoucherOptionsAreSavedAndALineIsAddedWithThem()
         Dim item = NewItem(30D, 50D)
-        EnsureVoucherTitles()
+        EnsureCompany()
         VExec("UPDATE VoucherSettingTBL SET CompulsoryEmployeeSelect = NULL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         Dim voucher = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
         voucher.VoucherOptionsToolStripMenuItem.PerformClick()

@@ -11,15 +11,6 @@ Public Class JournalFormsTests
         combo.Text = text
     End Sub
 
-    ' The advanced journal's voucher setting and permission row, named "JournalAdv" as the menu and
-    ' Update2Frm name it.
-    Private Shared Sub EnsureJournalAdv()
-        EnsureVoucherSettings()
-        Exec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = 'JournalAdv' AND VoucherBranch = @p0) INSERT INTO VoucherSettingTBL (VoucherName, VoucherType, VoucherBranch, PrintMode, LastINVNo, VoucherHead, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES ('JournalAdv', 'JournalAdv', @p0, 'Save Without Print', '0', 'JournalAdv', '0', '0', '0')", Branch)
-        Exec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'JournalAdv' AND VoucherBranch = @p0 AND PrintMode IS NULL", Branch)
-        Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = 'JournalAdv') INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, 'JournalAdv', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User)
-    End Sub
-
     Private Shared Function OpenJournalAdv(main As MdiMainFrm) As JournalAdvFrm
         If Forms.JournalAdvFrm.Visible Then Forms.JournalAdvFrm.Close()
         main.JournalAdvacedToolStripMenuItem.PerformClick()
@@ -30,7 +21,6 @@ Public Class JournalFormsTests
 
     <Fact>
     Public Sub AdvancedJournalIsSavedAndReadBack()
-        EnsureJournalAdv()
         Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
         Dim capital = NewLedger("Capital", "Capital", "Capital Account")
         Dim main = AccountingTests.OpenMain()
@@ -74,7 +64,7 @@ Public Class JournalFormsTests
     ' then Print); runs the given action in the journal print window once it has set itself up, then
     ' closes that window. Returns the voucher number; the Journal setting's template is kept.
     Private Shared Function PrintSavedJournal(rent As String, capital As String, amount As String, inPrint As Action(Of JournalPrintFrm)) As String
-        EnsureVoucherSettings()
+        EnsureCompany()
         Dim template = Table("SELECT DefaultPrintTemplate FROM VoucherSettingTBL WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch).Rows(0)(0)
         Dim main = AccountingTests.OpenMain()
         If Forms.Journalfrm3.Visible Then Forms.Journalfrm3.Close()
@@ -154,7 +144,7 @@ Public Class JournalFormsTests
     Public Sub PrintSettingsSaveTheVoucherHeadAndTerms()
         Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
         Dim capital = NewLedger("Capital", "Capital", "Capital Account")
-        EnsureVoucherSettings()
+        EnsureCompany()
         Dim before = Table("SELECT VoucherHead, TandC FROM VoucherSettingTBL WHERE VoucherName = 'Journal' AND VoucherBranch = @p0", Branch).Rows(0)
         Dim head = "Journal Voucher " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim shownHead = ""
@@ -190,7 +180,7 @@ Public Class JournalFormsTests
     ' ticked there is saved with its width to the Sales setting and shown again ticked on reopening.
     <Fact>
     Public Sub ColumnWidthSettingsSaveAWidthAndShowItAgain()
-        EnsureVoucherTitles()
+        EnsureCompany()
         Dim before = VTable("SELECT WBarCode FROM VoucherSettingTBL WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch).Rows(0)(0)
         VExec("UPDATE VoucherSettingTBL SET WBarCode = '0' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")

@@ -8,7 +8,7 @@ Public Class KotTests
         End Get
     End Property
 
-    ' A take-away counter (a KOT section head, as KOT_OrderSectionFrm saves it) for branch Main; returns its SN.
+    ' A take-away counter (a KOT section head, as KOT_OrderSectionFrm saves it) for the branch; returns its SN.
     Private Shared Function NewTakeawayCounter(name As String) As Integer
         VExec("INSERT INTO KOT_OrderSectionHead (OrderType, Location, Idendifier, PriceList, Branch, Employee, Status) VALUES ('TAKEAWAY', 'Counter', @p0, 'Retail Price', @p1, '', 'Vacant')", name, Branch)
         Return CInt(VTable("SELECT SN FROM KOT_OrderSectionHead WHERE Idendifier = @p0", name).Rows(0)(0))

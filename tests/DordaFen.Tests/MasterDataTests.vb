@@ -397,11 +397,10 @@ Public Class MasterDataTests
         frm.Close()
     End Sub
 
-    ' B14: Head Creation > Ledgers > Employees, New: the ledger is locked to the Employee group and
-    ' takes its section and side.
+    ' B14: Head Creation > Ledgers > Employees, New: the ledger is locked to the new company's
+    ' Employee group and takes its section and side.
     <Fact>
     Public Sub B14_CreateEmployeeLedger()
-        Exec("IF NOT EXISTS (SELECT 1 FROM AccountGroupHead WHERE GroupName = 'Employee') INSERT INTO AccountGroupHead (GroupName, GrupUnder, GroupAct) VALUES ('Employee', 'Liabilities', 'Cr')")
         Dim main = OpenMain()
         main.EmployeesToolStripMenuItem.PerformClick()
         Pump(1)
@@ -418,8 +417,8 @@ Public Class MasterDataTests
         frm.saveclose.PerformClick()
         Pump(0.5)
         Assert.Equal("Employee", Scalar("SELECT LedLedgerType FROM LedgerHeadTbl WHERE LedName = @p0", name))
-        Assert.Equal("Liabilities", Scalar("SELECT LedgerUnder FROM LedgerHeadTbl WHERE LedName = @p0", name))
-        Assert.Equal("Cr", Scalar("SELECT LedAct FROM LedgerHeadTbl WHERE LedName = @p0", name))
+        Assert.Equal("Indirect Expenses", Scalar("SELECT LedgerUnder FROM LedgerHeadTbl WHERE LedName = @p0", name))
+        Assert.Equal("Dr", Scalar("SELECT LedAct FROM LedgerHeadTbl WHERE LedName = @p0", name))
         Assert.True(list.DordaFenDBDataSet.LedgerHeadTbl.Any(Function(r) r.LedName = name))
         list.Close()
     End Sub

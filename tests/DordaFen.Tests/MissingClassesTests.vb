@@ -170,7 +170,6 @@ Public Class MissingClassesTests
         IO.File.WriteAllText(source, "<Report/>")
         Dim target = IO.Path.Combine(Windows.Forms.Application.StartupPath, "Templates", "Reports", "StockReport", name & ".rdlc")
         Try
-            Scalar("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = 'Stock Report') INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions) VALUES (@p0, 'Stock Report', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User)
             Dim main = OpenMain()
             main.StockReportToolStripMenuItem.PerformClick()
             Dim report = Forms.StockRptFrm

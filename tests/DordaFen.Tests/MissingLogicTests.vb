@@ -140,7 +140,7 @@ Public Class MissingLogicTests
         Pump(1)
         Assert.Empty(Errors)
         Assert.Equal(1, frm.TransactionSingleTBLBindingSource.Count)
-        Assert.Equal("RptBranch = 'Main'", frm.ReportTittleBindingSource.Filter)
+        Assert.Equal("RptBranch = '" & Branch & "'", frm.ReportTittleBindingSource.Filter)
         frm.Close()
     End Sub
 

@@ -115,10 +115,6 @@ Public Class MonoRowsTests
         ' Ledgers other tests seed by SQL have no group, which the program's ledger screens always
         ' give; the statements compare every ledger's group as text.
         Exec("UPDATE LedgerHeadTbl SET LedgerUnder = '' WHERE LedgerUnder IS NULL")
-        ' The horizontal statements read the company's sales and purchase ledgers.
-        For Each name In {"Sales", "Sales Return", "Purchase", "Purchase Return"}
-            Exec("IF NOT EXISTS (SELECT 1 FROM LedgerHeadTbl WHERE LedName = @p0) INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAct) VALUES (@p0, @p0, @p1, 'Active')", name, If(name.StartsWith("Sales"), "Sales Accounts", "Purchase Accounts"))
-        Next
         For Each l In {({"Rent", "Indirect Expenses", "60", "0"}), ({"Power", "Indirect Expenses", "20.5", "0"}), ({"Commission", "Indirect Income", "0", "0.5"}),
                        ({"Bank", "Assets", "500", "0"}), ({"Loan", "Liabilities", "0", "200"}), ({"Capital", "Capital", "0", "380"})}
             Exec("IF NOT EXISTS (SELECT 1 FROM AccountGroupHead WHERE GroupName = @p0) INSERT INTO AccountGroupHead (GroupName, GrupUnder, GroupAct) VALUES (@p0, @p1, 'Dr')", l(1) & " " & tag, l(1))
@@ -145,10 +141,6 @@ Public Class MonoRowsTests
     ' balances of earlier years not carried.
     Private Shared Function ViewVertical(item As ToolStripMenuItem, year As Integer) As FinalAccountsFrm
         If Forms.FinalAccountsFrm.Visible Then Forms.FinalAccountsFrm.Close()
-        For Each title In {"Profit And Loss Account", "Balance Sheet"}
-            Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = @p1) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew) VALUES (@p0, @p1, 'Allow', 'Allow')", User, title)
-        Next
-        Forms.MdiMainFrm.UsrPrmissTableAdapter.Fill(Forms.MdiMainFrm.DordaFenDBDataSet.UsrPrmiss)
         item.PerformClick()
         Dim frm = Forms.FinalAccountsFrm
         Assert.True(Pump(3, Function() frm.Visible AndAlso Not frm.Timer1.Enabled))

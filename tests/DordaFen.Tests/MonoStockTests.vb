@@ -93,8 +93,6 @@ Public Class MonoStockTests
     ' the transfer goes in at that branch.
     <Fact>
     Public Sub D5_StockTransferTakesTheBranchPickedFromTheList()
-        EnsureCompany()
-        Exec("UPDATE BranchHeadTbl SET BranchIsEnable = 'Enable' WHERE BranchName = @b", "@b", Branch)
         Dim other = NewBranchRow()
         Dim a = NewItem(4, 6), b = NewItem(5, 7)
         StockIn(a, 10) : StockIn(b, 10)
@@ -111,10 +109,7 @@ Public Class MonoStockTests
     ' C18: a sales line's Alt+B and Alt+L lookups show the item's stock per branch and per location.
     <Fact>
     Public Sub C18_BranchAndLocationStockShowTheItemsStock()
-        EnsureCompany()
-        Exec("UPDATE BranchHeadTbl SET BranchIsEnable = 'Enable' WHERE BranchName = @b", "@b", Branch)
         Dim other = NewBranchRow()
-        Exec("IF NOT EXISTS (SELECT 1 FROM StockLocationHead WHERE StockLocationName = '<Default>' AND StockLocBranch = @b) INSERT INTO StockLocationHead (StockLocationName, StockLocBranch) VALUES ('<Default>', @b)", "@b", Branch)
         Dim item = NewItem(5, 9)
         StockIn(item, 8)
         VExec("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MInvNo, MBranch, MItemName, MItemCode, MStkLocation, MQty, MQtyIN, MQtyOUT, MDate) SELECT 'Opening Stock', 'Opening Stock', 0, @p0, ItemName, ItemCode, '<Default>', 4, 4, 0, @p2 FROM ItemHeadTbl WHERE ItemName = @p1", other, item, Date.Today)

@@ -16,7 +16,6 @@ Public Class PosTests
     ' The main window with its side buttons in view: the classic home opens the Sales voucher at
     ' start and hides the main window; the voucher is closed and the window shown again.
     Private Shared Function OpenMain() As MdiMainFrm
-        EnsureVoucherTitles()
         Dim main = MainWindow.Open()
         Pump(2, Function() Forms.MainTransaction2.Visible)
         If Forms.MainTransaction2.Visible Then Forms.MainTransaction2.Close() : Pump(0.5)

@@ -6,7 +6,7 @@ Public Class PrintTests
     ' (InvoiceFrm); on a new install its report shows the saved bill and line with the Standard template.
     <Fact>
     Public Sub SalesVoucherWithPreviewModeShowsTheSavedBill()
-        EnsureVoucherTitles()
+        EnsureCompany()
         ' The template settings file as shipped beside the program (other tests save their choice in it).
         Dim dir = IO.Path.GetDirectoryName(GetType(Global.DordaFen.InvoiceFrm).Assembly.Location)
         IO.File.Copy(IO.Path.Combine(dir, "..", "..", "..", "..", "..", "001_DordaFen", "src", "Settings", "SalesTemplate.dll"), IO.Path.Combine(dir, "SalesTemplate.dll"), True)
@@ -53,7 +53,7 @@ Public Class PrintTests
     ' the Standard template chosen and shown, its report holds the saved bill.
     <Fact>
     Public Sub SalesVoucherWithQuickWindowPrintShowsTheSavedBill()
-        EnsureVoucherTitles()
+        EnsureCompany()
         Dim item = NewItem(30, 80)
         Dim party = NewParty("Customer")
         StockIn(item, 10)
@@ -140,7 +140,7 @@ Public Class PrintTests
 
     ' Saves a Sales bill with print mode "Show Print Preview" and runs the action on the preview.
     Private Shared Sub WithPreview(action As Action(Of Global.DordaFen.InvoiceFrm))
-        EnsureVoucherTitles()
+        EnsureCompany()
         Dim item = NewItem(40, 100)
         Dim party = NewParty("Customer")
         StockIn(item, 10)

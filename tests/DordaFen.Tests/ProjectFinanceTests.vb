@@ -2,7 +2,7 @@
 ' opened from the main window as a user does.
 Public Class ProjectFinanceTests
 
-    ' A project of branch Main, In Progress, as NewProject's save leaves it in ProjectHead, with a
+    ' A project of the branch, In Progress, as NewProject's save leaves it in ProjectHead, with a
     ' cash sale of 110 and a receipt of 40 linked to it; returns its project number.
     Private Shared Function NewProjectWithSaleAndReceipt(customer As String) As Integer
         Dim no = New Random().Next(100000, 999999999)

@@ -1,9 +1,8 @@
 ' Vouchers for the report and tax tests: one bill (TransactionSingleTBL), its item lines
-' (TransactionsTBL) and its ledger entries (LedgerMainTBL), as a saved voucher leaves them, plus
-' the branch's ReportTittle row that NewBranch creates with a branch.
+' (TransactionsTBL) and its ledger entries (LedgerMainTBL), as a saved voucher leaves them.
 Public MustInherit Class ReportsData
-    ' The main window as after login, with the branch's report title row. Its classic home opens a
-    ' Sales voucher at once; the user closes it before opening reports.
+    ' The main window as after login. Its classic home opens a Sales voucher at once; the user
+    ' closes it before opening reports.
     Public Shared Function OpenMain() As MdiMainFrm
         Try
             MainWindow.Open()
@@ -13,18 +12,10 @@ Public MustInherit Class ReportsData
         Dim forms = Global.DordaFen.My.MyProject.Forms
         If forms.MainTransaction2.Visible Then forms.MainTransaction2.Close()
         If Not forms.MdiMainFrm.Visible Then forms.MdiMainFrm.Show()
-        EnsureReportTitle()
-        ' The report screens list the branch's voucher titles (VoucherSettingTBL).
-        AccountsData.EnsureVoucherSettings()
         Pump(0.3)
         Messages.Clear()
         Return forms.MdiMainFrm
     End Function
-
-    Public Shared Sub EnsureReportTitle()
-        EnsureCompany()
-        Exec("IF NOT EXISTS (SELECT 1 FROM ReportTittle WHERE RptBranch = @b) INSERT INTO ReportTittle (RptBranch) VALUES (@b)", "@b", Branch)
-    End Sub
 
     Public Shared Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)

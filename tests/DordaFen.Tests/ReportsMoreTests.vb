@@ -8,11 +8,6 @@ Public Class ReportsMoreTests
              "@c", code, "@r", cost, "@o", reOrder)
     End Sub
 
-    ' A permission row the harness's list lacks, allowed for the test user as the others are.
-    Private Shared Sub Allow(voucher As String)
-        Exec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = @p) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions) VALUES (@u, @p, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", "@u", User, "@p", voucher)
-    End Sub
-
     ' F5: Reports > Stock Report: in minus out of the period per item, valued at cost, and the
     ' re-order class keeps only items at or below their level.
     <Fact>
@@ -22,7 +17,6 @@ Public Class ReportsMoreTests
         AddItem(item, 4D, 10D)
         AddBill("Purchase", "Purchase", Unique("F5 Supplier"), item, Date.Today, 12D, 4D, 0D, 4D)
         AddBill("Sales", "Sales", Unique("F5 Customer"), item, Date.Today, 5D, 6D, 0D, 4D)
-        Allow("Stock Report")
         main.StockReportToolStripMenuItem.PerformClick()
         Dim frm = Global.DordaFen.My.MyProject.Forms.StockRptFrm
         Pump(1)
@@ -58,7 +52,7 @@ Public Class ReportsMoreTests
         main.ExpiryTrackingToolStripMenuItem.PerformClick()
         Dim frm = Global.DordaFen.My.MyProject.Forms.ExpiryDashboard
         Pump(1)
-        Assert.Equal("Main", frm.BranchCmb.Text)
+        Assert.Equal(Branch, frm.BranchCmb.Text)
         frm.Generate2Btn.PerformClick()
         Pump(1)
         Assert.Empty(Messages)

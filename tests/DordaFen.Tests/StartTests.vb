@@ -7,8 +7,9 @@ Public Class StartTests
     Public Sub StartReachesLoginWithTheCompanyUsersAndLoginDisabled()
         EnsureCompany()
         Dim name = "User " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand("INSERT INTO UserAcc2 (UserName, Password, UserRoll, UsrBranch) VALUES (@n, @n, 'Admin', 'Main')", con)
+        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand("INSERT INTO UserAcc2 (UserName, Password, UserRoll, UsrBranch) VALUES (@n, @n, 'Admin', @b)", con)
             cmd.Parameters.AddWithValue("@n", name)
+            cmd.Parameters.AddWithValue("@b", Branch)
             con.Open()
             cmd.ExecuteNonQuery()
             ' The version the first start's update stores; without it the update screen would open (modal).
@@ -26,6 +27,9 @@ Public Class StartTests
             Assert.True(Pump(60, Function() Application.OpenForms.OfType(Of Login02)().Any(Function(f) f.Visible)))
             Dim login = Application.OpenForms.OfType(Of Login02)().Single()
             Assert.False(main.Visible)
+
+            ' The branches to log in to: a new company's first branch.
+            Assert.NotEqual(-1, login.BranchCombo.FindStringExact(Branch))
 
             ' Typing the user's name selects the user's row, as at a real login.
             login.TextBox1.Text = name

@@ -2,11 +2,11 @@
 ' requests other branches made to this branch, with the stock this branch has of each item.
 Public Class TransferRequestTests
 
-    ' D8: two requests from another branch to Main; Generate lists them, and each row the user
-    ' steps on shows its own item's stock at Main.
+    ' D8: two requests from another branch to ours; Generate lists them, and each row the user
+    ' steps on shows its own item's stock at the branch.
     <Fact>
     Public Sub EachRequestRowShowsItsAvailableStock()
-        EnsureVoucherTitles()
+        EnsureCompany()
         Dim items = {NewItem(40, 100), NewItem(10, 25)}
         StockIn(items(0), 7)
         StockIn(items(1), 4)
@@ -14,8 +14,6 @@ Public Class TransferRequestTests
         For Each item In items
             VExec("INSERT INTO StockOrderRequest (ORDate, ORBranch, ORToBranch, OrItmName, ORItemCode, ORReqQty, ORStatus) SELECT @p0, @p1, @p2, ItemName, ItemCode, 1, 'Requested' FROM ItemHeadTbl WHERE ItemName = @p3", Date.Today, from, Branch, item)
         Next
-        ' The dashboard lists the enabled branches (as the branch screen saves them).
-        VExec("UPDATE BranchHeadTbl SET BranchIsEnable = 'Enable' WHERE BranchName = @p0", Branch)
         Dim dash = Global.DordaFen.My.MyProject.Forms.StockTransferRequestDashboardFrm
         Try
             ' The first start also opens the classic home, which hides the main window.
@@ -35,7 +33,6 @@ Public Class TransferRequestTests
             Assert.Equal({7.0, 4.0}, rows.Select(Function(r) Val(Convert.ToString(r.Cells(11).Value))).ToArray())
         Finally
             If dash.Visible Then dash.Close()
-            VExec("UPDATE BranchHeadTbl SET BranchIsEnable = NULL WHERE BranchName = @p0", Branch)
             Pump(0.5)
         End Try
     End Sub

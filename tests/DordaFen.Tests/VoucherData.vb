@@ -1,55 +1,6 @@
-' Rows the sales, purchase and inventory vouchers need besides TestData's company: one voucher
-' setting per title for branch Main with the defaults NewBranch and VoucherDefault give a new
-' branch (print mode "Save Without Print" so no preview opens), and a permission row per title.
+' SQL helpers of the sales, purchase and inventory tests, which run on what a new company holds
+' (TestData).
 Public Module VoucherData
-    Public ReadOnly VoucherTitles As String() = {
-        "Sales", "POS", "Cash Memo", "Service Register", "Sales Return", "Quotation", "Proforma Invoice",
-        "Sales Order", "Delivery Note", "Job Card", "Purchase", "Local Purchase", "Purchase Return",
-        "Purchase Order", "Receipt Note", "Opening Stock", "Stock Adjustment IN", "Stock Adjustment OUT",
-        "Physical Stock", "Production", "Stock Transfer", "Location Transfer"}
-
-    Private seeded As Boolean
-
-    ' The base voucher type of a title (VoucherNamesTBL: POS, Cash Memo, Service Register are Sales;
-    ' Local Purchase is Purchase).
-    Public Function VoucherBaseType(title As String) As String
-        Select Case title
-            Case "POS", "Cash Memo", "Service Register" : Return "Sales"
-            Case "Local Purchase" : Return "Purchase"
-            Case Else : Return title
-        End Select
-    End Function
-
-    Public Sub EnsureVoucherTitles()
-        EnsureCompany()
-        If seeded Then Return
-        For Each t In VoucherTitles
-            Dim base = VoucherBaseType(t)
-            Dim sales = {"Sales", "Job Card", "Sales Return", "Delivery Note", "Sales Order", "Quotation", "Proforma Invoice"}.Contains(base)
-            Dim mop = If({"Sales", "Purchase", "Sales Return", "Purchase Return"}.Contains(base), "Cash", "None")
-            ' The first start's update writes some titles bare (name, type, branch): such a row is
-            ' written anew with the defaults below, as VoucherDefault gives them.
-            VExec("DELETE FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p1 AND WItem IS NULL AND LastINVNo IS NULL", t, Branch)
-            VExec("IF NOT EXISTS (SELECT 1 FROM VoucherSettingTBL WHERE VoucherName = @p0 AND VoucherBranch = @p2) INSERT INTO VoucherSettingTBL " &
-                  "(VoucherName, VoucherType, VoucherBranch, WSno, WItem, WDefLang, WItemCode, WBarCode, WMode, WUnit, WCategory, WManufacurer, WRack, WBatchCode, WExpDate, WTaxClass, WTaxPer, WQty, WRate, WDiscPerPerQty, WDiscAmtPerQty, WTaxablePerQty, WTaxPerQty, WWithTaxPerQty, WSGSTPer, WSGSTAmt, WCGSTPer, WCGSTAmt, WIGSTPer, WIGSTAmt, WCESSPer, WCESSAmt, WGrandTotal, WDiscTotal, WTaxableTotal, WTaxTotal, WNetAmt, " &
-                  "WItemDescription, WImportingReference, WPartyItemReference, WWarranty, WCountryOfOrigin, WCustomize1, WCustomize2, WCustomize3, " &
-                  "BillDiscount, ItemDiscountPer, ItemDiscountAmt, ZeroValueVoucherProcess, ChaingeVCDateAndTime, Costing, EditRate, NegativeStockProcess, MinMaxPriceVouchers, PriceListSelection, HoldTransaction, ItemwisePrintSelection, " &
-                  "PrintMode, VoucherHead, VCToHead, VCNoHead, DefPriceList, DefTAXCatShortNo, DefEmployee, TaxCalcMode, DefaultStkLocation, DefaultItemSearchMode, DefaultSearchFocus, DefMOP, LastINVNo, Prefix, Suffix, WSearchItemName, WSearchLastPCost, WSearchAvgCost, WSearchLandedCost) VALUES " &
-                  "(@p0, @p1, @p2, '40', '140', '0', '90', '0', '0', '40', '0', '0', '0', '0', '0', '0', '40', '60', '60', '45', '45', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '80', '80', '80', '80', '80', " &
-                  "'0', '0', '0', '0', '0', '0', '0', '0', " &
-                  "'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Auto Update As New Cost', 'Allow', 'Reject', 'Allow', 'Enable', 'Enable', 'Disable', " &
-                  "'Save Without Print', @p3, '', '', @p4, @p5, 'Employee', 'Rate Excluded Tax', '<Default>', 'Item Name Search', 'Item Search', @p6, '0', '', '', '250', '0', '0', '0')",
-                  t, base, Branch, t.ToUpper(), If(sales, "Retail Price", "Cost Price"), If(sales, "Standard Rated Sales", "Standard Rated Domestic Purchases"), mop)
-            ' The voucher options screen (VoucherOptionsFrm) gives these two their defaults.
-            VExec("UPDATE VoucherSettingTBL SET CompulsoryEmployeeSelect = 'No', SummarizeItemsOnBarcodeScan = 'Disable' WHERE VoucherName = @p0 AND VoucherBranch = @p1 AND CompulsoryEmployeeSelect IS NULL", t, Branch)
-            VExec("IF NOT EXISTS (SELECT 1 FROM UsrPrmiss WHERE PerUserName = @p0 AND PVoucher = @p1) INSERT INTO UsrPrmiss (PerUserName, PVoucher, PView, PNew, PEdit, PDelete, PViewPrevious, PPrint, POptions, PImport, PAttach, PExtraAcc, PShowProfit, PBillWiseSettle, PDateEdit, PItemDiscPer, PItemDiscAmt, PBillDiscAmt, PBillDiscPer) VALUES (@p0, @p1, 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')", User, t)
-        Next
-        ' The cash account the payment panel offers (a Cash ledger shown for payment).
-        VExec("IF NOT EXISTS (SELECT 1 FROM LedgerHeadTbl WHERE LedName = 'Cash') INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAccountSpecific, LedAct, LedStatementLockStatus, LedCreditLimitAmt, LedCreditLimitAmtPermission, LedCreditDaysLimit, LedCreditDaysPermission, DisplayMOP) VALUES ('Cash', 'Cash', 'Cash-in-Hand', 'CashOrBank', 'Active', '', 0, 'Allow', 0, 'Allow', 'Enable')")
-        VExec("IF NOT EXISTS (SELECT 1 FROM StockLocationHead WHERE StockLocBranch = @p0 AND StockLocationName = '<Default>') INSERT INTO StockLocationHead (StockLocBranch, StockLocationName) VALUES (@p0, '<Default>')", Branch)
-        seeded = True
-    End Sub
-
     Public Sub VExec(sql As String, ParamArray values As Object())
         Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
             For i = 0 To values.Length - 1
@@ -97,7 +48,6 @@ Public Module VoucherHelpers
     ' Opens MainTransaction2 from the main menu item (as a user clicks Transactions > title) and
     ' waits until its settings timer has filtered this title's voucher setting.
     Public Function OpenVoucher(menuItem As Func(Of MdiMainFrm, ToolStripMenuItem), title As String) As MainTransaction2
-        EnsureVoucherTitles()
         Dim main = MainWindow.Open()
         Dim forms = Global.DordaFen.My.MyProject.Forms
         ' The classic home screen (MenueFrm) opens the Sales voucher itself and hides the main window.
@@ -157,7 +107,7 @@ Public Module VoucherHelpers
         Return rows
     End Function
 
-    ' Stock on hand for an item at the default location of branch Main (an opening stock line).
+    ' Stock on hand for an item at the default location of the branch (an opening stock line).
     Public Sub StockIn(item As String, qty As Decimal)
         VExec("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MInvNo, MBranch, MItemName, MItemCode, MStkLocation, MQty, MQtyIN, MQtyOUT, MDate) " &
               "SELECT 'Opening Stock', 'Opening Stock', 0, @p0, ItemName, ItemCode, '<Default>', @p2, @p2, 0, @p3 FROM ItemHeadTbl WHERE ItemName = @p1",

@@ -48,9 +48,8 @@ Public Class VoucherTests
         Dim ledger = LedgerRows("Sales", CInt(head.Rows(0)("MSInvNo")))
         Assert.Equal(275D, ledger("Sales").Item2)
         Assert.Equal(275D, ledger(party).Item1)
-        ' The cash side: the cash ledger chosen in the payment panel (the first cash ledger it offers) debits the bill.
-        Dim cashSide = ledger.Where(Function(r) r.Key <> party AndAlso r.Value.Item1 = 275D AndAlso r.Value.Item2 = 0D).Select(Function(r) r.Key).ToList()
-        Assert.Contains(cashSide, Function(name) CStr(VTable("SELECT LedLedgerType FROM LedgerHeadTbl WHERE LedName = @p0", name).Rows.Cast(Of DataRow)().Select(Function(r) r(0)).FirstOrDefault()) = "Cash")
+        ' The cash side: the company's Cash ledger, the first the payment panel offers, debits the bill.
+        Assert.Equal(275D, ledger("Cash").Item1)
     End Sub
 
     ' Issue 8: saving a voucher without lines is refused with the program's own message.
