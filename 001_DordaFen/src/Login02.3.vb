@@ -435,8 +435,8 @@ err3:
                 MdiMainFrm.Show()
                 MdiMainFrm.DTConText.Text = DTConText.Text
                 MdiMainFrm.UserLBL.Text = TextBox1.Text
-                ' The screens of the newer version look permissions up by UsergroupLBL.
-                MdiMainFrm.UsergroupLBL.Text = TextBox1.Text
+                ' The screens of the newer version look permissions up by UsergroupLBL: the user's group, else the user.
+                MdiMainFrm.UsergroupLBL.Text = If(UserAcc2BindingSource.Current("UserGroup") & "" = "", TextBox1.Text, UserAcc2BindingSource.Current("UserGroup"))
                 MdiMainFrm.PassLBL.Text = TextBox2.Text
                 MdiMainFrm.branchlbl.Text = BranchCombo.Text
                 MdiMainFrm.UserRollLbl.Text = UserRollTextBox1.Text
@@ -464,8 +464,8 @@ err3:
                 MdiMainFrm.Show()
                 MdiMainFrm.DTConText.Text = DTConText.Text
                 MdiMainFrm.UserLBL.Text = TextBox1.Text
-                ' The screens of the newer version look permissions up by UsergroupLBL.
-                MdiMainFrm.UsergroupLBL.Text = TextBox1.Text
+                ' The screens of the newer version look permissions up by UsergroupLBL: the user's group, else the user.
+                MdiMainFrm.UsergroupLBL.Text = If(UserAcc2BindingSource.Current("UserGroup") & "" = "", TextBox1.Text, UserAcc2BindingSource.Current("UserGroup"))
                 MdiMainFrm.PassLBL.Text = TextBox2.Text
                 MdiMainFrm.branchlbl.Text = BranchCombo.Text
                 MdiMainFrm.UserRollLbl.Text = UserRollTextBox1.Text

@@ -482,10 +482,11 @@ contin4:
             UnitConvertionHeadDataGridView.Columns(8).Visible = False
         End If
 
-        ' Permission flags come from the row for this user and this voucher name. Cell 2 blocks
+        ' Permission flags come from the row for this voucher name under UsergroupLBL (the user's
+        ' group, whose rows User Accounts' permission page edits, else the user). Cell 2 blocks
         ' the whole voucher, and cells 5 to 17 block single actions. Only the exact text "Block"
         ' restricts.
-        UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='" & TittleHead.Text & "'"
+        UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UsergroupLBL.Text & "'and PVoucher ='" & TittleHead.Text & "'"
 
         ' Close does not leave this method, so the remaining statements still run against the
         ' closing form. Timer1 is stopped so the tick does not repeat the setup.

@@ -32,7 +32,7 @@ Public Class ReLoginFrm
     Private Sub LoginBTN_Click(sender As Object, e As EventArgs) Handles LoginBTN.Click
         Dim usertbl As New DataTable()
         Using con As New SqlClient.SqlConnection(Form1.DTConText.Text)
-            Using cmd As New SqlClient.SqlCommand("SELECT UserName, Password, UserRoll, AllowedPC FROM UserAcc2 WHERE UserName = @UserName", con)
+            Using cmd As New SqlClient.SqlCommand("SELECT UserName, Password, UserRoll, AllowedPC, UserGroup FROM UserAcc2 WHERE UserName = @UserName", con)
                 cmd.Parameters.AddWithValue("@UserName", TextBox1.Text)
                 Dim adp As New SqlClient.SqlDataAdapter(cmd)
                 adp.Fill(usertbl)
@@ -45,7 +45,7 @@ Public Class ReLoginFrm
             MsgBox("User permission denied to loging this computer")
         Else
             MdiMainFrm.UserLBL.Text = TextBox1.Text
-            MdiMainFrm.UsergroupLBL.Text = TextBox1.Text
+            MdiMainFrm.UsergroupLBL.Text = If(usertbl.Rows(0)("UserGroup") & "" = "", TextBox1.Text, usertbl.Rows(0)("UserGroup"))
             MdiMainFrm.PassLBL.Text = TextBox2.Text
             MdiMainFrm.UserRollLbl.Text = usertbl.Rows(0)("UserRoll").ToString
             MdiMainFrm.LoginAcivitySaveTimer.Enabled = True

@@ -16,6 +16,8 @@ Public Module MainWindow
         main.Show()
         main.DTConText.Text = ConnectionString
         main.UserLBL.Text = User
+        ' Login02 gives the group label the user's group; admin has none, so its own name.
+        main.UsergroupLBL.Text = User
         main.PassLBL.Text = User
         main.branchlbl.Text = Branch
         main.UserRollLbl.Text = "Admin"

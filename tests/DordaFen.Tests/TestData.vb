@@ -2,7 +2,9 @@
 ' The company as the program makes it: branch "Main" with its CompanyTBL row (basic settings done),
 ' which only the registration (licence server) would give, then the program's own first-start update
 ' (UpdateDB -> Update2Frm) writes the default data and user admin/admin; last, every permission of the
-' admin that no screen gives set to "Allow". Done once per database; tests add their own rows besides.
+' admin that no screen gives set to "Allow" (not the Compulsory Tender / Shift / WIP options, which User
+' Accounts writes "Block": the main window reads them for the admin's label at start). Done once per
+' database; tests add their own rows besides.
 Public Module TestData
     Public Const Branch As String = "Main"
     Public Const User As String = "admin"
@@ -26,9 +28,6 @@ Public Module TestData
         "Business Notes",
         "Category Of Items",
         "Collection Report",
-        "Compulsory Shift",
-        "Compulsory Tender",
-        "Compulsory WIP",
         "Customers",
         "Delete Project",
         "Expiry Report",
