@@ -74,10 +74,12 @@ Partial Public Class RebateAnalysisReport
 
     ''' <summary>
     ''' Shows the columns of the report grid that the current row of the settings grid
-    ''' (CLTraItmRptDataGridView, same column order) marks "Show".
+    ''' (CLTraItmRptDataGridView, same column order) marks "Show". Columns past its cells (Rebate %,
+    ''' Rebate, Total After Disc, which only this report has) keep their designer visibility.
     ''' </summary>
     Private Sub ColumnsBtn_Click(sender As Object, e As EventArgs) Handles ColumnsBtn.Click
         For i As Integer = 0 To TransactionsTBLDataGridView.Columns.Count - 1
+            If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso i >= CLTraItmRptDataGridView.CurrentRow.Cells.Count Then Exit For
             Dim setting As Object = Nothing
             If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso i < CLTraItmRptDataGridView.CurrentRow.Cells.Count Then
                 setting = CLTraItmRptDataGridView.CurrentRow.Cells(i).Value

@@ -11,7 +11,7 @@ Public Class RebateTests
     End Function
 
     ' A Sales voucher with two lines of items at 10% rebate from one supplier: the report for that
-    ' supplier lists each line's rebate and their total; By Tax Class and By Rack sum the lines.
+    ' supplier shows each line's rebate % and rebate and their total; By Tax Class and By Rack sum the lines.
     <Fact>
     Public Sub F16_RebateAnalysisShowsTheRebateOfEachSoldItem()
         Dim supplier = NewParty("Supplier")
@@ -47,6 +47,8 @@ Public Class RebateTests
         Assert.Equal(10D, CDec(line1.Cells(58).Value))
         Assert.Equal(3D, CDec(rows.Single(Function(r) CStr(r.Cells(12).Value) = item2).Cells(58).Value))
         Assert.Equal(13D, CDec(frm.RebateTotal.Text))
+        ' The rebate columns, past the report layout's cells, are shown.
+        Assert.True(frm.TransactionsTBLDataGridView.Columns("MRebatePer").Visible AndAlso frm.TransactionsTBLDataGridView.Columns("MRebateAmt").Visible)
 
         frm.ByTaxClassSummarizedToolStripMenuItem.PerformClick()
         Dim summary = Global.DordaFen.My.MyProject.Forms.SummariseItemWiseTransactions
