@@ -8,6 +8,13 @@ Namespace Global.DordaFen
             BranchHeadTblTableAdapter.Fill(DordaFenDBDataSet.BranchHeadTbl)
             BranchCombo.DisplayMember = "BranchName"
             BranchCombo.DataSource = BranchHeadTblBindingSource
+            ' The three statements' template combos offer the templates of their folders, as the other
+            ' report forms' combos do.
+            For Each folder In New Dictionary(Of ComboBox, String) From {{pvtemplatescmb, "TrialBalance"}, {PanLTemplateCombo, "ProfitAndLossStatement"}, {BSTemplateCombo, "Balance Sheet"}}
+                For Each file As String In IO.Directory.GetFiles(IO.Path.Combine(Environment.CurrentDirectory, "Templates", "Reports", folder.Value))
+                    folder.Key.Items.Add(IO.Path.GetFileNameWithoutExtension(file))
+                Next
+            Next
         End Sub
 
         Private Sub LedgerHeadTblBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles LedgerHeadTblBindingNavigatorSaveItem.Click

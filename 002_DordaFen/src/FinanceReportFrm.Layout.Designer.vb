@@ -902,16 +902,17 @@ Namespace Global.DordaFen
             Me.Button53.Text = "Button53"
             Me.Button53.Location = New System.Drawing.Point(160, 2800)
             Me.Controls.Add(Me.Button53)
+            ' The statements' template combos and their preview buttons sit in view, in the row under the dates.
             Me.pvtemplatepreviewbtn.Name = "pvtemplatepreviewbtn"
             Me.pvtemplatepreviewbtn.Text = "pvtemplatepreviewbtn"
-            Me.pvtemplatepreviewbtn.Location = New System.Drawing.Point(320, 2800)
+            Me.pvtemplatepreviewbtn.Location = New System.Drawing.Point(485, 365)
             Me.Controls.Add(Me.pvtemplatepreviewbtn)
             Me.pttempsettlink.Name = "pttempsettlink"
             Me.pttempsettlink.Text = "pttempsettlink"
             Me.pttempsettlink.Location = New System.Drawing.Point(480, 2800)
             Me.Controls.Add(Me.pttempsettlink)
             Me.pvtemplatescmb.Name = "pvtemplatescmb"
-            Me.pvtemplatescmb.Location = New System.Drawing.Point(640, 2800)
+            Me.pvtemplatescmb.Location = New System.Drawing.Point(362, 365)
             Me.Controls.Add(Me.pvtemplatescmb)
             Me.Panel9.Name = "Panel9"
             Me.Panel9.Location = New System.Drawing.Point(800, 2800)
@@ -948,14 +949,14 @@ Namespace Global.DordaFen
             Me.Controls.Add(Me.Button1)
             Me.PandLPreviewBtn.Name = "PandLPreviewBtn"
             Me.PandLPreviewBtn.Text = "PandLPreviewBtn"
-            Me.PandLPreviewBtn.Location = New System.Drawing.Point(160, 2860)
+            Me.PandLPreviewBtn.Location = New System.Drawing.Point(685, 365)
             Me.Controls.Add(Me.PandLPreviewBtn)
             Me.LinkLabel2.Name = "LinkLabel2"
             Me.LinkLabel2.Text = "LinkLabel2"
             Me.LinkLabel2.Location = New System.Drawing.Point(320, 2860)
             Me.Controls.Add(Me.LinkLabel2)
             Me.PanLTemplateCombo.Name = "PanLTemplateCombo"
-            Me.PanLTemplateCombo.Location = New System.Drawing.Point(480, 2860)
+            Me.PanLTemplateCombo.Location = New System.Drawing.Point(562, 365)
             Me.Controls.Add(Me.PanLTemplateCombo)
             Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
             Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
@@ -1080,14 +1081,14 @@ Namespace Global.DordaFen
             Me.Controls.Add(Me.Button3)
             Me.BSPreviewBtn.Name = "BSPreviewBtn"
             Me.BSPreviewBtn.Text = "BSPreviewBtn"
-            Me.BSPreviewBtn.Location = New System.Drawing.Point(320, 3285)
+            Me.BSPreviewBtn.Location = New System.Drawing.Point(885, 365)
             Me.Controls.Add(Me.BSPreviewBtn)
             Me.LinkLabel3.Name = "LinkLabel3"
             Me.LinkLabel3.Text = "LinkLabel3"
             Me.LinkLabel3.Location = New System.Drawing.Point(480, 3285)
             Me.Controls.Add(Me.LinkLabel3)
             Me.BSTemplateCombo.Name = "BSTemplateCombo"
-            Me.BSTemplateCombo.Location = New System.Drawing.Point(640, 3285)
+            Me.BSTemplateCombo.Location = New System.Drawing.Point(762, 365)
             Me.Controls.Add(Me.BSTemplateCombo)
             Me.ContextMenuStrip3.Name = "ContextMenuStrip3"
             Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"

@@ -187,8 +187,22 @@ Public Class MissingLogicTests
         Return Rows(source).Any(Function(r) String.Join("|", r.Row.ItemArray).Contains(text))
     End Function
 
+    ' The statement's template combo offers Standard, in view on the form; its preview shows that
+    ' template of the statement's folder.
+    Private Shared Sub PreviewStandard(templates As ComboBox, preview As Button, viewer As Microsoft.Reporting.WinForms.ReportViewer, folder As String)
+        Assert.True(templates.FindForm().ClientRectangle.Contains(templates.Bounds))
+        templates.SelectedIndex = templates.FindStringExact("Standard")
+        Messages.Clear()
+        preview.PerformClick()
+        Pump(0.5)
+        Assert.Empty(Messages)
+        Assert.Equal(IO.Path.Combine(Environment.CurrentDirectory, "Templates", "Reports", folder, "Standard.rdlc"), viewer.LocalReport.ReportPath)
+        Assert.NotEmpty(viewer.LocalReport.Render("PDF"))
+    End Sub
+
     ' G4: Accounts > Trial Balance New, the branch picked from its list: the trial balance, balance
-    ' sheet and P&L list the chart's groups with their ledgers' totals.
+    ' sheet and P&L list the chart's groups with their ledgers' totals, and each previews with its
+    ' Standard template.
     <Fact>
     Public Sub G4_NewStatementsShowTheLedgersTotals()
         Dim bank = ReportsData.Unique("Bank"), sales = ReportsData.Unique("Sales")
@@ -206,10 +220,13 @@ Public Class MissingLogicTests
         frm.TbRadio.Checked = True
         Assert.True(Pump(60, Function() Shows(frm.AccTBtblBindingSource, bank & "  [300")), String.Join("|", Errors))
         Assert.True(Shows(frm.AccTBtblBindingSource, asset))
+        PreviewStandard(frm.pvtemplatescmb, frm.pvtemplatepreviewbtn, frm.ReportViewer1, "TrialBalance")
         frm.BSRadio.Checked = True
         Assert.True(Pump(60, Function() Shows(frm.BalanceSheetVerticalTBLBindingSource, bank & "  [300")), String.Join("|", Errors))
+        PreviewStandard(frm.BSTemplateCombo, frm.BSPreviewBtn, frm.ReportViewer3, "Balance Sheet")
         frm.PLRadio.Checked = True
         Assert.True(Pump(60, Function() Shows(frm.PandLVerticalTBLBindingSource, sales & "  [-300")), String.Join("|", Errors))
+        PreviewStandard(frm.PanLTemplateCombo, frm.PandLPreviewBtn, frm.ReportViewer2, "ProfitAndLossStatement")
         frm.Close()
     End Sub
 
