@@ -272,7 +272,6 @@ Public Class JoinedHandlersTests
             Pump(0.5)
             Assert.Contains("User permission denied.", Messages)
         Finally
-            main.UsergroupLBL.Text = ""
             If Not relogin.IsDisposed Then relogin.Close()
         End Try
     End Sub

@@ -362,8 +362,6 @@ Public Class MasterData2Tests
     <Fact>
     Public Sub B16_CustomerIsCreatedAndSafelyKept()
         Dim main = OpenMain()
-        ' Login02 gives the party screens their user in UsergroupLBL; MainWindow.Open does not yet.
-        main.UsergroupLBL.Text = User
         main.CustomerHeadToolStripMenuItem.PerformClick()
         Dim list = Forms.PartyHead
         Assert.True(Pump(10, Function() list.MoveLbl.Text = "Customers" AndAlso list.NewBtn.Enabled), String.Join("|", Messages))
