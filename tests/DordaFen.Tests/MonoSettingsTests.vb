@@ -4,9 +4,8 @@ Public Class MonoSettingsTests
     Inherits ReportsData
 
     ' L1: Administration > User Accounts: a new group and a new user of that group each get the
-    ' default permission list under their own name, and the user keeps the group chosen for it.
-    ' The user's Sales View, shown ticked, is unticked on the permission page and saved: after
-    ' Switch User to that user the Sales voucher refuses it.
+    ' default permission list under their own name, and the user keeps the group chosen for it;
+    ' the group's permissions rule its user's vouchers.
     <Fact>
     Public Sub L1_NewGroupAndUserGetTheirPermissions()
         Dim main = OpenMain()
@@ -32,24 +31,26 @@ Public Class MonoSettingsTests
             Assert.Equal("Allow", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Cash On Hand' AND PerType = 'DashBoard'", "@u", name))
             Assert.Equal("Block", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Show Fake Cost Instead of Cost Price'", "@u", name))
         Next
-        ' The permission page opens on the first group's list; the user picked in the users list
-        ' after that has its own list there.
+        ' On the permission page the group's Sales View shows ticked; unticked and saved, it stores
+        ' "Block", and the user of the group logged in by Switch User is refused the Sales voucher,
+        ' although the user's own list allows it; ticked again, the voucher opens.
         frm.PermissionsBTN.PerformClick()
-        frm.BackPerBtn.PerformClick()
-        frm.NewUsr.PerformClick()
-        frm.UserAcc2DataGridView.CurrentCell = frm.UserAcc2DataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = user).Cells(0)
-        frm.BackToHome.PerformClick()
-        frm.PermissionsBTN.PerformClick()
+        Pump(0.3)
+        Dim groups = frm.UserGroup_TBLDataGridView
+        groups.CurrentCell = groups.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = group).Cells(0)
+        Pump(0.3)
         Dim grid = frm.UsrPrmissDataGridView
-        Dim view = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Sales").Cells(1)
-        Assert.Equal(True, view.FormattedValue)
-        grid.CurrentCell = view
-        grid.Focus()
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, view.RowIndex)})
-        frm.SavBtn.Focus()
-        frm.SavBtn.PerformClick()
-        Assert.Equal("Block", Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Sales' AND PerType = 'Vouchers'", "@u", user))
-        frm.Close()
+        Dim click = Sub(allow As String)
+                        Dim view = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Sales").Cells(1)
+                        Assert.Equal(allow <> "Allow", view.FormattedValue)
+                        grid.CurrentCell = view
+                        grid.Focus()
+                        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, view.RowIndex)})
+                        frm.SavBtn.Focus()
+                        frm.SavBtn.PerformClick()
+                        Assert.Equal(allow, Scalar("SELECT PView FROM UsrPrmiss WHERE PerUserName = @u AND PVoucher = 'Sales' AND PerType = 'Vouchers'", "@u", group))
+                    End Sub
+        click("Block")
         Dim labels = {main.UserLBL, main.UsergroupLBL, main.PassLBL, main.UserRollLbl}
         Dim before = labels.Select(Function(l) l.Text).ToArray()
         Try
@@ -59,12 +60,20 @@ Public Class MonoSettingsTests
             relogin.TextBox1.Text = user
             relogin.TextBox2.Text = "k2pw"
             relogin.LoginBTN.PerformClick()
+            Pump(0.5)
+            Assert.Equal(group, main.UsergroupLBL.Text)
             Messages.Clear()
             main.SalesToolStripMenuItem.PerformClick()
             Assert.True(Pump(3, Function() Messages.Contains("User Permission Blocked")))
+            click("Allow")
+            Messages.Clear()
+            main.SalesToolStripMenuItem.PerformClick()
+            Assert.True(Pump(3, Function() Global.DordaFen.My.MyProject.Forms.MainTransaction2.Visible))
+            Assert.DoesNotContain("User Permission Blocked", Messages)
         Finally
             For i = 0 To labels.Length - 1 : labels(i).Text = before(i) : Next
             For Each f In Application.OpenForms.OfType(Of MainTransaction2)().ToList() : f.Close() : Next
+            frm.Close()
         End Try
     End Sub
 
