@@ -79,9 +79,9 @@ Partial Public Class RebateAnalysisReport
     ''' </summary>
     Private Sub ColumnsBtn_Click(sender As Object, e As EventArgs) Handles ColumnsBtn.Click
         For i As Integer = 0 To TransactionsTBLDataGridView.Columns.Count - 1
-            If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso i >= CLTraItmRptDataGridView.CurrentRow.Cells.Count Then Exit For
             Dim setting As Object = Nothing
-            If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso i < CLTraItmRptDataGridView.CurrentRow.Cells.Count Then
+            If CLTraItmRptDataGridView.CurrentRow IsNot Nothing Then
+                If i >= CLTraItmRptDataGridView.CurrentRow.Cells.Count Then Exit For
                 setting = CLTraItmRptDataGridView.CurrentRow.Cells(i).Value
             End If
             TransactionsTBLDataGridView.Columns(i).Visible = setting IsNot Nothing AndAlso setting.ToString().Trim().Equals("Show", StringComparison.OrdinalIgnoreCase)
