@@ -73,7 +73,7 @@ Partial Class Update2Frm
     ''' </summary>
     Private Sub PermissionBtn_Click(sender As Object, e As EventArgs) Handles PermissionBtn.Click
         Dim names = (From vn In DordaFenDBDataSet.VoucherNamesTBL.Select() Select {vn("VoucherName").ToString(), vn("VcType").ToString(), "Allow"}).Concat(
-            From kind In FixedPermissions, name In kind.Split("|"c).Skip(2) Select {name, kind.Split("|"c)(0), kind.Split("|"c)(1)})
+            From kind In FixedPermissions Let parts = kind.Split("|"c) From name In parts.Skip(2) Select {name, parts(0), parts(1)})
         For Each p In names
             If DordaFenDBDataSet.UsrPrmiss.Select("PerUserName = 'admin' AND PVoucher = '" & p(0).Replace("'", "''") & "'").Length = 0 Then
                 Dim r As DataRow = DordaFenDBDataSet.UsrPrmiss.NewRow()
