@@ -76,7 +76,11 @@ skipman3:
 
         ' The order matters. Validate commits the control being edited, EndEdit pushes the bound
         ' row into the DataSet, and only then does UpdateAll write the changes to the database.
+        ' Mono's EndEdit does not pull the bound boxes into the row (the decimals box is set by
+        ' code), so the row is put in edit and the boxes written first, as BasicSettings does.
         Me.Validate()
+        TryCast(CompanyTBLBindingSource.Current, DataRowView)?.BeginEdit()
+        WriteBoundBoxes(Me, CompanyTBLBindingSource)
         Me.CompanyTBLBindingSource.EndEdit()
 
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
