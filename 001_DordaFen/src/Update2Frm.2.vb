@@ -199,6 +199,7 @@ Partial Public Class Update2Frm
             PasswordTextBox.Text = "admin"
             UserRollTextBox.Text = "Admin"
             UsrBranchTextBox.Text = "Main Branch"
+            CType(UserAcc2BindingSource.Current, DataRowView)("AllowedPC") = "Allow to login any computer"
 
             Validate()
             WriteBoundBoxes(Me, UserAcc2BindingSource)

@@ -101,6 +101,28 @@ Public Class NewCompanyTests
         chart.Close()
     End Sub
 
+    ' Issue 31: the admin the first start's update makes may log in on any computer (his AllowedPC,
+    ' which Login02 and Switch User check); Switch User with admin/admin is accepted.
+    <Fact>
+    Public Sub AdminOfANewCompanyLogsInBySwitchUser()
+        Dim main = OpenMain()
+        main.SwitchUserToolStripMenuItem.PerformClick()
+        Dim relogin = Global.DordaFen.My.MyProject.Forms.ReLoginFrm
+        Assert.True(Pump(3, Function() relogin.Visible))
+        Try
+            relogin.TextBox1.Text = "admin"
+            relogin.TextBox2.Text = "admin"
+            relogin.LoginBTN.PerformClick()
+            Pump(0.5)
+            Assert.DoesNotContain("User permission denied to loging this computer", Messages)
+            Assert.True(relogin.IsDisposed)
+            Assert.Equal("admin", main.UserLBL.Text)
+            Assert.Equal("Allow to login any computer", FirstStartTests.Scalar("SELECT AllowedPC FROM UserAcc2 WHERE UserName = 'admin'"))
+        Finally
+            If Not relogin.IsDisposed Then relogin.Close()
+        End Try
+    End Sub
+
     ' A ledger made as Head Creation > Ledgers > Ledgers does it: New at the chart account of the path,
     ' the name and the account group chosen; returns the name.
     Private Shared Function NewChartLedger(main As MdiMainFrm, path As String(), group As String) As String
