@@ -207,6 +207,33 @@ Public Class NewCompanyTests
         End Try
     End Sub
 
+    ' The first branch posts tax as a new branch does: a POS sale of two items of the update's
+    ' VAT 15% class, 250 + VAT 37.50, debits Cash 287.50 and credits Sales 250 and DUTY AND TAXES
+    ' 37.50, and its ledger lines balance.
+    <Fact>
+    Public Sub PosSaleOfTaxedItemsPostsTheVatToDutyAndTaxes()
+        EnsureCompany()
+        Dim items = {NewItem(40, 100), NewItem(10, 50)}
+        VExec("UPDATE ItemHeadTbl SET ItemTAXClass = 'VAT 15%', ItemPurchaseVatPer = (SELECT PurchaseVATPer FROM TaxHeadTbl WHERE TaxSpecifcID = 'VAT 15%'), ItemSalesVatPer = (SELECT SalesVatPer FROM TaxHeadTbl WHERE TaxSpecifcID = 'VAT 15%') WHERE ItemName IN (@p0, @p1)", items(0), items(1))
+        Dim party = NewParty("Customer")
+        StockIn(items(0), 10)
+        StockIn(items(1), 10)
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Try
+            AddLine(frm, items(0), 2)
+            AddLine(frm, items(1), 1)
+            frm.PartyMain.Text = party
+            SaveVoucher(frm)
+        Finally
+            frm.Close()
+            Pump(0.5)
+        End Try
+        Dim number = CInt(SavedHeads("POS", party).Rows(0)("MSInvNo"))
+        Dim ledger = LedgerRows("POS", number)
+        Assert.Equal({287.5D, 250D, 37.5D}, {ledger("Cash").Item1, ledger("Sales").Item2, If(ledger.ContainsKey("DUTY AND TAXES"), ledger("DUTY AND TAXES").Item2, 0D)})
+        Assert.Equal(0D, CDec(FirstStartTests.Scalar("SELECT SUM(LedDr) - SUM(LedCr) FROM LedgerMainTBL WHERE LedVoucherName = 'POS' AND LedVoucherNumber = @p0 AND LedBranch = @p1", number, Branch)))
+    End Sub
+
 End Class
 
 ' A save that ends in a restart starts the program's own exe beside it and ends this process (End). In

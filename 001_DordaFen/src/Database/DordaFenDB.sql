@@ -241,9 +241,10 @@ CREATE TABLE [dbo].[CompanyTBL] (
 );
 
 -- The first branch's company row with its basic settings not yet done (CompBasicSettings NULL), so
--- the first login opens BasicSettings; the financial year is the calendar year the company starts in.
-INSERT INTO [dbo].[CompanyTBL] ([ComBranch], [ComFinancialYearStart], [ComFinancialYearEnd])
-    VALUES ('Main Branch', CAST(CAST(YEAR(GETDATE()) AS VARCHAR(4)) + '-01-01' AS DATE), CAST(CAST(YEAR(GETDATE()) AS VARCHAR(4)) + '-12-31' AS DATE));
+-- the first login opens BasicSettings; the financial year is the calendar year the company starts in;
+-- stock calculation, batch-wise costing and tax posting as NewBranch gives a branch's row.
+INSERT INTO [dbo].[CompanyTBL] ([ComBranch], [ComFinancialYearStart], [ComFinancialYearEnd], [ComStockCalculationMode], [ComBatchWiseCosting], [DutyAndTaxesPosting])
+    VALUES ('Main Branch', CAST(CAST(YEAR(GETDATE()) AS VARCHAR(4)) + '-01-01' AS DATE), CAST(CAST(YEAR(GETDATE()) AS VARCHAR(4)) + '-12-31' AS DATE), 'By Item Cost', 'Enabled', 'Enable');
 
 -- No adapter in any file: types from the DataTable (AutoIncrement key, MaxLength).
 CREATE TABLE [dbo].[CusTAndC] (
