@@ -153,24 +153,46 @@ Public Class MasterData2Tests
         Pump(0.5)
     End Sub
 
-    ' B25: a batch takes the cost rates of its latest purchase line.
+    ' B25: a batch takes the cost of its latest purchase line: two lines saved through the Purchase
+    ' voucher, each with a new batch made from its batch cell, are counted by the updater.
     <Fact>
     Public Sub B25_BatchCostsAreUpdatedFromPurchases()
-        Dim item = Unique("Itm"), batch = Unique("B")
-        AddItem(item, 5D)
-        Scalar("INSERT INTO BatchHead (BatchCode, BatchItemCode, BatchItemName, BatchCost, BatchLastCost, BatchLandingCost) VALUES (@p0, @p1, @p1, 1, 1, 1)", batch, item)
-        Scalar("INSERT INTO TransactionsTBL (MVoucherType, MDate, MBranch, MItemCode, MBatchCode, MQty, MNetCosting, MLastCost, MlandingCost) VALUES ('Purchase', '2026-01-05', @p2, @p0, @p1, 10, 6.25, 6, 6.5)", item, batch, Branch)
-        Scalar("INSERT INTO TransactionsTBL (MVoucherType, MDate, MBranch, MItemCode, MBatchCode, MQty, MNetCosting, MLastCost, MlandingCost) VALUES ('Purchase', '2026-02-05', @p2, @p0, @p1, 10, 7.25, 7, 7.5)", item, batch, Branch)
         Dim main = OpenMain()
         main.BatchCodeRateUpdaterToolStripMenuItem.PerformClick()
         Pump(1)
-        Dim frm = Forms.BatchCostUpdater
-        frm.UpdateBtn.PerformClick()
+        Dim upd = Forms.BatchCostUpdater
+        upd.UpdateBtn.PerformClick()
         Pump(0.5)
-        Assert.Contains("Batch rates updated.", Messages)
-        Assert.Equal(7.25D, CDec(Scalar("SELECT BatchCost FROM BatchHead WHERE BatchCode = @p0", batch)))
-        Assert.Equal(7.5D, CDec(Scalar("SELECT BatchLandingCost FROM BatchHead WHERE BatchCode = @p0", batch)))
+        Dim before = upd.StatusLbl.Text.Split(" "c)
+        Dim items = {NewItem(390, 500), NewItem(410, 500)}, batches = {Unique("RB").Replace(" ", ""), Unique("RB").Replace(" ", "")}
+        VExec("UPDATE ItemHeadTbl SET ItemBatchStatus = 'Enabled' WHERE ItemName IN (@p0, @p1)", items(0), items(1))
+        Dim frm = OpenVoucher(Function(m) m.PurchaseToolStripMenuItem, "Purchase")
+        Dim grid = frm.TransactionsTBLDataGridView
+        ' A new company's Purchase hides the batch column; Enable/Disable Columns shows it.
+        frm.EnableDisableColumnsToolStripMenuItem.PerformClick()
+        Pump(0.5)
+        Forms.TransactionsColumnWidthSettings.BatchChk.Checked = True
+        For i = 0 To 1
+            AddLine(frm, items(i), 1)
+            ' Entering the batch cell opens the item's batches; their new-batch link opens NewBatch.
+            grid.CurrentCell = grid.CurrentRow.Cells(24)
+            Pump(1, Function() Forms.BatchSelectionFrm.Visible)
+            ClickLink(Forms.BatchSelectionFrm.LinkLabel3)
+            Pump(1, Function() Forms.NewBatch.Visible)
+            Forms.NewBatch.BatchTxt.Text = batches(i)
+            Forms.NewBatch.SaveAndClose.PerformClick()
+            Pump(0.5)
+        Next
+        Forms.TransactionsColumnWidthSettings.Close()
+        frm.PartyMain.Text = NewParty("Supplier")
+        SaveVoucher(frm)
         frm.Close()
+        upd.UpdateBtn.PerformClick()
+        Pump(0.5)
+        Assert.Equal((CInt(before(0)) + 2) & " of " & (CInt(before(2)) + 2) & " batches updated.", upd.StatusLbl.Text)
+        Assert.Equal(390D, CDec(Scalar("SELECT BatchCost FROM BatchHead WHERE BatchCode = @p0", batches(0))))
+        Assert.Equal(410D, CDec(Scalar("SELECT BatchCost FROM BatchHead WHERE BatchCode = @p0", batches(1))))
+        upd.Close()
     End Sub
 
     ' B19: a walk-in customer (phone, name, address) is recorded from the classic home's list;
