@@ -206,27 +206,23 @@ Public Class NewCompanyTests
     ' name the main window checks when it closes ("Disabled"), so no backup manager is started.
     <Fact>
     Public Sub AutoBackupSwitchedOffIsSavedAsTheMainWindowReadsIt()
-        Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
-        Dim files = {"AutoBackup.dll", "ManageItemList.dll", "TransactionsDateSelection.dll", "AppInterface.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
-        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
-        Dim main = OpenMain()
-        main.ApplicationSettingsToolStripMenuItem.PerformClick()
-        Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
-        Pump(2, Function() frm.Visible)
-        Try
-            frm.TabControl1.SelectedTab = frm.TabPage3
-            Pump(0.3)
-            frm.AutBackupCMB.SelectedItem = frm.AutBackupCMB.Items.Cast(Of String)().Single(Function(i) i <> "Enable")
-            WithoutRestart(Sub() Record.Exception(Sub() frm.Button19.PerformClick()))
-            Assert.Contains("Saved, Please Re-Open DordaFen", Messages)
-            Assert.Equal("Disabled", IO.File.ReadAllLines(files(0))(0))
-            Assert.Equal("Disabled", main.AutoBackupTxt.Text)
-        Finally
-            For i = 0 To files.Length - 1
-                If saved(i) Is Nothing Then IO.File.Delete(files(i)) Else IO.File.WriteAllBytes(files(i), saved(i))
-            Next
-            frm.Close()
-        End Try
+        KeepingSettingsFiles(Sub()
+                                 Dim main = OpenMain()
+                                 main.ApplicationSettingsToolStripMenuItem.PerformClick()
+                                 Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
+                                 Pump(2, Function() frm.Visible)
+                                 Try
+                                     frm.TabControl1.SelectedTab = frm.TabPage3
+                                     Pump(0.3)
+                                     frm.AutBackupCMB.SelectedItem = frm.AutBackupCMB.Items.Cast(Of String)().Single(Function(i) i <> "Enable")
+                                     WithoutRestart(Sub() Record.Exception(Sub() frm.Button19.PerformClick()))
+                                     Assert.Contains("Saved, Please Re-Open DordaFen", Messages)
+                                     Assert.Equal("Disabled", IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location), "AutoBackup.dll"))(0))
+                                     Assert.Equal("Disabled", main.AutoBackupTxt.Text)
+                                 Finally
+                                     frm.Close()
+                                 End Try
+                             End Sub)
     End Sub
 
     ' The first branch posts tax as a new branch does: a POS sale of two items of the update's
@@ -272,6 +268,21 @@ Public Module ProgramRestart
         Finally
             IO.File.Delete(exe)
             IO.File.Move(exe & ".aside", exe)
+        End Try
+    End Sub
+
+    ' Application Settings' Save writes these settings files beside the exe; a test that saves puts
+    ' them back afterwards.
+    Public Sub KeepingSettingsFiles(action As Action)
+        Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+        Dim files = {"AutoBackup.dll", "ManageItemList.dll", "TransactionsDateSelection.dll", "AppInterface.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
+        Try
+            action()
+        Finally
+            For i = 0 To files.Length - 1
+                If saved(i) Is Nothing Then IO.File.Delete(files(i)) Else IO.File.WriteAllBytes(files(i), saved(i))
+            Next
         End Try
     End Sub
 End Module

@@ -184,27 +184,23 @@ Public Class MonoSettingsTests
     ' the save writes and the row's decimals are put back for the other tests.
     <Fact>
     Public Sub L3_ApplicationSettingsSavesTheDecimalPlaces()
-        Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
-        Dim files = {"AutoBackup.dll", "ManageItemList.dll", "TransactionsDateSelection.dll", "AppInterface.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
-        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
-        Dim main = OpenMain()
-        main.ApplicationSettingsToolStripMenuItem.PerformClick()
-        Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
-        Pump(2, Function() frm.Visible)
-        Dim id = CType(frm.CompanyTBLBindingSource.Current, DataRowView)("ComID")
-        Dim before = Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComID = @i", "@i", id)
-        Try
-            frm.CmbDesimal.SelectedItem = "00"
-            frm.TabControl1.SelectedTab = frm.TabPage3
-            Pump(0.3)
-            WithoutRestart(Sub() Record.Exception(Sub() frm.Button19.PerformClick()))
-            Assert.Equal("n2", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComID = @i", "@i", id))
-        Finally
-            For i = 0 To files.Length - 1
-                If saved(i) Is Nothing Then IO.File.Delete(files(i)) Else IO.File.WriteAllBytes(files(i), saved(i))
-            Next
-            Exec("UPDATE CompanyTBL SET ComDesimalPls = @d WHERE ComID = @i", "@d", before, "@i", id)
-            frm.Close()
-        End Try
+        KeepingSettingsFiles(Sub()
+                                 Dim main = OpenMain()
+                                 main.ApplicationSettingsToolStripMenuItem.PerformClick()
+                                 Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
+                                 Pump(2, Function() frm.Visible)
+                                 Dim id = CType(frm.CompanyTBLBindingSource.Current, DataRowView)("ComID")
+                                 Dim before = Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComID = @i", "@i", id)
+                                 Try
+                                     frm.CmbDesimal.SelectedItem = "00"
+                                     frm.TabControl1.SelectedTab = frm.TabPage3
+                                     Pump(0.3)
+                                     WithoutRestart(Sub() Record.Exception(Sub() frm.Button19.PerformClick()))
+                                     Assert.Equal("n2", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComID = @i", "@i", id))
+                                 Finally
+                                     Exec("UPDATE CompanyTBL SET ComDesimalPls = @d WHERE ComID = @i", "@d", before, "@i", id)
+                                     frm.Close()
+                                 End Try
+                             End Sub)
     End Sub
 End Class
