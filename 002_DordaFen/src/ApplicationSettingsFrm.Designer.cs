@@ -63,7 +63,7 @@ namespace DordaFen
                     string fileName = Path.Combine(Application.StartupPath, "SecondScreenLogo.jpg");
                     if (File.Exists(fileName))
                     {
-                        PictureBox2.Image = Image.FromFile(fileName);
+                        PictureBox2.Image = Image.FromStream(new MemoryStream(File.ReadAllBytes(fileName)));
                         PictureBox2.SizeMode = PictureBoxSizeMode.Zoom;
                     }
                 }
@@ -98,7 +98,7 @@ namespace DordaFen
                     File.Copy(sourceFilePath, destFilePath, true);
                     if (File.Exists(destFilePath))
                     {
-                        PictureBox2.Image = Image.FromFile(destFilePath);
+                        PictureBox2.Image = Image.FromStream(new MemoryStream(File.ReadAllBytes(destFilePath)));
                         PictureBox2.SizeMode = PictureBoxSizeMode.Zoom;
                     }
                 }
