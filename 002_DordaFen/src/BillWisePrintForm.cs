@@ -157,11 +157,11 @@ namespace DordaFen
 			{
 				try
 				{
-					con5.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text + ";Persist Security Info=True";
 					if (con5.State == ConnectionState.Open)
 					{
 						con5.Close();
 					}
+					con5.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text + ";Persist Security Info=True";
 					con5.Open();
 					cmd5 = con5.CreateCommand();
 					cmd5.CommandType = CommandType.Text;
@@ -240,7 +240,7 @@ namespace DordaFen
 		private void Timer2_Tick(object sender, EventArgs e)
 		{
 			My.MyProject.Forms.MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + My.MyProject.Forms.MdiMainFrm.UserLBL.Text + "'and PVoucher ='Statement Of Accounts'";
-			if (Operators.ConditionalCompareObjectEqual(My.MyProject.Forms.MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells[2].Value, "Block", TextCompare: false))
+			if (My.MyProject.Forms.MdiMainFrm.UsrPrmissDataGridView.CurrentRow != null && Operators.ConditionalCompareObjectEqual(My.MyProject.Forms.MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells[2].Value, "Block", TextCompare: false))
 			{
 				Close();
 				System.Data.SqlClient.SqlConnection.ClearAllPools();
