@@ -213,7 +213,7 @@ namespace DordaFen
                     pvrptgenat.Text = "Report Generated At : " + this.generatedatpicker.Text + " " + this.reportgeneratedtime.Text;
                     this.ReportTittleTableAdapter.Connection.ConnectionString = DordaFen.My.MyProject.Forms.Form1.DTConText.Text;
                     this.ReportTittleTableAdapter.Fill(this.DordaFenDBDataSet.ReportTittle);
-                    this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text + "'";
+                    this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text.Replace("'", "''") + "'";
                     this.ReportTittleDataGridView.CurrentRow.Cells[2].Value = pvtittle.Text;
                     this.ReportTittleDataGridView.CurrentRow.Cells[3].Value = pvdatebetween.Text;
                     this.ReportTittleDataGridView.CurrentRow.Cells[4].Value = pvrptgenat.Text;
@@ -224,21 +224,21 @@ namespace DordaFen
                     this.TransactionSingleTBLTableAdapter.FillByMSVoucherNameDateRange(this.DordaFenDBDataSet.TransactionSingleTBL, this.VoucherCmb.Text, Conversions.ToString(this.DateTimePicker1.Value), Conversions.ToString(this.DateTimePicker2.Value));
                     this.CompanyTBLTableAdapter.Connection.ConnectionString = DordaFen.My.MyProject.Forms.Form1.DTConText.Text;
                     this.CompanyTBLTableAdapter.Fill(this.DordaFenDBDataSet.CompanyTBL);
-                    this.CompanyTBLBindingSource.Filter = "ComBranch = '" + this.ComboBox1.Text + "'";
-                    this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text + "'";
+                    this.CompanyTBLBindingSource.Filter = "ComBranch = '" + this.ComboBox1.Text.Replace("'", "''") + "'";
+                    this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text.Replace("'", "''") + "'";
                     if (!this.allbranchcheck.Checked)
                         if (Operators.CompareString(this.StatusCombo.Text, "", false) == 0)
-                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSBranch ='" + this.ComboBox1.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text.Replace("'", "''") + "'and MSBranch ='" + this.ComboBox1.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text.Replace("'", "''") + "'and MSUser Like '%" + this.ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                         else
                         {
-                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSBranch ='" + this.ComboBox1.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSProcessStatus ='" + this.StatusCombo.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text.Replace("'", "''") + "'and MSBranch ='" + this.ComboBox1.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text.Replace("'", "''") + "'and MSProcessStatus ='" + this.StatusCombo.Text.Replace("'", "''") + "'and MSUser Like '%" + this.ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                         }
                     if (this.allbranchcheck.Checked)
                         if (Operators.CompareString(this.StatusCombo.Text, "", false) == 0)
-                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text.Replace("'", "''") + "'and MSUser Like '%" + this.ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                         else
                         {
-                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSProcessStatus ='" + this.StatusCombo.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                            this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text.Replace("'", "''") + "'and MSProcessStatus ='" + this.StatusCombo.Text.Replace("'", "''") + "'and MSUser Like '%" + this.ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                         }
                     this.TransactionSingleTBLDataGridView.Visible = true;
                     this.ReportViewer1.Visible = false;
@@ -325,7 +325,7 @@ namespace DordaFen
                     string igstSum = Conversions.ToString(0);
                     int igstLast = checked(this.TransactionSingleTBLDataGridView.RowCount - 1);
                     for (int index = 0; index <= igstLast; index = checked(index + 1))
-                        igstSum = Conversions.ToString(Operators.AddObject(igstSum, this.TransactionSingleTBLDataGridView.Rows[index].Cells[33].Value));
+                        igstSum = Conversions.ToString(Operators.AddObject(igstSum, this.TransactionSingleTBLDataGridView.Rows[index].Cells[34].Value));
                     this.igsttxt.Text = igstSum;
 
                     string cessSum = Conversions.ToString(0);
