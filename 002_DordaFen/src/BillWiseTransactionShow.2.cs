@@ -332,7 +332,7 @@ namespace DordaFen
             if (CheckBox41.Checked == true)
             {
                 CLTraSingleRptDataGridView.CurrentRow.Cells[41].Value = "Show";
-                if (My.MyProject.Forms.BillWiseTransactionReport.Visible == true) My.MyProject.Forms.BillWiseTransactionReport.TransactionSingleTBLDataGridView.Columns[40].Visible = false;
+                if (My.MyProject.Forms.BillWiseTransactionReport.Visible == true) My.MyProject.Forms.BillWiseTransactionReport.TransactionSingleTBLDataGridView.Columns[40].Visible = true;
                 if (My.MyProject.Forms.ProfitBillWiseTransactionReport.Visible == true) My.MyProject.Forms.ProfitBillWiseTransactionReport.TransactionSingleTBLDataGridView.Columns[40].Visible = true;
             }
             else
