@@ -378,7 +378,7 @@ namespace DordaFen.DordaFenDBDataSetTableAdapters {
                 "InvDate, ProjectProfit, FinishedPer, ProjBranch, ProjVcNo, ProjectAssignedPerson" +
                 "s, ProjectBankINVAmt, ProjectCashINVAmt, ProjectReceiptAmt, ProjectCustom1, Proj" +
                 "ectCustom2, ProjectCustom3, ProjectCustom4, ProjectCustom5, ProjectRefNo, DateMo" +
-                "dified, ProjectWIPCategory FROM ProjectHead WHERE (ProjVcNo LIKE \'%\' + @ProjVcNo +" +
+                "dified, ProjectWIPCategory FROM ProjectHead WHERE (ProjVcNo LIKE \'%\' + CAST(@ProjVcNo AS varchar(11)) +" +
                 " \'%\')";
             this._commandCollection[24].CommandType = global::System.Data.CommandType.Text;
             this._commandCollection[24].Parameters.Add(new global::System.Data.SqlClient.SqlParameter("@ProjVcNo", global::System.Data.SqlDbType.Int, 4, global::System.Data.ParameterDirection.Input, 0, 0, "ProjVcNo", global::System.Data.DataRowVersion.Current, false, null, "", "", ""));
