@@ -1135,7 +1135,7 @@ namespace DordaFen
                                     cmd = con.CreateCommand();
                                     cmd.CommandType = global::System.Data.CommandType.Text;
                                     // Conversion rows follow the code rename before the delete
-                                    // below, which matches by the old code.
+                                    // below, which matches by the new code.
                                     cmd.CommandText = "Update UnitConvertionHead SET ConvItemCode = @Value where ConvItemCode = @Code";
                                     cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text);
                                     cmd.Parameters.AddWithValue("@Code", itemcodeedit.Text);
@@ -1235,12 +1235,11 @@ namespace DordaFen
                                     con.Open();
                                     cmd = con.CreateCommand();
                                     cmd.CommandType = global::System.Data.CommandType.Text;
-                                    // Rows are matched by itemcodeedit. Which conversion rows this
-                                    // removes therefore depends on whether the rename to
-                                    // ConvItemCode above changed their code. The blocks below then
+                                    // Rows are matched by ItemCodeTxt, the code the rename to
+                                    // ConvItemCode above gave them. The blocks below then
                                     // insert the conversion tiers under ItemCodeTxt.
                                     cmd.CommandText = "delete FROM UnitConvertionHead where ConvItemCode = @Code";
-                                    cmd.Parameters.AddWithValue("@Code", itemcodeedit.Text);
+                                    cmd.Parameters.AddWithValue("@Code", ItemCodeTxt.Text);
                                     cmd.ExecuteNonQuery();
                                     con.Close();
 
