@@ -267,6 +267,10 @@ namespace DordaFen
 
         private void CostBigger_TextChanged(object sender, EventArgs e)
         {
+            if (Operators.CompareString(Qty3rd.Text, "", false) != 0)
+                Qty3rd_TextChanged(sender, e);
+            if (Operators.CompareString(Qty4th.Text, "", false) != 0)
+                Qty4th_TextChanged(sender, e);
             if (Operators.CompareString(Qty2nd.Text, "", false) != 0)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
@@ -278,6 +282,10 @@ namespace DordaFen
 
         private void RetailAmtBigger_TextChanged(object sender, EventArgs e)
         {
+            if (Operators.CompareString(Qty3rd.Text, "", false) != 0)
+                Qty3rd_TextChanged(sender, e);
+            if (Operators.CompareString(Qty4th.Text, "", false) != 0)
+                Qty4th_TextChanged(sender, e);
             if (Operators.CompareString(Qty2nd.Text, "", false) != 0)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
@@ -289,6 +297,10 @@ namespace DordaFen
 
         private void WholeSaleBigger_TextChanged(object sender, EventArgs e)
         {
+            if (Operators.CompareString(Qty3rd.Text, "", false) != 0)
+                Qty3rd_TextChanged(sender, e);
+            if (Operators.CompareString(Qty4th.Text, "", false) != 0)
+                Qty4th_TextChanged(sender, e);
             if (Operators.CompareString(Qty2nd.Text, "", false) != 0)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
@@ -300,6 +312,10 @@ namespace DordaFen
 
         private void MRPPriceBigger_TextChanged(object sender, EventArgs e)
         {
+            if (Operators.CompareString(Qty3rd.Text, "", false) != 0)
+                Qty3rd_TextChanged(sender, e);
+            if (Operators.CompareString(Qty4th.Text, "", false) != 0)
+                Qty4th_TextChanged(sender, e);
             if (Operators.CompareString(Qty2nd.Text, "", false) != 0)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
