@@ -581,6 +581,7 @@ namespace DordaFen
 					BatchHeadDataGridView.Sort(BatchHeadDataGridView.Columns[3], System.ComponentModel.ListSortDirection.Ascending);
 				}
 				else {
+                    BatchHeadBindingSource.RemoveFilter();
                     int loopTo = BatchHeadDataGridView.RowCount + 1;
 					BatchHeadBindingSource.MoveFirst();
 					for ( int i = 1; i < loopTo; i++) {
