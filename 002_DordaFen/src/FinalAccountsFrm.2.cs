@@ -237,10 +237,12 @@ namespace DordaFen
             }
             catch (Exception ex)
             {
-                // The catch block rebuilds the same statement step by step. It does not clear the
-                // grid first, so its rows are appended after whatever the failed attempt already
-                // added.
+                // The catch block rebuilds the same statement step by step. It clears the rows
+                // the failed attempt already added first, so nothing is counted twice.
                 ProjectData.SetProjectError(ex);
+                int num = checked((AccTBtblDataGridView.Rows.Count - 2));
+                for (int i = 0; i <= num; i++)
+                    AccTBtblDataGridView.Rows.RemoveAt(0);
                 AccTBtblDataGridView.Columns[6].Visible = true;
                 int num2 = checked((LedgerHeadTblDataGridView.RowCount + 1));
                 LedgerHeadTblBindingSource.MoveFirst();
