@@ -400,6 +400,9 @@ namespace DordaFen
 				Cursor = Cursors.Default;
 			} catch (Exception exc) {
 				ProjectData.SetProjectError(exc);
+				int loopTo5 = Conversions.ToInteger(AccTBtblDataGridView.Rows.Count - 2);
+				for (I = 0; I <= loopTo5; I++)
+					AccTBtblDataGridView.Rows.RemoveAt(0);
 				AccTBtblDataGridView.Columns[6].Visible = false;
 				AccTBtblBindingSource.AddNew();
 				AccTBtblDataGridView.CurrentRow.Cells[2].Value = "OPENING";
