@@ -85,7 +85,7 @@ namespace DordaFen
                 Interaction.MsgBox("For accessing this feature, Required to upgrade your package.");
                 Close();
             }
-            else if (Operators.ConditionalCompareObjectEqual(MyProject.Forms.MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells[2].Value, "Block", false))
+            else if (MyProject.Forms.MdiMainFrm.UsrPrmissDataGridView.CurrentRow != null && Operators.ConditionalCompareObjectEqual(MyProject.Forms.MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells[2].Value, "Block", false))
             {
                 Timer1.Enabled = false;
                 Close();
