@@ -209,10 +209,13 @@ namespace DordaFen
             catch (Exception ex)
             {
                 // Any exception thrown by the block above lands here. The rows added before the
-                // failure are not removed, and this handler starts building from the Net Profit
-                // section's first step again on top of them. This code is not protected by a try
+                // failure are removed first, and this handler then starts building from the
+                // first step again. This code is not protected by a try
                 // of its own, so an exception here goes to the caller.
                 ProjectData.SetProjectError(ex);
+                int EndLoop = checked(AccTBtblDataGridView.Rows.Count - 2);
+                for (int z = 0; z <= EndLoop; z++)
+                    AccTBtblDataGridView.Rows.RemoveAt(0);
                 AccTBtblDataGridView.Columns[6].Visible = true;
 
 
@@ -355,6 +358,10 @@ namespace DordaFen
                 // finishes.
                 ProjectData.ClearProjectError();
                 return;
+            }
+            finally
+            {
+                Cursor = Cursors.Default;
             }
         }
     }
