@@ -15,7 +15,10 @@ namespace DordaFen
 		private async void ScrollTreeViewNodes()
 		{
 			await Task.Delay(10);
-			AccTBtblDataGridView.FirstDisplayedScrollingRowIndex = checked(AccTBtblDataGridView.RowCount - 9);
+			if (AccTBtblDataGridView.RowCount > 0)
+			{
+				AccTBtblDataGridView.FirstDisplayedScrollingRowIndex = Math.Max(0, checked(AccTBtblDataGridView.RowCount - 9));
+			}
 			diffbaltxt.Focus();
 		}
 
