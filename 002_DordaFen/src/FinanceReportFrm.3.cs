@@ -14,7 +14,7 @@ namespace DordaFen
             int lCnt = 0;
             String id;
             int aLevel, bLevel, newLevel;
-            lCnt = PandLVerticalTBLDataGridView.RowCount - 1;
+            lCnt = 1;
             while (lCnt > 0 && lCnt <= PandLVerticalTBLDataGridView.RowCount - 1)
             {
                 id = Conversions.ToString(PandLVerticalTBLDataGridView.Rows[lCnt - 1].Cells[0].Value);
