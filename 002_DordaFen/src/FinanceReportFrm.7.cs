@@ -10,7 +10,7 @@ namespace DordaFen
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class FinanceReportFrm : System.Windows.Forms.Form
     {
-        private async void GetInventoryOPStock()
+        private async void ScrollTreeViewNodes3()
         {
             if (TreeView3.Nodes.Count > 0)
             {
@@ -30,7 +30,7 @@ namespace DordaFen
             }
         }
 
-        private async void inDirectIncome()
+        private async void ScrollTreeViewNodes4()
         {
             if (TreeView4.Nodes.Count > 0)
             {
@@ -50,7 +50,7 @@ namespace DordaFen
             }
         }
 
-        private async void inDirectExpenses()
+        private async void ScrollTreeViewNodes5()
         {
             if (TreeView5.Nodes.Count > 0)
             {
@@ -71,7 +71,7 @@ namespace DordaFen
             }
         }
 
-        private async void BSAssets()
+        private async void ScrollTreeViewNodes6()
         {
             if (TreeView6.Nodes.Count > 0)
             {
@@ -92,7 +92,7 @@ namespace DordaFen
             }
         }
 
-        private async void BSEquity()
+        private async void ScrollTreeViewNodes7()
         {
             if (TreeView7.Nodes.Count > 0)
             {
@@ -113,7 +113,7 @@ namespace DordaFen
             }
         }
 
-        private async void BSLIABILITIES()
+        private async void ScrollTreeViewNodes8()
         {
             if (TreeView8.Nodes.Count > 0)
             {
