@@ -48,21 +48,21 @@ namespace DordaFen
                         TextBox4.Text = stuff[3];
 
                     if (TextBox1.Text != "" & TextBox2.Text == "" & TextBox3.Text == "" & TextBox4.Text == "")
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'";
 
                     if (TextBox1.Text != "" & TextBox2.Text != "" & TextBox3.Text == "" & TextBox4.Text == "")
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'and LED_MAINGROUP ='" + TextBox2.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'and LED_MAINGROUP ='" + TextBox2.Text.Replace("'", "''") + "'";
 
                     if (TextBox1.Text != "" & TextBox2.Text != "" & TextBox3.Text != "" & TextBox4.Text == "")
                     {
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'and LED_MAINGROUP ='" + TextBox2.Text + "'and LED_GROUP ='" + TextBox3.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'and LED_MAINGROUP ='" + TextBox2.Text.Replace("'", "''") + "'and LED_GROUP ='" + TextBox3.Text.Replace("'", "''") + "'";
                         AccTBtblDataGridView.DefaultCellStyle.BackColor = Color.White;
                         AccTBtblDataGridView.DefaultCellStyle.ForeColor = Color.Black;
                     }
 
                     if (TextBox1.Text != "" & TextBox2.Text != "" & TextBox3.Text != "" & TextBox4.Text != "")
                     {
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'and LED_MAINGROUP ='" + TextBox2.Text + "'and LED_GROUP ='" + TextBox3.Text + "'and LED_SUBGROUP ='" + TextBox4.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'and LED_MAINGROUP ='" + TextBox2.Text.Replace("'", "''") + "'and LED_GROUP ='" + TextBox3.Text.Replace("'", "''") + "'and LED_SUBGROUP ='" + TextBox4.Text.Replace("'", "''") + "'";
                         AccTBtblDataGridView.DefaultCellStyle.BackColor = Color.White;
                         AccTBtblDataGridView.DefaultCellStyle.ForeColor = Color.Black;
                     }
@@ -562,21 +562,21 @@ namespace DordaFen
                         TextBox4.Text = stuff[3];
 
                     if (TextBox1.Text != "" & TextBox2.Text == "" & TextBox3.Text == "" & TextBox4.Text == "")
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'";
 
                     if (TextBox1.Text != "" & TextBox2.Text != "" & TextBox3.Text == "" & TextBox4.Text == "")
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'and LED_MAINGROUP ='" + TextBox2.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'and LED_MAINGROUP ='" + TextBox2.Text.Replace("'", "''") + "'";
 
                     if (TextBox1.Text != "" & TextBox2.Text != "" & TextBox3.Text != "" & TextBox4.Text == "")
                     {
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'and LED_MAINGROUP ='" + TextBox2.Text + "'and LED_GROUP ='" + TextBox3.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'and LED_MAINGROUP ='" + TextBox2.Text.Replace("'", "''") + "'and LED_GROUP ='" + TextBox3.Text.Replace("'", "''") + "'";
                         AccTBtblDataGridView.DefaultCellStyle.BackColor = Color.White;
                         AccTBtblDataGridView.DefaultCellStyle.ForeColor = Color.Black;
                     }
 
                     if (TextBox1.Text != "" & TextBox2.Text != "" & TextBox3.Text != "" & TextBox4.Text != "")
                     {
-                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text + "'and LED_MAINGROUP ='" + TextBox2.Text + "'and LED_GROUP ='" + TextBox3.Text + "'and LED_SUBGROUP ='" + TextBox4.Text + "'";
+                        LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" + TextBox1.Text.Replace("'", "''") + "'and LED_MAINGROUP ='" + TextBox2.Text.Replace("'", "''") + "'and LED_GROUP ='" + TextBox3.Text.Replace("'", "''") + "'and LED_SUBGROUP ='" + TextBox4.Text.Replace("'", "''") + "'";
                         AccTBtblDataGridView.DefaultCellStyle.BackColor = Color.White;
                         AccTBtblDataGridView.DefaultCellStyle.ForeColor = Color.Black;
                     }
