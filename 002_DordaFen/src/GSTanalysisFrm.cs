@@ -1,4 +1,5 @@
 using System;
+using System.Globalization;
 using System.Windows.Forms;
 using DordaFen.My;
 using Microsoft.VisualBasic.CompilerServices;
@@ -17,13 +18,13 @@ public partial class GSTanalysisFrm : Form
         // name 'Sales Return' is matched. Only one voucher name is ever matched at a time.
         if (CheckBox6.Checked)
         {
-            // Each condition compares the picker text as a quoted value, so the filter only
-            // matches when TSDate compares correctly against the text form the pickers show.
-            TaxSummaryTBLBindingSource.Filter = "TSDate >= '" + DateTimePicker1.Text + "'and TSDate <='" + DateTimePicker2.Text + "'and TSBranch ='" + BranchCmb.Text + "'and TSVoucherName ='" + SalesRtnCombo.Text + "'";
+            // Each date condition uses the picker value as an invariant date literal, so TSDate
+            // is compared as a real date whatever the regional format of the machine.
+            TaxSummaryTBLBindingSource.Filter = "TSDate >= #" + DateTimePicker1.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# and TSDate <= #" + DateTimePicker2.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# and TSBranch ='" + BranchCmb.Text + "'and TSVoucherName ='" + SalesRtnCombo.Text + "'";
         }
         else
         {
-            TaxSummaryTBLBindingSource.Filter = "TSDate >= '" + DateTimePicker1.Text + "'and TSDate <='" + DateTimePicker2.Text + "'and TSBranch ='" + BranchCmb.Text + "'and TSVoucherName ='Sales Return'";
+            TaxSummaryTBLBindingSource.Filter = "TSDate >= #" + DateTimePicker1.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# and TSDate <= #" + DateTimePicker2.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# and TSBranch ='" + BranchCmb.Text + "'and TSVoucherName ='Sales Return'";
         }
         // Columns 16 and 17 are the pair shown for the state view. Columns 18 to 24 are hidden.
         // The sum below reads cell 17, which matches this visible pair.
