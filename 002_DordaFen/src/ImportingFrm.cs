@@ -827,8 +827,8 @@ namespace DordaFen
 		{
 			this.TransactionsTBLTableAdapter.Connection.ConnectionString = DordaFen.My.MyProject.Forms.Form1.DTConText.Text;
 			this.TransactionsTBLTableAdapter.FillByMVoucherNameMPartyMBranch(this.DordaFenDBDataSet.TransactionsTBL, Conversions.ToString(this.TransactionSingleTBLDataGridView.CurrentRow.Cells[1].Value), DordaFen.My.MyProject.Forms.MainTransaction2.PartyMain.Text, DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text);
-			this.VoucherSettingTBLBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject("VoucherName = '", this.TransactionSingleTBLDataGridView.CurrentRow.Cells[1].Value), "'and VoucherBranch ='"), DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text), "'"));
-			this.TransactionsTBLBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject("MInvNo = '", this.TransactionSingleTBLDataGridView.CurrentRow.Cells[2].Value), "'and MVoucherName ='"), this.TransactionSingleTBLDataGridView.CurrentRow.Cells[1].Value), "'and MBranch ='"), this.TransactionSingleTBLDataGridView.CurrentRow.Cells[4].Value), "'"));
+			this.VoucherSettingTBLBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject("VoucherName = '", EscapeFilterValue(this.TransactionSingleTBLDataGridView.CurrentRow.Cells[1].Value)), "'and VoucherBranch ='"), EscapeFilterValue(DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text)), "'"));
+			this.TransactionsTBLBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject("MInvNo = '", EscapeFilterValue(this.TransactionSingleTBLDataGridView.CurrentRow.Cells[2].Value)), "'and MVoucherName ='"), EscapeFilterValue(this.TransactionSingleTBLDataGridView.CurrentRow.Cells[1].Value)), "'and MBranch ='"), EscapeFilterValue(this.TransactionSingleTBLDataGridView.CurrentRow.Cells[4].Value)), "'"));
 			this.TransactionsTBLDataGridView1.Visible = true;
 			this.ProcessBtn.Enabled = true;
 			this.ImportAgainBtn.Enabled = true;
@@ -867,6 +867,12 @@ namespace DordaFen
 				MessageBox.Show(ex2.Message);
 				ProjectData.ClearProjectError();
 			}
+		}
+
+
+		private static string EscapeFilterValue(object value)
+		{
+			return Conversions.ToString(Operators.ConcatenateObject(value, "")).Replace("'", "''");
 		}
 
 
