@@ -191,7 +191,7 @@ private void Restaurant_Without_VAT_Mini_1()
                     // dashed rule in Consolas 10. Values wider than their pad push later columns
                     // right.
                     rtb.AppendText(
-                        itemLines[0].PadRight(10) +
+                        (itemLines.Count > 0 ? itemLines[0] : "").PadRight(10) +
                         Qty.PadLeft(6) + " " +
                         Rate.PadLeft(7) + " " +
                         Tax.PadLeft(3) + " " +
@@ -238,7 +238,7 @@ private void Restaurant_Without_VAT_Mini_1()
                     decimal temp = 0;
                     // Qty is formatted to two places, e.g. 3 becomes "3.00"; an unparsable value
                     // prints "0.00".
-                    decimal.TryParse(MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[r].Cells[28].Value.ToString(), out temp);
+                    decimal.TryParse(Convert.ToString(MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[r].Cells[28].Value), out temp);
                     string Qty = temp.ToString("0.00");
                     string Total = MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[r].Cells[45].FormattedValue.ToString();
                     // Same wrapping as the tax layout but at 15 characters, e.g. a 32-character
@@ -264,7 +264,7 @@ private void Restaurant_Without_VAT_Mini_1()
                     // characters shifts the rest of the row.
                     rtb.AppendText(
                         SI.PadRight(2) + "  " +
-                        itemLines[0].PadRight(15) +
+                        (itemLines.Count > 0 ? itemLines[0] : "").PadRight(15) +
                         Qty.PadLeft(6) + "  " +
                         Total.PadLeft(9) +
                         Environment.NewLine);
