@@ -97,6 +97,7 @@ namespace DordaFen
                             remainingText = "";
                         }
                     }
+                    if (wrappedLines.Count == 0) wrappedLines.Add("");
                     Poster.AppendText(wrappedLines[0].PadRight(10) + qtyStr.PadLeft(6) + " " + rateStr.PadLeft(7) + " " + vatStr.PadLeft(3) + " " + total.PadLeft(6) + Environment.NewLine);
                     int tmpInt3 = wrappedLines.Count - 1;
                     for (int k = 1, loopTo1 = tmpInt3; k <= loopTo1; k++)
@@ -142,6 +143,7 @@ namespace DordaFen
                         }
                     }
                     Poster.SelectionAlignment = HorizontalAlignment.Left;
+                    if (wrappedLines.Count == 0) wrappedLines.Add("");
                     Poster.AppendText(remainingText.PadRight(2) + "  " + wrappedLines[0].PadRight(15) + qtyStr.PadLeft(6) + "  " + total.PadLeft(9) + Environment.NewLine);
                     int tmpInt3 = wrappedLines.Count - 1;
                     for (int k = 1, loopTo3 = tmpInt3; k <= loopTo3; k++)
