@@ -78,6 +78,8 @@ namespace DordaFen
                         }
                     }
 
+                    if (ListItems2.Count == 0)
+                        ListItems2.Add("");
                     withBlock.AppendText(ListItems2[0].PadRight(10) + Sgprate.PadLeft(6) + " " + SgpQty.PadLeft(7) + " " + sgpVAT.PadLeft(3) + " " + SgpNetAmt2.PadLeft(6) + Environment.NewLine);
                     int loopTo1 = checked(ListItems2.Count - 1);
                     for (int j = 1, loopTo2 = loopTo1; j <= loopTo2; j++)
@@ -105,7 +107,7 @@ namespace DordaFen
                     string SgpSlNo = Convert.ToString(RuntimeHelpers.GetObjectValue(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[14].Value));
                     string ItemDescriptionListStrr = Convert.ToString(RuntimeHelpers.GetObjectValue(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[15].Value));
                     decimal sGrpNumQty = 0m;
-                    decimal.TryParse(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[28].Value.ToString(), out sGrpNumQty);
+                    decimal.TryParse(Convert.ToString(RuntimeHelpers.GetObjectValue(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[28].Value)), out sGrpNumQty);
                     string sGrpQty = sGrpNumQty.ToString("0.00");
                     string SgpNetAmt = My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[45].FormattedValue.ToString();
                     string currentTextb = ItemDescriptionListStrr;
@@ -125,6 +127,8 @@ namespace DordaFen
                     }
 
                     withBlock.SelectionAlignment = HorizontalAlignment.Left;
+                    if (ListItems.Count == 0)
+                        ListItems.Add("");
                     withBlock.AppendText(SgpSlNo.PadRight(2) + "  " + ListItems[0].PadRight(15) + sGrpQty.PadLeft(6) + "  " + SgpNetAmt.PadLeft(9) + Environment.NewLine);
                     int loopTo4 = checked(ListItems.Count - 1);
                     for (int j = 1, loopTo5 = loopTo4; j <= loopTo5; j++)
