@@ -93,6 +93,8 @@ namespace DordaFen
                             str = "";
                         }
                     }
+                    if (parts.Count == 0)
+                        parts.Add("");
                     printform.AppendText(parts[0].PadRight(10) + rstr.PadLeft(6) + " " + qstr.PadLeft(7) + " " + vatStr.PadLeft(3) + " " + tstr.PadLeft(6) + global::Microsoft.VisualBasic.Constants.vbCrLf);
                     int counter2 = parts.Count - 1;
                     for (int C = 1, loopTo1 = counter2; C <= loopTo1; C++)
@@ -119,7 +121,7 @@ namespace DordaFen
                     string sns = global::System.Convert.ToString(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[14].Value);
                     string nstr = global::System.Convert.ToString(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[15].Value);
                     decimal rate = default;
-                    decimal.TryParse(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[28].Value.ToString(), out rate);
+                    decimal.TryParse(global::System.Convert.ToString(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[28].Value), out rate);
                     string rstr = rate.ToString("0.00");
                     string tstr = global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[45].FormattedValue.ToString();
                     var parts = new global::System.Collections.Generic.List<string>();
@@ -137,6 +139,8 @@ namespace DordaFen
                         }
                     }
                     printform.SelectionAlignment = global::System.Windows.Forms.HorizontalAlignment.Left;
+                    if (parts.Count == 0)
+                        parts.Add("");
                     printform.AppendText(sns.PadRight(2) + "  " + parts[0].PadRight(15) + rstr.PadLeft(6) + "  " + tstr.PadLeft(9) + global::Microsoft.VisualBasic.Constants.vbCrLf);
                     var loopTo3 = parts.Count - 1;
                     for (int C = 1; C <= loopTo3; C++)
