@@ -106,6 +106,8 @@ namespace DordaFen
                         }
                     }
 
+                    if (lines.Count == 0)
+                        lines.Add("");
                     withBlock.AppendText(lines[0].PadRight(10) + RateStr.PadLeft(6) + " " + TaxRateStr.PadLeft(7) + " " + TaxAmtStr.PadLeft(3) + " " + NetAmtStr.PadLeft(6) + Environment.NewLine);
                     for (X = 1; X <= lines.Count - 1; X++)
                         withBlock.AppendText(lines[X].PadRight(10) + Environment.NewLine);
@@ -134,7 +136,7 @@ namespace DordaFen
                     slNo = Convert.ToString(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[14].Value);
                     itname = Convert.ToString(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[15].Value);
                     decimal Rate = default;
-                    decimal.TryParse(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[28].Value.ToString(), out Rate);
+                    decimal.TryParse(Convert.ToString(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[28].Value), out Rate);
                     string RateStr = Rate.ToString("0.00");
                     string NetAmt;
                     NetAmt = My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[I].Cells[45].FormattedValue.ToString();
@@ -154,6 +156,8 @@ namespace DordaFen
                     }
 
                     withBlock.SelectionAlignment = HorizontalAlignment.Left;
+                    if (lines.Count == 0)
+                        lines.Add("");
                     withBlock.AppendText(slNo.PadRight(2) + "  " + lines[0].PadRight(15) + RateStr.PadLeft(6) + "  " + NetAmt.PadLeft(9) + Environment.NewLine);
                     for (X = 1; X <= lines.Count - 1; X++)
                     {
