@@ -118,7 +118,7 @@ namespace DordaFen
 					// Only the first piece shares a line with the numbers: 10 + 6 + 1 + 7 + 1 + 3
 					// + 1 + 6 = 35 characters. A value longer than its pad width pushes the later
 					// columns to the right.
-					obj.AppendText(list[0].PadRight(10) + text2.PadLeft(6) + " " + text3.PadLeft(7) + " " + text4.PadLeft(3) + " " + text5.PadLeft(6) + Environment.NewLine);
+					obj.AppendText((list.Count > 0 ? list[0] : "").PadRight(10) + text2.PadLeft(6) + " " + text3.PadLeft(7) + " " + text4.PadLeft(3) + " " + text5.PadLeft(6) + Environment.NewLine);
 					// The remaining pieces each get a line of their own, under the Description
 					// column.
 					for (int count = 1; count <= checked(list.Count - 1); count = checked(count + 1))
@@ -149,7 +149,7 @@ namespace DordaFen
 					string text7 = Convert.ToString(RuntimeHelpers.GetObjectValue(DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[14].Value));
 					string text8 = Convert.ToString(RuntimeHelpers.GetObjectValue(DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[15].Value));
 					decimal result4 = 0m;
-					decimal.TryParse(DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[28].Value.ToString(), out result4);
+					decimal.TryParse(Convert.ToString(RuntimeHelpers.GetObjectValue(DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[28].Value)), out result4);
 					string text9 = result4.ToString("0.00");
 					string text10 = DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows[i].Cells[45].FormattedValue.ToString();
 					List<string> list2 = new List<string>();
@@ -169,7 +169,7 @@ namespace DordaFen
 					obj.SelectionAlignment = HorizontalAlignment.Left;
 					// The row is 2 + 2 + 15 + 6 + 2 + 9 = 36 characters. Continuation pieces are
 					// indented 4 spaces so they line up under the Item column.
-					obj.AppendText(text7.PadRight(2) + "  " + list2[0].PadRight(15) + text9.PadLeft(6) + "  " + text10.PadLeft(9) + Environment.NewLine);
+					obj.AppendText(text7.PadRight(2) + "  " + (list2.Count > 0 ? list2[0] : "").PadRight(15) + text9.PadLeft(6) + "  " + text10.PadLeft(9) + Environment.NewLine);
 					for (int count2 = 1; count2 <= checked(list2.Count - 1); count2 = checked(count2 + 1))
 					{
 						obj.SelectionAlignment = HorizontalAlignment.Left;
