@@ -28,7 +28,7 @@ namespace DordaFen
                 this.TransactionsTBLDataGridView.Visible = false;
                 this.ReportViewer1.Visible = true;
                 this.ReportViewer1.Dock = DockStyle.Fill;
-                this.ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\\Templates\\Reports\\MainItem\\" + this.pvtemplatescmb.Text + ".rdlc";
+                this.ReportViewer1.LocalReport.ReportPath = My.MyProject.Application.Info.DirectoryPath + "\\Templates\\Reports\\MainItem\\" + this.pvtemplatescmb.Text + ".rdlc";
                 this.ReportViewer1.RefreshReport();
             }
         }
