@@ -103,8 +103,8 @@ namespace DordaFen
                     CompanyTBLTableAdapter.Connection.ConnectionString = MyProject.Forms.Form1.DTConText.Text;
                     CompanyTBLTableAdapter.Fill(DordaFenDBDataSet.CompanyTBL);
 
-                    CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text + "'";
-                    ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'";
+                    CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text.Replace("'", "''") + "'";
+                    ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'";
                     if (allbranchcheck.Checked == false)
                     {
                         if (Operators.CompareString(ConditionCmb.Text, "Default Report", false) == 0)
