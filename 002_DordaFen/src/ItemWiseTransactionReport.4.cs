@@ -126,8 +126,8 @@ namespace DordaFen
                     CompanyTBLTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
                     CompanyTBLTableAdapter.Fill(this.DordaFenDBDataSet.CompanyTBL);
 
-                    CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text + "'";
-                    ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'";
+                    CompanyTBLBindingSource.Filter = "ComBranch = '" + FilterText(ComboBox1.Text) + "'";
+                    ReportTittleBindingSource.Filter = "RptBranch = '" + FilterText(ComboBox1.Text) + "'";
 
                     // Filter Logic
                     if (!allbranchcheck.Checked)
@@ -135,21 +135,21 @@ namespace DordaFen
                         if (StatusCombo.Text == "")
                             TransactionsTBLBindingSource.Filter =
                                 "MDate >= '" + DateTimePicker1.Text + "' and MDate <='" + DateTimePicker2.Text +
-                                "' and MVoucherName ='" + VoucherCmb.Text + "' and MBranch ='" + ComboBox1.Text +
-                                "' and MMop Like '%" + ComboBox5.Text + "' and MUser Like '%" + ComboBox3.Text +
-                                "' and MItemCode Like '%" + ComboBox2.Text + "' and MCategory Like '%" + CategoryCombo.Text +
-                                "' and MTaxClass Like '%" + TaxClassCombo.Text + "' and MParty Like '%" + PartyCmb.Text +
-                                "' and MPriceList Like '%" + priselistcmb2.Text + "' and MSection Like '%" + Secton2cmb.Text +
-                                "' and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                                "' and MVoucherName ='" + FilterText(VoucherCmb.Text) + "' and MBranch ='" + FilterText(ComboBox1.Text) +
+                                "' and MMop Like '%" + FilterText(ComboBox5.Text) + "' and MUser Like '%" + FilterText(ComboBox3.Text) +
+                                "' and MItemCode Like '%" + FilterText(ComboBox2.Text) + "' and MCategory Like '%" + FilterText(CategoryCombo.Text) +
+                                "' and MTaxClass Like '%" + FilterText(TaxClassCombo.Text) + "' and MParty Like '%" + FilterText(PartyCmb.Text) +
+                                "' and MPriceList Like '%" + FilterText(priselistcmb2.Text) + "' and MSection Like '%" + FilterText(Secton2cmb.Text) +
+                                "' and MEmployee Like '%" + FilterText(EmployeeConsoleCmb.Text) + "%'";
                         else
                             TransactionsTBLBindingSource.Filter =
                                 "MDate >= '" + DateTimePicker1.Text + "' and MDate <='" + DateTimePicker2.Text +
-                                "' and MVoucherName ='" + VoucherCmb.Text + "' and MBranch ='" + ComboBox1.Text +
-                                "' and MMop Like '%" + ComboBox5.Text + "' and MProcessStatus ='" + StatusCombo.Text +
-                                "' and MUser Like '%" + ComboBox3.Text + "' and MItemCode Like '%" + ComboBox2.Text +
-                                "' and MCategory Like '%" + CategoryCombo.Text + "' and MTaxClass Like '%" + TaxClassCombo.Text +
-                                "' and MParty Like '%" + PartyCmb.Text + "' and MPriceList Like '%" + priselistcmb2.Text +
-                                "' and MSection Like '%" + Secton2cmb.Text + "' and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                                "' and MVoucherName ='" + FilterText(VoucherCmb.Text) + "' and MBranch ='" + FilterText(ComboBox1.Text) +
+                                "' and MMop Like '%" + FilterText(ComboBox5.Text) + "' and MProcessStatus ='" + FilterText(StatusCombo.Text) +
+                                "' and MUser Like '%" + FilterText(ComboBox3.Text) + "' and MItemCode Like '%" + FilterText(ComboBox2.Text) +
+                                "' and MCategory Like '%" + FilterText(CategoryCombo.Text) + "' and MTaxClass Like '%" + FilterText(TaxClassCombo.Text) +
+                                "' and MParty Like '%" + FilterText(PartyCmb.Text) + "' and MPriceList Like '%" + FilterText(priselistcmb2.Text) +
+                                "' and MSection Like '%" + FilterText(Secton2cmb.Text) + "' and MEmployee Like '%" + FilterText(EmployeeConsoleCmb.Text) + "%'";
                     }
 
                     if (allbranchcheck.Checked)
@@ -157,20 +157,20 @@ namespace DordaFen
                         if (StatusCombo.Text == "")
                             TransactionsTBLBindingSource.Filter =
                                 "MDate >= '" + DateTimePicker1.Text + "' and MDate <='" + DateTimePicker2.Text +
-                                "' and MVoucherName ='" + VoucherCmb.Text + "' and MMop Like '%" + ComboBox5.Text +
-                                "' and MUser Like '%" + ComboBox3.Text + "' and MItemCode Like '%" + ComboBox2.Text +
-                                "' and MCategory Like '%" + CategoryCombo.Text + "' and MTaxClass Like '%" + TaxClassCombo.Text +
-                                "' and MParty Like '%" + PartyCmb.Text + "' and MPriceList Like '%" + priselistcmb2.Text +
-                                "' and MSection Like '%" + Secton2cmb.Text + "' and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                                "' and MVoucherName ='" + FilterText(VoucherCmb.Text) + "' and MMop Like '%" + FilterText(ComboBox5.Text) +
+                                "' and MUser Like '%" + FilterText(ComboBox3.Text) + "' and MItemCode Like '%" + FilterText(ComboBox2.Text) +
+                                "' and MCategory Like '%" + FilterText(CategoryCombo.Text) + "' and MTaxClass Like '%" + FilterText(TaxClassCombo.Text) +
+                                "' and MParty Like '%" + FilterText(PartyCmb.Text) + "' and MPriceList Like '%" + FilterText(priselistcmb2.Text) +
+                                "' and MSection Like '%" + FilterText(Secton2cmb.Text) + "' and MEmployee Like '%" + FilterText(EmployeeConsoleCmb.Text) + "%'";
                         else
                             TransactionsTBLBindingSource.Filter =
                                 "MDate >= '" + DateTimePicker1.Text + "' and MDate <='" + DateTimePicker2.Text +
-                                "' and MVoucherName ='" + VoucherCmb.Text + "' and MMop Like '%" + ComboBox5.Text +
-                                "' and MProcessStatus ='" + StatusCombo.Text + "' and MUser Like '%" + ComboBox3.Text +
-                                "' and MItemCode Like '%" + ComboBox2.Text + "' and MCategory Like '%" + CategoryCombo.Text +
-                                "' and MTaxClass Like '%" + TaxClassCombo.Text + "' and MParty Like '%" + PartyCmb.Text +
-                                "' and MPriceList Like '%" + priselistcmb2.Text + "' and MSection Like '%" + Secton2cmb.Text +
-                                "' and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                                "' and MVoucherName ='" + FilterText(VoucherCmb.Text) + "' and MMop Like '%" + FilterText(ComboBox5.Text) +
+                                "' and MProcessStatus ='" + FilterText(StatusCombo.Text) + "' and MUser Like '%" + FilterText(ComboBox3.Text) +
+                                "' and MItemCode Like '%" + FilterText(ComboBox2.Text) + "' and MCategory Like '%" + FilterText(CategoryCombo.Text) +
+                                "' and MTaxClass Like '%" + FilterText(TaxClassCombo.Text) + "' and MParty Like '%" + FilterText(PartyCmb.Text) +
+                                "' and MPriceList Like '%" + FilterText(priselistcmb2.Text) + "' and MSection Like '%" + FilterText(Secton2cmb.Text) +
+                                "' and MEmployee Like '%" + FilterText(EmployeeConsoleCmb.Text) + "%'";
                     }
 
                     // Final UI Visibility Setup
@@ -442,6 +442,9 @@ namespace DordaFen
 
         private void Button18_Click(object sender, EventArgs e)
         {
+            if (TransactionsTBLDataGridView.CurrentRow == null)
+                return;
+
             if (ComboBox1.Text == My.MyProject.Forms.MdiMainFrm.branchlbl.Text)
             {
                 this.WindowState = FormWindowState.Minimized;
@@ -462,6 +465,11 @@ namespace DordaFen
         private void SummarizeBtn_Click(object sender, EventArgs e)
         {
             SummarizeMenu.Show(Control.MousePosition.X, Control.MousePosition.Y);
+        }
+
+        private static string FilterText(string value)
+        {
+            return value.Replace("'", "''");
         }
     }
 }
