@@ -120,7 +120,9 @@ namespace DordaFen
             {
                 ProjectData.SetProjectError(ex);
                 Exception exception2 = ex;
+                Interaction.MsgBox(exception2.Message, MsgBoxStyle.Critical, "PDF");
                 ProjectData.ClearProjectError();
+                throw;
             }
         }
 
@@ -164,7 +166,14 @@ namespace DordaFen
                 string savePath = Path.Combine(fullPath2, fileName);
 
                 // Raporu PDF olarak kaydet
-                ExportReportToPDF(ReportViewer1, savePath);
+                try
+                {
+                    ExportReportToPDF(ReportViewer1, savePath);
+                }
+                catch (Exception)
+                {
+                    return;
+                }
 
                 // WhatsApp'ı aç ve dosya bilgisini kullanıcıya bildir
                 OpenWhatsAppWithFile(savePath);
