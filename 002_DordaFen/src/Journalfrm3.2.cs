@@ -86,7 +86,8 @@ namespace DordaFen
             My.MyProject.Forms.MenueFrm.VouvhrTemp.Text = TittleHead.Text;
             // Cell 1 of the filtered settings row is the voucher type. It is passed on together
             // with the voucher name.
-            My.MyProject.Forms.MenueFrm.VCTypeTemp.Text = Conversions.ToString(VoucherSettingTBLDataGridView.CurrentRow.Cells[1].Value);
+            if (VoucherSettingTBLDataGridView.CurrentRow != null)
+                My.MyProject.Forms.MenueFrm.VCTypeTemp.Text = Conversions.ToString(VoucherSettingTBLDataGridView.CurrentRow.Cells[1].Value);
 
             // The permission grid is narrowed to the signed-in user and this voucher name. The
             // cells read below are fixed column positions in that row.
@@ -209,9 +210,11 @@ namespace DordaFen
                 if (e.KeyCode == Keys.F6) SaveBtn2_Click(RuntimeHelpers.GetObjectValue(sender), e);
             if (e.Control && e.KeyCode == Keys.Delete) DeleteInv_Click(RuntimeHelpers.GetObjectValue(sender), e);
             // Alt+Delete and F11 both run the print action.
-            if (e.Alt && e.KeyCode == Keys.Delete) Button9_Click(RuntimeHelpers.GetObjectValue(sender), e);
+            if (Button9.Enabled)
+                if (e.Alt && e.KeyCode == Keys.Delete) Button9_Click(RuntimeHelpers.GetObjectValue(sender), e);
             if (e.KeyCode == Keys.F5) RefreshBtn_Click(RuntimeHelpers.GetObjectValue(sender), e);
-            if (e.KeyCode == Keys.F11) Button9_Click(RuntimeHelpers.GetObjectValue(sender), e);
+            if (Button9.Enabled)
+                if (e.KeyCode == Keys.F11) Button9_Click(RuntimeHelpers.GetObjectValue(sender), e);
         }
 
         private void MenuBtn_Click(object sender, EventArgs e)
