@@ -44,7 +44,7 @@ namespace DordaFen
                 string passPath = passDir + "\\reme3.dll";
                 string passCheck = passPath; if (global::System.IO.File.Exists(passCheck) == true) { global::System.IO.File.Delete(passCheck); }
                 var args3 = My.MyProject.Computer.FileSystem.OpenTextFileWriter(passPath, true);
-                args3.WriteLine(TextBox2.Text);
+                args3.WriteLine(CheckBox1.Checked ? TextBox2.Text : "");
                 args3.Close();
                 string logDir = My.MyProject.Application.Info.DirectoryPath;
                 string logPath = logDir + "\\Log.txt";
