@@ -194,7 +194,7 @@ namespace DordaFen
             Cursor = Cursors.WaitCursor;
             // With an empty search the grid is hidden, so nothing is opened. The box is still
             // cleared below.
-            if (SearchText2.Text != "")
+            if (SearchText2.Text != "" && VoucherSettingTBLDataGridView.CurrentRow != null)
             {
                 // Cells[0] holds the voucher type and Cells[1] the voucher name, which becomes the
                 // opened form's title. The comparison is binary, so type values must match in
