@@ -150,6 +150,8 @@ namespace DordaFen
             BranchIDTXT.Text = BranchIDTXT.Text.Replace("%", "");
             BranchIDTXT.Text = BranchIDTXT.Text.Replace("*", "");
             BranchIDTXT.Text = BranchIDTXT.Text.Replace("`", "");
+            BranchIDTXT.Text = BranchIDTXT.Text.Replace("[", "");
+            BranchIDTXT.Text = BranchIDTXT.Text.Replace("]", "");
             BranchHeadTblBindingSource.Filter = "BranchName Like '%" + BranchIDTXT.Text + "%'";
 
             if (Operators.CompareString(BranchIDTXT.Text, BranchNameTextBox.Text, false) == 0)
