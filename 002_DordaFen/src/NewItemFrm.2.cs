@@ -377,6 +377,8 @@ namespace DordaFen
         {
             // Builds a composite format from the company decimal-place text on the main form, e.g.
             // "0.00" gives "{0:0.00}", so 12.5 is shown as "12.50".
+            try
+            {
             string Fmt = "{0:" + DordaFen.My.MyProject.Forms.MdiMainFrm.ComDesimalPlsTextBox.Text + "}";
 
 
@@ -460,6 +462,10 @@ namespace DordaFen
             {
                 DiscountPerTxt.Text = string.Format(Fmt, Conversions.ToDouble(DiscountPerTxt.Text));
                 DiscountPerTxt.Text = DiscountPerTxt.Text.Replace(",", string.Empty);
+            }
+            }
+            catch (InvalidCastException)
+            {
             }
         }
 
@@ -606,6 +612,8 @@ namespace DordaFen
         /// </summary>
         private void OpenLastValue_Click(System.Object sender, System.EventArgs e)
         {
+            try
+            {
             string PathName = DordaFen.My.MyProject.Application.Info.DirectoryPath;
             string JEPrefixNoUserFileName = PathName + @"\Unit.dll";
             // The file must exist; if any file is missing, the open throws and the choices after
@@ -663,6 +671,10 @@ namespace DordaFen
             if (Operators.CompareString(Txtdata5, "", false) != 0)
                 ExpiryCmb.Text = Txtdata5;
             MyFileReader5.Close();
+            }
+            catch (FileNotFoundException)
+            {
+            }
         }
 
         private void ShortKeysToolStripMenuItem_Click(System.Object sender, System.EventArgs e)
