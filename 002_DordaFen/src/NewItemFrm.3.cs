@@ -54,9 +54,9 @@ namespace DordaFen
 
         private void CostBigger_TextChanged(object sender, EventArgs e)
         {
-            // Recomputes only when a smaller quantity is entered. All four derived fields are
-            // rewritten whenever any one bigger-unit value changes.
-            if (Qty2nd.Text != "")
+            // Recomputes only when a smaller quantity is entered and the bigger quantity is not
+            // zero. All four derived fields are rewritten whenever any one bigger-unit value changes.
+            if (Qty2nd.Text != "" && Conversion.Val(QtyBigger.Text) != 0d)
             {
                 // Each smaller-unit value is the bigger unit's value divided by the bigger
                 // quantity, times the smaller quantity. For example, cost 120 with QtyBigger 12
@@ -73,7 +73,7 @@ namespace DordaFen
         /// </summary>
         private void RetailAmtBigger_TextChanged(object sender, EventArgs e)
         {
-            if (Qty2nd.Text != "")
+            if (Qty2nd.Text != "" && Conversion.Val(QtyBigger.Text) != 0d)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
                 RetailAmt2nd.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
@@ -84,7 +84,7 @@ namespace DordaFen
 
         private void WholeSaleBigger_TextChanged(object sender, EventArgs e)
         {
-            if (Qty2nd.Text != "")
+            if (Qty2nd.Text != "" && Conversion.Val(QtyBigger.Text) != 0d)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
                 RetailAmt2nd.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
@@ -95,7 +95,7 @@ namespace DordaFen
 
         private void MRPPriceBigger_TextChanged(object sender, EventArgs e)
         {
-            if (Qty2nd.Text != "")
+            if (Qty2nd.Text != "" && Conversion.Val(QtyBigger.Text) != 0d)
             {
                 Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
                 RetailAmt2nd.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
