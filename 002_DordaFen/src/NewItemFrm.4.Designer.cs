@@ -229,7 +229,7 @@ namespace DordaFen
                                                     cmdSave.Parameters.Add("@IItemMRPRate", SqlDbType.Money).Value = Conversion.Val(MRPPrice3rd.Text);
                                                 }
 
-                                                if (MoreConverChk.Checked & UnitName3rd.Text !=  "" & UnitName4th.Text !=  "") {
+                                                if (MoreConverChk.Checked & UnitName4th.Text !=  "") {
                                                     cmdSave.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Conversion.Val(Cost4th.Text);
                                                     cmdSave.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Conversion.Val(RetailAmt4th.Text);
                                                     cmdSave.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Conversion.Val(WholeSale4th.Text);
