@@ -451,6 +451,8 @@ namespace DordaFen
         {
             UnitName2nd.Text = ConvUnitBigger.Text;
             Qty2nd.Text = Conversions.ToString(1);
+            if (Conversion.Val(QtyBigger.Text) == 0d)
+                return;
 
             Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text));
             RetailAmt2nd.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text));
@@ -459,6 +461,8 @@ namespace DordaFen
         }
         private void Qty2nd_TextChanged(object sender, EventArgs e)
         {
+            if (Conversion.Val(QtyBigger.Text) == 0d)
+                return;
             Cost2nd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
             RetailAmt2nd.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
             WholeSale2nd.Text = Conversions.ToString(Conversion.Val(WholeSaleBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty2nd.Text));
@@ -466,6 +470,8 @@ namespace DordaFen
         }
         private void Qty3rd_TextChanged(object sender, EventArgs e)
         {
+            if (Conversion.Val(QtyBigger.Text) == 0d)
+                return;
             Cost3rd.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty3rd.Text));
             RetailAmt3rd.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty3rd.Text));
             WholeSale3rd.Text = Conversions.ToString(Conversion.Val(WholeSaleBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty3rd.Text));
@@ -473,6 +479,8 @@ namespace DordaFen
         }
         private void Qty4th_TextChanged(object sender, EventArgs e)
         {
+            if (Conversion.Val(QtyBigger.Text) == 0d)
+                return;
             Cost4th.Text = Conversions.ToString(Conversion.Val(CostBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty4th.Text));
             RetailAmt4th.Text = Conversions.ToString(Conversion.Val(RetailAmtBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty4th.Text));
             WholeSale4th.Text = Conversions.ToString(Conversion.Val(WholeSaleBigger.Text) / Conversion.Val(QtyBigger.Text) * Conversion.Val(Qty4th.Text));
