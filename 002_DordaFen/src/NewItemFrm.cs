@@ -259,7 +259,7 @@ public partial class NewItemFrm : Form
                 itemCmd.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Conversion.Val(WholeSale3rd.Text);
                 itemCmd.Parameters.Add("@IItemMRPRate", SqlDbType.Money).Value = Conversion.Val(MRPPrice3rd.Text);
             }
-            if (MoreConverChk.Checked && UnitName3rd.Text != "" && UnitName4th.Text != "")
+            if (MoreConverChk.Checked && UnitName4th.Text != "")
             {
                 itemCmd.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Conversion.Val(Cost4th.Text);
                 itemCmd.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Conversion.Val(RetailAmt4th.Text);
@@ -462,9 +462,11 @@ public partial class NewItemFrm : Form
         }
 
         // The controls are removed and rebuilt from the designer, and the load handler runs again,
-        // so every field returns to its starting state. The old controls are dropped without being
-        // disposed.
+        // so every field returns to its starting state. The old controls are disposed once removed.
+        Control[] oldControls = new Control[this.Controls.Count];
+        this.Controls.CopyTo(oldControls, 0);
         this.Controls.Clear();
+        foreach (Control oldControl in oldControls) oldControl.Dispose();
         InitializeComponent();
         // The EventArgs is passed as the sender argument too.
         NewItemFrm_Load(e, e);
