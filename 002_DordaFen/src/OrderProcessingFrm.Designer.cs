@@ -220,7 +220,7 @@ namespace DordaFen
         {
             TransactionSingleTBLTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
             TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSBranch(DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", My.MyProject.Forms.MdiMainFrm.branchlbl.Text);
-            TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales Order'and MSBranch ='" + My.MyProject.Forms.MdiMainFrm.branchlbl.Text + "'and MSProcessStatus <>'Imported'and MSParyt ='" + LedNameComboBox.Text + "'";
+            TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales Order'and MSBranch ='" + My.MyProject.Forms.MdiMainFrm.branchlbl.Text + "'and MSProcessStatus <>'Imported'and MSParyt ='" + LedNameComboBox.Text.Replace("'", "''") + "'";
             TransactionSingleTBLDataGridView.Visible = true;
             Panel3.Width = 111;
         }
