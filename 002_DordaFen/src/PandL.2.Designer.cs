@@ -65,8 +65,8 @@ namespace DordaFen
                 cmd250.CommandType = CommandType.Text;
                 cmd250.CommandText = queryText1;
                 cmd250.Parameters.AddWithValue("@Branch", i);
-                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"));
-                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"));
+                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.Date);
+                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.Date);
                 cmd250.ExecuteNonQuery();
                 con250.Close();
 
@@ -103,8 +103,8 @@ namespace DordaFen
                 cmd250 = con250.CreateCommand();
                 cmd250.CommandType = CommandType.Text;
                 cmd250.CommandText = queryText2;
-                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"));
-                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"));
+                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.Date);
+                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.Date);
                 cmd250.ExecuteNonQuery();
                 con250.Close();
                 con252.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text + ";Persist Security Info=True";
@@ -146,8 +146,8 @@ namespace DordaFen
                 cmd251.CommandType = CommandType.Text;
                 cmd251.CommandText = queryText1;
                 cmd251.Parameters.AddWithValue("@Branch", i);
-                cmd251.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"));
-                cmd251.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"));
+                cmd251.Parameters.AddWithValue("@FromDate", OldDate.Value.Date);
+                cmd251.Parameters.AddWithValue("@ToDate", EndDate.Value.Date);
                 cmd251.ExecuteNonQuery();
                 con251.Close();
                 con253.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text + ";Persist Security Info=True";
@@ -182,8 +182,8 @@ namespace DordaFen
                 cmd251 = con251.CreateCommand();
                 cmd251.CommandType = CommandType.Text;
                 cmd251.CommandText = queryText2;
-                cmd251.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"));
-                cmd251.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"));
+                cmd251.Parameters.AddWithValue("@FromDate", OldDate.Value.Date);
+                cmd251.Parameters.AddWithValue("@ToDate", EndDate.Value.Date);
                 cmd251.ExecuteNonQuery();
                 con251.Close();
                 con253.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text + ";Persist Security Info=True";
