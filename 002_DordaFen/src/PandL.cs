@@ -1,6 +1,7 @@
 using System;
 using System.CodeDom.Compiler;
 using System.Data;
+using System.Globalization;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using System.Data.SqlClient;
@@ -268,7 +269,7 @@ namespace DordaFen
                     cmd.Parameters.AddWithValue("@toDate", opend);
                     SqlDataReader dr = cmd.ExecuteReader();
                     if (dr.Read())
-                    { if (!Information.IsDBNull(dr[0])) drval = dr[0].ToString(); }
+                    { if (!Information.IsDBNull(dr[0])) drval = Convert.ToString(dr[0], CultureInfo.InvariantCulture); }
                     // Each reader is closed before its connection is closed, and the connection is
                     // closed before the next query reopens it.
                     dr.Close();
@@ -289,7 +290,7 @@ namespace DordaFen
                     cmd.Parameters.AddWithValue("@toDate", opend);
                     SqlDataReader cr = cmd.ExecuteReader();
                     if (cr.Read())
-                    { if (!Information.IsDBNull(cr[0])) crval = cr[0].ToString(); }
+                    { if (!Information.IsDBNull(cr[0])) crval = Convert.ToString(cr[0], CultureInfo.InvariantCulture); }
                     cr.Close();
                     con.Close();
                     // The opening stock value is the net Inventory debit balance for the window.
@@ -324,7 +325,7 @@ namespace DordaFen
                     cmd3.Parameters.AddWithValue("@toDate", end2);
                     SqlDataReader dr3 = cmd3.ExecuteReader();
                     if (dr3.Read())
-                    { if (!Information.IsDBNull(dr3[0])) drval2 = dr3[0].ToString(); }
+                    { if (!Information.IsDBNull(dr3[0])) drval2 = Convert.ToString(dr3[0], CultureInfo.InvariantCulture); }
                     dr3.Close();
                     con3.Close();
                     
@@ -343,7 +344,7 @@ namespace DordaFen
                     cmd3.Parameters.AddWithValue("@toDate", end2);
                     SqlDataReader cr3 = cmd3.ExecuteReader();
                     if (cr3.Read())
-                    { if (!Information.IsDBNull(cr3[0])) crval2 = cr3[0].ToString(); }
+                    { if (!Information.IsDBNull(cr3[0])) crval2 = Convert.ToString(cr3[0], CultureInfo.InvariantCulture); }
                     cr3.Close();
                     con3.Close();
                     // Closing stock is debits minus credits over the wider window. For example,
@@ -373,7 +374,7 @@ namespace DordaFen
                     cmd.Parameters.AddWithValue("@toDate", opend);
                     SqlDataReader dr = cmd.ExecuteReader();
                     if (dr.Read())
-                    { if (!Information.IsDBNull(dr[0])) drval = dr[0].ToString(); }
+                    { if (!Information.IsDBNull(dr[0])) drval = Convert.ToString(dr[0], CultureInfo.InvariantCulture); }
                     dr.Close();
                     con.Close();
 
@@ -391,7 +392,7 @@ namespace DordaFen
                     cmd.Parameters.AddWithValue("@toDate", opend);
                     SqlDataReader cr = cmd.ExecuteReader();
                     if (cr.Read())
-                    { if (!Information.IsDBNull(cr[0])) crval = cr[0].ToString(); }
+                    { if (!Information.IsDBNull(cr[0])) crval = Convert.ToString(cr[0], CultureInfo.InvariantCulture); }
                     cr.Close();
                     con.Close();
                     OPeningStockTxt.Text = Conversions.ToString(Conversion.Val(drval) - Conversion.Val(crval));
@@ -416,7 +417,7 @@ namespace DordaFen
                     cmd3.Parameters.AddWithValue("@toDate", end2);
                     SqlDataReader dr3 = cmd3.ExecuteReader();
                     if (dr3.Read())
-                    { if (!Information.IsDBNull(dr3[0])) drval2 = dr3[0].ToString(); }
+                    { if (!Information.IsDBNull(dr3[0])) drval2 = Convert.ToString(dr3[0], CultureInfo.InvariantCulture); }
                     dr3.Close();
                     con3.Close();
 
@@ -434,7 +435,7 @@ namespace DordaFen
                     cmd3.Parameters.AddWithValue("@toDate", end2);
                     SqlDataReader cr3 = cmd3.ExecuteReader();
                     if (cr3.Read())
-                    { if (!Information.IsDBNull(cr3[0])) crval2 = cr3[0].ToString(); }
+                    { if (!Information.IsDBNull(cr3[0])) crval2 = Convert.ToString(cr3[0], CultureInfo.InvariantCulture); }
                     cr3.Close();
                     con3.Close();
                     ClossingStockTxt.Text = Conversions.ToString(Conversion.Val(drval2) - Conversion.Val(crval2));
