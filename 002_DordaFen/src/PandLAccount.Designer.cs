@@ -14,7 +14,7 @@ public partial class PandL : System.Windows.Forms.Form
                 var withBlock = con250;
                 string wherecon = BranchCombo.Text;
                 string srt = " BEGIN";
-                string srt1 = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + StartDate.Value.ToString("MM/dd/yyyy") + "' And '" + EndDate.Value.ToString("MM/dd/yyyy") + "');";
+                string srt1 = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + StartDate.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) + "' And '" + EndDate.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) + "');";
                 string srt2 = " SET @Counter = @Counter +1";
                 string srt3 = " END";
                 string srt4 = "DECLARE @Counter INT\r\nDECLARE @Qty INT = 50\r\nSET @Counter = 1\r\nWHILE @Counter <= @Qty" + srt + srt1 + srt2 + srt3;
