@@ -44,6 +44,10 @@ namespace DordaFen
 				{
 					if (flag)
 					{
+						if (this.TransactionSingleTBLDataGridView.CurrentRow == null)
+						{
+							return;
+						}
 						base.WindowState = global::System.Windows.Forms.FormWindowState.Minimized;
 						DordaFen.My.MyProject.Forms.MainTransaction2.MdiParent = DordaFen.My.MyProject.Forms.MdiMainFrm;
 						DordaFen.My.MyProject.Forms.MainTransaction2.Width = DordaFen.My.MyProject.Forms.MdiMainFrm.Width - 75;
@@ -167,6 +171,10 @@ namespace DordaFen
 			{
 				if (flag)
 				{
+					if (this.TransactionSingleTBLDataGridView.CurrentRow == null)
+					{
+						return;
+					}
 					base.WindowState = global::System.Windows.Forms.FormWindowState.Minimized;
 					DordaFen.My.MyProject.Forms.MainTransaction2.MdiParent = DordaFen.My.MyProject.Forms.MdiMainFrm;
 					DordaFen.My.MyProject.Forms.MainTransaction2.Width = DordaFen.My.MyProject.Forms.MdiMainFrm.Width - 75;
