@@ -217,7 +217,7 @@ namespace DordaFen
                 this.pvrptgenat.Text = "Report Generated At : " + this.generatedatpicker.Text + " " + this.reportgeneratedtime.Text;
                 this.ReportTittleTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
                 this.ReportTittleTableAdapter.Fill(this.DordaFenDBDataSet.ReportTittle);
-                this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text + "'";
+                this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text.Replace("'", "''") + "'";
                 this.ReportTittleDataGridView.CurrentRow.Cells[2].Value = this.pvtittle.Text;
                 this.ReportTittleDataGridView.CurrentRow.Cells[3].Value = this.pvdatebetween.Text;
                 this.ReportTittleDataGridView.CurrentRow.Cells[4].Value = this.pvrptgenat.Text;
@@ -228,28 +228,28 @@ namespace DordaFen
                 this.TransactionSingleTBLTableAdapter.FillByMSVoucherNameDateRange(this.DordaFenDBDataSet.TransactionSingleTBL, this.VoucherCmb.Text, Conversions.ToString(this.DateTimePicker1.Value), Conversions.ToString(this.DateTimePicker2.Value));
                 this.CompanyTBLTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
                 this.CompanyTBLTableAdapter.Fill(this.DordaFenDBDataSet.CompanyTBL);
-                this.CompanyTBLBindingSource.Filter = "ComBranch = '" + this.ComboBox1.Text + "'";
-                this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text + "'";
+                this.CompanyTBLBindingSource.Filter = "ComBranch = '" + this.ComboBox1.Text.Replace("'", "''") + "'";
+                this.ReportTittleBindingSource.Filter = "RptBranch = '" + this.ComboBox1.Text.Replace("'", "''") + "'";
                 if (!this.allbranchcheck.Checked)
                 {
                     if (Operators.CompareString(this.StatusCombo.Text, "", false) == 0)
                     {
-                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSBranch ='" + this.ComboBox1.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSBranch ='" + this.ComboBox1.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                     else
                     {
-                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSBranch ='" + this.ComboBox1.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSProcessStatus ='" + this.StatusCombo.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSBranch ='" + this.ComboBox1.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSProcessStatus ='" + this.StatusCombo.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                 }
                 if (this.allbranchcheck.Checked)
                 {
                     if (Operators.CompareString(this.StatusCombo.Text, "", false) == 0)
                     {
-                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                     else
                     {
-                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSProcessStatus ='" + this.StatusCombo.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text + "%'";
+                        this.TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + this.DateTimePicker1.Text + "'and MSDate <='" + this.DateTimePicker2.Text + "'and MSVoucherName ='" + this.VoucherCmb.Text + "'and MSModeOfPayment Like '%" + this.ComboBox5.Text + "'and MSProcessStatus ='" + this.StatusCombo.Text + "'and MSUser Like '%" + this.ComboBox3.Text + "'and MSParyt Like '%" + this.PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + this.EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                 }
                 this.TransactionSingleTBLDataGridView.Visible = true;
