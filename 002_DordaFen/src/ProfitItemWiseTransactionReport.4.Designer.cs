@@ -13,6 +13,11 @@ namespace DordaFen
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class ProfitItemWiseTransactionReport : Form
 	{
+		private static string EscapeFilterValue(string value)
+		{
+			return value.Replace("'", "''");
+		}
+
 		private void Button3_Click(object sender, EventArgs e)
 		{
 			 pvtittle.Text = VoucherCmb.Text + " Profit Analysis";
@@ -47,7 +52,7 @@ namespace DordaFen
 
                     ReportTittleTableAdapter.Connection.ConnectionString = MyProject.Forms.Form1.DTConText.Text;
                     ReportTittleTableAdapter.Fill(DordaFenDBDataSet.ReportTittle);
-                    ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'";
+                    ReportTittleBindingSource.Filter = "RptBranch = '" + EscapeFilterValue(ComboBox1.Text) + "'";
                     ReportTittleDataGridView.CurrentRow.Cells[2].Value = pvtittle.Text;
                     ReportTittleDataGridView.CurrentRow.Cells[3].Value = pvdatebetween.Text;
                     ReportTittleDataGridView.CurrentRow.Cells[4].Value = pvrptgenat.Text;
@@ -58,117 +63,118 @@ namespace DordaFen
                     TransactionsTBLTableAdapter.FillByMVoucherNameDateRange(DordaFenDBDataSet.TransactionsTBL, VoucherCmb.Text, Conversions.ToString(DateTimePicker1.Value), Conversions.ToString(DateTimePicker2.Value));
                     CompanyTBLTableAdapter.Connection.ConnectionString = MyProject.Forms.Form1.DTConText.Text;
                     CompanyTBLTableAdapter.Fill(DordaFenDBDataSet.CompanyTBL);
-                    CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text + "'";
-                    ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'";
+                    CompanyTBLBindingSource.Filter = "ComBranch = '" + EscapeFilterValue(ComboBox1.Text) + "'";
+                    ReportTittleBindingSource.Filter = "RptBranch = '" + EscapeFilterValue(ComboBox1.Text) + "'";
                     if (!(allbranchcheck.Checked))
                     {
                         if (ConditionCmb.Text == "Default Report")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Mode Of Payment")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + MOPCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + EscapeFilterValue(MOPCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MMop ='" + MOPCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MMop ='" + EscapeFilterValue(MOPCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Party")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + PartyCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + EscapeFilterValue(PartyCombo.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MParty ='" + PartyCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MParty ='" + EscapeFilterValue(PartyCombo.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Employee")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EmployeeCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EscapeFilterValue(EmployeeCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MEmployee ='" + EmployeeCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MEmployee ='" + EscapeFilterValue(EmployeeCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By User")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + UserCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + EscapeFilterValue(UserCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MUser ='" + UserCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MUser ='" + EscapeFilterValue(UserCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Voucher Status")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + StatusCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + EscapeFilterValue(StatusCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MProcessStatus ='" + StatusCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MProcessStatus ='" + EscapeFilterValue(StatusCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Item")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + ItemCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + EscapeFilterValue(ItemCombo.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MItemCode ='" + ItemCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MItemCode ='" + EscapeFilterValue(ItemCombo.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Category")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + CategoryCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + EscapeFilterValue(CategoryCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MCategory ='" + CategoryCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MCategory ='" + EscapeFilterValue(CategoryCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Manufacturer")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + ManufactCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + EscapeFilterValue(ManufactCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MManufacturer ='" + ManufactCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MManufacturer ='" + EscapeFilterValue(ManufactCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Tax Class")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + TaxClassCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + EscapeFilterValue(TaxClassCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MTaxClass ='" + TaxClassCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MTaxClass ='" + EscapeFilterValue(TaxClassCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Mode Of Item")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + EscapeFilterValue(Modeofitemcmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MModeOfItem ='" + EscapeFilterValue(Modeofitemcmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Section")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + SectionCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + EscapeFilterValue(SectionCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MSection ='" + SectionCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MSection ='" + EscapeFilterValue(SectionCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Pricelist")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + PriceListCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + EscapeFilterValue(PriceListCmb.Text) + "'";
                             if (VoucherCmb.Text == "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MPriceList ='" + PriceListCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + EscapeFilterValue(ComboBox1.Text) + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + EscapeFilterValue(ComboBox4.Text) + "'and MPriceList ='" + EscapeFilterValue(PriceListCmb.Text) + "'";
                         }
                     }
                     ;
                     if (allbranchcheck.Checked)
                     {
+                        TransactionsTBLBindingSource.RemoveFilter();
                         if (ConditionCmb.Text == "Default Report")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
@@ -178,73 +184,73 @@ namespace DordaFen
                         if (ConditionCmb.Text == "By Mode Of Payment")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + MOPCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + EscapeFilterValue(MOPCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Party")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + PartyCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + EscapeFilterValue(PartyCombo.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Employee")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EmployeeCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EscapeFilterValue(EmployeeCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By User")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + UserCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + EscapeFilterValue(UserCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Voucher Status")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + StatusCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + EscapeFilterValue(StatusCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Item")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + ItemCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + EscapeFilterValue(ItemCombo.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Category")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + CategoryCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + EscapeFilterValue(CategoryCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Manufacturer")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + ManufactCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + EscapeFilterValue(ManufactCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Tax Class")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + TaxClassCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + EscapeFilterValue(TaxClassCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Mode Of Item")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + EscapeFilterValue(Modeofitemcmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Section")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + SectionCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + EscapeFilterValue(SectionCmb.Text) + "'";
                         }
                         ;
                         if (ConditionCmb.Text == "By Pricelist")
                         {
                             if (VoucherCmb.Text != "Stock Transfer")
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + PriceListCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + EscapeFilterValue(PriceListCmb.Text) + "'";
                         }
                     }
                 }
