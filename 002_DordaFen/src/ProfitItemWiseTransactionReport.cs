@@ -35,7 +35,7 @@ namespace DordaFen
                 TransactionsTBLDataGridView.Visible = false;
                 ReportViewer1.Visible = true;
                 ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill;
-                this.ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\\Templates\\Reports\\SalesProfitItem\\" + pvtemplatescmb.Text + ".rdlc";
+                this.ReportViewer1.LocalReport.ReportPath = dpath + "\\Templates\\Reports\\SalesProfitItem\\" + pvtemplatescmb.Text + ".rdlc";
 
 
                 ReportViewer1.RefreshReport();
