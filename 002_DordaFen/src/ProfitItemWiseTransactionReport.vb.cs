@@ -73,11 +73,11 @@ namespace DordaFen
                 {
                     if (Operators.CompareString(StatusCombo.Text, "", false) == 0)
                     {
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text.Replace("'", "''") + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                     else
                     {
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MProcessStatus ='" + StatusCombo.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text.Replace("'", "''") + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MProcessStatus ='" + StatusCombo.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                 }
 
@@ -85,11 +85,11 @@ namespace DordaFen
                 {
                     if (Operators.CompareString(StatusCombo.Text, "", false) == 0)
                     {
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text.Replace("'", "''") + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                     else
                     {
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MProcessStatus ='" + StatusCombo.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'";
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text.Replace("'", "''") + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MProcessStatus ='" + StatusCombo.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'";
                     }
                 }
 
@@ -384,6 +384,10 @@ namespace DordaFen
 
         private void Button18_Click(object sender, EventArgs e)
         {
+            if (TransactionsTBLDataGridView.CurrentRow == null)
+            {
+                return;
+            }
             if (Operators.CompareString(ComboBox1.Text, MyProject.Forms.MdiMainFrm.branchlbl.Text, false) == 0)
             {
                 WindowState = FormWindowState.Minimized;
