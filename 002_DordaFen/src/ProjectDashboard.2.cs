@@ -22,6 +22,19 @@ namespace DordaFen
                 // without changing its string here silently disables that search.
                 if ((Operators.CompareString(this.ItemSearchModeComboBox.Text, "Project No Search", false) == 0))
                 {
+                    // The project number must convert to an integer. Text such as "12A" makes
+                    // Conversions.ToInteger throw; the error is shown as a message and no
+                    // query runs.
+                    int projNo;
+                    try
+                    {
+                        projNo = Conversions.ToInteger(this.SearchText2.Text);
+                    }
+                    catch (global::System.Exception ex)
+                    {
+                        global::System.Windows.Forms.MessageBox.Show(ex.Message);
+                        return;
+                    }
                     // "All" is the only value that drops the status filter. Any other SelectionLbl
                     // text is passed to the query as the status to match.
                     if ((Operators.CompareString(this.SelectionLbl.Text, "All", false) == 0))
@@ -30,17 +43,13 @@ namespace DordaFen
                         // The adapter then always uses the database the user logged into, even if
                         // it changed since the form loaded.
                         this.ProjectHeadTableAdapter.Connection.ConnectionString = global::DordaFen.My.MyProject.Forms.Form1.DTConText.Text;
-                        // The project number must convert to an integer. Text such as "12A" makes
-                        // Conversions.ToInteger throw, and this handler has no try/catch, so the
-                        // error is not shown as a message here.
-                        this.ProjectHeadTableAdapter.FillByProjVcNoProjBranchEquel(this.DordaFenDBDataSet.ProjectHead, new int?(Conversions.ToInteger(this.SearchText2.Text)), global::DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text);
+                        this.ProjectHeadTableAdapter.FillByProjVcNoProjBranchEquel(this.DordaFenDBDataSet.ProjectHead, new int?(projNo), global::DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text);
                     }
                     else
                     {
                         this.ProjectHeadTableAdapter.Connection.ConnectionString = global::DordaFen.My.MyProject.Forms.Form1.DTConText.Text;
-                        // The status-filtered form of the number search. It takes the same integer
-                        // rule as the unfiltered call above.
-                        this.ProjectHeadTableAdapter.FillByProjVcNoProjBranchProjectStatus(this.DordaFenDBDataSet.ProjectHead, new int?(Conversions.ToInteger(this.SearchText2.Text)), global::DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text, this.SelectionLbl.Text);
+                        // The status-filtered form of the number search, with the same number.
+                        this.ProjectHeadTableAdapter.FillByProjVcNoProjBranchProjectStatus(this.DordaFenDBDataSet.ProjectHead, new int?(projNo), global::DordaFen.My.MyProject.Forms.MdiMainFrm.branchlbl.Text, this.SelectionLbl.Text);
                     }
                 }
 
