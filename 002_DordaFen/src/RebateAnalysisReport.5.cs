@@ -123,7 +123,9 @@ public partial class RebateAnalysisReport : Form
 		catch (Exception value)
 		{
 			ProjectData.SetProjectError(value);
+			Interaction.MsgBox("The report could not be saved as PDF: " + value.Message, MsgBoxStyle.Critical, "Export Failed");
 			ProjectData.ClearProjectError();
+			throw;
 		}
 	}
 
@@ -165,7 +167,14 @@ public partial class RebateAnalysisReport : Form
 			string text4 = DateTimePicker1.Value.ToString("dd-MM-yyyy") + " To " + DateTimePicker2.Value.ToString("dd-MM-yyyy");
 			string fileName = text3 + " " + text4 + ".pdf";
 			string text5 = Path.Combine(text2, fileName);
-			ExportReportToPDF(ReportViewer1, text5);
+			try
+			{
+				ExportReportToPDF(ReportViewer1, text5);
+			}
+			catch (Exception)
+			{
+				return;
+			}
 			OpenWhatsAppWithFile(text5);
 		}
 		else
