@@ -86,25 +86,39 @@ values(
                                 if (con2.State == System.Data.ConnectionState.Open)
                                     con2.Close();
                                 con2.Open();
+                                var tran = con2.BeginTransaction();
+                                try
+                                {
                                 cmd2 = con2.CreateCommand();
+                                cmd2.Transaction = tran;
                                 cmd2.CommandType = System.Data.CommandType.Text;
                                 cmd2.CommandText = "delete FROM LedgerVoucherTBL where LedSinVoucherNo = @VcNo and LedSinBranch = @Branch and LedSinVoucherName = @VcName";
                                 cmd2.Parameters.AddWithValue("@VcNo", VcNoTxt.Text);
                                 cmd2.Parameters.AddWithValue("@Branch", My.MyProject.Forms.MdiMainFrm.branchlbl.Text);
                                 cmd2.Parameters.AddWithValue("@VcName", TittleHead.Text);
                                 cmd2.ExecuteNonQuery();
-                                con2.Close();
                                 con3.ConnectionString = My.MyProject.Forms.MdiMainFrm.DTConText.Text + ";Persist Security Info=True";
                                 if (con3.State == System.Data.ConnectionState.Open)
                                     con3.Close();
                                 con3.Open();
-                                cmd3 = con3.CreateCommand();
+                                cmd3 = con2.CreateCommand();
+                                cmd3.Transaction = tran;
                                 cmd3.CommandType = System.Data.CommandType.Text;
                                 cmd3.CommandText = "delete FROM LedgerMainTBL where LedVoucherNumber = @VcNo and LedBranch = @Branch and LedVoucherName = @VcName";
                                 cmd3.Parameters.AddWithValue("@VcNo", VcNoTxt.Text);
                                 cmd3.Parameters.AddWithValue("@Branch", My.MyProject.Forms.MdiMainFrm.branchlbl.Text);
                                 cmd3.Parameters.AddWithValue("@VcName", TittleHead.Text);
                                 cmd3.ExecuteNonQuery();
+                                tran.Commit();
+                                }
+                                catch
+                                {
+                                    tran.Rollback();
+                                    con2.Close();
+                                    con3.Close();
+                                    throw;
+                                }
+                                con2.Close();
                                 con3.Close();
                                 Validate();
                                 LedgerMainTBLBindingSource.EndEdit();
