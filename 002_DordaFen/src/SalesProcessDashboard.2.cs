@@ -507,7 +507,7 @@ namespace DordaFen
 				TotalLBL2.Text = string.Format(format, Conversions.ToDouble(TotalLBL2.Text));
 				// Group separators are removed after formatting, so "1,234.50" is shown as
 				// "1234.50".
-				TotalLBL2.Text = TotalLBL2.Text.Replace(",", string.Empty);
+				TotalLBL2.Text = TotalLBL2.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, string.Empty);
 				TittleLBL.Text = "Pending Quotations";
 			}
 			else
