@@ -483,7 +483,9 @@ namespace DordaFen
         /// </summary>
         private void TransactionSingleTBLDataGridView_DoubleClick(object sender, EventArgs e)
         {
-            if (TransactionSingleTBLDataGridView.RowCount != Conversion.Val("0"))
+            if (DordaFen.My.MyProject.Forms.MainTransaction2.Visible)
+                Interaction.MsgBox("Please Close The Opened Voucher.", MsgBoxStyle.OkOnly, null);
+            else if (TransactionSingleTBLDataGridView.RowCount != Conversion.Val("0"))
             {
                 DordaFen.My.MyProject.Forms.MainTransaction2.MdiParent = DordaFen.My.MyProject.Forms.MdiMainFrm;
                 DordaFen.My.MyProject.Forms.MainTransaction2.Width = DordaFen.My.MyProject.Forms.MdiMainFrm.Width - 75;
