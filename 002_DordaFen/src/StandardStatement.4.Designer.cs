@@ -422,6 +422,11 @@ namespace DordaFen
                 TransactionsTBLTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
                 TransactionsTBLTableAdapter.FillByVCNameBranchVcNo(DordaFenDBDataSet.TransactionsTBL, Convert.ToString(LedgerMainTBLDataGridView.CurrentRow.Cells[6].Value), Convert.ToString(LedgerMainTBLDataGridView.CurrentRow.Cells[7].Value), (int?)LedgerMainTBLDataGridView.CurrentRow.Cells[8].Value);
 
+                if (TransactionsTBLDataGridView.CurrentRow is null)
+                {
+                    LedgerMainTBLBindingSource.MoveNext();
+                    continue;
+                }
                 RichTextBox r = RichTextBox1;
                 r.Clear();
                 r.AppendText("Party   : " + Convert.ToString(TransactionsTBLDataGridView.CurrentRow.Cells[2].Value) + Environment.NewLine);
