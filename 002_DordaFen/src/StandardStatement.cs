@@ -542,6 +542,10 @@ namespace DordaFen
 		{
 			// Cell 16 of the selected row supplies the entry id for the reconciliation dialog, so
 			// a current row must exist. ShowDialog blocks until that dialog closes.
+			if (LedgerMainTBLDataGridView.CurrentRow == null)
+			{
+				return;
+			}
 			MyProject.Forms.StatementRecon.IDTxt.Text = Conversions.ToString(LedgerMainTBLDataGridView.CurrentRow.Cells[16].Value);
 			MyProject.Forms.StatementRecon.ShowDialog();
 		}
