@@ -90,7 +90,7 @@ namespace DordaFen
 			{
                 string branch = BranchCombo.Text;
                 string beginText = " BEGIN";
-                string updateText = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + StartDate.Value.ToString("MM/dd/yyyy") + "' And '" + EndDate.Value.ToString("MM/dd/yyyy") + "');";
+                string updateText = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + StartDate.Value.ToString("yyyyMMdd", global::System.Globalization.CultureInfo.InvariantCulture) + "' And '" + EndDate.Value.ToString("yyyyMMdd", global::System.Globalization.CultureInfo.InvariantCulture) + "');";
                 string counterText = " SET @Counter = @Counter +1";
                 string endText = " END";
                 string periodQuery = "DECLARE @Counter INT" + "\r\n"  + "DECLARE @Qty INT = 50" + "\r\n"  + "SET @Counter = 1" + "\r\n"  + "WHILE @Counter <= @Qty" + beginText + updateText + counterText + endText;
