@@ -75,7 +75,7 @@ namespace DordaFen
                         AccTBtblDataGridView.CurrentRow.Cells[2].Value = Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject("      ", AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value), "  ["), TEMPANS), "]");
                     }
 
-                    else if (Conversion.Val(tempanswer.Text) != 0d)
+                    else if (Conversion.Val(tempanswer.Text) != 0d || Conversion.Val(Tempanswer2.Text) != 0d)
 
                     {
                         AccTBtblBindingSource.AddNew();
