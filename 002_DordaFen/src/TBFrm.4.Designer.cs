@@ -50,7 +50,7 @@ namespace DordaFen
 				var loopTo = Conversion.Val(n1);
 				for (int i1 = 1; i1 < loopTo; i1++)
 				{
-					LedgerHeadTblBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject("LedLedgerType = '", AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value), "'"));
+					LedgerHeadTblBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject("LedLedgerType = '", Conversions.ToString(AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value).Replace("'", "''")), "'"));
 
 					string sum1 = Conversions.ToString(0);
 					int i3 = 0;
@@ -83,7 +83,7 @@ namespace DordaFen
 						AccTBtblBindingSource.AddNew();
 						AccTBtblDataGridView.CurrentRow.Cells[2].Value = Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject("      ", AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value), "  ["), antot), "]");
 					}
-					else if (Conversion.Val(tempanswer.Text) != 0d)
+					else if (Conversion.Val(antot) != 0d)
 					{
 						AccTBtblBindingSource.AddNew();
 						AccTBtblDataGridView.CurrentRow.Cells[2].Value = Operators.AddObject(Operators.AddObject(Operators.AddObject(Operators.AddObject("      ", AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value), "  ["), antot), "]");
@@ -287,7 +287,7 @@ namespace DordaFen
 			var loopTo = Conversion.Val(n1);
 			for (int i1 = 1; i1 < loopTo; i1++)
 			{
-				LedgerHeadTblBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject("LedLedgerType = '", AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value), "'"));
+				LedgerHeadTblBindingSource.Filter = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject("LedLedgerType = '", Conversions.ToString(AccountGroupHeadDataGridView.CurrentRow.Cells[0].Value).Replace("'", "''")), "'"));
 				string sum1 = Conversions.ToString(0);
 				int i2 = 0;
 				while (i2 <= LedgerHeadTblDataGridView.RowCount - 1)
