@@ -34,9 +34,9 @@ using DordaFen;
                 // connection given in Form1.
                 ReportTittleTableAdapter.Connection.ConnectionString = MyProject.Forms.Form1.DTConText.Text;
                 ReportTittleTableAdapter.Fill(DordaFenDBDataSet.ReportTittle);
-                // The path is built from the process working directory, not the application
-                // folder. The template name maps to Templates\Reports\GCCvatPV\<name>.rdlc.
-                ReportViewer2.LocalReport.ReportPath = System.Environment.CurrentDirectory + @"\Templates\" + @"Reports\" + @"GCCvatPV\" + pvtemplatescmb.Text + ".rdlc";
+                // The path is built from the application folder, not the process working
+                // directory. The template name maps to Templates\Reports\GCCvatPV\<name>.rdlc.
+                ReportViewer2.LocalReport.ReportPath = MyProject.Application.Info.DirectoryPath + @"\Templates\" + @"Reports\" + @"GCCvatPV\" + pvtemplatescmb.Text + ".rdlc";
                 ReportViewer2.RefreshReport();
                 ReportViewer2.Dock = System.Windows.Forms.DockStyle.Fill;
                 ReportViewer2.Visible = true;
