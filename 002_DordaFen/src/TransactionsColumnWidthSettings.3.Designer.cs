@@ -8,6 +8,11 @@ namespace DordaFen
 {
 	public partial class TransactionsColumnWidthSettings : Form
 	{
+		private static void SetColumnWidth(DataGridViewColumn column, string text)
+		{
+			column.Width = (int)Math.Max(column.MinimumWidth, Math.Min(65536d, Math.Round(Conversion.Val(text))));
+		}
+
 		private void WSearchRetailTextBox_TextChanged(object sender, EventArgs e)
 		{
 			if (Conversion.Val(WSearchRetailTextBox.Text) == 0d)
@@ -17,9 +22,9 @@ namespace DordaFen
 			}
 			else
 			{
-				chkretail.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Width = checked((int)Math.Round(Conversion.Val(WSearchRetailTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12], WSearchRetailTextBox.Text);
+				chkretail.Checked = true;
 			}
 		}
 
@@ -48,7 +53,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Width = checked((int)Math.Round(Conversion.Val(WSearchWholeSaleTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13], WSearchWholeSaleTextBox.Text);
 			}
 		}
 
@@ -61,9 +66,9 @@ namespace DordaFen
 			}
 			else
 			{
-				chkwholesale.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Width = checked((int)Math.Round(Conversion.Val(WSearchWholeSaleTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13], WSearchWholeSaleTextBox.Text);
+				chkwholesale.Checked = true;
 			}
 		}
 
@@ -92,7 +97,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Width = checked((int)Math.Round(Conversion.Val(WSearchMRPTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14], WSearchMRPTextBox.Text);
 			}
 		}
 
@@ -105,9 +110,9 @@ namespace DordaFen
 			}
 			else
 			{
-				chkmrp.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Width = checked((int)Math.Round(Conversion.Val(WSearchMRPTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14], WSearchMRPTextBox.Text);
+				chkmrp.Checked = true;
 			}
 		}
 
@@ -136,7 +141,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Width = checked((int)Math.Round(Conversion.Val(WCostRateTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50], WCostRateTextBox.Text);
 			}
 		}
 
@@ -149,9 +154,9 @@ namespace DordaFen
 			}
 			else
 			{
-				CostPriceChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Width = checked((int)Math.Round(Conversion.Val(WCostRateTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50], WCostRateTextBox.Text);
+				CostPriceChk.Checked = true;
 			}
 		}
 
@@ -180,7 +185,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Width = checked((int)Math.Round(Conversion.Val(WCostPlusTaxTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116], WCostPlusTaxTextBox.Text);
 			}
 		}
 
@@ -193,9 +198,9 @@ namespace DordaFen
 			}
 			else
 			{
-				CostPlusTaxChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Width = checked((int)Math.Round(Conversion.Val(WCostPlusTaxTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116], WCostPlusTaxTextBox.Text);
+				CostPlusTaxChk.Checked = true;
 			}
 		}
 
@@ -224,7 +229,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Width = checked((int)Math.Round(Conversion.Val(WFreeQtyTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111], WFreeQtyTextBox.Text);
 			}
 		}
 
@@ -237,9 +242,9 @@ namespace DordaFen
 			}
 			else
 			{
-				freeqtychk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Width = checked((int)Math.Round(Conversion.Val(WFreeQtyTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111], WFreeQtyTextBox.Text);
+				freeqtychk.Checked = true;
 			}
 		}
 
@@ -268,7 +273,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Width = checked((int)Math.Round(Conversion.Val(WFreeAmtTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112], WFreeAmtTextBox.Text);
 			}
 		}
 
@@ -281,9 +286,9 @@ namespace DordaFen
 			}
 			else
 			{
-				freeamtchk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Width = checked((int)Math.Round(Conversion.Val(WFreeAmtTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112], WFreeAmtTextBox.Text);
+				freeamtchk.Checked = true;
 			}
 		}
 
@@ -312,7 +317,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Width = checked((int)Math.Round(Conversion.Val(WEmployeeTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10], WEmployeeTextBox.Text);
 			}
 		}
 
@@ -325,9 +330,9 @@ namespace DordaFen
 			}
 			else
 			{
-				EmployeeChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Width = checked((int)Math.Round(Conversion.Val(WEmployeeTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10], WEmployeeTextBox.Text);
+				EmployeeChk.Checked = true;
 			}
 		}
 
@@ -356,7 +361,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Width = checked((int)Math.Round(Conversion.Val(WLineDescriptionTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56], WLineDescriptionTextBox.Text);
 			}
 		}
 
@@ -369,9 +374,9 @@ namespace DordaFen
 			}
 			else
 			{
-				LineDiscChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Width = checked((int)Math.Round(Conversion.Val(WLineDescriptionTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56], WLineDescriptionTextBox.Text);
+				LineDiscChk.Checked = true;
 			}
 		}
 
@@ -400,7 +405,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Width = checked((int)Math.Round(Conversion.Val(WStockLocationTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76], WStockLocationTextBox.Text);
 			}
 		}
 
@@ -413,9 +418,9 @@ namespace DordaFen
 			}
 			else
 			{
-				StockLocChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Width = checked((int)Math.Round(Conversion.Val(WStockLocationTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76], WStockLocationTextBox.Text);
+				StockLocChk.Checked = true;
 			}
 		}
 
@@ -447,9 +452,9 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129], WPictureTextBox.Text);
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130], WPictureTextBox.Text);
 			}
 		}
 
@@ -463,11 +468,11 @@ namespace DordaFen
 			}
 			else
 			{
-				PictureChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129], WPictureTextBox.Text);
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130].Width = checked((int)Math.Round(Conversion.Val(WPictureTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[130], WPictureTextBox.Text);
+				PictureChk.Checked = true;
 			}
 		}
 
@@ -496,7 +501,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Width = checked((int)Math.Round(Conversion.Val(WLandingCostTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127], WLandingCostTextBox.Text);
 			}
 		}
 
@@ -509,9 +514,9 @@ namespace DordaFen
 			}
 			else
 			{
-				LandingCostChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Width = checked((int)Math.Round(Conversion.Val(WLandingCostTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127], WLandingCostTextBox.Text);
+				LandingCostChk.Checked = true;
 			}
 		}
 
@@ -540,7 +545,7 @@ namespace DordaFen
 			else
 			{
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Width = checked((int)Math.Round(Conversion.Val(WAverageCostTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125], WAverageCostTextBox.Text);
 			}
 		}
 
@@ -553,9 +558,9 @@ namespace DordaFen
 			}
 			else
 			{
-				AvgCostChk.Checked = true;
 				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Visible = true;
-				global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Width = checked((int)Math.Round(Conversion.Val(WAverageCostTextBox.Text)));
+				SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125], WAverageCostTextBox.Text);
+				AvgCostChk.Checked = true;
 			}
 		}
 	}
