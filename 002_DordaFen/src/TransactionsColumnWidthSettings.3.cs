@@ -77,13 +77,14 @@ namespace DordaFen
             }
             else
             {
-                // The box is ticked before the width is written to the grid. If this flips the
-                // tick, SerialNochk_CheckedChanged runs while column 14 still has its previous
-                // width. Its copy-back from the grid can then replace the typed text.
-                SerialNochk.Checked = true;
+                // The width is written to the grid before the box is ticked. If this flips the
+                // tick, SerialNochk_CheckedChanged runs after column 14 already has the new
+                // width, so its copy-back from the grid keeps the typed value.
                 My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[14].Visible = true;
                 // Val keeps the sign and any fraction, so "-5" gives -5 and "120.4" gives 120.
-                My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[14].Width = (int)Math.Round(Conversion.Val(WSnoTextBox.Text));
+                // Values below the column's minimum width are raised to that minimum.
+                My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[14].Width = Math.Max(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[14].MinimumWidth, (int)Math.Round(Conversion.Val(WSnoTextBox.Text)));
+                SerialNochk.Checked = true;
             }
         }
 
@@ -141,7 +142,7 @@ namespace DordaFen
                 // off here sees the old width.
                 DefLangChk.Checked = true;
                 My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[16].Visible = true;
-                My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[16].Width = (int)Math.Round(Conversion.Val(WDefLangTextBox.Text));
+                My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[16].Width = Math.Max(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[16].MinimumWidth, (int)Math.Round(Conversion.Val(WDefLangTextBox.Text)));
             }
         }
 
@@ -726,7 +727,7 @@ namespace DordaFen
                 // reads the previous width.
                 QtyChk.Checked = true;
                 My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[28].Visible = true;
-                My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[28].Width = (int)Math.Round(Conversion.Val(WQtyTextBox.Text));
+                My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[28].Width = Math.Max(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[28].MinimumWidth, (int)Math.Round(Conversion.Val(WQtyTextBox.Text)));
             }
         }
     }
