@@ -70,12 +70,17 @@ namespace DordaFen
             }
             else
             {
-                RateChk.Checked = true;
                 MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[31].Visible = true;
-                // A negative entry such as "-40" is nonzero, so it reaches this width assignment
-                // unchanged.
-                MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[31].Width = Convert.ToInt32(Math.Round(Conversion.Val(WRateTextBox.Text)));
+                // A negative entry such as "-40" is nonzero, so it reaches this width assignment,
+                // which raises it to the column's minimum width.
+                MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[31].Width = ClampedWidth(MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[31], Conversion.Val(WRateTextBox.Text));
+                RateChk.Checked = true;
             }
+        }
+
+        private static int ClampedWidth(DataGridViewColumn column, double value)
+        {
+            return Convert.ToInt32(Math.Min(Math.Max(Math.Round(value), column.MinimumWidth), 65536d));
         }
 
         /// <summary>
@@ -126,9 +131,9 @@ namespace DordaFen
             }
             else
             {
-                DiscountPerChk.Checked = true;
                 MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[32].Visible = true;
-                MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[32].Width = Convert.ToInt32(Math.Round(Conversion.Val(WDiscPerPerQtyTextBox.Text)));
+                MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[32].Width = ClampedWidth(MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[32], Conversion.Val(WDiscPerPerQtyTextBox.Text));
+                DiscountPerChk.Checked = true;
             }
         }
 
@@ -177,9 +182,9 @@ namespace DordaFen
             }
             else
             {
-                DiscountAmtChk.Checked = true;
                 MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[33].Visible = true;
-                MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[33].Width = Convert.ToInt32(Math.Round(Conversion.Val(WDiscAmtPerQtyTextBox.Text)));
+                MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[33].Width = ClampedWidth(MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[33], Conversion.Val(WDiscAmtPerQtyTextBox.Text));
+                DiscountAmtChk.Checked = true;
             }
         }
 
