@@ -63,7 +63,7 @@ namespace DordaFen
 					bool isNegative = Operators.CompareString(sign, "-", false) == 0;
 					if (isNegative)
 					{
-						balance = Strings.Replace(balance, "-", "", 1, -1, CompareMethod.Binary);
+						balance = Strings.Replace(balance, "-", "", 1, 1, CompareMethod.Binary);
 					}
 					// Only the exact values "Liabilities" or "Capital" in column 4 select this
 					// side. The comparison is binary, so a different letter case does not match.
@@ -150,7 +150,7 @@ namespace DordaFen
 					bool isNegative = Operators.CompareString(sign, "-", false) == 0;
 					if (isNegative)
 					{
-						balance = Strings.Replace(balance, "-", "", 1, -1, CompareMethod.Binary);
+						balance = Strings.Replace(balance, "-", "", 1, 1, CompareMethod.Binary);
 					}
 					// Only the exact value "Assets" matches, again compared in binary form.
 					bool isAsset = Operators.ConditionalCompareObjectEqual(this.LedgerHeadTblDataGridView.CurrentRow.Cells[4].Value, @"Assets", false);
@@ -217,13 +217,17 @@ namespace DordaFen
 			}
 			catch (Exception projectError)
 			{
-				// Any exception thrown in the try block leads here. The same liability and asset
-				// passes then run again, starting from whatever rows the grid already holds,
-				// because the clearing loop is not repeated.
+				// Any exception thrown in the try block leads here. The grid is cleared again and
+				// the same liability and asset passes then run again.
 				ProjectData.SetProjectError(projectError);
 				// Column 6 is made visible again because the exception may have occurred before
 				// the same step in the try block.
 				this.AccTBtblDataGridView.Columns[6].Visible = true;
+				int lastRowToRemove = checked(this.AccTBtblDataGridView.Rows.Count - 2);
+				for (int row = 0; row <= lastRowToRemove; row++)
+				{
+					this.AccTBtblDataGridView.Rows.RemoveAt(0);
+				}
 				int ledgerCount = checked(this.LedgerHeadTblDataGridView.RowCount + 1);
 				this.LedgerHeadTblBindingSource.MoveFirst();
 				for (int ledgerIndex = 1; ledgerIndex < ledgerCount; ledgerIndex++)
@@ -246,7 +250,7 @@ namespace DordaFen
 					bool isNegative = Operators.CompareString(sign, "-", false) == 0;
 					if (isNegative)
 					{
-						balance = Strings.Replace(balance, "-", "", 1, -1, CompareMethod.Binary);
+						balance = Strings.Replace(balance, "-", "", 1, 1, CompareMethod.Binary);
 					}
 					bool isLiability = Conversions.ToBoolean(Operators.OrObject(Operators.CompareObjectEqual(this.LedgerHeadTblDataGridView.CurrentRow.Cells[4].Value, @"Liabilities", false), Operators.CompareObjectEqual(this.LedgerHeadTblDataGridView.CurrentRow.Cells[4].Value, @"Capital", false)));
 					if (isLiability)
@@ -320,7 +324,7 @@ namespace DordaFen
 					bool isNegative = Operators.CompareString(sign, "-", false) == 0;
 					if (isNegative)
 					{
-						balance = Strings.Replace(balance, "-", "", 1, -1, CompareMethod.Binary);
+						balance = Strings.Replace(balance, "-", "", 1, 1, CompareMethod.Binary);
 					}
 					bool isAsset = Operators.ConditionalCompareObjectEqual(this.LedgerHeadTblDataGridView.CurrentRow.Cells[4].Value, @"Assets", false);
 					if (isAsset)
@@ -376,6 +380,10 @@ namespace DordaFen
 				// Clears the error recorded by SetProjectError once the rebuild in this block has
 				// finished.
 				ProjectData.ClearProjectError();
+			}
+			finally
+			{
+				this.Cursor = global::System.Windows.Forms.Cursors.Default;
 			}
 		}
 	}
