@@ -611,6 +611,13 @@ namespace DordaFen
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
+                var loopToErr = Conversions.ToInteger(AccTBtblDataGridView.Rows.Count - 2);
+                for (int k = 0; k <= loopToErr; k++)
+                    AccTBtblDataGridView.Rows.RemoveAt(0);
+                Cursor = Cursors.Default;
+                MessageBox.Show(ex.Message);
+                ProjectData.ClearProjectError();
+                return;
                 AccTBtblDataGridView.Columns[6].Visible = false;
                 AccTBtblBindingSource.AddNew();
                 AccTBtblDataGridView.CurrentRow.Cells[2].Value = "OPENING";
