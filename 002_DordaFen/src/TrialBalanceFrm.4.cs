@@ -300,6 +300,12 @@ namespace DordaFen {
             }
             catch (Exception ex) {
                 ProjectData.SetProjectError(ex);
+                try {
+                // Removes the rows left from the failed attempt, keeping the new-row placeholder.
+                int loopto0 = checked(AccTBtblDataGridView.Rows.Count - 2);
+                for (int j = 0; j <= loopto0; j = checked(j + 1)) {
+                    AccTBtblDataGridView.Rows.RemoveAt(0);
+                }
                 AccTBtblDataGridView.Columns[6].Visible = true;
 
                 // This repeats the direct-head pass from the try block, with the same filter,
@@ -380,8 +386,7 @@ namespace DordaFen {
                 AccTBtblDataGridView.CurrentRow.Cells[4].Value = "0";
                 AccTBtblDataGridView.CurrentRow.Cells[5].Value = ClosingStk.Text;
 
-                // These gross totals cover every row then in the grid, including any left from the
-                // failed attempt.
+                // These gross totals cover every row then in the grid.
                 string debit = Conversions.ToString(0);
                 int loopto11 = checked(AccTBtblDataGridView.RowCount - 1);
                 for (int j = 0; j <= loopto11; j = checked(j + 1)) {
@@ -528,8 +533,12 @@ namespace DordaFen {
 
                 LedgerHeadTblBindingSource.MoveFirst();
                 Cursor = Cursors.Default;
+                } catch (Exception retryEx) {
+                    Cursor = Cursors.Default;
+                    MessageBox.Show(ex.Message + Environment.NewLine + retryEx.Message);
+                }
                 // The recorded error is cleared only after the rebuild finishes. An exception
-                // thrown inside this block is not caught here.
+                // thrown during the rebuild is shown to the user.
                 ProjectData.ClearProjectError();
             }
         }
