@@ -350,7 +350,10 @@ namespace DordaFen
             ZPOSReportTableAdapter.FillByDateRange(DordaFenDBDataSet.ZPOSReport, Conversions.ToString(FromDT.Value), Conversions.ToString(ToDT.Value));
 
             if (AllCheck.Checked & CheckBox1.Checked)
+            {
                 ZPOSReportTableAdapter.FillByDateRange(DordaFenDBDataSet.ZPOSReport, Conversions.ToString(FromDT.Value), Conversions.ToString(ToDT.Value));
+                ZPOSReportBindingSource.RemoveFilter();
+            }
 
             if (!AllCheck.Checked & !CheckBox1.Checked)
                 ZPOSReportBindingSource.Filter = "ZBranch = '" + BranchCombo.Text + "'and ZUser ='" + UserCmb.Text + "'";
