@@ -242,12 +242,12 @@ L0:
     ''' </summary>
     Private Sub LedgerMainTBLDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles LedgerMainTBLDataGridView.CellEnter
         On Error GoTo L0
-        con5.ConnectionString = (Form1.DTConText.Text & ";Persist Security Info=True")
         ' CellEnter fires repeatedly, so a connection left open by an earlier pass is closed
         ' before reopening.
         If (con5.State = ConnectionState.Open) Then
             con5.Close()
         End If
+        con5.ConnectionString = (Form1.DTConText.Text & ";Persist Security Info=True")
         con5.Open()
         cmd5 = con5.CreateCommand
         cmd5.CommandType = System.Data.CommandType.Text
@@ -299,9 +299,7 @@ L0:
 
         MyFile.WriteLine(ComboBox2.Text)
         MyFile.Close()
-        ' The report path is built from the process working directory, while the template menu
-        ' items build theirs from My.Application.Info.DirectoryPath.
-        ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdlc"
         ReportViewer1.RefreshReport()
         Panel5.Visible = False
         Panel11.Visible = True
@@ -337,7 +335,7 @@ L0:
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
 
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'" & "and PVoucher ='Statement Of Accounts'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
             SqlClient.SqlConnection.ClearAllPools()
         End If
@@ -437,7 +435,7 @@ aaa:
 
         MyFile.WriteLine(ComboBox2.Text)
         MyFile.Close()
-        ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\BillWiseStatement\" & ComboBox2.Text & ".rdlc"
         ReportViewer1.RefreshReport()
         Panel9.Visible = False
         Panel5.Visible = False
