@@ -76,7 +76,7 @@ Partial Public Class BillWiseTransactionReport
         ' Precondition: at least one ReportTittle row must exist for this branch. The three edits
         ' below go to the current row of the filtered grid, and CurrentRow is Nothing when the
         ' filter leaves no rows.
-        ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'"
+        ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
 
         ' Cells 2, 3 and 4 are addressed by position, so the title grid's column order must stay
         ' as it is.
@@ -94,8 +94,8 @@ Partial Public Class BillWiseTransactionReport
         TransactionSingleTBLTableAdapter.FillByMSVoucherNameDateRange(Me.DordaFenDBDataSet.TransactionSingleTBL, VoucherCmb.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         CompanyTBLTableAdapter.Fill(Me.DordaFenDBDataSet.CompanyTBL)
-        CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text + "'"
-        ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'"
+        CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
+        ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
 
         If allbranchcheck.Checked = False Then
             If ConditionCmb.Text = "Default Report" Then
@@ -103,64 +103,65 @@ Partial Public Class BillWiseTransactionReport
                 ' Every other voucher uses MSBranch.
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'"
                 End If
             End If
             If ConditionCmb.Text = "By Mode Of Payment" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSModeOfPayment ='" + MOPCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSModeOfPayment ='" + MOPCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text + "'and MSModeOfPayment ='" + MOPCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MSModeOfPayment ='" + MOPCmb.Text.Replace("'", "''") + "'"
                 End If
             End If
             If ConditionCmb.Text = "By Party" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSParyt ='" + PartyCombo.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSParyt ='" + PartyCombo.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text + "'and MSParyt ='" + PartyCombo.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MSParyt ='" + PartyCombo.Text.Replace("'", "''") + "'"
                 End If
             End If
             If ConditionCmb.Text = "By Employee" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSEmployee ='" + EmployeeCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSEmployee ='" + EmployeeCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text + "'and MSEmployee ='" + EmployeeCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MSEmployee ='" + EmployeeCmb.Text.Replace("'", "''") + "'"
                 End If
             End If
             If ConditionCmb.Text = "By User" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSUser ='" + UserCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSUser ='" + UserCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text + "'and MSUser ='" + UserCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MSUser ='" + UserCmb.Text.Replace("'", "''") + "'"
                 End If
             End If
             If ConditionCmb.Text = "By Voucher Status" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSProcessStatus ='" + StatusCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSProcessStatus ='" + StatusCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text + "'and MSProcessStatus ='" + StatusCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MSProcessStatus ='" + StatusCmb.Text.Replace("'", "''") + "'"
                 End If
             End If
 
         End If
 
         ' With all branches checked, Stock Transfer assigns no filter. The same happens when
-        ' ConditionCmb holds none of the listed texts. In both cases the BindingSource keeps
-        ' whatever filter it had before.
+        ' ConditionCmb holds none of the listed texts. In both cases the BindingSource shows
+        ' every row of the period.
         If allbranchcheck.Checked = True Then
+            TransactionSingleTBLBindingSource.RemoveFilter()
             If ConditionCmb.Text = "Default Report" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
@@ -172,7 +173,7 @@ Partial Public Class BillWiseTransactionReport
             If ConditionCmb.Text = "By Mode Of Payment" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSModeOfPayment ='" + MOPCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSModeOfPayment ='" + MOPCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
                 End If
@@ -180,7 +181,7 @@ Partial Public Class BillWiseTransactionReport
             If ConditionCmb.Text = "By Party" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSParyt ='" + PartyCombo.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSParyt ='" + PartyCombo.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
                 End If
@@ -188,7 +189,7 @@ Partial Public Class BillWiseTransactionReport
             If ConditionCmb.Text = "By Employee" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSEmployee ='" + EmployeeCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSEmployee ='" + EmployeeCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
                 End If
@@ -196,7 +197,7 @@ Partial Public Class BillWiseTransactionReport
             If ConditionCmb.Text = "By User" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSUser ='" + UserCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSUser ='" + UserCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
                 End If
@@ -204,7 +205,7 @@ Partial Public Class BillWiseTransactionReport
             If ConditionCmb.Text = "By Voucher Status" Then
                 If VoucherCmb.Text = "Stock Transfer" Then
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSProcessStatus ='" + StatusCmb.Text + "'"
+                    TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" + VoucherCmb.Text + "'and MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSProcessStatus ='" + StatusCmb.Text.Replace("'", "''") + "'"
                 End If
                 If VoucherCmb.Text = "Stock Transfer" Then
                 End If
@@ -381,10 +382,7 @@ Partial Public Class BillWiseTransactionReport
         TransactionSingleTBLDataGridView.Visible = False
         ReportViewer1.Visible = True
         ReportViewer1.Dock = DockStyle.Fill
-        ' The template is resolved from the current working directory, while the selection file
-        ' above goes to the application directory. The two paths agree only when the process's
-        ' working directory is its own folder.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\MainBill\" + pvtemplatescmb.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\MainBill\" + pvtemplatescmb.Text + ".rdlc"
         Me.ReportViewer1.RefreshReport()
     End Sub
 
