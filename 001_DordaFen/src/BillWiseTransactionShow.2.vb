@@ -411,7 +411,7 @@ Partial Public Class BillWiseTransactionShow
         If CheckBox41.Checked = True Then
             CLTraSingleRptDataGridView.CurrentRow.Cells(41).Value = "Show"
             If BillWiseTransactionReport.Visible = True Then
-                BillWiseTransactionReport.TransactionSingleTBLDataGridView.Columns(40).Visible = False
+                BillWiseTransactionReport.TransactionSingleTBLDataGridView.Columns(40).Visible = True
             End If
             ' The profit report's column 40 follows the ticked state.
             If ProfitBillWiseTransactionReport.Visible = True Then
