@@ -145,8 +145,8 @@ Partial Public Class ItemWiseTransactionReport
 
             ' Both sources are limited to the selected branch, so the company details and heading
             ' shown belong to that branch even when all branches are reported.
-            CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text & "'"
-            ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text & "'"
+            CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
 
             '-----------------WITHIN BRANCH-------------------------------
             If allbranchcheck.Checked = False Then
@@ -158,110 +158,110 @@ Partial Public Class ItemWiseTransactionReport
                         ' Apart from stock transfers, the branch is matched on MBranch. MDate is
                         ' compared with the pickers' display Text inside a DataView filter
                         ' expression, not with their Values.
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
                     End If
                     ' Stock transfers match the source branch on MTransactionBranch and also
                     ' require MDestinationBranch to equal ComboBox4.
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Mode Of Payment" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text.Replace("'", "''") & "'"
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MMop ='" & MOPCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MMop ='" & MOPCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Party" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
                         ' Chr(39) is a single quote. This expression has the same shape as the
                         ' ones built with literal quotes.
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MParty =" & Chr(39) & PartyCombo.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MParty =" & Chr(39) & PartyCombo.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MParty =" & Chr(39) & PartyCombo.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MParty =" & Chr(39) & PartyCombo.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Employee" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MEmployee =" & Chr(39) & EmployeeCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MEmployee =" & Chr(39) & EmployeeCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MEmployee =" & Chr(39) & EmployeeCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MEmployee =" & Chr(39) & EmployeeCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By User" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MUser =" & Chr(39) & UserCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MUser =" & Chr(39) & UserCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MUser =" & Chr(39) & UserCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MUser =" & Chr(39) & UserCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Voucher Status" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MProcessStatus =" & Chr(39) & StatusCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MProcessStatus =" & Chr(39) & StatusCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MProcessStatus =" & Chr(39) & StatusCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MProcessStatus =" & Chr(39) & StatusCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Item" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MItemCode =" & Chr(39) & ItemCombo.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MItemCode =" & Chr(39) & ItemCombo.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MItemCode =" & Chr(39) & ItemCombo.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MItemCode =" & Chr(39) & ItemCombo.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Category" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MCategory =" & Chr(39) & CategoryCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MCategory =" & Chr(39) & CategoryCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MCategory =" & Chr(39) & CategoryCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MCategory =" & Chr(39) & CategoryCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Manufacturer" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MManufacturer =" & Chr(39) & ManufactCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MManufacturer =" & Chr(39) & ManufactCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MManufacturer =" & Chr(39) & ManufactCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MManufacturer =" & Chr(39) & ManufactCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Tax Class" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MTaxClass =" & Chr(39) & TaxClassCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MTaxClass =" & Chr(39) & TaxClassCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MTaxClass =" & Chr(39) & TaxClassCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MTaxClass =" & Chr(39) & TaxClassCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Mode Of Item" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MModeOfItem =" & Chr(39) & Modeofitemcmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MModeOfItem =" & Chr(39) & Modeofitemcmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MModeOfItem =" & Chr(39) & Modeofitemcmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MModeOfItem =" & Chr(39) & Modeofitemcmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Section" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MSection =" & Chr(39) & SectionCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MSection =" & Chr(39) & SectionCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MSection =" & Chr(39) & SectionCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MSection =" & Chr(39) & SectionCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
                 If ConditionCmb.Text = "By Pricelist" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MPriceList =" & Chr(39) & PriceListCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & Chr(39) & "and MDate >= '" & DateTimePicker1.Text & Chr(39) & "and MDate <=" & Chr(39) & DateTimePicker2.Text & Chr(39) & "and MPriceList =" & Chr(39) & PriceListCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MPriceList =" & Chr(39) & PriceListCmb.Text & Chr(39) & ""
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MPriceList =" & Chr(39) & PriceListCmb.Text.Replace("'", "''") & Chr(39) & ""
                     End If
                 End If
             End If
@@ -269,8 +269,9 @@ Partial Public Class ItemWiseTransactionReport
             '--------------------------------- WITH ALL BRANCH---------------------
 
             If allbranchcheck.Checked = True Then
+                TransactionsTBLBindingSource.RemoveFilter()
                 ' In all-branch mode no branch term is added. A stock transfer sets no filter
-                ' here, so the previous filter stays in place.
+                ' here, so every row of the period shows.
                 If ConditionCmb.Text = "Default Report" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
                         TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
@@ -278,62 +279,62 @@ Partial Public Class ItemWiseTransactionReport
                 End If
                 If ConditionCmb.Text = "By Mode Of Payment" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Party" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MParty ='" & PartyCombo.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MParty ='" & PartyCombo.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Employee" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MEmployee ='" & EmployeeCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By User" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MUser ='" & UserCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MUser ='" & UserCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Voucher Status" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MProcessStatus ='" & StatusCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Item" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode ='" & ItemCombo.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode ='" & ItemCombo.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Category" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MCategory ='" & CategoryCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MCategory ='" & CategoryCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Manufacturer" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MManufacturer ='" & ManufactCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MManufacturer ='" & ManufactCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Tax Class" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MTaxClass ='" & TaxClassCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MTaxClass ='" & TaxClassCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Mode Of Item" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Section" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MSection ='" & SectionCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MSection ='" & SectionCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
                 If ConditionCmb.Text = "By Pricelist" Then
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MPriceList ='" & PriceListCmb.Text & "'"
+                        TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MPriceList ='" & PriceListCmb.Text.Replace("'", "''") & "'"
                     End If
                 End If
             End If
