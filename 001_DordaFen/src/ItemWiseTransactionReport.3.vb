@@ -35,7 +35,7 @@ Partial Public Class ItemWiseTransactionReport
             ' The report path is the combo text plus ".rdlc". For example, "Summary" becomes
             ' ...\Templates\Reports\MainItem\Summary.rdlc, so the combo text must match a file
             ' name exactly, without its extension.
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\MainItem\" & pvtemplatescmb.Text & ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\MainItem\" & pvtemplatescmb.Text & ".rdlc"
             ReportViewer1.RefreshReport()
 
         End If
