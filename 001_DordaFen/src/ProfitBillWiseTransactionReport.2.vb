@@ -64,7 +64,7 @@ Partial Public Class ProfitBillWiseTransactionReport
             ' This table is filled again on every run so the branch filter below selects the
             ' stored title row for that branch.
             Me.ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
-            Me.ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text & "'"
+            Me.ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
             ' This assumes a title row exists for the selected branch. With none, CurrentRow is
             ' Nothing and these assignments throw. Cells 2 to 4 receive the title, the date range
             ' and the generation time.
@@ -86,9 +86,9 @@ Partial Public Class ProfitBillWiseTransactionReport
 
             Me.CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             Me.CompanyTBLTableAdapter.Fill(Me.DordaFenDBDataSet.CompanyTBL)
-            CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text & "'"
+            CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
 
-            Me.ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text & "'"
+            Me.ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
 
             ' Each branch below assigns the whole Filter string, so only the choice in
             ' ConditionCmb applies, never a combination. A ConditionCmb value that matches no
@@ -101,14 +101,14 @@ Partial Public Class ProfitBillWiseTransactionReport
 
                         ' Dates are compared as the pickers' display text, so the filter depends
                         ' on that text format being one the DataView can compare against MSDate.
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'"
 
                     End If
 
                     If VoucherCmb.Text = "Stock Transfer" Then
                         ' Stock transfers are matched on MSTransactionBranch and
                         ' MSDestinationBranch instead of MSBranch.
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'"
                     End If
 
                 End If
@@ -117,12 +117,12 @@ Partial Public Class ProfitBillWiseTransactionReport
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSModeOfPayment ='" & MOPCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSModeOfPayment ='" & MOPCmb.Text.Replace("'", "''") & "'"
                     End If
 
 
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text & "'" & "and MSModeOfPayment ='" & MOPCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'" & "and MSModeOfPayment ='" & MOPCmb.Text.Replace("'", "''") & "'"
                     End If
 
                 End If
@@ -132,12 +132,12 @@ Partial Public Class ProfitBillWiseTransactionReport
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSParyt ='" & PartyCombo.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSParyt ='" & PartyCombo.Text.Replace("'", "''") & "'"
 
                     End If
 
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text & "'" & "and MSParyt ='" & PartyCombo.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'" & "and MSParyt ='" & PartyCombo.Text.Replace("'", "''") & "'"
                     End If
 
                 End If
@@ -145,11 +145,11 @@ Partial Public Class ProfitBillWiseTransactionReport
                 If ConditionCmb.Text = "By Employee" Then
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSEmployee ='" & EmployeeCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
                     End If
 
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text & "'" & "and MSEmployee ='" & EmployeeCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'" & "and MSEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
                     End If
 
                 End If
@@ -157,11 +157,11 @@ Partial Public Class ProfitBillWiseTransactionReport
                 If ConditionCmb.Text = "By User" Then
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSUser ='" & UserCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSUser ='" & UserCmb.Text.Replace("'", "''") & "'"
                     End If
 
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text & "'" & "and MSUser ='" & UserCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'" & "and MSUser ='" & UserCmb.Text.Replace("'", "''") & "'"
                     End If
 
 
@@ -170,11 +170,11 @@ Partial Public Class ProfitBillWiseTransactionReport
                 If ConditionCmb.Text = "By Voucher Status" Then
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSProcessStatus ='" & StatusCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                     End If
 
                     If VoucherCmb.Text = "Stock Transfer" Then
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text & "'" & "and MSProcessStatus ='" & StatusCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'" & "and MSProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                     End If
 
                 End If
@@ -182,8 +182,9 @@ Partial Public Class ProfitBillWiseTransactionReport
             End If
 
             ' With all branches checked, only the branch condition is dropped. Stock Transfer
-            ' leaves the filter unchanged in every case here.
+            ' shows every row of the period.
             If allbranchcheck.Checked = True Then
+                TransactionSingleTBLBindingSource.RemoveFilter()
 
                 If ConditionCmb.Text = "Default Report" Then
 
@@ -199,7 +200,7 @@ Partial Public Class ProfitBillWiseTransactionReport
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSModeOfPayment ='" & MOPCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSModeOfPayment ='" & MOPCmb.Text.Replace("'", "''") & "'"
 
                     End If
 
@@ -215,7 +216,7 @@ Partial Public Class ProfitBillWiseTransactionReport
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSParyt ='" & PartyCombo.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSParyt ='" & PartyCombo.Text.Replace("'", "''") & "'"
 
                     End If
 
@@ -230,7 +231,7 @@ Partial Public Class ProfitBillWiseTransactionReport
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSEmployee ='" & EmployeeCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
 
                     End If
 
@@ -244,7 +245,7 @@ Partial Public Class ProfitBillWiseTransactionReport
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSUser ='" & UserCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSUser ='" & UserCmb.Text.Replace("'", "''") & "'"
 
                     End If
 
@@ -258,7 +259,7 @@ Partial Public Class ProfitBillWiseTransactionReport
 
                     If VoucherCmb.Text <> "Stock Transfer" Then
 
-                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSProcessStatus ='" & StatusCmb.Text & "'"
+                        Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VoucherCmb.Text & "'" & "and MSDate >= '" & DateTimePicker1.Text & "'" & "and MSDate <='" & DateTimePicker2.Text & "'" & "and MSProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                     End If
 
                     If VoucherCmb.Text = "Stock Transfer" Then
@@ -386,7 +387,7 @@ Partial Public Class ProfitBillWiseTransactionReport
             Dim sumofigst As String = 0
 
             For jk As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                sumofigst = sumofigst + TransactionSingleTBLDataGridView.Rows(jk).Cells(33).Value
+                sumofigst = sumofigst + TransactionSingleTBLDataGridView.Rows(jk).Cells(34).Value
             Next
             igsttxt.Text = sumofigst
 
@@ -516,10 +517,7 @@ Partial Public Class ProfitBillWiseTransactionReport
         ReportViewer1.Visible = True
 
         ReportViewer1.Dock = DockStyle.Fill
-        ' The template is found relative to the current working directory, not the application
-        ' folder used for the file above. The two paths match only while the working directory is
-        ' the application folder.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Reports\SaleProfitBill\" & pvtemplatescmb.Text & ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\SaleProfitBill\" & pvtemplatescmb.Text & ".rdlc"
         ReportViewer1.RefreshReport()
 
     End Sub
