@@ -32,7 +32,7 @@ Partial Class ProfitBillWiseTransactionReport
             pvrptgenat.Text = "Report Generated At : " + generatedatpicker.Text + " " + reportgeneratedtime.Text
             ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             ReportTittleTableAdapter.Fill(DordaFenDBDataSet.ReportTittle)
-            ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
             ReportTittleDataGridView.CurrentRow.Cells(2).Value = pvtittle.Text
             ReportTittleDataGridView.CurrentRow.Cells(3).Value = pvdatebetween.Text
             ReportTittleDataGridView.CurrentRow.Cells(4).Value = pvrptgenat.Text
@@ -43,20 +43,20 @@ Partial Class ProfitBillWiseTransactionReport
             TransactionSingleTBLTableAdapter.FillByMSVoucherNameDateRange(DordaFenDBDataSet.TransactionSingleTBL, VoucherCmb.Text, CStr(DateTimePicker1.Value), CStr(DateTimePicker2.Value))
             CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             CompanyTBLTableAdapter.Fill(DordaFenDBDataSet.CompanyTBL)
-            CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text + "'"
-            ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'"
+            CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
             If Not allbranchcheck.Checked Then
                 If StatusCombo.Text = "" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSModeOfPayment Like '%" + ComboBox5.Text + "'and MSUser Like '%" + ComboBox3.Text + "'and MSParyt Like '%" + PartyCmb.Text + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MSUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text + "'and MSModeOfPayment Like '%" + ComboBox5.Text + "'and MSProcessStatus ='" + StatusCombo.Text + "'and MSUser Like '%" + ComboBox3.Text + "'and MSParyt Like '%" + PartyCmb.Text + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MSModeOfPayment Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MSProcessStatus ='" + StatusCombo.Text.Replace("'", "''") + "'and MSUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                 End If
             End If
             If allbranchcheck.Checked Then
                 If StatusCombo.Text = "" Then
-                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSModeOfPayment Like '%" + ComboBox5.Text + "'and MSUser Like '%" + ComboBox3.Text + "'and MSParyt Like '%" + PartyCmb.Text + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSModeOfPayment Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MSUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSModeOfPayment Like '%" + ComboBox5.Text + "'and MSProcessStatus ='" + StatusCombo.Text + "'and MSUser Like '%" + ComboBox3.Text + "'and MSParyt Like '%" + PartyCmb.Text + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                    TransactionSingleTBLBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + VoucherCmb.Text + "'and MSModeOfPayment Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MSProcessStatus ='" + StatusCombo.Text.Replace("'", "''") + "'and MSUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MSParyt Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                 End If
             End If
             TransactionSingleTBLDataGridView.Visible = True
@@ -229,6 +229,7 @@ Partial Class ProfitBillWiseTransactionReport
     Private Sub Button8_Click(sender As Object, e As System.EventArgs) Handles Button8.Click
         Dim flag As Boolean = ComboBox1.Text = MdiMainFrm.branchlbl.Text
         If flag Then
+            If TransactionSingleTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
             MyBase.WindowState = FormWindowState.Minimized
             MainTransaction2.MdiParent = MdiMainFrm
             MainTransaction2.Width = MdiMainFrm.Width - 75
@@ -315,7 +316,7 @@ Partial Class ProfitBillWiseTransactionReport
         TransactionSingleTBLDataGridView.Visible = False
         ReportViewer1.Visible = True
         ReportViewer1.Dock = DockStyle.Fill
-        ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Reports\SaleProfitBill\" + pvtemplatescmb.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\SaleProfitBill\" + pvtemplatescmb.Text + ".rdlc"
         ReportViewer1.RefreshReport()
     End Sub
 
@@ -340,6 +341,7 @@ Partial Class ProfitBillWiseTransactionReport
         Else
             Dim flag As Boolean = ComboBox1.Text = MdiMainFrm.branchlbl.Text
             If flag Then
+                If TransactionSingleTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
                 MyBase.WindowState = FormWindowState.Minimized
                 MainTransaction2.MdiParent = MdiMainFrm
                 MainTransaction2.Width = MdiMainFrm.Width - 75
