@@ -60,7 +60,7 @@ Partial Public Class ProfitItemWiseTransactionReport
                 ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
                 ' Filtering keeps only the chosen branch's rows, so CurrentRow below points at
                 ' that branch's title row.
-                ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text & "'"
+                ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
                 ' CurrentRow is the row selected after the branch filter above. If the branch has
                 ' no title row it is Nothing and these assignments throw. Cells 2 to 4 are fixed
                 ' positions in the title grid.
@@ -79,9 +79,9 @@ Partial Public Class ProfitItemWiseTransactionReport
                 TransactionsTBLTableAdapter.FillByMVoucherNameDateRange(Me.DordaFenDBDataSet.TransactionsTBL, VoucherCmb.Text, CStr(DateTimePicker1.Value), CStr(DateTimePicker2.Value))
                 CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 CompanyTBLTableAdapter.Fill(Me.DordaFenDBDataSet.CompanyTBL)
-                CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text & "'"
+                CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
                 ' Reapplies the same branch filter as before the update.
-                ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text & "'"
+                ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
                 ' Only the exact condition names below set a filter; any other ConditionCmb text
                 ' leaves the previous Filter unchanged. Values are pasted inside single quotes, so
                 ' a value that itself contains a quote makes the expression invalid and the
@@ -89,114 +89,115 @@ Partial Public Class ProfitItemWiseTransactionReport
                 If allbranchcheck.Checked = False Then
                     If ConditionCmb.Text = "Default Report" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
                         End If
                         ' Stock transfers are matched on MTransactionBranch and MDestinationBranch
                         ' rather than on MBranch.
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Mode Of Payment" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MMop ='" & MOPCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MMop ='" & MOPCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Party" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MParty ='" & PartyCombo.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MParty ='" & PartyCombo.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MParty ='" & PartyCombo.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MParty ='" & PartyCombo.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Employee" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MEmployee ='" & EmployeeCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MEmployee ='" & EmployeeCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By User" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MUser ='" & UserCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MUser ='" & UserCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MUser ='" & UserCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MUser ='" & UserCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Voucher Status" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MProcessStatus ='" & StatusCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MProcessStatus ='" & StatusCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Item" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode ='" & ItemCombo.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode ='" & ItemCombo.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MItemCode ='" & ItemCombo.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MItemCode ='" & ItemCombo.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Category" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MCategory ='" & CategoryCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MCategory ='" & CategoryCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MCategory ='" & CategoryCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MCategory ='" & CategoryCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Manufacturer" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MManufacturer ='" & ManufactCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MManufacturer ='" & ManufactCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MManufacturer ='" & ManufactCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MManufacturer ='" & ManufactCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Tax Class" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MTaxClass ='" & TaxClassCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MTaxClass ='" & TaxClassCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MTaxClass ='" & TaxClassCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MTaxClass ='" & TaxClassCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Mode Of Item" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MModeOfItem ='" & Modeofitemcmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Section" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MSection ='" & SectionCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MSection ='" & SectionCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MSection ='" & SectionCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MSection ='" & SectionCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Pricelist" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MPriceList ='" & PriceListCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MPriceList ='" & PriceListCmb.Text.Replace("'", "''") & "'"
                         End If
                         If VoucherCmb.Text = "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text & "'and MPriceList ='" & PriceListCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MTransactionBranch ='" & ComboBox1.Text.Replace("'", "''") & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MDestinationBranch ='" & ComboBox4.Text.Replace("'", "''") & "'and MPriceList ='" & PriceListCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
-                ' With all branches checked there is no Stock Transfer case, so for that voucher
-                ' type the filter left by the previous run stays in place.
+                ' With all branches checked there is no Stock Transfer case, so that voucher type
+                ' shows every branch's rows of the period.
                 If allbranchcheck.Checked = True Then
+                    TransactionsTBLBindingSource.RemoveFilter()
                     If ConditionCmb.Text = "Default Report" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
                             TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
@@ -204,62 +205,62 @@ Partial Public Class ProfitItemWiseTransactionReport
                     End If
                     If ConditionCmb.Text = "By Mode Of Payment" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MMop ='" & MOPCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Party" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MParty ='" & PartyCombo.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MParty ='" & PartyCombo.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Employee" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MEmployee ='" & EmployeeCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MEmployee ='" & EmployeeCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By User" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MUser ='" & UserCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MUser ='" & UserCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Voucher Status" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MProcessStatus ='" & StatusCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MProcessStatus ='" & StatusCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Item" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode ='" & ItemCombo.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode ='" & ItemCombo.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Category" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MCategory ='" & CategoryCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MCategory ='" & CategoryCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Manufacturer" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MManufacturer ='" & ManufactCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MManufacturer ='" & ManufactCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Tax Class" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MTaxClass ='" & TaxClassCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MTaxClass ='" & TaxClassCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Mode Of Item" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MModeOfItem ='" & Modeofitemcmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Section" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MSection ='" & SectionCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MSection ='" & SectionCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                     If ConditionCmb.Text = "By Pricelist" Then
                         If VoucherCmb.Text <> "Stock Transfer" Then
-                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MPriceList ='" & PriceListCmb.Text & "'"
+                            TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MPriceList ='" & PriceListCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
