@@ -30,7 +30,7 @@ Partial Public Class ProfitItemWiseTransactionReport
             ReportViewer1.Dock = DockStyle.Fill
             ' The ReportViewer loads the .rdlc named in the combo text. With no such file, the
             ' error appears inside the viewer rather than as an exception here.
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\SalesProfitItem\" & pvtemplatescmb.Text & ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\SalesProfitItem\" & pvtemplatescmb.Text & ".rdlc"
             ReportViewer1.RefreshReport()
         End If
 
