@@ -32,7 +32,7 @@ Partial Class ProfitItemWiseTransactionReport
                 pvrptgenat.Text = "Report Generated At : " + generatedatpicker.Text + " " + reportgeneratedtime.Text
                 ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 ReportTittleTableAdapter.Fill(DordaFenDBDataSet.ReportTittle)
-                ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'"
+                ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
                 ReportTittleDataGridView.CurrentRow.Cells(2).Value = pvtittle.Text
                 ReportTittleDataGridView.CurrentRow.Cells(3).Value = pvdatebetween.Text
                 ReportTittleDataGridView.CurrentRow.Cells(4).Value = pvrptgenat.Text
@@ -43,20 +43,20 @@ Partial Class ProfitItemWiseTransactionReport
                 TransactionsTBLTableAdapter.FillByMVoucherNameDateRange(DordaFenDBDataSet.TransactionsTBL, VoucherCmb.Text, CStr(DateTimePicker1.Value), CStr(DateTimePicker2.Value))
                 CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 CompanyTBLTableAdapter.Fill(DordaFenDBDataSet.CompanyTBL)
-                CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text + "'"
-                ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text + "'"
+                CompanyTBLBindingSource.Filter = "ComBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
+                ReportTittleBindingSource.Filter = "RptBranch = '" + ComboBox1.Text.Replace("'", "''") + "'"
                 If allbranchcheck.Checked = False Then
                     If StatusCombo.Text = "" Then
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                     Else
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MProcessStatus ='" + StatusCombo.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MProcessStatus ='" + StatusCombo.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                     End If
                 End If
                 If allbranchcheck.Checked = True Then
                     If StatusCombo.Text = "" Then
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                     Else
-                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MMop Like '%" + ComboBox5.Text + "'and MProcessStatus ='" + StatusCombo.Text + "'and MUser Like '%" + ComboBox3.Text + "'and MItemCode Like '%" + ComboBox2.Text + "'and MCategory Like '%" + CategoryCombo.Text + "'and MTaxClass Like '%" + TaxClassCombo.Text + "'and MParty Like '%" + PartyCmb.Text + "'and MSection Like '%" + Secton2cmb.Text + "'and MPriceList Like '%" + priselistcmb2.Text + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text + "%'"
+                        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + VoucherCmb.Text + "'and MMop Like '%" + ComboBox5.Text.Replace("'", "''") + "'and MProcessStatus ='" + StatusCombo.Text.Replace("'", "''") + "'and MUser Like '%" + ComboBox3.Text.Replace("'", "''") + "'and MItemCode Like '%" + ComboBox2.Text.Replace("'", "''") + "'and MCategory Like '%" + CategoryCombo.Text.Replace("'", "''") + "'and MTaxClass Like '%" + TaxClassCombo.Text.Replace("'", "''") + "'and MParty Like '%" + PartyCmb.Text.Replace("'", "''") + "'and MSection Like '%" + Secton2cmb.Text.Replace("'", "''") + "'and MPriceList Like '%" + priselistcmb2.Text.Replace("'", "''") + "'and MEmployee Like '%" + EmployeeConsoleCmb.Text.Replace("'", "''") + "%'"
                     End If
                 End If
                 pvtittle.Visible = True
@@ -193,6 +193,7 @@ Partial Class ProfitItemWiseTransactionReport
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         If ComboBox1.Text = MdiMainFrm.branchlbl.Text Then
+            If TransactionsTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
             WindowState = FormWindowState.Minimized
             MainTransaction2.MdiParent = MdiMainFrm
             MainTransaction2.Width = (MdiMainFrm.Width - 75)
@@ -251,7 +252,7 @@ Partial Class ProfitItemWiseTransactionReport
         TransactionsTBLDataGridView.Visible = False
         ReportViewer1.Visible = True
         ReportViewer1.Dock = DockStyle.Fill
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\SalesProfitItem\" + pvtemplatescmb.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\SalesProfitItem\" + pvtemplatescmb.Text + ".rdlc"
         ReportViewer1.RefreshReport()
     End Sub
 
