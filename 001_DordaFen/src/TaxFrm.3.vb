@@ -155,10 +155,7 @@ R02:
         Me.ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
 
-        ' ReportPath is resolved against the process working directory, while the template menu
-        ' items use the application directory. Both point at the same file only when the two
-        ' folders are the same.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\GCCvat\" + MSTmpCombo.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\GCCvat\" + MSTmpCombo.Text + ".rdlc"
         ReportViewer1.RefreshReport()
         ReportViewer1.Dock = DockStyle.Fill
         ReportViewer1.Visible = True
@@ -523,7 +520,7 @@ R02:
         Me.ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
 
-        ReportViewer3.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\GCCvatProfitMargin\" + PMTemplCombo.Text + ".rdlc"
+        ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\GCCvatProfitMargin\" + PMTemplCombo.Text + ".rdlc"
         ReportViewer3.RefreshReport()
         ReportViewer3.Dock = DockStyle.Fill
         ReportViewer3.Visible = True
@@ -585,7 +582,7 @@ R02:
 
         ' Unlike the other two previews, this one leaves the viewer's docking and visibility as
         ' they are.
-        ReportViewer4.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\GCCvatSummary\" + SMRtemplatecmb.Text + ".rdlc"
+        ReportViewer4.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\GCCvatSummary\" + SMRtemplatecmb.Text + ".rdlc"
         ReportViewer4.RefreshReport()
 
         Dim str As String
