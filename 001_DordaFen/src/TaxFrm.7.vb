@@ -243,11 +243,9 @@ Partial Public Class TaxFrm
             ReportTittleTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             ' Reloading after the save lets the report read the stored heading row.
             ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
-            ' The template path is built from the current working directory, not the application
-            ' folder used below. The .rdlc file must exist under Templates\Reports\GCCvatPV of
-            ' whichever folder is current. For example, template "A4" resolves to
-            ' Templates\Reports\GCCvatPV\A4.rdlc.
-            ReportViewer2.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\GCCvatPV\" + pvtemplatescmb.Text + ".rdlc"
+            ' The template path is built from the application folder. For example, template "A4"
+            ' resolves to Templates\Reports\GCCvatPV\A4.rdlc there.
+            ReportViewer2.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\GCCvatPV\" + pvtemplatescmb.Text + ".rdlc"
 
             ReportViewer2.RefreshReport()
 
