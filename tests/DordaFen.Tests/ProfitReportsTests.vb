@@ -32,6 +32,7 @@ Public Class ProfitReportsTests
         Dim saved = VTable("SELECT SBranch, SPrifit FROM CLTraSingleRpt WHERE CLSRID = @p0", id).Rows(0)
         VExec("UPDATE CLTraSingleRpt SET SBranch = 'Show', SPrifit = 'Show' WHERE CLSRID = @p0", id)
         Dim party = SellThroughProgram()
+        VExec("UPDATE TransactionSingleTBL SET MSIgstTotal = 7 WHERE MSVoucherName = 'Sales' AND MSParyt = @p0", party)
         Dim main = OpenMain()
         Try
             main.SalesProfitAnalysisToolStripMenuItem.PerformClick()
@@ -55,6 +56,8 @@ Public Class ProfitReportsTests
             Assert.True(frm.TransactionSingleTBLDataGridView.Columns(40).Visible)
             Dim dayProfit = CDec(VTable("SELECT SUM(MSProfitTotal) FROM TransactionSingleTBL WHERE MSVoucherName = 'Sales' AND MSBranch = @p0 AND MSDate = @p1", Branch, Date.Today).Rows(0)(0))
             Assert.Equal(dayProfit, CDec(frm.ProfitLBL.Text))
+            Dim dayIgst = CDec(VTable("SELECT SUM(MSIgstTotal) FROM TransactionSingleTBL WHERE MSVoucherName = 'Sales' AND MSBranch = @p0 AND MSDate = @p1", Branch, Date.Today).Rows(0)(0))
+            Assert.Equal(dayIgst, CDec(frm.igsttxt.Text))
             ' Columns: the chooser shows the saved choice; clearing Branch hides that column of the
             ' open report and Save & Close stores "Hide" for it.
             Assert.True(frm.TransactionSingleTBLDataGridView.Columns(3).Visible)

@@ -35,6 +35,13 @@ Public Class ReportsTests
         Assert.Equal(party, bill("MSParyt"))
         Assert.Equal(110D, CDec(bill("MSNetTotal")))
         Assert.Equal("Sales Report", Assert.Single(Exported(frm.ReportViewer1.LocalReport, "ReportTittle"))("RptTittle"))
+        ' A party name with an apostrophe lists its bill too.
+        Dim party2 = Unique("F1 O'Hara")
+        AddBill("Sales", "Sales", party2, Unique("F1 Item"), Date.Today, 1D, 20D, 0D, 10D)
+        frm.PartyCombo.Text = party2
+        frm.Button3.PerformClick()
+        Pump(1)
+        Assert.Equal(party2, CStr(Assert.Single(frm.TransactionSingleTBLDataGridView.Rows.Cast(Of DataGridViewRow)()).Cells(6).Value))
         frm.Close()
         selector.Close()
     End Sub
