@@ -1,5 +1,5 @@
-' Area L (administration, settings and maintenance, jobs L1-L18) and the joined handlers of
-' issue 11, driven from the main window's Administration, Settings and Tools menus.
+' Area L (administration, settings and maintenance, jobs L1-L18) and its joined handlers,
+' driven from the main window's Administration, Settings and Tools menus.
 Public Class AdminTests
 
     Private Shared Function Unique(prefix As String) As String

@@ -1,4 +1,4 @@
-' Issue 10: the label forms and the item-wise column chooser, each opened the way a user opens it
+' The label forms and the item-wise column chooser, each opened the way a user opens it
 ' and made to do its one job: a unit-conversion label (BarcodeConversion), a voucher line's label
 ' (BarcodeFrm4), a batch-code label (BatchCodeFrm4), and the item-wise report's column choice
 ' (ItemWiseTransactonsShow).

@@ -1,4 +1,4 @@
-' Issue 22, L9: Administration > Clear Transactions (ClearDataFrm). It empties every transaction
+' L9: Administration > Clear Transactions (ClearDataFrm). It empties every transaction
 ' table by design; the other classes make their own rows each time, so none relies on rows kept.
 Public Class ClearDataTests
 

@@ -1,4 +1,4 @@
-' Issue #10 item 4: members both languages have where the C# copy shows logic; each test does the
+' Members both languages have where the C# copy shows logic; each test does the
 ' job that logic serves through the program's own forms and reads the result back.
 Public Class CsharpLogicTests
 

@@ -1,4 +1,4 @@
-' Issue 12: the classes that stood in both parts are built from 002's copy with 001's on-screen
+' The classes that stood in both parts are built from 002's copy with 001's on-screen
 ' keyboards, number pads and KOT billing brought in as pieces; one job of each, as a user does it.
 Public Class DivergedTests
 

@@ -1,4 +1,4 @@
-' Issues 17 and 26: a new company's first start. The schema script holds the first branch, its groups,
+' A new company's first start. The schema script holds the first branch, its groups,
 ' default ledgers and voucher settings, and leaves DBverTBL not yet updated, so Form1 opens the update
 ' screen; its update hands on to Update2Frm, which writes the company's default data, stores the version
 ' and restarts the program with its own exe (DordaFen.exe). Behind the licence check the jobs then run
@@ -101,7 +101,7 @@ Public Class NewCompanyTests
         chart.Close()
     End Sub
 
-    ' Issue 31: the admin the first start's update makes may log in on any computer (his AllowedPC,
+    ' The admin the first start's update makes may log in on any computer (his AllowedPC,
     ' which Login02 and Switch User check); Switch User with admin/admin is accepted.
     <Fact>
     Public Sub AdminOfANewCompanyLogsInBySwitchUser()

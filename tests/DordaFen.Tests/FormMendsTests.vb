@@ -1,4 +1,4 @@
-' Issue 10, the small form mends: the expiry report loads its data when it opens, the statement
+' The small form mends: the expiry report loads its data when it opens, the statement
 ' selector offers its branches, and the item-wise transaction report runs its Button3.
 Public Class FormMendsTests
     Inherits ReportsData

@@ -1,4 +1,4 @@
-' Issue 21: handlers and openers that nothing joined, each job run from the main window as a user
+' Handlers and openers that nothing joined, each job run from the main window as a user
 ' runs it and its result read back.
 Public Class JoinedHandlersTests
     Inherits ReportsData

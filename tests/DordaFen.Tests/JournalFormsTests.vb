@@ -1,4 +1,4 @@
-' Issue #10 forms around the journals: the advanced journal voucher, the journal print window, and
+' Forms around the journals: the advanced journal voucher, the journal print window, and
 ' the print and column-width settings of the vouchers, each driven as a user opens it.
 Public Class JournalFormsTests
 

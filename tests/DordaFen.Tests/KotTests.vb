@@ -37,7 +37,7 @@ Public Class KotTests
         Pump(0.5)
     End Sub
 
-    ' Issue 12 / I5, I6: a take-away order is taken on the KOT screen (category, item button, waiter,
+    ' I5, I6: a take-away order is taken on the KOT screen (category, item button, waiter,
     ' Start Order), then billed from the same counter into the open POS voucher and saved.
     <Fact>
     Public Sub TakeawayOrderIsTakenAndBilledInPos()
@@ -149,7 +149,7 @@ Public Class KotTests
         End Try
     End Sub
 
-    ' Issue 12 / I5, I6: a dine-in order is taken at a table (Dine In, the table's button, the
+    ' I5, I6: a dine-in order is taken at a table (Dine In, the table's button, the
     ' Ordering tab), then billed from the same table (View All Orders, Bill All Orders) into the open
     ' POS voucher; billing marks the order's items Completed and frees the table, as 001's did.
     <Fact>
@@ -255,7 +255,7 @@ Public Class KotTests
         End Try
     End Sub
 
-    ' Issue 9/10 (Transactions > Orders, KOTfrm): Dine In on a floor of its own, then Add New opens
+    ' Transactions > Orders (KOTfrm): Dine In on a floor of its own, then Add New opens
     ' the new-table form (KotNewTable); the saved table is an OrderMgmt row of this branch and floor,
     ' listed back on the Orders screen as a free (dark green) table button.
     <Fact>
@@ -296,7 +296,7 @@ Public Class KotTests
         End Try
     End Sub
 
-    ' Issue 9/10 (Transactions > Orders, KOTfrm): Take Away and Add New open the party list
+    ' Transactions > Orders (KOTfrm): Take Away and Add New open the party list
     ' (PartyList); the customer found by mobile number is taken with a note, and the order is saved
     ' into OrderMgmt as a serving take-away order of this branch, then listed as the customer's button.
     <Fact>

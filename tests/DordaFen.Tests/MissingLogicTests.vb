@@ -1,4 +1,4 @@
-' Issue 22: jobs whose logic was missing or slipped, each run from the main window's menu.
+' Jobs whose logic was missing or slipped, each run from the main window's menu.
 Public Class MissingLogicTests
 
     Private Shared ReadOnly Property Forms As Global.DordaFen.My.MyProject.MyForms

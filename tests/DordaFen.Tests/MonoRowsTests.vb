@@ -1,4 +1,4 @@
-' Issue 19: jobs that add several rows through a grid's new row or bound boxes (budgets, year
+' Jobs that add several rows through a grid's new row or bound boxes (budgets, year
 ' closing, the final accounts and the accounts summary), each run from its menu with two rows.
 Public Class MonoRowsTests
 

@@ -1,4 +1,4 @@
-' Issue 20: settings, admin and report screens whose code writes bound boxes or grid rows, run
+' Settings, admin and report screens whose code writes bound boxes or grid rows, run
 ' from their menus under Mono (users and permissions, statement references, repair, statement print).
 Public Class MonoSettingsTests
     Inherits ReportsData

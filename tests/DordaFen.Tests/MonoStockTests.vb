@@ -1,4 +1,4 @@
-' Issue 20 (second half): branch, stock and report screens under Mono, each run from its menu
+' Branch, stock and report screens under Mono, each run from its menu
 ' with two records.
 Public Class MonoStockTests
     Inherits ReportsData

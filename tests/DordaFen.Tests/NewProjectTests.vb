@@ -1,4 +1,4 @@
-' Issue 10: the new-project form (NewProject), opened from Tools > Project Management > New as a
+' The new-project form (NewProject), opened from Tools > Project Management > New as a
 ' user does.
 Public Class NewProjectTests
 

@@ -1,4 +1,4 @@
-' Job C17 (issue 10): printing a voucher. The voucher setting's print mode decides which print form
+' Job C17: printing a voucher. The voucher setting's print mode decides which print form
 ' the voucher screen opens after saving; the form's report viewer shows the saved bill.
 Public Class PrintTests
 

@@ -1,4 +1,4 @@
-' Issue 10: the project dashboard, its project print and the new trial balance (FinanceReportFrm),
+' The project dashboard, its project print and the new trial balance (FinanceReportFrm),
 ' opened from the main window as a user does.
 Public Class ProjectFinanceTests
 

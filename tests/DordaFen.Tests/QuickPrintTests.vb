@@ -1,4 +1,4 @@
-' Issue 10 (C2/C17): the quick (roll) print of a voucher, InvQuickPrintFrm, opened by the voucher
+' C2/C17: the quick (roll) print of a voucher, InvQuickPrintFrm, opened by the voucher
 ' screen after a save when its Quick Print mode is chosen; the receipt text is built from the bill.
 Public Class QuickPrintTests
 

@@ -1,4 +1,4 @@
-' Issue #10: the collection report, the day summary, the GST analysis and the net profit analysis,
+' The collection report, the day summary, the GST analysis and the net profit analysis,
 ' each opened from the main window's menu over a Sales voucher the test saves through the voucher screen.
 Public Class ReportForms10Tests
     Inherits ReportsData

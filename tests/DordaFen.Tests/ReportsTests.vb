@@ -69,7 +69,7 @@ Public Class ReportsTests
     End Sub
 
     ' F12: Reports > Day Book: every ledger entry of the period, grouped by voucher; printed through
-    ' the embedded report DordaFen.DayBookV2.rdlc (issue 13's embedded report).
+    ' the embedded report DordaFen.DayBookV2.rdlc.
     <Fact>
     Public Sub F12_DayBookListsThePeriodsEntriesAndPrintsThem()
         Dim main = OpenMain()

@@ -1,4 +1,4 @@
-' Issue 10: the application settings screen and the database updater, driven from the main window.
+' The application settings screen and the database updater, driven from the main window.
 Public Class SettingsFormsTests
 
     Private Shared Function Scalar(sql As String, ParamArray values As Object()) As Object

@@ -1,4 +1,4 @@
-' Issue 18: what SQL Server does for the program and its replacement (stubs/SqlServer) does too, seen
+' What SQL Server does for the program and its replacement (stubs/SqlServer) does too, seen
 ' through the program's screens: '' into a number column, master's list of databases, a day's vouchers.
 Public Class SqlReplacementTests
 

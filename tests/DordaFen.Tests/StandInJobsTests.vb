@@ -1,4 +1,4 @@
-' Jobs that end in the stand-ins of stubs/ (issue 5), run through the program's own forms: a barcode
+' Jobs that end in the stand-ins of stubs/, run through the program's own forms: a barcode
 ' label (IDAutomation stand-in, ZXing), an Excel export (Excel stand-in, a real .xlsx) and the
 ' registration action, which stops at the program's own refusal.
 Public Class StandInJobsTests

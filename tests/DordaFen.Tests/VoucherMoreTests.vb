@@ -1,4 +1,4 @@
-' Issue 8, area C: a saved voucher found again and altered (C14), deleted with its lines (C16),
+' Area C: a saved voucher found again and altered (C14), deleted with its lines (C16),
 ' a bill held and recalled (C15), and a credit bill settled against a sales return (C19), all through
 ' the voucher screen MainTransaction2 opened from the main menu.
 Public Class VoucherMoreTests

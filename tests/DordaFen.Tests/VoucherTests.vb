@@ -1,4 +1,4 @@
-' Area C (sales and purchase documents) and issue 8: the voucher screen MainTransaction2 opened
+' Area C (sales and purchase documents): the voucher screen MainTransaction2 opened
 ' from the main menu, lines entered, saved, and the voucher read back from the company database.
 Public Class VoucherTests
 
@@ -24,7 +24,7 @@ Public Class VoucherTests
         Return Tuple.Create(item, qty)
     End Function
 
-    ' Issue 8 / C1: a Sales voucher with two item lines and a customer, paid in cash: the lines
+    ' C1: a Sales voucher with two item lines and a customer, paid in cash: the lines
     ' take the retail price and go out of stock, the header holds the net amount, and the ledger
     ' credits Sales and debits the cash side.
     <Fact>
@@ -52,7 +52,7 @@ Public Class VoucherTests
         Assert.Equal(275D, ledger("Cash").Item1)
     End Sub
 
-    ' Issue 8: saving a voucher without lines is refused with the program's own message.
+    ' Saving a voucher without lines is refused with the program's own message.
     <Fact>
     Public Sub EmptyVoucherIsRefused()
         Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
