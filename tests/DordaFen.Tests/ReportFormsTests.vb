@@ -1,6 +1,6 @@
 ' The collection report, the day summary, the GST analysis and the net profit analysis,
 ' each opened from the main window's menu over a Sales voucher the test saves through the voucher screen.
-Public Class ReportForms10Tests
+Public Class ReportFormsTests
     Inherits ReportsData
 
     ' Sells qty of a new item (cost 40, retail 100, no tax) to a new customer through the Sales
