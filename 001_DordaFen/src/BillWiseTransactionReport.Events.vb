@@ -77,85 +77,85 @@ Partial Class BillWiseTransactionReport
                 pvrptgenat.Visible = True
                 Panel3.Visible = False
                 Panel12.Visible = True
-                Dim grandTotalSum As String = CStr(0)
+                Dim grandTotalSum As String = "0"
                 Dim grandTotalLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To grandTotalLast
                     grandTotalSum = CStr((grandTotalSum + TransactionSingleTBLDataGridView.Rows(index).Cells(13).Value))
                 Next
                 grandtotaltxt.Text = grandTotalSum
-                Dim discountSum As String = CStr(0)
+                Dim discountSum As String = "0"
                 Dim discountLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To discountLast
                     discountSum = CStr((discountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(14).Value))
                 Next
                 discoundtxt.Text = discountSum
-                Dim taxableSum As String = CStr(0)
+                Dim taxableSum As String = "0"
                 Dim taxableLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To taxableLast
                     taxableSum = CStr((taxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(15).Value))
                 Next
                 taxabletxt.Text = taxableSum
-                Dim nonTaxableSum As String = CStr(0)
+                Dim nonTaxableSum As String = "0"
                 Dim nonTaxableLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To nonTaxableLast
                     nonTaxableSum = CStr((nonTaxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(16).Value))
                 Next
                 nontaxabletxt.Text = nonTaxableSum
-                Dim taxSum As String = CStr(0)
+                Dim taxSum As String = "0"
                 Dim taxLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To taxLast
                     taxSum = CStr((taxSum + TransactionSingleTBLDataGridView.Rows(index).Cells(17).Value))
                 Next
                 taxtxt.Text = taxSum
-                Dim netSum As String = CStr(0)
+                Dim netSum As String = "0"
                 Dim netLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To netLast
                     netSum = CStr((netSum + TransactionSingleTBLDataGridView.Rows(index).Cells(18).Value))
                 Next
                 netamt.Text = netSum
-                Dim cashSum As String = CStr(0)
+                Dim cashSum As String = "0"
                 Dim cashLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To cashLast
                     cashSum = CStr((cashSum + TransactionSingleTBLDataGridView.Rows(index).Cells(21).Value))
                 Next
                 cashamt.Text = cashSum
-                Dim bankSum As String = CStr(0)
+                Dim bankSum As String = "0"
                 Dim bankLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To bankLast
                     bankSum = CStr((bankSum + TransactionSingleTBLDataGridView.Rows(index).Cells(23).Value))
                 Next
                 bankamt.Text = bankSum
-                Dim creditSum As String = CStr(0)
+                Dim creditSum As String = "0"
                 Dim creditLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To creditLast
                     creditSum = CStr((creditSum + TransactionSingleTBLDataGridView.Rows(index).Cells(25).Value))
                 Next
                 creditamt.Text = creditSum
-                Dim extraAccountSum As String = CStr(0)
+                Dim extraAccountSum As String = "0"
                 Dim extraAccountLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To extraAccountLast
                     extraAccountSum = CStr((extraAccountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(28).Value))
                 Next
                 extraaccamt.Text = extraAccountSum
-                Dim sgstSum As String = CStr(0)
+                Dim sgstSum As String = "0"
                 Dim sgstLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To sgstLast
                     sgstSum = CStr((sgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(32).Value))
                 Next
                 sgst.Text = sgstSum
-                Dim cgstSum As String = CStr(0)
+                Dim cgstSum As String = "0"
                 Dim cgstLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To cgstLast
                     cgstSum = CStr((cgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(33).Value))
                 Next
                 cgst.Text = cgstSum
-                Dim igstSum As String = CStr(0)
+                Dim igstSum As String = "0"
                 Dim igstLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To igstLast
                     igstSum = CStr((igstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(34).Value))
                 Next
                 igsttxt.Text = igstSum
-                Dim cessSum As String = CStr(0)
+                Dim cessSum As String = "0"
                 Dim cessLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
                 For index As Integer = 0 To cessLast
                     cessSum = CStr((cessSum + TransactionSingleTBLDataGridView.Rows(index).Cells(35).Value))

@@ -31,14 +31,14 @@ Partial Class ExpiryReportFrm
     Private Sub BatchHeadDataGridView_CellEnter(sender As System.Object, e As DataGridViewCellEventArgs) Handles BatchHeadDataGridView.CellEnter
         TransactionsTBLBindingSource.Filter = "MItemCode = '" + BatchHeadDataGridView.CurrentRow.Cells(0).Value + "'and MBranch ='" + BranchCmb.Text + "'and MBatchCode ='" + BatchHeadDataGridView.CurrentRow.Cells(2).Value + "'"
         Dim tr As String
-        tr = CStr(0)
+        tr = "0"
         Dim loopTo As Integer = TransactionsTBLDataGridView.RowCount - 1
         For i As Integer = 0 To loopTo
             tr = CStr((tr + TransactionsTBLDataGridView.Rows(i).Cells(29).Value))
         Next
         StkInTxt.Text = tr
         Dim tr1 As String
-        tr1 = CStr(0)
+        tr1 = "0"
         Dim loopTo1 As Integer = TransactionsTBLDataGridView.RowCount - 1
         For i1 As Integer = 0 To loopTo1
             tr1 = CStr((tr1 + TransactionsTBLDataGridView.Rows(i1).Cells(30).Value))

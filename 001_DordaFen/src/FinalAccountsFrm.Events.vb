@@ -66,12 +66,12 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
-            Dim text3 As String = CStr(0)
+            Dim text3 As String = "0"
             Dim num3 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num3
                 text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text5 As String = CStr(0)
+            Dim text5 As String = "0"
             Dim num4 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num4
                 text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
@@ -142,12 +142,12 @@ Partial Class FinalAccountsFrm
                 End If
                 LedgerHeadTblBindingSource.MoveNext()
             Next
-            Dim text10 As String = CStr(0)
+            Dim text10 As String = "0"
             Dim num6 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num6
                 text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text12 As String = CStr(0)
+            Dim text12 As String = "0"
             Dim num7 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num7
                 text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
@@ -211,12 +211,12 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
-            Dim text3 As String = CStr(0)
+            Dim text3 As String = "0"
             Dim num3 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num3
                 text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text5 As String = CStr(0)
+            Dim text5 As String = "0"
             Dim num4 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num4
                 text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
@@ -287,12 +287,12 @@ Partial Class FinalAccountsFrm
                 End If
                 LedgerHeadTblBindingSource.MoveNext()
             Next
-            Dim text10 As String = CStr(0)
+            Dim text10 As String = "0"
             Dim num6 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num6
                 text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text12 As String = CStr(0)
+            Dim text12 As String = "0"
             Dim num7 As Integer = ((AccTBtblDataGridView.RowCount - 1))
             For j As Integer = 0 To num7
                 text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
@@ -314,7 +314,7 @@ Partial Class FinalAccountsFrm
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + CStr(MdiMainFrm.UserLBL.Text) + "'and PVoucher ='" + CStr(HedderLabel.Text) + "'"
+        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text + "'and PVoucher ='" + HedderLabel.Text + "'"
         If MdiMainFrm.PackageLBL.Text = "POS" Then
             Timer1.Enabled = False
             MsgBox("For accessing this feature, Required to upgrade your package.")
@@ -338,11 +338,11 @@ Partial Class FinalAccountsFrm
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             DRBtn_Click((sender), e)
-            CompanyTBLBindingSource.Filter = "ComBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
-            ReportTittleBindingSource.Filter = "RptBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
-            RptTittleTextBox.Text = CStr(HedderLabel.Text)
-            RptDateFrmAndToTextBox.Text = CStr(StartDate.Text + " To " + EndDate.Text)
-            RptBranchTextBox.Text = CStr(MdiMainFrm.branchlbl.Text)
+            CompanyTBLBindingSource.Filter = "ComBranch = '" + MdiMainFrm.branchlbl.Text + "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" + MdiMainFrm.branchlbl.Text + "'"
+            RptTittleTextBox.Text = HedderLabel.Text
+            RptDateFrmAndToTextBox.Text = StartDate.Text + " To " + EndDate.Text
+            RptBranchTextBox.Text = MdiMainFrm.branchlbl.Text
             Validate()
             ReportTittleBindingSource.EndEdit()
             ReportTittleTableAdapter.Update(DordaFenDBDataSet)
@@ -350,11 +350,11 @@ Partial Class FinalAccountsFrm
             ReportViewer1.Visible = False
         Catch ex As Exception
             DRBtn_Click((sender), e)
-            CompanyTBLBindingSource.Filter = "ComBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
-            ReportTittleBindingSource.Filter = "RptBranch = '" + CStr(MdiMainFrm.branchlbl.Text) + "'"
-            RptTittleTextBox.Text = CStr(HedderLabel.Text)
-            RptDateFrmAndToTextBox.Text = CStr(StartDate.Text + " To " + EndDate.Text)
-            RptBranchTextBox.Text = CStr(MdiMainFrm.branchlbl.Text)
+            CompanyTBLBindingSource.Filter = "ComBranch = '" + MdiMainFrm.branchlbl.Text + "'"
+            ReportTittleBindingSource.Filter = "RptBranch = '" + MdiMainFrm.branchlbl.Text + "'"
+            RptTittleTextBox.Text = HedderLabel.Text
+            RptDateFrmAndToTextBox.Text = StartDate.Text + " To " + EndDate.Text
+            RptBranchTextBox.Text = MdiMainFrm.branchlbl.Text
             Validate()
             ReportTittleBindingSource.EndEdit()
             ReportTittleTableAdapter.Update(DordaFenDBDataSet)

@@ -432,7 +432,7 @@ Partial Class NewProperty
                 st = CStr(Val(CostRateTxt.Text) * Val(maxratepercentage.Text) / 100R)
                 MaxRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
             Else
-                MaxRateTxt.Text = CStr(0)
+                MaxRateTxt.Text = "0"
             End If
         End If
     End Sub
@@ -444,7 +444,7 @@ Partial Class NewProperty
                 st = CStr(Val(CostRateTxt.Text) * Val(minratepercentage.Text) / 100R)
                 MinRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
             Else
-                MinRateTxt.Text = CStr(0)
+                MinRateTxt.Text = "0"
             End If
         End If
     End Sub
@@ -456,7 +456,7 @@ Partial Class NewProperty
                 st = CStr(Val(CostRateTxt.Text) * Val(mrppercentage.Text) / 100R)
                 MRPTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
             Else
-                MRPTxt.Text = CStr(0)
+                MRPTxt.Text = "0"
             End If
         End If
     End Sub
@@ -468,7 +468,7 @@ Partial Class NewProperty
                 st = CStr(Val(CostRateTxt.Text) * Val(wsrpercentage.Text) / 100R)
                 WholeSaleRateTxt.Text = CStr(Val(CostRateTxt.Text) + Val(st))
             Else
-                WholeSaleRateTxt.Text = CStr(0)
+                WholeSaleRateTxt.Text = "0"
             End If
         End If
     End Sub

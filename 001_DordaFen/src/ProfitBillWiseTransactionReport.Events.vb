@@ -69,7 +69,7 @@ Partial Class ProfitBillWiseTransactionReport
             logopnl.Visible = False
             pvdatebetween.Visible = True
             pvrptgenat.Visible = True
-            Dim grandTotalSum As String = CStr(0)
+            Dim grandTotalSum As String = "0"
             Dim grandTotalLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim index As Integer = 0
             While index <= grandTotalLast
@@ -77,7 +77,7 @@ Partial Class ProfitBillWiseTransactionReport
                 index += 1
             End While
             grandtotaltxt.Text = grandTotalSum
-            Dim discountSum As String = CStr(0)
+            Dim discountSum As String = "0"
             Dim discountLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim discountRow As Integer = 0
             While discountRow <= discountLast
@@ -85,7 +85,7 @@ Partial Class ProfitBillWiseTransactionReport
                 discountRow += 1
             End While
             discoundtxt.Text = discountSum
-            Dim taxableSum As String = CStr(0)
+            Dim taxableSum As String = "0"
             Dim taxableLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim taxableRow As Integer = 0
             While taxableRow <= taxableLast
@@ -93,7 +93,7 @@ Partial Class ProfitBillWiseTransactionReport
                 taxableRow += 1
             End While
             taxabletxt.Text = taxableSum
-            Dim nonTaxableSum As String = CStr(0)
+            Dim nonTaxableSum As String = "0"
             Dim nonTaxableLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim nonTaxableRow As Integer = 0
             While nonTaxableRow <= nonTaxableLast
@@ -101,7 +101,7 @@ Partial Class ProfitBillWiseTransactionReport
                 nonTaxableRow += 1
             End While
             nontaxabletxt.Text = nonTaxableSum
-            Dim taxSum As String = CStr(0)
+            Dim taxSum As String = "0"
             Dim taxLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim taxRow As Integer = 0
             While taxRow <= taxLast
@@ -109,7 +109,7 @@ Partial Class ProfitBillWiseTransactionReport
                 taxRow += 1
             End While
             taxtxt.Text = taxSum
-            Dim netSum As String = CStr(0)
+            Dim netSum As String = "0"
             Dim netLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim netRow As Integer = 0
             While netRow <= netLast
@@ -117,7 +117,7 @@ Partial Class ProfitBillWiseTransactionReport
                 netRow += 1
             End While
             netamt.Text = netSum
-            Dim cashSum As String = CStr(0)
+            Dim cashSum As String = "0"
             Dim cashLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim cashRow As Integer = 0
             While cashRow <= cashLast
@@ -125,7 +125,7 @@ Partial Class ProfitBillWiseTransactionReport
                 cashRow += 1
             End While
             cashamt.Text = cashSum
-            Dim bankSum As String = CStr(0)
+            Dim bankSum As String = "0"
             Dim bankLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim bankRow As Integer = 0
             While bankRow <= bankLast
@@ -133,7 +133,7 @@ Partial Class ProfitBillWiseTransactionReport
                 bankRow += 1
             End While
             bankamt.Text = bankSum
-            Dim creditSum As String = CStr(0)
+            Dim creditSum As String = "0"
             Dim creditLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim creditRow As Integer = 0
             While creditRow <= creditLast
@@ -141,7 +141,7 @@ Partial Class ProfitBillWiseTransactionReport
                 creditRow += 1
             End While
             creditamt.Text = creditSum
-            Dim extraSum As String = CStr(0)
+            Dim extraSum As String = "0"
             Dim extraLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim extraRow As Integer = 0
             While extraRow <= extraLast
@@ -149,7 +149,7 @@ Partial Class ProfitBillWiseTransactionReport
                 extraRow += 1
             End While
             extraaccamt.Text = extraSum
-            Dim sgstSum As String = CStr(0)
+            Dim sgstSum As String = "0"
             Dim sgstLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim sgstRow As Integer = 0
             While sgstRow <= sgstLast
@@ -157,7 +157,7 @@ Partial Class ProfitBillWiseTransactionReport
                 sgstRow += 1
             End While
             sgst.Text = sgstSum
-            Dim cgstSum As String = CStr(0)
+            Dim cgstSum As String = "0"
             Dim cgstLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim cgstRow As Integer = 0
             While cgstRow <= cgstLast
@@ -165,7 +165,7 @@ Partial Class ProfitBillWiseTransactionReport
                 cgstRow += 1
             End While
             cgst.Text = cgstSum
-            Dim igstSum As String = CStr(0)
+            Dim igstSum As String = "0"
             Dim igstLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim igstRow As Integer = 0
             While igstRow <= igstLast
@@ -173,7 +173,7 @@ Partial Class ProfitBillWiseTransactionReport
                 igstRow += 1
             End While
             igsttxt.Text = igstSum
-            Dim cessSum As String = CStr(0)
+            Dim cessSum As String = "0"
             Dim cessLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim cessRow As Integer = 0
             While cessRow <= cessLast
@@ -181,7 +181,7 @@ Partial Class ProfitBillWiseTransactionReport
                 cessRow += 1
             End While
             cesstxt.Text = cessSum
-            Dim profitSum As String = CStr(0)
+            Dim profitSum As String = "0"
             Dim profitLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             For i As Integer = 0 To profitLast
                 profitSum = CStr((profitSum + TransactionSingleTBLDataGridView.Rows(i).Cells(40).Value))

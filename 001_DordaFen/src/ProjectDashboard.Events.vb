@@ -115,7 +115,7 @@ Partial Class ProjectDashboard
     End Sub
 
     Private Sub ProjectHeadDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles ProjectHeadDataGridView.CellEnter
-        If ProjectHeadDataGridView.RowCount <> CDbl("0") Then
+        If ProjectHeadDataGridView.RowCount <> 0 Then
             calcbtn_Click((sender), e)
         End If
     End Sub
