@@ -45,45 +45,40 @@ Partial Class ApplicationSettingsFrm
         writer.Close()
         Dim str2 As String = My.Application.Info.DirectoryPath
         Dim str3 As String = str2 + "\BAUNDRATE.dll"
-        Dim str4 As String = str3
-        If IO.File.Exists(str4) Then
-            IO.File.Delete(str4)
+        If IO.File.Exists(str3) Then
+            IO.File.Delete(str3)
         End If
         Dim writer2 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str3, True)
         writer2.WriteLine(BndrateCombo.Text)
         writer2.Close()
         Dim str5 As String = My.Application.Info.DirectoryPath
         Dim str6 As String = str5 + "\DATABITS.dll"
-        Dim str7 As String = str6
-        If IO.File.Exists(str7) Then
-            IO.File.Delete(str7)
+        If IO.File.Exists(str6) Then
+            IO.File.Delete(str6)
         End If
         Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str6, True)
         writer3.WriteLine(DataBitsCombo.Text)
         writer3.Close()
         Dim str8 As String = My.Application.Info.DirectoryPath
         Dim str9 As String = str8 + "\PARITY.dll"
-        Dim str10 As String = str9
-        If IO.File.Exists(str10) Then
-            IO.File.Delete(str10)
+        If IO.File.Exists(str9) Then
+            IO.File.Delete(str9)
         End If
         Dim writer4 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str9, True)
         writer4.WriteLine(PartyCombo.Text)
         writer4.Close()
         Dim str11 As String = My.Application.Info.DirectoryPath
         Dim str12 As String = str11 + "\STOPBITS.dll"
-        Dim str13 As String = str12
-        If IO.File.Exists(str13) Then
-            IO.File.Delete(str13)
+        If IO.File.Exists(str12) Then
+            IO.File.Delete(str12)
         End If
         Dim writer5 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str12, True)
         writer5.WriteLine(StopBitsCmbo.Text)
         writer5.Close()
         Dim str14 As String = My.Application.Info.DirectoryPath
         Dim str15 As String = str14 + "\Lines.dll"
-        Dim str16 As String = str15
-        If IO.File.Exists(str16) Then
-            IO.File.Delete(str16)
+        If IO.File.Exists(str15) Then
+            IO.File.Delete(str15)
         End If
         Dim writer6 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str15, True)
         writer6.WriteLine(LineCombo.Text)
@@ -184,16 +179,14 @@ Partial Class ApplicationSettingsFrm
             reader4.Close()
             Dim str5 As String = My.Application.Info.DirectoryPath
             Path = str5 + "\STOPBITS.dll"
-            Dim str6 As String = Path
-            If IO.File.Exists(str6) Then
+            If IO.File.Exists(Path) Then
                 Dim reader5 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
                 StopBitsCmbo.Text = reader5.ReadLine()
                 reader5.Close()
             End If
             Dim str7 As String = My.Application.Info.DirectoryPath
             Path = str7 + "\Lines.dll"
-            Dim str8 As String = Path
-            If IO.File.Exists(str8) Then
+            If IO.File.Exists(Path) Then
                 Dim reader6 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
                 LineCombo.Text = reader6.ReadLine()
                 reader6.Close()

@@ -29,8 +29,7 @@ Partial Class FinalAccountsFrm
                 Dim value As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim text2 As String = Strings.Left(text, 1)
                 If text2 = "-" Then
-                    Dim value2 As String = value
-                    value = Replace(value2, "-", "", 1, -1, CompareMethod.Binary)
+                    value = Replace(value, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -96,8 +95,7 @@ Partial Class FinalAccountsFrm
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
             End If
             If Val(value3) < 0.0 Then
-                Dim text7 As String = value3
-                Dim text8 As String = Strings.Left(text7, 1)
+                Dim text8 As String = Strings.Left(value3, 1)
                 If text8 = "-" Then
                     grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
                 End If
@@ -113,8 +111,7 @@ Partial Class FinalAccountsFrm
                 Dim value5 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim text8 As String = Strings.Left(text9, 1)
                 If text8 = "-" Then
-                    Dim value6 As String = value5
-                    value5 = Replace(value6, "-", "", 1, -1, CompareMethod.Binary)
+                    value5 = Replace(value5, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -174,8 +171,7 @@ Partial Class FinalAccountsFrm
                 Dim value As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim text2 As String = Strings.Left(text, 1)
                 If text2 = "-" Then
-                    Dim value2 As String = value
-                    value = Replace(value2, "-", "", 1, -1, CompareMethod.Binary)
+                    value = Replace(value, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -241,8 +237,7 @@ Partial Class FinalAccountsFrm
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
             End If
             If Val(value3) < 0.0 Then
-                Dim text7 As String = value3
-                Dim text8 As String = Strings.Left(text7, 1)
+                Dim text8 As String = Strings.Left(value3, 1)
                 If text8 = "-" Then
                     grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
                 End If
@@ -258,8 +253,7 @@ Partial Class FinalAccountsFrm
                 Dim value5 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim text8 As String = Strings.Left(text9, 1)
                 If text8 = "-" Then
-                    Dim value6 As String = value5
-                    value5 = Replace(value6, "-", "", 1, -1, CompareMethod.Binary)
+                    value5 = Replace(value5, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())

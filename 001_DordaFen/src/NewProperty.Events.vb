@@ -250,63 +250,56 @@ Partial Class NewProperty
             Dim lStr As String = CStr(Dir + "\ModeOfItem.dll")
             Dim Obj = My.Computer.FileSystem.OpenTextFileReader(lStr)
             Dim s As String = Obj.ReadLine()
-            Dim s1 As String = s
-            If String.Compare(s1, "", False) <> 0 Then
-                ItemModeCmb.Text = s1
+            If String.Compare(s, "", False) <> 0 Then
+                ItemModeCmb.Text = s
             End If
             Obj.Close()
             Dim Dir1 As String = My.Application.Info.DirectoryPath
             Dim Str1 As String = CStr(Dir1 + "\Unit.dll")
             Dim Obj1 = My.Computer.FileSystem.OpenTextFileReader(Str1)
             Dim s2 As String = Obj1.ReadLine()
-            Dim s3 As String = s2
-            If String.Compare(s3, "", False) <> 0 Then
-                UnitCmb.Text = s3
+            If String.Compare(s2, "", False) <> 0 Then
+                UnitCmb.Text = s2
             End If
             Obj1.Close()
             Dim Dir2 As String = My.Application.Info.DirectoryPath
             Dim Str2 As String = CStr(Dir1 + "\Manufacturer.dll")
             Dim Obj2 = My.Computer.FileSystem.OpenTextFileReader(Str2)
             Dim s4 As String = Obj2.ReadLine()
-            Dim s5 As String = s4
-            If String.Compare(s5, "", False) <> 0 Then
-                ManufactCmb.Text = s5
+            If String.Compare(s4, "", False) <> 0 Then
+                ManufactCmb.Text = s4
             End If
             Obj2.Close()
             Dim Dir3 As String = My.Application.Info.DirectoryPath
             Dim Str3 As String = CStr(Dir3 + "\Category.dll")
             Dim Obj3 = My.Computer.FileSystem.OpenTextFileReader(Str3)
             Dim s6 As String = Obj3.ReadLine()
-            Dim s7 As String = s6
-            If String.Compare(s7, "", False) <> 0 Then
-                CategoryCmb.Text = s7
+            If String.Compare(s6, "", False) <> 0 Then
+                CategoryCmb.Text = s6
             End If
             Obj3.Close()
             Dim Dir4 As String = My.Application.Info.DirectoryPath
             Dim Str4 As String = CStr(Dir4 + "\Rack.dll")
             Dim Obj4 = My.Computer.FileSystem.OpenTextFileReader(Str4)
             Dim s8 As String = Obj4.ReadLine()
-            Dim s9 As String = s8
-            If String.Compare(s9, "", False) <> 0 Then
-                RackCmb.Text = s9
+            If String.Compare(s8, "", False) <> 0 Then
+                RackCmb.Text = s8
             End If
             Obj4.Close()
             Dim Dir5 As String = My.Application.Info.DirectoryPath
             Dim Str5 As String = CStr(Dir5 + "\TaxClass.dll")
             Dim Obj5 = My.Computer.FileSystem.OpenTextFileReader(Str5)
             Dim s10 As String = Obj5.ReadLine()
-            Dim s11 As String = s10
-            If String.Compare(s11, "", False) <> 0 Then
-                TaxClassCmb.Text = s11
+            If String.Compare(s10, "", False) <> 0 Then
+                TaxClassCmb.Text = s10
             End If
             Obj5.Close()
             Dim Dir6 As String = My.Application.Info.DirectoryPath
             Dim Str6 As String = CStr(Dir6 + "\ExpiryDT.dll")
             Dim Obj6 = My.Computer.FileSystem.OpenTextFileReader(Str6)
             Dim s12 As String = Obj6.ReadLine()
-            Dim s13 As String = s12
-            If String.Compare(s13, "", False) <> 0 Then
-                ExpiryCmb.Text = s13
+            If String.Compare(s12, "", False) <> 0 Then
+                ExpiryCmb.Text = s12
             End If
             Obj6.Close()
         Catch ex As Exception

@@ -227,8 +227,7 @@ Partial Class ProfitBillWiseTransactionReport
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As System.EventArgs) Handles Button8.Click
-        Dim flag As Boolean = ComboBox1.Text = MdiMainFrm.branchlbl.Text
-        If flag Then
+        If ComboBox1.Text = MdiMainFrm.branchlbl.Text Then
             If TransactionSingleTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
             MyBase.WindowState = FormWindowState.Minimized
             MainTransaction2.MdiParent = MdiMainFrm
@@ -255,22 +254,16 @@ Partial Class ProfitBillWiseTransactionReport
         Dim num As Integer = (TransactionSingleTBLDataGridView.Columns.Count - 1)
         Dim num2 As Integer = 0
         While True
-            Dim num3 As Integer = num2
-            Dim num4 As Integer = num
-            If num3 <= num4 Then
+            If num2 <= num Then
                 Dim obj As Object = Nothing
-                Dim flag As Boolean = CLTraSingleRptDataGridView.CurrentRow IsNot Nothing
-                If flag Then
-                    Dim flag2 As Boolean = num2 < CLTraSingleRptDataGridView.CurrentRow.Cells.Count
-                    If flag2 Then
+                If CLTraSingleRptDataGridView.CurrentRow IsNot Nothing Then
+                    If num2 < CLTraSingleRptDataGridView.CurrentRow.Cells.Count Then
                         obj = (CLTraSingleRptDataGridView.CurrentRow.Cells(num2).Value)
                     End If
                 End If
                 Dim flag3 As Boolean = False
-                Dim flag4 As Boolean = obj IsNot Nothing AndAlso Not IsDBNull((obj))
-                If flag4 Then
-                    Dim flag5 As Boolean = obj.ToString().Trim().ToUpper() = "SHOW"
-                    If flag5 Then
+                If obj IsNot Nothing AndAlso Not IsDBNull((obj)) Then
+                    If obj.ToString().Trim().ToUpper() = "SHOW" Then
                         flag3 = True
                     End If
                 End If
@@ -302,10 +295,8 @@ Partial Class ProfitBillWiseTransactionReport
     Private Sub PrintBtn_Click(sender As Object, e As System.EventArgs) Handles PrintBtn.Click
         Dim directoryPath As String = My.Application.Info.DirectoryPath
         Dim text As String = directoryPath + "\SaleProfitBill.dll"
-        Dim path As String = text
-        Dim flag As Boolean = System.IO.File.Exists(path)
-        If flag Then
-            System.IO.File.Delete(path)
+        If System.IO.File.Exists(text) Then
+            System.IO.File.Delete(text)
         End If
         Dim streamWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(text, True)
         streamWriter.WriteLine(pvtemplatescmb.Text)
@@ -339,8 +330,7 @@ Partial Class ProfitBillWiseTransactionReport
         If MainTransaction2.Visible Then
             MsgBox("Please close transaction voucher.")
         Else
-            Dim flag As Boolean = ComboBox1.Text = MdiMainFrm.branchlbl.Text
-            If flag Then
+            If ComboBox1.Text = MdiMainFrm.branchlbl.Text Then
                 If TransactionSingleTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
                 MyBase.WindowState = FormWindowState.Minimized
                 MainTransaction2.MdiParent = MdiMainFrm
@@ -365,8 +355,7 @@ Partial Class ProfitBillWiseTransactionReport
     End Sub
 
     Private Sub pvtemplatescmb_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles pvtemplatescmb.SelectedIndexChanged
-        Dim flag As Boolean = pvtemplatescmb.Text <> ""
-        If flag Then
+        If pvtemplatescmb.Text <> "" Then
             Timer2.Enabled = False
             Label1.Visible = False
         End If

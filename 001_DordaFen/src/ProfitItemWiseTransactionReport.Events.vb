@@ -239,9 +239,8 @@ Partial Class ProfitItemWiseTransactionReport
     Private Sub PrintBtn_Click(sender As Object, e As EventArgs) Handles PrintBtn.Click
         Dim appDirectory As String = My.Application.Info.DirectoryPath
         Dim templateFile As String = appDirectory + "\SalesProfitItmRpt.dll"
-        Dim existingFile As String = templateFile
-        If System.IO.File.Exists(existingFile) Then
-            System.IO.File.Delete(existingFile)
+        If System.IO.File.Exists(templateFile) Then
+            System.IO.File.Delete(templateFile)
         End If
         Dim writer = My.Computer.FileSystem.OpenTextFileWriter(templateFile, True)
         writer.WriteLine(pvtemplatescmb.Text)
