@@ -44,43 +44,43 @@ Partial Class ApplicationSettingsFrm
         writer.WriteLine(PortCombo.Text)
         writer.Close()
         Dim str2 As String = My.Application.Info.DirectoryPath
-        Dim str3 As String = str2 + "\BAUNDRATE.dll"
-        If IO.File.Exists(str3) Then
-            IO.File.Delete(str3)
+        Dim baudRateFile As String = str2 + "\BAUNDRATE.dll"
+        If IO.File.Exists(baudRateFile) Then
+            IO.File.Delete(baudRateFile)
         End If
-        Dim writer2 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str3, True)
+        Dim writer2 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(baudRateFile, True)
         writer2.WriteLine(BndrateCombo.Text)
         writer2.Close()
         Dim str5 As String = My.Application.Info.DirectoryPath
-        Dim str6 As String = str5 + "\DATABITS.dll"
-        If IO.File.Exists(str6) Then
-            IO.File.Delete(str6)
+        Dim dataBitsFile As String = str5 + "\DATABITS.dll"
+        If IO.File.Exists(dataBitsFile) Then
+            IO.File.Delete(dataBitsFile)
         End If
-        Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str6, True)
+        Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(dataBitsFile, True)
         writer3.WriteLine(DataBitsCombo.Text)
         writer3.Close()
         Dim str8 As String = My.Application.Info.DirectoryPath
-        Dim str9 As String = str8 + "\PARITY.dll"
-        If IO.File.Exists(str9) Then
-            IO.File.Delete(str9)
+        Dim parityFile As String = str8 + "\PARITY.dll"
+        If IO.File.Exists(parityFile) Then
+            IO.File.Delete(parityFile)
         End If
-        Dim writer4 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str9, True)
+        Dim writer4 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(parityFile, True)
         writer4.WriteLine(PartyCombo.Text)
         writer4.Close()
         Dim str11 As String = My.Application.Info.DirectoryPath
-        Dim str12 As String = str11 + "\STOPBITS.dll"
-        If IO.File.Exists(str12) Then
-            IO.File.Delete(str12)
+        Dim stopBitsFile As String = str11 + "\STOPBITS.dll"
+        If IO.File.Exists(stopBitsFile) Then
+            IO.File.Delete(stopBitsFile)
         End If
-        Dim writer5 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str12, True)
+        Dim writer5 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(stopBitsFile, True)
         writer5.WriteLine(StopBitsCmbo.Text)
         writer5.Close()
         Dim str14 As String = My.Application.Info.DirectoryPath
-        Dim str15 As String = str14 + "\Lines.dll"
-        If IO.File.Exists(str15) Then
-            IO.File.Delete(str15)
+        Dim linesFile As String = str14 + "\Lines.dll"
+        If IO.File.Exists(linesFile) Then
+            IO.File.Delete(linesFile)
         End If
-        Dim writer6 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str15, True)
+        Dim writer6 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(linesFile, True)
         writer6.WriteLine(LineCombo.Text)
         writer6.Close()
         MsgBox("Saved, Please Re-Open DordaFen", MsgBoxStyle.OkOnly, Nothing)
