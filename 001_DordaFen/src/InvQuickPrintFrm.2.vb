@@ -114,8 +114,8 @@ Partial Public Class InvQuickPrintFrm
 
                     ' Split the item description into lines of 10 characters each
                     Dim lines As New List(Of String)()
-                    ' A row with an empty description produces no lines, so lines(0) below needs
-                    ' at least one character. For example, "Chocolate Bar 200g" (18 chars) becomes
+                    ' A row with an empty description gets one blank line, so lines(0) below
+                    ' always exists. For example, "Chocolate Bar 200g" (18 chars) becomes
                     ' "Chocolate " and "Bar 200g", and the second piece goes on its own line.
                     While itemDes.Length > 0
                         If itemDes.Length > maxLineLength Then
@@ -126,6 +126,7 @@ Partial Public Class InvQuickPrintFrm
                             itemDes = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
 
                     ' Append the first line with other information
                     .AppendText(lines(0).PadRight(10) & Rat.PadLeft(6) & " " & F.PadLeft(7) & " " & TX.PadLeft(3) & " " & TOT.PadLeft(6) & Environment.NewLine)
@@ -175,6 +176,7 @@ Partial Public Class InvQuickPrintFrm
                             N = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
 
                     ' Append the first line with other information
                     .SelectionAlignment = HorizontalAlignment.Left
