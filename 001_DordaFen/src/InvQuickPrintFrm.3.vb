@@ -110,8 +110,7 @@ Partial Public Class InvQuickPrintFrm
                     Dim Total As String = MainTransaction2.TransactionsTBLDataGridView.Rows(i).Cells(49).FormattedValue.ToString()
 
                     ' The description is cut into 10-character pieces, for example 23 characters
-                    ' give pieces of 10, 10 and 3. An empty description gives no pieces, so the
-                    ' first-line print below needs a non-empty description.
+                    ' give pieces of 10, 10 and 3. An empty description gives one blank piece.
                     Dim remainingDesc As String = desc
                     Dim descLines As New List(Of String)()
 
@@ -124,6 +123,7 @@ Partial Public Class InvQuickPrintFrm
                             remainingDesc = ""
                         End If
                     End While
+                    If descLines.Count = 0 Then descLines.Add("")
 
                     ' Print the first line with description, price, and Total
                     .AppendText(descLines(0).PadRight(10) & pricetxt.PadLeft(6) & " " & qtytxt.PadLeft(7) & " " & taxtxt.PadLeft(3) & " " & Total.PadLeft(6) & Environment.NewLine)
@@ -178,6 +178,7 @@ Partial Public Class InvQuickPrintFrm
                             desc = ""
                         End If
                     End While
+                    If descLines.Count = 0 Then descLines.Add("")
 
                     ' Print the first line with description, price, and Total
                     .SelectionAlignment = HorizontalAlignment.Left
