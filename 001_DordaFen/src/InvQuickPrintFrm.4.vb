@@ -89,6 +89,7 @@ Partial Public Class InvQuickPrintFrm
                             Item = ""
                         End If
                     End While
+                    If splittedLines.Count = 0 Then splittedLines.Add("")
                     Dim Row1 As String
                     Row1 = splittedLines.Item(0)
                     ' Widths 10+6+1+7+1+3+1+6 give 35 characters. PadLeft and PadRight never cut,
@@ -134,6 +135,7 @@ Partial Public Class InvQuickPrintFrm
                             Description = ""
                         End If
                     End While
+                    If splittedLines.Count = 0 Then splittedLines.Add("")
                     Dim Row1 As String
                     Row1 = splittedLines.Item(0)
                     .SelectionAlignment = HorizontalAlignment.Left
