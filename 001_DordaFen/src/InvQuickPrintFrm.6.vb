@@ -113,8 +113,7 @@ Partial Public Class InvQuickPrintFrm
 
                 For J = 0 To MainTransaction2.TransactionsTBLDataGridView.RowCount - 1
 
-                    ' A null cell becomes "". With an empty name the wrap loop adds no chunk, and
-                    ' the read of lines(0) below fails, so every row needs a non-empty item name.
+                    ' A null cell becomes "". An empty name prints as one blank chunk.
                     Dim ItemName As String = Convert.ToString(MainTransaction2.TransactionsTBLDataGridView.Rows(J).Cells(15).Value)
 
                     Dim Rate As Decimal = 0
@@ -154,6 +153,7 @@ Partial Public Class InvQuickPrintFrm
                             remaining = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
 
                     ' First line prints Rate + Qty + VAT + Total
                     .AppendText(
@@ -218,6 +218,7 @@ Partial Public Class InvQuickPrintFrm
                             remaining = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
 
                     ' First line with Rate, Amount
                     .SelectionAlignment = HorizontalAlignment.Left
