@@ -252,6 +252,7 @@ Partial Public Class InvQuickPrintFrm
                             text = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
                     ' Any value wider than its column moves the whole item to the stacked layout,
                     ' so the grid columns never shift. With "0.00", a quantity of 10 or more
                     ' ("10.00", 5 characters) already goes stacked. Rate and VAT fit up to
@@ -317,6 +318,7 @@ Partial Public Class InvQuickPrintFrm
                             text = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
                     .SelectionAlignment = HorizontalAlignment.Left
                     ' Serial numbers up to 2 characters, quantities up to 99.99 and totals up to
                     ' 999999.999 fit the grid. Anything longer moves the item to the stacked
