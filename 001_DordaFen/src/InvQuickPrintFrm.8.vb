@@ -146,9 +146,8 @@ Partial Public Class InvQuickPrintFrm
 
                     ' Split text into chunks of maximum 10 characters
                     Dim chunks As New List(Of String)()
-                    ' Every row needs a non-empty description, because chunks(0) is read below
-                    ' without a count check. Example: "Chicken Biryani Large" (21 chars) becomes
-                    ' "Chicken Bi", "ryani Larg" and "e".
+                    ' An empty description gives one blank chunk. Example: "Chicken Biryani Large"
+                    ' (21 chars) becomes "Chicken Bi", "ryani Larg" and "e".
                     While remainingText.Length > 0
                         If remainingText.Length > 10 Then
                             chunks.Add(remainingText.Substring(0, 10))
@@ -158,6 +157,7 @@ Partial Public Class InvQuickPrintFrm
                             remainingText = ""
                         End If
                     End While
+                    If chunks.Count = 0 Then chunks.Add("")
 
                     ' Append the first chunk with formatting
                     .AppendText(chunks(0).PadRight(10) & rateRounded.PadLeft(6) & " " & qtyRounded.PadLeft(7) & " " & vatRounded.PadLeft(3) & " " & totalRounded.PadLeft(6) + Environment.NewLine)
@@ -216,6 +216,7 @@ Partial Public Class InvQuickPrintFrm
                             remainingText = ""
                         End If
                     End While
+                    If chunks.Count = 0 Then chunks.Add("")
 
                     ' Append the first chunk with formatting
                     .SelectionAlignment = HorizontalAlignment.Left
