@@ -89,8 +89,7 @@ Partial Public Class InvQuickPrintFrm
                 ' Runs over every row RowCount reports, including the grid's new-row placeholder
                 ' if the grid shows one.
                 For i As Integer = 0 To MainTransaction2.TransactionsTBLDataGridView.RowCount - 1
-                    ' The description must not be empty. An empty one leaves lines with no
-                    ' entries, and lines(0) below throws.
+                    ' An empty description prints as one blank line.
                     Dim Des As String = Convert.ToString(MainTransaction2.TransactionsTBLDataGridView.Rows(i).Cells(15).Value)
                     Dim cv As Decimal = 0
                     ' On a failed parse, including an empty or DBNull cell, TryParse leaves cv at
@@ -124,6 +123,7 @@ Partial Public Class InvQuickPrintFrm
                             remainingDes = ""       ' finished
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
                     ' ---------- Then print the row ----------
                     .AppendText(lines(0).PadRight(10) &
                      QYD.PadLeft(6) & " " &
@@ -186,6 +186,7 @@ Partial Public Class InvQuickPrintFrm
                             remainingDes = ""       ' finished
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
 
                     .SelectionAlignment = HorizontalAlignment.Left
                     '' ---------- Then print the row ----------
