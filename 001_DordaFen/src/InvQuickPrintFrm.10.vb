@@ -245,6 +245,7 @@ Partial Public Class InvQuickPrintFrm
                             pText = ""
                         End If
                     Loop
+                    If visualLines.Count = 0 Then visualLines.Add("")
 
                     ' First row of the item: Item, Qty, Rate, VAT 10%, Total
                     If priceexvat.Length <= 4 AndAlso pricInvat.Length <= 7 AndAlso taxamt.Length <= 7 AndAlso Not amtinvat.Length > 7 Then
@@ -327,6 +328,7 @@ Partial Public Class InvQuickPrintFrm
                             pText = ""
                         End If
                     Loop
+                    If visualLines.Count = 0 Then visualLines.Add("")
 
                     .SelectionAlignment = HorizontalAlignment.Left
 
