@@ -118,6 +118,7 @@ Partial Public Class InvQuickPrintFrm
                             remaining = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
 
                     ' First line: full details
                     .AppendText(lines(0).PadRight(10) & uprice.PadLeft(6) & " " & qty.PadLeft(7) & " " & vatPerc.PadLeft(3) & " " & total.PadLeft(6) & Environment.NewLine)
@@ -168,6 +169,7 @@ Partial Public Class InvQuickPrintFrm
                             remaining = ""
                         End If
                     End While
+                    If lines.Count = 0 Then lines.Add("")
                     ' First line with all details
                     .SelectionAlignment = HorizontalAlignment.Left
                     ' The fixed widths are 2+2+15+6+2+9 = 36 characters. A serial number longer
