@@ -2,6 +2,11 @@ Namespace Global.DordaFen
 Partial Public Class TransactionsColumnWidthSettings
     Inherits System.Windows.Forms.Form
 
+    ' Shows a typed width on its column, kept within what the grid accepts.
+    Private Shared Sub SetColumnWidth(column As DataGridViewColumn, text As String)
+        column.Width = Math.Min(65536, Math.Max(column.MinimumWidth, Val(text)))
+    End Sub
+
     ''' <summary>
     ''' Three steps, in this order: give a 0 box a starting width, then sync the box from the grid,
     ''' then apply the box to the column. A Text assignment that changes the text re-enters
@@ -46,8 +51,9 @@ Partial Public Class TransactionsColumnWidthSettings
     ''' <summary>
     ''' Val reads leading digits and ignores the rest, so "" or "abc" give 0 and hide the column,
     ''' and "120px" gives 120. A fractional value such as "80.6" is rounded when assigned to Width,
-    ''' giving 81. Width must stay at or above the column's MinimumWidth, since
-    ''' DataGridViewColumn.Width throws below it.
+    ''' giving 81. SetColumnWidth keeps the width between the column's MinimumWidth and 65536,
+    ''' outside which DataGridViewColumn.Width throws, so a first digit such as "1" shows the column
+    ''' at its minimum width.
     ''' </summary>
     Private Sub WSnoTextBox_TextChanged(sender As Object, e As EventArgs) Handles WSnoTextBox.TextChanged
 
@@ -55,9 +61,9 @@ Partial Public Class TransactionsColumnWidthSettings
             SerialNochk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(14).Visible = False
         Else
-            SerialNochk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(14).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(14).Width = Val(WSnoTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(14), WSnoTextBox.Text)
+            SerialNochk.Checked = True
         End If
 
     End Sub
@@ -102,9 +108,9 @@ Partial Public Class TransactionsColumnWidthSettings
             DefLangChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(16).Visible = False
         Else
-            DefLangChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(16).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(16).Width = Val(WDefLangTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(16), WDefLangTextBox.Text)
+            DefLangChk.Checked = True
         End If
 
     End Sub
@@ -149,9 +155,9 @@ Partial Public Class TransactionsColumnWidthSettings
             ItemCodeChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(17).Visible = False
         Else
-            ItemCodeChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(17).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(17).Width = Val(WItemCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(17), WItemCodeTextBox.Text)
+            ItemCodeChk.Checked = True
         End If
 
     End Sub
@@ -196,9 +202,9 @@ Partial Public Class TransactionsColumnWidthSettings
             BarcodeChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(18).Visible = False
         Else
-            BarcodeChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(18).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(18).Width = Val(WBarCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(18), WBarCodeTextBox.Text)
+            BarcodeChk.Checked = True
         End If
 
     End Sub
@@ -243,9 +249,9 @@ Partial Public Class TransactionsColumnWidthSettings
             Modechk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(19).Visible = False
         Else
-            Modechk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(19).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(19).Width = Val(WModeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(19), WModeTextBox.Text)
+            Modechk.Checked = True
         End If
 
     End Sub
@@ -290,9 +296,9 @@ Partial Public Class TransactionsColumnWidthSettings
             UnitChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(20).Visible = False
         Else
-            UnitChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(20).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(20).Width = Val(WUnitTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(20), WUnitTextBox.Text)
+            UnitChk.Checked = True
         End If
 
     End Sub
@@ -337,9 +343,9 @@ Partial Public Class TransactionsColumnWidthSettings
             CategoryChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(21).Visible = False
         Else
-            CategoryChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(21).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(21).Width = Val(WCategoryTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(21), WCategoryTextBox.Text)
+            CategoryChk.Checked = True
         End If
 
     End Sub
@@ -384,9 +390,9 @@ Partial Public Class TransactionsColumnWidthSettings
             ManufacurerChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(22).Visible = False
         Else
-            ManufacurerChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(22).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(22).Width = Val(WManufacurerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(22), WManufacurerTextBox.Text)
+            ManufacurerChk.Checked = True
         End If
 
     End Sub
@@ -431,9 +437,9 @@ Partial Public Class TransactionsColumnWidthSettings
             RackChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(23).Visible = False
         Else
-            RackChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(23).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(23).Width = Val(WRackTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(23), WRackTextBox.Text)
+            RackChk.Checked = True
         End If
 
     End Sub
@@ -478,9 +484,9 @@ Partial Public Class TransactionsColumnWidthSettings
             BatchChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(24).Visible = False
         Else
-            BatchChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(24).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(24).Width = Val(WBatchCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(24), WBatchCodeTextBox.Text)
+            BatchChk.Checked = True
         End If
 
 
@@ -526,9 +532,9 @@ Partial Public Class TransactionsColumnWidthSettings
             ExpiryChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(25).Visible = False
         Else
-            ExpiryChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(25).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(25).Width = Val(WExpDateTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(25), WExpDateTextBox.Text)
+            ExpiryChk.Checked = True
         End If
 
     End Sub
@@ -573,9 +579,9 @@ Partial Public Class TransactionsColumnWidthSettings
             TaxClassChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(26).Visible = False
         Else
-            TaxClassChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(26).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(26).Width = Val(WTaxClassTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(26), WTaxClassTextBox.Text)
+            TaxClassChk.Checked = True
         End If
 
     End Sub
@@ -620,9 +626,9 @@ Partial Public Class TransactionsColumnWidthSettings
             QtyChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(28).Visible = False
         Else
-            QtyChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(28).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(28).Width = Val(WQtyTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(28), WQtyTextBox.Text)
+            QtyChk.Checked = True
         End If
 
     End Sub
