@@ -45,14 +45,13 @@ Namespace Global.DordaFen
                 RateChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(31).Visible = False
             Else
-                ' If RateChk was unchecked, this line enters RateChk_CheckedChanged. That handler
-                ' refills the box from the column's current Width before the assignments below
-                ' run, and the Width set below then uses the refilled text.
-                RateChk.Checked = True
+                ' The width is set before RateChk is ticked. If RateChk was unchecked, the tick
+                ' enters RateChk_CheckedChanged, which refills the box from the width just set.
                 MainTransaction2.TransactionsTBLDataGridView.Columns(31).Visible = True
                 ' Val returns a Double, and the implicit conversion to Integer rounds half to
                 ' even. For example, "12.7" gives a width of 13 and "12abc" gives 12.
-                MainTransaction2.TransactionsTBLDataGridView.Columns(31).Width = Val(WRateTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(31), WRateTextBox.Text)
+                RateChk.Checked = True
             End If
         End Sub
 
@@ -84,9 +83,9 @@ Namespace Global.DordaFen
                 DiscountPerChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(32).Visible = False
             Else
-                DiscountPerChk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(32).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(32).Width = Val(WDiscPerPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(32), WDiscPerPerQtyTextBox.Text)
+                DiscountPerChk.Checked = True
             End If
         End Sub
 
@@ -117,9 +116,9 @@ Namespace Global.DordaFen
                 DiscountAmtChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(33).Visible = False
             Else
-                DiscountAmtChk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(33).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(33).Width = Val(WDiscAmtPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(33), WDiscAmtPerQtyTextBox.Text)
+                DiscountAmtChk.Checked = True
             End If
         End Sub
 
@@ -150,9 +149,9 @@ Namespace Global.DordaFen
                 TaxableChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(34).Visible = False
             Else
-                TaxableChk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(34).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(34).Width = Val(WTaxablePerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(34), WTaxablePerQtyTextBox.Text)
+                TaxableChk.Checked = True
             End If
         End Sub
 
@@ -183,9 +182,9 @@ Namespace Global.DordaFen
                 TaxAmtChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(35).Visible = False
             Else
-                TaxAmtChk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(35).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(35).Width = Val(WTaxPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(35), WTaxPerQtyTextBox.Text)
+                TaxAmtChk.Checked = True
             End If
         End Sub
 
@@ -216,9 +215,9 @@ Namespace Global.DordaFen
                 NetRateChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(36).Visible = False
             Else
-                NetRateChk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(36).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(36).Width = Val(WWithTaxPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(36), WWithTaxPerQtyTextBox.Text)
+                NetRateChk.Checked = True
             End If
         End Sub
 
@@ -249,9 +248,9 @@ Namespace Global.DordaFen
                 SGSTPerchk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(37).Visible = False
             Else
-                SGSTPerchk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(37).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(37).Width = Val(WSGSTPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(37), WSGSTPerTextBox.Text)
+                SGSTPerchk.Checked = True
             End If
         End Sub
 
@@ -282,9 +281,9 @@ Namespace Global.DordaFen
                 SGSTAmtchk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(38).Visible = False
             Else
-                SGSTAmtchk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(38).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(38).Width = Val(WSGSTAmtTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(38), WSGSTAmtTextBox.Text)
+                SGSTAmtchk.Checked = True
             End If
         End Sub
 
@@ -315,9 +314,9 @@ Namespace Global.DordaFen
                 CGSTPerchk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(39).Visible = False
             Else
-                CGSTPerchk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(39).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(39).Width = Val(WCGSTPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(39), WCGSTPerTextBox.Text)
+                CGSTPerchk.Checked = True
             End If
         End Sub
 
@@ -348,9 +347,9 @@ Namespace Global.DordaFen
                 CGSTAmtChk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(40).Visible = False
             Else
-                CGSTAmtChk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(40).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(40).Width = Val(WCGSTAmtTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(40), WCGSTAmtTextBox.Text)
+                CGSTAmtChk.Checked = True
             End If
         End Sub
 
@@ -381,9 +380,9 @@ Namespace Global.DordaFen
                 IGSTperchk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(41).Visible = False
             Else
-                IGSTperchk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(41).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(41).Width = Val(WIGSTPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(41), WIGSTPerTextBox.Text)
+                IGSTperchk.Checked = True
             End If
         End Sub
 
@@ -414,9 +413,9 @@ Namespace Global.DordaFen
                 igistamtchk.Checked = False
                 MainTransaction2.TransactionsTBLDataGridView.Columns(42).Visible = False
             Else
-                igistamtchk.Checked = True
                 MainTransaction2.TransactionsTBLDataGridView.Columns(42).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(42).Width = Val(WIGSTAmtTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(42), WIGSTAmtTextBox.Text)
+                igistamtchk.Checked = True
             End If
         End Sub
 
