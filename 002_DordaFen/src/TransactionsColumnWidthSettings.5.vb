@@ -12,9 +12,9 @@ Partial Public Class TransactionsColumnWidthSettings
             cessperchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(43).Visible = False
         Else
-            cessperchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(43).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(43).Width = Val(WCESSPerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(43), WCESSPerTextBox.Text)
+            cessperchk.Checked = True
         End If
     End Sub
 
@@ -67,9 +67,9 @@ Partial Public Class TransactionsColumnWidthSettings
             CessAmtchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(44).Visible = False
         Else
-            CessAmtchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(44).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(44).Width = Val(WCESSAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(44), WCESSAmtTextBox.Text)
+            CessAmtchk.Checked = True
         End If
     End Sub
 
@@ -109,9 +109,9 @@ Partial Public Class TransactionsColumnWidthSettings
             totexclchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(45).Visible = False
         Else
-            totexclchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(45).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(45).Width = Val(WGrandTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(45), WGrandTotalTextBox.Text)
+            totexclchk.Checked = True
         End If
     End Sub
 
@@ -150,9 +150,9 @@ Partial Public Class TransactionsColumnWidthSettings
             totaldischk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(46).Visible = False
         Else
-            totaldischk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(46).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(46).Width = Val(WDiscTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(46), WDiscTotalTextBox.Text)
+            totaldischk.Checked = True
         End If
     End Sub
 
@@ -191,9 +191,9 @@ Partial Public Class TransactionsColumnWidthSettings
             totaltaxablechk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(47).Visible = False
         Else
-            totaltaxablechk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(47).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(47).Width = Val(WTaxableTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(47), WTaxableTotalTextBox.Text)
+            totaltaxablechk.Checked = True
         End If
     End Sub
 
@@ -232,9 +232,9 @@ Partial Public Class TransactionsColumnWidthSettings
             taxchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(48).Visible = False
         Else
-            taxchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(48).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(48).Width = Val(WTaxTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(48), WTaxTotalTextBox.Text)
+            taxchk.Checked = True
         End If
     End Sub
 
@@ -273,9 +273,9 @@ Partial Public Class TransactionsColumnWidthSettings
             totalinclchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(49).Visible = False
         Else
-            totalinclchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(49).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(49).Width = Val(WNetAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(49), WNetAmtTextBox.Text)
+            totalinclchk.Checked = True
         End If
     End Sub
 
@@ -314,9 +314,9 @@ Partial Public Class TransactionsColumnWidthSettings
             itemdeschk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(64).Visible = False
         Else
-            itemdeschk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(64).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(64).Width = Val(WItemDescriptionTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(64), WItemDescriptionTextBox.Text)
+            itemdeschk.Checked = True
         End If
     End Sub
 
@@ -355,9 +355,9 @@ Partial Public Class TransactionsColumnWidthSettings
             importingrefchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(65).Visible = False
         Else
-            importingrefchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(65).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(65).Width = Val(WImportingReferenceTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(65), WImportingReferenceTextBox.Text)
+            importingrefchk.Checked = True
         End If
     End Sub
 
@@ -396,9 +396,9 @@ Partial Public Class TransactionsColumnWidthSettings
             partyitemrefchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(66).Visible = False
         Else
-            partyitemrefchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(66).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(66).Width = Val(WPartyItemReferenceTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(66), WPartyItemReferenceTextBox.Text)
+            partyitemrefchk.Checked = True
         End If
     End Sub
 
@@ -437,9 +437,9 @@ Partial Public Class TransactionsColumnWidthSettings
             waranntychk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(67).Visible = False
         Else
-            waranntychk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(67).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(67).Width = Val(WWarrantyTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(67), WWarrantyTextBox.Text)
+            waranntychk.Checked = True
         End If
     End Sub
 
@@ -478,9 +478,9 @@ Partial Public Class TransactionsColumnWidthSettings
             contryoforiginchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(68).Visible = False
         Else
-            contryoforiginchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(68).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(68).Width = Val(WCountryOfOriginTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(68), WCountryOfOriginTextBox.Text)
+            contryoforiginchk.Checked = True
         End If
     End Sub
 
@@ -520,9 +520,9 @@ Partial Public Class TransactionsColumnWidthSettings
             custom1chk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(69).Visible = False
         Else
-            custom1chk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(69).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(69).Width = Val(WCustomize1TextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(69), WCustomize1TextBox.Text)
+            custom1chk.Checked = True
         End If
     End Sub
 
