@@ -61,12 +61,11 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(70).Visible = False
         Else
             ' Setting Checked raises CheckedChanged only when the value actually changes. When it
-            ' does, custom2chk_CheckedChanged runs before the Visible and Width lines below. That
-            ' handler rewrites this box from the column's width at that moment, which raises this
-            ' handler again.
-            custom2chk.Checked = True
+            ' does, custom2chk_CheckedChanged runs after the Visible and Width lines below. That
+            ' handler rewrites this box from the width just set, which raises this handler again.
             MainTransaction2.TransactionsTBLDataGridView.Columns(70).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(70).Width = Val(WCustomize2TextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(70), WCustomize2TextBox.Text)
+            custom2chk.Checked = True
         End If
     End Sub
 
@@ -105,9 +104,9 @@ Partial Public Class TransactionsColumnWidthSettings
             custom3chk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(71).Visible = False
         Else
-            custom3chk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(71).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(71).Width = Val(WCustomize3TextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(71), WCustomize3TextBox.Text)
+            custom3chk.Checked = True
         End If
     End Sub
 
@@ -146,9 +145,9 @@ Partial Public Class TransactionsColumnWidthSettings
             Retailperchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(96).Visible = False
         Else
-            Retailperchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(96).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(96).Width = Val(WUpdRetailPricePerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(96), WUpdRetailPricePerTextBox.Text)
+            Retailperchk.Checked = True
         End If
     End Sub
 
@@ -187,9 +186,9 @@ Partial Public Class TransactionsColumnWidthSettings
             retailamtchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(97).Visible = False
         Else
-            retailamtchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(97).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(97).Width = Val(WUpdRetailPriceAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(97), WUpdRetailPriceAmtTextBox.Text)
+            retailamtchk.Checked = True
         End If
     End Sub
 
@@ -228,9 +227,9 @@ Partial Public Class TransactionsColumnWidthSettings
             whperchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(98).Visible = False
         Else
-            whperchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(98).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(98).Width = Val(WUpdWholesalePricePerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(98), WUpdWholesalePricePerTextBox.Text)
+            whperchk.Checked = True
         End If
     End Sub
 
@@ -269,9 +268,9 @@ Partial Public Class TransactionsColumnWidthSettings
             wholesaleamtchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(99).Visible = False
         Else
-            wholesaleamtchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(99).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(99).Width = Val(WUpdWholesalePriceAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(99), WUpdWholesalePriceAmtTextBox.Text)
+            wholesaleamtchk.Checked = True
         End If
     End Sub
 
@@ -310,9 +309,9 @@ Partial Public Class TransactionsColumnWidthSettings
             mrpper.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(100).Visible = False
         Else
-            mrpper.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(100).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(100).Width = Val(WUpdMRPPerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(100), WUpdMRPPerTextBox.Text)
+            mrpper.Checked = True
         End If
     End Sub
 
@@ -351,9 +350,9 @@ Partial Public Class TransactionsColumnWidthSettings
             mrpchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(101).Visible = False
         Else
-            mrpchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(101).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(101).Width = Val(WUpdMRPAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(101), WUpdMRPAmtTextBox.Text)
+            mrpchk.Checked = True
         End If
     End Sub
 
@@ -398,9 +397,9 @@ Partial Public Class TransactionsColumnWidthSettings
             chkotherlang.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns(2).Visible = False
         Else
-            chkotherlang.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns(2).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(2).Width = Val(WSearchDefLangTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(2), WSearchDefLangTextBox.Text)
+            chkotherlang.Checked = True
         End If
     End Sub
 
@@ -440,9 +439,9 @@ Partial Public Class TransactionsColumnWidthSettings
             chkitmcode.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns(3).Visible = False
         Else
-            chkitmcode.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns(3).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(3).Width = Val(WSearchItemCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(3), WSearchItemCodeTextBox.Text)
+            chkitmcode.Checked = True
         End If
     End Sub
 
@@ -481,9 +480,9 @@ Partial Public Class TransactionsColumnWidthSettings
             chkbarcode.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns(4).Visible = False
         Else
-            chkbarcode.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns(4).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(4).Width = Val(WSearchBarcodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(4), WSearchBarcodeTextBox.Text)
+            chkbarcode.Checked = True
         End If
     End Sub
 
@@ -522,9 +521,9 @@ Partial Public Class TransactionsColumnWidthSettings
             chkcost.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns(11).Visible = False
         Else
-            chkcost.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns(11).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(11).Width = Val(WSearchCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(11), WSearchCostTextBox.Text)
+            chkcost.Checked = True
         End If
     End Sub
 
