@@ -15,11 +15,11 @@ Partial Public Class TransactionsColumnWidthSettings
             chkretail.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns(12).Visible = False
         Else
-            ' Changing Checked from False raises the box's CheckedChanged event before the width
+            ' Changing Checked from False raises the box's CheckedChanged event after the width
             ' below is set.
-            chkretail.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns(12).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(12).Width = Val(WSearchRetailTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(12), WSearchRetailTextBox.Text)
+            chkretail.Checked = True
         End If
     End Sub
 
@@ -72,11 +72,10 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(13).Visible = False
         Else
             ' Turning Checked from False to True raises chkwholesale_CheckedChanged. That handler
-            ' writes the column's current width into this text box, and the width set below reads
-            ' the text as it stands afterwards.
-            chkwholesale.Checked = True
+            ' writes the column's width, set just before, into this text box.
             MainTransaction2.ItemHeadTblDataGridView.Columns(13).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(13).Width = Val(WSearchWholeSaleTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(13), WSearchWholeSaleTextBox.Text)
+            chkwholesale.Checked = True
         End If
     End Sub
 
@@ -116,9 +115,9 @@ Partial Public Class TransactionsColumnWidthSettings
             chkmrp.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns(14).Visible = False
         Else
-            chkmrp.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns(14).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(14).Width = Val(WSearchMRPTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(14), WSearchMRPTextBox.Text)
+            chkmrp.Checked = True
         End If
     End Sub
 
@@ -158,9 +157,9 @@ Partial Public Class TransactionsColumnWidthSettings
             CostPriceChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(50).Visible = False
         Else
-            CostPriceChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(50).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(50).Width = Val(WCostRateTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(50), WCostRateTextBox.Text)
+            CostPriceChk.Checked = True
         End If
     End Sub
 
@@ -200,9 +199,9 @@ Partial Public Class TransactionsColumnWidthSettings
             CostPlusTaxChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(116).Visible = False
         Else
-            CostPlusTaxChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(116).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(116).Width = Val(WCostPlusTaxTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(116), WCostPlusTaxTextBox.Text)
+            CostPlusTaxChk.Checked = True
         End If
     End Sub
 
@@ -242,9 +241,9 @@ Partial Public Class TransactionsColumnWidthSettings
             freeqtychk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(111).Visible = False
         Else
-            freeqtychk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(111).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(111).Width = Val(WFreeQtyTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(111), WFreeQtyTextBox.Text)
+            freeqtychk.Checked = True
         End If
     End Sub
 
@@ -284,9 +283,9 @@ Partial Public Class TransactionsColumnWidthSettings
             freeamtchk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(112).Visible = False
         Else
-            freeamtchk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(112).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(112).Width = Val(WFreeAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(112), WFreeAmtTextBox.Text)
+            freeamtchk.Checked = True
         End If
     End Sub
 
@@ -326,9 +325,9 @@ Partial Public Class TransactionsColumnWidthSettings
             EmployeeChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(10).Visible = False
         Else
-            EmployeeChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(10).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(10).Width = Val(WEmployeeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(10), WEmployeeTextBox.Text)
+            EmployeeChk.Checked = True
         End If
     End Sub
 
@@ -369,9 +368,9 @@ Partial Public Class TransactionsColumnWidthSettings
             LineDiscChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(56).Visible = False
         Else
-            LineDiscChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(56).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(56).Width = Val(WLineDescriptionTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(56), WLineDescriptionTextBox.Text)
+            LineDiscChk.Checked = True
         End If
     End Sub
 
@@ -411,9 +410,9 @@ Partial Public Class TransactionsColumnWidthSettings
             StockLocChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(76).Visible = False
         Else
-            StockLocChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(76).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(76).Width = Val(WStockLocationTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(76), WStockLocationTextBox.Text)
+            StockLocChk.Checked = True
         End If
     End Sub
 
@@ -461,11 +460,11 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(129).Visible = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(130).Visible = False
         Else
-            PictureChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(129).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(129).Width = Val(WPictureTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(129), WPictureTextBox.Text)
             MainTransaction2.TransactionsTBLDataGridView.Columns(130).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(130).Width = Val(WPictureTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(130), WPictureTextBox.Text)
+            PictureChk.Checked = True
         End If
     End Sub
 
@@ -505,9 +504,9 @@ Partial Public Class TransactionsColumnWidthSettings
             LandingCostChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(127).Visible = False
         Else
-            LandingCostChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(127).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(127).Width = Val(WLandingCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(127), WLandingCostTextBox.Text)
+            LandingCostChk.Checked = True
         End If
     End Sub
 
@@ -547,9 +546,9 @@ Partial Public Class TransactionsColumnWidthSettings
             AvgCostChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns(125).Visible = False
         Else
-            AvgCostChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(125).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(125).Width = Val(WAverageCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(125), WAverageCostTextBox.Text)
+            AvgCostChk.Checked = True
         End If
     End Sub
 
