@@ -62,9 +62,9 @@ Partial Public Class TransactionsColumnWidthSettings
             LastCostChk.Checked = False
             MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123).Visible = False
         Else
-            LastCostChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123).Width = Val(WLastCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123), WLastCostTextBox.Text)
+            LastCostChk.Checked = True
         End If
 
     End Sub
@@ -442,9 +442,9 @@ Partial Public Class TransactionsColumnWidthSettings
             LastPcostChk.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Visible = False
         Else
-            LastPcostChk.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Width = Val(WSearchLastPCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44), WSearchLastPCostTextBox.Text)
+            LastPcostChk.Checked = True
         End If
 
     End Sub
@@ -488,9 +488,9 @@ Partial Public Class TransactionsColumnWidthSettings
             AvgPcostChk.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Visible = False
         Else
-            AvgPcostChk.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Width = Val(WSearchAvgCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45), WSearchAvgCostTextBox.Text)
+            AvgPcostChk.Checked = True
         End If
 
     End Sub
@@ -534,9 +534,9 @@ Partial Public Class TransactionsColumnWidthSettings
             LandedCostChk.Checked = False
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Visible = False
         Else
-            LandedCostChk.Checked = True
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Width = Val(WSearchLandedCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46), WSearchLandedCostTextBox.Text)
+            LandedCostChk.Checked = True
         End If
 
     End Sub
