@@ -52,6 +52,18 @@ Public Class QuickPrintTests
             Assert.Contains(item.Substring(15), receipt)
             Dim total = receipt.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries).First(Function(l) l.StartsWith("Total Incl VAT"))
             Assert.Equal(200D, CDec(total.Substring("Total Incl VAT".Length).Trim()))
+            ' A line whose item name the user cleared prints with a blank name, with and without
+            ' VAT details (not in the Tittle10Percentage templates, whose wrapped header disposes
+            ' the font Mono's text box still draws with).
+            frm.TransactionsTBLDataGridView.Rows(0).Cells(15).Value = ""
+            For Each vat In {True, False}
+                quick.VATDetailsChk.Checked = vat
+                For Each template In quick.TemplateCombo.Items.Cast(Of String)().Where(Function(t) Not t.EndsWith("Tittle10Percentage"))
+                    quick.TemplateCombo.SelectedItem = template
+                    quick.PreviewBtn.PerformClick()
+                    Assert.Contains("200", quick.RichTextBox1.Text)
+                Next
+            Next
             quick.CloseBtn.PerformClick()
             Pump(1, Function() Not quick.Visible)
             Assert.False(quick.Visible)
