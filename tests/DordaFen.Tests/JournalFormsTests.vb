@@ -202,6 +202,16 @@ Public Class JournalFormsTests
             Assert.True(Pump(5, Function() settings.Visible), String.Join("|", Messages))
             Assert.Equal(width, settings.WBarCodeTextBox.Text)
             Assert.True(settings.BarcodeChk.Checked)
+            ' A new width typed into the ticked box digit by digit ("1", "12", "120") shows the column.
+            For Each typed In {"1", "12", "120"}
+                settings.WBarCodeTextBox.Text = typed
+            Next
+            Assert.Equal(120, frm.TransactionsTBLDataGridView.Columns(18).Width)
+            ' A width pasted into the unticked box ticks it and stays as typed.
+            settings.BarcodeChk.Checked = False
+            settings.WBarCodeTextBox.Text = "80"
+            Assert.Equal("80", settings.WBarCodeTextBox.Text)
+            Assert.True(settings.BarcodeChk.Checked)
             settings.Close()
         Finally
             VExec("UPDATE VoucherSettingTBL SET WBarCode = @p1 WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch, before)
