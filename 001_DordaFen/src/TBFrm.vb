@@ -68,11 +68,11 @@ Public Class TBFrm
 
     Private Sub DRBtn_Click(sender As Object, e As EventArgs) Handles DRBtn.Click
         If AllCheck.Checked = False Then
-            RunBatch(con250, cmd250, LoopBatch(" UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"), BranchCombo.Text)
-            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & veryolddate.Value.ToString("MM/dd/yyyy") & "' And '" & openingdate.Value.ToString("MM/dd/yyyy") & "');"), BranchCombo.Text)
+            RunBatch(con250, cmd250, LoopBatch(" UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & EndDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), BranchCombo.Text)
+            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & veryolddate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & openingdate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), BranchCombo.Text)
         Else
-            RunBatch(con250, cmd250, LoopBatch(" UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"), Nothing)
-            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & veryolddate.Value.ToString("MM/dd/yyyy") & "' And '" & openingdate.Value.ToString("MM/dd/yyyy") & "');"), Nothing)
+            RunBatch(con250, cmd250, LoopBatch(" UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & StartDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & EndDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), Nothing)
+            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & veryolddate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & openingdate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), Nothing)
         End If
         RunBatch(con251, cmd251, "Update LedgerHeadTbl SET TotalDebit = '0' Where TotalDebit Is NULL;", Nothing)
         RunBatch(con260, cmd260, "Update LedgerHeadTbl SET PreviousPeriodDR = '0' Where PreviousPeriodDR Is NULL;", Nothing)
@@ -81,11 +81,11 @@ Public Class TBFrm
 
     Private Sub CrBTN_Click(sender As Object, e As EventArgs) Handles CrBTN.Click
         If AllCheck.Checked = False Then
-            RunBatch(con252, cmd252, LoopBatch(" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"), BranchCombo.Text)
-            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & veryolddate.Value.ToString("MM/dd/yyyy") & "' And '" & openingdate.Value.ToString("MM/dd/yyyy") & "');"), BranchCombo.Text)
+            RunBatch(con252, cmd252, LoopBatch(" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & EndDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), BranchCombo.Text)
+            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & veryolddate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & openingdate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), BranchCombo.Text)
         Else
-            RunBatch(con252, cmd252, LoopBatch(" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"), Nothing)
-            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & veryolddate.Value.ToString("MM/dd/yyyy") & "' And '" & openingdate.Value.ToString("MM/dd/yyyy") & "');"), Nothing)
+            RunBatch(con252, cmd252, LoopBatch(" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & StartDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & EndDate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), Nothing)
+            RunBatch(con261, cmd261, LoopBatch(" UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & "All Branches" & "' and LedDate between '" & veryolddate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & openingdate.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "');"), Nothing)
         End If
         RunBatch(con253, cmd253, "Update LedgerHeadTbl SET TotalCredit = '0' Where TotalCredit Is NULL;", Nothing)
         RunBatch(con260, cmd260, "Update LedgerHeadTbl SET PreviousPeriodCR = '0' Where PreviousPeriodCR Is NULL;", Nothing)
@@ -130,7 +130,7 @@ Public Class TBFrm
     End Sub
 
     Private Sub AddGroupLine(amount As String)
-        If CheckBox1.Checked = True Or Val(tempanswer.Text) <> 0 Then
+        If CheckBox1.Checked = True Or Val(amount) <> 0 Then
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "      " + AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "  [" + amount + "]"
         End If
@@ -177,7 +177,7 @@ Public Class TBFrm
         Dim xx As Integer = AccountGroupHeadDataGridView.RowCount + 1
         AccountGroupHeadBindingSource.MoveFirst()
         For X = 1 To xx - 1
-            LedgerHeadTblBindingSource.Filter = "LedLedgerType = '" + AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value + "'"
+            LedgerHeadTblBindingSource.Filter = "LedLedgerType = '" + Replace(AccountGroupHeadDataGridView.CurrentRow.Cells(0).Value, "'", "''") + "'"
             tempanswer.Text = Decimals(LedgerSum(2))
             Dim groupTotal As String = tempanswer.Text
             If carry Then
