@@ -204,8 +204,8 @@ L0:
     End Sub
 
     Private Sub StatusUpdBtn_Click(sender As Object, e As EventArgs) Handles StatusUpdBtn.Click
-        ' Cell 16 of the current row goes to StatementRecon. This throws when the grid has no
-        ' current row.
+        ' Cell 16 of the current row goes to StatementRecon; with no current row there is nothing to reconcile.
+        If LedgerMainTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
         StatementRecon.IDTxt.Text = LedgerMainTBLDataGridView.CurrentRow.Cells(16).Value
         StatementRecon.Show()
         StatementRecon.TopMost = True
