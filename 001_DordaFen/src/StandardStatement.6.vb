@@ -242,6 +242,11 @@ L0:
             ' Columns 6, 7 and 8 of the ledger row (voucher name, branch, voucher number) select
             ' that voucher's lines into TransactionsTBL, which feeds TransactionsTBLDataGridView.
             TransactionsTBLTableAdapter.FillByVCNameBranchVcNo(DordaFenDBDataSet.TransactionsTBL, LedgerMainTBLDataGridView.CurrentRow.Cells(6).Value, LedgerMainTBLDataGridView.CurrentRow.Cells(7).Value, LedgerMainTBLDataGridView.CurrentRow.Cells(8).Value)
+            ' A voucher without item lines (a journal, receipt or payment) has no details to write.
+            If TransactionsTBLDataGridView.CurrentRow Is Nothing Then
+                LedgerMainTBLBindingSource.MoveNext()
+                Continue For
+            End If
             With RichTextBox1
                 ' Clear previous content
                 .Clear()
