@@ -372,6 +372,7 @@ Partial Public Class ZReportFrm
         ZPOSReportTableAdapter.FillByDateRange(Me.DordaFenDBDataSet.ZPOSReport, FromDT.Value, ToDT.Value)
         If AllCheck.Checked = True And CheckBox1.Checked = True Then
             ZPOSReportTableAdapter.FillByDateRange(Me.DordaFenDBDataSet.ZPOSReport, FromDT.Value, ToDT.Value)
+            ZPOSReportBindingSource.RemoveFilter()
         End If
         If AllCheck.Checked = False And CheckBox1.Checked = False Then
             ' The filters are built from combo text, which must match the stored ZBranch and ZUser
