@@ -96,10 +96,10 @@ Partial Public Class RebateAnalysisReport
         LedgerHeadTblBindingSource.Filter = "LedLedgerType = 'Supplier'" & "and LedName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
     End Sub
     ''' <summary>
-    ''' Renders the local report as PDF bytes and overwrites any file at outputPath. Errors are
-    ''' swallowed, so the caller carries on even when no file was written.
+    ''' Renders the local report as PDF bytes and overwrites any file at outputPath. An error is
+    ''' shown and gives False, so the caller shares no file that was not written.
     ''' </summary>
-    Private Sub ExportReportToPDF(reportViewer As Microsoft.Reporting.WinForms.ReportViewer, outputPath As String)
+    Private Function ExportReportToPDF(reportViewer As Microsoft.Reporting.WinForms.ReportViewer, outputPath As String) As Boolean
         Try
             Dim warnings As Microsoft.Reporting.WinForms.Warning() = Nothing
             Dim streamids As String() = Nothing
@@ -112,9 +112,11 @@ Partial Public Class RebateAnalysisReport
             "PDF", Nothing, mimeType, encoding, extension, streamids, warnings)
 
             File.WriteAllBytes(outputPath, renderedBytes)
+            Return True
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "PDF")
         End Try
-    End Sub
+    End Function
     ''' <summary>
     ''' The chat link carries only the phone number and message text, so the file path goes to the
     ''' clipboard for manual attaching. Spaces become + to fit the query string.
@@ -164,8 +166,7 @@ Partial Public Class RebateAnalysisReport
             Dim pdfFileName As String = LedName & " " & dateSet & ".pdf"
             Dim pdfPath As String = Path.Combine(PDFFolderPath, pdfFileName)
 
-            ExportReportToPDF(ReportViewer1, pdfPath)
-            OpenWhatsAppWithFile(pdfPath)
+            If ExportReportToPDF(ReportViewer1, pdfPath) Then OpenWhatsAppWithFile(pdfPath)
         Else
             MsgBox("This feature is not supported on 32-bit systems.", MsgBoxStyle.Exclamation, "Not Supported")
         End If
