@@ -19,9 +19,9 @@ Partial Public Class DaySummary
         End If
     End Sub
 
-    Private Sub ExportReportToPDF(reportViewer As ReportViewer, outputPath As String)
-        ' Any render or write failure is caught here without a message, so the file may not exist
-        ' after this returns. An existing file at outputPath is overwritten.
+    Private Function ExportReportToPDF(reportViewer As ReportViewer, outputPath As String) As Boolean
+        ' A render or write failure is shown and gives False. An existing file at outputPath is
+        ' overwritten.
         Try
             Dim warnings() As Warning = Nothing
             Dim streamIds() As String = Nothing
@@ -35,10 +35,12 @@ Partial Public Class DaySummary
 
             ' Save the file to the specified path
             File.WriteAllBytes(outputPath, pdfBytes)
+            Return True
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "PDF")
         End Try
-    End Sub
+    End Function
 
     Private Sub OpenWhatsAppWithFile(savePath As String)
 
@@ -83,11 +85,8 @@ Partial Public Class DaySummary
                 Dim pdfFileName As String = "Day Summary " + " " + Me.StartDate.Value.ToString("dd-MM-yyyy") + " To " + Me.EndDate.Value.ToString("dd-MM-yyyy") + ".pdf"
                 Dim pdfFilePath As String = System.IO.Path.Combine(invoicesFolder, pdfFileName)
 
-                ' Export the report to a PDF file
-                ExportReportToPDF(Me.ReportViewer1, pdfFilePath)
-
-                ' Open WhatsApp and copy the PDF file path
-                OpenWhatsAppWithFile(pdfFilePath)
+                ' Export the report to a PDF file; once written, open WhatsApp and copy its path
+                If ExportReportToPDF(Me.ReportViewer1, pdfFilePath) Then OpenWhatsAppWithFile(pdfFilePath)
 
             End If
 
@@ -96,11 +95,8 @@ Partial Public Class DaySummary
                 Dim pdfFileName As String = "Shift Summary - " + Me.UserNameLabel1.Text + " " + " Shift ID - " + Me.ShiftIDLabel1.Text + ".pdf"
                 Dim pdfFilePath As String = System.IO.Path.Combine(invoicesFolder, pdfFileName)
 
-                ' Export the report to a PDF file
-                ExportReportToPDF(Me.ReportViewer1, pdfFilePath)
-
-                ' Open WhatsApp and copy the PDF file path
-                OpenWhatsAppWithFile(pdfFilePath)
+                ' Export the report to a PDF file; once written, open WhatsApp and copy its path
+                If ExportReportToPDF(Me.ReportViewer1, pdfFilePath) Then OpenWhatsAppWithFile(pdfFilePath)
 
             End If
 
