@@ -43,7 +43,7 @@ Partial Public Class InvoiceFrm
     ''' Errors from rendering or writing are discarded, so the caller gets no sign of failure and
     ''' the file may not exist afterwards.
     ''' </summary>
-    Private Sub ExportReportToPDF(reportViewer As ReportViewer, outputPath As String)
+    Private Function ExportReportToPDF(reportViewer As ReportViewer, outputPath As String) As Boolean
         Try
             ' Prepare to render the report
             Dim warnings() As Microsoft.Reporting.WinForms.Warning = Nothing
@@ -58,10 +58,11 @@ Partial Public Class InvoiceFrm
 
             ' Write the PDF to file
             File.WriteAllBytes(outputPath, bytes)
+            Return True
         Catch ex As Exception
-            ' Ignore any errors that occur
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "PDF")
         End Try
-    End Sub
+    End Function
 
     Private Sub OpenWhatsAppWithFile(savePath As String)
         Try
@@ -118,10 +119,8 @@ Partial Public Class InvoiceFrm
             Dim savePath As String = Path.Combine(subFolderPath, fileName)
 
             ' Export ReportViewer to PDF file
-            ExportReportToPDF(ReportViewer3, savePath)
-
             ' Share the PDF file with WhatsApp
-            OpenWhatsAppWithFile(savePath)
+            If ExportReportToPDF(ReportViewer3, savePath) Then OpenWhatsAppWithFile(savePath)
         Else
             MsgBox("This feature is not supported on 32-bit systems.", MsgBoxStyle.Exclamation, "Not Supported")
         End If
