@@ -382,7 +382,7 @@ Err:
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub ExportReportToPDF(reportViewer As ReportViewer, outputPath As String)
+    Private Function ExportReportToPDF(reportViewer As ReportViewer, outputPath As String) As Boolean
         Try
             Dim warnings() As Warning
             Dim streamIds() As String
@@ -393,15 +393,14 @@ Err:
             ' The warnings and stream ids returned by Render are not used.
             Dim bytes() As Byte = reportViewer.LocalReport.Render("PDF", Nothing, mimeType, encoding, filenameExtension, streamIds, warnings)
 
-            ' Errors are swallowed, so the caller gets no signal, and the file may not exist
-            ' afterwards.
             File.WriteAllBytes(outputPath, bytes)
+            Return True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "PDF")
         End Try
 
-    End Sub
+    End Function
     Private Sub OpenWhatsAppWithFile(savePath As String)
         Try
             ' The saved file's path is put on the clipboard so it can be pasted when attaching the
@@ -445,8 +444,7 @@ Err:
             Dim combinedFileName As String = txt1 & " " & txt2 & ".pdf"
             Dim savePath As String = IO.Path.Combine(finalFolderPath, combinedFileName)
             ' ExportReportToPDF renders whatever report ReportViewer1 currently holds.
-            ExportReportToPDF(ReportViewer1, savePath)
-            OpenWhatsAppWithFile(savePath)
+            If ExportReportToPDF(ReportViewer1, savePath) Then OpenWhatsAppWithFile(savePath)
         Else
             MsgBox("This feature is not supported on 32-bit systems.", MsgBoxStyle.Exclamation, "Not Supported")
         End If
