@@ -496,7 +496,7 @@ RouteError:
     ''' Renders the whole report to PDF in memory and writes it to outputPath, replacing any
     ''' existing file.
     ''' </summary>
-    Private Sub ExportReportToPDF(reportViewer As ReportViewer, outputPath As String)
+    Private Function ExportReportToPDF(reportViewer As ReportViewer, outputPath As String) As Boolean
         Try
             ' Define variables for the Render method
             Dim warnings As Microsoft.Reporting.WinForms.Warning() = Nothing
@@ -512,10 +512,12 @@ RouteError:
 
             ' Write the rendered report to the specified file
             File.WriteAllBytes(outputPath, bytes)
+            Return True
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "PDF")
         End Try
-    End Sub
+    End Function
 
     Private Sub ExportBtn_Click(sender As Object, e As EventArgs) Handles ExportBtn.Click
         ' Define the base directory to Project path
@@ -551,10 +553,8 @@ RouteError:
             Dim outputPdfPath As String = System.IO.Path.Combine(statementsPath, OutputPdfName)
 
             ' Call the export method
-            ExportReportToPDF(ReportViewer4, outputPdfPath)
-
             ' Inform the user
-            MsgBox("Saved To" & vbNewLine & statementsPath)
+            If ExportReportToPDF(ReportViewer4, outputPdfPath) Then MsgBox("Saved To" & vbNewLine & statementsPath)
         Else
             ' Inform the user that the export is not supported
             MsgBox("This feature is not supported on 32-bit systems.", MsgBoxStyle.Exclamation, "Not Supported")
