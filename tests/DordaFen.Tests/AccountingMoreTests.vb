@@ -217,7 +217,10 @@ Public Class AccountingMoreTests
     Public Sub G1_TrialBalanceTotalsEachLedgerForThePeriod()
         Dim main = AccountingTests.OpenMain()
         Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
-        Dim capital = NewLedger("Capital", "Capital", "Capital")
+        ' The capital ledger's group has an apostrophe in its name.
+        Dim drawings = "Owner's Drawings " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Exec("INSERT INTO AccountGroupHead (GroupName, GrupUnder, GroupAct) VALUES (@p0, 'Capital', 'Cr')", drawings)
+        Dim capital = NewLedger("Capital", drawings, "Capital")
         If Forms.TBFrm.Visible Then Forms.TBFrm.Close()
         main.TrialBalanceToolStripMenuItem1.PerformClick()
         Dim frm = Forms.TBFrm
@@ -236,8 +239,10 @@ Public Class AccountingMoreTests
         Assert.Equal(75D, CDec(t.Rows(1)("TotalDebit"))) : Assert.Equal(75D, CDec(t.Rows(1)("LedStatementBalance")))
         Dim lines = frm.AccTBtblBindingSource.List.Cast(Of DataRowView)().Select(Function(r) r.Row(2).ToString()).ToList()
         Assert.Contains(lines, Function(x) x.StartsWith("INDIRECT EXPENSES  ["))
+        Assert.Contains(lines, Function(x) x.Trim().StartsWith(drawings & "  ["))
         Assert.Empty(Errors)
         frm.Close()
+        Exec("DELETE FROM AccountGroupHead WHERE GroupName = @p0", drawings)
     End Sub
 
 End Class
