@@ -159,6 +159,7 @@ Public Class MonoSettingsTests
         For n = 1 To 2
             Dim ledger = NewLedger("SOA Ledger", "Customer", "Sundry Debtors")
             AddLedgerLine("Sales", "Sales", n, Date.Today.AddDays(-n), ledger, 100D * n, 0D)
+            AddLedgerLine("Journal", "Journal", n, Date.Today.AddDays(-n), ledger, 0D, 5D)
             main.AccountHeadReportToolStripMenuItem.PerformClick()
             Dim frm = forms.StatementOfAccSelectorFRm
             Pump(1)
@@ -168,6 +169,8 @@ Public Class MonoSettingsTests
             frm.Button1.PerformClick()
             Dim st = forms.StandardStatement
             Assert.True(Pump(10, Function() Not st.showtimer.Enabled))
+            ' The item details pass over the journal line, which has no item lines.
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(st.LinkLabel1, {New LinkLabelLinkClickedEventArgs(st.LinkLabel1.Links(0))})
             st.TemplateCmb.Text = "Standard"
             st.PrintBtn.PerformClick()
             Pump(0.5)
