@@ -133,6 +133,10 @@ Public Class MissingLogicTests
         Pump(1)
         frm.FromDT.Value = Date.Today
         frm.ToDT.Value = Date.Today
+        ' A search of another branch first: all branches and users then lists the shift again.
+        frm.CheckBox1.Checked = True
+        frm.BranchCombo.Text = "Other Branch"
+        frm.SearchBtn.PerformClick()
         frm.AllCheck.Checked = True
         frm.CheckBox1.Checked = True
         frm.SearchBtn.PerformClick()
