@@ -163,6 +163,9 @@ Partial Class FinalAccountsFrm
             ViewReport.Enabled = True
             Cursor = Cursors.Default
         Catch ex As Exception
+            For i As Integer = 0 To AccTBtblDataGridView.Rows.Count - 2
+                AccTBtblBindingSource.RemoveAt(0)
+            Next
             AccTBtblDataGridView.Columns(6).Visible = True
             Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
             LedgerHeadTblBindingSource.MoveFirst()
@@ -313,7 +316,7 @@ Partial Class FinalAccountsFrm
             Timer1.Enabled = False
             MsgBox("For accessing this feature, Required to upgrade your package.")
             Close()
-        ElseIf MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        ElseIf MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Timer1.Enabled = False
             Close()
         End If
