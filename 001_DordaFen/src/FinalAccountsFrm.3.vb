@@ -13,6 +13,7 @@ Partial Public Class FinalAccountsFrm
             AccTBtblBindingSource.RemoveAt(0)
         Next
 L0:
+        On Error GoTo 0
         AccTBtblDataGridView.Columns(6).Visible = True
         ' The loop runs RowCount times. MoveNext on the binding source moves CurrentRow, so each
         ' pass reads the next ledger row.
