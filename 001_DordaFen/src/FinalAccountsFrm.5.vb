@@ -32,9 +32,9 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = False Then
             ' Both dates are written into the text as month/day/year. Only rows with
             ' MProcessStatus 'Non Imported' count toward sales.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear As String
@@ -60,9 +60,9 @@ Partial Public Class FinalAccountsFrm
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         If AllCheck.Checked = False Then
             ' Unlike sales, sales returns are counted whatever their MProcessStatus.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales Return' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales Return' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Sales Return' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Sales Return' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear3 As String
@@ -84,9 +84,9 @@ Partial Public Class FinalAccountsFrm
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         If AllCheck.Checked = False Then
             ' Purchases are counted whatever their MProcessStatus.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Purchase' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Purchase' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear2 As String
@@ -108,9 +108,9 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = False Then
             ' 'Opening Stock' vouchers dated inside the range are added in as stock-in alongside
             ' purchases.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Opening Stock' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Opening Stock' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Opening Stock' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Opening Stock' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear1 As String
@@ -133,9 +133,9 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = False Then
             ' The voucher type text must match the stored value exactly, including the upper-case
             ' IN.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment IN' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment IN' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Stock Adjustment IN' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Stock Adjustment IN' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear12 As String
@@ -156,9 +156,9 @@ Partial Public Class FinalAccountsFrm
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         If AllCheck.Checked = False Then
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase Return' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase Return' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Purchase Return' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Purchase Return' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear14 As String
@@ -180,9 +180,9 @@ Partial Public Class FinalAccountsFrm
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         If AllCheck.Checked = False Then
             ' The voucher type text must match exactly, including the upper-case OUT.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment OUT' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment OUT' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Stock Adjustment OUT' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Stock Adjustment OUT' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear13 As String
@@ -203,9 +203,9 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = False Then
             ' Receipt notes, job cards and delivery notes share the sales rule: only 'Non
             ' Imported' rows count.
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Receipt Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Receipt Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Receipt Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Receipt Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear15 As String
@@ -224,9 +224,9 @@ Partial Public Class FinalAccountsFrm
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         If AllCheck.Checked = False Then
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Job Card' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Job Card' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Job Card' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Job Card' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear16 As String
@@ -245,9 +245,9 @@ Partial Public Class FinalAccountsFrm
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         If AllCheck.Checked = False Then
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Delivery Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Delivery Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         Else
-            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Delivery Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+            cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Delivery Note' and MProcessStatus = 'Non Imported' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
         End If
         cmd.ExecuteNonQuery()
         Dim RecYear17 As String
@@ -271,7 +271,7 @@ Partial Public Class FinalAccountsFrm
         ' Counts transfers into the chosen branch from a different branch. A transfer whose source
         ' and destination are the same branch fails this test and the next one, so it counts
         ' neither in nor out.
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch = @Branch and MTransactionBranch <> @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch = @Branch and MTransactionBranch <> @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
 
         cmd.ExecuteNonQuery()
         Dim RecYear18 As String
@@ -291,7 +291,7 @@ Partial Public Class FinalAccountsFrm
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
 
         ' Counts the mirror case: transfers sent from the chosen branch to another branch.
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch <> @Branch and MTransactionBranch = @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch <> @Branch and MTransactionBranch = @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "'"
 
         cmd.ExecuteNonQuery()
         Dim RecYear19 As String
