@@ -28,10 +28,10 @@ Partial Public Class FinalAccountsFrm
             cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between @FromDate And @ToDate"
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        ' Dates go to the server as MM/dd/yyyy text, so only the day part of each picker is used.
+        ' Dates go to the server as yyyyMMdd text, so only the day part of each picker is used.
         ' BETWEEN includes both the first and the last day.
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SA As String
         Dim rr As SqlDataReader = cmd.ExecuteReader
@@ -56,8 +56,8 @@ Partial Public Class FinalAccountsFrm
             cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Sales Return' and MDate between @FromDate And @ToDate"
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SRA As String
         Dim rrr As SqlDataReader = cmd.ExecuteReader
@@ -79,8 +79,8 @@ Partial Public Class FinalAccountsFrm
             cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MVoucherType = 'Purchase' and MDate between @FromDate And @ToDate"
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim PA As String
         Dim rrrr As SqlDataReader = cmd.ExecuteReader
@@ -103,8 +103,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim OSA As String
         Dim rrrrr As SqlDataReader = cmd.ExecuteReader
@@ -127,8 +127,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SIA As String
         Dim rrrrrr As SqlDataReader = cmd.ExecuteReader
@@ -151,8 +151,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim PRA As String
         Dim rrrrrrr As SqlDataReader = cmd.ExecuteReader
@@ -175,8 +175,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SOA As String
         Dim rrrrrrrr As SqlDataReader = cmd.ExecuteReader
@@ -201,8 +201,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SOA1 As String
         Dim rrrrrrrr1 As SqlDataReader = cmd.ExecuteReader
@@ -227,8 +227,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SOA11 As String
         Dim rrrrrrrr11 As SqlDataReader = cmd.ExecuteReader
@@ -254,8 +254,8 @@ Partial Public Class FinalAccountsFrm
 
         End If
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SOA111 As String
         Dim rrrrrrrr111 As SqlDataReader = cmd.ExecuteReader
@@ -278,8 +278,8 @@ Partial Public Class FinalAccountsFrm
         ' in only when it arrives from a different branch.
         cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch = @Branch and MTransactionBranch <> @Branch and MVoucherType = 'Stock Transfer' and MDate between @FromDate And @ToDate"
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
         cmd.ExecuteNonQuery()
         Dim SOA1111 As String
         Dim rrrrrrrr1111 As SqlDataReader = cmd.ExecuteReader
@@ -303,8 +303,8 @@ Partial Public Class FinalAccountsFrm
         ' the same branch is left out of both totals, so it cannot change closing stock.
         cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch <> @Branch and MTransactionBranch = @Branch and MVoucherType = 'Stock Transfer' and MDate between @FromDate And @ToDate"
         cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
-        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+        cmd.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
 
         cmd.ExecuteNonQuery()
         Dim SOA11112 As String
@@ -479,8 +479,8 @@ err_1:
                 cmd250.Parameters.AddWithValue("@Branch", Branch1)
                 ' With CarryCheck off, the period starts at StartDate, so earlier debits are not
                 ' included.
-                cmd250.Parameters.AddWithValue("@FromDate", StartDate.Value.ToString("MM/dd/yyyy"))
-                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+                cmd250.Parameters.AddWithValue("@FromDate", StartDate.Value.ToString("yyyyMMdd"))
+                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
                 cmd250.ExecuteNonQuery()
                 con250.Close()
 
@@ -508,8 +508,8 @@ err_1:
                 cmd250 = con250.CreateCommand
                 cmd250.CommandType = CommandType.Text
                 cmd250.CommandText = upppp
-                cmd250.Parameters.AddWithValue("@FromDate", StartDate.Value.ToString("MM/dd/yyyy"))
-                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+                cmd250.Parameters.AddWithValue("@FromDate", StartDate.Value.ToString("yyyyMMdd"))
+                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
                 cmd250.ExecuteNonQuery()
                 con250.Close()
 
@@ -554,8 +554,8 @@ err_1:
                 cmd250.Parameters.AddWithValue("@Branch", Branch3)
                 ' With CarryCheck on, the period starts at OldDate instead of StartDate, so debits
                 ' before StartDate are carried into the total.
-                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
                 cmd250.ExecuteNonQuery()
                 con250.Close()
 
@@ -580,8 +580,8 @@ err_1:
                 cmd250 = con250.CreateCommand
                 cmd250.CommandType = CommandType.Text
                 cmd250.CommandText = upppp33
-                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("MM/dd/yyyy"))
-                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("MM/dd/yyyy"))
+                cmd250.Parameters.AddWithValue("@FromDate", OldDate.Value.ToString("yyyyMMdd"))
+                cmd250.Parameters.AddWithValue("@ToDate", EndDate.Value.ToString("yyyyMMdd"))
                 cmd250.ExecuteNonQuery()
                 con250.Close()
 
