@@ -21,7 +21,7 @@ Partial Public Class FinalAccountsFrm
           ' SUM over no matching rows gives NULL, not 0. Heads with no credits in the range are
           ' left NULL here and zero-filled further down. BETWEEN includes both the start and the
           ' end date.
-          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + Me.StartDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + Me.StartDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
           Dim S3 As String = (" SET @Counter = @Counter +1")
           Dim S4 As String = (" END")
           ' The WHILE loop runs the same whole-table UPDATE @Qty times (50). Each pass sets every
@@ -44,7 +44,7 @@ Partial Public Class FinalAccountsFrm
           ' In a custom format the "/" becomes the current culture's date separator. SQL Server
           ' then reads the literal under the session DATEFORMAT, so both must take it as month
           ' first.
-          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & B1 & "' and LedDate between '" + Me.StartDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & B1 & "' and LedDate between '" + Me.StartDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
           Dim S3 As String = (" SET @Counter = @Counter +1")
           Dim S4 As String = (" END")
           Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -82,7 +82,7 @@ Partial Public Class FinalAccountsFrm
 
           Dim B1 As String = BranchCombo.Text
           Dim S1 As String = (" BEGIN")
-          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
           Dim S3 As String = (" SET @Counter = @Counter +1")
           Dim S4 As String = (" END")
           Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -98,7 +98,7 @@ Partial Public Class FinalAccountsFrm
         Else
           Dim B1 As String = "All Branches"
           Dim S1 As String = (" BEGIN")
-          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & B1 & "' and LedDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+          Dim S2 As String = (" UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & B1 & "' and LedDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
           Dim S3 As String = (" SET @Counter = @Counter +1")
           Dim S4 As String = (" END")
           Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -196,7 +196,7 @@ Partial Public Class FinalAccountsFrm
 
             Dim S1 As String = (" BEGIN")
             ' Opening stock takes in-quantities from OldDate through OpeningstkLastDate.
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.OpeningstkLastDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.OpeningstkLastDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -228,7 +228,7 @@ Partial Public Class FinalAccountsFrm
             Dim B1 As String = "displayallbranch"
 
             Dim S1 As String = (" BEGIN")
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.OpeningstkLastDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.OpeningstkLastDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -265,7 +265,7 @@ Partial Public Class FinalAccountsFrm
             Dim S1 As String = (" BEGIN")
             ' The out-quantities use the same opening window as the StockIN update, so both halves
             ' cover the same days.
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.OpeningstkLastDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.OpeningstkLastDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -293,7 +293,7 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = True Then
             Dim B1 As String = "displayallbranches"
             Dim S1 As String = (" BEGIN")
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.OpeningstkLastDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.OpeningstkLastDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -364,7 +364,7 @@ Partial Public Class FinalAccountsFrm
             Dim B1 As String = BranchCombo.Text
 
             Dim S1 As String = (" BEGIN")
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -393,7 +393,7 @@ Partial Public Class FinalAccountsFrm
             Dim B1 As String = "displayallbranches"
 
             Dim S1 As String = (" BEGIN")
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -425,7 +425,7 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = False Then
             Dim B1 As String = BranchCombo.Text
             Dim S1 As String = (" BEGIN")
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
@@ -454,7 +454,7 @@ Partial Public Class FinalAccountsFrm
         If AllCheck.Checked = True Then
             Dim B1 As String = "displayallbranches"
             Dim S1 As String = (" BEGIN")
-            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("MM/dd/yyyy") + "' And '" + Me.EndDate.Value.ToString("MM/dd/yyyy") + "');")
+            Dim S2 As String = (" UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.EndDate.Value.ToString("yyyyMMdd") + "');")
             Dim S3 As String = (" SET @Counter = @Counter +1")
             Dim S4 As String = (" END")
             Dim StrTRIG As String = "DECLARE @Counter INT" & vbCrLf & "DECLARE @Qty INT = 50" & vbCrLf & "SET @Counter = 1" & vbCrLf & "WHILE @Counter <= @Qty" & S1 & S2 & S3 & S4
