@@ -65,7 +65,7 @@ Partial Public Class PandL
             ' LedName is the outer LedgerHeadTbl column, so each ledger row gets the sum of its
             ' own LedgerMainTBL entries. The outer UPDATE has no WHERE, so every ledger row is
             ' rewritten, including ledgers with no entries.
-            Dim updtdebit2 As String = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtdebit2 As String = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim updtdebit3 As String = " SET @Counter = @Counter +1"
             Dim updtdebit4 As String = " END"
             ' The WHILE wrapper runs the same UPDATE 50 times. Each pass recomputes the same sums
@@ -80,7 +80,7 @@ Partial Public Class PandL
             cmd250.CommandType = CommandType.Text
             cmd250.CommandText = updtdebit5
             ' The branch name goes in as a parameter. The dates are written into the SQL text as
-            ' MM/dd/yyyy literals.
+            ' yyyyMMdd literals.
             Dim branchParam = cmd250.CreateParameter()
             branchParam.ParameterName = "@Branch"
             branchParam.Value = Branch1
@@ -90,7 +90,7 @@ Partial Public Class PandL
 
             Dim Branch1PR As String = BranchCombo.Text
             Dim updtdebitPR As String = " BEGIN"
-            Dim updtdebit2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & OpeningDt.Value.ToString("MM/dd/yyyy") & "' And '" & OneDayBefore.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtdebit2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & OpeningDt.Value.ToString("yyyyMMdd") & "' And '" & OneDayBefore.Value.ToString("yyyyMMdd") & "');"
             Dim updtdebit3PR As String = " SET @Counter = @Counter +1"
             Dim updtdebit4PR As String = " END"
             Dim updtdebit5PR As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtdebitPR & updtdebit2PR & updtdebit3PR & updtdebit4PR
@@ -112,7 +112,7 @@ Partial Public Class PandL
             ' All branches means every row whose LedBranch is not the literal text "All Branches".
             ' Rows with a NULL LedBranch also drop out, because a comparison with NULL is never
             ' true.
-            Dim updtdebit2 As String = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch1 & "' and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtdebit2 As String = " UPDATE LedgerHeadTbl SET TotalDebit = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch1 & "' and LedDate between '" & StartDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim updtdebit3 As String = " SET @Counter = @Counter +1"
             Dim updtdebit4 As String = " END"
             Dim updtdebit5 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtdebit & updtdebit2 & updtdebit3 & updtdebit4
@@ -127,7 +127,7 @@ Partial Public Class PandL
 
             Dim Branch1po As String = "All Branches"
             Dim updtdebitPR As String = " BEGIN"
-            Dim updtdebit2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch1po & "' and LedDate between '" & OpeningDt.Value.ToString("MM/dd/yyyy") & "' And '" & OneDayBefore.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtdebit2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodDR = (SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch1po & "' and LedDate between '" & OpeningDt.Value.ToString("yyyyMMdd") & "' And '" & OneDayBefore.Value.ToString("yyyyMMdd") & "');"
             Dim updtdebit3PR As String = " SET @Counter = @Counter +1"
             Dim updtdebit4PR As String = " END"
             Dim updtdebit5PR As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtdebitPR & updtdebit2PR & updtdebit3PR & updtdebit4PR
@@ -175,7 +175,7 @@ Partial Public Class PandL
             'This is for Running Total for Credit
             Dim Branch2 As String = BranchCombo.Text
             Dim updtcr As String = " BEGIN"
-            Dim updtcr2 As String = " UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtcr2 As String = " UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & StartDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim updtcr3 As String = " SET @Counter = @Counter +1"
             Dim updtcr4 As String = " END"
             Dim updtcr5 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtcr & updtcr2 & updtcr3 & updtcr4
@@ -194,7 +194,7 @@ Partial Public Class PandL
 
             Dim Branch2PR As String = BranchCombo.Text
             Dim updtcrPR As String = " BEGIN"
-            Dim updtcr2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & OpeningDt.Value.ToString("MM/dd/yyyy") & "' And '" & OneDayBefore.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtcr2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch = @Branch and LedDate between '" & OpeningDt.Value.ToString("yyyyMMdd") & "' And '" & OneDayBefore.Value.ToString("yyyyMMdd") & "');"
             Dim updtcr3PR As String = " SET @Counter = @Counter +1"
             Dim updtcr4PR As String = " END"
             Dim updtcr5PR As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtcrPR & updtcr2PR & updtcr3PR & updtcr4PR
@@ -213,7 +213,7 @@ Partial Public Class PandL
         Else
             Dim Branch2 As String = "All Branches"
             Dim updtcr As String = " BEGIN"
-            Dim updtcr2 As String = " UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch2 & "' and LedDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtcr2 As String = " UPDATE LedgerHeadTbl SET TotalCredit = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch2 & "' and LedDate between '" & StartDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim updtcr3 As String = " SET @Counter = @Counter +1"
             Dim updtcr4 As String = " END"
             Dim updtcr5 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtcr & updtcr2 & updtcr3 & updtcr4
@@ -228,7 +228,7 @@ Partial Public Class PandL
 
             Dim Branch2po As String = "All Branches"
             Dim updtcrPR As String = " BEGIN"
-            Dim updtcr2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch2po & "' and LedDate between '" & OpeningDt.Value.ToString("MM/dd/yyyy") & "' And '" & OneDayBefore.Value.ToString("MM/dd/yyyy") & "');"
+            Dim updtcr2PR As String = " UPDATE LedgerHeadTbl SET PreviousPeriodCR = (SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = LedName AND LedBranch <> '" & Branch2po & "' and LedDate between '" & OpeningDt.Value.ToString("yyyyMMdd") & "' And '" & OneDayBefore.Value.ToString("yyyyMMdd") & "');"
             Dim updtcr3PR As String = " SET @Counter = @Counter +1"
             Dim updtcr4PR As String = " END"
             Dim updtcr5PR As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & updtcrPR & updtcr2PR & updtcr3PR & updtcr4PR
