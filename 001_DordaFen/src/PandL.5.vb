@@ -22,8 +22,8 @@ Partial Public Class PandL
         ' toward closing stock. For example, a StartDate of 1 March gives an opening window from
         ' OldDate to the last day of February.
         OpeningstkLastDate.Value = StartDate.Value.AddDays(-1)
-        Dim startdt As String = OldDate.Value.ToString("MM/dd/yyyy")
-        Dim lastdt As String = OpeningstkLastDate.Value.ToString("MM/dd/yyyy")
+        Dim startdt As String = OldDate.Value.ToString("yyyyMMdd")
+        Dim lastdt As String = OpeningstkLastDate.Value.ToString("yyyyMMdd")
         If AllCheck.Checked = False Then
             Dim bbrancch As String = BranchCombo.Text
             Dim beg10 As String = " BEGIN"
@@ -41,7 +41,7 @@ Partial Public Class PandL
             cmd250 = con250.CreateCommand
             cmd250.CommandType = CommandType.Text
             cmd250.CommandText = sql10
-            ' The branch name goes in as a parameter. The dates are embedded as MM/dd/yyyy text,
+            ' The branch name goes in as a parameter. The dates are embedded as yyyyMMdd text,
             ' and BETWEEN includes both end dates.
             cmd250.Parameters.AddWithValue("@Branch", bbrancch)
             cmd250.ExecuteNonQuery()
@@ -99,7 +99,7 @@ Partial Public Class PandL
             ' The opening outflow uses the same window as the opening inflow, OldDate to
             ' OpeningstkLastDate. The two columns must cover matching periods for the difference
             ' to be stock on hand.
-            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "');"
             Dim count10 As String = " SET @Counter = @Counter +1"
             Dim end10 As String = " END"
             Dim sql10 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & beg10 + up10 + count10 + end10
@@ -126,7 +126,7 @@ Partial Public Class PandL
         If AllCheck.Checked = True Then
             Dim allbb As String = "displayallbranches"
             Dim beg10 As String = " BEGIN"
-            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & allbb & "' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & OpeningstkLastDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & allbb & "' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & OpeningstkLastDate.Value.ToString("yyyyMMdd") & "');"
             Dim count10 As String = " SET @Counter = @Counter +1"
             Dim end10 As String = " END"
             Dim sql10 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & beg10 + up10 + count10 + end10
@@ -196,8 +196,8 @@ Partial Public Class PandL
 
         ' The closing window starts at OldDate, not StartDate. Closing stock is therefore
         ' cumulative and already includes every movement counted in the opening figures.
-        Dim startdt As String = OldDate.Value.ToString("MM/dd/yyyy")
-        Dim lastdt As String = EndDate.Value.ToString("MM/dd/yyyy")
+        Dim startdt As String = OldDate.Value.ToString("yyyyMMdd")
+        Dim lastdt As String = EndDate.Value.ToString("yyyyMMdd")
         If AllCheck.Checked = False Then
             Dim bbrancch As String = BranchCombo.Text
             Dim beg10 As String = " BEGIN"
@@ -228,7 +228,7 @@ Partial Public Class PandL
         If AllCheck.Checked = True Then
             Dim allbb As String = "displayallbranches"
             Dim beg10 As String = " BEGIN"
-            Dim up10 As String = " UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & allbb & "' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim up10 As String = " UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & allbb & "' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim count10 As String = " SET @Counter = @Counter +1"
             Dim end10 As String = " END"
             Dim sql10 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & beg10 + up10 + count10 + end10
@@ -260,7 +260,7 @@ Partial Public Class PandL
             Dim bbrancch As String = BranchCombo.Text
             Dim beg10 As String = " BEGIN"
             ' The closing outflow uses the same OldDate to EndDate window as the closing inflow.
-            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch = @Branch and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim count10 As String = " SET @Counter = @Counter +1"
             Dim end10 As String = " END"
             Dim sql10 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & beg10 + up10 + count10 + end10
@@ -287,7 +287,7 @@ Partial Public Class PandL
         If AllCheck.Checked = True Then
             Dim allbb As String = "displayallbranches"
             Dim beg10 As String = " BEGIN"
-            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & allbb & "' and MDate between '" & OldDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "');"
+            Dim up10 As String = " UPDATE ItemHeadTbl SET StockOUT = (SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & allbb & "' and MDate between '" & OldDate.Value.ToString("yyyyMMdd") & "' And '" & EndDate.Value.ToString("yyyyMMdd") & "');"
             Dim count10 As String = " SET @Counter = @Counter +1"
             Dim end10 As String = " END"
             Dim sql10 As String = "DECLARE @Counter INT" & vbNewLine & "DECLARE @Qty INT = 50" & vbNewLine & "SET @Counter = 1" & vbNewLine & "WHILE @Counter <= @Qty" & beg10 + up10 + count10 + end10
