@@ -51,21 +51,21 @@ Partial Public Class FinanceReportFrm
                 ' Each deeper level narrows the ledger filter by one more column. The box text is
                 ' placed between single quotes in a DataView filter expression.
                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'"
                 End If
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'and LED_MAINGROUP ='" & Me.TextBox2.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & Me.TextBox2.Text.Replace("'", "''") & "'"
                 End If
                 ' At the third and fourth levels the grid-wide default colours are reset to black
                 ' on white. Rows added below set their own row style, which takes precedence over
                 ' these.
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'and LED_MAINGROUP ='" & Me.TextBox2.Text & "'and LED_GROUP ='" & Me.TextBox3.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & Me.TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & Me.TextBox3.Text.Replace("'", "''") & "'"
                     PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'and LED_MAINGROUP ='" & Me.TextBox2.Text & "'and LED_GROUP ='" & Me.TextBox3.Text & "'and LED_SUBGROUP ='" & Me.TextBox4.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & Me.TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & Me.TextBox3.Text.Replace("'", "''") & "'and LED_SUBGROUP ='" & Me.TextBox4.Text.Replace("'", "''") & "'"
                     PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -461,18 +461,18 @@ Partial Public Class FinanceReportFrm
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'"
                 End If
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'and LED_MAINGROUP ='" & Me.TextBox2.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & Me.TextBox2.Text.Replace("'", "''") & "'"
                 End If
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'and LED_MAINGROUP ='" & Me.TextBox2.Text & "'and LED_GROUP ='" & Me.TextBox3.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & Me.TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & Me.TextBox3.Text.Replace("'", "''") & "'"
                     PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text & "'and LED_MAINGROUP ='" & Me.TextBox2.Text & "'and LED_GROUP ='" & Me.TextBox3.Text & "'and LED_SUBGROUP ='" & Me.TextBox4.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & Me.TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & Me.TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & Me.TextBox3.Text.Replace("'", "''") & "'and LED_SUBGROUP ='" & Me.TextBox4.Text.Replace("'", "''") & "'"
                     PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
