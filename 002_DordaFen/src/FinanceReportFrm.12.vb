@@ -71,15 +71,15 @@ Partial Public Class FinanceReportFrm
                 ' against the path text exactly. This must run before the sum below, since the sum
                 ' reads only the rows the filtered grid shows.
                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'"
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'and LED_MAINGROUP ='" & TextBox2.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & TextBox2.Text.Replace("'", "''") & "'"
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'and LED_MAINGROUP ='" & TextBox2.Text & "'and LED_GROUP ='" & TextBox3.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & TextBox3.Text.Replace("'", "''") & "'"
                     ' Resets the grid's default colours at depths 3 and 4. Per-row styles set
                     ' below take precedence over these.
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
@@ -87,7 +87,7 @@ Partial Public Class FinanceReportFrm
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'and LED_MAINGROUP ='" & TextBox2.Text & "'and LED_GROUP ='" & TextBox3.Text & "'and LED_SUBGROUP ='" & TextBox4.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & TextBox3.Text.Replace("'", "''") & "'and LED_SUBGROUP ='" & TextBox4.Text.Replace("'", "''") & "'"
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -480,21 +480,21 @@ Partial Public Class FinanceReportFrm
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text = "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'"
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'and LED_MAINGROUP ='" & TextBox2.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & TextBox2.Text.Replace("'", "''") & "'"
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'and LED_MAINGROUP ='" & TextBox2.Text & "'and LED_GROUP ='" & TextBox3.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & TextBox3.Text.Replace("'", "''") & "'"
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
 
                 If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
-                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text & "'and LED_MAINGROUP ='" & TextBox2.Text & "'and LED_GROUP ='" & TextBox3.Text & "'and LED_SUBGROUP ='" & TextBox4.Text & "'"
+                    Me.LedgerHeadTblBindingSource.Filter = "LED_TITTLE = '" & TextBox1.Text.Replace("'", "''") & "'and LED_MAINGROUP ='" & TextBox2.Text.Replace("'", "''") & "'and LED_GROUP ='" & TextBox3.Text.Replace("'", "''") & "'and LED_SUBGROUP ='" & TextBox4.Text.Replace("'", "''") & "'"
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.BackColor = Color.White
                     Me.PandLVerticalTBLDataGridView.DefaultCellStyle.ForeColor = Color.Black
                 End If
