@@ -214,7 +214,8 @@ Public Class MissingLogicTests
     ' Standard template.
     <Fact>
     Public Sub G4_NewStatementsShowTheLedgersTotals()
-        Dim bank = ReportsData.Unique("Bank"), sales = ReportsData.Unique("Sales")
+        ' The P&L group's name carries an apostrophe, as a user's group name may.
+        Dim bank = ReportsData.Unique("Bank"), sales = ReportsData.Unique("Owner's Sales")
         ChartNode(bank, ChartNode("ASSETS", 0))
         ChartNode(sales, ChartNode("Operating Revenue", ChartNode("INCOME / REVENUE", 0)))
         Dim asset = ChartLedger({"ASSETS", bank, ""}, 300D, 0D)
