@@ -1295,12 +1295,12 @@ Partial Public Class EditItemFrm
                             con.Open()
                             cmd = con.CreateCommand
                             cmd.CommandType = CommandType.Text
-                            ' This delete matches on itemcodeedit, the code the form was opened
-                            ' with. Conversion rows are inserted again below only when Unit
-                            ' Conversion is selected, so any other unit leaves no conversion rows
-                            ' under that key.
+                            ' This delete matches on ItemCodeTxt, the code the rename above gave
+                            ' the conversion rows. Conversion rows are inserted again below only
+                            ' when Unit Conversion is selected, so any other unit leaves no
+                            ' conversion rows under that key.
                             cmd.CommandText = "delete FROM UnitConvertionHead where ConvItemCode = @OldCode"
-                            cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
+                            cmd.Parameters.AddWithValue("@OldCode", ItemCodeTxt.Text)
                             cmd.ExecuteNonQuery()
                             con.Close()
 
