@@ -42,8 +42,12 @@ Public Class CsharpLogicTests
         VExec("INSERT INTO AlternativeItems (AlMasterItemCode, AlItemCode, AlItemName) VALUES (@p0, @p1, @p2)", masterCode, altCode, alt)
         VExec("INSERT INTO AlternativeItems (AlMasterItemCode, AlItemCode, AlItemName) VALUES (@p0, @p1, @p2)", altCode, masterCode, master)
 
-        ' The item's unit and tax class are ones the edit form lists.
-        VExec("UPDATE ItemHeadTbl SET ItemUnit = @p0, ItemTAXClass = @p1 WHERE ItemCode = @p2", unit, tax, altCode)
+        ' The item's unit and tax class are ones the edit form lists; it sells by the piece and in
+        ' boxes of 6 (Unit Conversion), so the rename carries its two conversion rows along.
+        VExec("INSERT INTO UnitTbl (UnitName) SELECT 'Unit Conversion' WHERE NOT EXISTS (SELECT UnitID FROM UnitTbl WHERE UnitName = 'Unit Conversion')")
+        VExec("UPDATE ItemHeadTbl SET ItemUnit = 'Unit Conversion', ItemTAXClass = @p1 WHERE ItemCode = @p2", unit, tax, altCode)
+        VExec("INSERT INTO UnitConvertionHead (ConvItemCode, ConvMainUnit, ConvtedUnit, ConvUnitOfMessure, ConvCostPrice, ConvRetailPrice, ConvWholesalePrice, ConvMRP, ConvBarcode, ConvItemName, ConvLastCost, ConvAverageCost, ConvLandingCost) VALUES (@p0, 'BOX', 6, @p1, 120, 150, 140, 160, @p2, @p3, 0, 0, 0)", altCode, unit, altCode & "B", alt & " BOX")
+        VExec("INSERT INTO UnitConvertionHead (ConvItemCode, ConvMainUnit, ConvtedUnit, ConvUnitOfMessure, ConvCostPrice, ConvRetailPrice, ConvWholesalePrice, ConvMRP, ConvBarcode, ConvItemName, ConvLastCost, ConvAverageCost, ConvLandingCost) VALUES (@p0, @p1, 1, @p1, 20, 25, 24, 27, @p2, @p3, 0, 0, 0)", altCode, unit, altCode & "P", alt & " " & unit)
 
         ' The item list opens the edit form with the item's values in its boxes; the user changes
         ' the name and the code.
@@ -67,6 +71,8 @@ Public Class CsharpLogicTests
         Assert.Equal(newName, asAlternative.Rows(0)(1))
         Assert.Equal(1, VTable("SELECT AlID FROM AlternativeItems WHERE AlMasterItemCode = @p0 AND AlItemCode = @p1", newCode, masterCode).Rows.Count)
         Assert.Equal(0, VTable("SELECT AlID FROM AlternativeItems WHERE AlMasterItemCode = @p0 OR AlItemCode = @p0", altCode).Rows.Count)
+        ' The box and the piece are stored once each under the new code.
+        Assert.Equal(2, VTable("SELECT ConvID FROM UnitConvertionHead WHERE ConvItemCode = @p0 OR ConvItemCode = @p1", newCode, altCode).Rows.Count)
     End Sub
 
     ' EditItemFrm.Button8_Click (the C# picks modal or MDI child by InterFaceTxt; the VB shows the
