@@ -394,9 +394,7 @@ values(
             Else
                 ' With conversion the item row stores the rates of the last filled level: the 2nd
                 ' level when MoreConverChk is off, the 3rd when it is on and the 4th name is
-                ' empty, and the 4th when the 3rd and 4th names are both filled. With
-                ' MoreConverChk on, a filled 4th name needs a filled 3rd name, since no other
-                ' branch adds these four parameters.
+                ' empty, and the 4th when the 4th name is filled.
                 If MoreConverChk.Checked = False Then
                     cmd1.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(Cost2nd.Text)
                     cmd1.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Val(RetailAmt2nd.Text)
@@ -409,7 +407,7 @@ values(
                     cmd1.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Val(WholeSale3rd.Text)
                     cmd1.Parameters.Add("@IItemMRPRate", SqlDbType.Money).Value = Val(MRPPrice3rd.Text)
                 End If
-                If MoreConverChk.Checked = True And UnitName3rd.Text <> "" And UnitName4th.Text <> "" Then
+                If MoreConverChk.Checked = True And UnitName4th.Text <> "" Then
                     cmd1.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(Cost4th.Text)
                     cmd1.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Val(RetailAmt4th.Text)
                     cmd1.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Val(WholeSale4th.Text)
