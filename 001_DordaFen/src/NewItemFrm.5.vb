@@ -330,7 +330,7 @@ values(
                                 ' level instead of the main price boxes. Level 2nd is used when
                                 ' extra conversions are off. Level 3rd is used when they are on
                                 ' and 4th has no unit name. Level 4th is used when they are on and
-                                ' both 3rd and 4th have unit names.
+                                ' 4th has a unit name.
                                 If UnitCmb.Text = "Unit Conversion" Then
 
                                     If MoreConverChk.Checked = False Then
@@ -347,7 +347,7 @@ values(
                                         cmd.Parameters.Add("@IItemMRPRate", SqlDbType.Money).Value = Val(MRPPrice3rd.Text)
                                     End If
 
-                                    If MoreConverChk.Checked = True And UnitName3rd.Text <> "" And UnitName4th.Text <> "" Then
+                                    If MoreConverChk.Checked = True And UnitName4th.Text <> "" Then
                                         cmd.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(Cost4th.Text)
                                         cmd.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Val(RetailAmt4th.Text)
                                         cmd.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Val(WholeSale4th.Text)
