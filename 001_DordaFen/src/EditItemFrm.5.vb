@@ -561,11 +561,12 @@ ErrorHandler:
     ''' <summary>
     ''' The format comes from the company decimal setting. If it holds N2, 1234.5 formats as
     ''' "1,234.50", and the comma is then stripped. This matters because Val("1,234.50") reads only
-    ''' 1. CDbl throws on text that is not numeric.
+    ''' 1. Text CDbl cannot convert ends the formatting there and stays as typed.
     ''' </summary>
     Private Sub DecimalPlaceBtn_Click(sender As Object, e As EventArgs) Handles DecimalPlaceBtn.Click
         Dim multi As String
         multi = "{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}"
+        Try
 
         If PurchaseVATPerTextBox.Text <> "" Then
             PurchaseVATPerTextBox.Text = String.Format(multi, CDbl(PurchaseVATPerTextBox.Text))
@@ -633,6 +634,8 @@ ErrorHandler:
             DiscountPerTxt.Text = String.Format(multi, CDbl(DiscountPerTxt.Text))
             DiscountPerTxt.Text = DiscountPerTxt.Text.Replace(",", String.Empty)
         End If
+        Catch ex As InvalidCastException
+        End Try
 
     End Sub
 
