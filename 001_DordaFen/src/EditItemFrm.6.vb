@@ -194,20 +194,22 @@ Partial Public Class EditItemFrm
         ' Cost of the second pack is the largest pack's cost scaled by quantity. For example,
         ' CostBigger 120, QtyBigger 12 and Qty2nd 6 give 120 / 12 * 6 = 60. Retail, wholesale and
         ' MRP follow the same rule, and any value typed into these four boxes is overwritten.
+        ' A blank or zero QtyBigger leaves the boxes as they are.
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost2nd.Text = (Val(CostBigger.Text) / Val(QtyBigger.Text)) * Val(Qty2nd.Text)
-        ' Val returns a Double, so a blank or zero QtyBigger raises no exception here; the
-        ' division gives a non-finite result, and that is what lands in the box.
         RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         WholeSale2nd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         MRPPrice2nd.Text = Val(MRPPriceBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
     End Sub
     Private Sub Qty3rd_TextChanged(sender As Object, e As EventArgs) Handles Qty3rd.TextChanged
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost3rd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
         RetailAmt3rd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
         WholeSale3rd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
         MRPPrice3rd.Text = Val(MRPPriceBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
     End Sub
     Private Sub Qty4th_TextChanged(sender As Object, e As EventArgs) Handles Qty4th.TextChanged
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost4th.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty4th.Text)
         RetailAmt4th.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty4th.Text)
         WholeSale4th.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty4th.Text)
@@ -263,10 +265,12 @@ Partial Public Class EditItemFrm
         End Try
     End Sub
     Private Sub CostBigger_TextChanged(sender As Object, e As EventArgs) Handles CostBigger.TextChanged
-        ' With no second quantity there is nothing to derive, so the early exit keeps Cost2nd and
-        ' the price boxes blank. Only the second pack is refreshed here; the third and fourth
-        ' change only when their own quantity changes.
-        If Qty2nd.Text = "" Then Exit Sub
+        ' The third and fourth packs are refreshed first. With no second quantity (or no larger
+        ' quantity) there is nothing more to derive, so the early exit keeps Cost2nd and the
+        ' price boxes as they are.
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Qty2nd.Text = "" Or Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost2nd.Text = (Val(CostBigger.Text) / Val(QtyBigger.Text)) * Val(Qty2nd.Text)
         RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         WholeSale2nd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
@@ -274,15 +278,19 @@ Partial Public Class EditItemFrm
     End Sub
     Private Sub RetailAmtBigger_TextChanged(sender As Object, e As EventArgs) Handles RetailAmtBigger.TextChanged
         ' Also reached when RetailPerBigger rewrites RetailAmtBigger, so a markup change on the
-        ' largest pack flows on to the second pack.
-        If Qty2nd.Text = "" Then Exit Sub
+        ' largest pack flows on to the smaller packs.
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Qty2nd.Text = "" Or Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost2nd.Text = (Val(CostBigger.Text) / Val(QtyBigger.Text)) * Val(Qty2nd.Text)
         RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         WholeSale2nd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         MRPPrice2nd.Text = Val(MRPPriceBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
     End Sub
     Private Sub WholeSaleBigger_TextChanged(sender As Object, e As EventArgs) Handles WholeSaleBigger.TextChanged
-        If Qty2nd.Text = "" Then Exit Sub
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Qty2nd.Text = "" Or Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost2nd.Text = (Val(CostBigger.Text) / Val(QtyBigger.Text)) * Val(Qty2nd.Text)
         RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         WholeSale2nd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
