@@ -251,8 +251,10 @@ L0:
 
     Private Sub DecimalPlaceBtn_Click(sender As Object, e As EventArgs) Handles DecimalPlaceBtn.Click
         ' Builds a composite format from the shop's decimal setting. If that setting holds N2, Pl2
-        ' is "{0:N2}". Only empty fields are skipped below; any other text must convert with CDbl.
+        ' is "{0:N2}". Only empty fields are skipped below; text CDbl cannot convert ends the
+        ' formatting there and stays as typed.
         Dim Pl2 As String = "{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}"
+        Try
         If PurchaseVATPerTextBox.Text <> ("") Then
             PurchaseVATPerTextBox.Text = String.Format(Pl2, CDbl(PurchaseVATPerTextBox.Text))
             ' Thousands separators are removed because Val stops at the first comma: with a format
@@ -311,6 +313,8 @@ L0:
             DiscountPerTxt.Text = String.Format(Pl2, CDbl(DiscountPerTxt.Text))
             DiscountPerTxt.Text = DiscountPerTxt.Text.Replace(",", String.Empty)
         End If
+        Catch ex As InvalidCastException
+        End Try
     End Sub
 
     ''' <summary>
@@ -438,10 +442,11 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Each file must exist, so a save has to have happened first. An empty line, or an empty file
-    ''' where ReadLine returns Nothing, matches the "" case and leaves the combo unchanged.
+    ''' The files are written by a save; a missing file ends the restore there. An empty line, or an
+    ''' empty file where ReadLine returns Nothing, matches the "" case and leaves the combo unchanged.
     ''' </summary>
     Private Sub OpenLastValue_Click(sender As Object, e As EventArgs) Handles OpenLastValue.Click
+        Try
         Dim CurDirUnit As String = My.Application.Info.DirectoryPath
         Dim filePathUnit As String = CurDirUnit & "\Unit.dll"
         Dim SupplierReader As StreamReader
@@ -510,6 +515,8 @@ L0:
                 ExpiryCmb.Text = ExpiryData
         End Select
         Expiry.Close()
+        Catch ex As FileNotFoundException
+        End Try
     End Sub
 
     Private Sub ShortKeysToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShortKeysToolStripMenuItem.Click
