@@ -483,6 +483,7 @@ Partial Public Class NewItemFrm
         ' empty. Setting Qty2nd to 1 fires Qty2nd_TextChanged when the text actually changes.
         UnitName2nd.Text = ConvUnitBigger.Text
         Qty2nd.Text = 1
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         '---------------------------------------------------------------------------------------------------
         Cost2nd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text)
         RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text)
@@ -496,7 +497,8 @@ Partial Public Class NewItemFrm
         ' Scales from the bigger pack, not from this unit's own markup: CostBigger 120, QtyBigger
         ' 12 and Qty2nd 3 give 30. Any retail, wholesale or MRP price computed from percentages
         ' for this unit is replaced whenever the quantity changes. Results are not rounded, so 100
-        ' / 3 * 1 shows as 33.3333333333333.
+        ' / 3 * 1 shows as 33.3333333333333. With no bigger quantity the prices are left as they are.
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost2nd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
         WholeSale2nd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
@@ -508,6 +510,7 @@ Partial Public Class NewItemFrm
 
         ' The third unit is also derived from the bigger pack, not from the second unit, so Qty3rd
         ' is counted in the same units as QtyBigger.
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost3rd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
         RetailAmt3rd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
         WholeSale3rd.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty3rd.Text)
@@ -516,6 +519,7 @@ Partial Public Class NewItemFrm
     Private Sub Qty4th_TextChanged(sender As Object, e As EventArgs) Handles Qty4th.TextChanged
 
         ' The fourth unit is derived the same way, from the bigger pack and QtyBigger.
+        If Val(QtyBigger.Text) = 0 Then Exit Sub
         Cost4th.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty4th.Text)
         RetailAmt4th.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty4th.Text)
         WholeSale4th.Text = Val(WholeSaleBigger.Text) / Val(QtyBigger.Text) * Val(Qty4th.Text)
