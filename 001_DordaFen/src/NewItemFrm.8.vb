@@ -39,8 +39,11 @@ Partial Public Class NewItemFrm
 
 
     Private Sub CostBigger_TextChanged(sender As Object, e As EventArgs) Handles CostBigger.TextChanged
-        ' With no smaller-pack quantity entered, the smaller-pack fields are left as they are.
-        If Not Qty2nd.Text = "" Then
+        ' With no smaller-pack quantity (or no bigger quantity) entered, the smaller-pack fields
+        ' are left as they are. The third and fourth packs follow their own quantities.
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Not Qty2nd.Text = "" And Val(QtyBigger.Text) <> 0 Then
 
             ' Each smaller-pack value is the bulk value per unit times the smaller quantity. For
             ' example, cost 60 for 12 with 3 in the smaller pack gives 60 / 12 * 3 = 15.
@@ -54,7 +57,9 @@ Partial Public Class NewItemFrm
     Private Sub RetailAmtBigger_TextChanged(sender As Object, e As EventArgs) Handles RetailAmtBigger.TextChanged
         ' Editing any one bulk price recalculates all four smaller-pack values, not just the
         ' matching one.
-        If Not Qty2nd.Text = "" Then
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Not Qty2nd.Text = "" And Val(QtyBigger.Text) <> 0 Then
 
             Cost2nd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
             RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
@@ -64,7 +69,9 @@ Partial Public Class NewItemFrm
     End Sub
 
     Private Sub WholeSaleBigger_TextChanged(sender As Object, e As EventArgs) Handles WholeSaleBigger.TextChanged
-        If Not Qty2nd.Text = "" Then
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Not Qty2nd.Text = "" And Val(QtyBigger.Text) <> 0 Then
 
             Cost2nd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
             RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
@@ -74,7 +81,9 @@ Partial Public Class NewItemFrm
     End Sub
 
     Private Sub MRPPriceBigger_TextChanged(sender As Object, e As EventArgs) Handles MRPPriceBigger.TextChanged
-        If Not Qty2nd.Text = "" Then
+        If Qty3rd.Text <> "" Then Qty3rd_TextChanged(sender, e)
+        If Qty4th.Text <> "" Then Qty4th_TextChanged(sender, e)
+        If Not Qty2nd.Text = "" And Val(QtyBigger.Text) <> 0 Then
 
             Cost2nd.Text = Val(CostBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
             RetailAmt2nd.Text = Val(RetailAmtBigger.Text) / Val(QtyBigger.Text) * Val(Qty2nd.Text)
