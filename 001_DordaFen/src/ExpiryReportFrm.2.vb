@@ -19,6 +19,8 @@ Partial Public Class ExpiryReportFrm
 
         Else
 
+            ' Every batch is recalculated, also those an earlier view's filter hid.
+            Me.BatchHeadBindingSource.RemoveFilter()
             ' The loop runs once per grid row: with 5 rows, RwC is 6 and Z goes 1 to 5.
             Dim RwC As Integer = Me.BatchHeadDataGridView.RowCount + 1
             ' Start at the first batch so that CurrentRow follows the binding source through each
