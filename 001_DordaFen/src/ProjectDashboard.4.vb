@@ -17,10 +17,10 @@ Partial Public Class ProjectDashboard
     Private Sub SearchBtnn_Click(sender As Object, e As EventArgs) Handles SearchBtnn.Click
         If Not SearchText2.Text = "" Then
 
-            ' CType to Integer throws on text that is not a whole number, and nothing in this
-            ' handler catches it. For example, "12a" or "" cannot be converted, but "0012" becomes
-            ' 12.
+            ' CType to Integer throws on text that is not a whole number; the error is shown as a
+            ' message. For example, "12a" cannot be converted, but "0012" becomes 12.
             If ItemSearchModeComboBox.Text = "Project No Search" Then
+                Try
                 ' SelectionLbl "All" means no status filter. Any other text is passed to the fill
                 ' as the status value itself.
                 If SelectionLbl.Text = "All" Then
@@ -34,6 +34,9 @@ Partial Public Class ProjectDashboard
                     Me.ProjectHeadTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.ProjectHeadTableAdapter.FillByProjVcNoProjBranchProjectStatus(Me.DordaFenDBDataSet.ProjectHead, New System.Nullable(Of Integer)(CType(SearchText2.Text, Integer)), MdiMainFrm.branchlbl.Text, SelectionLbl.Text)
                 End If
+                Catch ex As System.Exception
+                    System.Windows.Forms.MessageBox.Show(ex.Message)
+                End Try
             End If
 
 
