@@ -47,10 +47,10 @@ Partial Public Class ImportingFrm
         TransactionsTBLTableAdapter.FillByMVoucherNameMPartyMBranch(DordaFenDBDataSet.TransactionsTBL, CStr(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value), MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
 
         ' This filter uses the branch label of the main form, not column 4 of the row.
-        VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "'and VoucherBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & (TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "").Replace("'", "''") & "'and VoucherBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
         ' Narrows the loaded lines to the selected voucher by invoice (column 2), voucher name
         ' (column 1) and branch (column 4).
-        TransactionsTBLBindingSource.Filter = "MInvNo = '" & TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value & "'and MVoucherName ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "'and MBranch ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value & "'"
+        TransactionsTBLBindingSource.Filter = "MInvNo = '" & (TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value & "").Replace("'", "''") & "'and MVoucherName ='" & (TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "").Replace("'", "''") & "'and MBranch ='" & (TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value & "").Replace("'", "''") & "'"
 
         TransactionsTBLDataGridView1.Visible = True
 
