@@ -38,8 +38,8 @@ Partial Public Class ImportingFrm
                     ' The filter applies the same party, status, type and branch criteria to the
                     ' bound view, so the grid shows only matching rows whatever else the table
                     ' holds. The party and branch values go into the expression as single-quoted
-                    ' literals.
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    ' literals, their apostrophes doubled.
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     ' Visibility is set only after the table has been filled, so the grid appears
                     ' together with the rows of this search.
                     TransactionSingleTBLDataGridView.Visible = True
@@ -50,7 +50,7 @@ Partial Public Class ImportingFrm
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Delivery Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -60,7 +60,7 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Delivery Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -70,7 +70,7 @@ Partial Public Class ImportingFrm
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Delivery Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -85,14 +85,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -101,14 +101,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Quotation'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -123,14 +123,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Proforma Invoice", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Proforma Invoice", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -139,14 +139,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Proforma Invoice", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Proforma Invoice", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Proforma Invoice'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -161,14 +161,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -177,14 +177,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -200,14 +200,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -215,14 +215,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -237,14 +237,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -253,14 +253,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -275,14 +275,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -291,14 +291,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -313,14 +313,14 @@ Partial Public Class ImportingFrm
                 If RadioButton1.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton2.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Imported'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Imported'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
@@ -329,14 +329,14 @@ Partial Public Class ImportingFrm
                 If RadioButton3.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
                 If RadioButton4.Checked = True Then
                     Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionSingleTBLBindingSource.Filter = "MSParyt = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Job Card'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
                     TransactionSingleTBLDataGridView.Visible = True
                 End If
 
