@@ -21,7 +21,10 @@ Public Class ImportSearchTests
     Public Sub SalesOrderLinesAreImportedIntoSalesVoucher()
         Dim item1 = NewItem(40, 100)
         Dim item2 = NewItem(10, 25)
+        ' The customer's name holds an apostrophe.
         Dim party = NewParty("Customer")
+        VExec("UPDATE LedgerHeadTbl SET LedName = @p0 WHERE LedName = @p1", party & "'s", party)
+        party &= "'s"
         StockIn(item1, 10)
         StockIn(item2, 10)
         Dim frm = OpenVoucher(Function(m) m.SalesOrderToolStripMenuItem, "Sales Order")
