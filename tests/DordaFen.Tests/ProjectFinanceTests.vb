@@ -42,6 +42,10 @@ Public Class ProjectFinanceTests
         dash.SaveBtn.PerformClick()
         Pump(0.5)
         Assert.Equal(110D, CDec(ReportsData.Scalar("SELECT ProjectActualAmount FROM ProjectHead WHERE ProjVcNo = @n AND ProjBranch = @b", "@n", no, "@b", Branch)))
+        ' A project number searched with a letter in it is answered with a message.
+        dash.ItemSearchModeComboBox.Text = "Project No Search"
+        dash.SearchText2.Text = no & "A"
+        dash.SearchBtnn.PerformClick()
         Assert.DoesNotContain(Errors, Function(x) Convert.ToString(x.StackTrace).Contains("ProjectDashboard"))
         dash.Close()
     End Sub
