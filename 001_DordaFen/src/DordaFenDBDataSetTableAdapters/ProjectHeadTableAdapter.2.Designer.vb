@@ -374,7 +374,7 @@ Namespace DordaFenDBDataSetTableAdapters
                 " ProjectProfit, FinishedPer, ProjBranch, ProjVcNo, ProjectAssignedPersons, Projec"& _ 
                 "tBankINVAmt, ProjectCashINVAmt, ProjectReceiptAmt, ProjectCustom1, ProjectCustom2"& _ 
                 ", ProjectCustom3, ProjectCustom4, ProjectCustom5, ProjectRefNo, DateModified, Pro"& _ 
-                "jectWIPCategory FROM ProjectHead WHERE (ProjVcNo LIKE '%' + @ProjVcNo + '%')"
+                "jectWIPCategory FROM ProjectHead WHERE (ProjVcNo LIKE '%' + CAST(@ProjVcNo AS varchar(11)) + '%')"
             Me._commandCollection(24).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(24).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProjVcNo", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "ProjVcNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(25) = New Global.System.Data.SqlClient.SqlCommand()
