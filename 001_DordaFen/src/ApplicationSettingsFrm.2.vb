@@ -317,8 +317,8 @@ skipma2:
             Try
                 Dim imagePath As String = IO.Path.Combine(Application.StartupPath, "SecondScreenLogo.jpg")
                 If IO.File.Exists(imagePath) Then
-                    ' Image.FromFile keeps the file open for as long as the image is alive.
-                    Me.PictureBox2.Image = Image.FromFile(imagePath)
+                    ' Read from a copy in memory, so the file stays free to be overwritten.
+                    Me.PictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                     Me.PictureBox2.SizeMode = PictureBoxSizeMode.Zoom
                 End If
             Catch
@@ -343,7 +343,7 @@ skipma2:
                 ' Passing True overwrites any existing SecondScreenLogo.jpg.
                 IO.File.Copy(selectedImagePath, targetPath, True)
                 If IO.File.Exists(targetPath) Then
-                    Me.PictureBox2.Image = Image.FromFile(targetPath)
+                    Me.PictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(targetPath)))
                     Me.PictureBox2.SizeMode = PictureBoxSizeMode.Zoom
                 End If
             Catch ex As Exception
