@@ -45,8 +45,8 @@ Partial Public Class Journalfrm3
             VcNoTxt.Text = TempVcno.Text
         End If
 
-        ' The settings grid must keep at least one row for this title and branch, because its
-        ' current row is read below.
+        ' The settings grid is narrowed to this title and branch; its current row, read below,
+        ' gives the voucher type (a branch without a row for this title leaves it as it was).
         VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & TittleHead.Text & "'and VoucherBranch ='" & MdiMainFrm.branchlbl.Text & "'"
 
         'TO CHANGE THE COMBO SOURCE IN JOURNAL VOUCHER
@@ -107,7 +107,7 @@ Partial Public Class Journalfrm3
 
         MenueFrm.VouvhrTemp.Text = TittleHead.Text
         ' Passes this voucher's title and its type from settings column 1 on to the menu form.
-        MenueFrm.VCTypeTemp.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
+        If VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing Then MenueFrm.VCTypeTemp.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
         '=======TO ADD OR BLOCK ROLE&RIGHT CONTROL PRIVILAGE
         UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='" & TittleHead.Text & "'"
 
