@@ -64,8 +64,9 @@ Partial Public Class Journalfrm3
                 DeleteInv_Click(sender, e)
             End If
         End If
-        ' Alt+Delete and F11 both run Button9_Click, which prints the voucher.
-        If e.Alt = True Then
+        ' Alt+Delete and F11 both run Button9_Click, which prints the voucher, only while Button9 is
+        ' enabled, as F6 with SaveBtn2.
+        If e.Alt = True And Button9.Enabled = True Then
             If e.KeyCode = Keys.Delete Then
                 Button9_Click(sender, e)
             End If
@@ -75,7 +76,7 @@ Partial Public Class Journalfrm3
             RefreshBtn_Click(sender, e)
         End If
         'For Print Short Key
-        If e.KeyCode = Keys.F11 Then
+        If e.KeyCode = Keys.F11 And Button9.Enabled = True Then
 
             Button9_Click(sender, e)
         End If
