@@ -391,7 +391,7 @@ err3:
 
             End If
             Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\reme3.dll", True)
-            writer3.WriteLine(TextBox2.Text)
+            writer3.WriteLine(If(CheckBox1.Checked = True, TextBox2.Text, ""))
             writer3.Close()
 
 
