@@ -5,7 +5,7 @@ Partial Class MenueFrm
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         Me.Cursor = Cursors.WaitCursor
-        If SearchText2.Text <> "" Then
+        If SearchText2.Text <> "" AndAlso VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing Then
             ' Column 0 holds the voucher type that picks the entry form and column 1 holds the
             ' title shown on it. The comparisons are exact and case-sensitive, so a type that
             ' matches none of them falls through to MainTransaction2.
