@@ -269,9 +269,12 @@ Partial Public Class NewBranch
         BranchIDTXT.Text = BranchIDTXT.Text.Replace("%", "")
         BranchIDTXT.Text = BranchIDTXT.Text.Replace("*", "")
         BranchIDTXT.Text = BranchIDTXT.Text.Replace("`", "")
+        BranchIDTXT.Text = BranchIDTXT.Text.Replace("[", "")
+        BranchIDTXT.Text = BranchIDTXT.Text.Replace("]", "")
 
         ' Quotes and backticks are stripped above because a quote would end the string literal in
-        ' this filter expression. % and * are wildcard characters in a Like filter.
+        ' this filter expression. % and * are wildcard characters in a Like filter, and an unclosed
+        ' [ makes its pattern invalid.
         BranchHeadTblBindingSource.Filter = "BranchName Like '%" & BranchIDTXT.Text & "%'"
         If BranchIDTXT.Text = BranchNameTextBox.Text Then
             BranchIDTXT.BackColor = Color.LightPink
