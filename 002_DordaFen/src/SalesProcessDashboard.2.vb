@@ -457,9 +457,9 @@ Partial Public Class SalesProcessDashboard
             ' box, the format becomes "{0:N2}".
             Dim ComDesimal1 = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
             TotalLBL2.Text = String.Format(ComDesimal1, CDbl(TotalLBL2.Text))
-            ' Every comma is removed. For example, 1234.5 formatted as N2 is "1,234.50" and is
-            ' shown as "1234.50".
-            TotalLBL2.Text = TotalLBL2.Text.Replace(",", String.Empty)
+            ' Every group separator is removed. For example, 1234.5 formatted as N2 is "1,234.50"
+            ' and is shown as "1234.50".
+            TotalLBL2.Text = TotalLBL2.Text.Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             TittleLBL.Text = "Pending Quotations"
         Else
             MsgBox("There is no data")
