@@ -382,8 +382,10 @@ allout:
 
     Private Sub TransactionSingleTBLDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles TransactionSingleTBLDataGridView.DoubleClick
         ' RowCount is compared with the text "0", which late binding converts to a number. The
-        ' voucher type and number come from columns 2 and 3.
-        If (TransactionSingleTBLDataGridView.RowCount <> "0") Then
+        ' voucher type and number come from columns 2 and 3. An open voucher is not replaced.
+        If MainTransaction2.Visible = True Then
+            MsgBox("Please Close The Opened Voucher.")
+        ElseIf (TransactionSingleTBLDataGridView.RowCount <> "0") Then
             MainTransaction2.MdiParent = MdiMainFrm
             MainTransaction2.Width = MdiMainFrm.Width - 75
             MainTransaction2.Height = MdiMainFrm.Height - 125
@@ -403,7 +405,9 @@ allout:
     Private Sub TransactionsTBLDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles TransactionsTBLDataGridView.DoubleClick
         ' This opens the voucher of the row selected in the header grid, not a row of the detail
         ' grid that was double-clicked.
-        If (TransactionSingleTBLDataGridView.RowCount <> "0") Then
+        If MainTransaction2.Visible = True Then
+            MsgBox("Please Close The Opened Voucher.")
+        ElseIf (TransactionSingleTBLDataGridView.RowCount <> "0") Then
             MainTransaction2.MdiParent = MdiMainFrm
             MainTransaction2.Width = MdiMainFrm.Width - 75
             MainTransaction2.Height = MdiMainFrm.Height - 125
