@@ -42,6 +42,9 @@ Public Class MonoStockTests
         Dim frm = Forms.NewBranch
         frm.BranchIDTXT.Text = other
         Assert.False(frm.SaveBtn2.Enabled)
+        ' A typed bracket is stripped, as the id keeps no symbols; the id is still refused.
+        frm.BranchIDTXT.Text = "[" & other
+        Assert.False(frm.SaveBtn2.Enabled)
         frm.Close()
         Assert.Empty(Errors)
     End Sub
