@@ -111,6 +111,19 @@ Public Class JoinedHandlersTests
         frm.Close()
     End Sub
 
+    ' The classic home's voucher search: text that names no voucher opens nothing on Open and the
+    ' box is cleared.
+    <Fact>
+    Public Sub HomeVoucherSearchWithoutMatchOpensNothing()
+        OpenMain()
+        Dim home = Forms.MenueFrm
+        Assert.True(Pump(3, Function() home.Visible))
+        home.SearchText2.Text = Unique("NoVoucher")
+        home.Button18.PerformClick()
+        Assert.Equal("", home.SearchText2.Text)
+        Assert.Empty(Errors)
+    End Sub
+
     ' J6: the classic home's WIP button opens the WIP dashboard, which lists a category's stages; a
     ' job's stage cell opens the stage update, where the job is moved to the next stage with a note.
     <Fact>
