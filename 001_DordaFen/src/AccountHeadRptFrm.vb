@@ -95,7 +95,7 @@ Public Class AccountHeadRptFrm
         ' The permission check runs once, one second after start. It reads column 2 of the current
         ' row in the main form's filtered permission grid.
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text + "'and PVoucher ='Statement Of Accounts'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
             SqlConnection.ClearAllPools()
         End If

@@ -192,7 +192,7 @@ Public Class AdvVoucherSearchFrm
         ' This leaves the main form's permission filter set to this user and screen.
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text + "'and PVoucher ='Advance Voucher Search'"
 
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
 
         End If

@@ -272,7 +272,7 @@ L0:
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text.Replace("'", "''") + "'and PVoucher ='Attach Document'"
         ' Cells(2) of the filtered current row holds the permission value. Only the exact text
         ' "Block" closes the form.
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             ' The timer is stopped before the message and Close, so no second tick can run while
             ' the form is closing.
             Timer1.Enabled = False

@@ -305,7 +305,7 @@ lll:
         ' Reads this user's permission row for 'Statement Of Accounts'. If no row matches,
         ' CurrentRow is Nothing.
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Statement Of Accounts'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
             SqlClient.SqlConnection.ClearAllPools()
         End If

@@ -485,7 +485,7 @@ Partial Public Class NetProfitAnalysisFrm
         ' check and leaves the form open.
         On Error GoTo Er1
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Net Profit Analysis'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
         End If
 Er1:

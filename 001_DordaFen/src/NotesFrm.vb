@@ -127,7 +127,7 @@ L0:
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         On Error GoTo L0
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Business Notes'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
 
             Me.Close()
         End If

@@ -46,7 +46,7 @@ Public Class PriceUpdaterFrm
         ItemSearchModeComboBox.Text = "Item Name Search"
 
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Show Cost Price'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             ItemHeadTblDataGridView.Columns(6).Visible = False
         End If
         con21.ConnectionString = Form1.DTConText.Text
@@ -219,7 +219,7 @@ L0:
 
         On Error GoTo L0
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Price Updater'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
         End If
 L0:

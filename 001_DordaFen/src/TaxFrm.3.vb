@@ -18,7 +18,7 @@ Partial Public Class TaxFrm
         ' The user name has its single quotes doubled so a name containing an apostrophe cannot
         ' end the string literal in the filter expression early.
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text.Replace("'", "''") & "'and PVoucher ='Tax Report'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then Me.Close()
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then Me.Close()
 R02:
 
         ' The error handler lands here too, so the timer is disabled on every path.

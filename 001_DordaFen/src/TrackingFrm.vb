@@ -59,7 +59,7 @@ Public Class TrackingFrm
         ' Expects at least one permission row for this user and voucher; the check below reads the
         ' current row of the filtered list.
         MdiMainFrm.UsrPrmissBindingSource.Filter = ("PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Show Cost Price'")
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             ' Column 11 is Rate; it is hidden when the user is blocked from seeing cost price.
             Me.TransactionsTBLDataGridView.Columns(11).Visible = False
         End If

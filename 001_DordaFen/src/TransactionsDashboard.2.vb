@@ -83,7 +83,7 @@ Partial Public Class TransactionsDashboard
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Today Sales'"
         ' Only these two labels become "Hidden". The payment-mode and import-status figures keep
         ' their previous values.
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             DashSales.Text = "Hidden"
             SalesCount.Text = "Hidden"
         Else

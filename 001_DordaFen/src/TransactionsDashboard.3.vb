@@ -141,7 +141,7 @@ Partial Public Class TransactionsDashboard
 
     Private Sub TodayPurBtn_Click(sender As Object, e As EventArgs) Handles TodayPurBtn.Click
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Today Purchase'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             totalpuramt.Text = "Hidden"
             PurchaseCount.Text = "Hidden"
         Else
@@ -406,7 +406,7 @@ Partial Public Class TransactionsDashboard
 
     Private Sub TodayReceiptsBtn_Click(sender As Object, e As EventArgs) Handles TodayReceiptsBtn.Click
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Today Receipts'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             DashReceipt.Text = "Hidden"
             ReceiptCount.Text = "Hidden"
         Else

@@ -15,7 +15,7 @@ Partial Public Class TransactionsDashboard
         ' Expects the filter to leave a current row. Its third cell holds the permission value,
         ' and only the exact text "Block" hides the figures. The filter stays on the main form's
         ' binding source after this handler returns.
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             DashPayment.Text = "Hidden"
             PaymentCount.Text = "Hidden"
         Else

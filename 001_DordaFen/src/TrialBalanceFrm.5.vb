@@ -363,7 +363,7 @@ ClearDone:
             Timer1.Enabled = False
             MsgBox("For accessing this feature, Required to upgrade your package.")
             Me.Close()
-        ElseIf MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        ElseIf MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Timer1.Enabled = False
             Me.Close()
         End If

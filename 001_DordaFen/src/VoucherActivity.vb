@@ -92,7 +92,7 @@ Public Class VoucherActivity
         On Error GoTo L0
         ' Single quotes in the user name are doubled so the filter expression stays valid.
         MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text.Replace("'", "''") + "'and PVoucher ='Activity Monitor'"
-        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
+        If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
         End If
 L0:
