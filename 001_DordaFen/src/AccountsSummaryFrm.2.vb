@@ -132,7 +132,7 @@ Partial Public Class AccountsSummaryFrm
 
             ' The viewer path is built from the working directory, while the template menu actions
             ' build it from the application folder.
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
 
             ' Doubling single quotes keeps the branch name a valid filter literal. For example,
             ' O'Hara becomes 'O''Hara'.
@@ -315,7 +315,7 @@ myerror:
         LayFile.WriteLine(ComboBox2.Text)
         LayFile.Close()
 
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
 
         CompanyTBLBindingSource.Filter = "ComBranch = '" & BranchCombo.Text.Replace("'", "''") & "'"
         ReportTittleBindingSource.Filter = "RptBranch = '" & BranchCombo.Text.Replace("'", "''") & "'"

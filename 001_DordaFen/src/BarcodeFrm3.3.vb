@@ -42,13 +42,13 @@ Partial Public Class BarcodeFrm3
 
             If Label5.Text = "Barcode" Then
                 ItemHeadTblBindingSource.Filter = "ItemBarcode = '" & ItemBarcode & "'"
-                ReportViewer3.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Barcodes\" + ComboBox2.Text + ".rdlc"
+                ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Barcodes\" + ComboBox2.Text + ".rdlc"
             End If
 
             If Label5.Text = "BatchCode" Then
                 ItemHeadTblBindingSource.Filter = "ItemCode = '" & ItemCode & "'"
                 BatchHeadBindingSource.Filter = "BatchCode = '" & BatchCode & "'"
-                ReportViewer3.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\BatchCodes\" + ComboBox1.Text + ".rdlc"
+                ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\BatchCodes\" + ComboBox1.Text + ".rdlc"
             End If
         End If
         If Label5.Text = "Barcode" Then
@@ -60,7 +60,7 @@ Partial Public Class BarcodeFrm3
                 Dim itemcode As String = TransactionsTBLDataGridView.CurrentRow.Cells(17).Value
                 If Label5.Text = "Barcode" Then
                     ItemHeadTblBindingSource.Filter = "ItemBarcode = '" & barcode & "'"
-                    ReportViewer3.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Barcodes\" + ComboBox2.Text + ".rdlc"
+                    ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Barcodes\" + ComboBox2.Text + ".rdlc"
                 End If
             End If
         End If
@@ -72,12 +72,12 @@ Partial Public Class BarcodeFrm3
                 Dim batchcode As String = TransactionsTBLDataGridView.CurrentRow.Cells(24).Value
                 If Label5.Text = "Barcode" Then
                     ItemHeadTblBindingSource.Filter = "ItemBarcode = '" & barcode & "'"
-                    ReportViewer3.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Barcodes\" + ComboBox2.Text + ".rdlc"
+                    ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Barcodes\" + ComboBox2.Text + ".rdlc"
                 End If
                 If Label5.Text = "BatchCode" Then
                     ItemHeadTblBindingSource.Filter = "ItemCode = '" & itemcode & "'"
                     BatchHeadBindingSource.Filter = "BatchCode = '" & batchcode & "'"
-                    ReportViewer3.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\BatchCodes\" + ComboBox1.Text + ".rdlc"
+                    ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\BatchCodes\" + ComboBox1.Text + ".rdlc"
                 End If
             End If
         End If

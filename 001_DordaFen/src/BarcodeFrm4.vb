@@ -265,7 +265,7 @@ L3:
 
         ' The template is taken from the current directory, while the saved settings live in the
         ' application directory. The name must match a file listed in ComboBox2.
-        Me.ReportViewer3.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Barcodes\" & ComboBox2.Text & ".rdlc"
+        Me.ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Barcodes\" & ComboBox2.Text & ".rdlc"
 
         Me.ReportViewer3.RefreshReport()
         ' Print layout is set after the refresh so the preview shows the label on the custom page

@@ -260,7 +260,7 @@ lll:
         FStream.Close()
 
         ' This path is resolved under the process's current working directory.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Reports\DailySummary\" & TemplateCmb.Text & ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\DailySummary\" & TemplateCmb.Text & ".rdlc"
         LedgerMainTBLDataGridView.Visible = False
 
         CompanyTBLBindingSource.Filter = "ComBranch = '" & MdiMainFrm.branchlbl.Text & "'"

@@ -450,7 +450,7 @@ loadtemplate:
         ' This path starts from the working directory, while POSSummary.dll and the template menu
         ' actions use My.Application.Info.DirectoryPath. Both must resolve to the same folder for
         ' the chosen template to load.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\POSSummary\" + (pvtemplatescmb.Text) + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\POSSummary\" + (pvtemplatescmb.Text) + ".rdlc"
         ReportViewer1.RefreshReport()
         TabControl1.SelectedIndex = 5
         Button1.Visible = False
@@ -485,7 +485,7 @@ loadtemplate:
         writer.WriteLine(pvtemplatescmb.Text)
         writer.Close()
 
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\POSSummary\" + (pvtemplatescmb.Text) + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\POSSummary\" + (pvtemplatescmb.Text) + ".rdlc"
         ReportViewer1.RefreshReport()
     End Sub
 

@@ -429,7 +429,7 @@ Partial Class InvoiceFrm
         ' The settings files are placed under the application folder, but the template is found
         ' under the current working directory, and the two can differ. ComboBox2's text must match
         ' an .rdlc file name in Templates\Invoices exactly.
-        ReportViewer3.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
+        ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
         ReportViewer3.RefreshReport()
 
         ' Print layout view is set after the refresh so the preview shows pages at the chosen

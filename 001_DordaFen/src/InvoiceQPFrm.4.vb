@@ -18,7 +18,7 @@ Partial Public Class InvoiceQPFrm
             ' files below go to the executable folder. The two agree only when the program runs
             ' from its own folder. ComboBox2.Text must be the bare file name without ".rdlc",
             ' because the same text is saved as the template setting.
-            ReportViewer3.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
+            ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
 
             ' Settings are written only while the design-mode box on MainTransaction2 is ticked.
             ' Otherwise the click only previews.

@@ -62,7 +62,7 @@ Partial Public Class JournalPrintFrm
         ' The template is loaded from Templates\Vouchers under the current working directory,
         ' using the selected name plus ".rdlc". If the working directory changes, a valid template
         ' name will no longer resolve.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Vouchers\" & ComboBox2.Text & ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Vouchers\" & ComboBox2.Text & ".rdlc"
 
 
         ' A custom size applies only when the text is exactly "Enable". Otherwise the viewer keeps

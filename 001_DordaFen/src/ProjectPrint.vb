@@ -251,7 +251,7 @@ notemp:
 
 skip:
             ' The chosen name gets .rdlc appended, so the file must carry that extension to load.
-            Me.ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Projects\" & ComboBox2.Text & ".rdlc"
+            Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Projects\" & ComboBox2.Text & ".rdlc"
 
             Me.ReportViewer1.RefreshReport()
             ' The display mode is set after the refresh so the report opens in print layout.

@@ -42,7 +42,7 @@ Partial Public Class StandardStatement
         ' This path uses the process's current directory, which is not necessarily the application
         ' directory used for the file above. The file name is the template name with ".rdlc"
         ' added.
-        ReportViewer1.LocalReport.ReportPath = (System.Environment.CurrentDirectory + "\Templates\Reports\StatementOfAccountsStd\" + TemplateCmb.Text + ".rdlc")
+        ReportViewer1.LocalReport.ReportPath = (My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsStd\" + TemplateCmb.Text + ".rdlc")
 
         ReportViewer1.Visible = True
         LedgerMainTBLDataGridView.Visible = False

@@ -268,7 +268,7 @@ mycatch:
 
             ' This path is built from the working directory, while the template menu handlers use
             ' the application folder. Both point at the same file only when they coincide.
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Reports\StatementOfAccountsAll\" + ComboBox2.Text + ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsAll\" + ComboBox2.Text + ".rdlc"
 
 
             CompanyTBLBindingSource.Filter = "ComBranch = '" & BranchCombo.Text & "'"

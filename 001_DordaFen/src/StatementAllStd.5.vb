@@ -30,7 +30,7 @@ Partial Public Class StatementAllStd
         b3.WriteLine(ComboBox2.Text)
         b3.Close()
 
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\StatementOfAccountsAll\" & ComboBox2.Text + ".rdlc"
 
         ' Single quotes are doubled so a branch name containing an apostrophe does not break the
         ' filter expression.

@@ -347,7 +347,7 @@ ClearDone:
         End If
         ' The template name is the combo text plus ".rdlc", looked up under the process's current
         ' directory.
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc"
+        ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc"
         ' RefreshReport must follow the new ReportPath for the chosen template to render.
         ReportViewer1.RefreshReport()
 

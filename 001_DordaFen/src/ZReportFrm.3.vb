@@ -424,7 +424,7 @@ Partial Public Class ZReportFrm
             ReportViewer1.Dock = DockStyle.Fill
             ' The .rdlc is looked up under the current directory, not the application folder used
             ' above; template "Daily" resolves to Templates\Reports\Z-Report\Daily.rdlc there.
-            ReportViewer1.LocalReport.ReportPath = (Environment.CurrentDirectory & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc")
+            ReportViewer1.LocalReport.ReportPath = (My.Application.Info.DirectoryPath & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc")
             ReportViewer1.RefreshReport()
         End If
     End Sub

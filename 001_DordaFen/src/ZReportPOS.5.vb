@@ -338,7 +338,7 @@ Partial Public Class ZReportPOS
         ' The report path starts from the current working directory, while the name file above
         ' uses the application folder. Both point at the same Templates folder only when the
         ' process runs from its own folder.
-        Me.ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
+        Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
 
         Me.ReportViewer1.RefreshReport()
 

@@ -243,7 +243,7 @@ Namespace Global.DordaFen
             TransactionsTBLDataGridView.Visible = False
             ReportViewer1.Visible = True
             ReportViewer1.Dock = DockStyle.Fill
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\MainItem\" + pvtemplatescmb.Text + ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\MainItem\" + pvtemplatescmb.Text + ".rdlc"
             ReportViewer1.RefreshReport()
             Panel3.Visible = True
             Panel9.Visible = False

@@ -367,7 +367,7 @@ eh:
             reader.Close()
 
             ' This path uses the process working directory, not the application folder used above.
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
 
             ReportViewer1.Visible = True
             LedgerMainTBLDataGridView.Visible = False

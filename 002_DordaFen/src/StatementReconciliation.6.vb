@@ -241,7 +241,7 @@ ex:
         myWritersS.Close()
         ' This path is built from Environment.CurrentDirectory, while the template menu items
         ' build theirs from My.Application.Info.DirectoryPath.
-        Me.ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
+        Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
 
         ReportViewer1.Visible = True
         LedgerMainTBLDataGridView.Visible = False
