@@ -130,8 +130,6 @@ Partial Public Class AccountsSummaryFrm
             LayFile.WriteLine(ComboBox2.Text)
             LayFile.Close()
 
-            ' The viewer path is built from the working directory, while the template menu actions
-            ' build it from the application folder.
             ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\AccountsSummary\" + ComboBox2.Text + ".rdlc"
 
             ' Doubling single quotes keeps the branch name a valid filter literal. For example,

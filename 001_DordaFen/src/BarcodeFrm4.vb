@@ -263,8 +263,7 @@ On Error GoTo L3
         myFileWriter1.Close()
 L3:
 
-        ' The template is taken from the current directory, while the saved settings live in the
-        ' application directory. The name must match a file listed in ComboBox2.
+        ' The name must match a file listed in ComboBox2.
         Me.ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Barcodes\" & ComboBox2.Text & ".rdlc"
 
         Me.ReportViewer3.RefreshReport()

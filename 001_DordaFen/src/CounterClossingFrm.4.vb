@@ -259,7 +259,6 @@ lll:
         FStream.WriteLine(TemplateCmb.Text)
         FStream.Close()
 
-        ' This path is resolved under the process's current working directory.
         ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\DailySummary\" & TemplateCmb.Text & ".rdlc"
         LedgerMainTBLDataGridView.Visible = False
 

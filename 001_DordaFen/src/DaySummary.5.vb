@@ -447,9 +447,6 @@ loadtemplate:
 
         ReportViewer1.Visible = True
         ReportViewer1.Dock = DockStyle.Fill
-        ' This path starts from the working directory, while POSSummary.dll and the template menu
-        ' actions use My.Application.Info.DirectoryPath. Both must resolve to the same folder for
-        ' the chosen template to load.
         ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\POSSummary\" + (pvtemplatescmb.Text) + ".rdlc"
         ReportViewer1.RefreshReport()
         TabControl1.SelectedIndex = 5

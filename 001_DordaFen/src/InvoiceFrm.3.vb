@@ -426,9 +426,7 @@ Partial Class InvoiceFrm
         ReportViewer3.SetPageSettings(rptPageSetting)
 
         ReportViewer3.Visible = True
-        ' The settings files are placed under the application folder, but the template is found
-        ' under the current working directory, and the two can differ. ComboBox2's text must match
-        ' an .rdlc file name in Templates\Invoices exactly.
+        ' ComboBox2's text must match an .rdlc file name in Templates\Invoices exactly.
         ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
         ReportViewer3.RefreshReport()
 

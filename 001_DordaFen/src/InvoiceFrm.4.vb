@@ -40,8 +40,8 @@ Partial Public Class InvoiceFrm
     End Sub
 
     ''' <summary>
-    ''' Errors from rendering or writing are discarded, so the caller gets no sign of failure and
-    ''' the file may not exist afterwards.
+    ''' An error from rendering or writing is shown and gives False, so the caller shares no file
+    ''' that was not written.
     ''' </summary>
     Private Function ExportReportToPDF(reportViewer As ReportViewer, outputPath As String) As Boolean
         Try

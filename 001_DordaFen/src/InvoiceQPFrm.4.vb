@@ -14,9 +14,7 @@ Partial Public Class InvoiceQPFrm
 
 
             ReportViewer3.Visible = True
-            ' The template is looked up under the process working directory, but the settings
-            ' files below go to the executable folder. The two agree only when the program runs
-            ' from its own folder. ComboBox2.Text must be the bare file name without ".rdlc",
+            ' ComboBox2.Text must be the bare file name without ".rdlc",
             ' because the same text is saved as the template setting.
             ReportViewer3.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Invoices\" & ComboBox2.Text & ".rdlc"
 

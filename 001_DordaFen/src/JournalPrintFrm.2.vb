@@ -59,9 +59,8 @@ Partial Public Class JournalPrintFrm
         Else
         End If
 
-        ' The template is loaded from Templates\Vouchers under the current working directory,
-        ' using the selected name plus ".rdlc". If the working directory changes, a valid template
-        ' name will no longer resolve.
+        ' The template is loaded from Templates\Vouchers under the program folder, using the
+        ' selected name plus ".rdlc".
         ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Vouchers\" & ComboBox2.Text & ".rdlc"
 
 

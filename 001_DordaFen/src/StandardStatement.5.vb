@@ -139,9 +139,6 @@ L0:
         out = My.Computer.FileSystem.OpenTextFileWriter(tempname, True)
         out.WriteLine(TemplateCmb.Text)
         out.Close()
-        ' This path is built from the current working directory, while the name file, delete and
-        ' redesign use the application folder. They name the same template only while the two
-        ' folders are the same.
         ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsStd\" + TemplateCmb.Text + ".rdlc"
         ReportViewer1.Visible = True
         LedgerMainTBLDataGridView.Visible = False

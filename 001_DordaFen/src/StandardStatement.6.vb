@@ -39,9 +39,7 @@ Partial Public Class StandardStatement
         Objwriter2.WriteLine(TemplateCmb.Text)
         Objwriter2.Close()
 
-        ' This path uses the process's current directory, which is not necessarily the application
-        ' directory used for the file above. The file name is the template name with ".rdlc"
-        ' added.
+        ' The file name is the template name with ".rdlc" added.
         ReportViewer1.LocalReport.ReportPath = (My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsStd\" + TemplateCmb.Text + ".rdlc")
 
         ReportViewer1.Visible = True

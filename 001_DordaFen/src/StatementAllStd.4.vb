@@ -266,8 +266,6 @@ mycatch:
             obj3.WriteLine(ComboBox2.Text)
             obj3.Close()
 
-            ' This path is built from the working directory, while the template menu handlers use
-            ' the application folder. Both point at the same file only when they coincide.
             ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsAll\" + ComboBox2.Text + ".rdlc"
 
 

@@ -345,8 +345,8 @@ ClearDone:
             MsgBox("Please select a template")
             Exit Sub
         End If
-        ' The template name is the combo text plus ".rdlc", looked up under the process's current
-        ' directory.
+        ' The template name is the combo text plus ".rdlc", looked up under the program
+        ' folder.
         ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc"
         ' RefreshReport must follow the new ReportPath for the chosen template to render.
         ReportViewer1.RefreshReport()

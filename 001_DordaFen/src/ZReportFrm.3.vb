@@ -422,8 +422,7 @@ Partial Public Class ZReportFrm
             TransactionSingleTBLDataGridView.Visible = False
             ReportViewer1.Visible = True
             ReportViewer1.Dock = DockStyle.Fill
-            ' The .rdlc is looked up under the current directory, not the application folder used
-            ' above; template "Daily" resolves to Templates\Reports\Z-Report\Daily.rdlc there.
+            ' Template "Daily" resolves to Templates\Reports\Z-Report\Daily.rdlc.
             ReportViewer1.LocalReport.ReportPath = (My.Application.Info.DirectoryPath & "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc")
             ReportViewer1.RefreshReport()
         End If

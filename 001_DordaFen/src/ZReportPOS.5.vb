@@ -335,9 +335,6 @@ Partial Public Class ZReportPOS
         Me.ReportViewer1.Visible = True
 
         Me.ReportViewer1.Dock = DockStyle.Fill
-        ' The report path starts from the current working directory, while the name file above
-        ' uses the application folder. Both point at the same Templates folder only when the
-        ' process runs from its own folder.
         Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\Z-Report\" & templates.Text & ".rdlc"
 
         Me.ReportViewer1.RefreshReport()

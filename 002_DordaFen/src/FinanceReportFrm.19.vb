@@ -100,15 +100,13 @@ Partial Public Class FinanceReportFrm
                 .Dock = DockStyle.Fill
             End With
             ' Use System.IO.Path.Combine for safe path resolution
-            Dim reportFullPath As String = System.IO.Path.Combine({Environment.CurrentDirectory, "Templates", "Reports", "TrialBalance", pvtemplatescmb.Text & ".rdlc"})
+            Dim reportFullPath As String = System.IO.Path.Combine({My.Application.Info.DirectoryPath, "Templates", "Reports", "TrialBalance", pvtemplatescmb.Text & ".rdlc"})
             ' Set the report path in ReportViewer1
             ReportViewer1.LocalReport.ReportPath = reportFullPath
             ' Refresh the report viewer
             ReportViewer1.RefreshReport()
             ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
-            ' The template is read relative to the current working directory, but the chosen name
-            ' is stored next to the executable. These are the same folder only when the process
-            ' starts there.
+            ' The chosen name is stored next to the executable, beside the templates.
             Dim path As String = My.Application.Info.DirectoryPath
             Dim filename As String = System.IO.Path.Combine(path, "TBTemplateName.dll")
 
@@ -173,9 +171,7 @@ Partial Public Class FinanceReportFrm
                 .Visible = True
                 .Dock = DockStyle.Fill
             End With
-            ' The template is resolved from the current working directory, not from the
-            ' executable's folder used for the name file below.
-            Dim reportFullPath As String = System.IO.Path.Combine({Environment.CurrentDirectory, "Templates", "Reports", "ProfitAndLossStatement", PanLTemplateCombo.Text & ".rdlc"})
+            Dim reportFullPath As String = System.IO.Path.Combine({My.Application.Info.DirectoryPath, "Templates", "Reports", "ProfitAndLossStatement", PanLTemplateCombo.Text & ".rdlc"})
             ' Set the report path in ReportViewer2
             ReportViewer2.LocalReport.ReportPath = reportFullPath
 
@@ -346,9 +342,7 @@ RouteError:
                 .Visible = True
                 .Dock = DockStyle.Fill
             End With
-            ' The template is resolved from the current working directory, not from the
-            ' executable's folder used for the name file below.
-            Dim reportFullPath As String = System.IO.Path.Combine({Environment.CurrentDirectory, "Templates", "Reports", "Balance Sheet", BSTemplateCombo.Text & ".rdlc"})
+            Dim reportFullPath As String = System.IO.Path.Combine({My.Application.Info.DirectoryPath, "Templates", "Reports", "Balance Sheet", BSTemplateCombo.Text & ".rdlc"})
             ' Set the report path in ReportViewer3
             ReportViewer3.LocalReport.ReportPath = reportFullPath
             ReportViewer3.RefreshReport()

@@ -366,7 +366,6 @@ eh:
             reader.WriteLine(TemplateCmb.Text)
             reader.Close()
 
-            ' This path uses the process working directory, not the application folder used above.
             ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
 
             ReportViewer1.Visible = True

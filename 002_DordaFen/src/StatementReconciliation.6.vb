@@ -239,8 +239,6 @@ ex:
         myWritersS = My.Computer.FileSystem.OpenTextFileWriter(SSfilePaths, True)
         myWritersS.WriteLine(TemplateCmb.Text)
         myWritersS.Close()
-        ' This path is built from Environment.CurrentDirectory, while the template menu items
-        ' build theirs from My.Application.Info.DirectoryPath.
         Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StatementOfAccountsStd\" & TemplateCmb.Text & ".rdlc"
 
         ReportViewer1.Visible = True

@@ -205,7 +205,7 @@ Public Class MissingLogicTests
         preview.PerformClick()
         Pump(0.5)
         Assert.Empty(Messages)
-        Assert.Equal(IO.Path.Combine(Environment.CurrentDirectory, "Templates", "Reports", folder, "Standard.rdlc"), viewer.LocalReport.ReportPath)
+        Assert.Equal(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(FinanceReportFrm).Assembly.Location), "Templates", "Reports", folder, "Standard.rdlc"), viewer.LocalReport.ReportPath)
         Assert.NotEmpty(viewer.LocalReport.Render("PDF"))
     End Sub
 
