@@ -32,32 +32,32 @@ Public Class RollPrint
         Next
 
         Dim sf As String
-        On Error GoTo ErrH
+        On Error Resume Next
         sf = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
 
         MSGrandTotalTextBox.Text = String.Format(sf, CDbl(MSGrandTotalTextBox.Text))
-        MSGrandTotalTextBox.Text = MSGrandTotalTextBox.Text.Replace(",", String.Empty)
+        MSGrandTotalTextBox.Text = MSGrandTotalTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSDiscountTotalTextBox.Text = String.Format(sf, CDbl(MSDiscountTotalTextBox.Text))
-        MSDiscountTotalTextBox.Text = MSDiscountTotalTextBox.Text.Replace(",", String.Empty)
+        MSDiscountTotalTextBox.Text = MSDiscountTotalTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSTaxableAmtTotalTextBox.Text = String.Format(sf, CDbl(MSTaxableAmtTotalTextBox.Text))
-        MSTaxableAmtTotalTextBox.Text = MSTaxableAmtTotalTextBox.Text.Replace(",", String.Empty)
+        MSTaxableAmtTotalTextBox.Text = MSTaxableAmtTotalTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSNonTaxableValueTextBox.Text = String.Format(sf, CDbl(MSNonTaxableValueTextBox.Text))
-        MSNonTaxableValueTextBox.Text = MSNonTaxableValueTextBox.Text.Replace(",", String.Empty)
+        MSNonTaxableValueTextBox.Text = MSNonTaxableValueTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSTaxTotalTextBox.Text = String.Format(sf, CDbl(MSTaxTotalTextBox.Text))
-        MSTaxTotalTextBox.Text = MSTaxTotalTextBox.Text.Replace(",", String.Empty)
+        MSTaxTotalTextBox.Text = MSTaxTotalTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSNetTotalTextBox.Text = String.Format(sf, CDbl(MSNetTotalTextBox.Text))
-        MSNetTotalTextBox.Text = MSNetTotalTextBox.Text.Replace(",", String.Empty)
+        MSNetTotalTextBox.Text = MSNetTotalTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSCollectedAmtTextBox.Text = String.Format(sf, CDbl(MSCollectedAmtTextBox.Text))
-        MSCollectedAmtTextBox.Text = MSCollectedAmtTextBox.Text.Replace(",", String.Empty)
+        MSCollectedAmtTextBox.Text = MSCollectedAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         MSBalanceAmtTextBox.Text = String.Format(sf, CDbl(MSBalanceAmtTextBox.Text))
-        MSBalanceAmtTextBox.Text = MSBalanceAmtTextBox.Text.Replace(",", String.Empty)
+        MSBalanceAmtTextBox.Text = MSBalanceAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 ErrH:
         Button2_Click(sender, e)
 
@@ -97,6 +97,7 @@ ErrH:
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
             PrintDocument1.Print()
 Err1:
+            On Error GoTo -1
             On Error GoTo Err2
             PrintDialog1.PrinterSettings.PrinterName = DefaultPrinter2ComboBox.Text
             PrintDocument1.DefaultPageSettings.Landscape = False
