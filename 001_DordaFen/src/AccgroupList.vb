@@ -60,7 +60,7 @@ Public Class AccgroupList
             MsgBox("User permission denied.")
             Exit Sub
         Else
-            LedgerHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+            AccountGroupHeadTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             Me.AccountGroupHeadTableAdapter.Fill(Me.DordaFenDBDataSet.AccountGroupHead)
 
         End If
