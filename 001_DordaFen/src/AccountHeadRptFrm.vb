@@ -94,7 +94,7 @@ Public Class AccountHeadRptFrm
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' The permission check runs once, one second after start. It reads column 2 of the current
         ' row in the main form's filtered permission grid.
-        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text + "'and PVoucher ='Statement Of Accounts'"
+        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" + MdiMainFrm.UserLBL.Text.Replace("'", "''") + "'and PVoucher ='Statement Of Accounts'"
         If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
             SqlConnection.ClearAllPools()
@@ -185,8 +185,15 @@ Public Class AccountHeadRptFrm
                     command.Parameters.AddWithValue("@StartDate", fromDateText)
                     command.Parameters.AddWithValue("@EndDate", toDateText)
 
-                    connection.Open()
-                    command.ExecuteNonQuery()
+                    Try
+                        connection.Open()
+                        command.ExecuteNonQuery()
+                    Catch ex As Exception
+                        MessageBox.Show("Error: " & ex.Message, "Recalculation Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Cursor = Cursors.Default
+                        ShowTTBtn.Enabled = True
+                        Return
+                    End Try
                 End Using
             End Using
             ' The grid is bound to the local dataset, which does not see server-side updates. It
@@ -232,8 +239,15 @@ Public Class AccountHeadRptFrm
                     command.Parameters.AddWithValue("@StartDate", startDateformate)
                     command.Parameters.AddWithValue("@EndDate", endDateformate)
 
-                    connection.Open()
-                    command.ExecuteNonQuery()
+                    Try
+                        connection.Open()
+                        command.ExecuteNonQuery()
+                    Catch ex As Exception
+                        MessageBox.Show("Error: " & ex.Message, "Recalculation Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Cursor = Cursors.Default
+                        ShowTTBtn.Enabled = True
+                        Return
+                    End Try
                 End Using
             End Using
             RefreshLedgerHeadData()
@@ -349,6 +363,8 @@ Public Class AccountHeadRptFrm
         If MdiMainFrm.PackageLBL.Text = "POS" Then
             MsgBox("For accessing this feature, Required to upgrade your package.")
             Me.Close()
+        ElseIf LedgerHeadTblDataGridView.CurrentRow Is Nothing Then
+            MsgBox("Please select an account.")
         Else
             StandardStatement.AccountNameLBL.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
             StandardStatement.cashorbanktxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value 'Group Text
