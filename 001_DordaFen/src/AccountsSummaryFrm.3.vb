@@ -31,6 +31,7 @@ Partial Public Class AccountsSummaryFrm
         End Select
         SR.Close()
 L0:
+        On Error GoTo 0
 
         Button4.Enabled = False
         Cursor = Cursors.WaitCursor
@@ -77,8 +78,8 @@ L0:
                 cmd.CommandText = "SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedBranch = @Branch and LedLedgerName = @LedgerName and LedDate between @FromDate And @ToDate"
                 cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
                 cmd.Parameters.AddWithValue("@LedgerName", Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value))
-                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.ToString("MM/dd/yyyy"))
-                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.ToString("MM/dd/yyyy"))
+                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.Date)
+                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.Date)
                 cmd.ExecuteNonQuery()
                 Dim data As SqlDataReader
                 Dim DrSumA As String
@@ -97,8 +98,8 @@ L0:
                 cmd.CommandText = "SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedBranch = @Branch and LedLedgerName = @LedgerName and LedDate between @FromDate And @ToDate"
                 cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
                 cmd.Parameters.AddWithValue("@LedgerName", Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value))
-                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.ToString("MM/dd/yyyy"))
-                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.ToString("MM/dd/yyyy"))
+                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.Date)
+                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.Date)
                 cmd.ExecuteNonQuery()
 
                 Dim CrSumA As String
@@ -120,7 +121,7 @@ L0:
                 ' This filter narrows the grid to the current account, this branch and the
                 ' inclusive date range. The loop below and the copy loop both work on this
                 ' filtered view.
-                LedgerMainTBLBindingSource.Filter = "LedDate >= '" & StartDate.Text & "'" & "and LedDate <='" & EndDate.Text & "'" & "and LedLedgerName ='" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value & "'" & "and LedBranch ='" & BranchCombo.Text & "'"
+                LedgerMainTBLBindingSource.Filter = "LedDate >= '" & StartDate.Text & "'" & "and LedDate <='" & EndDate.Text & "'" & "and LedLedgerName ='" & Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'" & "and LedBranch ='" & BranchCombo.Text & "'"
                 ' Running balances build up in this sort order, so sorting must happen before the
                 ' loop.
                 LedgerMainTBLDataGridView.Sort(LedgerMainTBLDataGridView.Columns(0), ListSortDirection.Ascending)
@@ -136,7 +137,7 @@ L0:
                     ' Cell 14 was just reset to zero, so its term adds nothing. The new balance is
                     ' the previous balance plus debit (cell 12) minus credit (cell 13). For
                     ' example, an opening of 300, then Dr 100, gives 400; then Cr 50 gives 350.
-                    Label2.Text = Val(Label2.Text) + LedgerMainTBLDataGridView.Rows(x).Cells(12).Value - LedgerMainTBLDataGridView.Rows(x).Cells(13).Value + LedgerMainTBLDataGridView.Rows(x).Cells(14).Value
+                    Label2.Text = Val(Label2.Text) + Val(Convert.ToString(LedgerMainTBLDataGridView.Rows(x).Cells(12).Value, System.Globalization.CultureInfo.InvariantCulture)) - Val(Convert.ToString(LedgerMainTBLDataGridView.Rows(x).Cells(13).Value, System.Globalization.CultureInfo.InvariantCulture)) + LedgerMainTBLDataGridView.Rows(x).Cells(14).Value
                     LedgerMainTBLDataGridView.Rows(x).Cells(14).Value = Val(Label2.Text)
                 Next
 L1:
@@ -159,8 +160,8 @@ L1:
                 cmd.CommandType = CommandType.Text
                 cmd.CommandText = "SELECT SUM(LedDr) FROM LedgerMainTBL WHERE LedLedgerName = @LedgerName and LedDate between @FromDate And @ToDate"
                 cmd.Parameters.AddWithValue("@LedgerName", Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value))
-                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.ToString("MM/dd/yyyy"))
-                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.ToString("MM/dd/yyyy"))
+                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.Date)
+                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.Date)
                 cmd.ExecuteNonQuery()
                 Dim data As SqlDataReader
                 Dim DrSum As String
@@ -176,8 +177,8 @@ L1:
                 cmd.CommandType = CommandType.Text
                 cmd.CommandText = "SELECT SUM(LedCr) FROM LedgerMainTBL WHERE LedLedgerName = @LedgerName and LedDate between @FromDate And @ToDate"
                 cmd.Parameters.AddWithValue("@LedgerName", Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value))
-                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.ToString("MM/dd/yyyy"))
-                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.ToString("MM/dd/yyyy"))
+                cmd.Parameters.AddWithValue("@FromDate", VeryOldDate.Value.Date)
+                cmd.Parameters.AddWithValue("@ToDate", StartDateMin1.Value.Date)
                 cmd.ExecuteNonQuery()
 
                 Dim CrSum As String
@@ -195,7 +196,7 @@ L1:
                 End If
 
                 ' Same filter as the single-branch case, without the branch condition.
-                LedgerMainTBLBindingSource.Filter = "LedDate >= '" & StartDate.Text & "'" & "and LedDate <='" & EndDate.Text & "'" & "and LedLedgerName ='" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value & "'"
+                LedgerMainTBLBindingSource.Filter = "LedDate >= '" & StartDate.Text & "'" & "and LedDate <='" & EndDate.Text & "'" & "and LedLedgerName ='" & Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'"
                 LedgerMainTBLDataGridView.Sort(LedgerMainTBLDataGridView.Columns(0), ListSortDirection.Ascending)
 
                 On Error GoTo L2
@@ -204,7 +205,7 @@ L1:
                 Dim x As Integer
                 For x = 0 To LedgerMainTBLDataGridView.RowCount - 1 Step 1
                     LedgerMainTBLDataGridView.Rows(x).Cells(14).Value = "0"
-                    Label2.Text = Val(Label2.Text) + LedgerMainTBLDataGridView.Rows(x).Cells(12).Value - LedgerMainTBLDataGridView.Rows(x).Cells(13).Value + LedgerMainTBLDataGridView.Rows(x).Cells(14).Value
+                    Label2.Text = Val(Label2.Text) + Val(Convert.ToString(LedgerMainTBLDataGridView.Rows(x).Cells(12).Value, System.Globalization.CultureInfo.InvariantCulture)) - Val(Convert.ToString(LedgerMainTBLDataGridView.Rows(x).Cells(13).Value, System.Globalization.CultureInfo.InvariantCulture)) + LedgerMainTBLDataGridView.Rows(x).Cells(14).Value
                     LedgerMainTBLDataGridView.Rows(x).Cells(14).Value = Val(Label2.Text)
                 Next
 L2:
