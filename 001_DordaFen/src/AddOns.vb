@@ -76,12 +76,17 @@ L0:
     End Sub
 
     Private Sub ItemNameTxt_TextChanged(sender As Object, e As EventArgs) Handles ItemNameTxt.TextChanged
+        Dim CaretPos As Integer = ItemNameTxt.SelectionStart
+        Dim LenBefore As Integer = ItemNameTxt.Text.Length
         ItemNameTxt.Text = ItemNameTxt.Text.Replace("""", "")
         ItemNameTxt.Text = ItemNameTxt.Text.Replace("'", "")
         ItemNameTxt.Text = ItemNameTxt.Text.Replace("!", "")
         ItemNameTxt.Text = ItemNameTxt.Text.Replace("%", "")
         ItemNameTxt.Text = ItemNameTxt.Text.Replace("*", "")
         ItemNameTxt.Text = ItemNameTxt.Text.Replace("`", "")
+        If ItemNameTxt.Text.Length <> LenBefore Then
+            ItemNameTxt.SelectionStart = Math.Max(0, CaretPos - (LenBefore - ItemNameTxt.Text.Length))
+        End If
 
         Dim ExcLen = ItemNameTxt.Text.Length
         ' This only warns once the text reaches 100 characters, and the text is kept as it is.
@@ -147,10 +152,11 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' This runs once, 500 ms after start, because its last step disables the timer. By then
+    ''' This runs once, 500 ms after start, because its first step disables the timer. By then
     ''' itemcodelbl must hold the product's code and the price labels must hold numbers.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
 
         Me.ItemAddonsTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.ItemAddonsTableAdapter.FillByAddItemCode(Me.DordaFenDBDataSet.ItemAddons, itemcodelbl.Text)
