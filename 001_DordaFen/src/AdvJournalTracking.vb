@@ -68,6 +68,9 @@ Public Class AdvJournalTracking
         ' Single quotes are doubled so the typed text stays inside the quoted literal of the
         ' filter expression, for example A'B becomes A''B.
         Dim searchValue As String = SearchText2.Text.Replace("'", "''")
+        If ItemSearchModeComboBox.Text <> "Voucher Number" AndAlso ItemSearchModeComboBox.Text <> "Amount" Then
+            searchValue = EscapeLikeValue(searchValue)
+        End If
         Dim branchValue As String = BranchCombo.Text.Replace("'", "''")
         If SearchText2.Text <> "" Then
             If ItemSearchModeComboBox.Text = "" Then
@@ -138,8 +141,23 @@ Public Class AdvJournalTracking
                     LedgerVoucherTBLBindingSource.Filter = "LedSinBranch <> 'WithoutBranchSerchAllBranches'and LedSinAmount = '" + searchValue + "'"
                 End If
             End If
+        Else
+            LedgerVoucherTBLBindingSource.RemoveFilter()
         End If
     End Sub
+
+    Private Function EscapeLikeValue(ByVal value As String) As String
+        ' Wraps characters that have a meaning inside a Like pattern in brackets so they match literally.
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub ItemSearchModeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemSearchModeComboBox.SelectedIndexChanged
         SearchText2.Focus()
