@@ -71,8 +71,8 @@ Public Class AdvVoucherSearchFrm
                 ' e.g. O'Neil becomes O''Neil.
                 Dim searchValue As String = SearchText2.Text.Replace("'", "''")
                 ' Which group of filters applies depends on AllCheck.Enabled, which Load copies
-                ' from branchlbl.Enabled. The Checked state does not decide it.
-                If AllCheck.Enabled = False Then
+                ' from branchlbl.Enabled, and on the Checked state.
+                If AllCheck.Enabled = False OrElse AllCheck.Checked = False Then
                     If ItemSearchModeComboBox.Text = "Invoice No" Then
                         Me.TransactionsTBLBindingSource.Filter = "MBranch = '" + BranchCombo.Text + "'and MInvNo = '" + searchValue + "'"
                     End If
@@ -98,7 +98,7 @@ Public Class AdvVoucherSearchFrm
                         Me.TransactionsTBLBindingSource.Filter = "MBranch = '" + BranchCombo.Text + "'and MQty = '" + searchValue + "'"
                     End If
                 End If
-                If AllCheck.Enabled = True Then
+                If AllCheck.Enabled = True AndAlso AllCheck.Checked = True Then
                     If ItemSearchModeComboBox.Text = "Invoice No" Then
                         ' Only the search column narrows these rows. The MBranch test drops only
                         ' rows whose branch equals that literal.
@@ -152,6 +152,7 @@ Public Class AdvVoucherSearchFrm
         ' Cells(6) is the MBranch column in the grid's column order. Cells(0) is the voucher name
         ' and Cells(1) is the invoice number, so reordering the columns changes what is compared
         ' and passed on.
+        If Me.TransactionsTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
         If Me.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MdiMainFrm.branchlbl.Text Then
 
             If MdiMainFrm.Uinterface.Text = "DordaFen ERP" Or MdiMainFrm.Uinterface.Text = "" Then
