@@ -170,6 +170,9 @@ L0:
             MsgBox("User permission denied.")
             Exit Sub
         End If
+        If Me.AreaPartyTBLDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         EditArea.MdiParent = MdiMainFrm
         EditArea.TextBox1.Text = Me.AreaPartyTBLDataGridView.CurrentRow.Cells(0).Value
         ' oldarea receives the area name as it was before any edit.
@@ -208,6 +211,9 @@ L0:
         con23.Close()
         If PerDelete = "Block" Then
             MsgBox("User permission denied.")
+            Exit Sub
+        End If
+        If Me.AreaPartyTBLDataGridView.CurrentRow Is Nothing Then
             Exit Sub
         End If
         Dim AreaCon As String
