@@ -157,6 +157,7 @@ L0:
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Removing saves at once, while added links wait for the Save button.
+        If AlternativeItemsBindingSource.Count = 0 Then Exit Sub
         AlternativeItemsBindingSource.RemoveCurrent()
         Me.Validate()
         Me.AlternativeItemsBindingSource.EndEdit()
