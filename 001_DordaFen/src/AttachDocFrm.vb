@@ -103,6 +103,9 @@ L0:     TopMost = True
                         FileName.Text = System.IO.Path.GetFileName(.FileName)
                         NewImportImg.Text = OpenFileDialog1.FileName
                     End With
+                Else
+                    FileName.Text = ""
+                    NewImportImg.Text = ""
                 End If
                 ' The target is built from the same parts the list uses, so a file copied here
                 ' shows up on the re-list that follows.
@@ -143,6 +146,9 @@ L0:     TopMost = True
                         FileName.Text = System.IO.Path.GetFileName(.FileName)
                         NewImportImg.Text = OpenFileDialog1.FileName
                     End With
+                Else
+                    FileName.Text = ""
+                    NewImportImg.Text = ""
                 End If
                 Dir = MdiMainFrm.PathTxt.Text + "\" + MdiMainFrm.branchlbl.Text + "\Projects\" & DocNoTxt.Text & "\"
                 Fullname = FileName.Text
@@ -175,6 +181,9 @@ L0:     TopMost = True
                         FileName.Text = System.IO.Path.GetFileName(.FileName)
                         NewImportImg.Text = OpenFileDialog1.FileName
                     End With
+                Else
+                    FileName.Text = ""
+                    NewImportImg.Text = ""
                 End If
                 Dir = MdiMainFrm.PathTxt.Text + "\" + MdiMainFrm.branchlbl.Text + "\Ledgers\" & DocNoTxt.Text & "\"
                 Fullname = FileName.Text
@@ -206,6 +215,9 @@ L0:     TopMost = True
                         FileName.Text = System.IO.Path.GetFileName(.FileName)
                         NewImportImg.Text = OpenFileDialog1.FileName
                     End With
+                Else
+                    FileName.Text = ""
+                    NewImportImg.Text = ""
                 End If
                 Dir = MdiMainFrm.PathTxt.Text + "\" + MdiMainFrm.branchlbl.Text + "\Items\" & DocNoTxt.Text & "\"
                 Fullname = FileName.Text
