@@ -65,9 +65,14 @@ Public Class BasicSettings
                 ' next EndEdit and save.
                 imgName = dlg.FileName
                 ' Convert Image to Bitmap
-                Dim pic As Bitmap = New Bitmap(imgName)
+                Dim pic As Bitmap
+                Using src As New Bitmap(imgName)
+                    pic = New Bitmap(src)
+                End Using
                 ' Show Bitmap in PictureBox
+                Dim oldImg As Image = ComLogoPictureBox.Image
                 ComLogoPictureBox.Image = pic
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
             dlg = Nothing
         Catch ex As System.ArgumentException
@@ -169,11 +174,12 @@ Public Class BasicSettings
         Dim StartInfo As New ProcessStartInfo()
         Dim pm As New Process
         With StartInfo
+            .FileName = strPath
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
-        pm = Process.Start(strPath)
+        pm = Process.Start(StartInfo)
         End
 
     End Sub
