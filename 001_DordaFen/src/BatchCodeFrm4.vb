@@ -28,6 +28,8 @@ Partial Public Class BatchCodeFrm4
             sw.WriteLine(PageSizeTemplateComboBox.Text)
             sw.Close()
 L0:
+            If Err.Number <> 0 Then ShowSettingsError(Err.Description)
+            On Error GoTo -1
         End If
 
         If PrintWidthTextBox.Text <> "" Then
@@ -43,6 +45,8 @@ L0:
             sw.WriteLine(PrintWidthTextBox.Text)
             sw.Close()
 L1:
+            If Err.Number <> 0 Then ShowSettingsError(Err.Description)
+            On Error GoTo -1
 
         End If
         If PrintHeightTextBox.Text <> "" Then
@@ -58,6 +62,8 @@ L1:
             sw.WriteLine(PrintHeightTextBox.Text)
             sw.Close()
 L2:
+            If Err.Number <> 0 Then ShowSettingsError(Err.Description)
+            On Error GoTo -1
 
         End If
         If ComboBox2.Text <> "" Then
@@ -73,6 +79,8 @@ L2:
             sw.WriteLine(ComboBox2.Text)
             sw.Close()
 L3:
+            If Err.Number <> 0 Then ShowSettingsError(Err.Description)
+            On Error GoTo -1
 
         End If
         If PrinerCombo.Text <> "" Then
@@ -89,8 +97,11 @@ L3:
             sw.Close()
 
 L4:
+            If Err.Number <> 0 Then ShowSettingsError(Err.Description)
+            On Error GoTo -1
 
         End If
+        On Error GoTo 0
 
         If RadioButton1.Checked = True Then 'CUSTOM
             ' Width and height are typed in inches and sent as hundredths of an inch, so "1.5" by
@@ -101,6 +112,12 @@ L4:
             ReportViewer3.PrintDialog()
         End If
 
+    End Sub
+
+    Private Sub ShowSettingsError(ByVal message As String)
+        MsgForm.MsgLabel.Text = "Settings could not be saved. " & message
+        MsgForm.Show()
+        MsgForm.TopMost = True
     End Sub
 
     Private Sub MoreTemplate_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles MoreTemplate.LinkClicked
@@ -124,9 +141,9 @@ L4:
             Dim DelFILE As [String] = sFileName
             System.IO.File.Delete(DelFILE)
             Dim LeafName2 As String = sFileName2
-            ' Process.Start returns without waiting for the editor to close, so the steps below
-            ' run straight after it opens.
-            System.Diagnostics.Process.Start(LeafName2)
+            ' Process.Start returns without waiting for the editor to close, so the copy back below
+            ' waits for the editor to exit first.
+            Dim editor As System.Diagnostics.Process = System.Diagnostics.Process.Start(LeafName2)
             MsgForm.MsgLabel.Text = "After finish editing,     1) Select one of another template and click to show.      2) Select new designed template and click to show."
             MsgForm.Show()
             MsgForm.TopMost = True
@@ -139,6 +156,8 @@ L4:
             Else
                 ' Copies the .rdl back to .rdlc so the report viewer can load it under its usual
                 ' name. Any failure skips the rest silently.
+                If editor Is Nothing Then Exit Sub
+                editor.WaitForExit()
                 On Error GoTo L0
                 Dim mp As String = My.Application.Info.DirectoryPath
 
