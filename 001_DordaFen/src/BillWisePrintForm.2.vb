@@ -137,6 +137,10 @@ Partial Public Class BillWisePrintForm
         Me.CompanyTBLTableAdapter.Fill(Me.DordaFenDBDataSet.CompanyTBL)
 
 
+        If StatementOfAccSelectorFRm.Visible = True Then BranchCombo.Text = StatementOfAccSelectorFRm.BranchCombo.Text
+        If AccountHeadRptFrm.Visible = True Then BranchCombo.Text = AccountHeadRptFrm.BranchCombo.Text
+        If OutstandingBillsFrm.Visible = True Then BranchCombo.Text = MdiMainFrm.branchlbl.Text
+
         ' Doubling single quotes keeps branch names with apostrophes from breaking the filter
         ' expression.
         Me.CompanyTBLBindingSource.Filter = "ComBranch = '" & BranchCombo.Text.Replace("'", "''") & "'"
@@ -154,9 +158,8 @@ Partial Public Class BillWisePrintForm
         ' stays empty.
         On Error GoTo L0
         ComboBox2.Items.Clear() ' Clear existing items
-        ' This path depends on the current working directory, which can differ from the
-        ' executable's folder.
-        Dim templateFolder As String = Environment.CurrentDirectory + ("\Templates\Reports\BillWiseStatement")
+        ' This path is built from the executable's folder, not the current working directory.
+        Dim templateFolder As String = Application.StartupPath + ("\Templates\Reports\BillWiseStatement")
         Dim templateFiles As String() = Directory.GetFiles(templateFolder)
 
         For Each filePath As String In templateFiles
