@@ -230,8 +230,8 @@ Partial Public Class BillWiseSettle02
     End Sub
     Private Sub LedgerMainTBLDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles LedgerMainTBLDataGridView.CellEnter
         SettleAmt.Text = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value)
-        ' Any error after this point skips to LEP, leaving the remaining labels and the grid with
-        ' their previous contents. The line above is not covered.
+        ' Any error after this point skips to LEP, which clears the labels and the grid and shows
+        ' the error. The line above is not covered.
         On Error GoTo LEP
         BillName.Text = LedgerMainTBLDataGridView.CurrentRow.Cells(1).Value
         BillNo.Text = LedgerMainTBLDataGridView.CurrentRow.Cells(5).Value
@@ -261,6 +261,18 @@ Partial Public Class BillWiseSettle02
         SDA.Fill(DT)
         DataGridView1.DataSource = DT
         con5.Close()
+        Exit Sub
 LEP:
+        If con5.State = ConnectionState.Open Then
+            con5.Close()
+        End If
+        BillName.Text = ""
+        BillNo.Text = ""
+        totelsettlebill.Text = ""
+        Dim oldDT As DataTable = TryCast(DataGridView1.DataSource, DataTable)
+        If oldDT IsNot Nothing Then
+            oldDT.Rows.Clear()
+        End If
+        System.Windows.Forms.MessageBox.Show(Err.Description)
     End Sub
 End Class
