@@ -43,16 +43,15 @@ Partial Public Class BillWiseSettle02
             ' amount of 1000, 600 already settled and 500 entered, G is 1100 and the click is
             ' refused.
             Dim G As String = Val(SettledTot.Text) + Val(SettleAmt.Text)
-            ' This is the row's balance before the update, and it caps the amount settled against
-            ' this one voucher.
-            Dim BalAmt As String = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value)
-
-
             ' An empty status means no ledger rows are loaded, so CurrentRow cannot be relied on.
             If LedStatusTextBox.Text = "" Then
                 MsgBox("Table is empty. Please Click - Show Non Settled Vouchers")
                 Exit Sub
             End If
+
+            ' This is the row's balance before the update, and it caps the amount settled against
+            ' this one voucher.
+            Dim BalAmt As String = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value)
 
             If Val(SettleAmt.Text) <= 0 Then
                 MsgBox("Please Enter Settlement Amount")
@@ -108,8 +107,8 @@ Partial Public Class BillWiseSettle02
             ' amount, and the balance is cell 7 minus that. For example, cell 7 = 1000, cell 8 =
             ' 0, earlier = 300 and this = 200 give 500 settled and 500 balance. The supplier
             ' branch uses cells 7 and 8 the other way round.
-            LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value = Val(Button2.Text) + Val(LedgerMainTBLDataGridView.CurrentRow.Cells(8).Value) + Val(SettleAmt.Text)
-            LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(7).Value) - Val(LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value)
+            LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value = CDec(Val(Button2.Text)) + CDec(Val(LedgerMainTBLDataGridView.CurrentRow.Cells(8).Value)) + CDec(Val(SettleAmt.Text))
+            LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value = CDec(Val(LedgerMainTBLDataGridView.CurrentRow.Cells(7).Value)) - CDec(Val(LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value))
 
             ' The row becomes "Settled" only when the balance is exactly 0 after Val; any
             ' remainder, including a negative one, keeps it "Non Settled".
@@ -369,12 +368,12 @@ L0:
 
             Dim G1 As String = Val(SettledTot.Text) + Val(SettleAmt.Text)
 
-            Dim BalAmt As String = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value)
-
             If LedStatusTextBox.Text = "" Then
                 MsgBox("Table is empty. Please Click - Show Non Settled Vouchers")
                 Exit Sub
             End If
+
+            Dim BalAmt As String = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value)
 
             If Val(SettleAmt.Text) <= 0 Then
                 MsgBox("Please Enter Settlement Amount")
@@ -421,8 +420,8 @@ L0:
             ' For a supplier, the settled amount is earlier settlements plus cell 7 plus this
             ' amount, and the balance is cell 8 minus that. For example, cell 8 = 1000, cell 7 =
             ' 0, earlier = 300 and this = 200 give 500 settled and 500 balance.
-            LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value = Val(Button2.Text) + Val(LedgerMainTBLDataGridView.CurrentRow.Cells(7).Value) + Val(SettleAmt.Text)
-            LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value = Val(LedgerMainTBLDataGridView.CurrentRow.Cells(8).Value) - Val(LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value)
+            LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value = CDec(Val(Button2.Text)) + CDec(Val(LedgerMainTBLDataGridView.CurrentRow.Cells(7).Value)) + CDec(Val(SettleAmt.Text))
+            LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value = CDec(Val(LedgerMainTBLDataGridView.CurrentRow.Cells(8).Value)) - CDec(Val(LedgerMainTBLDataGridView.CurrentRow.Cells(14).Value))
 
             If Val(LedgerMainTBLDataGridView.CurrentRow.Cells(15).Value) = 0 Then
                 LedgerMainTBLDataGridView.CurrentRow.Cells(16).Value = "Settled"
