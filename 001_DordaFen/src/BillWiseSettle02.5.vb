@@ -58,8 +58,8 @@ es:
     Private Sub LedgerMainTBLDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles LedgerMainTBLDataGridView.DoubleClick
 
         On Error GoTo er
-        ' Any error in this handler, such as having no current row, jumps to the end without a
-        ' message. Column 2 holds the voucher type; types not listed in either check open nothing.
+        ' Any error in this handler, such as having no current row, jumps to the end and shows the
+        ' error message. Column 2 holds the voucher type; types not listed in either check open nothing.
         If LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Sales" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Cash Memo" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Service Register" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "POS" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Sales Return" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Purchase" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Purchase Return" Or LedgerMainTBLDataGridView.CurrentRow.Cells(2).Value = "Local Purchase" Then
             ' Column 3 is compared with the current branch, so only vouchers of this branch open
             ' for editing.
@@ -93,7 +93,9 @@ es:
 
             End If
         End If
+        Exit Sub
 er:
+        MsgBox(Err.Description)
 
     End Sub
 
