@@ -147,7 +147,7 @@ Public Class BranchesFrm
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
         If peredittxt.Text = "Block" Then
             MsgBox("User permission denied")
-        Else
+        ElseIf CompanyTBLDataGridView.CurrentRow IsNot Nothing Then
             ' Cell 0 is the Branch ID column.
             EditBranch.BranchIDTXT.Text = CStr(CompanyTBLDataGridView.CurrentRow.Cells(0).Value)
             EditBranch.MdiParent = MdiMainFrm
