@@ -989,7 +989,7 @@ Partial Class BudgetAssign
         '
         Me.DataGridViewTextBoxColumn10.DataPropertyName = "BudgetAssiAssignedAmt"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle4.NullValue = "N3"
+        DataGridViewCellStyle4.Format = "N3"
         Me.DataGridViewTextBoxColumn10.DefaultCellStyle = DataGridViewCellStyle4
         Me.DataGridViewTextBoxColumn10.HeaderText = "Assigned Amt"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
