@@ -58,8 +58,15 @@ Public Class BudgetHead
         MsgBox("Saved")
         ' Clearing the controls and rerunning InitializeComponent resets every input field and
         ' rebinds the grids before the reload.
+        Dim oldControls(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(oldControls, 0)
+        Dim oldComponents As System.ComponentModel.IContainer = components
         Me.Controls.Clear()
         InitializeComponent()
+        For Each oldControl As Control In oldControls
+            oldControl.Dispose()
+        Next
+        If oldComponents IsNot Nothing Then oldComponents.Dispose()
         BudgetHead_Load(e, e)
         ' Only an open budget-assignment screen is refreshed, so its budget list includes the new
         ' budget.
@@ -104,6 +111,7 @@ Public Class BudgetHead
         BudgetAssignTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         ' Column 0 of the visible grid is BudgetName, so assignments are looked up by name. A row
         ' must be selected.
+        If BudgetMainDataGridView1.CurrentRow Is Nothing Then Exit Sub
         BudgetAssignTableAdapter.FillByBudgetAssignName(Me.DordaFenDBDataSet.BudgetAssign, BudgetMainDataGridView1.CurrentRow.Cells(0).Value)
         ' Any assignment row blocks the delete.
         If BudgetAssignDataGridView.RowCount <> 0 Then
