@@ -72,6 +72,10 @@ Partial Public Class CalenderFrm
                 startY += cellHeight
             End If
         Next
+
+        monthFont.Dispose()
+        dayFont.Dispose()
+        dayNumberFont.Dispose()
     End Sub
     Private Sub CalenderFrm_MouseClick(sender As Object, e As MouseEventArgs) Handles MyBase.MouseClick
         Dim cellWidth As Integer = 50
@@ -81,12 +85,12 @@ Partial Public Class CalenderFrm
         Dim startY As Integer = 80 ' Adjust as necessary for the header height + spacing
 
         ' Integer division truncates toward zero, so clicks in the left margin or just above the
-        ' grid still give index 0.
+        ' grid still give index 0; the check below rejects them by their pixel position.
         Dim columnIndex As Integer = (e.X - marginLeft) \ cellWidth
         Dim rowIndex As Integer = (e.Y - startY) \ cellWidth
 
         ' Ensure the click is within the grid bounds
-        If columnIndex >= 0 AndAlso columnIndex < 7 AndAlso rowIndex >= 0 Then
+        If e.X >= marginLeft AndAlso e.Y >= startY AndAlso columnIndex >= 0 AndAlso columnIndex < 7 AndAlso rowIndex >= 0 Then
             Dim firstDayOfMonth As New DateTime(currentYear, currentMonth, 1)
             Dim firstDayOfWeek As Integer = CInt(firstDayOfMonth.DayOfWeek)
 
