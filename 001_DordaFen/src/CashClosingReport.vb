@@ -1,4 +1,5 @@
 Imports Microsoft.Win32
+Imports System.Globalization
 Partial Public Class CashClosingReport
     Inherits System.Windows.Forms.Form
 
@@ -46,8 +47,7 @@ Partial Public Class CashClosingReport
     Private Sub CashClosingReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Writes the current user's short date format to the registry, so it affects other
-        ' programs too. The filters below compare dates as text taken from the date pickers, so
-        ' they rely on this dd/MM/yyyy format.
+        ' programs too. The date pickers then show dates in this dd/MM/yyyy format.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
 
         ' Every adapter must get the main form's connection string before its Fill below.
@@ -83,18 +83,18 @@ Partial Public Class CashClosingReport
 
         ' Shows all sales in the range whatever the payment mode. Both ends of the range are
         ' included. The sources below split the same sales by MMop.
-        TransactionsTBLBindingSource4.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
-        TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MMop ='Cash'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
-        TransactionsTBLBindingSource1.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MMop ='Bank'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
-        TransactionsTBLBindingSource2.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MMop ='Mixed'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
-        TransactionsTBLBindingSource3.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MMop ='Credit'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        TransactionsTBLBindingSource4.Filter = "MDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and MDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and MVoucherType ='Sales'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and MDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and MVoucherType ='Sales'and MMop ='Cash'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        TransactionsTBLBindingSource1.Filter = "MDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and MDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and MVoucherType ='Sales'and MMop ='Bank'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        TransactionsTBLBindingSource2.Filter = "MDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and MDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and MVoucherType ='Sales'and MMop ='Mixed'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        TransactionsTBLBindingSource3.Filter = "MDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and MDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and MVoucherType ='Sales'and MMop ='Credit'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
         ' Cash ledger movements that are not sales and have no debit, so they are credit-side
         ' entries. Val(0) gives 0, so the filter compares against the text '0'.
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" & DateTimePicker1.Text & "'and LedDate <='" & DateTimePicker2.Text & "'and LedLedgerName ='Cash'and LedBranch ='" & MdiMainFrm.branchlbl.Text & "'and LedVoucherType <> 'Sales'and LedDr = '" & Val(0) & "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and LedDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and LedLedgerName ='Cash'and LedBranch ='" & MdiMainFrm.branchlbl.Text & "'and LedVoucherType <> 'Sales'and LedDr = '" & Val(0) & "'"
         ' The matching debit-side cash movements, with a credit of 0.
-        LedgerMainTBLBindingSource1.Filter = "LedDate >= '" & DateTimePicker1.Text & "'and LedDate <='" & DateTimePicker2.Text & "'and LedLedgerName ='Cash'and LedBranch ='" & MdiMainFrm.branchlbl.Text & "'and LedVoucherType <> 'Sales'and LedCr = '" & Val(0) & "'"
+        LedgerMainTBLBindingSource1.Filter = "LedDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and LedDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and LedLedgerName ='Cash'and LedBranch ='" & MdiMainFrm.branchlbl.Text & "'and LedVoucherType <> 'Sales'and LedCr = '" & Val(0) & "'"
         ' Mixed-mode sales from the single-transaction table, which holds the per-payment rows.
-        TransactionSingleTBLBindingSource.Filter = "MsDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType ='Sales'and MSModeOfPayment ='Mixed'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        TransactionSingleTBLBindingSource.Filter = "MsDate >= " & FilterDate(DateTimePicker1.Value.Date) & " and MSDate < " & FilterDate(DateTimePicker2.Value.Date.AddDays(1)) & " and MSVoucherType ='Sales'and MSModeOfPayment ='Mixed'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
         ' The report is refreshed only after every filter is set, so it reads the filtered
         ' sources.
         Me.ReportViewer1.RefreshReport()
@@ -119,4 +119,8 @@ L0:
         ' Runs on every path, so the permission check happens only once per timer start.
         Timer1.Enabled = False
     End Sub
+
+    Private Function FilterDate(d As Date) As String
+        Return "#" & d.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
+    End Function
 End Class
