@@ -139,6 +139,8 @@ L0:
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             NewImportImg.Text = OpenFileDialog1.FileName
+        Else
+            NewImportImg.Text = ""
         End If
         Dim sourcePath = MdiMainFrm.PathTxt.Text + "\Category\"
         Dim SourceFileName = CategoryHeadDataGridView.CurrentRow.Cells(0).Value + ".jpg"
@@ -161,14 +163,22 @@ L0:
         On Error GoTo L1
 
         ' Cleared first so a failed load never shows the previous category's picture.
+        Dim oldImage As System.Drawing.Image = ItemImagePictureBox1.Image
         ItemImagePictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         Dim sourceFileName2 = CategoryHeadDataGridView.CurrentRow.Cells(0).Value + ".jpg"
         Dim sourcePath2 = MdiMainFrm.PathTxt.Text + "\Category\"
-        ItemImagePictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine(sourcePath2, sourceFileName2))
+        ItemImagePictureBox1.Image = LoadImageUnlocked(Path.Combine(sourcePath2, sourceFileName2))
 
 L1:
     End Sub
+
+    Private Function LoadImageUnlocked(ByVal fileName As String) As System.Drawing.Image
+        Using img As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+            Return New System.Drawing.Bitmap(img)
+        End Using
+    End Function
 
     Private Sub CategoryHeadDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles CategoryHeadDataGridView.CellContentClick
 
@@ -180,11 +190,13 @@ L1:
     ''' </summary>
     Private Sub CategoryHeadDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles CategoryHeadDataGridView.CellEnter
         On Error GoTo L0
+        Dim oldImage As System.Drawing.Image = ItemImagePictureBox1.Image
         ItemImagePictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         Dim sourceFileName2 = CategoryHeadDataGridView.CurrentRow.Cells(0).Value + ".jpg"
         Dim sourcePath2 = MdiMainFrm.PathTxt.Text + "\Category\"
-        ItemImagePictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine(sourcePath2, sourceFileName2))
+        ItemImagePictureBox1.Image = LoadImageUnlocked(Path.Combine(sourcePath2, sourceFileName2))
 
 L0:
         On Error GoTo L1
@@ -238,6 +250,7 @@ L1:
 
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
         ' "<Default>" is never edited; this is checked before the permission query.
+        If CategoryHeadDataGridView.CurrentRow Is Nothing Then GoTo L0
         If CategoryHeadDataGridView.CurrentRow.Cells(0).Value = "<Default>" Then
             MsgForm.MsgLabel.Text = "Can't Edit Default Category"
             MsgForm.Show()
@@ -276,6 +289,7 @@ L0:
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         ' "<Default>" is matched exactly and never deleted; this is checked before the database is
         ' touched.
+        If CategoryHeadDataGridView.CurrentRow Is Nothing Then GoTo L0
         If CategoryHeadDataGridView.CurrentRow.Cells(0).Value = "<Default>" Then
             MsgForm.MsgLabel.Text = "Can't Deete Default Category"
             MsgForm.Show()
