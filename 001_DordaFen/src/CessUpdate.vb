@@ -48,20 +48,26 @@ Public Class CessUpdate
         If cessupdalltxt.Text = "" Then
             MsgBox("Please Enter Cess%")
         Else
-            con13.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
             If con13.State = ConnectionState.Open Then
                 con13.Close()
             End If
-            con13.Open()
-            cmd13 = con13.CreateCommand
-            cmd13.CommandType = CommandType.Text
-            ' No WHERE clause, so every item row gets the same percentage.
-            cmd13.CommandText = "Update ItemHeadTbl SET ItemCESSPer = @CessPer;"
-            ' Only an empty box is rejected above; any other text is sent unchanged as the new
-            ' percentage.
-            cmd13.Parameters.AddWithValue("@CessPer", cessupdalltxt.Text)
-            cmd13.ExecuteNonQuery()
-            con13.Close()
+            con13.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
+            Try
+                con13.Open()
+                cmd13 = con13.CreateCommand
+                cmd13.CommandType = CommandType.Text
+                ' No WHERE clause, so every item row gets the same percentage.
+                cmd13.CommandText = "Update ItemHeadTbl SET ItemCESSPer = @CessPer;"
+                ' Only an empty box is rejected above; any other text is sent unchanged as the new
+                ' percentage.
+                cmd13.Parameters.AddWithValue("@CessPer", cessupdalltxt.Text)
+                cmd13.ExecuteNonQuery()
+            Catch ex As SqlException
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                con13.Close()
+            End Try
 
             ' The two updates run separately, so a failure here leaves every item already changed
             ' while the tax classes keep their old rate.
@@ -69,13 +75,16 @@ Public Class CessUpdate
             If con14.State = ConnectionState.Open Then
                 con14.Close()
             End If
-            con14.Open()
-            cmd14 = con14.CreateCommand
-            cmd14.CommandType = CommandType.Text
-            cmd14.CommandText = "Update TaxHeadTbl SET CessPer = @CessPer;"
-            cmd14.Parameters.AddWithValue("@CessPer", cessupdalltxt.Text)
-            cmd14.ExecuteNonQuery()
-            con14.Close()
+            Try
+                con14.Open()
+                cmd14 = con14.CreateCommand
+                cmd14.CommandType = CommandType.Text
+                cmd14.CommandText = "Update TaxHeadTbl SET CessPer = @CessPer;"
+                cmd14.Parameters.AddWithValue("@CessPer", cessupdalltxt.Text)
+                cmd14.ExecuteNonQuery()
+            Finally
+                con14.Close()
+            End Try
             MsgBox("Successfully Updated.")
             ' Refills the tax-class list so it shows the new rate.
             TaxClassListFrm.TaxHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
