@@ -425,9 +425,21 @@ Public Class ChartOfAccounts
         End If
 
         ' Check for linked ledgers
-        If LedgerHeadTblDataGridView.Rows.Count > 0 Then
-            ' The count comes from the grid, not the database. It reflects the last fill of the
-            ' grid and any active search filter.
+        Dim ledgerCount As Integer
+        Using con As New SqlConnection(Form1.DTConText.Text)
+            con.Open()
+            ' The same path as the ledger grid's fill (TextBox1 to TextBox4), read from the database.
+            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM LedgerHeadTbl WHERE LED_TITTLE=@T AND (@M='' OR LED_MAINGROUP=@M) AND (@G='' OR LED_GROUP=@G) AND (@S='' OR LED_SUBGROUP=@S)", con)
+            cmd.Parameters.AddWithValue("@T", TextBox1.Text)
+            cmd.Parameters.AddWithValue("@M", TextBox2.Text)
+            cmd.Parameters.AddWithValue("@G", TextBox3.Text)
+            cmd.Parameters.AddWithValue("@S", TextBox4.Text)
+            ledgerCount = Convert.ToInt32(cmd.ExecuteScalar())
+            con.Close()
+        End Using
+        If ledgerCount > 0 Then
+            ' The count comes from the database, so neither the grid's last fill nor an active
+            ' search filter affects it.
             MessageBox.Show("This account cannot be deleted because it has linked ledger entries.", "Delete Account", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return
         End If
