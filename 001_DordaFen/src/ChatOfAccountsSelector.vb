@@ -38,11 +38,13 @@ Public Class ChatOfAccountsSelector
         TreeView1.Nodes.Clear()
 
         con.Open()
+        Dim reader As SqlDataReader = Nothing
+        Try
 
         ' Rows come back in serial order, so a parent is only found if its serial is lower than
         ' its child's; a row whose parent is not yet in the dictionary is skipped and never shown.
         Dim cmd As New SqlCommand("SELECT COAID, COASerial, COAType, COAParantSerial, COAAccount, COAAct FROM ChartOfAccounts ORDER BY COASerial", con)
-        Dim reader As SqlDataReader = cmd.ExecuteReader()
+        reader = cmd.ExecuteReader()
 
         ' Keyed by COASerial, so a repeated serial makes Add throw and stops the load.
         Dim dict As New Dictionary(Of Decimal, TreeNode)
@@ -63,8 +65,10 @@ Public Class ChatOfAccountsSelector
             End If
         End While
 
-        reader.Close()
-        con.Close()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
+        End Try
 
         If TreeView1.Nodes.Count > 0 Then
             TreeView1.SelectedNode = TreeView1.Nodes(0)
