@@ -57,15 +57,15 @@ Public Class CommandFrm
             Dim da As New SqlDataAdapter(cmd)
             da.Fill(dt)
 
-            Dim dr As SqlDataReader
-            ' CloseConnection means that closing this reader also closes con.
-            dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            ' The reader is closed on leaving the Using block, and con stays open for the other commands.
+            Using dr As SqlDataReader = cmd.ExecuteReader()
             While dr.Read
                 ' Column 1 is read as the unit name. Rename and delete both match on this name,
                 ' not on UnitID.
                 oldnametxt.Text = dr.GetString(1).ToString()
                 DelTxt.Text = dr.GetString(1).ToString()
             End While
+            End Using
 
         Catch ex As Exception
 
