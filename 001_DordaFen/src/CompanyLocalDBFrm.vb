@@ -92,9 +92,10 @@ Public Class CompanyLocalDBFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = EXE
         End With
         ' The new instance starts before End stops this one.
-        Proc = Process.Start(EXE)
+        Proc = Process.Start(Info)
 
         'ExitingProject
         End
