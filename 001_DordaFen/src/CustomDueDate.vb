@@ -25,10 +25,11 @@ Public Class CustomDueDate
     End Sub
 
     Private Sub ReminderCustomDays_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        On Error GoTo L0
-        ' Any error, such as no current row, skips the rest silently. Setting these controls fires
-        ' their change handlers, so the days box and date are recomputed before DateTimePicker2
-        ' holds the main date.
+        On Error Resume Next
+        ' Any error, such as no current row, skips only the failing line silently. Setting these
+        ' controls fires their change handlers, so DateTimePicker2 must hold the main date before
+        ' the days box and date are recomputed.
+        DateTimePicker2.Value = MainTransaction2.DatePicMain.Value
         DueTittleCmb.Text = MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(106).Value
         SrvReminderTxt.Text = MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(104).Value
 
@@ -78,7 +79,11 @@ L0:
         If Not IsNumeric(SrvReminderTxt.Text) Then Exit Sub
         ' IsNumeric accepts decimals, so the Integer conversion rounds them. Example: base 1 Jan
         ' with 30 days gives 31 Jan.
-        xx = SrvReminderTxt.Text
-        DateTimePicker1.Value = DateTimePicker2.Value.AddDays(xx)
+        Try
+            xx = SrvReminderTxt.Text
+            DateTimePicker1.Value = DateTimePicker2.Value.AddDays(xx)
+        Catch ex As OverflowException
+        Catch ex As ArgumentOutOfRangeException
+        End Try
     End Sub
 End Class
