@@ -41,7 +41,11 @@ Public Class CustomRefTR
         ' Shows only the caption row for the voucher in the second cell of the transaction's
         ' current voucher row. Quotes are doubled so a voucher name with an apostrophe does not
         ' break the filter expression. If no row matches, the bound caption boxes stay empty.
-        VCRefHeadBindingSource.Filter = "RefVoucher = '" & Convert.ToString(MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+        Dim currentVoucher As String = ""
+        If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing Then
+            currentVoucher = Convert.ToString(MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value)
+        End If
+        VCRefHeadBindingSource.Filter = "RefVoucher = '" & currentVoucher.Replace("'", "''") & "'"
 
         ' Captions are read from the bound boxes, so this must run after the filter has picked the
         ' current row.
