@@ -151,7 +151,9 @@ Public Class CustomerDisplayForm
             Dim imagePath As String = Path.Combine(Application.StartupPath, "Second_Display_SlideShow", selectedImage)
 
             If File.Exists(imagePath) Then
+                Dim oldImage As Image = SlideShowPic.Image
                 SlideShowPic.Image = Image.FromFile(imagePath)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
 
         End If
