@@ -29,19 +29,19 @@ Public Class CustomsDeclaratonFrm
     Private Function SetDecimals() As String
         ' The format comes from the main form's decimal-places box. If that box holds N2, 1234.5
         ' becomes "1,234.50", and the commas are then removed so Val later reads the whole number.
-        ' CDbl throws on any non-empty text that is not a number.
+        ' Typed text that is not a number is left as it is.
         Dim DbColumnFormat As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-        If ForignBillAmtTXT.Text <> "" Then
+        If IsNumeric(ForignBillAmtTXT.Text) Then
             ForignBillAmtTXT.Text = String.Format(DbColumnFormat, CDbl(ForignBillAmtTXT.Text))
             ForignBillAmtTXT.Text = ForignBillAmtTXT.Text.Replace(",", String.Empty)
         End If
-        If CIFValueTXT.Text <> "" Then
+        If IsNumeric(CIFValueTXT.Text) Then
             ' Rewriting CIFValueTXT here raises its TextChanged event, so duty, taxable, VAT and
             ' definite are recalculated from the rounded value.
             CIFValueTXT.Text = String.Format(DbColumnFormat, CDbl(CIFValueTXT.Text))
             CIFValueTXT.Text = CIFValueTXT.Text.Replace(",", String.Empty)
         End If
-        If OtherChargesTXT.Text <> "" Then
+        If IsNumeric(OtherChargesTXT.Text) Then
             OtherChargesTXT.Text = String.Format(DbColumnFormat, CDbl(OtherChargesTXT.Text))
             OtherChargesTXT.Text = OtherChargesTXT.Text.Replace(",", String.Empty)
         End If
@@ -133,7 +133,7 @@ Public Class CustomsDeclaratonFrm
         DefiniteTXT.Text = Val(DutyCTXT.Text) + Val(VATCTXT.Text) + Val(OtherChargesTXT.Text)
     End Sub
 
-    Private Sub ForignBillAmtTXT_TextChanged(sender As Object, e As EventArgs) Handles ForignBillAmtTXT.TextChanged
+    Private Sub ForignBillAmtTXT_TextChanged(sender As Object, e As EventArgs) Handles ForignBillAmtTXT.TextChanged, CustomsDutyPercentageTextBox.TextChanged, CustomsVATPercentageTextBox.TextChanged
         DutyCTXT.Text = Val(CIFValueTXT.Text) * Val(CustomsDutyPercentageTextBox.Text) / 100
         TaxableCTXT.Text = Val(DutyCTXT.Text) + Val(CIFValueTXT.Text)
         VATCTXT.Text = Val(TaxableCTXT.Text) * Val(CustomsVATPercentageTextBox.Text) / 100
