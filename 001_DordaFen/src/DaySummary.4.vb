@@ -84,7 +84,7 @@ Partial Public Class DaySummary
         Next
         'grand total
         Dim cnt7, cnt8, cnt9, cnt10 As Integer
-        Dim totsal, totrep, totqo, totmult As String
+        Dim totsal, totrep, totqo, totmult As Decimal
         ' Runs once per remaining summary row. The binding position is restarted at the top and
         ' advanced at the end of each pass.
         cnt7 = (MOPSummaryDataGridView.RowCount + 1)
@@ -96,7 +96,7 @@ Partial Public Class DaySummary
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
                 If Equals(SalesGrid.Rows(cnt9).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totsal += SalesGrid.Rows(cnt9).Cells(19).Value
+                    totsal += AmountOf(SalesGrid.Rows(cnt9).Cells(19).Value)
                 End If
             Next
             ' Replaces the seed amount copied in during the fill.
@@ -104,7 +104,7 @@ Partial Public Class DaySummary
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
                 If Equals(DataGridView1.Rows(cnt9).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totrep += DataGridView1.Rows(cnt9).Cells(19).Value
+                    totrep += AmountOf(DataGridView1.Rows(cnt9).Cells(19).Value)
                 End If
             Next
             MOPSummaryDataGridView.CurrentRow.Cells(2).Value = totrep
@@ -112,7 +112,7 @@ Partial Public Class DaySummary
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
                 If Equals(DataGridView2.Rows(cnt9).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totqo += DataGridView2.Rows(cnt9).Cells(19).Value
+                    totqo += AmountOf(DataGridView2.Rows(cnt9).Cells(19).Value)
                 End If
             Next
             MOPSummaryDataGridView.CurrentRow.Cells(3).Value = totqo
@@ -120,7 +120,7 @@ Partial Public Class DaySummary
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
                 If Equals(DataGridView3.Rows(cnt10).Cells(18).Value, MOPSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totmult += DataGridView3.Rows(cnt10).Cells(19).Value
+                    totmult += AmountOf(DataGridView3.Rows(cnt10).Cells(19).Value)
                 End If
             Next
             MOPSummaryDataGridView.CurrentRow.Cells(4).Value = totmult
@@ -199,7 +199,7 @@ Partial Public Class DaySummary
         Next
         'grand total
         Dim cnt7, cnt8, cnt9, cnt10 As Integer
-        Dim totsal, totrep, totqo, totmult As String
+        Dim totsal, totrep, totqo, totmult As Decimal
         cnt7 = (MOPBankSummaryDataGridView.RowCount + 1)
         MOPBankSummaryBindingSource.MoveFirst()
         cnt8 = 1
@@ -209,7 +209,7 @@ Partial Public Class DaySummary
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
                 If Equals(SalesGrid.Rows(cnt9).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totsal += SalesGrid.Rows(cnt9).Cells(21).Value
+                    totsal += AmountOf(SalesGrid.Rows(cnt9).Cells(21).Value)
                 End If
             Next
             MOPBankSummaryDataGridView.CurrentRow.Cells(1).Value = totsal
@@ -217,7 +217,7 @@ Partial Public Class DaySummary
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
                 If Equals(DataGridView1.Rows(cnt9).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totrep += DataGridView1.Rows(cnt9).Cells(21).Value
+                    totrep += AmountOf(DataGridView1.Rows(cnt9).Cells(21).Value)
                 End If
             Next
             MOPBankSummaryDataGridView.CurrentRow.Cells(2).Value = totrep
@@ -225,7 +225,7 @@ Partial Public Class DaySummary
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
                 If Equals(DataGridView2.Rows(cnt9).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totqo += DataGridView2.Rows(cnt9).Cells(21).Value
+                    totqo += AmountOf(DataGridView2.Rows(cnt9).Cells(21).Value)
                 End If
             Next
             MOPBankSummaryDataGridView.CurrentRow.Cells(3).Value = totqo
@@ -233,7 +233,7 @@ Partial Public Class DaySummary
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
                 If Equals(DataGridView3.Rows(cnt10).Cells(20).Value, MOPBankSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totmult += DataGridView3.Rows(cnt10).Cells(21).Value
+                    totmult += AmountOf(DataGridView3.Rows(cnt10).Cells(21).Value)
                 End If
             Next
             MOPBankSummaryDataGridView.CurrentRow.Cells(4).Value = totmult
@@ -312,7 +312,7 @@ Partial Public Class DaySummary
         Next
         'grand total
         Dim cnt7, cnt8, cnt9, cnt10 As Integer
-        Dim totsal, totrep, totqo, totmult As String
+        Dim totsal, totrep, totqo, totmult As Decimal
         cnt7 = (MOPCreditSummaryDataGridView.RowCount + 1)
         MOPCreditSummaryBindingSource.MoveFirst()
         cnt8 = 1
@@ -322,7 +322,7 @@ Partial Public Class DaySummary
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
                 If Equals(SalesGrid.Rows(cnt9).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totsal += SalesGrid.Rows(cnt9).Cells(23).Value
+                    totsal += AmountOf(SalesGrid.Rows(cnt9).Cells(23).Value)
                 End If
             Next
             MOPCreditSummaryDataGridView.CurrentRow.Cells(1).Value = totsal
@@ -330,7 +330,7 @@ Partial Public Class DaySummary
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
                 If Equals(DataGridView1.Rows(cnt9).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totrep += DataGridView1.Rows(cnt9).Cells(23).Value
+                    totrep += AmountOf(DataGridView1.Rows(cnt9).Cells(23).Value)
                 End If
             Next
             MOPCreditSummaryDataGridView.CurrentRow.Cells(2).Value = totrep
@@ -338,7 +338,7 @@ Partial Public Class DaySummary
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
                 If Equals(DataGridView2.Rows(cnt9).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totqo += DataGridView2.Rows(cnt9).Cells(23).Value
+                    totqo += AmountOf(DataGridView2.Rows(cnt9).Cells(23).Value)
                 End If
             Next
             MOPCreditSummaryDataGridView.CurrentRow.Cells(3).Value = totqo
@@ -346,7 +346,7 @@ Partial Public Class DaySummary
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
                 If Equals(DataGridView3.Rows(cnt10).Cells(22).Value, MOPCreditSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totmult += DataGridView3.Rows(cnt10).Cells(23).Value
+                    totmult += AmountOf(DataGridView3.Rows(cnt10).Cells(23).Value)
                 End If
             Next
             MOPCreditSummaryDataGridView.CurrentRow.Cells(4).Value = totmult
@@ -425,7 +425,7 @@ Partial Public Class DaySummary
         Next
         ''''''''''''''''''''grand total
         Dim cnt7, cnt8, cnt9, cnt10 As Integer
-        Dim totsal, totrep, totqo, totmult As String
+        Dim totsal, totrep, totqo, totmult As Decimal
         cnt7 = (MOPEmployeeSummaryDataGridView.RowCount + 1)
         MOPEmployeeSummaryBindingSource.MoveFirst()
         cnt8 = 1
@@ -434,7 +434,7 @@ Partial Public Class DaySummary
             totsal = 0
             For cnt9 = 0 To (SalesGrid.RowCount - 1)
                 If Equals(SalesGrid.Rows(cnt9).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totsal += SalesGrid.Rows(cnt9).Cells(16).Value
+                    totsal += AmountOf(SalesGrid.Rows(cnt9).Cells(16).Value)
                 End If
             Next
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(1).Value = totsal
@@ -442,7 +442,7 @@ Partial Public Class DaySummary
             totrep = 0
             For cnt9 = 0 To (DataGridView1.RowCount - 1)
                 If Equals(DataGridView1.Rows(cnt9).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totrep += DataGridView1.Rows(cnt9).Cells(16).Value
+                    totrep += AmountOf(DataGridView1.Rows(cnt9).Cells(16).Value)
                 End If
             Next
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(2).Value = totrep
@@ -450,7 +450,7 @@ Partial Public Class DaySummary
             totqo = 0
             For cnt9 = 0 To (DataGridView2.RowCount - 1)
                 If Equals(DataGridView2.Rows(cnt9).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totqo += DataGridView2.Rows(cnt9).Cells(16).Value
+                    totqo += AmountOf(DataGridView2.Rows(cnt9).Cells(16).Value)
                 End If
             Next
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(3).Value = totqo
@@ -458,7 +458,7 @@ Partial Public Class DaySummary
             totmult = 0
             For cnt10 = 0 To (DataGridView3.RowCount - 1)
                 If Equals(DataGridView3.Rows(cnt10).Cells(6).Value, MOPEmployeeSummaryDataGridView.CurrentRow.Cells(0).Value) Then
-                    totmult += DataGridView3.Rows(cnt10).Cells(16).Value
+                    totmult += AmountOf(DataGridView3.Rows(cnt10).Cells(16).Value)
                 End If
             Next
             MOPEmployeeSummaryDataGridView.CurrentRow.Cells(4).Value = totmult
@@ -470,5 +470,10 @@ Partial Public Class DaySummary
         UserBtn_Click(sender, e)
 
     End Sub
+
+    Private Function AmountOf(value As Object) As Decimal
+        If value Is Nothing OrElse IsDBNull(value) Then Return 0
+        Return CDec(value)
+    End Function
 
 End Class
