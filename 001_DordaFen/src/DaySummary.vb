@@ -277,9 +277,9 @@ Partial Public Class DaySummary
 
         Loop
 
-        ' In this grid, column 3 is the charges total, so categories are ordered by charges rather
-        ' than quantity.
-        DaySummaryCategoryDataGridView.Sort(DaySummaryCategoryDataGridView.Columns(3), ListSortDirection.Descending)
+        ' In this grid, column 1 holds the summed quantity, so the categories with the most units
+        ' come first.
+        DaySummaryCategoryDataGridView.Sort(DaySummaryCategoryDataGridView.Columns(1), ListSortDirection.Descending)
 
     End Function
     Private Sub TransactionSingleTBLBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TransactionSingleTBLBindingNavigatorSaveItem.Click
