@@ -51,6 +51,8 @@ Public Class Delete_Batch
         ' transaction carries this batch code; any text means the batch is in use.
         If MBatchCodeTextBox.Text <> "" Then
             MsgBox("This Batch connected with transaction. Cant delete.")
+        ElseIf Me.BatchHeadBindingSource.Count = 0 Then
+            MsgBox("Batch not found.")
         Else
             Select Case MsgBox("Do You Want To Delete ?", MsgBoxStyle.YesNoCancel, "Message")
                 Case MsgBoxResult.Yes
