@@ -56,6 +56,10 @@ Public Class Delete_Item
             msg = MsgBox("Do You Want To Delete ?", MsgBoxStyle.YesNoCancel, "Message")
             Select Case msg
                 Case MsgBoxResult.Yes
+                    If Me.ItemHeadTblBindingSource.Count = 0 Then
+                        MsgBox("Item not found.")
+                        Exit Sub
+                    End If
                     Cursor = Cursors.WaitCursor
                     ' This removes whatever row the ItemCode filter left current, which should be
                     ' the one matching item.
