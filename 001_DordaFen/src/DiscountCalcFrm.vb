@@ -8,11 +8,11 @@ Public Class DiscountCalcFrm
 
     End Sub
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
-        Dim totalamt As String = Val(TextBox1.Text)
-        Dim taxper As String = Val(TaxPerLBL.Text)
-        Dim taxcal As String
-        Dim newrate As String
-        Dim disclbl As String
+        Dim totalamt As Double = Val(TextBox1.Text)
+        Dim taxper As Double = Val(TaxPerLBL.Text)
+        Dim taxcal As Double
+        Dim newrate As Double
+        Dim disclbl As Double
 
         ' Example: tax 15 and total 115 give a pre-tax rate of 115 / 115 * 100 = 100, so a rate of
         ' 120 gives a discount of 20.
@@ -23,7 +23,7 @@ Public Class DiscountCalcFrm
 
         Dim dsname As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
 
-        discountlbl.Text = String.Format(dsname, CDbl(discountlbl.Text)) 'Note: the CDbl() function converts the string to a number
+        discountlbl.Text = String.Format(System.Globalization.CultureInfo.InvariantCulture, dsname, CDbl(discountlbl.Text)) 'Note: the CDbl() function converts the string to a number
         ' Val stops at the first comma, so the thousands separators are stripped here for
         ' okbtn_Click to read the whole discount.
         discountlbl.Text = discountlbl.Text.Replace(",", String.Empty)
