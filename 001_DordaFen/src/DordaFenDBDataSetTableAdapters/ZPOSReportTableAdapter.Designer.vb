@@ -428,7 +428,7 @@ Namespace DordaFenDBDataSetTableAdapters
                 "ingCash, ZClosingBank, ZClosingSave, ZCashSales, ZCashReturn, ZNetCashSales, ZNe"& _ 
                 "tCash, ZBankSales, ZBankReturn, ZNetBankSales, ZNetBank, ZCollectionSys, ZCollect"& _ 
                 "ionCounted, ZVariations, ZBranch, ZClosingTime, ZOpeningTime, ZClosingdate FROM "& _ 
-                "ZPOSReport WHERE (ZBranch = @ZBranch) AND (ZUser <= @ZUser) AND (Zdate >= @Zdate"& _ 
+                "ZPOSReport WHERE (ZBranch = @ZBranch) AND (ZUser = @ZUser) AND (Zdate >= @Zdate"& _ 
                 ")"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZBranch", Global.System.Data.SqlDbType.VarChar, 100, Global.System.Data.ParameterDirection.Input, 0, 0, "ZBranch", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
