@@ -207,7 +207,8 @@ Public Class EditBranch
         End With
         ' The new instance must be started before End, which stops this process at once without
         ' closing the forms.
-        myProcess = Process.Start(exePath)
+        startInfo.FileName = exePath
+        myProcess = Process.Start(startInfo)
         End
 
     End Sub
