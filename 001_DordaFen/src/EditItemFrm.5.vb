@@ -131,9 +131,17 @@ Partial Public Class EditItemFrm
 ' point.
 ErrorHandler:
 
+        If Err.Number <> 0 Then
+            MsgForm.MsgLabel.Text = "Image could not be saved. " & Err.Description
+            MsgForm.Show()
+            MsgForm.TopMost = True
+        End If
+
+        On Error GoTo -1
         On Error GoTo skip1
 
         ' Clearing first means a failed load does not leave the previous picture on screen.
+        If ItemImagePictureBox1.Image IsNot Nothing Then ItemImagePictureBox1.Image.Dispose()
         ItemImagePictureBox1.Image = Nothing
 
         Dim strFileName1 As String
@@ -143,7 +151,7 @@ ErrorHandler:
         strPath2 = IO.Path.Combine(MdiMainFrm.PathTxt.Text, "Items")
         fullPath1 = IO.Path.Combine(strPath2, strFileName1)
 
-        ItemImagePictureBox1.Image = Image.FromFile(fullPath1)
+        ItemImagePictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fullPath1)))
 
 skip1:
 
@@ -203,6 +211,7 @@ skip1:
             MsgForm.Show()
             MsgForm.TopMost = True
             Me.Close()
+            Exit Sub
         End If
 
         If PermissionTimer.Enabled = True Then
@@ -284,7 +293,10 @@ skip1:
                 Return True
             End If
         Catch ex As Exception
-
+            MsgForm.MsgLabel.Text = "Unable to check item transactions. " & ex.Message
+            MsgForm.Show()
+            MsgForm.TopMost = True
+            Return False
         End Try
 
 
@@ -362,12 +374,13 @@ ErrorHandler:
 
             ItemCodeTxt.Focus()
         End If
-        ' No filter is set here, so the grid keeps the filter from the last name or barcode
-        ' search.
+        ' The grid is filtered on the item code column shown below.
         ItemHeadTblDataGridView1.Columns(0).Visible = False
         ItemHeadTblDataGridView1.Columns(1).Visible = False
         ItemHeadTblDataGridView1.Columns(2).Visible = True
         ItemHeadTblDataGridView1.Columns(3).Visible = False
+
+        ItemHeadTblBindingSource.Filter = ItemHeadTblDataGridView1.Columns(2).DataPropertyName & " Like '%" & ItemCodeTxt.Text & "%'"
 
         If ItemCodeTxt.Text = "" Then
             ItemHeadTblDataGridView1.Visible = False
