@@ -263,8 +263,8 @@ Public Class EditLedgerFrm
     ''' </summary>
     Private Sub saveclose_Click(sender As Object, e As EventArgs) Handles saveclose.Click
 
-        ' This stays Nothing when no ledger has the typed name. VB compares Nothing as an empty
-        ' string, and LedNameTxt is known to be non-empty by the time it is compared.
+        ' This stays Nothing when no ledger has the typed name, and the check below treats
+        ' Nothing as no match.
         Dim cashavail As String = Nothing
 
         ' These hold the first and last character of the name and ID for the space check below.
@@ -318,9 +318,9 @@ Public Class EditLedgerFrm
         con2.Close()
 
         ' A match is accepted only when it is the ledger's own current name, so saving without a
-        ' rename passes. Equality is decided by the database collation, so whether names differing
-        ' only in case count as duplicates depends on that collation.
-        If LedNameTxt.Text = cashavail And LedgerNameTxtMain.Text <> LedNameTxt.Text Then
+        ' rename passes. The row found is compared with the old name, so any name the database
+        ' collation treats as equal to another ledger's name is rejected.
+        If cashavail IsNot Nothing AndAlso cashavail <> LedgerNameTxtMain.Text Then
             MsgForm.MsgLabel.Text = "This Ledger Already Exist."
             MsgForm.Show()
             MsgForm.TopMost = True
@@ -765,9 +765,21 @@ Public Class EditLedgerFrm
             ' field is being typed.
             LedgerHeadTblDataGridView.Columns(0).Visible = False
             LedgerHeadTblDataGridView.Columns(1).Visible = True
-            LedgerHeadTblBindingSource.Filter = "LedgID Like '%" & LedIdTxt.Text & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedgID Like '%" & EscapeLikeValue(LedIdTxt.Text) & "%'"
         End If
     End Sub
+
+    Private Function EscapeLikeValue(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c Or c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub LedIdTxt_GotFocus(sender As Object, e As EventArgs) Handles LedIdTxt.GotFocus
         ' The ID is overwritten with the name every time this field gains focus, so an ID typed
@@ -804,7 +816,7 @@ Public Class EditLedgerFrm
         If LedNameTxt.Text <> "" Then
             LedgerHeadTblDataGridView.Columns(0).Visible = True
             LedgerHeadTblDataGridView.Columns(1).Visible = False
-            LedgerHeadTblBindingSource.Filter = "LedName Like '%" & LedNameTxt.Text & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedName Like '%" & EscapeLikeValue(LedNameTxt.Text) & "%'"
         End If
     End Sub
 
