@@ -89,7 +89,7 @@ Public Class EditPartyHead
         ' number, mobile, tax category, display name and shelf rent. PartyNameTxtMain keeps the
         ' old name as the key for every update in the save.
         If PartyHead.Visible = True Then
-            If MoveLbl.Text = "Suppliers" Then
+            If MoveLbl.Text = "Suppliers" Or MoveLbl.Text = "Edit Supplier" Then
                 PartyNameTxtMain.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedNameTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedIdTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
@@ -116,7 +116,7 @@ Public Class EditPartyHead
                 ShelfRentTXT.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(10).Value
             End If
             ' Same copy as the supplier branch above, for customer mode.
-            If MoveLbl.Text = "Customers" Then
+            If MoveLbl.Text = "Customers" Or MoveLbl.Text = "Edit Customer" Then
                 PartyNameTxtMain.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedNameTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedIdTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
@@ -146,7 +146,7 @@ Public Class EditPartyHead
         ' This branch also reads PartyHead's grid and labels, not ChartOfAccounts, so PartyHead
         ' must still have a current row when the form is opened from there.
         If ChartOfAccounts.Visible = True Then
-            If MoveLbl.Text = "Suppliers" Then
+            If MoveLbl.Text = "Suppliers" Or MoveLbl.Text = "Edit Supplier" Then
                 PartyNameTxtMain.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedNameTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedIdTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
@@ -172,7 +172,7 @@ Public Class EditPartyHead
                 LedStateComboBox.Text = PartyHead.LedStateLabel1.Text
                 ShelfRentTXT.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(10).Value
             End If
-            If MoveLbl.Text = "Customers" Then
+            If MoveLbl.Text = "Customers" Or MoveLbl.Text = "Edit Customer" Then
                 PartyNameTxtMain.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedNameTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
                 LedIdTxt.Text = PartyHead.LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
@@ -263,6 +263,8 @@ Public Class EditPartyHead
     ''' unescaped.
     ''' </summary>
     Private Sub LedIdTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LedIdTxt.TextChanged
+        Dim caret As Integer = LedIdTxt.SelectionStart
+        Dim oldLen As Integer = LedIdTxt.Text.Length
         LedIdTxt.Text = LedIdTxt.Text.Replace("""", "")
         LedIdTxt.Text = LedIdTxt.Text.Replace("'", "")
         LedIdTxt.Text = LedIdTxt.Text.Replace("!", "")
@@ -270,6 +272,9 @@ Public Class EditPartyHead
         LedIdTxt.Text = LedIdTxt.Text.Replace("*", "")
         LedIdTxt.Text = LedIdTxt.Text.Replace("`", "")
         LedIdTxt.Text = LedIdTxt.Text.Replace("&", "")
+        If LedIdTxt.Text.Length <> oldLen Then
+            LedIdTxt.SelectionStart = Math.Max(0, caret - (oldLen - LedIdTxt.Text.Length))
+        End If
         ' Clearing the box leaves the previous filter in place, so the side grid keeps its last
         ' match list.
         If Not LedIdTxt.Text = "" Then
@@ -298,8 +303,8 @@ Public Class EditPartyHead
             LedgerHeadTblDataGridView.Columns(2).Visible = True
             LedgerHeadTblDataGridView.Columns(3).Visible = False
             ' A display name may contain apostrophes, so each one is doubled to keep the filter
-            ' string closed. Wildcard characters are passed through unchanged.
-            LedgerHeadTblBindingSource.Filter = "LedDisplayName Like '" & "%" & DisplayNameTxt.Text.Replace("'", "''") & "%" & "'"
+            ' string closed. Wildcard characters are wrapped in brackets so they match literally.
+            LedgerHeadTblBindingSource.Filter = "LedDisplayName Like '" & "%" & DisplayNameTxt.Text.Replace("'", "''").Replace("*", "[*]").Replace("%", "[%]") & "%" & "'"
         End If
     End Sub
     ''' <summary>
@@ -1435,6 +1440,8 @@ Public Class EditPartyHead
     ''' into the LIKE filter below. The stripped name is also the value saved as the new LedName.
     ''' </summary>
     Private Sub LedNameTxt_TextChanged(sender As System.Object, e As System.EventArgs) Handles LedNameTxt.TextChanged
+        Dim caret As Integer = LedNameTxt.SelectionStart
+        Dim oldLen As Integer = LedNameTxt.Text.Length
         LedNameTxt.Text = LedNameTxt.Text.Replace("""", "")
         LedNameTxt.Text = LedNameTxt.Text.Replace("'", "")
         LedNameTxt.Text = LedNameTxt.Text.Replace("!", "")
@@ -1442,6 +1449,9 @@ Public Class EditPartyHead
         LedNameTxt.Text = LedNameTxt.Text.Replace("*", "")
         LedNameTxt.Text = LedNameTxt.Text.Replace("`", "")
         LedNameTxt.Text = LedNameTxt.Text.Replace("&", "")
+        If LedNameTxt.Text.Length <> oldLen Then
+            LedNameTxt.SelectionStart = Math.Max(0, caret - (oldLen - LedNameTxt.Text.Length))
+        End If
         If Not LedNameTxt.Text = "" Then
             LedgerHeadTblDataGridView.Columns(0).Visible = True
             LedgerHeadTblDataGridView.Columns(1).Visible = False
