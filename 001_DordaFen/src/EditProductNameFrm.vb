@@ -398,6 +398,7 @@ L0:
     Private Sub deletebtn_Click(sender As Object, e As EventArgs) Handles deletebtn.Click
 
         ' The removal reaches the database through the UpdateAll below.
+        If ItemAddonsBindingSource.Current Is Nothing Then Exit Sub
         ItemAddonsBindingSource.RemoveCurrent()
         Me.Validate()
         Me.ItemAddonsBindingSource.EndEdit()
