@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
 ''' <summary>
 ''' Edits one ProjectHead row, identified by ProjectNoTxt and the current branch. Field captions
 ''' come from ProjectLabelsTBL, and the form is moved by dragging MoveLbl.
@@ -137,6 +138,10 @@ Public Class EditProject
 
     End Sub
 
+    Private Sub EditProject_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        con.Close()
+    End Sub
+
     Private Sub AddUpdateParameters(value As String)
         cmd.Parameters.AddWithValue("@Value", value)
         cmd.Parameters.AddWithValue("@ProjVcNo", ProjectNoTxt.Text)
@@ -228,9 +233,8 @@ Public Class EditProject
             cmd = con.CreateCommand
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "Update ProjectHead SET ProjectStartDate = @Value where ProjVcNo = @ProjVcNo and ProjBranch = @ProjBranch"
-            ' The value is stored as text, month first. The "/" in the format is replaced by the
-            ' current culture's date separator.
-            AddUpdateParameters(StartDtTxt.Value.ToString("MM/dd/yyyy"))
+            ' The value is stored as text, month first, always with "/" as the date separator.
+            AddUpdateParameters(StartDtTxt.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture))
 
 
             cmd.ExecuteNonQuery()
@@ -243,7 +247,7 @@ Public Class EditProject
             cmd = con.CreateCommand
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "Update ProjectHead SET ProjectEndDate = @Value where ProjVcNo = @ProjVcNo and ProjBranch = @ProjBranch"
-            AddUpdateParameters(EndDtTxt.Value.ToString("MM/dd/yyyy"))
+            AddUpdateParameters(EndDtTxt.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture))
 
 
             cmd.ExecuteNonQuery()
@@ -282,9 +286,14 @@ Public Class EditProject
             cmd = con.CreateCommand
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "Update ProjectHead SET ProjectEstimatedAmount = @Value where ProjVcNo = @ProjVcNo and ProjBranch = @ProjBranch"
-            ' Val reads only the leading number, so "1,500" gives 1, "12.5kg" gives 12.5 and "abc"
-            ' gives 0. CStr then writes that number using the current culture.
-            AddUpdateParameters(CStr(Val(EstimatedAmtTxt.Text)))
+            ' The amount is read with the current culture, so "1,500" gives 1500. Text that does not
+            ' parse falls back to Val, which reads only the leading number, so "12.5kg" gives 12.5
+            ' and "abc" gives 0. The number is then written using the invariant culture.
+            Dim estAmt As Double
+            If Not Double.TryParse(EstimatedAmtTxt.Text, NumberStyles.Number, CultureInfo.CurrentCulture, estAmt) Then
+                estAmt = Val(EstimatedAmtTxt.Text)
+            End If
+            AddUpdateParameters(estAmt.ToString(CultureInfo.InvariantCulture))
 
 
             cmd.ExecuteNonQuery()
