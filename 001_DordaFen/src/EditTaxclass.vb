@@ -415,7 +415,7 @@ Public Class EditTaxclass
                     cmd26.CommandType = CommandType.Text
                     cmd26.CommandText = "Update TaxHeadTbl SET TCDiscription = @Value Where TaxSpecifcID = @OldClass;"
                     cmd26.Parameters.AddWithValue("@Value", descriptiontxt.Text)
-                    cmd26.Parameters.AddWithValue("@OldClass", oldtaxclass.Text)
+                    cmd26.Parameters.AddWithValue("@OldClass", TaxClassID.Text)
                     cmd26.ExecuteNonQuery()
                     con26.Close()
 
