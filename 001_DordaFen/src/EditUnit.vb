@@ -56,12 +56,12 @@ Public Class EditUnit
             If NewUnit.Text = "" Then
                 MsgBox("Please Fill Compleately")
             Else
-                con2.ConnectionString = Form1.DTConText.Text
                 ' The connections are form fields reused across clicks, so one left open earlier
                 ' is closed before the connection string is reassigned.
                 If con2.State = ConnectionState.Open Then
                     con2.Close()
                 End If
+                con2.ConnectionString = Form1.DTConText.Text
                 con2.Open()
                 cmd2 = con2.CreateCommand
                 cmd2.CommandType = CommandType.Text
@@ -81,55 +81,55 @@ Public Class EditUnit
                 Else
                     Cursor = Cursors.WaitCursor
                     SaveAndClose.Enabled = False
-                    con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
-                    If con.State = ConnectionState.Open Then
+                    Try
+                        con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
+                        If con.State = ConnectionState.Open Then
+                            con.Close()
+                        End If
+                        ' All tables are updated in one transaction on this connection, so a
+                        ' failure partway leaves none of them holding the new name.
+                        con.Open()
+                        Dim tran As SqlTransaction = con.BeginTransaction()
+                        cmd = con.CreateCommand
+                        cmd.Transaction = tran
+                        cmd.CommandType = CommandType.Text
+                        cmd.CommandText = "Update TransactionsTBL SET MUnit = @NewUnit where MUnit = @OldUnit"
+                        cmd.Parameters.AddWithValue("@NewUnit", NewUnit.Text)
+                        cmd.Parameters.AddWithValue("@OldUnit", OldUnit.Text)
+                        cmd.ExecuteNonQuery()
+                        cmd = con.CreateCommand
+                        cmd.Transaction = tran
+                        cmd.CommandType = CommandType.Text
+                        cmd.CommandText = "Update ItemHeadTbl SET ItemUnit = @NewUnit where ItemUnit = @OldUnit"
+                        cmd.Parameters.AddWithValue("@NewUnit", NewUnit.Text)
+                        cmd.Parameters.AddWithValue("@OldUnit", OldUnit.Text)
+                        cmd.ExecuteNonQuery()
+                        cmd = con.CreateCommand
+                        cmd.Transaction = tran
+                        cmd.CommandType = CommandType.Text
+                        ' UnitTbl is renamed last, after the rows that use the old name.
+                        cmd.CommandText = "Update UnitTbl SET UnitName = @NewUnit where UnitName = @OldUnit"
+                        cmd.Parameters.AddWithValue("@NewUnit", NewUnit.Text)
+                        cmd.Parameters.AddWithValue("@OldUnit", OldUnit.Text)
+                        cmd.ExecuteNonQuery()
+                        tran.Commit()
                         con.Close()
-                    End If
-                    ' Each table is updated on its own connection with no shared transaction, so a
-                    ' failure partway leaves the earlier tables already holding the new name.
-                    con.Open()
-                    cmd = con.CreateCommand
-                    cmd.CommandType = CommandType.Text
-                    cmd.CommandText = "Update TransactionsTBL SET MUnit = @NewUnit where MUnit = @OldUnit"
-                    cmd.Parameters.AddWithValue("@NewUnit", NewUnit.Text)
-                    cmd.Parameters.AddWithValue("@OldUnit", OldUnit.Text)
-                    cmd.ExecuteNonQuery()
-                    con.Close()
-                    con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
-                    If con.State = ConnectionState.Open Then
-                        con.Close()
-                    End If
-                    con.Open()
-                    cmd = con.CreateCommand
-                    cmd.CommandType = CommandType.Text
-                    cmd.CommandText = "Update ItemHeadTbl SET ItemUnit = @NewUnit where ItemUnit = @OldUnit"
-                    cmd.Parameters.AddWithValue("@NewUnit", NewUnit.Text)
-                    cmd.Parameters.AddWithValue("@OldUnit", OldUnit.Text)
-                    cmd.ExecuteNonQuery()
-                    con.Close()
-                    con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
-                    If con.State = ConnectionState.Open Then
-                        con.Close()
-                    End If
-                    con.Open()
-                    cmd = con.CreateCommand
-                    cmd.CommandType = CommandType.Text
-                    ' UnitTbl is renamed last, after the rows that use the old name.
-                    cmd.CommandText = "Update UnitTbl SET UnitName = @NewUnit where UnitName = @OldUnit"
-                    cmd.Parameters.AddWithValue("@NewUnit", NewUnit.Text)
-                    cmd.Parameters.AddWithValue("@OldUnit", OldUnit.Text)
-                    cmd.ExecuteNonQuery()
-                    con.Close()
-                    ' The open unit list is only refilled when it is visible; otherwise it shows
-                    ' the old name until it is next loaded.
-                    If UnitOfMeasurementFrm.Visible Then
-                        UnitOfMeasurementFrm.UnitTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
-                        UnitOfMeasurementFrm.UnitTblTableAdapter.Fill(UnitOfMeasurementFrm.DordaFenDBDataSet.UnitTbl)
-                    End If
-                    MsgBox("Updated")
-                    Me.Close()
+                        ' The open unit list is only refilled when it is visible; otherwise it shows
+                        ' the old name until it is next loaded.
+                        If UnitOfMeasurementFrm.Visible Then
+                            UnitOfMeasurementFrm.UnitTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+                            UnitOfMeasurementFrm.UnitTblTableAdapter.Fill(UnitOfMeasurementFrm.DordaFenDBDataSet.UnitTbl)
+                        End If
+                        MsgBox("Updated")
+                        Me.Close()
 
-                    Cursor = Cursors.Default
+                    Catch
+                        SaveAndClose.Enabled = True
+                        Throw
+                    Finally
+                        con.Close()
+                        Cursor = Cursors.Default
+                    End Try
                 End If
             End If
         End If
