@@ -189,7 +189,7 @@ Class EditUnitConversion
 
         ' Price boxes hidden by permission still have to be filled here, and their text is still
         ' saved below. A LightPink barcode box also blocks saving.
-        If ItemCodeTextBox.Text = "" Or ConvNameTxt.Text = "" Or ConvBarcode.Text = "" Or BoxTxt.Text = "" Or PcsTxt.Text = "" Or UnitCombo.Text = "" Or CostTxt.Text = "" Or RetailTxt.Text = "" Or WholesaleTxt.Text = "" Or MRPTxt.Text = "" Or ConvBarcode.BackColor = Color.LightPink Then
+        If ItemCodeTextBox.Text = "" Or ConvNameTxt.Text = "" Or ConvBarcode.Text = "" Or BoxTxt.Text = "" Or PcsTxt.Text = "" Or Val(PcsTxt.Text) = 0 Or UnitCombo.Text = "" Or CostTxt.Text = "" Or RetailTxt.Text = "" Or WholesaleTxt.Text = "" Or MRPTxt.Text = "" Or ConvBarcode.BackColor = Color.LightPink Then
 
             MsgForm.MsgLabel.Text = "Please Fill Completely"
             MsgForm.Show()
