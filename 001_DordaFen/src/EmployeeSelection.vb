@@ -456,6 +456,7 @@ Public Class EmployeeSelection
     End Function
 
     Private Sub OkBtn_Click(sender As Object, e As EventArgs) Handles OkBtn.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         If MainTransaction2.Visible = True Then
             ' ChoseLBL is set by the caller. "Main" writes only the header; "Grid" also writes the
             ' current sale line. Any other value does nothing and leaves the form open.
