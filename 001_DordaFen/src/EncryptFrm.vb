@@ -4,7 +4,7 @@ Public Class EncryptFrm
         TextBox2.Clear()
         Dim strInput As String = TextBox1.Text
         For Each chrInput As String In strInput
-            TextBox2.Text += Chr(Asc(chrInput) + encyptfc)
+            TextBox2.Text += ChrW((AscW(chrInput) + encyptfc) Mod 65536)
         Next
     End Sub
 
@@ -12,7 +12,7 @@ Public Class EncryptFrm
         TextBox4.Clear()
         Dim strInput As String = TextBox3.Text
         For Each chrInput As String In strInput
-            TextBox4.Text += Chr(Asc(chrInput) - encyptfc)
+            TextBox4.Text += ChrW((AscW(chrInput) - encyptfc + 65536) Mod 65536)
         Next
     End Sub
 End Class
