@@ -176,7 +176,8 @@ Partial Public Class ExcelImportFrm
         ' counts from zero.
         TotCount.Text = Me.DataGridView1.RowCount
         ' With no current cell, for example when nothing has been loaded yet, CurrentCell is
-        ' Nothing and this line throws.
+        ' Nothing and the handler stops here.
+        If Me.DataGridView1.CurrentCell Is Nothing Then Exit Sub
         Index.Text = Me.DataGridView1.CurrentCell.RowIndex
         System.Threading.Thread.Sleep(100)
         ' The keys go to whichever control has focus, so the result follows the form's tab order.
