@@ -72,6 +72,9 @@ Partial Public Class ExcelImportFrm
     ''' used directly.
     ''' </summary>
     Private Sub webclient_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        Dim finishedClient = DirectCast(sender, WebClient)
+        RemoveHandler finishedClient.DownloadFileCompleted, AddressOf webclient_DownloadFileCompleted
+        finishedClient.Dispose()
         Cursor = Cursors.Default
         ' Must match the folder built in the link handler.
         Dim basePath = Path.Combine(My.Application.Info.DirectoryPath, "Downloads")
