@@ -244,6 +244,7 @@ Public Class ExpiryDashboard
         ' Fill must run before the loop. It replaces the table, so any quantities computed earlier
         ' are discarded.
         BatchHeadTableAdapter.Fill(DordaFenDBDataSet.BatchHead)
+        BatchHeadBindingSource.RemoveFilter()
         ' Loop through grid rows and calculate AvailableQty
         For Each row As DataGridViewRow In BatchHeadDataGridView.Rows
             If Not row.IsNewRow Then
