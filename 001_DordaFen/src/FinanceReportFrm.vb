@@ -42,6 +42,7 @@ Public Class FinanceReportFrm
         ' ClearBeforeFill is set, so balances from an earlier run are replaced by the stored
         ' values before recomputing.
         LedgerHeadTblTableAdapter.Fill(DordaFenDBDataSet.LedgerHeadTbl)
+        LedgerHeadTblBindingSource.RemoveFilter()
 
         ' Computed once per run. The Inventory queries below end on this date.
         InventoryLegerDate.Value = StartDate.Value.AddDays(-1)
@@ -50,7 +51,8 @@ Public Class FinanceReportFrm
         rcount = LedgerHeadTblDataGridView.RowCount() + 1
         ' The grid's CurrentRow follows the binding source position, so this MoveFirst and the
         ' MoveNext at the bottom step the loop through the ledgers. Only rows visible through
-        ' LedgerHeadTblBindingSource are walked, so any Filter it still holds applies here.
+        ' LedgerHeadTblBindingSource are walked, so the Filter left by a previous run is removed
+        ' above.
         LedgerHeadTblBindingSource.MoveFirst()
 
 
@@ -58,6 +60,7 @@ Public Class FinanceReportFrm
 
         ' rcount is RowCount + 1 and i starts at 1, so the loop runs once per visible row: 5 rows
         ' give i = 1 to 5. With no rows it does not run and CurrentRow is never read.
+        Try
         While (i < Val(rcount))
 
             Dim total_sale_today As String
@@ -216,12 +219,18 @@ Public Class FinanceReportFrm
             LedgerHeadTblBindingSource.MoveNext()
             i = i + 1
         End While
+        Finally
+            con.Close()
+        End Try
         LedgerHeadTblBindingSource.MoveFirst()
 
         ' Starts the section chain: Capital, Assets, Liabilities, Direct Expenses, Indirect
         ' Expenses, Direct Income, Indirect Income, Opening, then the difference and total rows.
         ' Each handler calls the next, so clicking any section button on its own appends that
         ' section and every one after it.
+        AccTBtblBindingSource.EndEdit()
+        DordaFenDBDataSet.AccTBtbl.Clear()
+        AccTBtblTableAdapter.Fill(DordaFenDBDataSet.AccTBtbl)
         CapitalBTN_Click(sender, e)
 
     End Sub
