@@ -106,7 +106,7 @@ Public Class FinishedGoodsFrm
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = MainTransaction2.TaxNoTXT.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MainTransaction2.ReferMain.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = MainTransaction2.DatePicMain.Value
-            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("HH:mm")
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = MainTransaction2.PricelistCombo.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = MainTransaction2.EmployeeTxt.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value = MainTransaction2.MSModeOfPaymentComboBox.Text
@@ -284,9 +284,9 @@ Public Class FinishedGoodsFrm
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = MainTransaction2.TaxNoTXT.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MainTransaction2.ReferMain.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = MainTransaction2.DatePicMain.Value
-            ' "hh" is the 12-hour clock and no AM/PM marker is added, so 14:30 and 02:30 are both
-            ' stored as "02:30".
-            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+            ' "HH" is the 24-hour clock, so 14:30 is stored as "14:30" and 02:30 as
+            ' "02:30".
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("HH:mm")
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = MainTransaction2.PricelistCombo.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = MainTransaction2.EmployeeTxt.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value = MainTransaction2.MSModeOfPaymentComboBox.Text
@@ -462,11 +462,15 @@ Public Class FinishedGoodsFrm
     ''' <summary>
     ''' Adds one voucher row per component listed in ItemGroupTblDataGridView, then restores the
     ''' search mode and closes the form. As an Async Sub it returns to its caller at the first
-    ''' Await, so the form stays open and keeps handling input until the last row is written. With
+    ''' Await, so the form stays open until the last row is written; its Add button and the voucher
+    ''' are disabled meanwhile, and the voucher is enabled again however the loop ends. With
     ''' no component rows the loop is skipped and the form closes at once.
     ''' </summary>
     Private Async Sub AddSubItems()
         Dim v As Integer
+        AddGroup.Enabled = False
+        MainTransaction2.Enabled = False
+        Try
         For v = 0 To ItemGroupTblDataGridView.RowCount - 1
             ' The search mode is reapplied for every component.
             MainTransaction2.ItemSearchModeComboBox.Text = "Item Code Search"
@@ -485,7 +489,7 @@ Public Class FinishedGoodsFrm
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = MainTransaction2.TaxNoTXT.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MainTransaction2.ReferMain.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = MainTransaction2.DatePicMain.Value
-            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+            MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("HH:mm")
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = MainTransaction2.PricelistCombo.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = MainTransaction2.EmployeeTxt.Text
             MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value = MainTransaction2.MSModeOfPaymentComboBox.Text
@@ -647,6 +651,9 @@ Public Class FinishedGoodsFrm
             ' text is set. The loop resumes on the UI thread, so the grid writes stay on it.
             Await Task.Delay(500)
         Next
+        Finally
+            MainTransaction2.Enabled = True
+        End Try
 
         ' SearchSelection holds the search mode to restore after the item code searches. It must
         ' be set before this form is used, or its designer text "Label2" is written back.
