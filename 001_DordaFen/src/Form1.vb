@@ -212,7 +212,8 @@ Partial Public Class Form1
         End If
 
         ' Any error jumps to L0 and skips the remaining steps without a message. This includes the
-        ' error raised when DBverTBL already has the column.
+        ' error raised when DBverTBL already has the column; a failure to connect is reported by
+        ' LoginBtn_Click, which calls this first. L0 closes a connection left open.
         On Error GoTo L0
 
         ' The string built above already sets Persist Security Info=True, so the repeated key has
@@ -225,6 +226,9 @@ Partial Public Class Form1
         con342.Close()
 
 L0:
+        If con342.State = System.Data.ConnectionState.Open Then
+            con342.Close()
+        End If
 
     End Sub
 
