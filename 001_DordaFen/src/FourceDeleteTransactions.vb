@@ -36,6 +36,7 @@ Public Class FourceDeleteTransactions
         ' Only the voucher number is checked. The branch and voucher texts are sent as they
         ' appear, so a branch or voucher name with no rows deletes nothing.
         If vcnotxt.Text <> "" Then
+            Using scope As New System.Transactions.TransactionScope()
 
             ' Stock transfer rows are matched on MTransactionBranch instead of MBranch. Every
             ' table after this one uses the same key for all voucher types.
@@ -73,8 +74,8 @@ Public Class FourceDeleteTransactions
                 con.Close()
             End If
 
-            ' Each delete runs and commits on its own connection. An exception in a later step
-            ' leaves the earlier deletes in place, skips the rest and shows no message.
+            ' Each delete runs on its own connection inside one transaction scope. An exception in a
+            ' later step rolls back the earlier deletes, skips the rest and shows no message.
             con1.ConnectionString = Form1.DTConText.Text + ";Persist Security Info=True"
             If con1.State = ConnectionState.Open Then
                 con1.Close()
@@ -147,6 +148,8 @@ Public Class FourceDeleteTransactions
             cmdTXSdel.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
             cmdTXSdel.ExecuteNonQuery()
             conTXSdel.Close()
+            scope.Complete()
+            End Using
 
             ' This is shown whenever all six statements ran, even if none of them matched a row.
             MsgBox("Deleted")
