@@ -44,7 +44,9 @@ Public Class FullTraining
         For a = i To 0 Step -1
 
             If FlowLayoutPanel1.Controls(a).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim old As Control = FlowLayoutPanel1.Controls(a)
                 FlowLayoutPanel1.Controls.RemoveAt(a)
+                old.Dispose()
             End If
 
         Next
@@ -83,7 +85,7 @@ Public Class FullTraining
         Dim url As String
         Dim link As Uri = Nothing
 
-        url = sender.Tag.ToString
+        url = If(sender.Tag, "").ToString
         ' Only absolute http or https links are opened. Anything else, including an empty tag,
         ' does nothing.
         If Uri.TryCreate(url, UriKind.Absolute, link) AndAlso (link.Scheme = Uri.UriSchemeHttp OrElse link.Scheme = Uri.UriSchemeHttps) Then
@@ -137,7 +139,7 @@ Public Class FullTraining
 
     Private Sub ModuleCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ModuleCombo.SelectedIndexChanged
         ' Filter first, so the rebuilt buttons show only the rows left in the grid.
-        Trainin_TBLBindingSource.Filter = "Module = '" & ModuleCombo.Text & "'"
+        Trainin_TBLBindingSource.Filter = "Module = '" & ModuleCombo.Text.Replace("'", "''") & "'"
         addbtn_Click(sender, e)
 
     End Sub
