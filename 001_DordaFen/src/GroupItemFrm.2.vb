@@ -63,21 +63,26 @@ Partial Public Class GroupItemFrm
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
-        ' The adapter takes its connection string from Form1's DTConText on every tick, so it must
-        ' be set before the fill below runs.
-        Me.ItemGroupTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
-        Me.ItemGroupTblTableAdapter.FillByBPMainItemCode(Me.DordaFenDBDataSet.ItemGroupTbl, ItemCode.Text)
-        ' TC starts as the string 0, and each cell is added to it with late-bound +, which adds
-        ' numbers rather than joining text.
-        Dim TC As String = 0
-        ' Sums column index 7, the eighth grid column, over every row the fill just loaded.
-        For i = 0 To Me.ItemGroupTblDataGridView.RowCount - 1
-            TC = TC + Me.ItemGroupTblDataGridView.Rows(i).Cells(7).Value
-        Next
-        totalcosttxt.Text = TC
+        Try
+            ' The adapter takes its connection string from Form1's DTConText on every tick, so it must
+            ' be set before the fill below runs.
+            Me.ItemGroupTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
+            Me.ItemGroupTblTableAdapter.FillByBPMainItemCode(Me.DordaFenDBDataSet.ItemGroupTbl, ItemCode.Text)
+            ' TC starts as the string 0, and each cell is added to it with late-bound +, which adds
+            ' numbers rather than joining text.
+            Dim TC As String = 0
+            ' Sums column index 7, the eighth grid column, over every row the fill just loaded.
+            For i = 0 To Me.ItemGroupTblDataGridView.RowCount - 1
+                TC = TC + Me.ItemGroupTblDataGridView.Rows(i).Cells(7).Value
+            Next
+            totalcosttxt.Text = TC
+        Catch ex As System.Exception
+            Timer1.Enabled = False
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
 
         ' Turning the timer off here makes each enable run one load and total. If the fill or the
-        ' sum throws, this line is skipped and the next tick tries again.
+        ' sum throws, the error is shown and the timer is still turned off.
         Timer1.Enabled = False
     End Sub
 End Class
