@@ -75,20 +75,20 @@ Public Class GroupItemsFrm
     Private Sub Search2S_TextChanged(sender As Object, e As EventArgs) Handles Search2S.TextChanged
         If Search2S.Text <> "" Then
             If ComboBox1.Text = "Item Name Search" Then
-                ItemHeadTblBindingSource1.Filter = "ItemName Like '%" & Search2S.Text & "%'"
+                ItemHeadTblBindingSource1.Filter = "ItemName Like '%" & Search2S.Text.Replace("'", "''") & "%'"
             End If
             If ComboBox1.Text = "Item Code Search" Then
-                ItemHeadTblBindingSource1.Filter = "ItemCode Like '%" & Search2S.Text & "%'"
+                ItemHeadTblBindingSource1.Filter = "ItemCode Like '%" & Search2S.Text.Replace("'", "''") & "%'"
             End If
             If ComboBox1.Text = "Barcode Scan" Then
-                ItemHeadTblBindingSource1.Filter = "ItemBarcode = '" & Search2S.Text & "'"
+                ItemHeadTblBindingSource1.Filter = "ItemBarcode = '" & Search2S.Text.Replace("'", "''") & "'"
             End If
             If ComboBox1.Text = "Def Language Search" Then
-                ItemHeadTblBindingSource1.Filter = "ItemNameOthLang Like '%" & Search2S.Text & "%'"
+                ItemHeadTblBindingSource1.Filter = "ItemNameOthLang Like '%" & Search2S.Text.Replace("'", "''") & "%'"
 
             End If
             If ComboBox1.Text = "Description Search" Then
-                ItemHeadTblBindingSource1.Filter = "ItemDescription Like '%" & Search2S.Text & "%'"
+                ItemHeadTblBindingSource1.Filter = "ItemDescription Like '%" & Search2S.Text.Replace("'", "''") & "%'"
 
             End If
         End If
@@ -248,19 +248,19 @@ Public Class GroupItemsFrm
         End If
         If SearchText2.Text <> "" Then
             If ItemSearchModeComboBox.Text = "Item Name Search" Then
-                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemName Like '%" & SearchText2.Text & "%'"
+                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Item Code Search" Then
-                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemCode Like '%" & SearchText2.Text & "%'"
+                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemCode Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Barcode Scan" Then
-                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemBarcode = '" & SearchText2.Text & "'"
+                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemBarcode = '" & SearchText2.Text.Replace("'", "''") & "'"
             End If
             If ItemSearchModeComboBox.Text = "Def Language Search" Then
-                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemNameOthLang Like '%" & SearchText2.Text & "%'"
+                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemNameOthLang Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Description Search" Then
-                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemDescription Like '%" & SearchText2.Text & "%'"
+                Me.ItemHeadTblBindingSource.Filter = "ItemMode = 'GROUP ITEMS'and ItemDescription Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
         End If
     End Sub
