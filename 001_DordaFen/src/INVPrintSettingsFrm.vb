@@ -48,8 +48,22 @@ Public Class INVPrintSettingsFrm
             ComboBox2.Text = InvoiceFrm.ComboBox2.Text
         End If
 
-        ' When both screens are visible this block runs second and its values win. InvoiceQPFrm is
-        ' not read here, so with only it open the fields start blank.
+        If InvoiceQPFrm.Visible Then
+            ComboBox2.Items.Clear()
+            Dim path As String = Environment.CurrentDirectory + "\Templates\Invoices"
+
+            Dim list() As String = IO.Directory.GetFiles(path)
+            For Each file As String In list
+                ComboBox2.Items.Add(IO.Path.GetFileNameWithoutExtension(file))
+            Next
+
+            PageSizeTemplateComboBox.Text = InvoiceQPFrm.PageSizeTemplateComboBox.Text
+            PrintWidthTextBox.Text = InvoiceQPFrm.PrintWidthTextBox.Text
+            PrintHeightTextBox.Text = InvoiceQPFrm.PrintHeightTextBox.Text
+            ComboBox2.Text = InvoiceQPFrm.ComboBox2.Text
+        End If
+
+        ' When an invoice screen is visible too, this block runs last and its values win.
         If JournalPrintFrm.Visible Then
             ComboBox2.Items.Clear()
             Dim path As String = Environment.CurrentDirectory + "\Templates\Vouchers"
