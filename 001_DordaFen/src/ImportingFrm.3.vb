@@ -170,7 +170,6 @@ Partial Public Class ImportingFrm
 
 
                                 Me.TransactionsTBLDataGridView1.CurrentRow.Cells(50).Value = Val(ConvCostPriceTextBox.Text)
-                                Me.TransactionsTBLDataGridView1.CurrentRow.Cells(50).Value = Val(ItemCostRateTextBox.Text)
                                 Me.TransactionsTBLDataGridView1.CurrentRow.Cells(123).Value = Val(ConvLastCostTextBox.Text)
                                 Me.TransactionsTBLDataGridView1.CurrentRow.Cells(125).Value = Val(ConvAverageCostTextBox.Text)
                                 Me.TransactionsTBLDataGridView1.CurrentRow.Cells(127).Value = Val(ConvLandingCostTextBox.Text)
@@ -451,17 +450,17 @@ Partial Public Class ImportingFrm
                             ' L0. The fields not yet copied keep their previous values, and the
                             ' import carries on.
                             On Error GoTo L0
-                            MainTransaction2.RefTxt1.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(12).Value
-                            MainTransaction2.RefTxt2.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(13).Value
-                            MainTransaction2.RefTxt3.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(14).Value
-                            MainTransaction2.RefTxt4.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(15).Value
-                            MainTransaction2.RefTxt5.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(16).Value
-                            MainTransaction2.RefTxt6.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(17).Value
-                            MainTransaction2.RefTxt7.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(18).Value
-                            MainTransaction2.RefTxt8.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(19).Value
-                            MainTransaction2.RefTxt9.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(20).Value
-                            MainTransaction2.RefTxt10.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(21).Value
-                            MainTransaction2.NarrationTxt.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(24).Value
+                            MainTransaction2.RefTxt1.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(12).Value)
+                            MainTransaction2.RefTxt2.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(13).Value)
+                            MainTransaction2.RefTxt3.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(14).Value)
+                            MainTransaction2.RefTxt4.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(15).Value)
+                            MainTransaction2.RefTxt5.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(16).Value)
+                            MainTransaction2.RefTxt6.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(17).Value)
+                            MainTransaction2.RefTxt7.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(18).Value)
+                            MainTransaction2.RefTxt8.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(19).Value)
+                            MainTransaction2.RefTxt9.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(20).Value)
+                            MainTransaction2.RefTxt10.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(21).Value)
+                            MainTransaction2.NarrationTxt.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(24).Value)
 L0:
 
                             MainTransaction2.ImportedFetchTXT.Text = "IMPORTED"
