@@ -45,7 +45,6 @@ Partial Public Class ImportingFrm
                                 ' follow this filter.
                                 UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & TransactionsTBLDataGridView1.CurrentRow.Cells(17).Value & "'and ConvMainUnit ='" & TransactionsTBLDataGridView1.CurrentRow.Cells(20).Value & "'"
                                 TransactionsTBLDataGridView1.CurrentRow.Cells(50).Value = Val(ConvCostPriceTextBox.Text)
-                                TransactionsTBLDataGridView1.CurrentRow.Cells(50).Value = Val(ItemCostRateTextBox.Text)
                                 TransactionsTBLDataGridView1.CurrentRow.Cells(123).Value = Val(ConvLastCostTextBox.Text)
                                 TransactionsTBLDataGridView1.CurrentRow.Cells(125).Value = Val(ConvAverageCostTextBox.Text)
                                 TransactionsTBLDataGridView1.CurrentRow.Cells(127).Value = Val(ConvLandingCostTextBox.Text)
@@ -137,9 +136,9 @@ Partial Public Class ImportingFrm
                             ' The status is rechecked after every row, and the later checks
                             ' override the earlier ones. After the last row it is "STOPE" when no
                             ' row is marked Imported and "Imported" when every row is. It is
-                            ' "Partially Imported" when at least one row is marked Non Imported
-                            ' and some are imported.
-                            If Val(nonimportcountlbl.Text) > 0 Then
+                            ' "Partially Imported" when some rows, but not all, are marked
+                            ' Imported.
+                            If Val(importcountlbl.Text) > 0 Then
                                 StatusTxt.Text = "Partially Imported"
                             End If
                             If Val(importcountlbl.Text) = 0 Then
@@ -175,9 +174,9 @@ Partial Public Class ImportingFrm
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(5).Value = MainTransaction2.TaxNoTXT.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(6).Value = MainTransaction2.ReferMain.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(7).Value = MainTransaction2.DatePicMain.Value
-                                    ' hh is the 12-hour hour with no AM/PM marker, so 14:30 and
-                                    ' 02:30 are both stored as 02:30.
-                                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(8).Value = (MainTransaction2.TimePicMain.Value).ToString("hh:mm")
+                                    ' HH is the 24-hour hour, so 14:30 and 02:30 are stored
+                                    ' apart.
+                                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(8).Value = (MainTransaction2.TimePicMain.Value).ToString("HH:mm")
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(9).Value = MainTransaction2.PricelistCombo.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(10).Value = MainTransaction2.EmployeeTxt.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells.Item(11).Value = MainTransaction2.MSModeOfPaymentComboBox.Text
@@ -333,21 +332,20 @@ Partial Public Class ImportingFrm
 
                             ' The error handler set here stays in force until the procedure exits,
                             ' not only over the reference fields below. A DBNull in any of header
-                            ' cells 12 to 21 or 24 raises an error on assignment to Text and jumps
-                            ' to SKIPPING. Every field after the failing one, the narration
-                            ' included, is then left unchanged while the import still goes on.
+                            ' cells 12 to 21 or 24 is written to its field as an empty string, so
+                            ' every field, the narration included, is taken from the source.
                             On Error GoTo SKIPPING
-                            MainTransaction2.RefTxt1.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(12).Value
-                            MainTransaction2.RefTxt2.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(13).Value
-                            MainTransaction2.RefTxt3.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(14).Value
-                            MainTransaction2.RefTxt4.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(15).Value
-                            MainTransaction2.RefTxt5.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(16).Value
-                            MainTransaction2.RefTxt6.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(17).Value
-                            MainTransaction2.RefTxt7.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(18).Value
-                            MainTransaction2.RefTxt8.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(19).Value
-                            MainTransaction2.RefTxt9.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(20).Value
-                            MainTransaction2.RefTxt10.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(21).Value
-                            MainTransaction2.NarrationTxt.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(24).Value
+                            MainTransaction2.RefTxt1.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(12).Value & ""
+                            MainTransaction2.RefTxt2.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(13).Value & ""
+                            MainTransaction2.RefTxt3.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(14).Value & ""
+                            MainTransaction2.RefTxt4.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(15).Value & ""
+                            MainTransaction2.RefTxt5.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(16).Value & ""
+                            MainTransaction2.RefTxt6.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(17).Value & ""
+                            MainTransaction2.RefTxt7.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(18).Value & ""
+                            MainTransaction2.RefTxt8.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(19).Value & ""
+                            MainTransaction2.RefTxt9.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(20).Value & ""
+                            MainTransaction2.RefTxt10.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(21).Value & ""
+                            MainTransaction2.NarrationTxt.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(24).Value & ""
 SKIPPING:
                             ' Marks the target voucher as holding imported lines.
                             MainTransaction2.ImportedFetchTXT.Text = "IMPORTED"
