@@ -11,6 +11,7 @@ Public Class InquiryMgmt
     Private drag As Boolean
     Private mousex As Integer
     Private mousey As Integer
+    Private whatsappadd As WebBrowser
 
     Private Sub MoveLbl_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MoveLbl.MouseMove
         If drag Then
@@ -53,6 +54,13 @@ Public Class InquiryMgmt
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Close()
+    End Sub
+
+    Private Sub InquiryMgmt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If whatsappadd IsNot Nothing Then
+            whatsappadd.Dispose()
+            whatsappadd = Nothing
+        End If
     End Sub
 
     Private Sub InquiryStatusTblBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles InquiryStatusTblBindingNavigatorSaveItem.Click
@@ -268,7 +276,9 @@ Public Class InquiryMgmt
     Private Sub WhatsAppBtn_Click(sender As Object, e As EventArgs) Handles WhatsAppBtn.Click
         Try
 
-            Dim whatsappadd As New WebBrowser
+            If whatsappadd Is Nothing Then
+                whatsappadd = New WebBrowser
+            End If
             ' Spaces in the message text become "+" for the query string. The phone number comes
             ' from the label bound to inqMobile.
             whatsappadd.Navigate("whatsapp://send?phone=" & InqMobileLabel1.Text & "&text=" & WhatsAppBtn.Text.Replace(" ", "+") & "")
