@@ -347,6 +347,7 @@ Partial Public Class InvQuickPrintFrm
                     ' on the UI thread.
                     Clipboard.SetImage(resizedImage)
                     RichTextBox1.Paste()
+                    resizedImage.Dispose()
                     ' This ends the image's line so the transfer ID starts below it.
                     RichTextBox1.AppendText(Environment.NewLine)
 
