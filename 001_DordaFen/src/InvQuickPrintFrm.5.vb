@@ -343,6 +343,7 @@ Partial Public Class InvQuickPrintFrm
 
                     ' Paste image at cursor location:
                     RichTextBox1.Paste()
+                    scaledQR.Dispose()
                     ' The newline makes the transfer ID text start on its own line below the
                     ' image.
                     RichTextBox1.AppendText(Environment.NewLine)
