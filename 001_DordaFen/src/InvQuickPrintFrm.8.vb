@@ -383,6 +383,7 @@ Partial Public Class InvQuickPrintFrm
                     ' the image at the caret set just above.
                     Clipboard.SetImage(resized)
                     RichTextBox1.Paste()
+                    resized.Dispose()
                     RichTextBox1.AppendText(Environment.NewLine)
                 End If
 
