@@ -340,6 +340,7 @@ Partial Public Class InvQuickPrintFrm
                     ' on the UI (STA) thread.
                     Clipboard.SetImage(resized)
                     RichTextBox1.Paste()
+                    resized.Dispose()
                     ' Ends the image line so the text after it starts on a new line.
                     RichTextBox1.AppendText(Environment.NewLine)
 
