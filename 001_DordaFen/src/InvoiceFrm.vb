@@ -9,10 +9,9 @@ Partial Public Class InvoiceFrm
     Private Sub InvoiceFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ViewReport.Enabled = False
         Me.ComboBox2.Items.Clear()
-        ' The template folder is resolved against the process working directory, while the saved
-        ' template and size files below are read from My.Application.Info.DirectoryPath. The two
-        ' point to the same install only when the program is started from its own folder.
-        Dim folderPath As String = Environment.CurrentDirectory & "\Templates\Invoices"
+        ' The template folder is resolved against My.Application.Info.DirectoryPath, the same
+        ' folder from which the saved template and size files below are read.
+        Dim folderPath As String = My.Application.Info.DirectoryPath & "\Templates\Invoices"
         ' Every file in the folder becomes an entry, whatever its extension. GetFiles throws if
         ' the folder does not exist.
         For Each RDLfile As String In Directory.GetFiles(folderPath)
@@ -35,13 +34,13 @@ Partial Public Class InvoiceFrm
             ' The fill loads every line with this invoice number. This filter keeps only lines of
             ' this voucher name whose MBranch and MTransactionBranch are both the current branch
             ' and whose MPrint is 'Yes'.
-            Me.TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VcNameTxt.Text & "'and MInvNo ='" & VcNoTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "' and MTransactionBranch = '" & MdiMainFrm.branchlbl.Text & "'and MPrint ='Yes'"
+            Me.TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and MInvNo ='" & VcNoTxt.Text.Replace("'", "''") & "'and MBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "' and MTransactionBranch = '" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'and MPrint ='Yes'"
 
             Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
             ' The same two steps are used here: fetch by invoice number, then filter by voucher
             ' name and branch. No MPrint condition applies to these rows.
             Me.TransactionSingleTBLTableAdapter.FillByMSInvNo(Me.DordaFenDBDataSet.TransactionSingleTBL, VcNoTxt.Text)
-            Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VcNameTxt.Text & "'and MSInvNo ='" & VcNoTxt.Text & "'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+            Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and MSInvNo ='" & VcNoTxt.Text.Replace("'", "''") & "'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
             '**************************
             '*  Voucher Setting Table *'
             '**************************
@@ -73,7 +72,7 @@ Partial Public Class InvoiceFrm
             Me.LedgerVoucherTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
             Me.LedgerVoucherTBLTableAdapter.FillByLedSinVoucherNameLedSinBranchLedSinVoucherNo(Me.DordaFenDBDataSet.LedgerVoucherTBL, VcNameTxt.Text, MdiMainFrm.branchlbl.Text, VcNoTxt.Text)
             ' The three fill keys are repeated as a filter on the binding source.
-            Me.LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherName = '" & VcNameTxt.Text & "'and LedSinBranch ='" & MdiMainFrm.branchlbl.Text & "'and LedSinVoucherNo ='" & VcNoTxt.Text & "'"
+            Me.LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and LedSinBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'and LedSinVoucherNo ='" & VcNoTxt.Text.Replace("'", "''") & "'"
             '**************************
             '*  Project Head Table         *'
             '**************************
@@ -83,17 +82,17 @@ Partial Public Class InvoiceFrm
             ' passed to the fill and written back as text into the filter on the next line, for
             ' example '12'.
             Me.ProjectHeadTableAdapter.FillByProjVcNoProjBranchEquel(Me.DordaFenDBDataSet.ProjectHead, Val(ProjectReferNo.Text), MdiMainFrm.branchlbl.Text)
-            Me.ProjectHeadBindingSource.Filter = "ProjVcNo = '" & Val(ProjectReferNo.Text) & "'and ProjBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+            Me.ProjectHeadBindingSource.Filter = "ProjVcNo = '" & Val(ProjectReferNo.Text) & "'and ProjBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
         Else
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
             Me.TransactionsTBLTableAdapter.FillByMInvNo(Me.DordaFenDBDataSet.TransactionsTBL, VcNoTxt.Text)
             ' Same as the Stock Transfer filter without the MTransactionBranch condition, so lines
             ' of any transaction branch are kept.
-            Me.TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VcNameTxt.Text & "'and MInvNo ='" & VcNoTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MPrint ='Yes'"
+            Me.TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and MInvNo ='" & VcNoTxt.Text.Replace("'", "''") & "'and MBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'and MPrint ='Yes'"
 
             Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
             Me.TransactionSingleTBLTableAdapter.FillByMSInvNo(Me.DordaFenDBDataSet.TransactionSingleTBL, VcNoTxt.Text)
-            Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VcNameTxt.Text & "'and MSInvNo ='" & VcNoTxt.Text & "'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+            Me.TransactionSingleTBLBindingSource.Filter = "MSVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and MSInvNo ='" & VcNoTxt.Text.Replace("'", "''") & "'and MSBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
             '**************************
             '*  Voucher Setting Table *'
             '**************************
@@ -119,13 +118,13 @@ Partial Public Class InvoiceFrm
             '**************************
             Me.LedgerVoucherTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
             Me.LedgerVoucherTBLTableAdapter.FillByLedSinVoucherNameLedSinBranchLedSinVoucherNo(Me.DordaFenDBDataSet.LedgerVoucherTBL, VcNameTxt.Text, MdiMainFrm.branchlbl.Text, VcNoTxt.Text)
-            Me.LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherName = '" & VcNameTxt.Text & "'and LedSinBranch ='" & MdiMainFrm.branchlbl.Text & "'and LedSinVoucherNo ='" & VcNoTxt.Text & "'"
+            Me.LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and LedSinBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'and LedSinVoucherNo ='" & VcNoTxt.Text.Replace("'", "''") & "'"
             '**************************
             '*  Project Head Table         *'
             '**************************
             Me.ProjectHeadTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
             Me.ProjectHeadTableAdapter.FillByProjVcNoProjBranchEquel(Me.DordaFenDBDataSet.ProjectHead, Val(ProjectReferNo.Text), MdiMainFrm.branchlbl.Text)
-            Me.ProjectHeadBindingSource.Filter = "ProjVcNo = '" & Val(ProjectReferNo.Text) & "'and ProjBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+            Me.ProjectHeadBindingSource.Filter = "ProjVcNo = '" & Val(ProjectReferNo.Text) & "'and ProjBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
         End If
 
         ' Preselection is keyed on column 1 of the current row of the voucher settings grid, which
