@@ -30,6 +30,7 @@ Partial Public Class ItemWiseTransactionReport
         End If
 
         i = 0
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
 
         ' Each AddNew row becomes the grid's current row, which is why the copy writes through
         ' CurrentRow. Cells are copied by position from 0 to 55, so both grids need the same
