@@ -138,6 +138,8 @@ Partial Public Class ItemWiseTransactionReport
         dsrows = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
         ' Totals are written row by row through the binding position, so the walk must start at
         ' the first summary row.
+        ' Any earlier sort is cleared so the rows keep their places while totals are written.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
         For FieldCount = 1 To Val(dsrows) - 1
             Dim amounts1, amounts11 As String
