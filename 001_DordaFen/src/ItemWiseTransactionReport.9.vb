@@ -13,6 +13,8 @@ Partial Public Class ItemWiseTransactionReport
         ' position. So the form is shown before any row is touched.
         SummariseItemWiseTransactions.Show()
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         '-------------Check and remove if any row is there
         If SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount <> "0" Then
             ' Clears whatever a previous click left in the summary grid, so repeated clicks do not
