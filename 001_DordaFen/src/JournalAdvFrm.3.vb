@@ -279,9 +279,9 @@ values(
         Alter.Checked = False
 
 
-        ' Each stage jumps to the next label on any error, so a failed query still lets the grid
-        ' clearing, copying, header fields and totals run.
-        On Error GoTo L0
+        ' A failed query stops the load and disables saving; each later stage jumps to the next
+        ' label on any error, so grid clearing, copying, header fields and totals still run.
+        On Error GoTo LoadErr
         ' Lines are read into the hidden DataGridView1 first and then copied into the bound grid
         ' below.
         con1.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
@@ -419,6 +419,14 @@ L3:
         End If
 
         Me.Cursor = Cursors.Default
+        Exit Sub
+LoadErr:
+        ' The timers that call this load are stopped first, so the message does not repeat.
+        loadclictimer.Enabled = False
+        Timer1.Enabled = False
+        SaveBtn2.Enabled = False
+        Me.Cursor = Cursors.Default
+        MsgBox("Voucher could not be loaded: " + Err.Description)
     End Sub
 
     Private Sub VCDate_ValueChanged(sender As System.Object, e As System.EventArgs) Handles VCDate.ValueChanged
@@ -455,7 +463,7 @@ L3:
         LedgerMainTBLTableAdapter.FillByLedLedgerName(Me.DordaFenDBDataSet.LedgerMainTBL, PayFromCombo.Text)
         ' The adapter fills by ledger name only; date range and branch are applied afterwards
         ' through the binding source filter.
-        LedgerMainTBLBindingSource.Filter() = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedLedgerName ='" + PayFromCombo.Text + "'and LedBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+        LedgerMainTBLBindingSource.Filter() = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedLedgerName ='" + PayFromCombo.Text.Replace("'", "''") + "'and LedBranch ='" + MdiMainFrm.branchlbl.Text + "'"
         Dim tal11 As String
         tal11 = 0
         For i = 0 To LedgerMainTBLDataGridView1.RowCount - 1 Step +1
@@ -483,7 +491,7 @@ L3:
         LedgerMainTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         ' Same balance as Button12, but for the ledger in LedgerCombo instead of PayFromCombo.
         LedgerMainTBLTableAdapter.FillByLedLedgerName(Me.DordaFenDBDataSet.LedgerMainTBL, LedgerCombo.Text)
-        LedgerMainTBLBindingSource.Filter() = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedLedgerName ='" + LedgerCombo.Text + "'and LedBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+        LedgerMainTBLBindingSource.Filter() = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedLedgerName ='" + LedgerCombo.Text.Replace("'", "''") + "'and LedBranch ='" + MdiMainFrm.branchlbl.Text + "'"
         Dim tal11 As String
         tal11 = 0
         For i = 0 To LedgerMainTBLDataGridView1.RowCount - 1 Step +1
