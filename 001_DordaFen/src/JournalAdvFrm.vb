@@ -222,7 +222,9 @@ Partial Public Class JournalAdvFrm
         End If
 
         MenueFrm.VouvhrTemp.Text = TittleHead.Text
-        MenueFrm.VCTypeTemp.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
+        If VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing Then
+            MenueFrm.VCTypeTemp.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
+        End If
 
         ' Permissions are read from the row for this user and voucher. "Block" in a column
         ' disables the matching button.
@@ -233,6 +235,7 @@ Partial Public Class JournalAdvFrm
             SqlConnection.ClearAllPools()
             Timer1.Enabled = False
             MsgBox("User Permission Blocked")
+            Exit Sub
 
         End If
 
