@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 Public Class JournalEditFrm
     Dim drag As Boolean
     Dim mousex As Integer
@@ -24,7 +22,6 @@ Public Class JournalEditFrm
     End Sub
 
     Private Sub JournalEditFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         Me.LedgerHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.LedgerHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.LedgerHeadTbl)
     End Sub
