@@ -84,9 +84,9 @@ Partial Public Class JournalPrintFrm
         ReportViewer1.RefreshReport()
         ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
 
-        ' A row must be current here, or CurrentRow is Nothing and this line fails. The template
-        ' name is written to cell index 52 so the choice is saved with the voucher setting.
-        VoucherSettingTBLDataGridView.CurrentRow.Cells(52).Value = ComboBox2.Text
+        ' When a row is current, the template name is written to cell index 52 so the choice is
+        ' saved with the voucher setting.
+        If VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing Then VoucherSettingTBLDataGridView.CurrentRow.Cells(52).Value = ComboBox2.Text
         ' Validate and EndEdit commit the pending grid edit to the dataset. Without them, Update
         ' would not see the new template name.
         Me.Validate()
@@ -102,7 +102,7 @@ Partial Public Class JournalPrintFrm
     End Sub
     Private Sub ViewReport_Click(sender As Object, e As EventArgs) Handles ViewReport.Click
         ' An error in printing, closing or clearing the pools jumps to the end. The remaining
-        ' steps are skipped and no message is shown.
+        ' steps are skipped and the error message is shown.
         On Error GoTo L0
         ReportViewer1.PrintDialog()
         ' The form closes after the print dialog whether the user printed or cancelled.
@@ -110,7 +110,9 @@ Partial Public Class JournalPrintFrm
         ' This clears every pooled SqlClient connection in the process, not only the ones this
         ' form used.
         Data.SqlClient.SqlConnection.ClearAllPools()
+        Exit Sub
 L0:
+        MsgBox(Err.Description)
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
