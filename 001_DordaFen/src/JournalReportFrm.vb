@@ -8,8 +8,15 @@ Public Class JournalReportFrm
 
     Public Sub ExportVisibleColumnsToExcel(ByVal dgv As DataGridView)
         Dim xlApp As Excel.Application = New Excel.Application()
-        Dim xlWorkBook As Excel.Workbook = xlApp.Workbooks.Add()
-        Dim xlWorkSheet As Excel.Worksheet = CType(xlWorkBook.Sheets(1), Excel.Worksheet)
+        Dim xlWorkBooks As Excel.Workbooks = xlApp.Workbooks
+        Dim xlWorkBook As Excel.Workbook = xlWorkBooks.Add()
+        Dim xlSheets As Excel.Sheets = xlWorkBook.Sheets
+        Dim xlWorkSheet As Excel.Worksheet = CType(xlSheets(1), Excel.Worksheet)
+        Dim allCells As Excel.Range = Nothing
+        Dim topLeft As Excel.Range = Nothing
+        Dim bottomRight As Excel.Range = Nothing
+        Dim writeRange As Excel.Range = Nothing
+        Dim usedColumns As Excel.Range = Nothing
 
         Try
             xlApp.Visible = False
@@ -42,15 +49,17 @@ Public Class JournalReportFrm
                 Next
             Next
 
-            Dim topLeft As Excel.Range = CType(xlWorkSheet.Cells(1, 1), Excel.Range)
-            Dim bottomRight As Excel.Range = CType(xlWorkSheet.Cells(totalRows + 1, totalCols), Excel.Range)
-            ' The worksheet's default property returns the range spanning the two corner cells.
-            Dim writeRange As Excel.Range = CType(xlWorkSheet(topLeft, bottomRight), Excel.Range)
+            allCells = xlWorkSheet.Cells
+            topLeft = CType(allCells(1, 1), Excel.Range)
+            bottomRight = CType(allCells(totalRows + 1, totalCols), Excel.Range)
+            ' The worksheet's Range call returns the range spanning the two corner cells.
+            writeRange = CType(xlWorkSheet.Range(topLeft, bottomRight), Excel.Range)
 
             ' The whole block is written in one COM call rather than one call per cell.
             writeRange.Value2 = dataArray
 
-            xlWorkSheet.Columns.AutoFit()
+            usedColumns = xlWorkSheet.Columns
+            usedColumns.AutoFit()
 
             Dim sfd As SaveFileDialog = New SaveFileDialog()
             sfd.Filter = "Excel Files (*.xlsx)|*.xlsx"
@@ -69,8 +78,15 @@ Public Class JournalReportFrm
             xlWorkBook.Close(False)
             xlApp.Quit()
 
+            ReleaseObject(usedColumns)
+            ReleaseObject(writeRange)
+            ReleaseObject(bottomRight)
+            ReleaseObject(topLeft)
+            ReleaseObject(allCells)
             ReleaseObject(xlWorkSheet)
+            ReleaseObject(xlSheets)
             ReleaseObject(xlWorkBook)
+            ReleaseObject(xlWorkBooks)
             ReleaseObject(xlApp)
         End Try
     End Sub
