@@ -119,7 +119,7 @@ Partial Public Class Journalfrm3
             SqlConnection.ClearAllPools()
             Timer1.Enabled = False
             MsgBox("User Permission Blocked")
-
+            Exit Sub
         End If
         If UsrPrmissDataGridView.CurrentRow.Cells(6).Value = "Block" Then
             LoadBtn.Enabled = False
