@@ -599,7 +599,7 @@ values(
 
             Else
                 ' Any runtime error from here jumps to label 10. The remaining print and close
-                ' steps are skipped with no message, even though the voucher is already saved.
+                ' steps are skipped and the error is shown, even though the voucher is already saved.
                 On Error GoTo 10
                 ' A print mode other than the two tested leaves the form open after a completed
                 ' save.
@@ -620,6 +620,7 @@ values(
 
                 End If
 10:
+                If Err.Number <> 0 Then MsgBox(Err.Description)
             End If
         Else
             ' Vouchers with more than one entry, and single entries that are not customer or
@@ -640,6 +641,7 @@ values(
 
             End If
 20:
+        If Err.Number <> 0 Then MsgBox(Err.Description)
         End If
 
 
