@@ -416,7 +416,9 @@ values(
         Me.Cursor = Cursors.WaitCursor
         Alter.Checked = False
         'Main Table
-        On Error GoTo L0
+        ' A failed query stops the load and disables saving, so the previous voucher's lines are
+        ' not taken over under this number.
+        On Error GoTo LoadErr
         con1.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
         If con1.State = ConnectionState.Open Then
             con1.Close()
@@ -533,7 +535,7 @@ L3:
         BillAmountNet.Text = BillAmountNet.Text.Replace(",", String.Empty)
 
         'Check bill wise Settle before delete
-        On Error GoTo L4
+        On Error GoTo LoadErr
         con6.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
         If con6.State = ConnectionState.Open Then
             con6.Close()
@@ -591,6 +593,16 @@ L4:
 
         End If
         Me.Cursor = Cursors.Default
+        Exit Sub
+LoadErr:
+        ' The timers that call this load are stopped first, so the message does not repeat. The
+        ' voucher counts as not loaded, so neither save nor delete acts on it.
+        loadclicktimer.Enabled = False
+        Timer1.Enabled = False
+        Alter.Checked = False
+        SaveBtn2.Enabled = False
+        Me.Cursor = Cursors.Default
+        MsgBox("Voucher could not be loaded: " + Err.Description)
     End Sub
     Private Sub VCDate_ValueChanged(sender As Object, e As EventArgs) Handles VCDate.ValueChanged
 
