@@ -31,7 +31,7 @@ Partial Public Class Journalfrm3
         Next
         ' The balance is the column 1 total minus the column 2 total. For example, 500 and 200
         ' show as 300.
-        Button13.Text = Val(i) - Val(r)
+        Button13.Text = CDbl(i) - CDbl(r)
         Cursor = Cursors.Default
     End Sub
 
@@ -53,11 +53,14 @@ Partial Public Class Journalfrm3
         For co As Integer = 0 To LedgerMainTBLDataGridView1.RowCount - 1
             r += LedgerMainTBLDataGridView1.Rows(co).Cells(2).Value
         Next
-        Button2.Text = Val(i) - Val(r)
+        Button2.Text = CDbl(i) - CDbl(r)
         Cursor = Cursors.Default
     End Sub
 
     Private Sub LedgerVoucherTBLDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles LedgerVoucherTBLDataGridView.DoubleClick
+        If LedgerVoucherTBLDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         ' The MDI parent is set before Show, and the fields are filled after it.
         JournalEditFrm.MdiParent = MdiMainFrm
         JournalEditFrm.Show()
