@@ -86,6 +86,7 @@ Public Class KOTPrint
         Section1.Text = Details
         MyDetailsFile.Close()
 L0:
+        On Error GoTo -1
         On Error GoTo L1
 
         Dim AppSettingPath1 As String
@@ -102,6 +103,7 @@ L0:
 L1:
 
 
+        On Error GoTo -1
         On Error GoTo L2
 
         Dim AppSettingPath2 As String
@@ -116,6 +118,7 @@ L1:
         Section2.Text = Details2
         MyDetailsFile2.Close()
 L2:
+        On Error GoTo -1
         On Error GoTo L3
 
         Dim AppSettingPath3 As String
@@ -130,6 +133,7 @@ L2:
         Section2Printer.Text = Details3
         MyDetailsFile3.Close()
 L3:
+        On Error GoTo -1
         On Error GoTo L4
 
         Dim AppSettingPath4 As String
@@ -144,6 +148,7 @@ L3:
         Section3.Text = Details4
         MyDetailsFile4.Close()
 L4:
+        On Error GoTo -1
         On Error GoTo L5
 
         Dim AppSettingPath5 As String
@@ -160,6 +165,7 @@ L4:
 L5:
 
 
+        On Error GoTo -1
         On Error GoTo L6
 
         Dim AppSettingPath6 As String
@@ -174,6 +180,7 @@ L5:
         Section4.Text = Details6
         MyDetailsFile6.Close()
 L6:
+        On Error GoTo -1
         On Error GoTo L7
 
         Dim AppSettingPath7 As String
@@ -189,6 +196,7 @@ L6:
         MyDetailsFile7.Close()
 L7:
 
+        On Error GoTo -1
         On Error GoTo L8
         Dim AppSettingPath8 As String
         AppSettingPath8 = My.Application.Info.DirectoryPath
@@ -213,6 +221,7 @@ L7:
 L8:
 
 
+        On Error GoTo -1
         On Error GoTo L9
         Dim AppSettingPath9 As String
         AppSettingPath9 = My.Application.Info.DirectoryPath
@@ -231,6 +240,7 @@ L8:
 
         MyDetailsFile9.Close()
 L9:
+        On Error GoTo -1
         On Error GoTo L10
         Dim AppSettingPath10 As String
         AppSettingPath10 = My.Application.Info.DirectoryPath
@@ -249,6 +259,7 @@ L9:
 
         MyDetailsFile10.Close()
 L10:
+        On Error GoTo -1
         On Error GoTo L11
 
         Dim AppSettingPath11 As String
@@ -316,7 +327,7 @@ L11:
         On Error GoTo L0
 
 
-        Dim currentRow As Integer = 0
+        Static currentRow As Integer = 0
         Dim dgv As DataGridView = TransactionsTBLDataGridView
         ' The item lines use Verdana 12 bold. The header lines use the fonts set on FontDialog1
         ' (Arial 8.25) and FontDialogBold (Arial 8.25 bold).
@@ -407,6 +418,7 @@ L11:
 
 
 L0:
+        currentRow = 0
 
     End Sub
 
@@ -638,7 +650,7 @@ L0:
         On Error GoTo L0
 
 
-        Dim currentRow As Integer = 0
+        Static currentRow As Integer = 0
         Dim dgv As DataGridView = SectionGrid2
         Dim DFont As Font = New Font("Verdana", 12, FontStyle.Bold)
         Dim SF As New StringFormat
@@ -708,6 +720,7 @@ L0:
 
 
 L0:
+        currentRow = 0
 
     End Sub
     ''' <summary>
@@ -754,7 +767,7 @@ L0:
         On Error GoTo L0
 
 
-        Dim currentRow As Integer = 0
+        Static currentRow As Integer = 0
         Dim dgv As DataGridView = SectionGrid3
         Dim DFont As Font = New Font("Verdana", 12, FontStyle.Bold)
         Dim SF As New StringFormat
@@ -824,6 +837,7 @@ L0:
 
 
 L0:
+        currentRow = 0
 
     End Sub
     ''' <summary>
@@ -871,7 +885,7 @@ L0:
         On Error GoTo L0
 
 
-        Dim currentRow As Integer = 0
+        Static currentRow As Integer = 0
         Dim dgv As DataGridView = SectionGrid4
         Dim DFont As Font = New Font("Verdana", 12, FontStyle.Bold)
         Dim SF As New StringFormat
@@ -941,6 +955,7 @@ L0:
 
 
 L0:
+        currentRow = 0
 
     End Sub
     ''' <summary>
