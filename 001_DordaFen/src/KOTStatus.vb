@@ -11,22 +11,25 @@ Public Class KOTStatus
         If con2.State = ConnectionState.Open Then
             con2.Close()
         End If
+        Dim DBresponceID5 As String = Nothing
+        Dim DR5 As SqlDataReader
         con2.Open()
+        Try
         cmd2 = con2.CreateCommand
         cmd2.CommandType = CommandType.Text
         cmd2.CommandText = "Select KOTStatus FROM KOTStatusTBL WHERE KOTStatus = @KOTStatus"
         cmd2.Parameters.Add("@KOTStatus", SqlDbType.VarChar).Value = TextBox1.Text
         cmd2.ExecuteNonQuery()
-        Dim DBresponceID5 As String
-        Dim DR5 As SqlDataReader
         DR5 = cmd2.ExecuteReader()
         If DR5.Read Then
             DBresponceID5 = DR5.Item(0).ToString
         End If
-        con2.Close()
-        ' DBresponceID5 stays Nothing when no row matches, and VB treats Nothing as "", so an
-        ' empty box also stops here with this message.
-        If TextBox1.Text = DBresponceID5 Then
+        Finally
+            con2.Close()
+        End Try
+        ' DBresponceID5 stays Nothing when no row matches, so it is only compared when a row
+        ' was found.
+        If DBresponceID5 IsNot Nothing AndAlso TextBox1.Text = DBresponceID5 Then
             MsgBox("Area already exist")
             Exit Sub
         End If
@@ -52,6 +55,7 @@ values(
         If ConnectionNew.State = ConnectionState.Open Then
             ConnectionNew.Close()
         End If
+        Try
         ConnectionNew.Open()
         Dim i As Integer = sqlCommand.ExecuteNonQuery()
 
@@ -64,7 +68,9 @@ values(
             MsgBox("Error")
 
         End If
-        ConnectionNew.Close()
+        Finally
+            ConnectionNew.Close()
+        End Try
 
         TextBox1.Text = ""
 
