@@ -145,8 +145,8 @@ Partial Public Class KOT_OrderTaking
                     End Using
                 End Using
 
-                ' The item update has its own Try, so a failure here still lets the status update,
-                ' vacating and message run.
+                ' The item update has its own Try; a failure here is passed on to the outer Catch,
+                ' so the status update, vacating and message do not run.
                 Try '_____ 23jan 2024
 
                     Using conn As New SqlConnection(Form1.DTConText.Text)
@@ -171,7 +171,7 @@ Partial Public Class KOT_OrderTaking
                         End Using
                     End Using
                 Catch ex As Exception
-
+                    Throw
                 End Try
                 '__________________________
 
@@ -192,7 +192,7 @@ Partial Public Class KOT_OrderTaking
                 Exit Sub
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
 
@@ -269,7 +269,13 @@ Partial Public Class KOT_OrderTaking
         ' equals this literal is kept.
         For i As Integer = Me.FlowLayoutPanel2.Controls.Count - 1 To 0 Step -1
             If Me.FlowLayoutPanel2.Controls.Item(i).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = Me.FlowLayoutPanel2.Controls.Item(i)
+                Dim oldFont As Font = oldCtl.Font
                 Me.FlowLayoutPanel2.Controls.RemoveAt(i)
+                Dim oldBtn As Button = TryCast(oldCtl, Button)
+                If oldBtn IsNot Nothing AndAlso oldBtn.Image IsNot Nothing Then oldBtn.Image.Dispose()
+                oldCtl.Dispose()
+                If oldFont IsNot Me.FlowLayoutPanel2.Font Then oldFont.Dispose()
             End If
         Next
 
@@ -310,8 +316,8 @@ Partial Public Class KOT_OrderTaking
             Decimal.TryParse(If(Me.ItemHeadTblDataGridView.Rows(y).Cells(bnn).Value, "0").ToString(), tbtxtprice)
 
             btn.Text = tbtxtname & vbCrLf & "(" & tbtxtprice.ToString("0.000") & ")"
-            ' Name keeps the barcode, which also names the picture file. Tag keeps the value of
-            ' cell 4.
+            ' Name keeps cell 3 (ItemCode), which also names the picture file. Tag keeps cell 4
+            ' (ItemBarcode), which BtnItm_Click2 filters on.
             btn.Name = tbtxtbarcode
             btn.Tag = tbtxtitemcode
 
@@ -422,7 +428,7 @@ Partial Public Class KOT_OrderTaking
 
         ' Add-ons open only for the exact text "Enable". This comes after cells 10, 11 and 18 are
         ' set because OpenAddOns copies them.
-        If Me.ItemHeadTblDataGridView.CurrentRow.Cells(41).Value = "Enable" Then
+        If Convert.ToString(Me.ItemHeadTblDataGridView.CurrentRow.Cells(41).Value) = "Enable" Then
             OpenAddOns()
         End If
 
@@ -462,7 +468,7 @@ Partial Public Class KOT_OrderTaking
         Dim pcs As Decimal = CDec(KOT_ItemsDataGridView.CurrentRow.Cells(16).Value)             ' col-16
         ' This is the same cell 19 percentage that Additemtolist divided out. Multiplying by it
         ' again undoes that division, apart from the two 3-decimal roundings.
-        Dim addOnPct As Decimal = CDec(KOT_ItemsDataGridView.CurrentRow.Cells(19).Value)       ' col-19 (%)
+        Dim addOnPct As Decimal = If(IsDBNull(KOT_ItemsDataGridView.CurrentRow.Cells(19).Value), 0D, CDec(KOT_ItemsDataGridView.CurrentRow.Cells(19).Value))       ' col-19 (%)
 
         '--- 2. price after add-on, rounded to 3 dp ---------------------------------------------------
         Dim priceAfterAddOn As Decimal =
