@@ -17,13 +17,19 @@ Partial Public Class KOT_OrderTaking
     ''' </summary>
     Private TittleTemp As String
 
+    ''' <summary>
+    ''' Set by SaveKOTOrder when the order header could not be inserted.
+    ''' </summary>
+    Private KOTOrderSaveFailed As Boolean
+
     Friend WithEvents UserOR As System.Windows.Forms.DataGridViewTextBoxColumn
 
 #Region "Transactions"
     Private Sub SaveKOTOrder()
 
-        ' Any exception from the insert is caught here with no message. OrderStartBtn_Click then
-        ' goes on to UpdateStatus and the item save either way.
+        ' Any exception from the insert is shown and recorded in KOTOrderSaveFailed, so
+        ' OrderStartBtn_Click stops before UpdateStatus and the item save.
+        KOTOrderSaveFailed = False
         Try
             Using con As New SqlConnection(Form1.DTConText.Text)
                 Dim query As String = "INSERT INTO KOT_OrdersV2 (OrderNo, Branch, OrderType, PriceList, Location, TablePlatform, Customer, MobileNo, DeliveryAddress, CheckInTime, ElapsedTime, CheckoutTime, ReferenceNo, OrderStatus, Waiter, Amount, PaymentStatus, KitchenStatus, OrderMainNo, UserOR) VALUES (@OrderNo, @Branch, @OrderType, @PriceList, @Location, @TablePlatform, @Customer, @MobileNo, @DeliveryAddress, @CheckInTime, @ElapsedTime, @CheckoutTime, @ReferenceNo, @OrderStatus, @Waiter, @Amount, @PaymentStatus, @KitchenStatus, @OrderMainNo, @UserOR)"
@@ -66,13 +72,14 @@ Partial Public Class KOT_OrderTaking
                 End Using
             End Using
         Catch ex As Exception
-
+            KOTOrderSaveFailed = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
     End Sub
     ''' <summary>
-    ''' Marks the selected section head row as being served by the chosen waiter. Unlike
+    ''' Marks the selected section head row as being served by the chosen waiter. As in
     ''' SaveKOTOrder, a failure here is shown to the user.
     ''' </summary>
     Private Sub UpdateStatus()
@@ -237,6 +244,7 @@ Partial Public Class KOT_OrderTaking
             ' leaves there becomes the order number on both the header and the items.
             GenOrderNo()
             SaveKOTOrder()
+            If KOTOrderSaveFailed Then Exit Sub
             UpdateStatus()
             CollectingInfo()
             PrepareKOT()
