@@ -239,9 +239,9 @@ Partial Public Class KOT_OrderTaking
                 ' a name, the earlier one takes the item.
                 Dim itemSection As String = row.Cells(14).Value.ToString().Trim()
                 Dim itemName As String = row.Cells(11).Value.ToString().Trim()
-                ' The quantity is rounded to a whole number for the ticket, so a weighed 0.25
-                ' prints as 0.
-                Dim qty As String = Convert.ToDecimal(row.Cells(16).Value).ToString("0")
+                ' The quantity keeps up to three decimals for the ticket, so a weighed 0.25
+                ' prints as 0.25.
+                Dim qty As String = Convert.ToDecimal(row.Cells(16).Value).ToString("0.###")
 
                 ' The quantity is padded to 5 characters, so "2" becomes "2    ". A quantity of 5
                 ' or more characters runs straight into the item name.
@@ -372,8 +372,9 @@ Partial Public Class KOT_OrderTaking
         Try
             PrintDoc.Print()
         Catch ex As Exception
-            ' Print errors are swallowed with no message, but the Finally block still unhooks and
+            ' Print errors are reported with a message, and the Finally block still unhooks and
             ' disposes the document.
+            MessageBox.Show(PrinterName & ": " & ex.Message)
             Exit Sub
         Finally
             RemoveHandler PrintDoc.PrintPage, AddressOf PrintDoc_PrintPage
@@ -488,11 +489,13 @@ Partial Public Class KOT_OrderTaking
 
     Private Sub QtyPleisBtn_Click(sender As Object, e As EventArgs) Handles QtyPleisBtn.Click
         ' Column 16 is the quantity that PrepareKOT prints. No lower bound is applied here.
+        If KOT_ItemsDataGridView.CurrentRow Is Nothing Then Exit Sub
         KOT_ItemsDataGridView.CurrentRow.Cells(16).Value += 1
         CalculateTotals()
     End Sub
 
     Private Sub QtyNegBtn_Click(sender As Object, e As EventArgs) Handles QtyNegBtn.Click
+        If Convert.ToDecimal(KOT_ItemsDataGridView.CurrentRow.Cells(16).Value) <= 1 Then Exit Sub
         KOT_ItemsDataGridView.CurrentRow.Cells(16).Value -= 1
         CalculateTotals()
     End Sub
