@@ -62,13 +62,13 @@ Partial Public Class KOT_OrderTaking
         RadioButton1.Checked = False
         ' Columns: 7 customer, 8 mobile, 9 address, 15 employee, 3 order type, 1 order number, 6
         ' order reference.
-        MainTransaction2.PartyMain.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(7).Value
-        MainTransaction2.PartyMOB.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(8).Value
-        MainTransaction2.PartyAddressTxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(9).Value
+        MainTransaction2.PartyMain.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(7).Value)
+        MainTransaction2.PartyMOB.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(8).Value)
+        MainTransaction2.PartyAddressTxt.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(9).Value)
         MainTransaction2.EmployeeTxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(15).Value
         MainTransaction2.ordertypttxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(3).Value
         MainTransaction2.OrderIDTxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(1).Value
-        MainTransaction2.orderrefertxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(6).Value
+        MainTransaction2.orderrefertxt.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(6).Value)
         MainTransaction2.TaxModeCmb.Text = "Rate Excluded Tax"
         AddToSales()
     End Sub
@@ -78,13 +78,13 @@ Partial Public Class KOT_OrderTaking
     Private Sub BilltoAll_Click(sender As Object, e As EventArgs) Handles BilltoAll.Click
         RadioButton2.Checked = False
         RadioButton1.Checked = False
-        MainTransaction2.PartyMain.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(7).Value
-        MainTransaction2.PartyMOB.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(8).Value
-        MainTransaction2.PartyAddressTxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(9).Value
+        MainTransaction2.PartyMain.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(7).Value)
+        MainTransaction2.PartyMOB.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(8).Value)
+        MainTransaction2.PartyAddressTxt.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(9).Value)
         MainTransaction2.EmployeeTxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(15).Value
         MainTransaction2.ordertypttxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(3).Value
         MainTransaction2.OrderIDTxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(1).Value
-        MainTransaction2.orderrefertxt.Text = KOT_OrdersV2DataGridView.CurrentRow.Cells(6).Value
+        MainTransaction2.orderrefertxt.Text = Convert.ToString(KOT_OrdersV2DataGridView.CurrentRow.Cells(6).Value)
         MainTransaction2.TaxModeCmb.Text = "Rate Excluded Tax"
         AddToSales()
 
@@ -170,6 +170,7 @@ Partial Public Class KOT_OrderTaking
     ''' is the caption, column 6 the optional reference and column 7 the status.
     ''' </summary>
     Public Sub Deliveryflow()
+        DisposePanelControls(DeliveryLayoutPanel)
         DeliveryLayoutPanel.Controls.Clear()
         For Each row As DataGridViewRow In KOT_OrderSectionHeadDataGridView.Rows
             If row.IsNewRow Then Continue For
@@ -213,6 +214,15 @@ Partial Public Class KOT_OrderTaking
 
             AddHandler button.Click, AddressOf BtnItmDelivery_Click
             DeliveryLayoutPanel.Controls.Add(button)
+        Next
+    End Sub
+
+    Private Sub DisposePanelControls(panel As Control)
+        For i As Integer = panel.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = panel.Controls(i)
+            Dim f As Font = c.Font
+            c.Dispose()
+            If f IsNot panel.Font Then f.Dispose()
         Next
     End Sub
 
@@ -272,6 +282,7 @@ Partial Public Class KOT_OrderTaking
     ''' handler.
     ''' </summary>
     Public Sub Takeawayflow()
+        DisposePanelControls(TakeawayFlowLayoutPanel)
         TakeawayFlowLayoutPanel.Controls.Clear()
         For Each row As DataGridViewRow In KOT_OrderSectionHeadDataGridView.Rows
             If row.IsNewRow Then Continue For
@@ -361,6 +372,7 @@ Partial Public Class KOT_OrderTaking
     ''' click handler.
     ''' </summary>
     Public Sub DriveThroughflow()
+        DisposePanelControls(DriveThroughFlowLayoutPanel)
         DriveThroughFlowLayoutPanel.Controls.Clear()
         For Each row As DataGridViewRow In KOT_OrderSectionHeadDataGridView.Rows
             If row.IsNewRow Then Continue For
@@ -451,6 +463,7 @@ Partial Public Class KOT_OrderTaking
     ''' BtnItmPlatforms_Click.
     ''' </summary>
     Public Sub Platformsflow()
+        DisposePanelControls(PlatformsFlowLayoutPanel)
         PlatformsFlowLayoutPanel.Controls.Clear()
         For Each row As DataGridViewRow In KOT_OrderSectionHeadDataGridView.Rows
             If row.IsNewRow Then Continue For
