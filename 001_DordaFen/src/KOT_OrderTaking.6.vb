@@ -410,7 +410,15 @@ Partial Public Class KOT_OrderTaking
             If FlowLayoutPanel2.Controls(j).Text = "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then Continue For
 
             ' The loop runs backwards because RemoveAt shifts every later control down one index.
+            Dim oldCtrl As Control = FlowLayoutPanel2.Controls(j)
             FlowLayoutPanel2.Controls.RemoveAt(j)
+            Dim oldBtn As Button = TryCast(oldCtrl, Button)
+            If oldBtn IsNot Nothing AndAlso oldBtn.Image IsNot Nothing Then
+                Dim oldImg As Image = oldBtn.Image
+                oldBtn.Image = Nothing
+                oldImg.Dispose()
+            End If
+            oldCtrl.Dispose()
 
         Next
 
