@@ -48,7 +48,7 @@ Partial Public Class KOTfrm
                         importcountlbl.Text = 0
                         nonimportcountlbl.Text = 0
 
-                        Dim importcount As Integer = TransactionsTBLDataGridView1.RowCount + 1
+                        Dim importcount As Integer = TransactionsTBLDataGridView1.RowCount
 
                         ' Each pass works on CurrentRow and advances with MoveNext, so the grid
                         ' has to follow TransactionsTBLBindingSource's position. The loop starts
@@ -208,7 +208,7 @@ Partial Public Class KOTfrm
                         ' rounding values and both saves below still run.
                         If StatusTxt.Text <> "STOPE" Then
 
-                            Dim counter2 = TransactionsTBLDataGridView1.RowCount + 1
+                            Dim counter2 = TransactionsTBLDataGridView1.RowCount
                             TransactionsTBLBindingSource.MoveFirst()
                             For m = 1 To Val(counter2)
 
@@ -226,7 +226,7 @@ Partial Public Class KOTfrm
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = MainTransaction2.TaxNoTXT.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MainTransaction2.ReferMain.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = MainTransaction2.DatePicMain.Value
-                                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+                                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("HH:mm")
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = MainTransaction2.PricelistCombo.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = MainTransaction2.EmployeeTxt.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value = MainTransaction2.MSModeOfPaymentComboBox.Text
