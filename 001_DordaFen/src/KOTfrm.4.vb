@@ -68,7 +68,11 @@ Partial Public Class KOTfrm
         ' yet. Only a control whose Text equals this exact literal is kept.
         For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
             If FlowLayoutPanel1.Controls.Item(i).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel1.Controls.Item(i)
+                Dim oldFont As Font = oldCtl.Font
                 FlowLayoutPanel1.Controls.RemoveAt(i)
+                oldCtl.Dispose()
+                If oldFont IsNot FlowLayoutPanel1.Font Then oldFont.Dispose()
             End If
         Next
 
@@ -165,7 +169,11 @@ Partial Public Class KOTfrm
 
         For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
             If FlowLayoutPanel1.Controls.Item(i).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel1.Controls.Item(i)
+                Dim oldFont As Font = oldCtl.Font
                 FlowLayoutPanel1.Controls.RemoveAt(i)
+                oldCtl.Dispose()
+                If oldFont IsNot FlowLayoutPanel1.Font Then oldFont.Dispose()
             End If
         Next
 
@@ -285,10 +293,10 @@ Partial Public Class KOTfrm
                     ' and control jumps to L0, where the form still closes.
                     On Error GoTo L0
 
-                    MainTransaction2.PartyMOB.Text = OrderMgmtDataGridView.CurrentRow.Cells(6).Value
-                    MainTransaction2.PartyMain.Text = OrderMgmtDataGridView.CurrentRow.Cells(0).Value
-                    MainTransaction2.TaxNoTXT.Text = OrderMgmtDataGridView.CurrentRow.Cells(7).Value
-                    MainTransaction2.PartyAddressTxt.Text = OrderMgmtDataGridView.CurrentRow.Cells(8).Value
+                    MainTransaction2.PartyMOB.Text = Convert.ToString(OrderMgmtDataGridView.CurrentRow.Cells(6).Value)
+                    MainTransaction2.PartyMain.Text = Convert.ToString(OrderMgmtDataGridView.CurrentRow.Cells(0).Value)
+                    MainTransaction2.TaxNoTXT.Text = Convert.ToString(OrderMgmtDataGridView.CurrentRow.Cells(7).Value)
+                    MainTransaction2.PartyAddressTxt.Text = Convert.ToString(OrderMgmtDataGridView.CurrentRow.Cells(8).Value)
 L0:
 
                     Me.Close()
@@ -497,6 +505,7 @@ L0:
     Function GridCellEnter() As String
 
         On Error GoTo L0
+        Me.DordaFenDBDataSet.TransactionsTBL.Clear()
         TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         ' Loads "Hold" transactions that match the voucher name in TittleHead, the branch, the
         ' order reference in column 0 and the order ID in column 12.
