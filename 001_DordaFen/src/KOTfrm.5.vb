@@ -41,7 +41,13 @@ Partial Public Class KOTfrm
             ' Walk backwards so RemoveAt does not shift the indexes still to visit; every control
             ' is dropped unless its text equals this literal exactly.
             If FlowLayoutPanel1.Controls(m).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel1.Controls(m)
+                Dim oldFont As Font = oldCtl.Font
                 FlowLayoutPanel1.Controls.RemoveAt(m)
+                oldCtl.Dispose()
+                If oldFont IsNot FlowLayoutPanel1.Font Then
+                    oldFont.Dispose()
+                End If
             End If
         Next
         ' Buttons follow the grid rows after the floor filter, so only the chosen floor's orders
