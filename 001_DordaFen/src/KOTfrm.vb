@@ -9,6 +9,7 @@ Partial Public Class KOTfrm
         ' otherwise UpdateAll would not see that edit.
         Me.Validate()
         Me.TransactionSingleTBLBindingSource.EndEdit()
+        Me.TransactionsTBLBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
     End Sub
 
@@ -94,8 +95,8 @@ Partial Public Class KOTfrm
         ' The party filter comes from MainTransaction2, so that form's PartyMain box must hold the
         ' intended party.
         Me.TransactionsTBLTableAdapter.FillByMVoucherNameMPartyMBranch(Me.DordaFenDBDataSet.TransactionsTBL, CStr(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value), MainTransaction2.PartyMain.Text, BranchCombo.Text)
-        VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "'and VoucherBranch ='" & BranchCombo.Text & "'"
-        TransactionsTBLBindingSource.Filter = "MInvNo = '" & TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value & "'and MVoucherName ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "'and MBranch ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value & "'"
+        VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and VoucherBranch ='" & BranchCombo.Text.Replace("'", "''") & "'"
+        TransactionsTBLBindingSource.Filter = "MInvNo = '" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value).Replace("'", "''") & "'and MVoucherName ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MBranch ='" & Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
         Me.TransactionsTBLDataGridView1.Visible = True
 
         Me.ImportAgainBtn.Enabled = True
