@@ -13,21 +13,22 @@ Public Class KSAQRFrm
         txtSellerName.Focus()
     End Sub
     ''' <summary>
-    ''' Each field is the tag, then the value's UTF-8 byte count, then the value, because the joined
-    ''' string is later sent as UTF-8. For example, "Bobs Records" gives a length of 12.
+    ''' Each field is the tag, then the value's UTF-8 byte count, then the value's UTF-8 bytes, each
+    ''' byte held as one character so the joined string maps back to bytes one for one through
+    ''' ISO-8859-1. For example, "Bobs Records" gives a length of 12.
     ''' </summary>
     Private Function getTLV(tag As Integer, value As String) As String
         Dim sRet As String
         sRet = Chr(tag)
-        sRet = sRet + Chr(System.Text.Encoding.UTF8.GetByteCount(value))
-        sRet = sRet + value
+        sRet = sRet + ChrW(System.Text.Encoding.UTF8.GetByteCount(value))
+        sRet = sRet + System.Text.Encoding.GetEncoding(28591).GetString(System.Text.Encoding.UTF8.GetBytes(value))
         Return sRet
     End Function
     Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
         dtpNow.Value = Now()
         ' The "s" format gives yyyy-MM-ddTHH:mm:ss, such as 2022-04-25T15:30:00, and then Z is
         ' added.
-        Dim sDate As String = String.Format("{0:s}", dtpNow.Value) & "Z"
+        Dim sDate As String = String.Format("{0:s}", dtpNow.Value.ToUniversalTime()) & "Z"
         txtTimeStamp.Text = sDate
         Try
 
@@ -37,10 +38,10 @@ Public Class KSAQRFrm
             str2 = getTLV(2, Trim(txtVATNumber.Text))
             str3 = getTLV(3, Trim(txtTimeStamp.Text))
             ' Val returns 0 for non-numeric text, so the field becomes "0.00".
-            str4 = getTLV(4, Format((Val(txtInvoiceTotal.Text)), "0.00"))
-            str5 = getTLV(5, Format((Val(txtVATTotal.Text)), "0.00"))
+            str4 = getTLV(4, Format((parseAmount(txtInvoiceTotal.Text)), "0.00"))
+            str5 = getTLV(5, Format((parseAmount(txtVATTotal.Text)), "0.00"))
             str6 = str1 + str2 + str3 + str4 + str5
-            Dim toEncodeAsBytes As Byte() = System.Text.ASCIIEncoding.UTF8.GetBytes(str6)
+            Dim toEncodeAsBytes As Byte() = System.Text.Encoding.GetEncoding(28591).GetBytes(str6)
             Dim returnValue As String = System.Convert.ToBase64String(toEncodeAsBytes)
             txtResult.Text = returnValue
 
@@ -54,4 +55,9 @@ Public Class KSAQRFrm
         End Try
 
     End Sub
+    Private Function parseAmount(text As String) As Double
+        Dim amount As Double
+        If Double.TryParse(text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, amount) Then Return amount
+        Return Val(text)
+    End Function
 End Class
