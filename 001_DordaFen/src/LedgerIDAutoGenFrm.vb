@@ -38,8 +38,8 @@ Public Class LedgerIDAutoGenFrm
         Me.SerialsLedTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.SerialsLedTBLTableAdapter.Fill(Me.DordaFenDBDataSet.SerialsLedTBL)
 
-        ' On load only an empty status locks the fields.
-        If LedGenStatusComboBox.Text = "" Then
+        ' On load an empty or Disable status locks the fields.
+        If LedGenStatusComboBox.Text = "" OrElse LedGenStatusComboBox.Text = "Disable" Then
             LedPrefixTextBox.Enabled = False
             LedStartingTextBox.Enabled = False
         End If
