@@ -34,9 +34,9 @@ Public Class LocationStockFrm
         If ProductListFrm.Visible = True Then
             Me.StockLocationHeadTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
-            ' This throws if the product grid has no current row. Cell 0 is passed as the item
+            ' Transactions are loaded only when the product grid has a current row. Cell 0 is passed as the item
             ' code.
-            Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(ProductListFrm.ItemHeadTblDataGridView.CurrentRow.Cells(0).Value))
+            If ProductListFrm.ItemHeadTblDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(ProductListFrm.ItemHeadTblDataGridView.CurrentRow.Cells(0).Value))
             Me.StockLocationHeadTableAdapter.Fill(Me.DordaFenDBDataSet.StockLocationHead)
         End If
 
@@ -47,7 +47,7 @@ Public Class LocationStockFrm
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             ' Cell 17 is passed as the item code, so reordering that grid's columns changes what
             ' is loaded.
-            Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value))
+            If MainTransaction2.TransactionsTBLDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value))
             Me.StockLocationHeadTableAdapter.Fill(Me.DordaFenDBDataSet.StockLocationHead)
         End If
     End Sub
