@@ -460,18 +460,21 @@ values(
         ' connection2 is shared with the rest of the form.
         connection2.Open()
 
-        ' An exception here skips the Close below and leaves the connection open. The
-        ' close-before-open step above lets the next save still proceed.
-        Dim RowAffected = command3.ExecuteNonQuery()
-        ' Exactly one inserted row counts as success. Only then does TrackSavedVoucher receive the
-        ' command with all its bound values.
-        If RowAffected = 1 Then
-            TrackSavedVoucher(command3)
-        Else
-            ' On any other count, only a message is shown. Nothing is tracked and nothing is
-            ' retried.
-            MsgBox("Error")
-        End If
-        connection2.Close()
+        Try
+            ' An exception here still reaches the Close in the Finally block below. The
+            ' close-before-open step above lets the next save still proceed.
+            Dim RowAffected = command3.ExecuteNonQuery()
+            ' Exactly one inserted row counts as success. Only then does TrackSavedVoucher receive the
+            ' command with all its bound values.
+            If RowAffected = 1 Then
+                TrackSavedVoucher(command3)
+            Else
+                ' On any other count, only a message is shown. Nothing is tracked and nothing is
+                ' retried.
+                MsgBox("Error")
+            End If
+        Finally
+            connection2.Close()
+        End Try
     End Function
 End Class
