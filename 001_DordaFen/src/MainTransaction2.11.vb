@@ -19,6 +19,10 @@ Partial Public Class MainTransaction2
         ' 3 would save row 2, row 3, then row 3 again, because MoveNext stops at the last row.
         TransactionsTBLBindingSource.MoveFirst()
 
+        ' Each line's command is built while the grid walks its rows and run only after the walk,
+        ' so no grid event of the walk (the batch picker's stock query) waits on the open
+        ' transaction below.
+        Dim lineCommands As New List(Of SqlCommand)
         For rowcount As Integer = 1 To Val(vrow) - 1
 
             ' A new command is built on every pass. Reusing one command would mean clearing
@@ -467,38 +471,47 @@ values(
             MainMasterSql.Parameters.Add("@MMUniqueLineIDVoucher", SqlDbType.VarChar).Value = TransactionsTBLDataGridView.CurrentRow.Cells(131).Value
             MainMasterSql.Parameters.Add("@MMUniqueLineIDTarget", SqlDbType.VarChar).Value = TransactionsTBLDataGridView.CurrentRow.Cells(132).Value
             MainMasterSql.Parameters.Add("@MMUniqueLineIDTargetVcType", SqlDbType.VarChar).Value = TransactionsTBLDataGridView.CurrentRow.Cells(133).Value
-
-            ' An exception from ExecuteNonQuery skips the Close further down, which leaves the
-            ' connection open. Open throws on a connection that is already open, so it is closed
-            ' first.
-            If connection.State = ConnectionState.Open Then
-                connection.Close()
-            End If
-
-            ' Each line opens and closes its own connection with no transaction around the loop.
-            ' If a later line fails, the lines already inserted stay in the table.
-            connection.Open()
-
-            Dim i As Integer
-            ' ExecuteNonQuery returns the number of rows affected, and a single-row insert reports
-            ' 1.
-            i = MainMasterSql.ExecuteNonQuery
-            If i = 1 Then
-            Else
-                ' The message is shown but the loop carries on. Later lines are still inserted
-                ' after a line that reports a count other than 1.
-                MsgBox("Error")
-            End If
-
-            ' The connection is closed before the next line so that the open at the top of the
-            ' loop starts from a closed connection.
-            connection.Close()
-
+            lineCommands.Add(MainMasterSql)
 
             ' At the last row, MoveNext leaves the position unchanged because BindingSource caps
             ' Position at Count - 1.
             TransactionsTBLBindingSource.MoveNext()
         Next
+
+        ' Open throws on a connection that is already open, so it is closed first.
+        If connection.State = ConnectionState.Open Then
+            connection.Close()
+        End If
+
+        ' All lines are inserted in one transaction on one connection. If a later line fails,
+        ' the lines already inserted are rolled back and the connection is closed.
+        connection.Open()
+        Dim trans As SqlTransaction = connection.BeginTransaction()
+        Try
+            For Each MainMasterSql As SqlCommand In lineCommands
+                MainMasterSql.Transaction = trans
+                Dim i As Integer
+                ' ExecuteNonQuery returns the number of rows affected, and a single-row insert
+                ' reports 1.
+                i = MainMasterSql.ExecuteNonQuery
+                If i = 1 Then
+                Else
+                    ' The message is shown but the loop carries on. Later lines are still inserted
+                    ' after a line that reports a count other than 1.
+                    MsgBox("Error")
+                End If
+            Next
+            trans.Commit()
+        Catch
+            trans.Rollback()
+            Throw
+        Finally
+            For Each MainMasterSql As SqlCommand In lineCommands
+                MainMasterSql.Dispose()
+            Next
+            trans.Dispose()
+            connection.Close()
+        End Try
 
         ' This puts the grid back on its first row so it is not left on the last line saved.
         TransactionsTBLBindingSource.MoveFirst()
