@@ -429,11 +429,12 @@ Partial Public Class VoucherDefault
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas" 'This indicates that it is run as admin
+            .FileName = file_name
         End With
         ' If the executable cannot be started, this call throws, the End that follows is never
         ' reached, and the button stays disabled. Otherwise the End that follows stops this
         ' instance at once.
-        uninstall_process = Process.Start(file_name)
+        uninstall_process = Process.Start(psi)
 
         End
     End Sub
