@@ -420,8 +420,9 @@ skipma2:
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = strExpMgmtPath
         End With
-        newProcess = Process.Start(strExpMgmtPath)
+        newProcess = Process.Start(processInfo)
         End
     End Sub
 
