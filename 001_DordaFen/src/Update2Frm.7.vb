@@ -517,10 +517,11 @@ Partial Public Class Update2Frm
                 .UseShellExecute = True
                 .WindowStyle = ProcessWindowStyle.Normal
                 .Verb = "runas"
+                .FileName = IO.Path.Combine(dirpath, filename)
             End With
             ' The executable is started from the application's own folder. If the file is not
             ' there, Process.Start throws and the End that follows is never reached.
-            oProcess = Process.Start(IO.Path.Combine(dirpath, filename))
+            oProcess = Process.Start(startInfo)
     End Sub
 
 End Class
