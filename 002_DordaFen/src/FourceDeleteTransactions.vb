@@ -37,129 +37,91 @@ Public Class FourceDeleteTransactions
 
     ''' <summary>
     ''' Each table is cleared by voucher number plus the branch and voucher names as shown in the
-    ''' combos. Each delete commits on its own, so if a later one throws, the earlier tables stay
-    ''' deleted and no activity row is written. A number that matches no rows is still logged and
-    ''' reported as "Deleted".
+    ''' combos. The deletes run in one transaction on one connection, so if a later one throws,
+    ''' the earlier deletes are rolled back and no activity row is written. A number that matches
+    ''' no rows is still logged and reported as "Deleted".
     ''' </summary>
     Private Function DeleteVC() As String
+        Dim conTx As New SqlConnection(Form1.DTConText.Text + ";" + "Persist Security Info=True")
+        conTx.Open()
+        Dim tx As SqlTransaction = conTx.BeginTransaction()
+        Try
         ' Stock Transfer rows are matched on MTransactionBranch rather than MBranch.
         If VouchersCmb.Text = "Stock Transfer" Then
-            con3.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-            If con3.State = ConnectionState.Open Then
-                con3.Close()
-            End If
-
-            con3.Open()
             ' A fresh command from CreateCommand keeps parameters from piling up when the same
             ' field is reused on the next call.
-            cmd3 = con3.CreateCommand
+            cmd3 = conTx.CreateCommand
+            cmd3.Transaction = tx
             cmd3.CommandType = CommandType.Text
             cmd3.CommandText = "delete FROM TransactionsTBL where MInvNo = @VcNo and MTransactionBranch = @Branch and MVoucherName = @VcName"
             cmd3.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
             cmd3.Parameters.AddWithValue("@Branch", BranchCombo.Text)
             cmd3.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
             cmd3.ExecuteNonQuery()
-            con3.Close()
         Else
-            con.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-            If con.State = ConnectionState.Open Then
-                con.Close()
-            End If
-
-            con.Open()
-            cmd = con.CreateCommand
+            cmd = conTx.CreateCommand
+            cmd.Transaction = tx
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "delete FROM TransactionsTBL where MInvNo = @VcNo and MBranch = @Branch and MVoucherName = @VcName"
             cmd.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
             cmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
             cmd.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
             cmd.ExecuteNonQuery()
-            con.Close()
         End If
 
-        con1.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-        If con1.State = ConnectionState.Open Then
-            con1.Close()
-        End If
-
-        con1.Open()
-        cmd1 = con1.CreateCommand
+        cmd1 = conTx.CreateCommand
+        cmd1.Transaction = tx
         cmd1.CommandType = CommandType.Text
         cmd1.CommandText = "delete FROM TransactionSingleTBL where MSInvNo = @VcNo and MSBranch = @Branch and MSVoucherName = @VcName"
         cmd1.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
         cmd1.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         cmd1.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         cmd1.ExecuteNonQuery()
-        con1.Close()
 
 
-        con2.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-        If con2.State = ConnectionState.Open Then
-            con2.Close()
-        End If
-
-        con2.Open()
-        cmd2 = con2.CreateCommand
+        cmd2 = conTx.CreateCommand
+        cmd2.Transaction = tx
         cmd2.CommandType = CommandType.Text
         cmd2.CommandText = "delete FROM LedgerMainTBL where LedVoucherNumber = @VcNo and LedBranch = @Branch and LedVoucherName = @VcName"
         cmd2.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
         cmd2.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         cmd2.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         cmd2.ExecuteNonQuery()
-        con2.Close()
 
-        ExtraAccCon.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-        If ExtraAccCon.State = ConnectionState.Open Then
-            ExtraAccCon.Close()
-        End If
-
-        ExtraAccCon.Open()
-        ExtraAccCmd = ExtraAccCon.CreateCommand
+        ExtraAccCmd = conTx.CreateCommand
+        ExtraAccCmd.Transaction = tx
         ExtraAccCmd.CommandType = CommandType.Text
         ExtraAccCmd.CommandText = "delete FROM LedgerVoucherTBL where LedSinVoucherNo = @VcNo and LedSinBranch = @Branch and LedSinVoucherName = @VcName"
         ExtraAccCmd.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
         ExtraAccCmd.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         ExtraAccCmd.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         ExtraAccCmd.ExecuteNonQuery()
-        ExtraAccCon.Close()
 
-        connectionPMargin.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-        If connectionPMargin.State = ConnectionState.Open Then
-            connectionPMargin.Close()
-        End If
-
-        connectionPMargin.Open()
-        cmdPMargin = connectionPMargin.CreateCommand
+        cmdPMargin = conTx.CreateCommand
+        cmdPMargin.Transaction = tx
         cmdPMargin.CommandType = CommandType.Text
         cmdPMargin.CommandText = "delete FROM ProfitMarginTBL where PMVcNo = @VcNo and PMBranch = @Branch and PMVcName = @VcName"
         cmdPMargin.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
         cmdPMargin.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         cmdPMargin.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         cmdPMargin.ExecuteNonQuery()
-        connectionPMargin.Close()
 
 
-        conTXSdel.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
-
-        If conTXSdel.State = ConnectionState.Open Then
-            conTXSdel.Close()
-        End If
-
-        conTXSdel.Open()
-        cmdTXSdel = conTXSdel.CreateCommand
+        cmdTXSdel = conTx.CreateCommand
+        cmdTXSdel.Transaction = tx
         cmdTXSdel.CommandType = CommandType.Text
         cmdTXSdel.CommandText = "delete FROM TaxSummaryTBL where TSVoucherNo = @VcNo and TSBranch = @Branch and TSVoucherName = @VcName"
         cmdTXSdel.Parameters.AddWithValue("@VcNo", vcnotxt.Text)
         cmdTXSdel.Parameters.AddWithValue("@Branch", BranchCombo.Text)
         cmdTXSdel.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         cmdTXSdel.ExecuteNonQuery()
-        conTXSdel.Close()
+        tx.Commit()
+        Catch
+            tx.Rollback()
+            Throw
+        Finally
+            conTx.Close()
+        End Try
 
 
         Call PostActivityMonitor()
