@@ -263,7 +263,7 @@ Partial Public Class ImportingFrm
                                 Case "Non Imported"
                                     nonimportcountlbl.Text = Val(nonimportcountlbl.Text) + 1
                             End Select
-                            If Val(nonimportcountlbl.Text) > 0 Then
+                            If Val(importcountlbl.Text) > 0 Then
                                 StatusTxt.Text = "Partially Imported"
                             End If
                             If Val(importcountlbl.Text) = 0 Then
@@ -304,7 +304,7 @@ Partial Public Class ImportingFrm
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = MainTransaction2.TaxNoTXT.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MainTransaction2.ReferMain.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = MainTransaction2.DatePicMain.Value
-                                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+                                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("HH:mm")
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = MainTransaction2.PricelistCombo.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = MainTransaction2.EmployeeTxt.Text
                                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(76).Value = MainTransaction2.StkLocCombo.Text
