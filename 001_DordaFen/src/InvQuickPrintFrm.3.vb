@@ -343,6 +343,7 @@ Partial Public Class InvQuickPrintFrm
                     Clipboard.SetImage(resizedimage)
                     ' Paste the image from the clipboard into the RichTextBox
                     RichTextBox1.Paste()
+                    resizedimage.Dispose()
                     RichTextBox1.AppendText(Environment.NewLine)
                 End If
 
