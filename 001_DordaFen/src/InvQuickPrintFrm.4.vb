@@ -275,6 +275,7 @@ Partial Public Class InvQuickPrintFrm
                     ' image.
                     Clipboard.SetImage(resizedImage)
                     RichTextBox1.Paste()
+                    resizedImage.Dispose()
                     RichTextBox1.AppendText(Environment.NewLine)
 
 
