@@ -413,6 +413,7 @@ Partial Public Class InvQuickPrintFrm
                     ' The paste inserts at the caret set above, so the image lands after "SCAN TO
                     ' PAY" rather than replacing any selected text.
                     RichTextBox1.Paste()
+                    bigImage.Dispose()
                     ' The newline makes the IBAN line start below the image instead of beside it.
                     RichTextBox1.AppendText(Environment.NewLine)
 
