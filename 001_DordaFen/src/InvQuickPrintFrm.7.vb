@@ -467,6 +467,7 @@ Partial Public Class InvQuickPrintFrm
                     ' Whatever the clipboard held before is replaced.
                     Clipboard.SetImage(bmpIdentityPhoto)
                     RichTextBox1.Paste()
+                    bmpIdentityPhoto.Dispose()
                     RichTextBox1.AppendText(System.Environment.NewLine)
                 End If
 
