@@ -496,6 +496,7 @@ Partial Public Class InvQuickPrintFrm
                     ' the clipboard. This replaces whatever the user had copied.
                     Clipboard.SetImage(rcptQrBmp)
                     RichTextBox1.Paste()
+                    rcptQrBmp.Dispose()
                     RichTextBox1.AppendText(Environment.NewLine)
                 End If
 
