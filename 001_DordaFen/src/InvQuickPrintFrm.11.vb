@@ -308,6 +308,7 @@ Partial Public Class InvQuickPrintFrm
                     ' user had copied is replaced.
                     Clipboard.SetImage(originalImage)
                     RichTextBox1.Paste()
+                    originalImage.Dispose()
                     RichTextBox1.AppendText(Environment.NewLine)
                 End If
 
