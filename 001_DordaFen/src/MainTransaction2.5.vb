@@ -116,9 +116,9 @@ Partial Public Class MainTransaction2
                             TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = TaxNoTXT.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = ReferMain.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = DatePicMain.Value
-                            ' "hh" is the 12-hour clock with no AM/PM marker, so 14:30 and 02:30
-                            ' are both stored as "02:30".
-                            TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = TimePicMain.Value.ToString("hh:mm")
+                            ' "HH" is the 24-hour clock, so 14:30 is stored as "14:30" and 02:30
+                            ' as "02:30".
+                            TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = TimePicMain.Value.ToString("HH:mm")
                             TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = PricelistCombo.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = EmployeeTxt.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(76).Value = StkLocCombo.Text
@@ -728,9 +728,8 @@ Partial Public Class MainTransaction2
                             TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = TaxNoTXT.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = ReferMain.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = DatePicMain.Value
-                            ' Same 12-hour "hh" format as the other branch: afternoon and morning
-                            ' times look alike.
-                            TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = TimePicMain.Value.ToString("hh:mm")
+                            ' Same 24-hour "HH" format as the other branch.
+                            TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = TimePicMain.Value.ToString("HH:mm")
                             TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = PricelistCombo.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = EmployeeTxt.Text
                             TransactionsTBLDataGridView.CurrentRow.Cells(76).Value = StkLocCombo.Text
