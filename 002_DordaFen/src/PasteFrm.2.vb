@@ -44,9 +44,8 @@ Partial Public Class PasteFrm
             My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = My.Forms.MainTransaction2.TaxNoTXT.Text
             My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = My.Forms.MainTransaction2.ReferMain.Text
             My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = My.Forms.MainTransaction2.DatePicMain.Value
-            ' hh is the 12-hour hour and the format has no AM/PM part, so 14:30 is stored as
-            ' "02:30".
-            My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = My.Forms.MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+            ' HH is the 24-hour hour, so 14:30 is stored as "14:30".
+            My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = My.Forms.MainTransaction2.TimePicMain.Value.ToString("HH:mm")
             My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = My.Forms.MainTransaction2.PricelistCombo.Text
             My.Forms.MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = My.Forms.MainTransaction2.EmployeeTxt.Text
 
