@@ -24,6 +24,9 @@ Partial Public Class MainTransaction2
             ' line.
             TransactionsTBLBindingSource.MoveFirst()
 
+            ' The lines are built during the walk and inserted after it in one transaction, so a
+            ' failing line leaves none of them in the table.
+            Dim lineCommands As New List(Of SqlCommand)
             For p = 1 To Val(Rc) - 1
 
                 ' The column list and the values list must match one to one in count and order.
@@ -461,31 +464,43 @@ values(
                 CmdItem.Parameters.Add("@MMShift", SqlDbType.VarChar).Value = ShiftTXT.Text
 
 
-                ' Closing first means Open below never hits an already-open connection, which
-                ' would throw. The connection is opened and closed once per line, not once per
-                ' voucher.
-                If connection7.State = ConnectionState.Open Then
-                    connection7.Close()
-                End If
-                connection7.Open()
-
-                ' ExecuteNonQuery returns the affected row count. Any count other than 1 shows the
-                ' message and the loop still goes on to the next line. An exception stops the loop
-                ' with connection7 left open. No transaction wraps the loop, so lines already
-                ' inserted stay in the table.
-                If CmdItem.ExecuteNonQuery() = 1 Then
-                Else
-                    MsgBox("Error")
-                End If
-                ' Closing after each insert returns the connection to its closed state before the
-                ' next line reopens it.
-                connection7.Close()
+                lineCommands.Add(CmdItem)
 
                 ' Moving the binding source changes which grid row CurrentRow returns on the next
                 ' pass.
                 TransactionsTBLBindingSource.MoveNext()
 
             Next
+
+            ' Closing first means Open below never hits an already-open connection, which would
+            ' throw.
+            If connection7.State = ConnectionState.Open Then
+                connection7.Close()
+            End If
+            connection7.Open()
+            Dim trans As SqlTransaction = connection7.BeginTransaction()
+            Try
+                For Each CmdItem As SqlCommand In lineCommands
+                    CmdItem.Transaction = trans
+                    ' ExecuteNonQuery returns the affected row count. Any count other than 1 shows
+                    ' the message and the loop still goes on to the next line. An exception rolls
+                    ' back the lines already inserted and closes connection7.
+                    If CmdItem.ExecuteNonQuery() = 1 Then
+                    Else
+                        MsgBox("Error")
+                    End If
+                Next
+                trans.Commit()
+            Catch
+                trans.Rollback()
+                Throw
+            Finally
+                For Each CmdItem As SqlCommand In lineCommands
+                    CmdItem.Dispose()
+                Next
+                trans.Dispose()
+                connection7.Close()
+            End Try
             ' This resets the position to the first line once all lines have been written.
             TransactionsTBLBindingSource.MoveFirst()
         End If
