@@ -25,6 +25,9 @@ Partial Public Class MainTransaction2
             ' therefore depends on the binding source position: it must start at the first record
             ' and advance exactly once per pass.
             TransactionsTBLBindingSource.MoveFirst()
+            ' The lines are built during the walk and inserted after it in one transaction, so a
+            ' failing line leaves none of them in the table.
+            Dim lineCommands As New List(Of SqlCommand)
             For i As Integer = 1 To Val(rows) - 1
 
                 ' The column list and the values list are matched by position. A column added here
@@ -446,27 +449,43 @@ values(
                 cmd.Parameters.Add("@MMShift", SqlDbType.VarChar).Value = ShiftTXT.Text
 
 
-                ' Open throws on a connection that is already open, so one left open elsewhere is
-                ' closed first. Each insert then runs on a freshly opened connection.
-                If (connection8.State = ConnectionState.Open) Then
-                    connection8.Close()
-                End If
-                connection8.Open()
-                ' ExecuteNonQuery returns the number of rows affected, and a single-row insert
-                ' gives 1. A database error throws instead. That exits the loop with the
-                ' connection still open and the binding source resting on the failed line.
-                Dim reccount As Integer = cmd.ExecuteNonQuery
-                If reccount = 1 Then
-                Else
-                    ' Any count other than 1 only shows a message. The loop still advances and
-                    ' posts the remaining lines.
-                    MsgBox("Error")
-                End If
-                connection8.Close()
+                lineCommands.Add(cmd)
                 ' Without this advance every pass would read the same CurrentRow and insert the
                 ' first line again and again.
                 TransactionsTBLBindingSource.MoveNext()
             Next
+            ' Open throws on a connection that is already open, so one left open elsewhere is
+            ' closed first.
+            If (connection8.State = ConnectionState.Open) Then
+                connection8.Close()
+            End If
+            connection8.Open()
+            Dim trans As SqlTransaction = connection8.BeginTransaction()
+            Try
+                For Each cmd As SqlCommand In lineCommands
+                    cmd.Transaction = trans
+                    ' ExecuteNonQuery returns the number of rows affected, and a single-row insert
+                    ' gives 1. A database error throws instead; the lines already inserted are
+                    ' rolled back and the connection is closed.
+                    Dim reccount As Integer = cmd.ExecuteNonQuery
+                    If reccount = 1 Then
+                    Else
+                        ' Any count other than 1 only shows a message. The loop still goes on
+                        ' and posts the remaining lines.
+                        MsgBox("Error")
+                    End If
+                Next
+                trans.Commit()
+            Catch
+                trans.Rollback()
+                Throw
+            Finally
+                For Each cmd As SqlCommand In lineCommands
+                    cmd.Dispose()
+                Next
+                trans.Dispose()
+                connection8.Close()
+            End Try
             ' Returns the position to the first record, so the grid is left where the loop
             ' started.
             TransactionsTBLBindingSource.MoveFirst()
