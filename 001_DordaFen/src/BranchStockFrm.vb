@@ -30,17 +30,17 @@ Public Class BranchStockFrm
         If ProductListFrm.Visible = True Then
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
-            Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(ProductListFrm.ItemHeadTblDataGridView.CurrentRow.Cells(0).Value))
+            If ProductListFrm.ItemHeadTblDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(ProductListFrm.ItemHeadTblDataGridView.CurrentRow.Cells(0).Value))
             Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
         End If
 
         If MainTransaction2.Visible = True Then
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
-            ' Cell 17 of the current row holds the item code here, and CurrentRow must not be
-            ' Nothing. If both forms are visible, this fill replaces the earlier one because
+            ' Cell 17 of the current row holds the item code here; without a current row nothing
+            ' is loaded. If both forms are visible, this fill replaces the earlier one because
             ' ClearBeforeFill is True.
-            Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value))
+            If MainTransaction2.TransactionsTBLDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, CStr(MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value))
             Me.BranchHeadTblTableAdapter.Fill(Me.DordaFenDBDataSet.BranchHeadTbl)
         End If
 
