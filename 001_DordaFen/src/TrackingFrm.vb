@@ -36,13 +36,14 @@ Public Class TrackingFrm
         ' so if several are visible the last fill wins. If none is visible, the table stays empty.
         If ProductListFrm.Visible = True Then
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = (Form1.DTConText.Text)
-            ' Each source grid must have a current row. The key is read by a fixed cell index (0,
-            ' 17, 1 or 0 below), so reordering columns on those forms changes what is loaded.
-            Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, (ProductListFrm.ItemHeadTblDataGridView.CurrentRow.Cells(0).Value))
+            ' The item list and voucher grids load rows only when they have a current row. The key is
+            ' read by a fixed cell index (0, 17, 1 or 0 below), so reordering columns on those forms
+            ' changes what is loaded.
+            If ProductListFrm.ItemHeadTblDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, (ProductListFrm.ItemHeadTblDataGridView.CurrentRow.Cells(0).Value))
         End If
         If MainTransaction2.Visible = True Then
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = (Form1.DTConText.Text)
-            Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, (MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value))
+            If MainTransaction2.TransactionsTBLDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLTableAdapter.FillByMItemCode(Me.DordaFenDBDataSet.TransactionsTBL, (MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value))
         End If
         If StockRptFrm.Visible = True Then
             Me.TransactionsTBLTableAdapter.Connection.ConnectionString = (Form1.DTConText.Text)
