@@ -131,6 +131,27 @@ Public Class MonoStockTests
         frm.Close()
     End Sub
 
+    ' C19: the item list's Location Stock opens while a sales voucher with no lines is open.
+    <Fact>
+    Public Sub C19_LocationStockOpensBesideAVoucherWithNoLines()
+        Dim item = NewItem(5, 9)
+        OpenMain().ItemHeadToolStripMenuItem.PerformClick()
+        Dim list = Forms.ProductListFrm
+        Pump(3, Function() list.Visible)
+        list.ItemSearchModeComboBox.Text = "Item Name Search"
+        list.SearchText2.Text = item
+        Pump(2, Function() list.ItemHeadTblDataGridView.Rows.Count = 1)
+        list.ItemHeadTblDataGridView.CurrentCell = list.ItemHeadTblDataGridView.Rows(0).Cells(0)
+        Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+        list.LocationStockBtn.PerformClick()
+        Pump(1)
+        Assert.Empty(Errors)
+        Assert.Contains(Forms.LocationStockFrm.StockLocationHeadDataGridView.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = "<Default>")
+        Forms.LocationStockFrm.Close()
+        list.Close()
+        frm.Close()
+    End Sub
+
     ' L5: Accounts Summary's "Copy Template" copies the chosen report template under a new name;
     ' "ReDesign" of the copy makes its .rdl and reaches the outside designer's start (no designer
     ' here: the start fails), and "Refresh" copies the .rdl back to the .rdlc.
