@@ -100,8 +100,10 @@ Public Class ChartOfAccounts
         TreeView1.Nodes.Clear()
 
         con.Open()
+        Dim dr As SqlDataReader = Nothing
+        Try
         Dim cmd As New SqlCommand("SELECT COAID, COASerial, COAType, COAParantSerial, COAAccount, COAAct FROM ChartOfAccounts ORDER BY COASerial", con)
-        Dim dr As SqlDataReader = cmd.ExecuteReader()
+        dr = cmd.ExecuteReader()
 
         Dim nodes As New Dictionary(Of Decimal, TreeNode)
 
@@ -134,8 +136,10 @@ Public Class ChartOfAccounts
 
         End While
 
-        dr.Close()
-        con.Close()
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
         ' === Select first item automatically ===
         If TreeView1.Nodes.Count > 0 Then
