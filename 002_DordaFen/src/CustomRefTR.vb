@@ -42,9 +42,13 @@ Public Class CustomRefTR
         Me.VCRefHeadTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         Me.VCRefHeadTableAdapter.Fill(Me.DordaFenDBDataSet.VCRefHead)
         ' The voucher name comes from the second cell of the transaction screen's current voucher
-        ' row, so that grid must have a current row. Single quotes are doubled so a name
+        ' row; without a current row no caption row matches. Single quotes are doubled so a name
         ' containing an apostrophe still forms a valid filter expression.
-        VCRefHeadBindingSource.Filter = "RefVoucher = '" & Convert.ToString(MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+        Dim currentVoucher As String = ""
+        If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow IsNot Nothing Then
+            currentVoucher = Convert.ToString(MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value)
+        End If
+        VCRefHeadBindingSource.Filter = "RefVoucher = '" & currentVoucher.Replace("'", "''") & "'"
 
         ' This must run after the filter is set, so the bound title boxes already show the titles
         ' saved for this voucher type.
