@@ -42,18 +42,18 @@ Public Class CustomsDeclaratonFrm
         DecimalPlace = ("{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}")
 
 
-        If ForignBillAmtTXT.Text <> "" Then
-            ' Only empty text is skipped. CDbl throws on text that is not a number.
+        If IsNumeric(ForignBillAmtTXT.Text) Then
+            ' Text that is not a number is left as typed; CDbl would throw on it.
             ForignBillAmtTXT.Text = String.Format(DecimalPlace, CDbl(ForignBillAmtTXT.Text))
             ' Commas are removed because Val stops at the first comma. "1,250.00" would read as 1
             ' in the calculations.
             ForignBillAmtTXT.Text = ForignBillAmtTXT.Text.Replace(",", String.Empty)
         End If
-        If CIFValueTXT.Text <> "" Then
+        If IsNumeric(CIFValueTXT.Text) Then
             CIFValueTXT.Text = String.Format(DecimalPlace, CDbl(CIFValueTXT.Text))
             CIFValueTXT.Text = CIFValueTXT.Text.Replace(",", String.Empty)
         End If
-        If OtherChargesTXT.Text <> "" Then
+        If IsNumeric(OtherChargesTXT.Text) Then
             OtherChargesTXT.Text = String.Format(DecimalPlace, CDbl(OtherChargesTXT.Text))
             OtherChargesTXT.Text = OtherChargesTXT.Text.Replace(",", String.Empty)
         End If
@@ -167,6 +167,17 @@ Public Class CustomsDeclaratonFrm
         ' The foreign bill amount does not enter the formula; typing here only refreshes the
         ' results from CIF.
         If ForignBillAmtTXT.Focused = True Then
+            DutyCTXT.Text = Val(CIFValueTXT.Text) * Val(CustomsDutyPercentageTextBox.Text) / 100
+            TaxableCTXT.Text = Val(DutyCTXT.Text) + Val(CIFValueTXT.Text)
+            VATCTXT.Text = Val(TaxableCTXT.Text) * Val(CustomsVATPercentageTextBox.Text) / 100
+            DefiniteTXT.Text = Val(DutyCTXT.Text) + Val(VATCTXT.Text) + Val(OtherChargesTXT.Text)
+        End If
+
+    End Sub
+
+    Private Sub CustomsPercentageTextBox_TextChanged(sender As Object, e As EventArgs) Handles CustomsDutyPercentageTextBox.TextChanged, CustomsVATPercentageTextBox.TextChanged
+        ' A rate typed here recalculates the results, so Add posts the amounts of the rate it saves.
+        If CType(sender, TextBox).Focused = True Then
             DutyCTXT.Text = Val(CIFValueTXT.Text) * Val(CustomsDutyPercentageTextBox.Text) / 100
             TaxableCTXT.Text = Val(DutyCTXT.Text) + Val(CIFValueTXT.Text)
             VATCTXT.Text = Val(TaxableCTXT.Text) * Val(CustomsVATPercentageTextBox.Text) / 100
