@@ -389,6 +389,17 @@ Public Class MasterData2Tests
         frm.DeleteToolStripMenuItem.PerformClick()
         Pump(0.5)
         Assert.Contains("This account cannot be deleted because it has child accounts.", Messages)
+        ' A search that hides the node's ledger from the grid does not let the node be deleted.
+        frm.TreeView1.SelectedNode = node
+        frm.ItemSearchModeComboBox.SelectedIndex = frm.ItemSearchModeComboBox.FindStringExact("Search By Name")
+        frm.SearchText2.Text = Unique("None")
+        Assert.Equal(0, frm.LedgerHeadTblDataGridView.RowCount)
+        Dim seen = Messages.Count
+        Using AnswerYes()
+            frm.DeleteToolStripMenuItem.PerformClick()
+            Pump(0.5)
+        End Using
+        Assert.Contains("This account cannot be deleted because it has linked ledger entries.", Messages.Skip(seen))
         Assert.Equal(4, CInt(Scalar("SELECT COUNT(*) FROM ChartOfAccounts WHERE COAAccount LIKE @p0 + '%' OR COAAccount = @p1", root, sub4)))
         frm.Close()
 
