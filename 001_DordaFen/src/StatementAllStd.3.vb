@@ -128,7 +128,7 @@ ReportError:
                 ' Period filter is inclusive at both ends and matches the picker text, the ledger
                 ' name from the current heading row and the selected branch. Entries dated on
                 ' StartDate belong to the period, not to the opening balance.
-                Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + Me.StartDate.Text + "'and LedDate <='" + Me.EndDate.Text + "'and " & "LedLedgerName ='" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value & "'and " & "LedBranch ='" & Me.BranchCombo.Text & "'"
+                Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + Me.StartDate.Text + "'and LedDate <='" + Me.EndDate.Text + "'and " & "LedLedgerName ='" & Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and " & "LedBranch ='" & Me.BranchCombo.Text & "'"
                 ' The rows are sorted by column 0 before the running balance is built, because the
                 ' balance builds up in this order.
                 Me.LedgerMainTBLDataGridView.Sort(Me.LedgerMainTBLDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -139,7 +139,7 @@ ReportError:
                 Label2.Text = Val(OpBal.Text)
                 For c As Integer = 0 To Me.LedgerMainTBLDataGridView.RowCount - 1
                     Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value = "0"
-                    Label2.Text = Val(Label2.Text) + Me.LedgerMainTBLDataGridView.Rows(c).Cells(12).Value - Me.LedgerMainTBLDataGridView.Rows(c).Cells(13).Value + Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value
+                    Label2.Text = Val(Label2.Text) + Val(Convert.ToString(Me.LedgerMainTBLDataGridView.Rows(c).Cells(12).Value, System.Globalization.CultureInfo.InvariantCulture)) - Val(Convert.ToString(Me.LedgerMainTBLDataGridView.Rows(c).Cells(13).Value, System.Globalization.CultureInfo.InvariantCulture)) + Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value
 
 
                     Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value = Val(Label2.Text)
@@ -200,14 +200,14 @@ ReportError2:
                 con.Close()
 
                 OpBal.Text = Val(Op1) - Val(Op2)
-                Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + Me.StartDate.Text + "'and LedDate <='" + Me.EndDate.Text + "'and " & "LedLedgerName ='" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value & "'"
+                Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + Me.StartDate.Text + "'and LedDate <='" + Me.EndDate.Text + "'and " & "LedLedgerName ='" & Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'"
                 Me.LedgerMainTBLDataGridView.Sort(Me.LedgerMainTBLDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
                 On Error GoTo ReportError3
                 Label2.Text = 0
                 Label2.Text = Val(OpBal.Text)
                 For c As Integer = 0 To Me.LedgerMainTBLDataGridView.RowCount - 1
                     Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value = "0"
-                    Label2.Text = Val(Label2.Text) + Me.LedgerMainTBLDataGridView.Rows(c).Cells(12).Value - Me.LedgerMainTBLDataGridView.Rows(c).Cells(13).Value + Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value
+                    Label2.Text = Val(Label2.Text) + Val(Convert.ToString(Me.LedgerMainTBLDataGridView.Rows(c).Cells(12).Value, System.Globalization.CultureInfo.InvariantCulture)) - Val(Convert.ToString(Me.LedgerMainTBLDataGridView.Rows(c).Cells(13).Value, System.Globalization.CultureInfo.InvariantCulture)) + Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value
 
 
                     Me.LedgerMainTBLDataGridView.Rows(c).Cells(14).Value = Val(Label2.Text)
