@@ -121,6 +121,30 @@ Public Class MonoRowsTests
         frm.Close()
     End Sub
 
+    ' An account whose name holds an apostrophe, with entries whose other side is empty (NULL),
+    ' still gets its running balances: 500, then 380.
+    <Fact>
+    Public Sub F10_AccountsSummaryBalancesEntriesWithAnEmptySide()
+        Dim year = New Random().Next(2100, 9000)
+        Dim bank = NewLedger("O'Bank", "Bank", "Bank Accounts", "CashOrBank")
+        Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedDr, LedBranch, LedNarration) VALUES (@p0, @p1, 500, @p2, 'in')", bank, New Date(year, 3, 1), Branch)
+        Exec("INSERT INTO LedgerMainTBL (LedLedgerName, LedDate, LedCr, LedBranch, LedNarration) VALUES (@p0, @p1, 120, @p2, 'out')", bank, New Date(year, 4, 1), Branch)
+        Dim main = AccountingTests.OpenMain()
+        main.AccountsSummaryToolStripMenuItem.PerformClick()
+        Dim frm = Forms.AccountsSummaryFrm
+        Assert.True(Pump(3, Function() frm.Visible))
+        frm.BranchCombo.SelectedIndex = frm.BranchCombo.FindStringExact(Branch)
+        frm.StartDate.Value = New Date(year, 1, 1)
+        frm.EndDate.Value = New Date(year, 12, 31)
+        Record.Exception(Sub() frm.Button4.PerformClick())
+        Pump(0.3)
+        Dim lines = frm.LedgerAllMainBindingSource.Cast(Of DataRowView)().Select(Function(r) r("LedAllLedgerName").ToString() & "=" & Val(r("LedAllBalance").ToString())).ToList()
+        Dim at = lines.IndexOf("Opening - " & bank & "=0")
+        Assert.True(at > 0, String.Join("|", lines))
+        Assert.Equal({"=500", "=380"}, lines.Skip(at + 1).Take(2).Select(Function(l) l.Substring(l.IndexOf("="))))
+        frm.Close()
+    End Sub
+
     ' Ledgers of each final-accounts section (each type its own account group, named with the tag)
     ' and their entries in a year of their own: assets 500 = loan 200 + capital 380 - net loss 80
     ' (rent 60, power 20.5, commission 0.5).
