@@ -46,6 +46,13 @@ Partial Class DiscountPOSFrm
     Private Sub CreateNumberPad()
         ' The pad is rebuilt on every resize, so the old keys are removed first to keep them from
         ' stacking.
+        Dim oldKeys(NumberPadPanel.Controls.Count - 1) As Control
+        NumberPadPanel.Controls.CopyTo(oldKeys, 0)
+        For Each oldKey As Control In oldKeys
+            Dim oldFont As Font = oldKey.Font
+            oldKey.Dispose()
+            If oldFont IsNot NumberPadPanel.Font Then oldFont.Dispose()
+        Next
         NumberPadPanel.Controls.Clear()
 
         Dim buttonTexts() As String = {"7", "8", "9",
