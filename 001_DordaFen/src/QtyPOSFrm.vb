@@ -42,6 +42,13 @@ Public Class QtyPOSFrm
     Private Sub CreateNumberPad()
         ' The pad is rebuilt on every panel resize, and clearing first stops the buttons from
         ' doubling up.
+        Dim oldKeys(NumberPadPanel.Controls.Count - 1) As Control
+        NumberPadPanel.Controls.CopyTo(oldKeys, 0)
+        For Each oldKey As Control In oldKeys
+            Dim oldFont As Font = oldKey.Font
+            oldKey.Dispose()
+            If oldFont IsNot NumberPadPanel.Font Then oldFont.Dispose()
+        Next
         NumberPadPanel.Controls.Clear()
         Dim buttonLabels() As String = {"7", "8", "9", "4", "5", "6", "1", "2", "3", "0", ".", "⌫", "C"}
         Dim rows As Integer = 5 ' Define number of rows
