@@ -22,6 +22,13 @@ Partial Class RatePOSFrm
 
     Private Sub CreateNumberPad()
         ' Clear existing controls
+        Dim oldKeys(NumberPadPanel.Controls.Count - 1) As Control
+        NumberPadPanel.Controls.CopyTo(oldKeys, 0)
+        For Each oldKey As Control In oldKeys
+            Dim oldFont As Font = oldKey.Font
+            oldKey.Dispose()
+            If oldFont IsNot NumberPadPanel.Font Then oldFont.Dispose()
+        Next
         NumberPadPanel.Controls.Clear()
 
         ' Define number pad layout
