@@ -198,7 +198,8 @@ Partial Public Class EditBranch
                 .Verb = "runas"
             End With
             ' End stops this process at once, so only the newly started instance remains running.
-            procStart = Process.Start(app)
+            psi.FileName = app
+            procStart = Process.Start(psi)
             End
         End If
 
