@@ -209,7 +209,7 @@ Public Class NewLedgerFrm
         If LedIdTxt.Text <> "" Then
             LedgerHeadTblDataGridView.Columns(0).Visible = False
             LedgerHeadTblDataGridView.Columns(1).Visible = True
-            LedgerHeadTblBindingSource.Filter = "LedgID Like '%" & LedIdTxt.Text & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedgID Like '%" & System.Text.RegularExpressions.Regex.Replace(LedIdTxt.Text, "[\[\]]", "[$0]") & "%'"
         End If
     End Sub
 
@@ -222,7 +222,7 @@ Public Class NewLedgerFrm
         If LedNameTxt.Text <> "" Then
             LedgerHeadTblDataGridView.Columns(0).Visible = True
             LedgerHeadTblDataGridView.Columns(1).Visible = False
-            LedgerHeadTblBindingSource.Filter = "LedName Like '%" & LedNameTxt.Text & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedName Like '%" & System.Text.RegularExpressions.Regex.Replace(LedNameTxt.Text, "[\[\]]", "[$0]") & "%'"
         End If
     End Sub
 
