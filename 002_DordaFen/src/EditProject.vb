@@ -36,7 +36,7 @@ Public Class EditProject
         Me.ProjectLabelsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.ProjectLabelsTBLTableAdapter.Fill(Me.DordaFenDBDataSet.ProjectLabelsTBL)
         ' This connection stays open after load. Save closes and reopens it before running the
-        ' update.
+        ' update, and closing the form closes it.
         con.ConnectionString = Form1.DTConText.Text + ";Persist Security Info=True"
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
@@ -124,6 +124,10 @@ Public Class EditProject
         End If
 
     End Sub
+    Private Sub EditProject_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        con.Close()
+    End Sub
+
     Private Sub EditProject_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' The border shape is stretched to the whole form because the form has no border of its
         ' own.
@@ -180,9 +184,14 @@ Public Class EditProject
             updateCmd.Parameters.Add(New SqlParameter("@ProjectEndDate", EndDtTxt.Value))
             updateCmd.Parameters.Add(New SqlParameter("@ProjectReference", ProjectRefTxt.Text))
             updateCmd.Parameters.Add(New SqlParameter("@ProjectSupervaisor", SupervoicerTxt.Text))
-            ' Val reads only the leading number and stops at the first character it cannot parse.
-            ' So "1,200" is stored as 1, "12abc" as 12 and "abc" as 0.
-            updateCmd.Parameters.Add(New SqlParameter("@ProjectEstimatedAmount", Val(EstimatedAmtTxt.Text)))
+            ' The amount is read with the current culture, so "1,200" is stored as 1200. Text that
+            ' does not parse falls back to Val, which reads only the leading number, so "12abc" is
+            ' stored as 12 and "abc" as 0.
+            Dim estAmt As Double
+            If Not Double.TryParse(EstimatedAmtTxt.Text, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.CurrentCulture, estAmt) Then
+                estAmt = Val(EstimatedAmtTxt.Text)
+            End If
+            updateCmd.Parameters.Add(New SqlParameter("@ProjectEstimatedAmount", estAmt))
             updateCmd.Parameters.Add(New SqlParameter("@ProjectDetails", ProjectDescripTxt.Text))
             updateCmd.Parameters.Add(New SqlParameter("@ProjectAssignedPersons", AssignedPersTxt.Text))
             updateCmd.Parameters.Add(New SqlParameter("@ProjectStatus", ProjectStatusComboBox.Text))
