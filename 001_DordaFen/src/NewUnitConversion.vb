@@ -155,7 +155,7 @@ Public Class NewUnitConversion
                     End If
                     ' A LightPink background on the barcode box also blocks saving, whatever it
                     ' contains.
-                    If ItemCodeTextBox.Text = "" Or ConvNameTxt.Text = "" Or ConvBarcode.Text = "" Or BoxTxt.Text = "" Or PcsTxt.Text = "" Or UnitCombo.Text = "" Or CostTxt.Text = "" Or RetailTxt.Text = "" Or WholesaleTxt.Text = "" Or MRPTxt.Text = "" Or ConvBarcode.BackColor = Color.LightPink Then
+                    If ItemCodeTextBox.Text = "" Or ConvNameTxt.Text = "" Or ConvBarcode.Text = "" Or BoxTxt.Text = "" Or PcsTxt.Text = "" Or Val(PcsTxt.Text) = 0 Or UnitCombo.Text = "" Or CostTxt.Text = "" Or RetailTxt.Text = "" Or WholesaleTxt.Text = "" Or MRPTxt.Text = "" Or ConvBarcode.BackColor = Color.LightPink Then
                         MsgForm.MsgLabel.Text = "Please Fill Completely"
                         MsgForm.Show()
                         MsgForm.TopMost = True
@@ -348,7 +348,7 @@ values(
                     If MRPTxt.Text = "" Then
                         MRPTxt.Text = 0
                     End If
-                    If ItemCodeTextBox.Text = "" Or ConvNameTxt.Text = "" Or ConvBarcode.Text = "" Or BoxTxt.Text = "" Or PcsTxt.Text = "" Or UnitCombo.Text = "" Or CostTxt.Text = "" Or RetailTxt.Text = "" Or WholesaleTxt.Text = "" Or MRPTxt.Text = "" Or ConvBarcode.BackColor = Color.LightPink Then
+                    If ItemCodeTextBox.Text = "" Or ConvNameTxt.Text = "" Or ConvBarcode.Text = "" Or BoxTxt.Text = "" Or PcsTxt.Text = "" Or Val(PcsTxt.Text) = 0 Or UnitCombo.Text = "" Or CostTxt.Text = "" Or RetailTxt.Text = "" Or WholesaleTxt.Text = "" Or MRPTxt.Text = "" Or ConvBarcode.BackColor = Color.LightPink Then
                         MsgForm.MsgLabel.Text = "Please Fill Completely"
                         MsgForm.Show()
                         MsgForm.TopMost = True
