@@ -361,6 +361,9 @@ END
     ''' boxes can be used directly.
     ''' </summary>
     Private Sub webclient_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        Dim finishedClient = DirectCast(sender, WebClient)
+        RemoveHandler finishedClient.DownloadFileCompleted, AddressOf webclient_DownloadFileCompleted
+        finishedClient.Dispose()
         ' Reset first so the wait cursor clears on success, failure and cancel alike.
         Me.Cursor = Cursors.Default
 
