@@ -429,7 +429,13 @@ L11: On Error GoTo -1
             ' Controls whose Text equals this literal are kept and every other control is removed.
             ' Matching is exact and case-sensitive.
             If FlowLayoutPanel2.Controls(y).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                ' Each item button owns its font and picture, so they are disposed with it.
+                Dim oldBtn As Control = FlowLayoutPanel2.Controls(y)
+                Dim oldFont As Font = oldBtn.Font
                 FlowLayoutPanel2.Controls.RemoveAt(y)
+                If TypeOf oldBtn Is Button AndAlso DirectCast(oldBtn, Button).Image IsNot Nothing Then DirectCast(oldBtn, Button).Image.Dispose()
+                oldBtn.Dispose()
+                If oldFont IsNot FlowLayoutPanel2.Font Then oldFont.Dispose()
             End If
         Next
         ' num is a column index into ItemHeadTblDataGridView. A price type outside the three cases
@@ -540,7 +546,7 @@ L11: On Error GoTo -1
         KOT_ItemsDataGridView.CurrentRow.Cells(16).Value = 1
         KOT_ItemsDataGridView.CurrentRow.Cells(17).Value = ItemHeadTblDataGridView.CurrentRow.Cells(6).Value
         KOT_ItemsDataGridView.CurrentRow.Cells(18).Value = ItemHeadTblDataGridView.CurrentRow.Cells(12).Value
-        KOT_ItemsDataGridView.CurrentRow.Cells(19).Value = ItemHeadTblDataGridView.CurrentRow.Cells(18).Value
+        KOT_ItemsDataGridView.CurrentRow.Cells(19).Value = If(IsDBNull(ItemHeadTblDataGridView.CurrentRow.Cells(18).Value), 0, ItemHeadTblDataGridView.CurrentRow.Cells(18).Value)
         KOT_ItemsDataGridView.CurrentRow.Cells(20).Value = 50
         KOT_ItemsDataGridView.CurrentRow.Cells(21).Value = MdiMainFrm.UserLBL.Text
         KOT_ItemsDataGridView.CurrentRow.Cells(22).Value = "Customer make later"
