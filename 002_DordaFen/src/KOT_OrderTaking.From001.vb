@@ -62,7 +62,7 @@ Partial Public Class KOT_OrderTaking
         Dim pcs As Decimal = CDec(KOT_ItemsDataGridView.CurrentRow.Cells(16).Value)             ' col-16
         ' This is the same cell 19 percentage that Additemtolist divided out. Multiplying by it
         ' again undoes that division, apart from the two 3-decimal roundings.
-        Dim addOnPct As Decimal = CDec(KOT_ItemsDataGridView.CurrentRow.Cells(19).Value)       ' col-19 (%)
+        Dim addOnPct As Decimal = If(IsDBNull(KOT_ItemsDataGridView.CurrentRow.Cells(19).Value), 0D, CDec(KOT_ItemsDataGridView.CurrentRow.Cells(19).Value))       ' col-19 (%)
 
         '--- 2. price after add-on, rounded to 3 dp ---------------------------------------------------
         Dim priceAfterAddOn As Decimal =
