@@ -7,7 +7,15 @@ Partial Public Class KOT_OrderTaking
 
 #Region "Save After checkin"
 
+    ''' <summary>
+    ''' Set by SaveKOTOrder when the order header could not be inserted.
+    ''' </summary>
+    Private KOTOrderSaveFailed As Boolean
+
     Private Sub SaveKOTOrder()
+        ' Any exception from the insert is shown and recorded in KOTOrderSaveFailed, so
+        ' OrderStartBtn_Click stops before UpdateStatus and the item save.
+        KOTOrderSaveFailed = False
         Try
             Using cn As New SqlConnection(Form1.DTConText.Text)
 
@@ -59,6 +67,8 @@ Partial Public Class KOT_OrderTaking
 
 
         Catch ex As Exception
+            KOTOrderSaveFailed = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -212,6 +222,7 @@ Partial Public Class KOT_OrderTaking
             GenOrderNo()
 
             SaveKOTOrder()
+            If KOTOrderSaveFailed Then Exit Sub
             UpdateStatus()
 
 
