@@ -200,7 +200,8 @@ Partial Public Class KOT_OrderTaking
             PrintDoc.Print()
 
         Catch ex As Exception
-
+            ' The ticket did not reach its printer, so the user is told which one.
+            MessageBox.Show(PrinterName & ": " & ex.Message)
         Finally
             ' Detaching and disposing in Finally keeps a failed print from leaving the handler
             ' attached or the document alive.
