@@ -282,7 +282,11 @@ Partial Public Class KOTfrm
             ' A control whose Text equals this exact literal is kept, and every other control is
             ' removed before the new buttons are added.
             If FlowLayoutPanel1.Controls(i).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel1.Controls(i)
+                Dim oldFont As Font = oldCtl.Font
                 FlowLayoutPanel1.Controls.RemoveAt(i)
+                oldCtl.Dispose()
+                If oldFont IsNot FlowLayoutPanel1.Font Then oldFont.Dispose()
             End If
         Next
         ' The loop runs over the grid's rows, not the data table, so only rows that pass the floor
