@@ -108,6 +108,88 @@ Public Class KotTests
         End Try
     End Sub
 
+    ' I5, I6: a take-away order whose customer, mobile, address and reference are empty (NULL) in
+    ' the database is billed in the afternoon: billing goes through and the voucher line keeps the
+    ' 24-hour time.
+    <Fact>
+    Public Sub TakeawayOrderWithEmptyFieldsIsBilledWithItsTime()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim category = "Menu " & suffix
+        Dim item = NewMenuItem(7, category)
+        Dim waiter = NewParty("Employee")
+        Dim sn = NewTakeawayCounter("TN " & suffix)
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Dim main = MainWindow.Open()
+        Dim kot As KOT_OrderTaking = Nothing
+        Try
+            CatchMessages()
+            main.ItemsearchToolStripMenuItem.PerformClick()
+            Pump(1)
+            kot = Forms.KOT_OrderTaking
+            PickCounter(kot, sn)
+            kot.CategoryHeadDataGridView.CurrentCell = kot.CategoryHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = category).Cells(0)
+            Pump(0.3)
+            kot.FlowLayoutPanel2.Controls.OfType(Of Button)().First(Function(b) b.Name = ItemCode(item)).PerformClick()
+            Pump(0.3)
+            kot.EmployeeComboBox.SelectedIndex = kot.EmployeeComboBox.FindStringExact(waiter)
+            kot.OrderStartBtn.PerformClick()
+            Pump(1)
+            VExec("UPDATE KOT_OrdersV2 SET Customer = NULL, MobileNo = NULL, DeliveryAddress = NULL, ReferenceNo = NULL WHERE OrderMainNo = @p0", CStr(sn))
+
+            PickCounter(kot, sn)
+            kot.KOT_OrdersV2DataGridView.CurrentCell = kot.KOT_OrdersV2DataGridView.Rows(0).Cells(1)
+            Pump(0.3)
+            frm.TimePicMain.Value = Date.Today.AddHours(14.5)
+            kot.BilltoSelectedBtn.PerformClick()
+            Pump(3, Function() kot.IsDisposed AndAlso frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(15).Value) = item))
+            Dim line = frm.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(15).Value) = item)
+            Assert.Equal(7D, CDec(line.Cells(31).Value))
+            Assert.Equal(New TimeSpan(14, 30, 0), CType(line.Cells(8).Value, TimeSpan))
+            Assert.Equal("", frm.PartyMOB.Text)
+            Assert.Empty(Errors)
+        Finally
+            If kot IsNot Nothing AndAlso kot.Visible Then kot.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
+    ' I5: an item with no sales VAT percentage (NULL) is added to a take-away order with its price
+    ' as the line total, and the order saves the line with a VAT percentage of 0.
+    <Fact>
+    Public Sub ItemWithoutVatPercentageIsTakenOnAnOrder()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim category = "Menu " & suffix
+        Dim item = NewMenuItem(8, category)
+        VExec("UPDATE ItemHeadTbl SET ItemSalesVatPer = NULL WHERE ItemName = @p0", item)
+        Dim waiter = NewParty("Employee")
+        Dim sn = NewTakeawayCounter("TV " & suffix)
+        Dim main = MainWindow.Open()
+        CatchMessages()
+        main.ItemsearchToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim kot = Forms.KOT_OrderTaking
+        Try
+            PickCounter(kot, sn)
+            kot.CategoryHeadDataGridView.CurrentCell = kot.CategoryHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = category).Cells(0)
+            Pump(0.3)
+            kot.FlowLayoutPanel2.Controls.OfType(Of Button)().First(Function(b) b.Name = ItemCode(item)).PerformClick()
+            Pump(0.3)
+            Assert.Equal("8.000", kot.TotalAmtLBL.Text)
+            kot.EmployeeComboBox.SelectedIndex = kot.EmployeeComboBox.FindStringExact(waiter)
+            kot.OrderStartBtn.PerformClick()
+            Pump(1)
+            Dim lines = VTable("SELECT Total, VatPercentage FROM KOT_Items WHERE OrderMainNo = @p0", CStr(sn))
+            Assert.Equal(1, lines.Rows.Count)
+            Assert.Equal(8D, CDec(lines.Rows(0)("Total")))
+            Assert.Equal(0D, CDec(lines.Rows(0)("VatPercentage")))
+            Assert.Empty(Errors)
+        Finally
+            If kot.Visible Then kot.Close()
+            Pump(0.3)
+        End Try
+    End Sub
+
     ' I5, I7: a take-away order of two items saves just those two lines and makes the kitchen ticket
     ' of their section; the next counter's order saves only its own item.
     <Fact>
