@@ -480,7 +480,7 @@ LoadErr:
         Dim TotCre01 As String = tal0
         ' Balance is debits (column 1) minus credits (column 2); 500 debit and 200 credit give
         ' 300.
-        Button13.Text = Val(TotDeb01) - Val(TotCre01)
+        Button13.Text = CDbl(TotDeb01) - CDbl(TotCre01)
 
 
         Me.Cursor = Cursors.Default
@@ -506,11 +506,14 @@ LoadErr:
             tal0 = tal0 + LedgerMainTBLDataGridView1.Rows(i).Cells(2).Value
         Next
         Dim TotCre01 As String = tal0
-        Button13.Text = Val(TotDeb01) - Val(TotCre01)
+        Button13.Text = CDbl(TotDeb01) - CDbl(TotCre01)
         Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub LedgerVoucherTBLDataGridView_DoubleClick(sender As Object, e As System.EventArgs) Handles LedgerVoucherTBLDataGridView.DoubleClick
+        If LedgerVoucherTBLDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         JournalEditFrm.MdiParent = MdiMainFrm
         JournalEditFrm.Show()
         ' The edit form is shown first, then filled from the current line using the same column
