@@ -62,23 +62,23 @@ Partial Public Class JournalPrintFrm
         'Fill voucherL Table
         Me.VoucherSettingTBLTableAdapter.FillByVoucherNameVoucherBranch(Me.DordaFenDBDataSet.VoucherSettingTBL, Me.VcNameTxt.Text, MdiMainFrm.branchlbl.Text)
         'Filter Voucher
-        Me.VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & VcNameTxt.Text & "'and VoucherBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        Me.VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and VoucherBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
         ' End of Binding
         Me.LedgerVoucherTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         'Fill LedgerL Table
         Me.LedgerVoucherTBLTableAdapter.FillByLedSinVoucherNameLedSinBranchLedSinVoucherNo(Me.DordaFenDBDataSet.LedgerVoucherTBL, Me.VcNameTxt.Text, MdiMainFrm.branchlbl.Text, New System.Nullable(Of Integer)(CInt(Me.VcNoTxt.Text)))
         'Filter Ledger
-        Me.LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherName = '" & VcNameTxt.Text & "'and LedSinVoucherNo ='" & VcNoTxt.Text & "'and LedSinBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        Me.LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherName = '" & VcNameTxt.Text.Replace("'", "''") & "'and LedSinVoucherNo ='" & VcNoTxt.Text.Replace("'", "''") & "'and LedSinBranch ='" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
         'Company
         Me.CompanyTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         Me.CompanyTBLTableAdapter.FillByBranch(Me.DordaFenDBDataSet.CompanyTBL, MdiMainFrm.branchlbl.Text)
-        Me.CompanyTBLBindingSource.Filter = "ComBranch = '" & MdiMainFrm.branchlbl.Text & "'"
+        Me.CompanyTBLBindingSource.Filter = "ComBranch = '" & MdiMainFrm.branchlbl.Text.Replace("'", "''") & "'"
         'BVsettle
         Me.BVSettleTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         Me.BVSettleTableAdapter.FillByMasterVoucherMasterVCNoBranch(Me.DordaFenDBDataSet.BVSettle, Me.VcNameTxt.Text, Me.VcNoTxt.Text, MdiMainFrm.branchlbl.Text)
 
         ComboBox2.Items.Clear()
-        Dim Template As String = Environment.CurrentDirectory & "\Templates\Vouchers"
+        Dim Template As String = My.Application.Info.DirectoryPath & "\Templates\Vouchers"
         Dim xFiles As String() = Directory.GetFiles(Template)
         ' Every file in the folder is listed by name without extension, so a .rdl and .rdlc of the
         ' same template appear as two equal entries.
