@@ -12,6 +12,8 @@ Partial Public Class ItemWiseTransactionReport
         ' grid's CurrentRow, which follows the binding source's position.
         SummariseItemWiseTransactions.Show()
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         If SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount <> "0" Then
             Dim remcount As Integer
             Dim totremcount As Integer
