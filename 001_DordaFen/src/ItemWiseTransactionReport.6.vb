@@ -13,6 +13,8 @@ Partial Public Class ItemWiseTransactionReport
         SummariseItemWiseTransactions.Show()
         ' Keeps the summary window above this report after it opens.
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         Dim counter As Integer
         Dim TotalRecords As Integer
         Dim J As Integer
