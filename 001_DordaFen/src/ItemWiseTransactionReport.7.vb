@@ -11,6 +11,8 @@ Partial Public Class ItemWiseTransactionReport
         ' Show is non-modal, so the summary is filled while it is already visible. TopMost keeps
         ' it above this form.
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         ' Rows left from an earlier run are cleared first, so repeated clicks rebuild the summary
         ' instead of appending to it. dgcount is RowCount + 1, so the loop runs once per existing
         ' row. For example, 5 rows give i = 1 to 5.
