@@ -10,6 +10,8 @@ Partial Public Class ItemWiseTransactionReport
     Private Sub ByUserSummarizedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ByUserSummarizedToolStripMenuItem.Click
         SummariseItemWiseTransactions.Show()
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         Dim R, i, X As Integer
         ' RowCount is compared with the string "0", which is converted to a number, so this block
         ' is skipped when the summary grid is empty.
