@@ -15,6 +15,8 @@ Partial Public Class ItemWiseTransactionReport
 
         ' Keeps the summary window above this report while it is filled and viewed.
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
 
 
         If SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount <> "0" Then
