@@ -12,6 +12,8 @@ Partial Public Class ItemWiseTransactionReport
         ' The summary form is shown before its grid is used and is kept above this form.
         SummariseItemWiseTransactions.Show()
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
 
         ' Rows left in the summary grid from an earlier run are removed first, so old racks and
         ' totals do not mix with this run.
