@@ -10,6 +10,8 @@ Partial Public Class ItemWiseTransactionReport
         SummariseItemWiseTransactions.Show()
         ' TopMost keeps the summary window in front of this form while both are open.
         SummariseItemWiseTransactions.TopMost = True
+        ' Rows are walked by position below, so any order left by a previous click is dropped first.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         Dim SROW As Integer
         ' Clearing is skipped when the summary grid has no rows, so the first opening goes
         ' straight to the copy.
