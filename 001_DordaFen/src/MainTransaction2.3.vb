@@ -488,13 +488,14 @@ contin4:
         ' restricts.
         UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UsergroupLBL.Text & "'and PVoucher ='" & TittleHead.Text & "'"
 
-        ' Close does not leave this method, so the remaining statements still run against the
-        ' closing form. Timer1 is stopped so the tick does not repeat the setup.
+        ' Close does not leave this method, so it exits after the message. Timer1 is stopped so
+        ' the tick does not repeat the setup.
         If UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
             SqlConnection.ClearAllPools()
             Timer1.Enabled = False
             MsgBox("User Permission Blocked")
+            Exit Sub
         End If
         If UsrPrmissDataGridView.CurrentRow.Cells(6).Value = "Block" Then
             LoadBtn.Enabled = False
