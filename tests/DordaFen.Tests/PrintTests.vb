@@ -16,6 +16,9 @@ Public Class PrintTests
         ' The print mode as the voucher options screen saves it for the title.
         VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Show Print Preview' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         Dim forms = Global.DordaFen.My.MyProject.Forms
+        ' The program started from a shortcut whose start folder is not the program's own.
+        Dim startDir = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
         Try
             Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
             Try
@@ -44,6 +47,7 @@ Public Class PrintTests
                 Pump(0.5)
             End Try
         Finally
+            Environment.CurrentDirectory = startDir
             VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Save Without Print' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         End Try
     End Sub
