@@ -20,7 +20,9 @@ Partial Public Class RecPayFrm
         'alter voucher pop
 
         'load exiting data to gridview
-        On Error GoTo L0
+        ' A failed query stops the load and disables saving, so the previous voucher's lines are
+        ' not taken over under this number.
+        On Error GoTo LoadErr
         con1.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
         If con1.State = ConnectionState.Open Then
             con1.Close()
@@ -186,7 +188,7 @@ L4:
         GrossTot.Text = String.Format(format3, CDbl(GrossTot.Text))
         GrossTot.Text = GrossTot.Text.Replace(",", String.Empty)
 
-        On Error GoTo L5
+        On Error GoTo LoadErr
         con6.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
         If con6.State = ConnectionState.Open Then
             con6.Close()
@@ -243,6 +245,16 @@ L5:
             LinkLabel4.Visible = False
         End If
         Cursor = Cursors.Default
+        Exit Sub
+LoadErr:
+        ' The timers that call this load are stopped first, so the message does not repeat. The
+        ' voucher counts as not loaded, so neither save nor delete acts on it.
+        loadclktimer.Enabled = False
+        Timer1.Enabled = False
+        Alter.Checked = False
+        SaveBtn2.Enabled = False
+        Cursor = Cursors.Default
+        MsgBox("Voucher could not be loaded: " + Err.Description)
     End Sub
 
     Private Sub VCDate_ValueChanged(sender As Object, e As EventArgs) Handles VCDate.ValueChanged
