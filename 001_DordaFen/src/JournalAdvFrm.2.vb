@@ -526,7 +526,7 @@ values(
 
 
 
-            ' From here on, any runtime error jumps to err and ends the handler without a message.
+            ' From here on, any runtime error jumps to err, shows its message and ends the handler.
             ' The database steps above are not covered by this.
             On Error GoTo err
             ' The print mode text decides how the form ends. If it matches neither mode, the form
@@ -550,6 +550,7 @@ values(
                 MenueFrm.Timer1.Enabled = True
             End If
 err:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
         End If
 
     End Sub
