@@ -1122,8 +1122,8 @@ values(
                 Exit Sub
 
             End If
-            ' Any run-time error from here on jumps to label 1 and ends the method without a
-            ' message.
+            ' Any run-time error from here on jumps to label 1, shows its message and ends the
+            ' method.
             On Error GoTo 1
             If PrintModeTextBox.Text = "Show Print Preview" Then
 
@@ -1148,9 +1148,10 @@ values(
                 Exit Sub
             End If
 1:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
         Else
-            ' Any run-time error from here on jumps to label 2 and ends the method without a
-            ' message.
+            ' Any run-time error from here on jumps to label 2, shows its message and ends the
+            ' method.
             On Error GoTo 2
             If PrintModeTextBox.Text = "Show Print Preview" Then
 
@@ -1171,6 +1172,7 @@ values(
                 Exit Sub
             End If
 2:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
         End If
 
     End Sub
