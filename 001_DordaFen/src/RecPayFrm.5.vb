@@ -205,7 +205,7 @@ L2:
         LedgerMainTBLTableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         Me.LedgerMainTBLTableAdapter.FillByLedLedgerName(Me.DordaFenDBDataSet.LedgerMainTBL, Accounts.Text)
         ' The date, ledger and branch values are put straight into the filter text.
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedLedgerName ='" + Accounts.Text + "'and LedBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedLedgerName ='" + Accounts.Text.Replace("'", "''") + "'and LedBranch ='" + MdiMainFrm.branchlbl.Text + "'"
         Dim balpurchaser As String
         Dim purchaseramt As String = 0
         Dim purchaseramt1 As String
@@ -221,7 +221,7 @@ L2:
             purchaseramt1 = purchaseramt1 + LedgerMainTBLDataGridView1.Rows(i).Cells(2).Value
         Next
         purchaseramt1 = purchaseramt1
-        Button13.Text = Val(balpurchaser) - Val(purchaseramt1)
+        Button13.Text = CDbl(balpurchaser) - CDbl(purchaseramt1)
 
         Cursor = Cursors.Default
     End Sub
