@@ -478,23 +478,35 @@ values(
             TransactionsTBLBindingSource.MoveNext()
         Next
 
-        ' Open throws on a connection that is already open, so it is closed first.
-        If connection.State = ConnectionState.Open Then
-            connection.Close()
-        End If
-
         ' All lines are inserted in one transaction on one connection. If a later line fails,
         ' the lines already inserted are rolled back and the connection is closed.
-        connection.Open()
-        Dim trans As SqlTransaction = connection.BeginTransaction()
+        InsertLinesInOneTransaction(connection, lineCommands)
+
+        ' This puts the grid back on its first row so it is not left on the last line saved.
+        TransactionsTBLBindingSource.MoveFirst()
+
+
+    End Function
+
+    ''' <summary>
+    ''' Runs the line inserts that a save built while walking the grid, in one transaction on the
+    ''' given connection. A line that reports a count other than 1 shows a message and the rest
+    ''' still run; an exception rolls back every line already inserted. The commands are disposed
+    ''' and the connection is closed either way.
+    ''' </summary>
+    Private Sub InsertLinesInOneTransaction(lineConnection As SqlConnection, lineCommands As List(Of SqlCommand))
+        ' Open throws on a connection that is already open, so it is closed first.
+        If lineConnection.State = ConnectionState.Open Then
+            lineConnection.Close()
+        End If
+        lineConnection.Open()
+        Dim trans As SqlTransaction = lineConnection.BeginTransaction()
         Try
-            For Each MainMasterSql As SqlCommand In lineCommands
-                MainMasterSql.Transaction = trans
-                Dim i As Integer
+            For Each lineCommand As SqlCommand In lineCommands
+                lineCommand.Transaction = trans
                 ' ExecuteNonQuery returns the number of rows affected, and a single-row insert
                 ' reports 1.
-                i = MainMasterSql.ExecuteNonQuery
-                If i = 1 Then
+                If lineCommand.ExecuteNonQuery() = 1 Then
                 Else
                     ' The message is shown but the loop carries on. Later lines are still inserted
                     ' after a line that reports a count other than 1.
@@ -506,17 +518,12 @@ values(
             trans.Rollback()
             Throw
         Finally
-            For Each MainMasterSql As SqlCommand In lineCommands
-                MainMasterSql.Dispose()
+            For Each lineCommand As SqlCommand In lineCommands
+                lineCommand.Dispose()
             Next
             trans.Dispose()
-            connection.Close()
+            lineConnection.Close()
         End Try
-
-        ' This puts the grid back on its first row so it is not left on the last line saved.
-        TransactionsTBLBindingSource.MoveFirst()
-
-
-    End Function
+    End Sub
 
 End Class

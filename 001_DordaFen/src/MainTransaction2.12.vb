@@ -472,35 +472,8 @@ values(
 
             Next
 
-            ' Closing first means Open below never hits an already-open connection, which would
-            ' throw.
-            If connection7.State = ConnectionState.Open Then
-                connection7.Close()
-            End If
-            connection7.Open()
-            Dim trans As SqlTransaction = connection7.BeginTransaction()
-            Try
-                For Each CmdItem As SqlCommand In lineCommands
-                    CmdItem.Transaction = trans
-                    ' ExecuteNonQuery returns the affected row count. Any count other than 1 shows
-                    ' the message and the loop still goes on to the next line. An exception rolls
-                    ' back the lines already inserted and closes connection7.
-                    If CmdItem.ExecuteNonQuery() = 1 Then
-                    Else
-                        MsgBox("Error")
-                    End If
-                Next
-                trans.Commit()
-            Catch
-                trans.Rollback()
-                Throw
-            Finally
-                For Each CmdItem As SqlCommand In lineCommands
-                    CmdItem.Dispose()
-                Next
-                trans.Dispose()
-                connection7.Close()
-            End Try
+            ' A failing line rolls back the lines already inserted (MainTransaction2.11.vb).
+            InsertLinesInOneTransaction(connection7, lineCommands)
             ' This resets the position to the first line once all lines have been written.
             TransactionsTBLBindingSource.MoveFirst()
         End If

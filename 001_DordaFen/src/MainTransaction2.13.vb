@@ -454,38 +454,8 @@ values(
                 ' first line again and again.
                 TransactionsTBLBindingSource.MoveNext()
             Next
-            ' Open throws on a connection that is already open, so one left open elsewhere is
-            ' closed first.
-            If (connection8.State = ConnectionState.Open) Then
-                connection8.Close()
-            End If
-            connection8.Open()
-            Dim trans As SqlTransaction = connection8.BeginTransaction()
-            Try
-                For Each cmd As SqlCommand In lineCommands
-                    cmd.Transaction = trans
-                    ' ExecuteNonQuery returns the number of rows affected, and a single-row insert
-                    ' gives 1. A database error throws instead; the lines already inserted are
-                    ' rolled back and the connection is closed.
-                    Dim reccount As Integer = cmd.ExecuteNonQuery
-                    If reccount = 1 Then
-                    Else
-                        ' Any count other than 1 only shows a message. The loop still goes on
-                        ' and posts the remaining lines.
-                        MsgBox("Error")
-                    End If
-                Next
-                trans.Commit()
-            Catch
-                trans.Rollback()
-                Throw
-            Finally
-                For Each cmd As SqlCommand In lineCommands
-                    cmd.Dispose()
-                Next
-                trans.Dispose()
-                connection8.Close()
-            End Try
+            ' A failing line rolls back the lines already inserted (MainTransaction2.11.vb).
+            InsertLinesInOneTransaction(connection8, lineCommands)
             ' Returns the position to the first record, so the grid is left where the loop
             ' started.
             TransactionsTBLBindingSource.MoveFirst()
