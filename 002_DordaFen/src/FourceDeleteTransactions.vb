@@ -4,17 +4,11 @@ Namespace Global.DordaFen
 Public Class FourceDeleteTransactions
     Dim con As New SqlConnection
     Dim cmd As New SqlCommand
-    Dim con3 As New SqlConnection
     Dim cmd3 As New SqlCommand
-    Dim con1 As New SqlConnection
     Dim cmd1 As New SqlCommand
-    Dim con2 As New SqlConnection
     Dim cmd2 As New SqlCommand
-    Dim ExtraAccCon As New SqlConnection
     Dim ExtraAccCmd As New SqlCommand
-    Dim connectionPMargin As New SqlConnection
     Dim cmdPMargin As New SqlCommand
-    Dim conTXSdel As New SqlConnection
     Dim cmdTXSdel As New SqlCommand
     Private Sub FourceDeleteTransactions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.VoucherSettingTBLTableAdapter.Connection.ConnectionString() = Form1.DTConText.Text
@@ -42,15 +36,15 @@ Public Class FourceDeleteTransactions
     ''' no rows is still logged and reported as "Deleted".
     ''' </summary>
     Private Function DeleteVC() As String
-        Dim conTx As New SqlConnection(Form1.DTConText.Text + ";" + "Persist Security Info=True")
-        conTx.Open()
-        Dim tx As SqlTransaction = conTx.BeginTransaction()
+        con.ConnectionString = Form1.DTConText.Text + ";" + "Persist Security Info=True"
+        con.Open()
+        Dim tx As SqlTransaction = con.BeginTransaction()
         Try
         ' Stock Transfer rows are matched on MTransactionBranch rather than MBranch.
         If VouchersCmb.Text = "Stock Transfer" Then
             ' A fresh command from CreateCommand keeps parameters from piling up when the same
             ' field is reused on the next call.
-            cmd3 = conTx.CreateCommand
+            cmd3 = con.CreateCommand
             cmd3.Transaction = tx
             cmd3.CommandType = CommandType.Text
             cmd3.CommandText = "delete FROM TransactionsTBL where MInvNo = @VcNo and MTransactionBranch = @Branch and MVoucherName = @VcName"
@@ -59,7 +53,7 @@ Public Class FourceDeleteTransactions
             cmd3.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
             cmd3.ExecuteNonQuery()
         Else
-            cmd = conTx.CreateCommand
+            cmd = con.CreateCommand
             cmd.Transaction = tx
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "delete FROM TransactionsTBL where MInvNo = @VcNo and MBranch = @Branch and MVoucherName = @VcName"
@@ -69,7 +63,7 @@ Public Class FourceDeleteTransactions
             cmd.ExecuteNonQuery()
         End If
 
-        cmd1 = conTx.CreateCommand
+        cmd1 = con.CreateCommand
         cmd1.Transaction = tx
         cmd1.CommandType = CommandType.Text
         cmd1.CommandText = "delete FROM TransactionSingleTBL where MSInvNo = @VcNo and MSBranch = @Branch and MSVoucherName = @VcName"
@@ -79,7 +73,7 @@ Public Class FourceDeleteTransactions
         cmd1.ExecuteNonQuery()
 
 
-        cmd2 = conTx.CreateCommand
+        cmd2 = con.CreateCommand
         cmd2.Transaction = tx
         cmd2.CommandType = CommandType.Text
         cmd2.CommandText = "delete FROM LedgerMainTBL where LedVoucherNumber = @VcNo and LedBranch = @Branch and LedVoucherName = @VcName"
@@ -88,7 +82,7 @@ Public Class FourceDeleteTransactions
         cmd2.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         cmd2.ExecuteNonQuery()
 
-        ExtraAccCmd = conTx.CreateCommand
+        ExtraAccCmd = con.CreateCommand
         ExtraAccCmd.Transaction = tx
         ExtraAccCmd.CommandType = CommandType.Text
         ExtraAccCmd.CommandText = "delete FROM LedgerVoucherTBL where LedSinVoucherNo = @VcNo and LedSinBranch = @Branch and LedSinVoucherName = @VcName"
@@ -97,7 +91,7 @@ Public Class FourceDeleteTransactions
         ExtraAccCmd.Parameters.AddWithValue("@VcName", VouchersCmb.Text)
         ExtraAccCmd.ExecuteNonQuery()
 
-        cmdPMargin = conTx.CreateCommand
+        cmdPMargin = con.CreateCommand
         cmdPMargin.Transaction = tx
         cmdPMargin.CommandType = CommandType.Text
         cmdPMargin.CommandText = "delete FROM ProfitMarginTBL where PMVcNo = @VcNo and PMBranch = @Branch and PMVcName = @VcName"
@@ -107,7 +101,7 @@ Public Class FourceDeleteTransactions
         cmdPMargin.ExecuteNonQuery()
 
 
-        cmdTXSdel = conTx.CreateCommand
+        cmdTXSdel = con.CreateCommand
         cmdTXSdel.Transaction = tx
         cmdTXSdel.CommandType = CommandType.Text
         cmdTXSdel.CommandText = "delete FROM TaxSummaryTBL where TSVoucherNo = @VcNo and TSBranch = @Branch and TSVoucherName = @VcName"
@@ -120,7 +114,7 @@ Public Class FourceDeleteTransactions
             tx.Rollback()
             Throw
         Finally
-            conTx.Close()
+            con.Close()
         End Try
 
 
