@@ -439,7 +439,6 @@ Public Class ChartOfAccounts
             cmd.Parameters.AddWithValue("@G", TextBox3.Text)
             cmd.Parameters.AddWithValue("@S", TextBox4.Text)
             ledgerCount = Convert.ToInt32(cmd.ExecuteScalar())
-            con.Close()
         End Using
         If ledgerCount > 0 Then
             ' The count comes from the database, so neither the grid's last fill nor an active
