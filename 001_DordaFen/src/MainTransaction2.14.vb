@@ -223,6 +223,7 @@ Partial Public Class MainTransaction2
                 connectionPMargin.Open()
             End If
 
+            Try
             For Each row As DataGridViewRow In TransactionsTBLDataGridView.Rows
                 ' The grid's blank entry row holds no sale line and is skipped.
                 If row.IsNewRow Then Continue For
@@ -496,7 +497,9 @@ values(
                 con19.Close()
 
             Next
-            connectionPMargin.Close()
+            Finally
+                connectionPMargin.Close()
+            End Try
         End If
     End Function
 
