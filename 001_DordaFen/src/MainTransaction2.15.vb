@@ -15,8 +15,9 @@ Partial Public Class MainTransaction2
         Dim rowCount As Integer = LedgerVoucherTBLDataGridView.RowCount
 
         ' All three connections must be closed on entry, because Open throws on a connection that
-        ' is already open. They are opened once, reused for every row, and closed only after the
-        ' loop finishes.
+        ' is already open. They are opened once and closed only after the loop finishes, even
+        ' when an insert throws.
+        Try
         ConnectExraAccMain.Open()
         ConnectExraAccA.Open()
         ConnectExraAccB.Open()
@@ -25,6 +26,7 @@ Partial Public Class MainTransaction2
         ' ledger and Dr 250 to the cell 9 ledger, so the pair nets to zero.
         For RowI As Integer = 0 To rowCount - 1
             Dim currentRow As DataGridViewRow = LedgerVoucherTBLDataGridView.Rows(RowI)
+            Using tranExraAcc As SqlTransaction = ConnectExraAccMain.BeginTransaction()
 
             'INSERT INTO LedgerVoucherTBL'
             Using cmdExraAccMain As New SqlCommand("
@@ -37,7 +39,7 @@ Partial Public Class MainTransaction2
                 @VoucherName, @VoucherType, @Branch, @VoucherNo,
                 @DebitLedger, @CreditLedger, @Group, @Under,
                 @Amount, @User, @Group2, @Under2,
-                @ChqNo, @ExtraAccCalc)", ConnectExraAccMain)
+                @ChqNo, @ExtraAccCalc)", ConnectExraAccMain, tranExraAcc)
 
                 With cmdExraAccMain.Parameters
                     .AddWithValue("@VoucherName", TittleHead.Text)
@@ -61,9 +63,9 @@ Partial Public Class MainTransaction2
                     .AddWithValue("@ExtraAccCalc", currentRow.Cells(19).Value)
                 End With
 
-                ' No transaction spans the three inserts. A failed insert is only reported and the
-                ' loop goes on, so a row can keep its voucher record with only one of its two
-                ' ledger lines.
+                ' One transaction on the main connection spans the three inserts of a row, so a
+                ' row whose insert throws keeps none of its records. An insert that returns a
+                ' count other than 1 is only reported.
                 If cmdExraAccMain.ExecuteNonQuery() <> 1 Then MsgBox("Error inserting LedgerVoucherTBL")
             End Using
 
@@ -78,7 +80,7 @@ Partial Public Class MainTransaction2
                 @VoucherName, @VoucherType, @Branch, @Date, @VoucherNo, @SNo,
                 @LedgerName, @Dr, @Cr, @Balance, @Narration, @Inwords,
                 @Group, @Under, @SettledAmt, @BalanceAmt, @Status,
-                @User, @Bank, @ChqNo, @ChqDate, @Idendify, @Ledger2)", ConnectExraAccA)
+                @User, @Bank, @ChqNo, @ChqDate, @Idendify, @Ledger2)", ConnectExraAccMain, tranExraAcc)
 
                 With cmdExraIRAMain.Parameters
                     .AddWithValue("@VoucherName", TittleHead.Text)
@@ -124,7 +126,7 @@ Partial Public Class MainTransaction2
                 @VoucherName, @VoucherType, @Branch, @Date, @VoucherNo, @SNo,
                 @LedgerName, @Dr, @Cr, @Balance, @Narration, @Inwords,
                 @Group, @Under, @SettledAmt, @BalanceAmt, @Status,
-                @User, @Bank, @ChqNo, @ChqDate, @Idendify, @Ledger2)", ConnectExraAccB)
+                @User, @Bank, @ChqNo, @ChqDate, @Idendify, @Ledger2)", ConnectExraAccMain, tranExraAcc)
 
                 With cmdExraIRAMainDr.Parameters
                     .AddWithValue("@VoucherName", TittleHead.Text)
@@ -157,10 +159,14 @@ Partial Public Class MainTransaction2
                 If cmdExraIRAMainDr.ExecuteNonQuery() <> 1 Then MsgBox("Error inserting LedgerMainTBL DR")
             End Using
 
+            tranExraAcc.Commit()
+            End Using
         Next
+        Finally
         ConnectExraAccMain.Close()
         ConnectExraAccA.Close()
         ConnectExraAccB.Close()
+        End Try
 
     End Function
 
