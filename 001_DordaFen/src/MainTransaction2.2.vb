@@ -385,9 +385,10 @@ L1:
         cb.Text = cb.Text.Remove(idx, cb.SelectionLength)
       ElseIf idx > 0 Then
         cb.Text = cb.Text.Remove(idx - 1, 1)
+        idx -= 1
       End If
       Try
-        cb.SelectionStart = idx - 1
+        cb.SelectionStart = idx
       Catch
       End Try
 
