@@ -39,9 +39,9 @@ Partial Public Class MainTransaction2
         ReferMain.Text = Referance2txt.Text
 
         ' Saving is blocked only when the status text is exactly "Locked" and the voucher date is
-        ' on or before the lock date. Both picker values carry a time of day, and that time takes
-        ' part in the comparison.
-        If LedStatementLockStatusTextBox.Text = "Locked" And DatePicMain.Value <= LedStatementLockDateDateTimePicker.Value Then
+        ' on or before the lock date. Both picker values carry a time of day, but only the date
+        ' parts take part in the comparison.
+        If LedStatementLockStatusTextBox.Text = "Locked" And DatePicMain.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
             MsgBox("Cant save on this date, Statement locked on this account.")
         Else
 
@@ -66,7 +66,11 @@ Partial Public Class MainTransaction2
                 MOPBalAmtTxt.Text = "0"
             End If
             ' A failed check leaves the method before any record is deleted or posted.
-            If TryCollectingInfo() = False Then Exit Sub
+            If TryCollectingInfo() = False Then
+                Me.Cursor = Cursors.Default
+                CashSaveBtn.Enabled = True
+                Exit Sub
+            End If
             ' The calls below run strictly in this order, each completing before the next starts.
             DeleteReccords()
             ChooseLastVoucherNo()
