@@ -21,6 +21,10 @@ Partial Public Class MainTransaction2
         If BankAmt.Text <> "" Then
             ' CDbl raises an error on non-numeric text, and no error handler is active at this
             ' point. Empty text skips the reformat.
+            If Not IsNumeric(BankAmt.Text) Then
+                MsgBox("Enter a valid amount.")
+                Exit Sub
+            End If
             BankAmt.Text = String.Format(formater, CDbl(BankAmt.Text))
             ' Group separators are stripped because Val stops at the first comma. Val("1,234.50")
             ' gives 1, but Val("1234.50") gives 1234.5.
@@ -29,7 +33,7 @@ Partial Public Class MainTransaction2
         ReferMain.Text = Referance2txt.Text
         ' Saving is blocked only when the status is exactly "Locked" and the posting date is on or
         ' before the lock date. Later dates are always allowed.
-        If LedStatementLockStatusTextBox1.Text = "Locked" = True And PostDatedPicker.Value <= LedStatementLockDateDateTimePicker1.Value Then
+        If LedStatementLockStatusTextBox1.Text = "Locked" = True And PostDatedPicker.Value.Date <= LedStatementLockDateDateTimePicker1.Value.Date Then
             MsgBox("Cant save on this date, Statement locked on this account.")
         Else
             Me.Cursor = Cursors.WaitCursor
@@ -49,7 +53,11 @@ Partial Public Class MainTransaction2
             End If
             ' When this returns False, nothing is posted and the procedure ends here. GrpMOP is
             ' not hidden on this path.
-            If TryCollectingInfo() = False Then Exit Sub
+            If TryCollectingInfo() = False Then
+                SaveBankBTN.Enabled = True
+                Me.Cursor = Cursors.Default
+                Exit Sub
+            End If
             DeleteReccords()
             ChooseLastVoucherNo()
             SaveReminders()
