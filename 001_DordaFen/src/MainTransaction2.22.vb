@@ -84,6 +84,7 @@ last2:
             serial.Dispose()
             serial = Nothing
 last:
+            If serial IsNot Nothing Then serial.Dispose()
         Else
 
             On Error GoTo last3
@@ -110,7 +111,10 @@ last:
             serial.Dispose()
             serial = Nothing
 last3:
+            If serial IsNot Nothing Then serial.Dispose()
         End If
+        On Error GoTo -1
+        On Error GoTo 0
 
         'SELECT PARTY DEBIT AND CREDIT BALANCE
         'CHECK CREDIT EXCEEDED OR NOT
@@ -223,8 +227,8 @@ last3:
             'ONLY NON ADJUSTED TRANSACTION
             'COMPARE WITH GROUP CREDIT DAYS
             If PartyType.Text = "Customer" Then
-                ' Any failure here leaves the grid bound to whatever data it held before.
-                On Error GoTo lastF
+                ' Any failure here is passed on to the caller.
+                On Error GoTo 0
                 con44.ConnectionString = MdiMainFrm.DTConText.Text & ";" & "Persist Security Info=True"
                 If con44.State = ConnectionState.Open Then : con44.Close()
                 End If
@@ -277,6 +281,8 @@ lastFF:
             'DATE PICKER
             If LedgerMainTBLDataGridView.RowCount <> "0" Then
                 DateLimitPicker.Value = LedgerMainTBLDataGridView.CurrentRow.Cells(4).Value
+            Else
+                DateLimitPicker.Value = TodayPiicker.Value
             End If
 
             'DAYDIFFER CALCULATION
