@@ -51,6 +51,8 @@ Partial Public Class MainTransaction2
 
         ' Returning here means nothing is deleted or posted for this save.
         If Not TryCollectingInfo() Then
+            Me.Cursor = Cursors.Default
+            CreditSaveBtn.Enabled = True
             Exit Sub
         End If
 
@@ -522,6 +524,7 @@ values(
 
             End If
 err_handler:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
 
         Else
             On Error GoTo err_handler2
@@ -637,6 +640,7 @@ err_handler:
 
             End If
 err_handler2:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
         End If
 
         ' Reached on every path that gets past the posting steps, including after a print error.
