@@ -72,6 +72,7 @@ L0:
             Dim comPort As New SerialPort(PortCombo.Text, BndrateCombo.Text, Parity.None, DataBitsCombo.Text, StopBits.One)
 
             comPort.Open()
+            On Error GoTo L2
 
             ' Character 12 (form feed) is written ahead of the text.
             comPort.Write(Convert.ToString(ChrW(12)))
@@ -118,6 +119,7 @@ L3:
             Dim comPort As New SerialPort(PortCombo.Text, BndrateCombo.Text, Parity.None, DataBitsCombo.Text, StopBits.One)
 
             comPort.Open()
+            On Error GoTo L5
 
             comPort.Write(Convert.ToString(ChrW(12)))
 
@@ -133,6 +135,7 @@ L3:
                 Dim doctext As String = doc.Substring(0, 8)
                 comPort.WriteLine(doctext)
             End If
+L5:
             comPort.Close()
             comPort.Dispose()
             comPort = Nothing
