@@ -10,10 +10,11 @@ Partial Public Class MainTransaction2
         ' full bill as balance.
         MOPBalAmtTxt.Text = Val(MOPBillAmtTxt.Text) - Val(MOPPaidAmtTxt.Text)
         If LineCombo.Text = "Two Lines" Then
-            ' If the port cannot be opened or cleared, control jumps to L2, skipping both display
-            ' lines and the close.
+            ' If the port cannot be created, control jumps to L2; if it cannot be opened or cleared,
+            ' control jumps to L1, skipping both display lines but still closing the port.
             On Error GoTo L2
             Dim sp As New IO.Ports.SerialPort(PortCombo.Text, BndrateCombo.Text, IO.Ports.Parity.None, DataBitsCombo.Text, IO.Ports.StopBits.One)
+            On Error GoTo L1
             sp.Open()
             sp.Write(Convert.ToString(Chr(12)))
             ' From here, a failure on the total line jumps to L0, so the paid and balance line is
@@ -55,9 +56,10 @@ L1:
             sp = Nothing
 L2:
         Else
-            ' Any error from here jumps to L3, past the close.
+            ' An error creating the port jumps to L3; any later error jumps to L4, so the port is closed.
             On Error GoTo L3
             Dim sp As New IO.Ports.SerialPort(PortCombo.Text, BndrateCombo.Text, IO.Ports.Parity.None, DataBitsCombo.Text, IO.Ports.StopBits.One)
+            On Error GoTo L4
             sp.Open()
             sp.Write(Convert.ToString(Chr(12)))
             Dim text As String = BillAmountNet.Text
@@ -72,6 +74,7 @@ L2:
                 LeftTopTwo = text.Substring(0, 8)
                 sp.WriteLine(LeftTopTwo)
             End If
+L4:
             sp.Close()
             sp.Dispose()
             sp = Nothing
