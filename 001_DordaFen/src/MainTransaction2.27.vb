@@ -179,11 +179,11 @@ Partial Public Class MainTransaction2
                     On Error GoTo L0
 
                     If CellNoTxt.Text = "96" Or CellNoTxt.Text = "97" Or CellNoTxt.Text = "98" Or CellNoTxt.Text = "99" Or CellNoTxt.Text = "100" Or CellNoTxt.Text = "101" Then
-                        ' The percentage is applied to rate 31, but the result is added to column
-                        ' 83. With 31=100, 83=120 and 96=10, this gives 97=130.
+                        ' The percentage is applied to column 83, and the result is added to
+                        ' column 83. With 83=120 and 96=10, this gives 97=132.
                         If CellNoTxt.Text = "96" Then
                             If Val(TransactionsTBLDataGridView.CurrentRow.Cells(96).Value) <> 0 Then
-                                Dim A1 As String = (Val(TransactionsTBLDataGridView.CurrentRow.Cells(31).Value) * Val(TransactionsTBLDataGridView.CurrentRow.Cells(96).Value) / 100)
+                                Dim A1 As String = (Val(TransactionsTBLDataGridView.CurrentRow.Cells(83).Value) * Val(TransactionsTBLDataGridView.CurrentRow.Cells(96).Value) / 100)
                                 TransactionsTBLDataGridView.CurrentRow.Cells(97).Value = Val(TransactionsTBLDataGridView.CurrentRow.Cells(83).Value) + Val(A1)
                             End If
                         End If
@@ -199,7 +199,7 @@ Partial Public Class MainTransaction2
                         ' 96/97.
                         If CellNoTxt.Text = "98" Then
                             If Val(TransactionsTBLDataGridView.CurrentRow.Cells(98).Value) <> 0 Then
-                                Dim A2 As String = (Val(TransactionsTBLDataGridView.CurrentRow.Cells(31).Value) * Val(TransactionsTBLDataGridView.CurrentRow.Cells(98).Value) / 100)
+                                Dim A2 As String = (Val(TransactionsTBLDataGridView.CurrentRow.Cells(83).Value) * Val(TransactionsTBLDataGridView.CurrentRow.Cells(98).Value) / 100)
                                 TransactionsTBLDataGridView.CurrentRow.Cells(99).Value = Val(TransactionsTBLDataGridView.CurrentRow.Cells(83).Value) + Val(A2)
                             End If
                         End If
@@ -210,7 +210,7 @@ Partial Public Class MainTransaction2
                         End If
                         If CellNoTxt.Text = "100" Then
                             If Val(TransactionsTBLDataGridView.CurrentRow.Cells(100).Value) <> 0 Then
-                                Dim A3 As String = (Val(TransactionsTBLDataGridView.CurrentRow.Cells(31).Value) * Val(TransactionsTBLDataGridView.CurrentRow.Cells(100).Value) / 100)
+                                Dim A3 As String = (Val(TransactionsTBLDataGridView.CurrentRow.Cells(83).Value) * Val(TransactionsTBLDataGridView.CurrentRow.Cells(100).Value) / 100)
                                 TransactionsTBLDataGridView.CurrentRow.Cells(101).Value = Val(TransactionsTBLDataGridView.CurrentRow.Cells(83).Value) + Val(A3)
                             End If
                         End If
