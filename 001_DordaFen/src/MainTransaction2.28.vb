@@ -362,6 +362,7 @@ Partial Public Class MainTransaction2
                 End If
 
 skip:
+                On Error GoTo -1
                 ' Any failure while building or writing the second line still reaches IH, so
                 ' the opened port is closed.
                 On Error GoTo IH
@@ -397,11 +398,13 @@ skip1:
 
             End If
             If (LineCombo.Text = "One Line") Then
-                ' In one-line mode, a failure jumps to skip2, which is past the close calls.
+                ' In one-line mode, a failure before the port opens jumps to skip2. Later
+                ' failures reach IH2, so the opened port is closed.
                 On Error GoTo skip2
                 Dim myport As IO.Ports.SerialPort
                 myport = New IO.Ports.SerialPort(PortCombo.Text, CInt(BndrateCombo.Text), IO.Ports.Parity.None, CInt(DataBitsCombo.Text), IO.Ports.StopBits.One)
                 myport.Open()
+                On Error GoTo IH2
 
                 myport.Write(Convert.ToString(Chr(12)))
 
@@ -428,6 +431,7 @@ skip1:
                 End If
 
 
+IH2:
                 myport.Close()
                 myport.Dispose()
                 myport = Nothing
