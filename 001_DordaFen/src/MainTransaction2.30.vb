@@ -142,6 +142,7 @@ Partial Public Class MainTransaction2
             On Error GoTo close3:
             Dim serialPo As New SerialPort(PortCombo.Text, BndrateCombo.Text, Parity.None, DataBitsCombo.Text, StopBits.One)
             serialPo.Open()
+            On Error GoTo close2:
             ' Character 12 (form feed) is written first, before any text lines.
             serialPo.Write(Convert.ToString(Microsoft.VisualBasic.ChrW(12)))
             ' If writing the first line fails, control skips to close1 and the second line is
@@ -188,10 +189,11 @@ close3:
         End If
 
         If LineCombo.Text = "One Line" Then
-            ' In one-line mode any error jumps to the end of the method.
+            ' In one-line mode an error before the port opens jumps to the end of the method.
             On Error GoTo closel:
             Dim serialPort As New SerialPort(PortCombo.Text, BndrateCombo.Text, Parity.None, DataBitsCombo.Text, StopBits.One)
             serialPort.Open()
+            On Error GoTo close4:
             serialPort.Write(Convert.ToString(Microsoft.VisualBasic.ChrW(12)))
 
             Dim mm As String
@@ -210,6 +212,7 @@ close3:
                 serialPort.WriteLine(big4)
             End If
 
+close4:
             serialPort.Close()
             serialPort.Dispose()
             serialPort = Nothing
