@@ -98,10 +98,10 @@ Partial Public Class MainTransaction2
         ' check.
         If MSModeOfPaymentComboBox.Text = "Cash" Or MSModeOfPaymentComboBox.Text = "Bank" Or MSModeOfPaymentComboBox.Text = "Mixed" Then
             ' Blocks the voucher when the lock is on and its date is on or before the lock date.
-            ' Both are full DateTimePicker values, so the time of day counts. With the lock value
-            ' at 18:00 on a given day, a voucher at 10:00 that day is blocked and one at 19:00
-            ' that day is not.
-            If LedStatementLockStatusTextBox.Text = "Locked" And DatePicMain.Value <= LedStatementLockDateDateTimePicker.Value Then
+            ' Only the calendar day of each DateTimePicker value is compared, so the time of day
+            ' does not count. With the lock value at 18:00 on a given day, vouchers at 10:00 and
+            ' at 19:00 that day are both blocked.
+            If LedStatementLockStatusTextBox.Text = "Locked" And DatePicMain.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
                 MsgBox("Cant delete this voucher, Statement locked on this account.")
             Else
 
@@ -200,9 +200,9 @@ values(
                                 cmdam.Parameters.Add("@AAMUser", SqlDbType.VarChar).Value = MdiMainFrm.UserLBL.Text
                                 cmdam.Parameters.Add("@AAMAction", SqlDbType.VarChar).Value = "Delete"
                                 cmdam.Parameters.Add("@AAMBranch", SqlDbType.VarChar).Value = MdiMainFrm.branchlbl.Text
-                                ' Reads the current voucher-setting row again, so that grid must
-                                ' still have a current row here.
-                                cmdam.Parameters.Add("@AAMVCType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
+                                ' Uses the voucher type read at the top, which is empty when the
+                                ' voucher-setting grid has no current row.
+                                cmdam.Parameters.Add("@AAMVCType", SqlDbType.VarChar).Value = VVCT
                                 cmdam.Parameters.Add("@AAMVCName", SqlDbType.VarChar).Value = TittleHead.Text
                                 cmdam.Parameters.Add("@AAMVCNo", SqlDbType.VarChar).Value = VcNoTxt.Text
 
@@ -232,7 +232,7 @@ values(
                                 ' Cells(1) of the current voucher-setting row is the voucher type.
                                 ' Stock Transfer rows are matched on MTransactionBranch and every
                                 ' other type on MBranch, so each filter belongs to its own type.
-                                If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
+                                If VVCT = "Stock Transfer" Then
 
                                     ' Runs before the TransactionsTBL delete below, so the
                                     ' voucher's rows are still in that table while it runs.
@@ -456,7 +456,7 @@ values(
                             cmdam.Parameters.Add("@AAMUser", SqlDbType.VarChar).Value = MdiMainFrm.UserLBL.Text
                             cmdam.Parameters.Add("@AAMAction", SqlDbType.VarChar).Value = "Delete"
                             cmdam.Parameters.Add("@AAMBranch", SqlDbType.VarChar).Value = MdiMainFrm.branchlbl.Text
-                            cmdam.Parameters.Add("@AAMVCType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
+                            cmdam.Parameters.Add("@AAMVCType", SqlDbType.VarChar).Value = VVCT
                             cmdam.Parameters.Add("@AAMVCName", SqlDbType.VarChar).Value = TittleHead.Text
                             cmdam.Parameters.Add("@AAMVCNo", SqlDbType.VarChar).Value = VcNoTxt.Text
 
@@ -487,7 +487,7 @@ values(
 
                             ' Same per-type branch filter as above: Stock Transfer on
                             ' MTransactionBranch, every other type on MBranch.
-                            If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
+                            If VVCT = "Stock Transfer" Then
 
                                 Call InventoryLedgerOnDestinationBranch()
 
