@@ -142,6 +142,9 @@ Partial Public Class MainTransaction2
 
     End Sub
 
+    ' The item picture last loaded from the Items folder into ItemImagePictureBox1.
+    Private ItemFileImage As Image
+
     Private Sub ItemHeadTblDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles ItemHeadTblDataGridView.CellEnter
         ' Any error in the conversion lookup jumps to the picture step, so the item picture still
         ' loads.
@@ -193,19 +196,24 @@ Partial Public Class MainTransaction2
             UnitConvertionHeadDataGridView.Visible = False
         End If
 ErrHandle:
+        On Error GoTo -1
 
         ' A missing or unreadable picture jumps to the end and leaves the box empty.
         On Error GoTo ErrHandle2
 
-        ' Cleared first so a failed load does not keep the previous item's picture.
+        ' Cleared first so a failed load does not keep the previous item's picture. Only the
+        ' picture read from a file is disposed: the box's binding reuses its own null picture.
         ItemImagePictureBox1.Image = Nothing
+        If ItemFileImage IsNot Nothing Then ItemFileImage.Dispose()
+        ItemFileImage = Nothing
         ' The picture file is named after the item code, so code 1001 loads 1001.jpg from the
         ' Items folder.
         Dim Myimghhg As String = ItemHeadTblDataGridView.CurrentRow.Cells(3).Value + ".jpg"
         Dim fullpath As String
         Dim pat As String = MdiMainFrm.PathTxt.Text & "\Items\"
         fullpath = pat & Myimghhg
-        ItemImagePictureBox1.Image = Image.FromFile(fullpath)
+        ItemFileImage = Image.FromFile(fullpath)
+        ItemImagePictureBox1.Image = ItemFileImage
 ErrHandle2:
     End Sub
 
@@ -213,9 +221,11 @@ ErrHandle2:
     '    Get QR code
     '-------------------------------------------------------------
     Private Function getTLV(tag As Integer, value As String) As String
-        ' One field is a tag character, a length character and the value, so getTLV(4, "150.00")
+        ' One field is a tag character, a length character counting the value's UTF-8 bytes and
+        ' the value's UTF-8 bytes, one character per byte, so getTLV(4, "150.00")
         ' gives Chr(4) + Chr(6) + "150.00".
-        Return Chr(tag) + Chr(value.Length) + value
+        Dim valueBytes As Byte() = Encoding.UTF8.GetBytes(value)
+        Return Chr(tag) + ChrW(valueBytes.Length) + Encoding.GetEncoding(28591).GetString(valueBytes)
     End Function
 
     Private Sub QrBtn_Click(sender As Object, e As EventArgs) Handles QrBtn.Click
@@ -235,9 +245,9 @@ ErrHandle2:
             ' becomes "12.50".
             Dim invoiceTotal As String = getTLV(4, Format(Val(BillAmountNet.Text), "0.00"))
             Dim vatTotal As String = getTLV(5, Format(Val(TotalTaxTxt.Text), "0.00"))
-            ' The fields are joined in tag order 1 to 5, UTF-8 encoded and then Base64 encoded to
-            ' make the QR text.
-            Dim bytes As Byte() = Encoding.UTF8.GetBytes(seller + vatNumber + timeStamp + invoiceTotal + vatTotal)
+            ' The fields are joined in tag order 1 to 5, taken one byte per character and then
+            ' Base64 encoded to make the QR text.
+            Dim bytes As Byte() = Encoding.GetEncoding(28591).GetBytes(seller + vatNumber + timeStamp + invoiceTotal + vatTotal)
             Dim qrCodeText As String = Convert.ToBase64String(bytes)
             QrTxt.Text = qrCodeText
             Dim qrGenerator As New QRCoder.QRCodeGenerator()
