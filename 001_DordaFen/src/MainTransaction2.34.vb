@@ -32,9 +32,11 @@ Partial Public Class MainTransaction2
                     ' column 31.
                     TransactionsTBLDataGridView.Rows(i).Cells(31).Value = Val(rawmaterialcosttxt.Text) / Val(TransactionsTBLDataGridView.Rows(i).Cells(28).Value)
 
-                    ' Column 50 is set from column 33 as it stands before the loop below
-                    ' recalculates 33 from the new cost, so a second click can give a different
-                    ' column 50.
+                    ' Column 33 is brought up to date from the new cost first, by the same rule as
+                    ' the loop below, so column 50 uses the current amount.
+                    If TransactionsTBLDataGridView.Rows(i).Cells(32).Value <> "0" Then
+                        TransactionsTBLDataGridView.Rows(i).Cells(33).Value = (TransactionsTBLDataGridView.Rows(i).Cells(31).Value * TransactionsTBLDataGridView.Rows(i).Cells(32).Value) / 100
+                    End If
                     TransactionsTBLDataGridView.Rows(i).Cells(50).Value = TransactionsTBLDataGridView.Rows(i).Cells(31).Value - TransactionsTBLDataGridView.Rows(i).Cells(33).Value
                 End If
             Next
