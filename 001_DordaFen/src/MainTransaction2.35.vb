@@ -388,7 +388,7 @@ Partial Public Class MainTransaction2
             If VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value = "Item Search" Then
                 SearchText2.Focus()
             Else
-                If VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value = "Item Search" Then
+                If VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value <> "Item Search" Then
                     PartyMain.Focus()
                 End If
             End If
@@ -403,6 +403,7 @@ Partial Public Class MainTransaction2
             On Error GoTo L2
             Dim Printer As New System.IO.Ports.SerialPort(PortCombo.Text, BndrateCombo.Text, IO.Ports.Parity.None, DataBitsCombo.Text, IO.Ports.StopBits.One)
             Printer.Open()
+            On Error GoTo L1
             Printer.Write(Convert.ToString(Chr(12)))
 
             On Error GoTo L0
@@ -442,6 +443,7 @@ L2:
             Dim Printer2 As New System.IO.Ports.SerialPort(PortCombo.Text, BndrateCombo.Text, IO.Ports.Parity.None, DataBitsCombo.Text, IO.Ports.StopBits.One)
 
             Printer2.Open()
+            On Error GoTo L4
             Printer2.Write(Convert.ToString(Chr(12)))
             Dim T1 = "0.000"
             Dim N1 = Len(T1)
@@ -454,6 +456,7 @@ L2:
                 Dim abc1 As String = T1.Substring(0, 8)
                 Printer2.WriteLine(abc1)
             End If
+L4:
             Printer2.Close()
             Printer2.Dispose()
             Printer2 = Nothing
