@@ -99,7 +99,7 @@ Partial Public Class MainTransaction2
         CategoryHead = CategoryHeadDataGridView.CurrentRow.Cells(0).Value
         ' Narrows the binding source to this category. The button loops below read rows from the
         ' grid, which shows only this filtered view.
-        ItemHeadTblBindingSource.Filter = "ItemCategory ='" & CategoryHead & "'"
+        ItemHeadTblBindingSource.Filter = "ItemCategory ='" & CategoryHead.Replace("'", "''") & "'"
         ' Buttons are created in row order, so this sort on column 48 sets the button order.
         ItemHeadTblDataGridView.Sort(ItemHeadTblDataGridView.Columns(48), ListSortDirection.Ascending)
         For i = FlowLayoutPanel2.Controls.Count - 1 To 0 Step -1
@@ -107,7 +107,18 @@ Partial Public Class MainTransaction2
             ' be checked. Only a control whose Text equals this exact fixed string is kept. Every
             ' item button from the previous category is removed.
             If FlowLayoutPanel2.Controls(i).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel2.Controls(i)
+                Dim oldFont As Font = oldCtl.Font
+                Dim ownFont As Boolean = oldFont IsNot FlowLayoutPanel2.Font
                 FlowLayoutPanel2.Controls.RemoveAt(i)
+                If TypeOf oldCtl Is Button Then
+                    Dim oldBtn As Button = DirectCast(oldCtl, Button)
+                    Dim oldImg As Image = oldBtn.Image
+                    oldBtn.Image = Nothing
+                    If oldImg IsNot Nothing Then oldImg.Dispose()
+                End If
+                oldCtl.Dispose()
+                If ownFont Then oldFont.Dispose()
             End If
         Next
         Dim Counter As Integer
