@@ -79,7 +79,7 @@ Partial Public Class MainTransaction2
                 TransactionsTBLBindingSource.MoveFirst()
                 For n = 1 To Val(u) - 1
                     ' Every row except the main item is inserted as one of its components.
-                    If TransactionsTBLDataGridView.CurrentRow.Cells(14).Value <> 1 Then
+                    If TransactionsTBLDataGridView.CurrentRow.Cells(14).Value <> 1 AndAlso MainItemCode IsNot Nothing AndAlso Val(Qty) <> 0 Then
                         Dim cmd As New SqlCommand("insert into ItemGroupTbl
 
 (GPItemName,
@@ -248,6 +248,7 @@ values(
                 SqlConnection.ClearAllPools()
                 VoucherChaingeTimer.Enabled = True
 Last:
+                If Err.Number <> 0 Then MsgBox(Err.Description)
             End If
         End If
 
