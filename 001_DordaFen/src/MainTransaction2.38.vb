@@ -357,6 +357,7 @@ Partial Public Class MainTransaction2
         Me.Cursor = Cursors.WaitCursor
         TittleHead.Text = "Proforma Invoice"
         Timer1.Enabled = True
+        RefreshItems()
         Me.Cursor = Cursors.Default
 
     End Sub
