@@ -388,13 +388,17 @@ L1:
 
         ' The picture is cleared first, so a missing file leaves the box empty rather than showing
         ' the previous item. Any failure, such as no current row or no file, jumps to L0.
+        ' Only the picture read from a file is disposed: the box's binding reuses its null picture.
         ItemImagePictureBox1.Image = Nothing
+        If ItemFileImage IsNot Nothing Then ItemFileImage.Dispose()
+        ItemFileImage = Nothing
 
         ' The file name is the column 17 code plus ".jpg". For example, code A100 gives
         ' PathTxt\Items\A100.jpg.
         Dim ImageA As String = TransactionsTBLDataGridView.CurrentRow.Cells(17).Value + ".jpg"
         Dim dir As String = MdiMainFrm.PathTxt.Text & "\Items\"
-        ItemImagePictureBox1.Image = System.Drawing.Image.FromFile(dir + ImageA)
+        ItemFileImage = System.Drawing.Image.FromFile(dir + ImageA)
+        ItemImagePictureBox1.Image = ItemFileImage
 
 L0:
     End Sub
