@@ -65,8 +65,8 @@ Partial Public Class MainTransaction2
         ' The branch depends on this exact caption text. One side queries the database on every
         ' keystroke; the other filters lists already bound to the form.
         If HeavyItemListTxt.Text = "Manage Heavy Item List" Then
-            ' Any error in this block, such as a failed connection or query, ends the handler
-            ' through the empty Catch. Nothing is shown to the user.
+            ' A failed connection or query ends the handler with its message shown to the user.
+            ' Any other error here ends the handler silently through the second Catch.
             Try
 
                 ItemHeadTblDataGridView.Columns(0).Visible = False
@@ -253,10 +253,12 @@ Partial Public Class MainTransaction2
 
                             End Using
 
-                            ' With no barcode match, this mode leaves the item grid alone, so it
-                            ' keeps whatever rows it showed before.
+                            ' With no barcode match, this mode clears the item grid, so it does
+                            ' not keep the rows it showed before.
                             If UnitConvertionHeadDataGridView.RowCount = 0 Then
                                 UnitConvertionHeadDataGridView.Visible = False
+                                ItemHeadTblDataGridView.DataSource = Nothing
+                                Exit Sub
 
                             Else
 
@@ -388,12 +390,14 @@ Partial Public Class MainTransaction2
                 End If
 
 
+            Catch ex As SqlException
+                MsgBox(ex.Message)
             Catch ex As Exception
 
             End Try
         Else
 
-            ' As above, any error here ends the handler silently through the empty Catch.
+            ' Any error here ends the handler silently through the empty Catch.
             Try
 
                 ItemHeadTblDataGridView.Columns(0).Visible = False
@@ -412,20 +416,19 @@ Partial Public Class MainTransaction2
                             ' Quotes are doubled to escape them in the filter expression, so
                             ' O'Neil becomes 'O''Neil'. In this syntax * and % are wildcards
                             ' allowed only at the start or end of a pattern, so a % or * typed
-                            ' inside the text makes the filter throw. The Catch then ends the
-                            ' handler.
-                            ItemHeadTblBindingSource.Filter = "ItemName Like '%" & itemname.Replace("'", "''") & "%'"
+                            ' inside the text is bracketed to match it literally.
+                            ItemHeadTblBindingSource.Filter = "ItemName Like '%" & EscapeLikeValue(itemname) & "%'"
                             ' The unit-conversion list is filtered by ItemCodeTextBox1, not by the
                             ' search text. Only Barcode Scan filters it by what was typed.
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
                         Case "Anywhere Search"
-                            ItemHeadTblBindingSource.Filter = "ItemAnywareSearch Like '%" & itemname.Replace("'", "''") & "%'"
+                            ItemHeadTblBindingSource.Filter = "ItemAnywareSearch Like '%" & EscapeLikeValue(itemname) & "%'"
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
                         Case "Item Code Search"
                             ItemHeadTblBindingSource.Filter = "ItemCode = '" & itemname.Replace("'", "''") & "'"
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
                         Case "Item Code Smart Search"
-                            ItemHeadTblBindingSource.Filter = "ItemCode Like '%" & itemname.Replace("'", "''") & "%'"
+                            ItemHeadTblBindingSource.Filter = "ItemCode Like '%" & EscapeLikeValue(itemname) & "%'"
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
                         Case "Barcode Scan"
                             ItemHeadTblBindingSource.Filter = "ItemBarcode = '" & itemname.Replace("'", "''") & "'"
@@ -434,20 +437,20 @@ Partial Public Class MainTransaction2
                         Case "Def Language Search"
 
 
-                            ItemHeadTblBindingSource.Filter = "ItemNameOthLang Like '%" & itemname.Replace("'", "''") & "%'"
+                            ItemHeadTblBindingSource.Filter = "ItemNameOthLang Like '%" & EscapeLikeValue(itemname) & "%'"
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
 
                         Case "Tax Class / HSN Search"
 
 
-                            ItemHeadTblBindingSource.Filter = "ItemTAXClass Like '%" & itemname.Replace("'", "''") & "%'"
+                            ItemHeadTblBindingSource.Filter = "ItemTAXClass Like '%" & EscapeLikeValue(itemname) & "%'"
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
 
 
                         Case "Description Search"
 
 
-                            ItemHeadTblBindingSource.Filter = "ItemDescription Like '%" & itemname.Replace("'", "''") & "%'"
+                            ItemHeadTblBindingSource.Filter = "ItemDescription Like '%" & EscapeLikeValue(itemname) & "%'"
                             UnitConvertionHeadBindingSource.Filter = "ConvItemCode = '" & ItemCodeTextBox1.Text.Replace("'", "''") & "'"
 
                     End Select
@@ -479,5 +482,20 @@ Partial Public Class MainTransaction2
         End If
 
     End Sub
+
+    Private Function EscapeLikeValue(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 End Class
