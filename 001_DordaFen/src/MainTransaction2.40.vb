@@ -308,21 +308,23 @@ Partial Public Class MainTransaction2
             End If
 
             ' Create the print document
-            Dim printDoc As New PrintDocument()
+            Using printDoc As New PrintDocument()
             printDoc.PrinterSettings.PrinterName = printerName
 
             ' Add a minimal print page event handler
             printDoc.PrintController = New StandardPrintController()
             AddHandler printDoc.PrintPage, Sub(s, ev)
                                                ' Print a minimal character to avoid potential issues
-                                               Dim font As New Font("Arial", 12)
+                                               Using font As New Font("Arial", 12)
                                                ' A single dot is drawn so the job has content on
                                                ' the page.
                                                ev.Graphics.DrawString(".", font, Brushes.Black, 100, 100)
+                                               End Using
                                            End Sub
 
             ' Send the print job (this will open the drawer)
             printDoc.Print()
+            End Using
         Catch ex As Exception
             MessageBox.Show("Printing failed: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
