@@ -59,7 +59,7 @@ Partial Public Class MainTransaction2
             End If
         End If
         '==================================Physical stock edit block=======================
-        If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Physical Stock" And Alter.Checked = True Then
+        If vounam = "Physical Stock" And Alter.Checked = True Then
             MsgBox("Editing of Physical Stock vouchers is not permitted.", vbExclamation, "Action Restricted")
             Exit Sub
         End If
@@ -189,6 +189,8 @@ Partial Public Class MainTransaction2
 
                 conpro.Close()
 PJcusErr:
+                If conpro.State <> ConnectionState.Closed Then conpro.Close()
+                On Error GoTo -1
 
             End If
             ' The in-words fields are cleared before the timer starts so the timer rebuilds the
@@ -244,7 +246,7 @@ PJcusErr:
             End If
 
             ' An error while summing or formatting the extra ledger amounts jumps to extraamerr.
-            ' That skips the formatting and CalxVL_Click, and the save continues.
+            ' That skips the formatting and CalxVL_Click, and the save stops with a message.
             On Error GoTo extraamerr
             Dim exacamt As String = 0
             Dim exacamoun As String
@@ -272,6 +274,10 @@ PJcusErr:
 
             CalxVL_Click(sender, e)
 extraamerr:
+            If Err.Number <> 0 Then
+                MsgBox("Extra ledger amounts could not be calculated: " & Err.Description)
+                Exit Sub
+            End If
 
             If CurrConvCheck.Checked = True Then
                 ' Validate commits pending control edits before EndEdit, so the currency table
