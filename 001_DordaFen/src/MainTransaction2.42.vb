@@ -55,8 +55,10 @@ Partial Public Class MainTransaction2
         StockTransferRequestForm.TopMost = True
         StockTransferRequestForm.ItemSearchModeComboBox.Text = "Item Code Search"
         ' Needs a current row. Cell 17 holds the item code.
-        StockTransferRequestForm.SearchText2.Text = TransactionsTBLDataGridView.CurrentRow.Cells(17).Value
-        StockTransferRequestForm.SelectItem()
+        If TransactionsTBLDataGridView.CurrentRow IsNot Nothing Then
+            StockTransferRequestForm.SearchText2.Text = TransactionsTBLDataGridView.CurrentRow.Cells(17).Value
+            StockTransferRequestForm.SelectItem()
+        End If
     End Sub
 
     Private Sub RefreshItmBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshItmBtn.Click
