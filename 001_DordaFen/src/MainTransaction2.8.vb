@@ -198,7 +198,7 @@ Partial Public Class MainTransaction2
 
                         Try
 
-                            ' Errors in the item and batch updates are caught and dropped, so one
+                            ' Errors in the item and batch updates are caught and reported, so one
                             ' failing line does not stop the rest. The outer Finally only makes
                             ' sure the shared connection is closed.
                             Try
@@ -235,6 +235,9 @@ Partial Public Class MainTransaction2
 
                                 cmd.ExecuteNonQuery()
                             Catch ex As Exception
+                                MessageBox.Show(Me, "Unable to update item costs." & vbCrLf &
+                                    "Item code: " & Convert.ToString(TransactionsTBLDataGridView.CurrentRow.Cells(17).Value) & vbCrLf &
+                                    ex.Message, "Item Cost Update Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             End Try
 
                         Finally
@@ -270,6 +273,9 @@ Partial Public Class MainTransaction2
 
                                 cmd.ExecuteNonQuery()
                             Catch ex As Exception
+                                MessageBox.Show(Me, "Unable to update batch costs." & vbCrLf &
+                                    "Batch code: " & Convert.ToString(TransactionsTBLDataGridView.CurrentRow.Cells(24).Value) & vbCrLf &
+                                    ex.Message, "Batch Cost Update Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             End Try
 
                         Finally
