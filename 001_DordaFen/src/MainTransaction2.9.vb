@@ -203,7 +203,7 @@ VALUES
         MdiMainFrm.MainTime.Value = dateTimeNow
 
         ' Main connection
-        Dim conn As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
+        Using conn As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
         If conn.State = ConnectionState.Open Then conn.Close()
         conn.Open()
 
@@ -254,6 +254,7 @@ VALUES
 
             conn.Close()
         End Using ' cmd
+        End Using ' conn
 
         Return Nothing
     End Function
