@@ -121,6 +121,7 @@ Public Class ManufacturerList
         If UserEdit = "Block" Then
             MsgBox("User permission denied.")
         Else
+            If ManufacturerTblDataGridView.CurrentRow Is Nothing Then Exit Sub
             EditManufacturer.MdiParent = MdiMainFrm
             EditManufacturer.Show()
             ' Both boxes start with the selected name. OldManufacturer keeps the name the row had
@@ -160,6 +161,7 @@ Public Class ManufacturerList
         ' Only Yes acts; No and Cancel both leave the data untouched.
         Select Case MsgBox("Do You Want To Delete This Manufacturer ?", MsgBoxStyle.YesNoCancel, "Message")
             Case MsgBoxResult.Yes
+                If ManufacturerTblDataGridView.CurrentRow Is Nothing Then Exit Sub
                 con2.ConnectionString = Form1.DTConText.Text
                 If con2.State = ConnectionState.Open Then con2.Close()
                 con2.Open()
