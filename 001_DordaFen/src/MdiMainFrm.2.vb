@@ -37,14 +37,16 @@ L0:
                     .UseShellExecute = True
                     .WindowStyle = ProcessWindowStyle.Normal
                     .Verb = "runas"
+                    .FileName = sqlBkmgr
                 End With
                 ' If the backup tool cannot be started, that error is ignored and the logout is
                 ' still logged.
                 On Error GoTo L1
-                Bkpprssinfo = Diagnostics.Process.Start(sqlBkmgr)
+                Bkpprssinfo = Diagnostics.Process.Start(Bkpstartinfo)
 L1:
             End If
         End If
+        On Error GoTo 0
 
         ' With Persist Security Info=True appended, conn.ConnectionString keeps the password after
         ' Open.
