@@ -458,8 +458,9 @@ Line1:
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = CP
         End With
-        LoadMe = Process.Start(CP)
+        LoadMe = Process.Start(StartInfo)
 
     End Sub
 
