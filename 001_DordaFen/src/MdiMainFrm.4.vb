@@ -199,18 +199,24 @@ L0:
 
         Cursor = Cursors.Default
 
+        If e.Cancelled OrElse e.Error IsNot Nothing Then
+            MsgBox("Download failed.")
+            Exit Sub
+        End If
+
         Dim SrcPath As String = My.Application.Info.DirectoryPath
         Dim TarPath As String = SrcPath & "\RemoteSupport.exe"
 
         Dim psi As New ProcessStartInfo
         Dim proc As New Process
         With psi
+            .FileName = TarPath
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
 
-        proc = Process.Start(TarPath)
+        proc = Process.Start(psi)
 
     End Sub
 
@@ -486,17 +492,24 @@ values(
 
         If localConnection.State = ConnectionState.Open Then localConnection.Close()
 
-        localConnection.Open()
+        Try
+            localConnection.Open()
 
 
-        Dim kk As Integer = locaComm.ExecuteNonQuery
+            Dim kk As Integer = locaComm.ExecuteNonQuery
 
-        If kk = 1 Then
-        Else
+            If kk = 1 Then
+            Else
 
-            MsgBox("Error")
-        End If
-        localConnection.Close()
+                MsgBox("Error")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            localConnection.Close()
+            locaComm.Dispose()
+        End Try
         ShiftTXT.Text = ""
 
         ReLoginFrm.Show()
