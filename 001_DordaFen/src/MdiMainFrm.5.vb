@@ -13,8 +13,10 @@ Partial Public Class MdiMainFrm
     Dim cmd22 As SqlCommand
 
     Private Sub UpdateAccountSpecificToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateAccountSpecificToolStripMenuItem.Click
+        Dim online As Boolean
         Try
             If My.Computer.Network.Ping("www.google.com") Then
+                online = True
                 Dim closeproc As Process() = Process.GetProcessesByName("AccountSpecificationFix")
                 For Each prc As Process In closeproc
                     prc.Kill()
@@ -34,7 +36,8 @@ Partial Public Class MdiMainFrm
                 webClient.DownloadFileAsync(uriAddress, filedownloadpath)
             End If
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
         End Try
     End Sub
 
@@ -142,13 +145,16 @@ values(
         If con.State = ConnectionState.Open Then
             con.Close()
         End If
-        con.Open()
-        If cmd.ExecuteNonQuery = 1 Then
-        Else
-            MsgBox("Error")
-        End If
-        con.Close()
-        LoginAcivitySaveTimer.Enabled = False
+        Try
+            con.Open()
+            If cmd.ExecuteNonQuery = 1 Then
+            Else
+                MsgBox("Error")
+            End If
+        Finally
+            con.Dispose()
+            LoginAcivitySaveTimer.Enabled = False
+        End Try
     End Sub
 
     Private Sub ActivityMonitorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActivityMonitorToolStripMenuItem.Click
@@ -217,7 +223,7 @@ values(
                 QuickItemSearch.Timer1.Enabled = True
                 Panel3.Visible = False
             End If
-        End If
+        Else
         con21.ConnectionString = Form1.DTConText.Text
         If con21.State = ConnectionState.Open Then
             con21.Close()
@@ -248,6 +254,7 @@ values(
                     Panel3.Visible = False
                 End If
             End If
+        End If
         End If
     End Sub
 
@@ -412,8 +419,8 @@ values(
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "SELECT COUNT(RemID) FROM Reminder WHERE RemStatus = 'Pending' and ReminderBranch = @ReminderBranch and RemDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@ReminderBranch", branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.Add("@StartDate", SqlDbType.Date).Value = StartDate.Value.Date
+        cndcmd.Parameters.Add("@EndDate", SqlDbType.Date).Value = EndDate.Value.Date
         cndcmd.ExecuteNonQuery()
         Dim dr As SqlDataReader
         dr = cndcmd.ExecuteReader
