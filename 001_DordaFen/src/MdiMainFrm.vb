@@ -83,9 +83,11 @@ Partial Public Class MdiMainFrm
 
         DataEntryUpdBindingSource.Filter = "UpdName = 'Update Total Cost Value'"
         If StatusTextBox.Text = "No" Then
+            Dim online As Boolean
             Try
                 If My.Computer.Network.Ping("www.google.com") Then
-                    For Each proc As Process In Process.GetProcessesByName("UpdateTransactions001.exe")
+                    online = True
+                    For Each proc As Process In Process.GetProcessesByName("UpdateTransactions001")
                         proc.Kill()
                     Next
                     Cursor = Cursors.WaitCursor
@@ -104,7 +106,7 @@ Partial Public Class MdiMainFrm
                     mwebclient.DownloadFileAsync(mserverpath, plocal)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             End Try
         End If
         DataEntryUpdBindingSource.Filter = "UpdName = 'Update AccountSpecification'"
@@ -169,6 +171,7 @@ Partial Public Class MdiMainFrm
     End Sub
     Private Sub webclient_DownloadDataCompleted2(sender As Object, e As AsyncCompletedEventArgs)
         Cursor = Cursors.Default
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
         Dim mpath As String = My.Application.Info.DirectoryPath
         Dim mfile As String = mpath & "\UpdateTransactions001.exe"
         Dim startinfo As New ProcessStartInfo
