@@ -394,7 +394,8 @@ Partial Public Class MenueFrm
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
-        Proc = Process.Start(AppFl)
+        StartInfo.FileName = AppFl
+        Proc = Process.Start(StartInfo)
 
     End Sub
 
