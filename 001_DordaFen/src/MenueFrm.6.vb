@@ -24,9 +24,13 @@ Partial Public Class MenueFrm
                 ' inside Show and still sees the previous title.
                 RecPayFrm.TittleHead.Text = VouvhrTemp.Text
             ElseIf VCTypeTemp.Text = "Contra" Or VCTypeTemp.Text = "Journal" Or VCTypeTemp.Text = "Opening" Then
-                Journalfrm3.MdiParent = MdiMainFrm
-                Journalfrm3.Show()
-                Journalfrm3.TittleHead.Text = VouvhrTemp.Text
+                If Journalfrm3.Visible = True Then
+                    MsgBox("Please Close The Opened Voucher.")
+                Else
+                    Journalfrm3.MdiParent = MdiMainFrm
+                    Journalfrm3.Show()
+                    Journalfrm3.TittleHead.Text = VouvhrTemp.Text
+                End If
             ElseIf VCTypeTemp.Text = "JournalAdv" Then
                 JournalAdvFrm.MdiParent = MdiMainFrm
                 JournalAdvFrm.Show()
@@ -41,7 +45,11 @@ Partial Public Class MenueFrm
                 ' With the default interface name, or none, the sales window is a sized MDI child.
                 ' Any other interface name opens it maximized instead. SalesBtn3_Click applies the
                 ' same rule, so keep the two in step.
-                If MdiMainFrm.Uinterface.Text = "DordaFen ERP" Or MdiMainFrm.Uinterface.Text = "" Then
+                ' An open voucher window is not retitled to another voucher name. Reopening the
+                ' name it shows (Timer1 after a return's bill-wise settlement) only brings it up.
+                If MainTransaction2.Visible = True AndAlso MainTransaction2.TittleHead.Text <> VouvhrTemp.Text Then
+                    MsgBox("Please Close The Opened Voucher.")
+                ElseIf MdiMainFrm.Uinterface.Text = "DordaFen ERP" Or MdiMainFrm.Uinterface.Text = "" Then
                     MainTransaction2.MdiParent = MdiMainFrm
                     ' Leaves a margin inside the main window. For example, a 1366x768 main window
                     ' gives a 1291x643 child.
