@@ -86,8 +86,9 @@ Partial Public Class MenueFrm
             My.Forms.NewItemFrm.Show()
             nhraframe.Visible = False
         Else
-            ' ShowDialog returns only when the form closes, so in this branch the line after End
-            ' If runs after the dialog is closed.
+            ' ShowDialog returns only when the form closes, so in this branch the caption is set
+            ' before the dialog is shown.
+            My.Forms.NewItemFrm.Button27.Text = "Safety Notice"
             My.Forms.NewItemFrm.ShowDialog()
             nhraframe.Visible = False
         End If
