@@ -171,7 +171,7 @@ Partial Public Class NetProfitAnalysisFrm
 
         ' The range is inclusive at both ends. The filter only narrows rows already loaded into
         ' TransactionsTBL, so nothing shows until ViewReport has filled the table for the dates.
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim AllTotal As String
         AllTotal = 0
 
@@ -190,7 +190,7 @@ Partial Public Class NetProfitAnalysisFrm
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Cash Memo'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Cash Memo'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim AllTotal As String
         AllTotal = 0
 
@@ -205,7 +205,7 @@ Partial Public Class NetProfitAnalysisFrm
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
 
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='POS'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='POS'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim AllTotal As String
         AllTotal = 0
 
@@ -220,7 +220,7 @@ Partial Public Class NetProfitAnalysisFrm
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Service Register'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Service Register'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim AllTotal As String
         AllTotal = 0
 
@@ -247,7 +247,7 @@ Partial Public Class NetProfitAnalysisFrm
 
         ' Returns are summed from the same column 16 as sales and are taken off only in the net
         ' profit line.
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales Return'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim AllTotal As String
         AllTotal = 0
 
@@ -262,7 +262,7 @@ Partial Public Class NetProfitAnalysisFrm
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         ' Ledger groups are signed credit minus debit, column 8 minus column 7. For example,
         ' credits 5000 and debits 200 give 4800.
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Income'and LedBranch ='" + BranchCmb.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Income'and LedBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
 
         Dim AllTotaldb As String
         AllTotaldb = 0
@@ -284,7 +284,7 @@ Partial Public Class NetProfitAnalysisFrm
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         ' Same credit-minus-debit sign as income, so an expense group with a debit balance comes
         ' out negative.
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Expenses'and LedBranch ='" + BranchCmb.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Expenses'and LedBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
 
         Dim AllTotaldb As String
         AllTotaldb = 0
@@ -305,7 +305,7 @@ Partial Public Class NetProfitAnalysisFrm
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         ' Employee costs use the same sign, so a debit balance is negative here too.
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Employee'and LedBranch ='" + BranchCmb.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Employee'and LedBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
 
         Dim AllTotaldb As String
         AllTotaldb = 0
@@ -346,7 +346,7 @@ Partial Public Class NetProfitAnalysisFrm
         Me.LedgerMainTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.LedgerMainTBLTableAdapter.FillByDateRange(Me.DordaFenDBDataSet.LedgerMainTBL, DateTimePicker1.Value, DateTimePicker2.Value)
         'POS details
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim aa As String
         aa = 0
 
@@ -355,7 +355,7 @@ Partial Public Class NetProfitAnalysisFrm
 
         Next
         Salestotal.Text = aa
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Cash Memo'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Cash Memo'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim bb As String
         bb = 0
 
@@ -364,7 +364,7 @@ Partial Public Class NetProfitAnalysisFrm
 
         Next
         CashmemoTotal.Text = bb
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='POS'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='POS'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim cc As String
         cc = 0
 
@@ -373,7 +373,7 @@ Partial Public Class NetProfitAnalysisFrm
 
         Next
         POStotal.Text = cc
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Service Register'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Service Register'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
 
         Dim dd As String
         dd = 0
@@ -387,7 +387,7 @@ Partial Public Class NetProfitAnalysisFrm
         ' Must come after the four transaction totals above, because it reads their button texts.
         TotalProfit.Text = Val(Salestotal.Text) + Val(CashmemoTotal.Text) + Val(POStotal.Text) + Val(ServiceTotal.Text)
 
-        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales Return'and MBranch ='" + BranchCmb.Text + "'"
+        TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim ee As String
         ee = 0
 
@@ -397,7 +397,7 @@ Partial Public Class NetProfitAnalysisFrm
         Next
         SalesRtnPro.Text = ee
 
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Income'and LedBranch ='" + BranchCmb.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Income'and LedBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
         Dim ff As String
         ff = 0
 
@@ -413,7 +413,7 @@ Partial Public Class NetProfitAnalysisFrm
         Next
         IncomeTotal.Text = Val(gg) - Val(ff)
 
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Expenses'and LedBranch ='" + BranchCmb.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Expenses'and LedBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
 
         Dim hh As String
         hh = 0
@@ -430,7 +430,7 @@ Partial Public Class NetProfitAnalysisFrm
         Next
         ExpTotal.Text = Val(ii) - Val(hh)
 
-        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Employee'and LedBranch ='" + BranchCmb.Text + "'"
+        LedgerMainTBLBindingSource.Filter = "LedDate >= '" + DateTimePicker1.Text + "'and LedDate <='" + DateTimePicker2.Text + "'and LedGroup ='Employee'and LedBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
 
         Dim jj As String
         jj = 0
@@ -484,7 +484,7 @@ Partial Public Class NetProfitAnalysisFrm
         ' Any error, for example no current row when the filter matches nothing, jumps past the
         ' check and leaves the form open.
         On Error GoTo Er1
-        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Net Profit Analysis'"
+        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text.Replace("'", "''") & "'and PVoucher ='Net Profit Analysis'"
         If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
             Me.Close()
         End If
