@@ -233,6 +233,14 @@ values(
             MsgBox("Error")
         End If
         conInsert.Close()
+        ' The party edit screen lists the areas it read when it opened, so the new area is added
+        ' to that list; its chosen area is selected again, as Mono's combo drops it.
+        If EditPartyHead.Visible = True Then
+            Dim areas As DataTable = TryCast(EditPartyHead.AreaPartyTBLBindingSource.DataSource, DataTable)
+            Dim chosen As String = EditPartyHead.AreaCmb.Text
+            If areas IsNot Nothing Then areas.Rows.Add(TextBox1.Text)
+            EditPartyHead.AreaCmb.Text = chosen
+        End If
         If NewPartyHead.Visible = True Then
             NewPartyHead.AreaPartyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             NewPartyHead.AreaPartyTBLTableAdapter.Fill(NewPartyHead.DordaFenDBDataSet.AreaPartyTBL)
@@ -268,12 +276,15 @@ values(
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         ' These characters are stripped as they are typed, so they never reach the saved name.
+        Dim pos As Integer = TextBox1.SelectionStart
+        Dim before As Integer = TextBox1.Text.Length
         TextBox1.Text = TextBox1.Text.Replace(ChrW(34), "")
         TextBox1.Text = TextBox1.Text.Replace("'", "")
         TextBox1.Text = TextBox1.Text.Replace("!", "")
         TextBox1.Text = TextBox1.Text.Replace("%", "")
         TextBox1.Text = TextBox1.Text.Replace("*", "")
         TextBox1.Text = TextBox1.Text.Replace("`", "")
+        If before <> TextBox1.Text.Length Then TextBox1.SelectionStart = Math.Max(0, pos - (before - TextBox1.Text.Length))
     End Sub
 
 End Class
