@@ -168,7 +168,7 @@ Public Class NewBatch
             ' default applies to them.
             If CheckBox1.Checked = True Then
 
-                Dim Cn As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+                Using Cn As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
                 Dim Cm As New SqlCommand("insert into BatchHead
 (BatchCode,
 BatchPackingDate,
@@ -222,11 +222,12 @@ values(
                     MsgForm.TopMost = True
                 End If
                 Cn.Close()
+                End Using
 
             Else
 
 
-                Dim Cn As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+                Using Cn As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
                 Dim Cm As New SqlCommand("insert into BatchHead
 (BatchCode,
 BatchItemName,
@@ -271,12 +272,13 @@ values(
                     MsgForm.TopMost = True
                 End If
                 Cn.Close()
+                End Using
 
             End If
 
             ' When the sale screen is open, the batch goes onto its current row. If that row holds
             ' a different item code (cell 17), the method returns here. By then the row is already
-            ' inserted and the counter has not moved.
+            ' inserted, so the counter is still moved forward.
             If MainTransaction2.Visible Then
 
                 If MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value <> itemcodetxt.Text Then
@@ -284,6 +286,10 @@ values(
                     MsgForm.MsgLabel.Text = "You Selected Different Item, Please Verify."
                     MsgForm.Show()
                     MsgForm.TopMost = True
+                    AutoBatchStatNoTextBox.Text = Val(AutoBatchStatNoTextBox.Text) + 1
+                    Me.Validate()
+                    Me.BatchAutoGenBindingSource.EndEdit()
+                    Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
                     Exit Sub
 
                 End If
