@@ -248,7 +248,7 @@ Public Class NewBranch
 
         ' The bound box shows the first branch whose name contains the typed text. Saving is
         ' disabled only when that first match equals the text exactly.
-        Me.BranchHeadTblBindingSource.Filter = "BranchName Like" & "'" & "%" & BranchIDTXT.Text & "%" & "'"
+        Me.BranchHeadTblBindingSource.Filter = "BranchName Like" & "'" & "%" & BranchIDTXT.Text.Replace("[", "[[]") & "%" & "'"
         If BranchIDTXT.Text = BranchNameTextBox.Text Then
             BranchIDTXT.BackColor = Color.LightPink
             SaveBtn2.Enabled = False
