@@ -102,17 +102,21 @@ values(
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
-            con.Open()
+            Try
+                con.Open()
 
 
-            Dim rowaffect As Integer
-            rowaffect = cmd.ExecuteNonQuery
-            ' Any row count other than 1 shows "Error", and the form still closes.
-            If rowaffect = 1 Then
-            Else
-                MsgBox("Error")
-            End If
-            con.Close()
+                Dim rowaffect As Integer
+                rowaffect = cmd.ExecuteNonQuery
+                ' Any row count other than 1 shows "Error", and the form still closes.
+                If rowaffect = 1 Then
+                Else
+                    MsgBox("Error")
+                End If
+            Finally
+                con.Close()
+                con.Dispose()
+            End Try
             ' This button's text reads "Save And Close".
             Me.Close()
             InquiryMgmt.refreshtimer.Enabled = True
@@ -158,16 +162,20 @@ values(
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
-            con.Open()
+            Try
+                con.Open()
 
 
-            Dim rowaffect As Integer
-            rowaffect = cmd.ExecuteNonQuery
-            If rowaffect = 1 Then
-            Else
-                MsgBox("Error")
-            End If
-            con.Close()
+                Dim rowaffect As Integer
+                rowaffect = cmd.ExecuteNonQuery
+                If rowaffect = 1 Then
+                Else
+                    MsgBox("Error")
+                End If
+            Finally
+                con.Close()
+                con.Dispose()
+            End Try
             ' Date, agent, employee and status are kept for the next entry.
             inqEnquirer.Text = ""
             inqMobNo.Text = ""
