@@ -170,13 +170,20 @@ Partial Public Class NewItemFrm
 ' preview is always reloaded from Items\<code>.jpg. If that load fails, the second handler jumps
 ' to Ext and the picture box stays empty.
 AEW:
+        If Err.Number <> 0 Then
+            MsgForm.MsgLabel.Text = Err.Description
+            MsgForm.Show()
+            MsgForm.TopMost = True
+        End If
         On Error GoTo Ext
         ' The image is cleared first so that a failed load does not leave the previous item's
         ' photo on screen.
+        Dim oldImage As Image = ItemImagePictureBox1.Image
         ItemImagePictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         imageName = ItemCodeTxt.Text & ".jpg"
         imageFolder = Path.Combine(MdiMainFrm.PathTxt.Text, "Items")
-        ItemImagePictureBox1.Image = Image.FromFile(Path.Combine(imageFolder, imageName))
+        ItemImagePictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Path.Combine(imageFolder, imageName))))
 Ext:
     End Sub
 
