@@ -113,15 +113,18 @@ values(
                 cn.Close()
             End If
             cn.Open()
-            ' Any row count other than one shows "Error", but the code still goes on to refresh
-            ' and close below.
-            If cmdinsert.ExecuteNonQuery = 1 Then
-            Else
-                MsgForm.MsgLabel.Text = "Error"
-                MsgForm.Show()
-                MsgForm.TopMost = True
-            End If
-            cn.Close()
+            Try
+                ' Any row count other than one shows "Error", but the code still goes on to refresh
+                ' and close below.
+                If cmdinsert.ExecuteNonQuery = 1 Then
+                Else
+                    MsgForm.MsgLabel.Text = "Error"
+                    MsgForm.Show()
+                    MsgForm.TopMost = True
+                End If
+            Finally
+                cn.Close()
+            End Try
             ' Only the first visible form in this order is refreshed. The item forms also get the
             ' new name put in their combo.
             If NewItemFrm.Visible = True Then
@@ -246,6 +249,7 @@ values(
                 NewItemFrm.ManufacturerTblTableAdapter.Fill(NewItemFrm.DordaFenDBDataSet.ManufacturerTbl)
                 ' Rebuilding the controls also re-enables PermissionTimer and Timer1, so
                 ' permission is checked again and focus returns to the name box.
+                DisposeOldControls()
                 Me.Controls.Clear()
                 Me.InitializeComponent()
                 ' Load runs again to refill the grid with the new name and reread the permission;
@@ -258,6 +262,7 @@ values(
                 RectangleShape2.Left = 0
                 RectangleShape2.Top = 0
             Else
+                DisposeOldControls()
                 Me.Controls.Clear()
                 Me.InitializeComponent()
                 Call NewManufactrurer_Load(e, e)
@@ -268,6 +273,14 @@ values(
             End If
         End If
 
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Me.Controls.Count - 1 To 0 Step -1
+            Me.Controls(i).Dispose()
+        Next
+        PermissionTimer.Dispose()
+        Timer1.Dispose()
     End Sub
 
     Private Sub ManufacturerTblBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ManufacturerTblBindingNavigatorSaveItem.Click
@@ -288,10 +301,11 @@ values(
         ManufactTxt.Text = ManufactTxt.Text.Replace("*", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("`", "")
 
-        ' An empty box leaves whatever filter was last applied, so the grid keeps showing the last
-        ' narrowed list.
+        ' An empty box removes the filter, so the grid shows the full list again.
         If ManufactTxt.Text <> "" Then
             ManufacturerTblBindingSource.Filter = "ManufacturerName Like '%" & ManufactTxt.Text & "%'"
+        Else
+            ManufacturerTblBindingSource.RemoveFilter()
         End If
     End Sub
     ''' <summary>
