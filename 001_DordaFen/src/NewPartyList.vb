@@ -93,7 +93,7 @@ Public Class NewPartyList
             ' AD2 "", AD3 "Town" appends "12 Road", break, "Town", break to whatever Address
             ' already holds.
             If AD1.Text = "" Then
-                Address.Text = ("Nill")
+                Address.Text = ("Nill" + Environment.NewLine)
             Else
                 Address.AppendText(AD1.Text + Environment.NewLine)
             End If
@@ -136,15 +136,18 @@ values(
             connn2.Parameters.Add("@PPartyAddress", SqlDbType.VarChar).Value = Address.Text
 
             If conm2.State = ConnectionState.Open Then conm2.Close()
-            conm2.Open()
-            Dim Countm2 As Integer
-            Countm2 = connn2.ExecuteNonQuery
-            ' A single-row insert should report exactly one affected row.
-            If Countm2 = 1 Then
-            Else
-                MsgBox("Error")
-            End If
-            conm2.Close()
+            Try
+                conm2.Open()
+                Dim Countm2 As Integer
+                Countm2 = connn2.ExecuteNonQuery
+                ' A single-row insert should report exactly one affected row.
+                If Countm2 = 1 Then
+                Else
+                    MsgBox("Error")
+                End If
+            Finally
+                conm2.Close()
+            End Try
             Cursor = Cursors.Default
             If KOTfrm.Visible Then
                 If PartyList.SubNoteLBL.Text = "Delivery" Then
