@@ -81,6 +81,8 @@ Partial Public Class NewProject
             conpro.Close()
 ' Reached both after a normal lookup and after any error raised since On Error.
 Last:
+            On Error GoTo 0
+            If conpro.State = ConnectionState.Open Then conpro.Close()
             If DescriptionTxt.Text = "" Then
 
                 Dim DaysDateDiffNJ As Long
@@ -121,9 +123,9 @@ values(
                 cmdItemhead3.Parameters.Add("@PProjectDays", SqlDbType.VarChar).Value = datedefrtxt.Text
                 cmdItemhead3.Parameters.Add("@PProjectSupervisor", SqlDbType.VarChar).Value = SupervoicerTxt.Text
                 cmdItemhead3.Parameters.Add("@PProjectAssignedPersons", SqlDbType.VarChar).Value = AssignedPersTxt.Text
-                ' The raw box text is passed here, while the ProjectHead insert below uses Val of
-                ' the same box. Val turns "12abc" into 12 and text with no leading number into 0.
-                cmdItemhead3.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = EstimatedAmtTxt.Text
+                ' Val of the box is passed here, as in the ProjectHead insert below. Val turns
+                ' "12abc" into 12 and text with no leading number into 0.
+                cmdItemhead3.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = Val(EstimatedAmtTxt.Text)
                 cmdItemhead3.Parameters.Add("@PProjectNotes", SqlDbType.VarChar).Value = ProjectDescripTxt.Text
 
                 If DordaFenDBDataSet3.State = ConnectionState.Open Then DordaFenDBDataSet3.Close()
@@ -414,9 +416,9 @@ values(
                 cmdItemhead3.Parameters.Add("@PProjectDays", SqlDbType.VarChar).Value = datedefrtxt.Text
                 cmdItemhead3.Parameters.Add("@PProjectSupervisor", SqlDbType.VarChar).Value = SupervoicerTxt.Text
                 cmdItemhead3.Parameters.Add("@PProjectAssignedPersons", SqlDbType.VarChar).Value = AssignedPersTxt.Text
-                ' The raw text is passed here, while ProjectHead gets Val of the same box; Val
-                ' turns text with no leading number into 0.
-                cmdItemhead3.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = EstimatedAmtTxt.Text
+                ' Val of the box is passed here, as ProjectHead gets; Val turns text with no
+                ' leading number into 0.
+                cmdItemhead3.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = Val(EstimatedAmtTxt.Text)
                 cmdItemhead3.Parameters.Add("@PProjectNotes", SqlDbType.VarChar).Value = ProjectDescripTxt.Text
 
                 If DordaFenDBDataSet3.State = ConnectionState.Open Then DordaFenDBDataSet3.Close()
