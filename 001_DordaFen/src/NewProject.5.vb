@@ -107,7 +107,7 @@ Partial Public Class NewProject
         Dim cc As String
         cc = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
 
-        If EstimatedAmtTxt.Text = "" Then
+        If EstimatedAmtTxt.Text = "" OrElse Not IsNumeric(EstimatedAmtTxt.Text) Then
             EstimatedAmtTxt.Text = 0
         End If
 
