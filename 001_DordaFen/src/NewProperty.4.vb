@@ -136,7 +136,7 @@ NullCheck:  If CostRateTxt.Text = "" Then
                 ' dbone stays Nothing when no row matches. VB string comparison treats Nothing as
                 ' "", so an empty code would count as a duplicate. The required-field check above
                 ' rules that out.
-                If ItemCodeTxt.Text = dbone Then
+                If StrComp(ItemCodeTxt.Text, dbone, CompareMethod.Text) = 0 Then
                     MsgBox("Item Code already exist")
                 Else
                     '//---------------------------------------------------------END Item Code CHECK-----------------------------------------------------//
@@ -156,7 +156,7 @@ NullCheck:  If CostRateTxt.Text = "" Then
                         dbtwo = dr3(0).ToString()
                     End If
                     con3.Close()
-                    If BarCodeTxt.Text = dbtwo Then
+                    If StrComp(BarCodeTxt.Text, dbtwo, CompareMethod.Text) = 0 Then
                         MsgBox("Barcode already exist")
                     Else
                         '//---------------------------------------------------------END Barcode CHECK-----------------------------------------------------//
@@ -309,14 +309,22 @@ values(
                             cmd.Parameters.Add("@IPropertyPayScheme", SqlDbType.VarChar).Value = payschemecombo.Text
 
                             If con.State = ConnectionState.Open Then con.Close()
-                            con.Open()
-                            ' Exactly one row is expected. Any other count shows "Error", but the
-                            ' method carries on to the ledger, counter and refresh steps.
-                            Dim i1 As Integer = cmd.ExecuteNonQuery
-                            If i1 = 1 Then
-                            Else
-                                MsgBox("Error")
-                            End If
+                            Try
+                                con.Open()
+                                ' Exactly one row is expected. Any other count shows "Error", but the
+                                ' method carries on to the ledger, counter and refresh steps.
+                                Dim i1 As Integer = cmd.ExecuteNonQuery
+                                If i1 = 1 Then
+                                Else
+                                    MsgBox("Error")
+                                End If
+                            Catch
+                                con.Close()
+                                Me.Cursor = Cursors.Default
+                                SaveBtn2.Enabled = True
+                                saveandnew.Enabled = True
+                                Throw
+                            End Try
                             con.Close()
                             '//ITEM CREATION ENTRY
                             '//============================================================LEDGER CREATION ENTRY=============================================================================================================
