@@ -136,6 +136,9 @@ Partial Public Class NewProperty
         Dim pathString = BasePath + KeyPath
 
         If NewImportImg.Text <> "" Then
+            Dim OldImage = ItemImagePictureBox1.Image
+            ItemImagePictureBox1.Image = Nothing
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             ' AllDialogs shows progress and overwrite prompts, and DoNothing makes a user cancel
             ' end the copy without raising an error.
             FileIO.FileSystem.CopyFile(NewImportImg.Text, pathString, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
@@ -147,7 +150,9 @@ Partial Public Class NewProperty
 L0:
         On Error GoTo L1
         ' Cleared first so a failed load leaves no stale image.
+        Dim PrevImage = ItemImagePictureBox1.Image
         ItemImagePictureBox1.Image = Nothing
+        If PrevImage IsNot Nothing Then PrevImage.Dispose()
         Dim KeyPath1 = ItemCodeTxt.Text + ".jpg"
         Dim basePath1 = MdiMainFrm.PathTxt.Text + "\Items\"
         ' Image.FromFile keeps the file open while the image is shown.
