@@ -606,7 +606,14 @@ values(
         ' Clearing and re-running InitializeComponent rebuilds every control, which resets the
         ' form to its designer state. The load handler then runs again to refill the combos and
         ' counters.
+        Dim oldControls(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(oldControls, 0)
         Me.Controls.Clear()
+        Me.BeginInvoke(New Action(Sub()
+                                      For Each oldControl As Control In oldControls
+                                          oldControl.Dispose()
+                                      Next
+                                  End Sub))
         Me.InitializeComponent()
         Call NewItemFrm_Load(e, e)
         ' The rebuilt background shape is stretched to the form's current size and placed at the
