@@ -286,7 +286,7 @@ values(
                         ' every control and re-enables both timers, so the permission check and
                         ' the refocus run again. Load is not raised by this, so it is called
                         ' directly.
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewRackFrm_Load(e, e)
                         ' Activated is not raised by the rebuild, so the border shape is resized
@@ -301,7 +301,7 @@ values(
                         RackList.RackHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                         RackList.RackHeadTblTableAdapter.Fill(RackList.DordaFenDBDataSet.RackHeadTbl)
 
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewRackFrm_Load(e, e)
                         RectangleShape2.Width = Me.Width
@@ -312,7 +312,7 @@ values(
 
                     Else
 
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewRackFrm_Load(e, e)
                         RectangleShape2.Width = Me.Width
@@ -324,6 +324,15 @@ values(
                 End If
             End If
         End If
+    End Sub
+
+    Private Sub ClearAndDisposeControls()
+        Dim old(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(old, 0)
+        Me.Controls.Clear()
+        For Each c As Control In old
+            c.Dispose()
+        Next
     End Sub
 
     Private Sub RackHeadTblBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RackHeadTblBindingNavigatorSaveItem.Click
