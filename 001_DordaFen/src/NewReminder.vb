@@ -94,15 +94,18 @@ values(
         If con1.State = ConnectionState.Open Then
             con1.Close()
         End If
-        con1.Open()
-        ' Exactly one inserted row counts as success; otherwise "Error" is shown, and the dialog
-        ' closes either way.
-        If cmd.ExecuteNonQuery = 1 Then
-        Else
-            MsgBox("Error")
-        End If
-
-        con1.Close()
+        Try
+            con1.Open()
+            ' Exactly one inserted row counts as success; otherwise "Error" is shown, and the dialog
+            ' closes either way.
+            If cmd.ExecuteNonQuery = 1 Then
+            Else
+                MsgBox("Error")
+            End If
+        Finally
+            con1.Close()
+            cmd.Dispose()
+        End Try
         Me.Close()
     End Sub
 
