@@ -410,12 +410,15 @@ values(
     Private Sub ManufactTxt_TextChanged(sender As Object, e As EventArgs) Handles ManufactTxt.TextChanged
         ' Setting Text raises TextChanged again, and the nested pass finds nothing left to strip.
         ' The keyboard's ' key therefore types nothing into this box.
+        Dim caret As Integer = ManufactTxt.SelectionStart
+        Dim lengthBefore As Integer = ManufactTxt.Text.Length
         ManufactTxt.Text = ManufactTxt.Text.Replace("""", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("'", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("!", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("%", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("*", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("`", "")
+        ManufactTxt.SelectionStart = Math.Max(0, caret - (lengthBefore - ManufactTxt.Text.Length))
     End Sub
 
     Dim con As New SqlConnection
