@@ -402,7 +402,7 @@ Public Class NewUnit
             End If
             con2.Close()
             ' SavedUnit stays Nothing when no row matched the name.
-            If UnitNewText.Text = SavedUnit Then
+            If SavedUnit IsNot Nothing AndAlso UnitNewText.Text = SavedUnit Then
                 MsgForm.MsgLabel.Text = "Unit already exist"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -492,8 +492,11 @@ values(
         If UnitNewText.Text <> "" Then
             ' The text goes straight into a DataView Like expression. Stripping the single quote
             ' keeps the quoted literal intact, and stripping % and * keeps them from acting as
-            ' wildcards. For "kg" the filter is UnitName Like '%kg%'.
-            UnitTblBindingSource.Filter = "UnitName Like '%" & UnitNewText.Text & "%'"
+            ' wildcards. For "kg" the filter is UnitName Like '%kg%'. A [ is written [[] there,
+            ' as Like reads [ as the start of an escape.
+            UnitTblBindingSource.Filter = "UnitName Like '%" & UnitNewText.Text.Replace("[", "[[]") & "%'"
+        Else
+            UnitTblBindingSource.RemoveFilter()
         End If
     End Sub
 
