@@ -175,6 +175,7 @@ Public Class NorranixRpt
         ), 0)
     "
 
+        Try
         Using connection As New SqlConnection(connectionString)
             connection.Open()
 
@@ -196,8 +197,12 @@ Public Class NorranixRpt
         ' Refresh BatchHeadDataGridView and BatchHeadBindingSource while maintaining the BatchAvailableQty formula
         RefreshBatchGrid()
 
-        ' Set cursor back to Default (arrow) after the update
-        Me.Cursor = Cursors.Default
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            ' Set cursor back to Default (arrow) after the update
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>
