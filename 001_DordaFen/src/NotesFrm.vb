@@ -72,6 +72,7 @@ Public Class NotesFrm
     End Sub
 
     Private Sub DelBtn_Click(sender As Object, e As EventArgs) Handles DelBtn.Click
+        If NotesTBLBindingSource.Count = 0 OrElse NotesTBLBindingSource.Position < 0 Then Exit Sub
         NotesTBLBindingSource.RemoveCurrent()
 
         Me.Validate()
