@@ -98,9 +98,8 @@ Partial Public Class OrderProcessingFrm
                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(5).Value = MainTransaction2.TaxNoTXT.Text
                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = MainTransaction2.ReferMain.Text
                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(7).Value = MainTransaction2.DatePicMain.Value
-                    ' "hh" is the 12-hour hour with no AM/PM marker, so 14:30 is stored as
-                    ' "02:30".
-                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("hh:mm")
+                    ' "HH" is the 24-hour hour, so 14:30 is stored as "14:30".
+                    MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(8).Value = MainTransaction2.TimePicMain.Value.ToString("HH:mm")
                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(9).Value = MainTransaction2.PricelistCombo.Text
                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = MainTransaction2.EmployeeTxt.Text
                     MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value = MainTransaction2.MSModeOfPaymentComboBox.Text
@@ -226,17 +225,17 @@ Partial Public Class OrderProcessingFrm
             MainTransaction2.BillAmountNet.Text = hh
 
             ' The decimal-places setting becomes a composite format. For example, "N2" gives
-            ' "{0:N2}", so 1234.5 becomes "1,234.50". Removing the commas afterwards leaves
-            ' "1234.50".
+            ' "{0:N2}", so 1234.5 becomes "1,234.50". Removing the culture's group separators
+            ' afterwards leaves "1234.50".
             t0 = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
             MainTransaction2.BillAmountNet.Text = String.Format(t0, CDbl(MainTransaction2.BillAmountNet.Text))
-            MainTransaction2.BillAmountNet.Text = MainTransaction2.BillAmountNet.Text.Replace(",", String.Empty)
+            MainTransaction2.BillAmountNet.Text = MainTransaction2.BillAmountNet.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MainTransaction2.PurBillDiscountTextBox.Text = String.Format(t0, CDbl(MainTransaction2.PurBillDiscountTextBox.Text))
-            MainTransaction2.PurBillDiscountTextBox.Text = MainTransaction2.PurBillDiscountTextBox.Text.Replace(",", String.Empty)
+            MainTransaction2.PurBillDiscountTextBox.Text = MainTransaction2.PurBillDiscountTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MainTransaction2.TotalTaxTxt.Text = String.Format(t0, CDbl(MainTransaction2.TotalTaxTxt.Text))
-            MainTransaction2.TotalTaxTxt.Text = MainTransaction2.TotalTaxTxt.Text.Replace(",", String.Empty)
+            MainTransaction2.TotalTaxTxt.Text = MainTransaction2.TotalTaxTxt.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MainTransaction2.TotalBillAmt.Text = String.Format(t0, CDbl(MainTransaction2.TotalBillAmt.Text))
-            MainTransaction2.TotalBillAmt.Text = MainTransaction2.TotalBillAmt.Text.Replace(",", String.Empty)
+            MainTransaction2.TotalBillAmt.Text = MainTransaction2.TotalBillAmt.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
 
             ' The order header's status cell is changed only for these two outcomes.
