@@ -25,6 +25,9 @@ Partial Public Class OrderProcessingFrm
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Controls are cleared before closing the form.
+        Do While Me.Controls.Count > 0
+            Me.Controls(0).Dispose()
+        Loop
         Me.Controls.Clear()
         Me.Close()
     End Sub
@@ -203,7 +206,7 @@ Partial Public Class OrderProcessingFrm
         TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MdiMainFrm.branchlbl.Text)
         ' Same as the full list, further limited to the area typed or chosen in ComboBox1.
-        TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'" & "and MSProcessStatus <>'Imported'" & "and MSArea ='" & ComboBox1.Text & "'"
+        TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'" & "and MSProcessStatus <>'Imported'" & "and MSArea ='" & ComboBox1.Text.Replace("'", "''") & "'"
         TransactionSingleTBLDataGridView.Visible = True
         Panel3.Width = 111
     End Sub
@@ -222,7 +225,7 @@ Partial Public Class OrderProcessingFrm
         TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MdiMainFrm.branchlbl.Text)
         ' MSParyt is the column name as it exists in the data set, matched against the customer
         ' chosen in LedNameComboBox.
-        TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'" & "and MSProcessStatus <>'Imported'" & "and MSParyt ='" & LedNameComboBox.Text & "'"
+        TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales Order'and MSBranch ='" & MdiMainFrm.branchlbl.Text & "'" & "and MSProcessStatus <>'Imported'" & "and MSParyt ='" & LedNameComboBox.Text.Replace("'", "''") & "'"
         TransactionSingleTBLDataGridView.Visible = True
         Panel3.Width = 111
     End Sub
@@ -267,7 +270,7 @@ Partial Public Class OrderProcessingFrm
         If StatusCheck.Checked = True And AreaCheck.Checked = True And PartyChk.Checked = True Then
             ' The pickers' Text is placed into the filter as displayed. Its format must therefore
             ' be one the filter expression can compare with MSDate.
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSParyt = '" & PartyCmb.Text & "'and MSArea = '" & AreaCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSParyt = '" & PartyCmb.Text.Replace("'", "''") & "'and MSArea = '" & AreaCmb.Text.Replace("'", "''") & "'"
 
         End If
         ' With nothing ticked, only the date range applies.
@@ -282,37 +285,37 @@ Partial Public Class OrderProcessingFrm
         End If
 
         If StatusCheck.Checked = True And AreaCheck.Checked = True And PartyChk.Checked = False Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSArea = '" & AreaCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSArea = '" & AreaCmb.Text.Replace("'", "''") & "'"
 
         End If
 
         If StatusCheck.Checked = True And AreaCheck.Checked = False And PartyChk.Checked = True Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSParyt = '" & PartyCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSParyt = '" & PartyCmb.Text.Replace("'", "''") & "'"
 
         End If
         If StatusCheck.Checked = False And AreaCheck.Checked = True And PartyChk.Checked = False Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSArea = '" & AreaCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSArea = '" & AreaCmb.Text.Replace("'", "''") & "'"
 
         End If
         ' This sets the same string as the block for the same combination above, so the result
         ' does not depend on which of the two runs last.
         If StatusCheck.Checked = True And AreaCheck.Checked = True And PartyChk.Checked = False Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSArea = '" & AreaCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSArea = '" & AreaCmb.Text.Replace("'", "''") & "'"
 
         End If
         If StatusCheck.Checked = False And AreaCheck.Checked = True And PartyChk.Checked = True Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSParyt = '" & PartyCmb.Text & "'and MSArea = '" & AreaCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSParyt = '" & PartyCmb.Text.Replace("'", "''") & "'and MSArea = '" & AreaCmb.Text.Replace("'", "''") & "'"
         End If
         If StatusCheck.Checked = False And AreaCheck.Checked = False And PartyChk.Checked = True Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSParyt = '" & PartyCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSParyt = '" & PartyCmb.Text.Replace("'", "''") & "'"
         End If
         ' This repeats the status-and-party filter built above for the same combination.
         If StatusCheck.Checked = True And AreaCheck.Checked = False And PartyChk.Checked = True Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSParyt = '" & PartyCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSProcessStatus = '" & DeliverdOrNonDeliverdCMB.Text & "'and MSParyt = '" & PartyCmb.Text.Replace("'", "''") & "'"
         End If
         ' This repeats the area-and-party filter built above for the same combination.
         If StatusCheck.Checked = False And AreaCheck.Checked = True And PartyChk.Checked = True Then
-            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSParyt = '" & PartyCmb.Text & "'and MSArea = '" & AreaCmb.Text & "'"
+            TransactionSingleTBLBindingSource.Filter = "MSDate >= '" & DateTimePicker1.Text & "'and MSDate <='" & DateTimePicker2.Text & "'and MSVoucherType = 'Sales Order'and MSBranch = '" & MdiMainFrm.branchlbl.Text & "'and MSParyt = '" & PartyCmb.Text.Replace("'", "''") & "'and MSArea = '" & AreaCmb.Text.Replace("'", "''") & "'"
 
         End If
 
@@ -390,7 +393,7 @@ L0:
     ''' </summary>
     Private Sub LedgerHeadTblDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles LedgerHeadTblDataGridView.CellEnter
         On Error GoTo L0
-        AreaPartyTBLBindingSource.Filter = "PartyAreaName = '" & LedAreaTextBox.Text & "'"
+        AreaPartyTBLBindingSource.Filter = "PartyAreaName = '" & LedAreaTextBox.Text.Replace("'", "''") & "'"
 
 L0:
     End Sub
