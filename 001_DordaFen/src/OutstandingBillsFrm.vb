@@ -191,6 +191,9 @@ Public Class OutstandingBillsFrm
             MsgBox("For accessing this feature, Required to upgrade your package.")
             Me.Close()
         Else
+            If LedgerMainTBLDataGridView.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
             BillWisePrintForm.AllCheck.Checked = False
             BillWisePrintForm.BranchCombo.Text = MdiMainFrm.branchlbl.Text
             ' Cell 6 is LedLedgerName, the party. The statement opens for that party with this
@@ -242,6 +245,9 @@ Public Class OutstandingBillsFrm
             MsgBox("For accessing this feature, Required to upgrade your package.")
             Me.Close()
         Else
+            If DataGridView1.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
             BillWisePrintForm.AllCheck.Checked = False
             BillWisePrintForm.BranchCombo.Text = MdiMainFrm.branchlbl.Text
             ' Same as the customer handler, but it reads the right grid and sets the party group
