@@ -80,9 +80,8 @@ Public Class PREmployeeFRM
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Runs once, 3 seconds after opening, because the timer then disables itself. It syncs
-        ' only when the employee grid and the Employee-filtered ledger grid have different row
-        ' counts.
-        If PREmployeeTBLDataGridView.RowCount <> LedgerHeadTblDataGridView.RowCount Then
+        ' only when the employee grid has fewer rows than the Employee-filtered ledger grid.
+        If PREmployeeTBLDataGridView.RowCount < LedgerHeadTblDataGridView.RowCount Then
             Button1_Click(sender, e)
         End If
         Timer1.Enabled = False
