@@ -449,7 +449,7 @@ Partial Public Class PandL
         ' liabilities 10250, it is -250, so 250 is added on the assets side. With the figures
         ' reversed, 250 is added to liabilities. Either way the two column-4 totals end equal, and
         ' no row is added when they already match.
-        BDTotal.Text = Val(BALTotalLiability.Text) - Val(BALTotAsset.Text)
+        BDTotal.Text = String.Format("{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}", Val(BALTotalLiability.Text) - Val(BALTotAsset.Text)).Replace(",", String.Empty)
 
         If Val(BDTotal.Text) = 0 Then
         ElseIf Val(BDTotal.Text) < 0 Then
