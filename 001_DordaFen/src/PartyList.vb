@@ -102,6 +102,7 @@ Public Class PartyList
     End Sub
 
     Private Sub OkBtn_Click(sender As Object, e As EventArgs) Handles OkBtn.Click
+        If PartyDataDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Source cell indexes follow this grid's column order: 0 contact number, 1 name, 2 tax
         ' number (hidden), 3 address (hidden). Reordering the designer columns changes what gets
         ' copied.
@@ -198,7 +199,7 @@ Public Class PartyList
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         ' Only Yes deletes. No and Cancel leave the data untouched.
         Dim result As Integer = MsgBox("Do You Want To Delete This Party ?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton1, "Message")
-        If result = MsgBoxResult.Yes Then
+        If result = MsgBoxResult.Yes AndAlso Me.PartyDataBindingSource.Current IsNot Nothing Then
 
             Me.PartyDataBindingSource.RemoveCurrent()
             Me.Validate()
