@@ -564,8 +564,8 @@ Decimalerror:
                 ' permissions. Reordering or inserting grid columns shifts every index used here
                 ' and in the order-taking branches.
                 MainTransaction2.PartyMain.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-                MainTransaction2.TaxNoTXT.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
-                MainTransaction2.PartyMOB.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+                MainTransaction2.TaxNoTXT.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                MainTransaction2.PartyMOB.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction2.PartyAddressTxt.Text = LedAddressLabel1.Text
                 MainTransaction2.PricelistCombo.Text = LedDefaultPricelistLabel1.Text
                 MainTransaction2.MSModeOfPaymentComboBox.Text = LedDefaultMOPLabel1.Text
