@@ -18,7 +18,6 @@ Public Class PaymentFillowupFrm
 
         If PayMessageLBL.Text = "Warning" Then
             NoteLBL.Text = MdiMainFrm.PaymentFileTBLDataGridView.CurrentRow.Cells(5).Value
-            NoteLBL.Text = MdiMainFrm.PaymentFileTBLDataGridView.CurrentRow.Cells(3).Value
             Panel1.BackColor = Color.Pink
             CloseBtn.BackColor = Color.Pink
             RectangleShape2.BorderColor = Color.Pink
