@@ -88,10 +88,12 @@ Public Class PhycicalStockValueRegister
         If Panel1.Visible = False Then
             Select Case MsgBox("Do You Want To Delete This Category ?", MsgBoxStyle.YesNoCancel, "Message")
                 Case MsgBoxResult.Yes
-                    Me.PhysicalInventoryRegisterBindingSource.RemoveCurrent()
-                    Me.Validate()
-                    Me.PhysicalInventoryRegisterBindingSource.EndEdit()
-                    Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
+                    If Me.PhysicalInventoryRegisterBindingSource.Current IsNot Nothing Then
+                        Me.PhysicalInventoryRegisterBindingSource.RemoveCurrent()
+                        Me.Validate()
+                        Me.PhysicalInventoryRegisterBindingSource.EndEdit()
+                        Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
+                    End If
                 Case MsgBoxResult.Cancel
 
                 Case MsgBoxResult.No
