@@ -20,7 +20,7 @@ Public Class PictureFrm
 
             _Path = MdiMainFrm.PathTxt.Text + "\Items\"
 
-            ItemImagePictureBox1.Image = Image.FromFile(_Path & _Filename)
+            ItemImagePictureBox1.Image = LoadImageCopy(_Path & _Filename)
         End If
         If ItemSearchFrm.Visible = True Then
             ItemImagePictureBox1.Image = Nothing
@@ -33,7 +33,7 @@ Public Class PictureFrm
 
             _Path = MdiMainFrm.PathTxt.Text + "\Items\"
 
-            ItemImagePictureBox1.Image = Image.FromFile(_Path & _Filename)
+            ItemImagePictureBox1.Image = LoadImageCopy(_Path & _Filename)
         End If
 
         ' Which grid is visible picks the source: column 3 of the item grid here, or column 17 of
@@ -50,7 +50,7 @@ Public Class PictureFrm
 
             _Path = MdiMainFrm.PathTxt.Text + "\Items\"
 
-            ItemImagePictureBox1.Image = Image.FromFile(_Path & _Filename)
+            ItemImagePictureBox1.Image = LoadImageCopy(_Path & _Filename)
         End If
 
         If MainTransaction2.Visible = True And MainTransaction2.ItemHeadTblDataGridView.Visible = False Then
@@ -65,7 +65,7 @@ Public Class PictureFrm
 
             _Path = MdiMainFrm.PathTxt.Text + "\Items\"
 
-            ItemImagePictureBox1.Image = Image.FromFile(_Path & _Filename)
+            ItemImagePictureBox1.Image = LoadImageCopy(_Path & _Filename)
         End If
 err_handle:
     End Sub
@@ -74,6 +74,17 @@ err_handle:
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Close()
+    End Sub
+    Private Function LoadImageCopy(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
+    Private Sub PictureFrm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If ItemImagePictureBox1.Image IsNot Nothing Then
+            ItemImagePictureBox1.Image.Dispose()
+            ItemImagePictureBox1.Image = Nothing
+        End If
     End Sub
     Private Sub ItemImagePictureBox1_Click(sender As Object, e As EventArgs) Handles ItemImagePictureBox1.Click
 
