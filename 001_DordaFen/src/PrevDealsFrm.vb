@@ -86,6 +86,7 @@ LL:
             TransactionsTBLDataGridView.Sort(TransactionsTBLDataGridView.Columns(7), System.ComponentModel.ListSortDirection.Descending)
 
         End If
+        con.Close()
 
         Dim asin As String
         Me.TopMost = True
