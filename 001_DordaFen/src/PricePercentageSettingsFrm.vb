@@ -53,8 +53,11 @@ Public Class PricePercentageSettingsFrm
         RectangleShape2.Left = 0
         RectangleShape2.Top = 0
         ' Reformats the rates on every activation. CDbl throws if a box holds text that is not a
-        ' number.
-        DecimalPlaceBtn_Click(sender, e)
+        ' number, and the reformat is then skipped.
+        Try
+            DecimalPlaceBtn_Click(sender, e)
+        Catch ex As InvalidCastException
+        End Try
     End Sub
 
     Private Sub ItemHeadSettingsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ItemHeadSettingsBindingNavigatorSaveItem.Click
@@ -81,27 +84,28 @@ Public Class PricePercentageSettingsFrm
 
     Private Sub DecimalPlaceBtn_Click(sender As Object, e As EventArgs) Handles DecimalPlaceBtn.Click
         ' Builds a composite format from the configured decimal setting. If it holds "N2", 1234.5
-        ' becomes "1,234.50", and the Replace below strips the comma to give "1234.50".
+        ' becomes "1,234.50", and the Replace below strips the group separator to give "1234.50".
         Dim decimalplacetext As String = "{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}"
+        Dim groupsep As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator
         If SalesRatePercentageTextBox.Text <> "" Then
             SalesRatePercentageTextBox.Text = String.Format(decimalplacetext, CDbl(SalesRatePercentageTextBox.Text))
-            SalesRatePercentageTextBox.Text = SalesRatePercentageTextBox.Text.Replace(",", String.Empty)
+            SalesRatePercentageTextBox.Text = SalesRatePercentageTextBox.Text.Replace(groupsep, String.Empty)
         End If
         If WholeSaleRatePercentageTextBox.Text <> "" Then
             WholeSaleRatePercentageTextBox.Text = String.Format(decimalplacetext, CDbl(WholeSaleRatePercentageTextBox.Text))
-            WholeSaleRatePercentageTextBox.Text = WholeSaleRatePercentageTextBox.Text.Replace(",", String.Empty)
+            WholeSaleRatePercentageTextBox.Text = WholeSaleRatePercentageTextBox.Text.Replace(groupsep, String.Empty)
         End If
         If MRPRatePercentageTextBox.Text <> "" Then
             MRPRatePercentageTextBox.Text = String.Format(decimalplacetext, CDbl(MRPRatePercentageTextBox.Text))
-            MRPRatePercentageTextBox.Text = MRPRatePercentageTextBox.Text.Replace(",", String.Empty)
+            MRPRatePercentageTextBox.Text = MRPRatePercentageTextBox.Text.Replace(groupsep, String.Empty)
         End If
         If MINRatePercentageTextBox.Text <> "" Then
             MINRatePercentageTextBox.Text = String.Format(decimalplacetext, CDbl(MINRatePercentageTextBox.Text))
-            MINRatePercentageTextBox.Text = MINRatePercentageTextBox.Text.Replace(",", String.Empty)
+            MINRatePercentageTextBox.Text = MINRatePercentageTextBox.Text.Replace(groupsep, String.Empty)
         End If
         If MAXRatePercentageTextBox.Text <> "" Then
             MAXRatePercentageTextBox.Text = String.Format(decimalplacetext, CDbl(MAXRatePercentageTextBox.Text))
-            MAXRatePercentageTextBox.Text = MAXRatePercentageTextBox.Text.Replace(",", String.Empty)
+            MAXRatePercentageTextBox.Text = MAXRatePercentageTextBox.Text.Replace(groupsep, String.Empty)
         End If
     End Sub
 
