@@ -69,32 +69,32 @@ Public Class PriceUpdaterFrm
 
         On Error GoTo L0
         If ItemSearchModeComboBox.Text = "Item Name Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemName Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Item Code Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemCode Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemCode Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Barcode Scan" Then
-            ItemHeadTblBindingSource.Filter = "ItemBarcode = '" & SearchText2.Text & "'"
+            ItemHeadTblBindingSource.Filter = "ItemBarcode = '" & SearchText2.Text.Replace("'", "''") & "'"
         End If
         If ItemSearchModeComboBox.Text = "Def Language Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemNameOthLang Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemNameOthLang Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Description Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemDescription Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemDescription Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Category Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemCategory Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemCategory Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Manufacturer Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemManufacturer Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemManufacturer Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Rack Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemRack Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemRack Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
 
         If ItemSearchModeComboBox.Text = "Tax Class / HSN Search" Then
-            ItemHeadTblBindingSource.Filter = "ItemTAXClass Like '%" & SearchText2.Text & "%'"
+            ItemHeadTblBindingSource.Filter = "ItemTAXClass Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
         End If
 L0:
     End Sub
@@ -131,6 +131,7 @@ L0:
     Private Sub UpdateTaxBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTaxBtn.Click
         Me.Cursor = Cursors.WaitCursor
         UpdateTaxBtn.Enabled = False
+        Try
 
         con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
         If con.State = ConnectionState.Open Then con.Close()
@@ -208,9 +209,11 @@ L0:
         cmd.Parameters.AddWithValue("@OldTaxClass", oldtaxclass.Text)
         cmd.ExecuteNonQuery()
         con.Close()
-
-        Me.Cursor = Cursors.Default
-        UpdateTaxBtn.Enabled = True
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
+            Me.Cursor = Cursors.Default
+            UpdateTaxBtn.Enabled = True
+        End Try
         MsgBox("Successfully Updated.")
         Close()
     End Sub
