@@ -109,37 +109,43 @@ L0:
         ' Open throws on a connection that is already open, so it is closed first.
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
-        cmd = con.CreateCommand
-        cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = @ItemCode"
-        ' Cells(0) is the ItemCode column. Prefixing "" turns a null cell value into an empty
-        ' string, so the parameter always has a value.
-        cmd.Parameters.AddWithValue("@ItemCode", "" & ItemHeadTblDataGridView.CurrentRow.Cells(0).Value)
-        cmd.ExecuteNonQuery()
-        Dim DR11 As SqlDataReader
-        DR11 = cmd.ExecuteReader
-        If DR11.Read Then
-            ' SUM over no matching rows returns NULL. ToString gives "", which Val later reads as
-            ' 0.
-            AddStk = DR11(0).ToString()
-        End If
-        con.Close()
+        Try
+            cmd = con.CreateCommand
+            cmd.CommandType = CommandType.Text
+            cmd.CommandText = "SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = @ItemCode"
+            ' Cells(0) is the ItemCode column. Prefixing "" turns a null cell value into an empty
+            ' string, so the parameter always has a value.
+            cmd.Parameters.AddWithValue("@ItemCode", "" & ItemHeadTblDataGridView.CurrentRow.Cells(0).Value)
+            cmd.ExecuteNonQuery()
+            Dim DR11 As SqlDataReader
+            DR11 = cmd.ExecuteReader
+            If DR11.Read Then
+                ' SUM over no matching rows returns NULL. ToString gives "", which Val later reads as
+                ' 0.
+                AddStk = DR11(0).ToString()
+            End If
+        Finally
+            con.Close()
+        End Try
 
         'Find total stock out....
         con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
-        cmd = con.CreateCommand
-        cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = @ItemCode"
-        cmd.Parameters.AddWithValue("@ItemCode", "" & ItemHeadTblDataGridView.CurrentRow.Cells(0).Value)
-        cmd.ExecuteNonQuery()
-        Dim DR12 As SqlDataReader
-        DR12 = cmd.ExecuteReader
-        If DR12.Read Then
-            ReduceStk = DR12(0).ToString()
-        End If
-        con.Close()
+        Try
+            cmd = con.CreateCommand
+            cmd.CommandType = CommandType.Text
+            cmd.CommandText = "SELECT SUM(MQtyOUT) FROM TransactionsTBL WHERE MItemCode = @ItemCode"
+            cmd.Parameters.AddWithValue("@ItemCode", "" & ItemHeadTblDataGridView.CurrentRow.Cells(0).Value)
+            cmd.ExecuteNonQuery()
+            Dim DR12 As SqlDataReader
+            DR12 = cmd.ExecuteReader
+            If DR12.Read Then
+                ReduceStk = DR12(0).ToString()
+            End If
+        Finally
+            con.Close()
+        End Try
 
         'Find available Quantities...
         AvailableQtyTxt.Text = Val(AddStk) - Val(ReduceStk)
