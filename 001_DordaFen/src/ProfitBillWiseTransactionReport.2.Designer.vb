@@ -2336,7 +2336,7 @@ Partial Class ProfitBillWiseTransactionReport
         '
         Me.MSFreeAmt.DataPropertyName = "MSFreeAmt"
         DataGridViewCellStyle20.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle20.NullValue = "n2"
+        DataGridViewCellStyle20.Format = "N2"
         Me.MSFreeAmt.DefaultCellStyle = DataGridViewCellStyle20
         Me.MSFreeAmt.HeaderText = "Free Amt"
         Me.MSFreeAmt.Name = "MSFreeAmt"
