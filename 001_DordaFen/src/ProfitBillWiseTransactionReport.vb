@@ -102,9 +102,8 @@ Partial Public Class ProfitBillWiseTransactionReport
         ' list stays empty.
         On Error GoTo L0
         pvtemplatescmb.Items.Clear()
-        ' This path depends on the process's current directory, while Timer1 reads from the
-        ' application's directory.
-        Dim templatepath As String = System.Environment.CurrentDirectory & "\Templates\Reports\SaleProfitBill"
+        ' This path uses the application's directory, as Timer1 does.
+        Dim templatepath As String = My.Application.Info.DirectoryPath & "\Templates\Reports\SaleProfitBill"
         For Each File As String In Directory.GetFiles(templatepath)
             pvtemplatescmb.Items.Add(System.IO.Path.GetFileNameWithoutExtension(File))
         Next
