@@ -22,9 +22,9 @@ Partial Public Class ProfitItemWiseTransactionReport
         ' template list stays empty, but column formatting still runs.
         On Error GoTo L0
         pvtemplatescmb.Items.Clear()
-        ' This path is relative to the working directory, not the executable folder used for the
-        ' settings files.
-        Dim bisDir As String = Environment.CurrentDirectory & "\Templates\Reports\SalesProfitItem"
+        ' This path is relative to the executable folder, the same folder used for the settings
+        ' files.
+        Dim bisDir As String = My.Application.Info.DirectoryPath & "\Templates\Reports\SalesProfitItem"
         For Each found As String In Directory.GetFiles(bisDir)
             pvtemplatescmb.Items.Add(Path.GetFileNameWithoutExtension(found))
         Next
