@@ -294,12 +294,13 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader12 As SqlClient.SqlDataReader
         oPerReader12 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader12.Read Then
             newpermission.Text = oPerReader12.Item(0).ToString
         End If
         con21.Close()
         ' Only a stored value of exactly "Block" disables a view. If no row matches, newpermission
-        ' keeps the value from the previous lookup, so each check depends on the one before it.
+        ' is cleared first, so each check depends only on its own lookup.
         If newpermission.Text = "Block" Then
             ' The count stays hidden and the button is disabled, but the list already shown in the
             ' grid is left as it is.
@@ -318,6 +319,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader13 As SqlClient.SqlDataReader
         oPerReader13 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader13.Read Then
             newpermission.Text = oPerReader13.Item(0).ToString
         End If
@@ -338,6 +340,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader14 As SqlClient.SqlDataReader
         oPerReader14 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader14.Read Then
             newpermission.Text = oPerReader14.Item(0).ToString
         End If
@@ -358,6 +361,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader15 As SqlClient.SqlDataReader
         oPerReader15 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader15.Read Then
             newpermission.Text = oPerReader15.Item(0).ToString
         End If
@@ -378,6 +382,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader16 As SqlClient.SqlDataReader
         oPerReader16 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader16.Read Then
             newpermission.Text = oPerReader16.Item(0).ToString
         End If
@@ -398,6 +403,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader17 As SqlClient.SqlDataReader
         oPerReader17 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader17.Read Then
             newpermission.Text = oPerReader17.Item(0).ToString
         End If
@@ -418,6 +424,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader18 As SqlClient.SqlDataReader
         oPerReader18 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader18.Read Then
             newpermission.Text = oPerReader18.Item(0).ToString
         End If
@@ -457,7 +464,7 @@ Partial Public Class ProjectDashboard
     ''' <summary>
     ''' Runs once: the timer turns itself off at the end. A "Block" on 'View Project Management'
     ''' closes the form before any project data is loaded. Otherwise the counts are filled and the
-    ''' In Progress list is shown as the starting view.
+    ''' In Progress list is shown as the starting view when that view is allowed.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         con21.ConnectionString = Form1.DTConText.Text
@@ -471,6 +478,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader5 As SqlClient.SqlDataReader
         oPerReader5 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader5.Read Then
             newpermission.Text = oPerReader5.Item(0).ToString
         End If
@@ -480,7 +488,7 @@ Partial Public Class ProjectDashboard
         Else
             ' Passes the timer's sender and e on; the click handlers do not read them.
             CountBtn_Click(sender, e)
-            inProgressBtn_Click(sender, e)
+            If inProgressBtn.Enabled Then inProgressBtn_Click(sender, e)
         End If
         ' Keeps the permission check, counts and list load from repeating on later ticks.
         Timer1.Enabled = False
@@ -498,6 +506,7 @@ Partial Public Class ProjectDashboard
         cmd21.ExecuteNonQuery()
         Dim oPerReader6 As SqlClient.SqlDataReader
         oPerReader6 = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oPerReader6.Read Then
             newpermission.Text = oPerReader6.Item(0).ToString
         End If
