@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
 
 Partial Public Class ProjectDashboard
     Inherits System.Windows.Forms.Form
@@ -12,6 +13,9 @@ Partial Public Class ProjectDashboard
     Private Sub calcbtn_Click(sender As Object, e As EventArgs) Handles calcbtn.Click
         ' ConnectionString may only be set while the connection is closed. Every block must
         ' therefore end with Close before the next block assigns it again.
+        If cndcon.State = ConnectionState.Open Then
+            cndcon.Close()
+        End If
         cndcon.ConnectionString = Form1.DTConText.Text
 
         ' Open throws on a connection that is already open, hence the close first.
@@ -292,7 +296,7 @@ Partial Public Class ProjectDashboard
         ' with commas. The Replace below then leaves "1234.50", so the label holds no group
         ' separators.
         inventoryvalue.Text = String.Format(Result1, CDbl((inventoryvalue.Text)))
-        inventoryvalue.Text = inventoryvalue.Text.Replace(",", String.Empty)
+        inventoryvalue.Text = inventoryvalue.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not invvalue.Text = "" Then
         Else
@@ -300,7 +304,7 @@ Partial Public Class ProjectDashboard
         End If
 
         invvalue.Text = String.Format(Result1, CDbl((invvalue.Text)))
-        invvalue.Text = invvalue.Text.Replace(",", String.Empty)
+        invvalue.Text = invvalue.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not paymentvalue.Text = "" Then
         Else
@@ -308,7 +312,7 @@ Partial Public Class ProjectDashboard
         End If
 
         paymentvalue.Text = String.Format(Result1, CDbl((paymentvalue.Text)))
-        paymentvalue.Text = paymentvalue.Text.Replace(",", String.Empty)
+        paymentvalue.Text = paymentvalue.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not receiptvalue.Text = "" Then
         Else
@@ -316,7 +320,7 @@ Partial Public Class ProjectDashboard
         End If
 
         receiptvalue.Text = String.Format(Result1, CDbl((receiptvalue.Text)))
-        receiptvalue.Text = receiptvalue.Text.Replace(",", String.Empty)
+        receiptvalue.Text = receiptvalue.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not ProjectCost.Text = "" Then
         Else
@@ -324,7 +328,7 @@ Partial Public Class ProjectDashboard
         End If
 
         ProjectCost.Text = String.Format(Result1, CDbl((ProjectCost.Text)))
-        ProjectCost.Text = ProjectCost.Text.Replace(",", String.Empty)
+        ProjectCost.Text = ProjectCost.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not InvoicedAmtLbl.Text = "" Then
         Else
@@ -332,7 +336,7 @@ Partial Public Class ProjectDashboard
         End If
 
         InvoicedAmtLbl.Text = String.Format(Result1, CDbl((InvoicedAmtLbl.Text)))
-        InvoicedAmtLbl.Text = InvoicedAmtLbl.Text.Replace(",", String.Empty)
+        InvoicedAmtLbl.Text = InvoicedAmtLbl.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not ProjectProfitLBL.Text = "" Then
         Else
@@ -340,7 +344,7 @@ Partial Public Class ProjectDashboard
         End If
 
         ProjectProfitLBL.Text = String.Format(Result1, CDbl((ProjectProfitLBL.Text)))
-        ProjectProfitLBL.Text = ProjectProfitLBL.Text.Replace(",", String.Empty)
+        ProjectProfitLBL.Text = ProjectProfitLBL.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not CashInvAmt.Text = "" Then
         Else
@@ -348,7 +352,7 @@ Partial Public Class ProjectDashboard
         End If
 
         CashInvAmt.Text = String.Format(Result1, CDbl((CashInvAmt.Text)))
-        CashInvAmt.Text = CashInvAmt.Text.Replace(",", String.Empty)
+        CashInvAmt.Text = CashInvAmt.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not BankInvAmt.Text = "" Then
         Else
@@ -356,7 +360,7 @@ Partial Public Class ProjectDashboard
         End If
 
         BankInvAmt.Text = String.Format(Result1, CDbl((BankInvAmt.Text)))
-        BankInvAmt.Text = BankInvAmt.Text.Replace(",", String.Empty)
+        BankInvAmt.Text = BankInvAmt.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not ReceiptAmt.Text = "" Then
         Else
@@ -364,7 +368,7 @@ Partial Public Class ProjectDashboard
         End If
 
         ReceiptAmt.Text = String.Format(Result1, CDbl((ReceiptAmt.Text)))
-        ReceiptAmt.Text = ReceiptAmt.Text.Replace(",", String.Empty)
+        ReceiptAmt.Text = ReceiptAmt.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not CollectedTotal.Text = "" Then
         Else
@@ -372,7 +376,7 @@ Partial Public Class ProjectDashboard
         End If
 
         CollectedTotal.Text = String.Format(Result1, CDbl((CollectedTotal.Text)))
-        CollectedTotal.Text = CollectedTotal.Text.Replace(",", String.Empty)
+        CollectedTotal.Text = CollectedTotal.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         If Not BalanceAmt.Text = "" Then
         Else
@@ -380,17 +384,20 @@ Partial Public Class ProjectDashboard
         End If
 
         BalanceAmt.Text = String.Format(Result1, CDbl((BalanceAmt.Text)))
-        BalanceAmt.Text = BalanceAmt.Text.Replace(",", String.Empty)
+        BalanceAmt.Text = BalanceAmt.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         ' ProjectEstimatedAmountLabel1 is not loaded in this method, so it must already hold a
-        ' number or be empty when this runs. CDbl throws on any other text.
+        ' number, be empty, or still hold "Hidden" from an earlier click, which is left
+        ' unformatted. CDbl throws on any other text.
         If Not ProjectEstimatedAmountLabel1.Text = "" Then
         Else
             ProjectEstimatedAmountLabel1.Text = 0
         End If
 
-        ProjectEstimatedAmountLabel1.Text = String.Format(Result1, CDbl((ProjectEstimatedAmountLabel1.Text)))
-        ProjectEstimatedAmountLabel1.Text = ProjectEstimatedAmountLabel1.Text.Replace(",", String.Empty)
+        If Not ProjectEstimatedAmountLabel1.Text = "Hidden" Then
+            ProjectEstimatedAmountLabel1.Text = String.Format(Result1, CDbl((ProjectEstimatedAmountLabel1.Text)))
+            ProjectEstimatedAmountLabel1.Text = ProjectEstimatedAmountLabel1.Text.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
+        End If
 
 
         ' The permission checks must stay after the formatting above. "Hidden" is not a number,
@@ -410,10 +417,11 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr21 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
-        ' newpermission is only overwritten when a row comes back. If the user has no row for this
-        ' voucher, the value left by the previous check, or by an earlier click, decides the
-        ' result here. The same holds for every check below.
+        ' newpermission is cleared before each read and only overwritten when a row comes back.
+        ' If the user has no row for this voucher, the value is empty and the figure stays shown.
+        ' The same holds for every check below.
         If dr21.Read Then
             newpermission.Text = dr21.GetValue(0).ToString
         End If
@@ -442,6 +450,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr212 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr212.Read Then
             newpermission.Text = dr212.GetValue(0).ToString
@@ -467,6 +476,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr213 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr213.Read Then
             newpermission.Text = dr213.GetValue(0).ToString
@@ -492,6 +502,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr215 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr215.Read Then
             newpermission.Text = dr215.GetValue(0).ToString
@@ -517,6 +528,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr216 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr216.Read Then
             newpermission.Text = dr216.GetValue(0).ToString
@@ -543,6 +555,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr319 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr319.Read Then
             newpermission.Text = dr319.GetValue(0).ToString
@@ -568,6 +581,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr324 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr324.Read Then
             newpermission.Text = dr324.GetValue(0).ToString
@@ -591,6 +605,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr1280 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr1280.Read Then
             newpermission.Text = dr1280.GetValue(0).ToString
@@ -614,6 +629,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr325 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr325.Read Then
             newpermission.Text = dr325.GetValue(0).ToString
@@ -638,6 +654,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr326 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr326.Read Then
             newpermission.Text = dr326.GetValue(0).ToString
@@ -662,6 +679,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr327 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr327.Read Then
             newpermission.Text = dr327.GetValue(0).ToString
@@ -689,6 +707,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr330 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr330.Read Then
             newpermission.Text = dr330.GetValue(0).ToString
@@ -712,6 +731,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr645 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr645.Read Then
             newpermission.Text = dr645.GetValue(0).ToString
@@ -735,6 +755,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr646 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr646.Read Then
             newpermission.Text = dr646.GetValue(0).ToString
@@ -758,6 +779,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr647 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr647.Read Then
             newpermission.Text = dr647.GetValue(0).ToString
@@ -781,6 +803,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr648 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr648.Read Then
             newpermission.Text = dr648.GetValue(0).ToString
@@ -805,6 +828,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr649 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr649.Read Then
             newpermission.Text = dr649.GetValue(0).ToString
@@ -829,6 +853,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr650 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr650.Read Then
             newpermission.Text = dr650.GetValue(0).ToString
@@ -852,6 +877,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr651 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr651.Read Then
             newpermission.Text = dr651.GetValue(0).ToString
@@ -876,6 +902,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr652 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr652.Read Then
             newpermission.Text = dr652.GetValue(0).ToString
@@ -898,6 +925,7 @@ Partial Public Class ProjectDashboard
 
         Cmd21.ExecuteNonQuery()
         Dim dr653 As SqlDataReader = Cmd21.ExecuteReader()
+        newpermission.Text = ""
 
         If dr653.Read Then
             newpermission.Text = dr653.GetValue(0).ToString
