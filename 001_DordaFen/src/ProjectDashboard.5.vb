@@ -22,8 +22,9 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim DR21 As SqlDataReader = cmd21.ExecuteReader
-        ' When no permission row exists, newpermission keeps whatever an earlier check on this
-        ' form wrote to it.
+        ' When no permission row exists, newpermission is cleared, so an earlier check on this
+        ' form does not decide this one.
+        newpermission.Text = ""
         If DR21.Read Then
             newpermission.Text = DR21.Item(0).ToString
         End If
@@ -108,6 +109,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim DR21 As SqlDataReader = cmd21.ExecuteReader
+        newpermission.Text = ""
         If DR21.Read Then
             newpermission.Text = DR21.Item(0).ToString
         End If
@@ -159,6 +161,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim DR21 As SqlDataReader = cmd21.ExecuteReader
+        newpermission.Text = ""
         If DR21.Read Then
             newpermission.Text = DR21.Item(0).ToString
         End If
@@ -204,7 +207,13 @@ Partial Public Class ProjectDashboard
     ''' </summary>
     Private Sub SaveBtn_Click(sender As Object, e As EventArgs) Handles SaveBtn.Click
 
+        If ProjectHeadDataGridView.CurrentRow Is Nothing Then
+            MsgBox("Please Select A Project")
+            Return
+        End If
+
         Cursor = Cursors.WaitCursor
+        Try
 
         ' Persist Security Info=True is added to every connection string this method builds.
         con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
@@ -315,7 +324,10 @@ Partial Public Class ProjectDashboard
         cmd.ExecuteNonQuery()
         con.Close()
 
-        Cursor = Cursors.Default
+        Finally
+            con.Close()
+            Cursor = Cursors.Default
+        End Try
 
     End Sub
 
