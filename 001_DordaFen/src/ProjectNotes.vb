@@ -39,6 +39,10 @@ Public Class ProjectNotes
         con.Open()
     End Sub
 
+    Private Sub ProjectNotes_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        con.Close()
+    End Sub
+
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Close()
     End Sub
@@ -52,18 +56,22 @@ Public Class ProjectNotes
                 con.Close()
             End If
 
-            con.Open()
+            Try
+                con.Open()
 
-            cmd = con.CreateCommand
-            cmd.CommandType = CommandType.Text
-            ' Only the row for the current branch is changed. The key comes from ProjectNo, which
-            ' sits outside the visible client area.
-            cmd.CommandText = "Update ProjectHead SET ProjectDetails = @ProjectDetails where ProjVcNo = @ProjVcNo and ProjBranch = @ProjBranch"
-            cmd.Parameters.AddWithValue("@ProjectDetails", ProjectDescripTxt.Text)
-            cmd.Parameters.AddWithValue("@ProjVcNo", ProjectNo.Text)
-            cmd.Parameters.AddWithValue("@ProjBranch", MdiMainFrm.branchlbl.Text)
-            cmd.ExecuteNonQuery()
-            con.Close()
+                cmd = con.CreateCommand
+                cmd.CommandType = CommandType.Text
+                ' Only the row for the current branch is changed. The key comes from ProjectNo, which
+                ' sits outside the visible client area.
+                cmd.CommandText = "Update ProjectHead SET ProjectDetails = @ProjectDetails where ProjVcNo = @ProjVcNo and ProjBranch = @ProjBranch"
+                cmd.Parameters.AddWithValue("@ProjectDetails", ProjectDescripTxt.Text)
+                cmd.Parameters.AddWithValue("@ProjVcNo", ProjectNo.Text)
+                cmd.Parameters.AddWithValue("@ProjBranch", MdiMainFrm.branchlbl.Text)
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+                Me.Cursor = Cursors.Default
+            End Try
 
             Me.Close()
             ProjectDashboard.Timer1.Enabled = True
