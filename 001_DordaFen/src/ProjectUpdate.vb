@@ -42,6 +42,7 @@ Public Class ProjectUpdate
             con.Close()
         End If
         con.Open()
+        con.Close()
         ' NewValue and the combo box share the location (120,53). Any caption other than these
         ' three leaves both visible and overlapping.
         If MoveLbl.Text = "Update Finished Percentage" Then
