@@ -89,7 +89,12 @@ Public Class QRFrm
         ' Level Q keeps the code readable with about a quarter of it damaged.
         Dim qrData = qrGen.CreateQrCode(TextBox1.Text, QRCoder.QRCodeGenerator.ECCLevel.Q)
         Dim qr As New QRCoder.QRCode(qrData)
+        Dim oldImage As System.Drawing.Image = PictureBox1.Image
         PictureBox1.Image = qr.GetGraphic(6)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
+        qr.Dispose()
+        qrData.Dispose()
+        qrGen.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
