@@ -67,8 +67,12 @@ Partial Public Class QuickItemSearch
 
 
         Dim itemcodes As String
-        ' Needs a selected row in the item grid. With no row, CurrentRow is Nothing and this line
-        ' throws before any SQL runs.
+        ' Needs a selected row in the item grid. With no row, CurrentRow is Nothing, so the chain
+        ' stops here before any SQL runs.
+        If ItemHeadTblDataGridView.CurrentRow Is Nothing Then
+            Cursor = Cursors.Default
+            Exit Sub
+        End If
         itemcodes = ItemHeadTblDataGridView.CurrentRow.Cells(1).Value
 
         Dim NewPostSQLLOC0 As String
@@ -93,19 +97,26 @@ Partial Public Class QuickItemSearch
         If con250.State = ConnectionState.Open Then
             con250.Close()
         End If
-        con250.Open()
-        cmd250 = con250.CreateCommand
-        cmd250.CommandType = CommandType.Text
-        cmd250.CommandText = NewPostSQLStatementLOC
-        ' An empty string keeps the parameter supplied. A parameter whose value is Nothing is not
-        ' sent, and the batch then fails for a missing @ItemCode.
-        cmd250.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        ' Dates are sent as month/day/year text, not as date values, so the server converts them.
-        ' BETWEEN includes both ends of the range.
-        cmd250.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd250.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
-        cmd250.ExecuteNonQuery()
-        con250.Close()
+        Try
+            con250.Open()
+            cmd250 = con250.CreateCommand
+            cmd250.CommandType = CommandType.Text
+            cmd250.CommandText = NewPostSQLStatementLOC
+            ' An empty string keeps the parameter supplied. A parameter whose value is Nothing is not
+            ' sent, and the batch then fails for a missing @ItemCode.
+            cmd250.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
+            ' Dates are sent as date values with the time part removed, not as text.
+            ' BETWEEN includes both ends of the range.
+            cmd250.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+            cmd250.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
+            cmd250.ExecuteNonQuery()
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+            Cursor = Cursors.Default
+            Exit Sub
+        Finally
+            con250.Close()
+        End Try
 
         con251.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
 
@@ -149,8 +160,8 @@ Partial Public Class QuickItemSearch
         cmd253.CommandType = CommandType.Text
         cmd253.CommandText = NewPostSQLStatementLOC
         cmd253.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd253.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd253.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd253.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd253.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd253.ExecuteNonQuery()
         con253.Close()
 
@@ -220,8 +231,8 @@ Partial Public Class QuickItemSearch
         cmd254.CommandType = CommandType.Text
         cmd254.CommandText = NewPostSQLStatementLOC
         cmd254.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd254.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd254.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd254.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd254.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd254.ExecuteNonQuery()
         con254.Close()
 
@@ -266,8 +277,8 @@ Partial Public Class QuickItemSearch
         cmd256.CommandType = CommandType.Text
         cmd256.CommandText = NewPostSQLStatementLOC
         cmd256.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd256.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd256.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd256.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd256.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd256.ExecuteNonQuery()
         con256.Close()
 
@@ -359,8 +370,8 @@ Partial Public Class QuickItemSearch
         cmd256.CommandText = NewPostSQLStatementLOC
         cmd256.Parameters.AddWithValue("@BranchName", If(branchnames, ""))
         cmd256.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd256.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd256.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd256.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd256.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd256.ExecuteNonQuery()
         con256.Close()
 
@@ -409,8 +420,8 @@ Partial Public Class QuickItemSearch
         cmd258.CommandText = NewPostSQLStatementLOC
         cmd258.Parameters.AddWithValue("@BranchName", If(branchnames, ""))
         cmd258.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd258.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd258.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd258.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd258.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd258.ExecuteNonQuery()
         con258.Close()
 
@@ -513,9 +524,11 @@ Partial Public Class QuickItemSearch
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        serchbtn_Click(sender, e)
-
-        Timer1.Enabled = False
+        Try
+            serchbtn_Click(sender, e)
+        Finally
+            Timer1.Enabled = False
+        End Try
 
     End Sub
 
@@ -571,8 +584,8 @@ Partial Public Class QuickItemSearch
         cmd250.CommandType = CommandType.Text
         cmd250.CommandText = NewPostSQLStatementLOC
         cmd250.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd250.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd250.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd250.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd250.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd250.ExecuteNonQuery()
         con250.Close()
 
@@ -618,8 +631,8 @@ Partial Public Class QuickItemSearch
         cmd253.CommandType = CommandType.Text
         cmd253.CommandText = NewPostSQLStatementLOC
         cmd253.Parameters.AddWithValue("@ItemCode", If(itemcodes, ""))
-        cmd253.Parameters.AddWithValue("@OldDate", OldDate.Value.ToString("MM/dd/yyyy"))
-        cmd253.Parameters.AddWithValue("@NewDate", NewDate.Value.ToString("MM/dd/yyyy"))
+        cmd253.Parameters.AddWithValue("@OldDate", OldDate.Value.Date)
+        cmd253.Parameters.AddWithValue("@NewDate", NewDate.Value.Date)
         cmd253.ExecuteNonQuery()
         con253.Close()
 
