@@ -320,7 +320,7 @@ Partial Class QuickNewItemFrm
 
             ' The entry is also rejected when it equals the item's own barcode. That barcode is
             ' read from the form, not from the database.
-            If BarCodeTxt.Text = BarcodeBigger.Text Then
+            If BarcodeBigger.Text <> "" AndAlso BarCodeTxt.Text = BarcodeBigger.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -382,7 +382,7 @@ Partial Class QuickNewItemFrm
                 End If
             End If
 
-            If BarCodeTxt.Text = Barcode2nd.Text Then
+            If Barcode2nd.Text <> "" AndAlso BarCodeTxt.Text = Barcode2nd.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -443,7 +443,7 @@ Partial Class QuickNewItemFrm
                 End If
             End If
 
-            If BarCodeTxt.Text = Barcode3rd.Text Then
+            If Barcode3rd.Text <> "" AndAlso BarCodeTxt.Text = Barcode3rd.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -504,7 +504,7 @@ Partial Class QuickNewItemFrm
                 End If
             End If
 
-            If BarCodeTxt.Text = Barcode4th.Text Then
+            If Barcode4th.Text <> "" AndAlso BarCodeTxt.Text = Barcode4th.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
