@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Text.RegularExpressions
 
 Public Class RackList
     Dim con20 As New SqlConnection
@@ -140,7 +141,7 @@ L0:
     Private Sub SearchText2_TextChanged(sender As Object, e As EventArgs) Handles SearchText2.TextChanged
         ' Doubling quotes keeps an apostrophe from ending the filter literal, e.g. O'Neil becomes
         ' 'O''Neil'.
-        RackHeadTblBindingSource.Filter = "RackName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+        RackHeadTblBindingSource.Filter = "RackName Like '%" & Regex.Replace(SearchText2.Text, "[\[\]\*%]", "[$0]").Replace("'", "''") & "%'"
     End Sub
 
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
@@ -165,6 +166,9 @@ L0:
             MsgBox("User permission denied.")
             Exit Sub
         Else :
+            If RackHeadTblDataGridView.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
             EditRack.MdiParent = MdiMainFrm
             EditRack.Show()
             EditRack.RackTxt.Text = RackHeadTblDataGridView.CurrentRow.Cells(0).Value
