@@ -47,6 +47,14 @@ Public Class RatePOSFrm
 
     Private Sub CreateNumberPad()
         ' Clear existing controls
+        For i As Integer = NumberPadPanel.Controls.Count - 1 To 0 Step -1
+            Dim oldBtn As Button = TryCast(NumberPadPanel.Controls(i), Button)
+            If oldBtn IsNot Nothing Then
+                Dim oldFont As Font = oldBtn.Font
+                oldBtn.Dispose()
+                oldFont.Dispose()
+            End If
+        Next
         NumberPadPanel.Controls.Clear()
 
         ' Define number pad layout
@@ -126,6 +134,7 @@ Public Class RatePOSFrm
             Me.Close()
             MainTransaction2.SearchText2.Focus()
         Else
+            UnitPriceTxt.Text = Val(UnitPriceTxt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
             If MainTransaction2.Visible = True And KOT_OrderTaking.Visible = False Then
                 If RadioButton1.Checked Then
 
