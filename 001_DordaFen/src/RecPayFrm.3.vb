@@ -220,16 +220,17 @@ L5:
         Label3.Text = String.Format(format5, CDbl(Label3.Text))
         Label3.Text = Label3.Text.Replace(",", String.Empty)
 
-        ' Panel4 is only ever shown here, never hidden, so it stays visible from an earlier
-        ' voucher that had tax.
+        ' Panel4 is shown when the voucher has tax and hidden when it has none.
         If Val(TaxTotal.Text) <> 0 Then
             Panel4.Visible = True
+        Else
+            Panel4.Visible = False
         End If
 
         UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'" & "and PVoucher ='" & TittleHead.Text & "'"
         ' Block only disables saving while altering an existing voucher. A new voucher can still
         ' be saved. DataGridView3 is read as the row left by the permission filter just above.
-        If DataGridView3.CurrentRow.Cells(4).Value = "Block" And Alter.Checked Then
+        If DataGridView3.CurrentRow IsNot Nothing AndAlso DataGridView3.CurrentRow.Cells(4).Value = "Block" And Alter.Checked Then
             SaveBtn2.Enabled = False
         Else
             SaveBtn2.Enabled = True
@@ -295,30 +296,45 @@ LoadErr:
 
         If VoucherTypeLabel1.Text = "Receipt" Then
             If ItemSearchModeComboBox.Text = "Search By Name" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Supplier'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedName Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Supplier'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedName Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By ID" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Supplier'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedgID Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Supplier'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedgID Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By Mob" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Supplier'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedMobNo Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Supplier'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedMobNo Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
         End If
 
 
         If VoucherTypeLabel1.Text = "Payment" Then
             If ItemSearchModeComboBox.Text = "Search By Name" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Customer'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedName Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Customer'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedName Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By ID" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Customer'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedgID Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Customer'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedgID Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By Mob" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Customer'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedMobNo Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType <> 'Customer'" & "and LedAccountSpecific <> 'CashOrBank'" & "and LedMobNo Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
         End If
 L0:
     End Sub
+
+    Private Function EscapeLikeValue(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub LedgerVoucherTBLDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles LedgerVoucherTBLDataGridView.CellContentClick
 
