@@ -40,9 +40,6 @@ Partial Public Class RecPayFrm
             PostingDate.Value = MdiMainFrm.TransactionsDate.Value
         End If
         ItemSearchModeComboBox.Text = "Search By Name"
-        If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Payment" Then
-            TaxCategoryHeadBindingSource.Filter = "TAXCatShortNo = 'Payment'"
-        End If
         ' The employee ledger list is limited to ledgers of type Employee.
         LedgerHeadTblBindingSource2.Filter = "LedLedgerType = 'Employee'"
         BackColor = Color.White
@@ -171,6 +168,9 @@ Partial Public Class RecPayFrm
             VcNoTxt.Text = TempVcno.Text
         End If
         VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & TittleHead.Text & "'and VoucherBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+        If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Payment" Then
+            TaxCategoryHeadBindingSource.Filter = "TAXCatShortNo = 'Payment'"
+        End If
         If VoucherTypeLabel1.Text = "Payment" Or VoucherTypeLabel1.Text = "Receipt" Then
             LedgerHeadTblBindingSource.Filter = "LedAccountSpecific <> 'CashOrBank'"
             LedgerHeadTblBindingSource1.Filter = "LedAccountSpecific = 'CashOrBank'"
@@ -201,6 +201,9 @@ Partial Public Class RecPayFrm
 
         con6.Close()
 L0:
+        If con6.State = ConnectionState.Open Then
+            con6.Close()
+        End If
         Dim Gvttlalpha As String
         Gvttlalpha = 0
 
