@@ -220,8 +220,9 @@ values(
         ' This fill comes before On Error, so a failure here is not redirected to a label and
         ' stops the method.
         Me.BVSettleTableAdapter.FillByMasterVoucherMasterVCNoBranch(Me.DordaFenDBDataSet.BVSettle, TittleHead.Text, VcNoTxt.Text, MdiMainFrm.branchlbl.Text)
-        ' Any error in the fetch skips to L0 and leaves DataGridView1 holding its previous rows.
+        ' Any error in the fetch skips to L0 and leaves DataGridView1 empty.
         On Error GoTo L0
+        DataGridView1.DataSource = Nothing
 
         con1.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
         If con1.State = ConnectionState.Open Then
@@ -458,25 +459,25 @@ L4:
         ' picks the column matched anywhere by LIKE.
         If VoucherTypeLabel1.Text = "Receipt (Customers)" Then
             If ItemSearchModeComboBox.Text = "Search By Name" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedName Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By ID" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedgID Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedgID Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By Mob" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedMobNo Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedMobNo Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
         End If
 
         If VoucherTypeLabel1.Text = "Payment (Suppliers)" Then
             If ItemSearchModeComboBox.Text = "Search By Name" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedName Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By ID" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedgID Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedgID Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By Mob" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedMobNo Like '%" & SearchText2.Text & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedMobNo Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
             End If
         End If
 L0:
