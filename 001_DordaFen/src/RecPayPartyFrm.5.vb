@@ -99,10 +99,11 @@ Partial Public Class RecPayPartyFrm
                         con23.Open()
                         cmd23 = con23.CreateCommand
                         cmd23.CommandType = CommandType.Text
-                        cmd23.CommandText = "SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = @VcName and VoucherBranch = @Branch"
+                        ' The stored last number is advanced and read in one transaction, so each
+                        ' save takes its own number.
+                        cmd23.CommandText = "BEGIN TRANSACTION; UPDATE VoucherSettingTBL SET LastINVNo = CAST(ISNULL(LastINVNo, '0') AS bigint) + 1 WHERE VoucherName = @VcName and VoucherBranch = @Branch; SELECT CAST(LastINVNo AS bigint) - 1 FROM VoucherSettingTBL WHERE VoucherName = @VcName and VoucherBranch = @Branch; COMMIT TRANSACTION"
                         cmd23.Parameters.AddWithValue("@VcName", TittleHead.Text)
                         cmd23.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-                        cmd23.ExecuteNonQuery()
                         Dim DR12 As SqlDataReader
                         Dim GetT23 As String
 
@@ -150,7 +151,7 @@ Partial Public Class RecPayPartyFrm
 
                         cmd16 = con16.CreateCommand
                         cmd16.CommandType = CommandType.Text
-                        cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @VcNo where VoucherName = @VcName and VoucherBranch = @Branch"
+                        cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @VcNo where VoucherName = @VcName and VoucherBranch = @Branch and CAST(ISNULL(LastINVNo, '0') AS bigint) < CAST(@VcNo AS bigint)"
                         cmd16.Parameters.AddWithValue("@VcNo", VcNoTxt.Text)
                         cmd16.Parameters.AddWithValue("@VcName", TittleHead.Text)
                         cmd16.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
