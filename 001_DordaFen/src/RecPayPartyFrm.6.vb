@@ -122,8 +122,8 @@ Partial Public Class RecPayPartyFrm
     End Sub
 
     Private Sub LedgerMainTBLDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
-        ' Any exception is caught and ignored. Cell changes made before the failing step stay in
-        ' place, and no message is shown.
+        ' Any exception is caught and its message is shown. Cell changes made before the failing
+        ' step stay in place.
         Try
             ' Column names pick the action: Paid settles the whole outstanding amount, Delete
             ' undoes the selected settle row, and Partially opens the panel for entering an
@@ -326,6 +326,7 @@ Partial Public Class RecPayPartyFrm
             End If
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -344,7 +345,7 @@ Partial Public Class RecPayPartyFrm
         ' A partial amount must be strictly below the balance, because a full amount goes through
         ' the Paid column. For example, with a balance of 1000, 1000 is refused and 400 is
         ' accepted.
-        If Val(PartialTxt.Text) >= Val(LedBalanceAmtTextBox.Text) Or PartialTxt.Text = "0" Then
+        If Val(PartialTxt.Text) >= Val(LedBalanceAmtTextBox.Text) Or Val(PartialTxt.Text) <= 0 Then
             MsgForm.MsgLabel.Text = "Please settle lessthan balance Amount"
             MsgForm.Show()
             MsgForm.TopMost = True
