@@ -93,7 +93,7 @@ Partial Public Class RecPayPartyFrm
         formt = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
         Outstanding2LBL.Text = String.Format(formt, CDbl(Outstanding2LBL.Text))
         ' Group separators are stripped, so the example above shows as "1234.50".
-        Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(",", String.Empty)
+        Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         ' Disabled here so it runs once per start; whatever starts it again decides when the next
         ' reload happens.
