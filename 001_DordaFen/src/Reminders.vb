@@ -83,8 +83,10 @@ Public Class Reminders
         cndcon.Open()
         cndcmd = cndcon.CreateCommand
         cndcmd.CommandType = CommandType.Text
-        cndcmd.CommandText = "SELECT COUNT(RemID) FROM Reminder WHERE RemStatus = 'Pending' and ReminderBranch = @Branch and RemDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & StartDate.Value.ToString("MM/dd/yyyy") & "'"
+        cndcmd.CommandText = "SELECT COUNT(RemID) FROM Reminder WHERE RemStatus = 'Pending' and ReminderBranch = @Branch and RemDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", StartDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr As SqlDataReader
         dr = cndcmd.ExecuteReader()
@@ -107,8 +109,10 @@ Public Class Reminders
         cndcon.Open()
         cndcmd = cndcon.CreateCommand
         cndcmd.CommandType = CommandType.Text
-        cndcmd.CommandText = "SELECT COUNT(RemID) FROM Reminder WHERE RemStatus = 'Pending' and ReminderBranch = @Branch and RemDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
+        cndcmd.CommandText = "SELECT COUNT(RemID) FROM Reminder WHERE RemStatus = 'Pending' and ReminderBranch = @Branch and RemDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr1 As SqlDataReader
         dr1 = cndcmd.ExecuteReader()
@@ -186,6 +190,7 @@ Public Class Reminders
 
 
     Private Sub EditBtn_Click(sender As System.Object, e As System.EventArgs) Handles EditBtn.Click
+        If ReminderDataGridView.CurrentRow Is Nothing Then Exit Sub
         UpdateReminder.Remdate.Value = ReminderDataGridView.CurrentRow.Cells(0).Value
         UpdateReminder.RemDescription.Text = ReminderDataGridView.CurrentRow.Cells(2).Value
         UpdateReminder.StatusCmb.Text = ReminderDataGridView.CurrentRow.Cells(1).Value
