@@ -190,7 +190,8 @@ Partial Public Class SearchVoucherFrm
 
     Private Sub OpenBtn_Click(sender As Object, e As EventArgs) Handles OpenBtn.Click
         ' Cell 1 of the selected row is copied as the voucher number. A row must be selected: with
-        ' an empty result CurrentRow is Nothing and this line throws.
+        ' an empty result CurrentRow is Nothing and the handler does nothing.
+        If TransactionSingleTBLDataGridView.CurrentRow Is Nothing Then Return
         MainTransaction2.VcNoTxt.Text = CStr(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value)
         Me.Close()
         ' The order matters: VcNoTxt already holds the chosen number and this form has closed
