@@ -138,6 +138,10 @@ Public Class ShiftFrm
     End Sub
 
     Private Sub CloseShiftBtn_Click(sender As Object, e As EventArgs) Handles CloseShiftBtn.Click
+        If ShiftsDataGridView.CurrentRow Is Nothing Then
+            MsgBox("There is no opened Shift")
+            Exit Sub
+        End If
 
         ShiftsDataGridView.CurrentRow.Cells(3).Value = DateTime.Now
         ShiftsDataGridView.CurrentRow.Cells(4).Value = "Closed"
@@ -145,6 +149,7 @@ Public Class ShiftFrm
         Me.ShiftsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
         MdiMainFrm.ShiftTXT.Text = ""
+        MainTransaction2.ShiftTXT.Text = ""
         Me.Close()
 
     End Sub
