@@ -45,7 +45,8 @@ Public Class SortingSettings
         ' adapter too.
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
 
-        Me.ItemHeadTblDataGridView.Sort(Me.ItemHeadTblDataGridView.Columns(0), ListSortDirection.Ascending)
+        ' Plain column names: Mono's BindingSource.Sort finds no column written in brackets.
+        Me.ItemHeadTblBindingSource.Sort = Me.ItemHeadTblDataGridView.Columns(0).DataPropertyName & " ASC, " & Me.ItemHeadTblDataGridView.Columns(1).DataPropertyName & " ASC"
 
     End Sub
 End Class
