@@ -7,8 +7,10 @@ Partial Public Class StandardStatement
 
     Public Sub ExportVisibleColumnsToExcel(dgv As System.Windows.Forms.DataGridView)
         Dim excelApp As New Microsoft.Office.Interop.Excel.Application()
-        Dim excelWorkbook As Microsoft.Office.Interop.Excel.Workbook = excelApp.Workbooks.Add()
-        Dim excelWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(excelWorkbook.Sheets(1), Microsoft.Office.Interop.Excel.Worksheet)
+        Dim excelWorkbooks As Microsoft.Office.Interop.Excel.Workbooks = excelApp.Workbooks
+        Dim excelWorkbook As Microsoft.Office.Interop.Excel.Workbook = excelWorkbooks.Add()
+        Dim excelSheets As Microsoft.Office.Interop.Excel.Sheets = excelWorkbook.Sheets
+        Dim excelWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(excelSheets(1), Microsoft.Office.Interop.Excel.Worksheet)
 
         Try
             excelApp.Visible = False
@@ -44,8 +46,13 @@ Partial Public Class StandardStatement
             Dim dataRange As Microsoft.Office.Interop.Excel.Range = excelWorksheet.Range(startCell, endCell)
             ' The whole 2D array is written in one interop call rather than one call per cell.
             dataRange.Value2 = dataArray
+            ReleaseObject(dataRange)
+            ReleaseObject(endCell)
+            ReleaseObject(startCell)
 
-            excelWorksheet.Columns.AutoFit()
+            Dim sheetColumns As Microsoft.Office.Interop.Excel.Range = excelWorksheet.Columns
+            sheetColumns.AutoFit()
+            ReleaseObject(sheetColumns)
 
             Dim sfd As New SaveFileDialog()
             sfd.Filter = "Excel Files (*.xlsx)|*.xlsx"
@@ -61,12 +68,14 @@ Partial Public Class StandardStatement
             MessageBox.Show("Error: " & ex.Message, "Export Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs on success, error or a cancelled dialog. The workbook is closed unsaved
-            ' and Excel quits, then the worksheet, workbook and application are released in that
-            ' order.
+            ' and Excel quits, then the worksheet, sheets, workbook, workbooks and application are
+            ' released in that order.
             excelWorkbook.Close(False)
             excelApp.Quit()
             ReleaseObject(excelWorksheet)
+            ReleaseObject(excelSheets)
             ReleaseObject(excelWorkbook)
+            ReleaseObject(excelWorkbooks)
             ReleaseObject(excelApp)
         End Try
     End Sub
@@ -127,9 +136,9 @@ Partial Public Class StandardStatement
 
 
         Me.TemplateCmb.Items.Clear()
-        ' This path depends on the current directory, which is not always the application folder
-        ' used further down. GetFiles throws if the folder is missing.
-        Dim templateFolder = Environment.CurrentDirectory & "\Templates\Reports\StatementOfAccountsStd"
+        ' This path uses the application folder, as further down. GetFiles throws if the folder
+        ' is missing.
+        Dim templateFolder = My.Application.Info.DirectoryPath & "\Templates\Reports\StatementOfAccountsStd"
         Dim Files() As String = Directory.GetFiles(templateFolder)
         For Each file As String In Files
             TemplateCmb.Items.Add(Path.GetFileNameWithoutExtension(file))
@@ -162,9 +171,9 @@ Partial Public Class StandardStatement
         End If
 
         ' This block repeats the first one and runs last. When branchlbl is enabled, BranchCombo
-        ' ends enabled even if AllCheck is checked.
+        ' ends enabled only if AllCheck is not checked.
         If MdiMainFrm.branchlbl.Enabled = True Then
-            BranchCombo.Enabled = True
+            BranchCombo.Enabled = Not AllCheck.Checked
             AllCheck.Enabled = True
         Else
             BranchCombo.Enabled = False
