@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports System.Data.SqlClient
+Imports System.Globalization
 
 Partial Public Class StandardStatement
     Inherits System.Windows.Forms.Form
@@ -27,8 +28,12 @@ Partial Public Class StandardStatement
                                                                                             ' It is closed again after each query.
                                                                                             If connection.State = Data.ConnectionState.Open Then connection.Close()
                                                                                             connection.Open()
-                                                                                            Dim val = com.ExecuteScalar()
-                                                                                            connection.Close()
+                                                                                            Dim val As Object
+                                                                                            Try
+                                                                                                val = com.ExecuteScalar()
+                                                                                            Finally
+                                                                                                connection.Close()
+                                                                                            End Try
                                                                                             ' SUM returns NULL when no row matches. Mapping that
                                                                                             ' to "0" keeps the later Val arithmetic at zero for
                                                                                             ' an empty account or window.
@@ -36,7 +41,7 @@ Partial Public Class StandardStatement
                                                                                         End Using
                                                                                     End Function
 
-            Dim GetDateStringInMDYY = Function(d As Date) d.ToString("MM/dd/yyyy")
+            Dim GetDateStringInMDYY = Function(d As Date) d.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture)
 
             ' The three status branches differ only in the reconciliation condition. A StatusCombo
             ' text matching none of them leaves every label and the grid unchanged.
