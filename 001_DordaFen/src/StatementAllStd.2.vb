@@ -34,9 +34,9 @@ Partial Public Class StatementAllStd
         ComboBox1.Text = "All"
 
         ComboBox2.Items.Clear()
-        ' This path is relative to the current working directory, not the executable's folder, and
+        ' This path is relative to the executable's folder, not the current working directory, and
         ' GetFiles throws if the folder does not exist.
-        Dim dir As String = Environment.CurrentDirectory & "\Templates\Reports\StatementOfAccountsAll"
+        Dim dir As String = System.Windows.Forms.Application.StartupPath & "\Templates\Reports\StatementOfAccountsAll"
         For Each foundFile As String In System.IO.Directory.GetFiles(dir)
             ' Extensions are dropped, so "A.rdlc" and "A.bak" would both list as "A".
             ComboBox2.Items.Add(System.IO.Path.GetFileNameWithoutExtension(foundFile))
