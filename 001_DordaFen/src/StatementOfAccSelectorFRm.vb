@@ -131,6 +131,9 @@ Public Class StatementOfAccSelectorFRm
         End If
 
         ' Cells(0) is LedName and Cells(1) is LedLedgerType, following the grid's column order.
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         StandardStatement.AccountNameLBL.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
         If AllCheck.Checked = True Then
             StandardStatement.AllCheck.Checked = True
@@ -145,12 +148,12 @@ Public Class StatementOfAccSelectorFRm
         If StandardStatement.WindowState = FormWindowState.Minimized Then
 
             StandardStatement.WindowState = FormWindowState.Maximized
+            StandardStatement.cashorbanktxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
             StandardStatement.showtimer.Enabled = True
         Else
             StandardStatement.TopMost = True
             StandardStatement.Show()
-            ' cashorbanktxt is set only on this branch, so a minimized form keeps its previous
-            ' value.
+            ' cashorbanktxt is set on both branches, so it always matches the chosen ledger.
             StandardStatement.cashorbanktxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
             StandardStatement.showtimer.Enabled = True
         End If
@@ -161,12 +164,24 @@ Public Class StatementOfAccSelectorFRm
         If ItemSearchModeComboBox.Text = "Search By Name" Then
             ' Quotes are doubled for the filter expression, so "Joe's" becomes 'Joe''s'. The
             ' surrounding % marks match the text anywhere in the name.
-            LedgerHeadTblBindingSource.Filter = "LedName Like '%" & LrdSrchTxt.Text.Replace("'", "''") & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedName Like '%" & EscapeLikeText(LrdSrchTxt.Text) & "%'"
         End If
         If ItemSearchModeComboBox.Text = "Search By ID" Then
-            LedgerHeadTblBindingSource.Filter = "LedgID Like '%" & LrdSrchTxt.Text.Replace("'", "''") & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedgID Like '%" & EscapeLikeText(LrdSrchTxt.Text) & "%'"
         End If
     End Sub
+
+    Private Function EscapeLikeText(ByVal text As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In text.Replace("'", "''")
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub AllCheck_CheckedChanged(sender As Object, e As EventArgs) Handles AllCheck.CheckedChanged
         ' BranchCombo.Text is still passed on to the statement forms while disabled, alongside
@@ -230,6 +245,9 @@ Public Class StatementOfAccSelectorFRm
 
         ' A bill-wise statement is offered only for "Customer" or "Supplier" ledger types. Other
         ' types get the message regardless of package.
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         If LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Customer" Or LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value = "Supplier" Then
 
 
