@@ -27,7 +27,7 @@ Partial Public Class MainTransaction2
 
         ' A locked cash ledger blocks the save only if the voucher date is on or before its lock
         ' date and some cash is being paid. A locked ledger with a zero cash part does not block.
-        If LedStatementLockStatusTextBox.Text = "Locked" And DatePicMain.Value <= LedStatementLockDateDateTimePicker.Value And Val(MixCashAmt.Text) > 0 Then
+        If LedStatementLockStatusTextBox.Text = "Locked" And DatePicMain.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date And Val(MixCashAmt.Text) > 0 Then
             MsgBox("Cant save on this date, Statement locked on this cash account.")
             GrpMOP.Visible = False
             ' These exits come before the wait cursor and before the save button is disabled, so
@@ -35,7 +35,7 @@ Partial Public Class MainTransaction2
             Exit Sub
         End If
         ' Same rule for the bank ledger, applied only when the bank part is above 0.
-        If LedStatementLockStatusTextBox1.Text = "Locked" And DatePicMain.Value <= LedStatementLockDateDateTimePicker1.Value And Val(MixBankAmt.Text) > 0 Then
+        If LedStatementLockStatusTextBox1.Text = "Locked" And DatePicMain.Value.Date <= LedStatementLockDateDateTimePicker1.Value.Date And Val(MixBankAmt.Text) > 0 Then
             MsgBox("Cant save on this date, Statement locked on this bank account.")
             GrpMOP.Visible = False
             Exit Sub
