@@ -670,7 +670,7 @@ contin4:
                 SearchText2.Focus()
 
             Else
-                If VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value = "Item Search" Then
+                If VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value <> "Item Search" Then
                     PartyMain.Focus()
 
                 End If
