@@ -247,7 +247,7 @@ closel:
 
             If VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value = "Item Search" Then
                 SearchText2.Focus()
-            ElseIf VoucherSettingTBLDataGridView.CurrentRow.Cells(82).Value = "Item Search" Then
+            Else
                 PartyMain.Focus()
             End If
 
