@@ -212,8 +212,9 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim oblreader7 As SqlDataReader = cmd21.ExecuteReader()
-        ' When no row matches, newpermission keeps whatever an earlier check left in it. The
-        ' decision below then follows that earlier result.
+        newpermission.Text = ""
+        ' newpermission is cleared first, so when no row matches, no earlier check decides
+        ' this one.
         If oblreader7.Read Then
             newpermission.Text = oblreader7.Item(0).ToString
         End If
@@ -255,6 +256,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim oblreader7 As SqlDataReader = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oblreader7.Read Then
             newpermission.Text = oblreader7.Item(0).ToString
         End If
@@ -294,6 +296,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim oblreader7 As SqlDataReader = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oblreader7.Read Then
             newpermission.Text = oblreader7.Item(0).ToString
         End If
@@ -325,7 +328,12 @@ Partial Public Class ProjectDashboard
     ''' WithEvents fields again.
     ''' </summary>
     Private Sub refreshBtn_Click(sender As Object, e As EventArgs) Handles refreshBtn.Click
+        Dim oldControls(Me.Controls.Count - 1) As System.Windows.Forms.Control
+        Me.Controls.CopyTo(oldControls, 0)
         Me.Controls.Clear()
+        For Each oldControl As System.Windows.Forms.Control In oldControls
+            oldControl.Dispose()
+        Next
         InitializeComponent()
         ProjectDashboard_Load(e, e)
     End Sub
@@ -344,6 +352,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim oblreader7 As SqlDataReader = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oblreader7.Read Then
             newpermission.Text = oblreader7.Item(0).ToString
         End If
@@ -387,6 +396,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim oblreader7 As SqlDataReader = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oblreader7.Read Then
             newpermission.Text = oblreader7.Item(0).ToString
         End If
@@ -457,6 +467,7 @@ Partial Public Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim oblreader7 As SqlDataReader = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If oblreader7.Read Then
             newpermission.Text = oblreader7.Item(0).ToString
         End If
