@@ -12,6 +12,7 @@ Partial Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim rdr = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If rdr.Read() Then
             newpermission.Text = rdr(0).ToString()
         End If
@@ -44,6 +45,7 @@ Partial Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim rdr = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If rdr.Read() Then
             newpermission.Text = rdr(0).ToString()
         End If
@@ -88,6 +90,7 @@ Partial Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim rdr = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If rdr.Read() Then
             newpermission.Text = rdr(0).ToString()
         End If
@@ -132,6 +135,7 @@ Partial Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim rdr = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If rdr.Read() Then
             newpermission.Text = rdr(0).ToString()
         End If
@@ -164,6 +168,7 @@ Partial Class ProjectDashboard
         cmd21.Parameters.AddWithValue("@PerUserName", MdiMainFrm.UserLBL.Text)
         cmd21.ExecuteNonQuery()
         Dim rdr = cmd21.ExecuteReader()
+        newpermission.Text = ""
         If rdr.Read() Then
             newpermission.Text = rdr(0).ToString()
         End If
