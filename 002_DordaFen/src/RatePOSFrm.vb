@@ -51,7 +51,9 @@ Public Class RatePOSFrm
     Private Sub RateBtn_Click(sender As Object, e As EventArgs) Handles RateBtn.Click
 
         ' Both radio buttons sit directly on the form, so only one branch runs: column 31 takes a
-        ' unit price, column 49 a total.
+        ' unit price, column 49 a total. Val reads the keyed number, so a second point keyed by
+        ' mistake ("12.5.5") gives 12.5 instead of text the line's rate cannot hold.
+        If UnitPriceTxt.Text <> "" Then UnitPriceTxt.Text = Val(UnitPriceTxt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
         If RadioButton1.Checked = True Then
         MainTransaction2.TransactionsTBLDataGridView.CurrentCell = MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(31)
         MainTransaction2.TransactionsTBLDataGridView.CurrentRow.Cells(31).Value = UnitPriceTxt.Text
