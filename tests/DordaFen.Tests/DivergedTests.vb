@@ -49,6 +49,28 @@ Public Class DivergedTests
         End Try
     End Sub
 
+    ' RatePOSFrm: a second point keyed by mistake; the line takes the price up to it.
+    <Fact>
+    Public Sub PriceKeyedWithASecondPointIsSetUpToIt()
+        Dim item = NewItem(40, 100)
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Try
+            AddLine(frm, item, 2)
+            frm.PriceBtn.PerformClick()
+            Pump(0.5)
+            Dim rate = Forms.RatePOSFrm
+            Keys(rate.NumberPadPanel, "1", "2", ".", "5", ".", "5")
+            rate.RadioButton1.Checked = True
+            rate.RateBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal(12.5D, CDec(frm.TransactionsTBLDataGridView.CurrentRow.Cells(31).Value))
+        Finally
+            If Forms.RatePOSFrm.Visible Then Forms.RatePOSFrm.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
     ' DiscountPOSFrm.NumberPad: a bill discount amount keyed on 001's number pad goes to the voucher.
     <Fact>
     Public Sub DiscountKeyedOnNumberPadGoesToTheBill()
