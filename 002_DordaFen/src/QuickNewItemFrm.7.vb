@@ -66,8 +66,8 @@ Partial Public Class QuickNewItemFrm
         End If
 
         ' This runs after both lookups, even when one of them has already cleared the field. A
-        ' cleared field also matches an empty item barcode, so a second message can follow.
-        If BarCodeTxt.Text = BarcodeBigger.Text Then
+        ' cleared field is skipped, so an empty item barcode brings no second message.
+        If BarcodeBigger.Text <> "" AndAlso BarCodeTxt.Text = BarcodeBigger.Text Then
             MsgBox("Item barcode and conversion barcode are same")
             BarcodeBigger.Text = ""
         End If
@@ -129,7 +129,7 @@ Partial Public Class QuickNewItemFrm
             End If
         End If
 
-        If BarCodeTxt.Text = Barcode2nd.Text Then
+        If Barcode2nd.Text <> "" AndAlso BarCodeTxt.Text = Barcode2nd.Text Then
             MsgBox("Item barcode and conversion barcode are same")
             Barcode2nd.Text = ""
         End If
@@ -189,7 +189,7 @@ Partial Public Class QuickNewItemFrm
             End If
         End If
 
-        If BarCodeTxt.Text = Barcode3rd.Text Then
+        If Barcode3rd.Text <> "" AndAlso BarCodeTxt.Text = Barcode3rd.Text Then
             MsgBox("Item barcode and conversion barcode are same")
             Barcode3rd.Text = ""
         End If
@@ -250,7 +250,7 @@ Partial Public Class QuickNewItemFrm
             End If
         End If
 
-        If BarCodeTxt.Text = Barcode4th.Text Then
+        If Barcode4th.Text <> "" AndAlso BarCodeTxt.Text = Barcode4th.Text Then
             MsgBox("Item barcode and conversion barcode are same")
             Barcode4th.Text = ""
         End If
