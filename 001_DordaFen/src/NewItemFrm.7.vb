@@ -120,7 +120,7 @@ Partial Public Class NewItemFrm
 
             ' This check runs whatever the lookups found and compares against the item's own
             ' barcode on screen, not in the database.
-            If BarCodeTxt.Text = BarcodeBigger.Text Then
+            If BarcodeBigger.Text <> "" AndAlso BarCodeTxt.Text = BarcodeBigger.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -181,7 +181,7 @@ Partial Public Class NewItemFrm
                 End If
             End If
 
-            If BarCodeTxt.Text = Barcode2nd.Text Then
+            If Barcode2nd.Text <> "" AndAlso BarCodeTxt.Text = Barcode2nd.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -242,7 +242,7 @@ Partial Public Class NewItemFrm
                 End If
             End If
 
-            If BarCodeTxt.Text = Barcode3rd.Text Then
+            If Barcode3rd.Text <> "" AndAlso BarCodeTxt.Text = Barcode3rd.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -303,7 +303,7 @@ Partial Public Class NewItemFrm
                 End If
             End If
 
-            If BarCodeTxt.Text = Barcode4th.Text Then
+            If Barcode4th.Text <> "" AndAlso BarCodeTxt.Text = Barcode4th.Text Then
                 MsgForm.MsgLabel.Text = "Item barcode and conversion barcode are same"
                 MsgForm.Show()
                 MsgForm.TopMost = True
