@@ -237,13 +237,16 @@ values(
                 cn.Close()
             End If
             cn.Open()
-            If cmdinsert.ExecuteNonQuery = 1 Then
-            Else
-                MsgForm.MsgLabel.Text = "Error"
-                MsgForm.Show()
-                MsgForm.TopMost = True
-            End If
-            cn.Close()
+            Try
+                If cmdinsert.ExecuteNonQuery = 1 Then
+                Else
+                    MsgForm.MsgLabel.Text = "Error"
+                    MsgForm.Show()
+                    MsgForm.TopMost = True
+                End If
+            Finally
+                cn.Close()
+            End Try
             If NewItemFrm.Visible = True Then
                 NewItemFrm.ManufacturerTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 NewItemFrm.ManufacturerTblTableAdapter.Fill(NewItemFrm.DordaFenDBDataSet.ManufacturerTbl)
@@ -293,13 +296,16 @@ values(
     Private Sub ManufactTxt_TextChanged(sender As Object, e As EventArgs) Handles ManufactTxt.TextChanged
         ' Setting Text raises TextChanged again; each pass strips these characters, so the next
         ' pass finds none and the calls stop. In the Like filter below, ' would end the quoted
-        ' literal and % and * are wildcards.
+        ' literal and % and * are wildcards. The caret is put back where the typing left it.
+        Dim caret As Integer = ManufactTxt.SelectionStart
+        Dim lengthBefore As Integer = ManufactTxt.Text.Length
         ManufactTxt.Text = ManufactTxt.Text.Replace(Chr(34), "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("'", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("!", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("%", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("*", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("`", "")
+        ManufactTxt.SelectionStart = Math.Max(0, caret - (lengthBefore - ManufactTxt.Text.Length))
 
         ' An empty box removes the filter, so the grid shows the full list again.
         If ManufactTxt.Text <> "" Then
