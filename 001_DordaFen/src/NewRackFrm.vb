@@ -344,19 +344,23 @@ values(
 
     Private Sub RackTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RackTxt.TextChanged
         ' Each Replace that removes a character raises TextChanged again; the nested pass finds
-        ' nothing left to strip.
+        ' nothing left to strip. The caret is put back where the typing left it.
+        Dim caret As Integer = RackTxt.SelectionStart
+        Dim lengthBefore As Integer = RackTxt.Text.Length
         RackTxt.Text = RackTxt.Text.Replace("""", "")
         RackTxt.Text = RackTxt.Text.Replace("'", "")
         RackTxt.Text = RackTxt.Text.Replace("!", "")
         RackTxt.Text = RackTxt.Text.Replace("%", "")
         RackTxt.Text = RackTxt.Text.Replace("*", "")
         RackTxt.Text = RackTxt.Text.Replace("`", "")
+        RackTxt.SelectionStart = Math.Max(0, caret - (lengthBefore - RackTxt.Text.Length))
         If RackTxt.Text <> "" Then
             ' The text is pasted into a DataView filter expression, so the quote and wildcard
-            ' characters removed above would change or break the Like pattern. An empty box leaves
-            ' the previous filter in place.
+            ' characters removed above would change or break the Like pattern. An empty box
+            ' removes the filter, so the full list shows again.
             RackHeadTblBindingSource.Filter = "RackName Like '%" & RackTxt.Text & "%'"
-
+        Else
+            RackHeadTblBindingSource.RemoveFilter()
         End If
     End Sub
 
