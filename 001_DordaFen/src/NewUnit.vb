@@ -482,13 +482,17 @@ values(
 
     Private Sub UnitNewText_TextChanged(sender As Object, e As EventArgs) Handles UnitNewText.TextChanged
         ' Assigning Text here raises TextChanged again. Each nested pass finds fewer of these
-        ' characters, so the recursion ends once none are left.
+        ' characters, so the recursion ends once none are left. The caret is put back where the
+        ' typing left it.
+        Dim caret As Integer = UnitNewText.SelectionStart
+        Dim lengthBefore As Integer = UnitNewText.Text.Length
         UnitNewText.Text = UnitNewText.Text.Replace("""", "")
         UnitNewText.Text = UnitNewText.Text.Replace("'", "")
         UnitNewText.Text = UnitNewText.Text.Replace("!", "")
         UnitNewText.Text = UnitNewText.Text.Replace("%", "")
         UnitNewText.Text = UnitNewText.Text.Replace("*", "")
         UnitNewText.Text = UnitNewText.Text.Replace("`", "")
+        UnitNewText.SelectionStart = Math.Max(0, caret - (lengthBefore - UnitNewText.Text.Length))
         If UnitNewText.Text <> "" Then
             ' The text goes straight into a DataView Like expression. Stripping the single quote
             ' keeps the quoted literal intact, and stripping % and * keeps them from acting as
