@@ -289,13 +289,16 @@ values(
     Private Sub ManufactTxt_TextChanged(sender As Object, e As EventArgs) Handles ManufactTxt.TextChanged
         ' Assigning Text raises TextChanged again, so this handler re-enters until none of these
         ' characters remain; the nested calls end because an unchanged Text raises no event. Each
-        ' assignment also moves the caret to the start.
+        ' assignment also moves the caret to the start, so it is put back where the typing left it.
+        Dim caret As Integer = ManufactTxt.SelectionStart
+        Dim lengthBefore As Integer = ManufactTxt.Text.Length
         ManufactTxt.Text = ManufactTxt.Text.Replace("""", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("'", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("!", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("%", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("*", "")
         ManufactTxt.Text = ManufactTxt.Text.Replace("`", "")
+        ManufactTxt.SelectionStart = Math.Max(0, caret - (lengthBefore - ManufactTxt.Text.Length))
     End Sub
 End Class
 End Namespace
