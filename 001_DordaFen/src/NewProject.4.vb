@@ -379,6 +379,8 @@ values(
             End If
             conpro.Close()
 Last:
+            On Error GoTo 0
+            If conpro.State = ConnectionState.Open Then conpro.Close()
             If DescriptionTxt.Text = "" Then
 
                 Dim DaysDateDiffNJ As Long
