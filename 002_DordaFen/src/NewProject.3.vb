@@ -93,6 +93,8 @@ Partial Public Class NewProject
 
 
 e:
+            On Error GoTo 0
+            If conpro.State = ConnectionState.Open Then conpro.Close()
 
 
             ' Empty means no ProjectItemHead row has this project name, so one is inserted. A
@@ -140,7 +142,7 @@ values(
                 cmdpro1.Parameters.Add("@PProjectDays", SqlDbType.VarChar).Value = datedefrtxt.Text
                 cmdpro1.Parameters.Add("@PProjectSupervisor", SqlDbType.VarChar).Value = SupervoicerTxt.Text
                 cmdpro1.Parameters.Add("@PProjectAssignedPersons", SqlDbType.VarChar).Value = AssignedPersTxt.Text
-                cmdpro1.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = EstimatedAmtTxt.Text
+                cmdpro1.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = Val(EstimatedAmtTxt.Text)
                 cmdpro1.Parameters.Add("@PProjectNotes", SqlDbType.VarChar).Value = ProjectDescripTxt.Text
 
                 If conpro1.State = ConnectionState.Open Then
