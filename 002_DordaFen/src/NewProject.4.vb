@@ -64,6 +64,8 @@ Partial Public Class NewProject
         End If
         conpro.Close()
 L0:
+        On Error GoTo 0
+        If conpro.State = ConnectionState.Open Then conpro.Close()
         ' DescriptionTxt is empty only when no template has exactly this name, so each new name is
         ' added to ProjectItemHead once.
         If DescriptionTxt.Text = "" Then
@@ -99,7 +101,7 @@ values(
             command.Parameters.Add("@PProjectDays", SqlDbType.VarChar).Value = datedefrtxt.Text
             command.Parameters.Add("@PProjectSupervisor", SqlDbType.VarChar).Value = SupervoicerTxt.Text
             command.Parameters.Add("@PProjectAssignedPersons", SqlDbType.VarChar).Value = AssignedPersTxt.Text
-            command.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = EstimatedAmtTxt.Text
+            command.Parameters.Add("@PProjectEstimatedAmt", SqlDbType.Money).Value = Val(EstimatedAmtTxt.Text)
             command.Parameters.Add("@PProjectNotes", SqlDbType.VarChar).Value = ProjectDescripTxt.Text
             If sqlconnection3.State = ConnectionState.Open Then
                 sqlconnection3.Close()
@@ -382,7 +384,7 @@ values(
         ' This formats the amount the same way as a template pick does, so the money value saved
         ' later has no thousands separators.
         Dim ReString1 = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-        If EstimatedAmtTxt.Text = "" Then
+        If EstimatedAmtTxt.Text = "" OrElse Not IsNumeric(EstimatedAmtTxt.Text) Then
             EstimatedAmtTxt.Text = 0
         End If
         EstimatedAmtTxt.Text = String.Format(ReString1, CDbl(EstimatedAmtTxt.Text))
