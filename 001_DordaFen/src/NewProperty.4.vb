@@ -175,7 +175,7 @@ NullCheck:  If CostRateTxt.Text = "" Then
                             dbtwo1 = dr31(0).ToString()
                         End If
                         con31.Close()
-                        If BarCodeTxt.Text = dbtwo1 Then
+                        If StrComp(BarCodeTxt.Text, dbtwo1, CompareMethod.Text) = 0 Then
                             MsgBox("Barcode Already Exist in Unit Conversions.")
                             Exit Sub
                         Else
