@@ -125,7 +125,7 @@ Partial Public Class NewProperty
             strng = I2
         End If
         con2.Close()
-        If ItemCodeTxt.Text = strng Then
+        If StrComp(ItemCodeTxt.Text, strng, CompareMethod.Text) = 0 Then
             MsgBox("Item Code already exist")
             Exit Sub
         End If
@@ -148,7 +148,7 @@ Partial Public Class NewProperty
         con3.Close()
         ' The same rule applies as for the item code: str3 stays Nothing when no row is found.
         ' BarCodeTxt was checked for emptiness earlier, so only a real stored barcode can match.
-        If BarCodeTxt.Text = str3 Then
+        If StrComp(BarCodeTxt.Text, str3, CompareMethod.Text) = 0 Then
             MsgBox("Barcode already exist")
             Exit Sub
         End If
@@ -174,7 +174,7 @@ Partial Public Class NewProperty
         con31.Close()
         ' A barcode must also be unused by any unit conversion, so that one scanned code cannot
         ' resolve to both an item and a conversion row.
-        If BarCodeTxt.Text = strB Then
+        If StrComp(BarCodeTxt.Text, strB, CompareMethod.Text) = 0 Then
             MsgBox("Barcode Already Exist in Unit Conversions.")
             Exit Sub
         End If
@@ -310,16 +310,24 @@ values(
         If (conn.State = ConnectionState.Open) Then
             conn.Close()
         End If
-        conn.Open()
+        Try
+            conn.Open()
 
-        Dim i = da.ExecuteNonQuery()
+            Dim i = da.ExecuteNonQuery()
 
-        ' A row count other than 1 only shows a message. The ledger step and the counter advance
-        ' below still run.
-        If i = 1 Then
-        Else
-            MsgBox("Error")
-        End If
+            ' A row count other than 1 only shows a message. The ledger step and the counter advance
+            ' below still run.
+            If i = 1 Then
+            Else
+                MsgBox("Error")
+            End If
+        Catch
+            conn.Close()
+            Me.Cursor = Cursors.Default
+            SaveBtn2.Enabled = True
+            saveandnew.Enabled = True
+            Throw
+        End Try
         conn.Close()
 
         ' A ledger account is added only when no ledger already uses the item name. The ledger
