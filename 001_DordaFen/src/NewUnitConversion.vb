@@ -107,7 +107,7 @@ Public Class NewUnitConversion
             End If
             con2.Close()
 
-            If ConvBarcode.Text = ConvBarCheck Then
+            If ConvBarCheck IsNot Nothing Then
                 MsgForm.MsgLabel.Text = "Barcode already exist in Unit Conversion"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -134,7 +134,7 @@ Public Class NewUnitConversion
                 End If
                 con3.Close()
 
-                If ConvBarcode.Text = ItemBarCheck Then
+                If ItemBarCheck IsNot Nothing Then
                     MsgForm.MsgLabel.Text = "Barcode already exist in Items"
                     MsgForm.Show()
                     MsgForm.TopMost = True
@@ -209,6 +209,7 @@ values(
                         End If
                         conn.Open()
 
+                        Try
                         Dim i As Integer = command.ExecuteNonQuery
                         ' A single-row insert should report 1. Any other count shows "Error", but
                         ' execution still goes on to the cost update below.
@@ -237,6 +238,9 @@ values(
                         command.Parameters.AddWithValue("@ItemCode", ItemCodeTextBox.Text)
                         command.ExecuteNonQuery()
                         conn.Close()
+                        Finally
+                            conn.Dispose()
+                        End Try
 
                         ' The list is refilled only when it is open. FillByConvItemCode reads the
                         ' second cell of the list's current row, so that grid must have a current
@@ -306,7 +310,7 @@ values(
             End If
             con2.Close()
 
-            If ConvBarcode.Text = ConvBarCheck Then
+            If ConvBarCheck IsNot Nothing Then
                 MsgForm.MsgLabel.Text = "Barcode already exist in Unit Conversion"
                 MsgForm.Show()
                 MsgForm.TopMost = True
@@ -331,7 +335,7 @@ values(
                 End If
                 con3.Close()
 
-                If ConvBarcode.Text = ItemBarCheck Then
+                If ItemBarCheck IsNot Nothing Then
                     MsgForm.MsgLabel.Text = "Barcode already exist in Items"
                     MsgForm.Show()
                     MsgForm.TopMost = True
@@ -398,6 +402,7 @@ values(
                         End If
                         conn.Open()
 
+                        Try
                         Dim i As Integer = command.ExecuteNonQuery
                         If i = 1 Then
 
@@ -422,6 +427,9 @@ values(
                         command.Parameters.AddWithValue("@ItemCode", ItemCodeTextBox.Text)
                         command.ExecuteNonQuery()
                         conn.Close()
+                        Finally
+                            conn.Dispose()
+                        End Try
 
                         If UnitConversionList.Visible = True Then
                             UnitConversionList.ItemHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
@@ -434,7 +442,7 @@ values(
                             ' This rebuilds every control from the designer code, which clears all
                             ' inputs for the next entry. Handles clauses attach to the new
                             ' WithEvents instances.
-                            Me.Controls.Clear()
+                            ClearAndDisposeControls()
                             Me.InitializeComponent()
                             ' Load has to run again because the rebuilt dataset is empty and the
                             ' adapter's connection string must be set again. Both arguments are
@@ -447,7 +455,7 @@ values(
                             RectangleShape2.Left = 0
                             RectangleShape2.Top = 0
                         Else
-                            Me.Controls.Clear()
+                            ClearAndDisposeControls()
                             Me.InitializeComponent()
                             Call NewUnitConversion_Load(e, e)
                             RectangleShape2.Width = Me.Width
@@ -459,6 +467,14 @@ values(
                 End If
             End If
         End If
+    End Sub
+    Private Sub ClearAndDisposeControls()
+        Dim old(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(old, 0)
+        Me.Controls.Clear()
+        For Each c As Control In old
+            c.Dispose()
+        Next
     End Sub
     ''' <summary>
     ''' Only the per-piece cost follows a cost change. Retail, wholesale and MRP keep their values
