@@ -219,6 +219,23 @@ Public Class BusinessTests
         frm.Close()
     End Sub
 
+    ' J11: Delete while the search shows no note deletes nothing and the screen stays usable.
+    <Fact>
+    Public Sub J11_DeleteWithNoNoteShownDeletesNothing()
+        Dim main = OpenMain()
+        main.BusinessNotesToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.NotesFrm
+        Dim before = CInt(Scalar("SELECT COUNT(*) FROM NotesTBL"))
+        frm.ItemSearchModeComboBox.Text = "By Tittle"
+        frm.SearchText2.Text = Unique("No such note")
+        Assert.Equal(0, frm.NotesTBLBindingSource.Count)
+        frm.DelBtn.PerformClick()
+        Pump(0.3)
+        Assert.Equal(before, CInt(Scalar("SELECT COUNT(*) FROM NotesTBL")))
+        frm.Close()
+    End Sub
+
     ' J7: Tools > Management Tools > Sales Management counts the branch's quotations not yet
     ' taken into an order or invoice.
     <Fact>

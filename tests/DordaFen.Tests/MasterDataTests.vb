@@ -103,6 +103,25 @@ Public Class MasterDataTests
         list.Close()
     End Sub
 
+    ' B5: a unit name with a square bracket (a key of the screen's keyboard) is typed and saved as
+    ' typed; the name box's list filter takes it.
+    <Fact>
+    Public Sub B5_UnitWithBracketIsSaved()
+        Dim main = OpenMain()
+        main.UnitHeadToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim list = Global.DordaFen.My.MyProject.Forms.UnitOfMeasurementFrm
+        list.NewBtn.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.NewUnit
+        Dim name = Unique("Box [") & "]"
+        frm.UnitNewText.Text = name
+        frm.SaveAndNew.PerformClick()
+        Pump(0.5)
+        Assert.Equal(name, Scalar("SELECT UnitName FROM UnitTbl WHERE UnitName = @p0", name))
+        list.Close()
+    End Sub
+
     ' B7: Head Creation > Manufacturer Head, New, Save.
     <Fact>
     Public Sub B7_CreateManufacturer()
@@ -256,6 +275,35 @@ Public Class MasterDataTests
         Assert.Equal(130D, CDec(Scalar("SELECT ConvRetailPrice FROM UnitConvertionHead WHERE ConvBarcode = @p0", code & "B")))
         Assert.Equal(8D, CDec(Scalar("SELECT ItemCostRate FROM ItemHeadTbl WHERE ItemCode = @p0", code)))
         Assert.False(frm.Visible)
+        list.Close()
+    End Sub
+
+    ' B6: a conversion barcode that is an item's barcode in other letters' case is refused.
+    <Fact>
+    Public Sub B6_ConversionBarcodeOfAnItemInOtherCaseIsRefused()
+        Dim code = NewItemRow("Unit Conversion", "Disabled")
+        Dim box = Unique("BOX")
+        Exec("INSERT INTO UnitTbl (UnitName) VALUES (@p0)", box)
+        Dim main = OpenMain()
+        main.UnitConversionToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim list = Global.DordaFen.My.MyProject.Forms.UnitConversionList
+        list.ComboBox1.Text = "Item Code Search"
+        list.TextBox1.Text = code
+        Pump(0.3)
+        list.ItemHeadTblDataGridView.CurrentCell = list.ItemHeadTblDataGridView.Rows(0).Cells(0)
+        list.NewBtn.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.NewUnitConversion
+        frm.BoxTxt.Text = "BOX"
+        frm.PcsTxt.Text = "12"
+        frm.UnitCombo.Text = box
+        frm.CostTxt.Text = "96"
+        frm.ConvBarcode.Text = code.ToLowerInvariant()
+        frm.SaveBtn.PerformClick()
+        Pump(0.5)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM UnitConvertionHead WHERE ConvItemCode = @p0", code)))
+        If frm.Visible Then frm.Close()
         list.Close()
     End Sub
 

@@ -45,4 +45,32 @@ Public Class NewProjectTests
         Assert.DoesNotContain(Errors, Function(x) Convert.ToString(x.StackTrace).Contains("NewProject") OrElse Convert.ToString(x.StackTrace).Contains("ActivateChild"))
         dash.Close()
     End Sub
+
+    ' J5: an estimated amount typed as text that is not a number becomes 0 when the user leaves the
+    ' box, and the project saves with an estimate of 0.
+    <Fact>
+    Public Sub J5_NonNumericEstimateIsSavedAsZero()
+        Dim main = ReportsData.OpenMain()
+        Dim name = ReportsData.Unique("J5T Works")
+        main.ProjectManagementToolStripMenuItem.PerformClick()
+        Dim dash = Global.DordaFen.My.MyProject.Forms.ProjectDashboard
+        Pump(5, Function() Not dash.Timer1.Enabled)
+        dash.NewBtn.PerformClick()
+        Dim form = Global.DordaFen.My.MyProject.Forms.NewProject
+        Pump(5, Function() form.Visible AndAlso form.ProjectNoTxt.Text <> "")
+        Type(form.ProjectNameTxt, name)
+        Type(form.CustomerNameTxt, ReportsData.Unique("J5T Customer"))
+        Type(form.CustomerAddress, "Site Road 9")
+        form.EstimatedAmtTxt.Focus()
+        Type(form.EstimatedAmtTxt, "about 500")
+        form.SupervoicerTxt.Focus()
+        Pump(0.3)
+        Assert.DoesNotContain(Errors, Function(x) Convert.ToString(x.StackTrace).Contains("NewProject"))
+        Assert.True(IsNumeric(form.EstimatedAmtTxt.Text))
+        form.SaveAndClose.PerformClick()
+        Pump(5, Function() Not form.Visible)
+        Assert.Equal(0D, CDec(ReportsData.Scalar("SELECT ProjectEstimatedAmount FROM ProjectHead WHERE ProjectDescription = @p0", "@p0", name)))
+        Assert.Equal(1, CInt(ReportsData.Scalar("SELECT COUNT(*) FROM ProjectItemHead WHERE ProjectDescription = @p0", "@p0", name)))
+        dash.Close()
+    End Sub
 End Class
