@@ -111,9 +111,11 @@ Partial Public Class MdiMainFrm
         End If
         DataEntryUpdBindingSource.Filter = "UpdName = 'Update AccountSpecification'"
         If StatusTextBox.Text = "No" Then
+            Dim online As Boolean
             Try
                 If My.Computer.Network.Ping("www.google.com") Then
-                    For Each proc As Process In Process.GetProcessesByName("AccountSpecificationFix.exe")
+                    online = True
+                    For Each proc As Process In Process.GetProcessesByName("AccountSpecificationFix")
                         proc.Kill()
                     Next
                     Cursor = Cursors.WaitCursor
@@ -132,15 +134,17 @@ Partial Public Class MdiMainFrm
                     mwebclient.DownloadFileAsync(mserverpath, plocal)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             End Try
         End If
 
         DataEntryUpdBindingSource.Filter = "UpdName = 'TransactionUpdV2'"
         If StatusTextBox.Text = "No" Then
+            Dim online As Boolean
             Try
                 If My.Computer.Network.Ping("www.google.com") Then
-                    For Each proc As Process In Process.GetProcessesByName("TransactionUpdV2.exe")
+                    online = True
+                    For Each proc As Process In Process.GetProcessesByName("TransactionUpdV2")
                         proc.Kill()
                     Next
                     Cursor = Cursors.WaitCursor
@@ -159,7 +163,7 @@ Partial Public Class MdiMainFrm
                     mwebclient.DownloadFileAsync(mserverpath, plocal)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             End Try
         End If
         CompanyTBLBindingSource.Filter = "ComBranch = '" & branchlbl.Text.Replace("'", "''") & "'"
@@ -180,11 +184,13 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = mfile
         End With
-        runprog = Process.Start(mfile)
+        runprog = Process.Start(startinfo)
     End Sub
     Private Sub webclient_DownloadDataCompleted3(sender As Object, e As AsyncCompletedEventArgs)
         Cursor = Cursors.Default
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
         Dim mpath As String = My.Application.Info.DirectoryPath
         Dim mfile As String = mpath & "\AccountSpecificationFix.exe"
         Dim startinfo As New ProcessStartInfo
@@ -193,11 +199,13 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = mfile
         End With
-        runprog = Process.Start(mfile)
+        runprog = Process.Start(startinfo)
     End Sub
     Private Sub webclient_DownloadDataCompleted4(sender As Object, e As AsyncCompletedEventArgs)
         Cursor = Cursors.Default
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
         Dim mpath As String = My.Application.Info.DirectoryPath
         Dim mfile As String = mpath & "\TransactionUpdV2.exe"
         Dim startinfo As New ProcessStartInfo
@@ -206,8 +214,9 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = mfile
         End With
-        runprog = Process.Start(mfile)
+        runprog = Process.Start(startinfo)
     End Sub
 
     Private Sub inwordsseperatetimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles inwordsseperatetimer.Tick
