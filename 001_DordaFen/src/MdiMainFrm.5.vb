@@ -67,8 +67,10 @@ Partial Public Class MdiMainFrm
     End Sub
 
     Private Sub TransactionUpdV2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransactionUpdV2ToolStripMenuItem.Click
+        Dim online As Boolean
         Try
             If My.Computer.Network.Ping("www.google.com") Then
+                online = True
                 Dim closeproc As Process() = Process.GetProcessesByName("TransactionUpdV2")
                 For Each prc As Process In closeproc
                     prc.Kill()
@@ -88,7 +90,8 @@ Partial Public Class MdiMainFrm
                 webClient.DownloadFileAsync(uriAddress, filedownloadpath)
             End If
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
         End Try
     End Sub
 
