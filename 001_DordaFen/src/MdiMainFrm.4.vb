@@ -162,9 +162,11 @@ L0:
 
     Private Sub RemoteSupportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoteSupportToolStripMenuItem.Click
 
+        Dim online As Boolean
         Try
 
             If My.Computer.Network.Ping("www.google.com") Then
+                online = True
                 Dim processes() As Process = Process.GetProcessesByName("RemoteSupport")
                 For Each myProcess As Process In processes
                     myProcess.Kill()
@@ -190,7 +192,8 @@ L0:
             End If
 
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             Exit Sub
         End Try
     End Sub
@@ -526,9 +529,11 @@ values(
 
     Private Sub UpdatateCostValueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdatateCostValueToolStripMenuItem.Click
 
+        Dim online As Boolean
         Try
 
             If My.Computer.Network.Ping("www.google.com") Then
+                online = True
                 Dim processes() As Process = Process.GetProcessesByName("UpdateTransactions001")
                 For Each myProcess As Process In processes
                     myProcess.Kill()
@@ -554,7 +559,8 @@ values(
             End If
 
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             Exit Sub
         End Try
     End Sub
