@@ -263,11 +263,13 @@ Partial Public Class MdiMainFrm
         Fs.Close()
         DataEntryUpdBindingSource.Filter = "UpdName = 'Update Total Cost Value'"
         If StatusTextBox.Text = "No" Then
+            Dim online As Boolean
             Try
                 If My.Computer.Network.Ping("www.google.com") Then
+                    online = True
                     Dim localPath = My.Application.Info.DirectoryPath
                     Dim fileName As String = localPath + "\UpdateTransactions001.exe"
-                    Dim MyProcess() As Process = Process.GetProcessesByName("UpdateTransactions001.exe")
+                    Dim MyProcess() As Process = Process.GetProcessesByName("UpdateTransactions001")
                     For Each myp As Process In MyProcess
                         myp.Kill()
                     Next
@@ -284,18 +286,20 @@ Partial Public Class MdiMainFrm
                     WebClient.DownloadFileAsync(downloadUri, localFile)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             End Try
 
         End If
 
         DataEntryUpdBindingSource.Filter = "UpdName = 'Update AccountSpecification'"
         If StatusTextBox.Text = "No" Then
+            Dim online As Boolean
             Try
                 If My.Computer.Network.Ping("www.google.com") Then
+                    online = True
                     Dim localPath = My.Application.Info.DirectoryPath
                     Dim fileName As String = localPath + "\AccountSpecificationFix.exe"
-                    Dim MyProcess() As Process = Process.GetProcessesByName("AccountSpecificationFix.exe")
+                    Dim MyProcess() As Process = Process.GetProcessesByName("AccountSpecificationFix")
                     For Each myp As Process In MyProcess
                         myp.Kill()
                     Next
@@ -312,18 +316,20 @@ Partial Public Class MdiMainFrm
                     WebClient.DownloadFileAsync(downloadUri, localFile)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             End Try
 
         End If
 
         DataEntryUpdBindingSource.Filter = "UpdName = 'TransactionUpdV2'"
         If StatusTextBox.Text = "No" Then
+            Dim online As Boolean
             Try
                 If My.Computer.Network.Ping("www.google.com") Then
+                    online = True
                     Dim localPath = My.Application.Info.DirectoryPath
                     Dim fileName As String = localPath + "\TransactionUpdV2.exe"
-                    Dim MyProcess() As Process = Process.GetProcessesByName("TransactionUpdV2.exe")
+                    Dim MyProcess() As Process = Process.GetProcessesByName("TransactionUpdV2")
                     For Each myp As Process In MyProcess
                         myp.Kill()
                     Next
@@ -340,7 +346,7 @@ Partial Public Class MdiMainFrm
                     WebClient.DownloadFileAsync(downloadUri, localFile)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
             End Try
 
         End If
@@ -361,6 +367,7 @@ Partial Public Class MdiMainFrm
     End Sub
     Private Sub webclient_DownloadDataCompleted2(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
         Cursor = Cursors.Default
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
         Dim localPath = My.Application.Info.DirectoryPath
         Dim exe_path = localPath + "\UpdateTransactions001.exe"
         Dim proc As New ProcessStartInfo()
@@ -368,11 +375,13 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = exe_path
         End With
-        Dim myproc = Process.Start(exe_path)
+        Dim myproc = Process.Start(proc)
     End Sub
     Private Sub webclient_DownloadDataCompleted3(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
         Cursor = Cursors.Default
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
         Dim localPath = My.Application.Info.DirectoryPath
         Dim exe_path = localPath + "\AccountSpecificationFix.exe"
         Dim proc As New ProcessStartInfo()
@@ -380,11 +389,13 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = exe_path
         End With
-        Dim myproc = Process.Start(exe_path)
+        Dim myproc = Process.Start(proc)
     End Sub
     Private Sub webclient_DownloadDataCompleted4(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
         Cursor = Cursors.Default
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
         Dim localPath = My.Application.Info.DirectoryPath
         Dim exe_path = localPath + "\TransactionUpdV2.exe"
         Dim proc As New ProcessStartInfo()
@@ -392,8 +403,9 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = exe_path
         End With
-        Dim myproc = Process.Start(exe_path)
+        Dim myproc = Process.Start(proc)
     End Sub
     Private Sub inwordsseperatetimer_Tick(sender As Object, e As EventArgs) Handles inwordsseperatetimer.Tick
         If FullAmtTxt.Text <> "" Then
