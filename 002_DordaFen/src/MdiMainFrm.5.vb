@@ -44,14 +44,14 @@ Partial Public Class MdiMainFrm
                     .UseShellExecute = True
                     .WindowStyle = ProcessWindowStyle.Normal
                     .Verb = "runas"  ' Run the process as administrator
+                    .FileName = filePath4
                 End With
 
                 ' If the executable is missing or fails to start, the error skips to NextLine and
-                ' closing continues. This handler stays in effect for the rest of the procedure,
-                ' including the database steps below.
+                ' closing continues.
                 On Error GoTo NextLine ' Handle errors
 
-                Proc2 = Process.Start(filePath4)
+                Proc2 = Process.Start(startInfo)
 
 NextLine:
             End If
@@ -68,17 +68,19 @@ NextLine:
                     .UseShellExecute = True
                     .WindowStyle = ProcessWindowStyle.Normal
                     .Verb = "runas"  ' Run the process as administrator
+                    .FileName = filePath4
                 End With
 
                 ' Same as above: a failure to start the LocalDB tool must not stop the logout
                 ' steps that follow.
                 On Error GoTo NextLine2 ' Handle errors
 
-                Proc2 = Process.Start(filePath4)
+                Proc2 = Process.Start(startInfo)
 NextLine2:
 
             End If
         End If
+        On Error GoTo 0
 
 
         ' The logout row goes to the connection string held by this form, while the clearing steps
