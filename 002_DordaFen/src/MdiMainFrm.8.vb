@@ -115,9 +115,10 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = installerPath
         End With
 
-        iProgram = Process.Start(installerPath)
+        iProgram = Process.Start(startInfo)
     End Sub
     Private Sub UpdateDBToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateDBToolStripMenuItem.Click
         UpdateDB.MdiParent = Me
@@ -367,8 +368,10 @@ Partial Public Class MdiMainFrm
     Private Sub RemoteSupportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoteSupportToolStripMenuItem.Click
 
 
+        Dim online As Boolean
         Try
             If My.Computer.Network.Ping("www.google.com") = True Then
+                online = True
                 For Each proc As Process In Process.GetProcessesByName("RemoteSupport")
                     proc.Kill()
                 Next
@@ -392,7 +395,8 @@ Partial Public Class MdiMainFrm
 
             End If
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Me.Cursor = Cursors.Default
+            MsgBox(If(online, ex.Message, "Computer not connected to the internet."))
         End Try
     End Sub
 
@@ -417,9 +421,10 @@ Partial Public Class MdiMainFrm
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = installerPath
         End With
 
-        iProgram = Process.Start(installerPath)
+        iProgram = Process.Start(startInfo)
     End Sub
 
 
