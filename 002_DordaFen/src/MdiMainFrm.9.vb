@@ -102,8 +102,9 @@ Partial Public Class MdiMainFrm
     End Sub
 
     Private Sub UpdatateCostValueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdatateCostValueToolStripMenuItem.Click
+        Dim ipp2v As Boolean
         Try
-            Dim ipp2v As Boolean = My.Computer.Network.Ping("www.google.com")
+            ipp2v = My.Computer.Network.Ping("www.google.com")
 
             If ipp2v = True Then
                 Dim p() As Process
@@ -140,14 +141,16 @@ Partial Public Class MdiMainFrm
 
 
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(ipp2v, ex.Message, "Computer not connected to the internet."))
             Exit Sub
         End Try
     End Sub
 
     Private Sub UpdateAccountSpecificToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateAccountSpecificToolStripMenuItem.Click
+        Dim ipp2v As Boolean
         Try
-            Dim ipp2v As Boolean = My.Computer.Network.Ping("www.google.com")
+            ipp2v = My.Computer.Network.Ping("www.google.com")
 
             If ipp2v = True Then
                 Dim p() As Process
@@ -184,7 +187,8 @@ Partial Public Class MdiMainFrm
 
 
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(ipp2v, ex.Message, "Computer not connected to the internet."))
             Exit Sub
         End Try
     End Sub
@@ -242,8 +246,9 @@ NextLine2:
     End Sub
 
     Private Sub TransactionUpdV2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransactionUpdV2ToolStripMenuItem.Click
+        Dim ipp2v As Boolean
         Try
-            Dim ipp2v As Boolean = My.Computer.Network.Ping("www.google.com")
+            ipp2v = My.Computer.Network.Ping("www.google.com")
 
             If ipp2v = True Then
                 Dim p() As Process
@@ -280,7 +285,8 @@ NextLine2:
 
 
         Catch ex As Exception
-            MsgBox("Computer not connected to the internet.")
+            Cursor = Cursors.Default
+            MsgBox(If(ipp2v, ex.Message, "Computer not connected to the internet."))
             Exit Sub
         End Try
     End Sub
@@ -340,17 +346,20 @@ values(
         If con.State = ConnectionState.Open Then
             con.Close()
         End If
-        con.Open()
+        Try
+            con.Open()
 
-        Dim a As Integer
-        a = com.ExecuteNonQuery()
-        If (a = 1) Then
+            Dim a As Integer
+            a = com.ExecuteNonQuery()
+            If (a = 1) Then
 
-        Else
-            MsgBox("Error")
-        End If
-        con.Close()
-        LoginAcivitySaveTimer.Enabled = False
+            Else
+                MsgBox("Error")
+            End If
+        Finally
+            con.Dispose()
+            LoginAcivitySaveTimer.Enabled = False
+        End Try
     End Sub
 
     Private Sub ActivityMonitorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActivityMonitorToolStripMenuItem.Click
@@ -624,8 +633,8 @@ values(
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "SELECT COUNT(RemID) FROM Reminder WHERE RemStatus = 'Pending' and ReminderBranch = @ReminderBranch and RemDate between @StartDate And @EndDate"
         cndcmd.Parameters.Add("@ReminderBranch", SqlDbType.NVarChar).Value = branchlbl.Text
-        cndcmd.Parameters.Add("@StartDate", SqlDbType.VarChar).Value = StartDate.Value.ToString("MM/dd/yyyy")
-        cndcmd.Parameters.Add("@EndDate", SqlDbType.VarChar).Value = EndDate.Value.ToString("MM/dd/yyyy")
+        cndcmd.Parameters.Add("@StartDate", SqlDbType.Date).Value = StartDate.Value.Date
+        cndcmd.Parameters.Add("@EndDate", SqlDbType.Date).Value = EndDate.Value.Date
         cndcmd.ExecuteNonQuery()
         Dim upcunt As String
         Dim DT As SqlDataReader = cndcmd.ExecuteReader
