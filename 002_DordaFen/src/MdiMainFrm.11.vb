@@ -91,13 +91,20 @@ values(
             cmd.Parameters.Add("@AAMNotes", SqlDbType.VarChar).Value = "Logout"
 
             If cn.State = ConnectionState.Open Then cn.Close()
-            cn.Open()
-            ' Any row count other than 1 only shows "Error". The logout still goes ahead.
-            If cmd.ExecuteNonQuery() = 1 Then
-            Else
-                MsgBox("Error")
-            End If
-            cn.Close()
+            Try
+                cn.Open()
+                ' Any row count other than 1 only shows "Error". The logout still goes ahead.
+                If cmd.ExecuteNonQuery() = 1 Then
+                Else
+                    MsgBox("Error")
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                cn.Close()
+                cmd.Dispose()
+            End Try
             ' Clearing the shift keeps the next login from inheriting the previous user's value.
             ShiftTXT.Text = ""
             CloseModernHome()
