@@ -155,6 +155,8 @@ values(
         ElseIf EditPartyHead.Visible = True Then
             EditPartyHead.AreaPartyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
             EditPartyHead.AreaPartyTBLTableAdapter.Fill(EditPartyHead.DordaFenDBDataSet.AreaPartyTBL)
+            Dim areas As DataTable = TryCast(EditPartyHead.AreaPartyTBLBindingSource.DataSource, DataTable)
+            If areas IsNot Nothing Then areas.Rows.Add(TextBox1.Text)
             EditPartyHead.AreaCmb.Text = TextBox1.Text
             Me.Close()
         ElseIf AreaList.Visible = True Then
