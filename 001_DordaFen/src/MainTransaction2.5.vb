@@ -529,7 +529,7 @@ Partial Public Class MainTransaction2
 
 
                                 ' When no row's cell 18 equals the scanned text, nothing is
-                                ' removed and the new line keeps the quantity 0 set above. This
+                                ' removed and the new line takes WeightOrQty as its quantity. This
                                 ' happens, for instance, when the unit barcode written to cell 18
                                 ' differs from SearchText2.
                                 If foundRows.Count > 0 Then
@@ -553,7 +553,8 @@ Partial Public Class MainTransaction2
                                             Exit For ' Exit after processing the match
                                         End If
                                     Next
-
+                                Else
+                                    TransactionsTBLDataGridView.CurrentRow.Cells(28).Value = Val(WeightOrQty)
                                 End If
                                 ' In merge mode the current row is now the surviving matched line,
                                 ' and its rate was already converted when that line was first
@@ -661,11 +662,11 @@ Partial Public Class MainTransaction2
                 ' requeried in this branch, so the line is built from whichever item row is
                 ' already current there.
                 If ItemSearchModeComboBox.Text = "Batch Code Scan" Then
-                    con6.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
                     ' con6 is a form-level connection. SqlConnection.Open throws when the
                     ' connection is already open, so one left open by an earlier call, including
                     ' one interrupted before the Close below, is closed first.
                     If con6.State = ConnectionState.Open Then con6.Close()
+                    con6.ConnectionString = MdiMainFrm.DTConText.Text & ";Persist Security Info=True"
                     con6.Open()
                     cmd6 = con6.CreateCommand()
                     cmd6.CommandType = CommandType.Text
@@ -1103,7 +1104,8 @@ Partial Public Class MainTransaction2
                                             Exit For ' Exit after processing the match
                                         End If
                                     Next
-
+                                Else
+                                    TransactionsTBLDataGridView.CurrentRow.Cells(28).Value = Val(WeightOrQty)
                                 End If
                                 ' As in the other branch, cell 31 is reset to searchValue first.
                                 ' The surviving line's rate was converted when it was first added,
