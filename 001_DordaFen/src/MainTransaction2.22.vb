@@ -65,6 +65,7 @@ Partial Public Class MainTransaction2
             End If
 last1:
 
+            On Error GoTo -1
             On Error GoTo last2
             Dim ValueEntry2 As String = "   "
             Dim ch2 As String
@@ -253,7 +254,7 @@ lastF:
             End If
 
             If PartyType.Text = "Supplier" Then
-                On Error GoTo lastFF
+                On Error GoTo 0
                 con44.ConnectionString = MdiMainFrm.DTConText.Text & ";" & "Persist Security Info=True"
                 If con44.State = ConnectionState.Open Then : con44.Close()
                 End If
