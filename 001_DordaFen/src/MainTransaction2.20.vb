@@ -26,6 +26,10 @@ Partial Public Class MainTransaction2
         End If
 
         If MOPPaidAmtTxt.Text <> "" Then
+            If Not IsNumeric(MOPPaidAmtTxt.Text) Then
+                MsgBox("Enter a valid amount.")
+                Exit Sub
+            End If
             MOPPaidAmtTxt.Text = String.Format(CurrencyDelimita, CDbl(MOPPaidAmtTxt.Text))
             MOPPaidAmtTxt.Text = MOPPaidAmtTxt.Text.Replace(",", String.Empty)
         End If
@@ -522,7 +526,7 @@ values(
             ' Otherwise the radio buttons decide.
             If PrintTypeTxt.Text = "" Then
                 ' From here on, any runtime error jumps to PrintModeerror. The remaining print
-                ' branches are skipped without a message.
+                ' branches are skipped and the error is shown.
                 On Error GoTo PrintModeerror
                 If PrintModeTextBox1.Text = "Show Print Preview" Then
 
@@ -575,9 +579,10 @@ values(
                     End If
                 End If
 PrintModeerror:
+                If Err.Number <> 0 Then MsgBox(Err.Description)
             Else
                 ' Errors in the radio-button branch jump to PrintTypeerror, which likewise skips
-                ' the rest silently.
+                ' the rest and shows the error.
                 On Error GoTo PrintTypeerror
                 If RadioShowPrew.Checked = True Then
 
@@ -624,6 +629,7 @@ PrintModeerror:
                     InvQuickPrintFrm.TopMost = True
                 End If
 PrintTypeerror:
+                If Err.Number <> 0 Then MsgBox(Err.Description)
             End If
         End If
         ' The payment panel is hidden after a save and also after a locked-date refusal. It is not
