@@ -540,8 +540,8 @@ values(
             ' An empty PrintTypeTxt means the saved print mode setting decides the output.
             ' Otherwise the radio buttons on this form decide it.
             If PrintTypeTxt.Text = "" Then
-                ' From here, a runtime error jumps to salah and skips the rest of the print step
-                ' without a message. The voucher is already posted by then.
+                ' From here, a runtime error jumps to salah, skips the rest of the print step and
+                ' is shown. The voucher is already posted by then.
                 On Error GoTo salah
                 If PrintModeTextBox1.Text = "Show Print Preview" Then
                     InvoiceFrm.VoucherType.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -589,9 +589,9 @@ values(
                     End If
                 End If
 salah:
+                If Err.Number <> 0 Then MsgBox(Err.Description)
             Else
-                ' Runtime errors in the radio-driven print step jump to salah2 and are not
-                ' reported.
+                ' Runtime errors in the radio-driven print step jump to salah2 and are shown.
                 On Error GoTo salah2
                 If RadioShowPrew.Checked = True Then
                     InvoiceFrm.VoucherType.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -635,6 +635,7 @@ salah:
                     End If
                 End If
 salah2:
+                If Err.Number <> 0 Then MsgBox(Err.Description)
             End If
         End If
 
