@@ -80,7 +80,11 @@ Partial Public Class MainTransaction2
 
 
         ' If TryCollectingInfo returns False, nothing below is posted.
-        If Not TryCollectingInfo() Then Exit Sub
+        If Not TryCollectingInfo() Then
+            EnableBtns()
+            Cursor = Cursors.Default
+            Exit Sub
+        End If
         ' From here on, each step writes to the database in this order. The ledger rows further
         ' down read VcNoTxt.Text after all of these calls have run.
         DeleteReccords()
@@ -835,8 +839,8 @@ values(
         ' the radio buttons chosen on the form decide it.
         If PrintTypeTxt.Text = "" Then
 
-            ' Any runtime error while opening a print form jumps to jimmy. The postings above are
-            ' already done, and GrpMOP is still hidden at the end.
+            ' Any runtime error while opening a print form jumps to jimmy and is shown. The
+            ' postings above are already done, and GrpMOP is still hidden at the end.
             On Error GoTo jimmy
 
             If PrintModeTextBox1.Text = "Show Print Preview" Then
@@ -902,9 +906,10 @@ values(
 
             End If
 jimmy:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
         Else
-            ' Same for the radio-button path: an error jumps to Preet and skips the remaining
-            ' print steps.
+            ' Same for the radio-button path: an error jumps to Preet, skips the remaining
+            ' print steps and is shown.
             On Error GoTo Preet
 
             If RadioShowPrew.Checked = True Then
@@ -956,6 +961,7 @@ jimmy:
             End If
 
 Preet:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
 
         End If
 
