@@ -93,6 +93,7 @@ L0:
 L1:
             ' The second line is still attempted if the first failed. It is three spaces after a
             ' carriage return.
+            On Error GoTo -1
             On Error GoTo L2
             Dim doc2 As String = "   "
 
@@ -275,6 +276,8 @@ L1:
         End If
         ' When collecting fails, nothing is deleted or posted.
         If TryCollectingInfo() = False Then
+            Me.Cursor = Cursors.Default
+            NoneSaveBtn.Enabled = True
             Exit Sub
         End If
         DeleteReccords()
@@ -462,8 +465,8 @@ values(
         ' An empty PrintTypeTxt means the stored print mode decides. Otherwise the radio buttons
         ' decide.
         If PrintTypeTxt.Text = "" Then
-            ' Any error jumps to L0, skipping the remaining print modes. The payment group is
-            ' still hidden afterwards.
+            ' Any error jumps to L0, skipping the remaining print modes, and is shown. The
+            ' payment group is still hidden afterwards.
             On Error GoTo L0
 
             If PrintModeTextBox1.Text = "Show Print Preview" Then
@@ -510,9 +513,10 @@ values(
                 End If
             End If
 L0:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
 
         Else
-            ' Any error jumps to L1, skipping the remaining choices.
+            ' Any error jumps to L1, skipping the remaining choices, and is shown.
             On Error GoTo L1
             If RadioShowPrew.Checked = True Then
                 InvoiceFrm.VoucherType.Text = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -556,6 +560,7 @@ L0:
             End If
 
 L1:
+            If Err.Number <> 0 Then MsgBox(Err.Description)
         End If
         GrpMOP.Visible = False
 
