@@ -34,6 +34,7 @@ Partial Public Class MainTransaction2
             End If
 L0:
             ' A failure on this line jumps to L1, so the port is still closed.
+            On Error GoTo -1
             On Error GoTo L1
             Dim Rplaced As String = (MOPPaidAmtTxt.Text)
             Dim Bplaced As String = (MOPBalAmtTxt.Text)
