@@ -165,6 +165,7 @@ Partial Public Class MainTransaction2
             End If
 close1:
             ' If the second line fails, control goes straight to closing the port.
+            On Error GoTo -1
             On Error GoTo close2:
             Dim mm As String
             mm = "THANK YOU..."
