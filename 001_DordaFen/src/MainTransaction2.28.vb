@@ -340,6 +340,7 @@ Partial Public Class MainTransaction2
                 Dim myport As IO.Ports.SerialPort
                 myport = New IO.Ports.SerialPort(PortCombo.Text, CInt(BndrateCombo.Text), IO.Ports.Parity.None, CInt(DataBitsCombo.Text), IO.Ports.StopBits.One)
                 myport.Open()
+                On Error GoTo IH
                 ' ASCII form feed, sent ahead of the text for a fresh screen.
                 myport.Write(Convert.ToString(Chr(12)))
 
