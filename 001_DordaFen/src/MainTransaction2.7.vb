@@ -582,6 +582,7 @@ L0:
             On Error GoTo L3
             Dim userInputSerial As SerialPort = New SerialPort(PortCombo.Text, CInt(BndrateCombo.Text), Parity.None, CInt(DataBitsCombo.Text), StopBits.One)
             userInputSerial.Open()
+            On Error GoTo L2
             ' Chr(12) is the ASCII form feed, written before any text.
             userInputSerial.Write(Convert.ToString(Chr(12)))
             Dim Line4 As String
@@ -608,6 +609,7 @@ L0:
             End If
 L1:
             Dim Line5 As String
+            On Error GoTo -1
             On Error GoTo L2
             Line5 = "   "
             Dim lent2 As String
@@ -629,10 +631,12 @@ L2:
             userInputSerial = Nothing
 L3:
         Else
-            ' Any failure here jumps to L4 and leaves the display without a message.
+            ' Any failure here leaves the display without a message; one after the port opened
+            ' jumps to L5, so the port is still closed.
             On Error GoTo L4
             Dim userInputSerial As SerialPort = New SerialPort(PortCombo.Text, CInt(BndrateCombo.Text), Parity.None, CInt(DataBitsCombo.Text), StopBits.One)
             userInputSerial.Open()
+            On Error GoTo L5
             userInputSerial.Write(Convert.ToString(Chr(12)))
             Dim Line4 As String
             Line4 = BillAmountNet.Text
@@ -650,6 +654,7 @@ L3:
                 leit = Line4.Substring(0, 8)
                 userInputSerial.WriteLine(leit)
             End If
+L5:
             userInputSerial.Close()
             userInputSerial.Dispose()
             userInputSerial = Nothing
