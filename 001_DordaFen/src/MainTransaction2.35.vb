@@ -420,6 +420,7 @@ L0:
 
             ' An error writing the second line jumps to L1, which still closes and disposes the
             ' port.
+            On Error GoTo -1
             On Error GoTo L1
             Dim T2 = "THANK YOU..."
             Dim N2 = Len(T2)
