@@ -28,7 +28,11 @@ Partial Public Class MainTransaction2
                 QrBtn_Click(sender, e)
             End If
             ' If collecting info fails, the method leaves before anything is deleted or posted.
-            If TryCollectingInfo() = False Then Exit Sub
+            If TryCollectingInfo() = False Then
+                Cursor = Cursors.Default
+                NoneSaveBtn.Enabled = True
+                Exit Sub
+            End If
             DeleteReccords()
 
             ChooseLastVoucherNo()
