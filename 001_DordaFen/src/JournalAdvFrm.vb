@@ -19,9 +19,9 @@ Partial Public Class JournalAdvFrm
         ' A posting date on or before a ledger's lock date is refused, including the lock date
         ' itself. The pay-from ledger is checked first and the second ledger only if the first
         ' passes.
-        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker.Value Then
+        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
             MsgBox("Cant add on this date, Statement locked on this account.")
-        ElseIf LedStatementLockStatusTextBox1.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker1.Value Then
+        ElseIf LedStatementLockStatusTextBox1.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker1.Value.Date Then
             MsgBox("Cant add on this date, Statement locked on this account.")
         Else
 
