@@ -38,9 +38,9 @@ Public Class JournalEditFrm
     End Sub
 
     Private Sub AddBtn_Click(sender As Object, e As EventArgs) Handles AddBtn.Click
-        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker.Value Then
+        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
             MsgBox("Cant add on this date, Statement locked on this account.")
-        ElseIf LedStatementLockStatusTextBox1.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker1.Value Then
+        ElseIf LedStatementLockStatusTextBox1.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker1.Value.Date Then
             MsgBox("Cant add on this date, Statement locked on this account.")
         Else
             If JournalAdvFrm.Visible = True = True Then
