@@ -91,10 +91,10 @@ Partial Public Class Journalfrm3
         ' Blocks the add when the posting date is on or before the lock date of a locked
         ' statement. This test uses the unsuffixed lock fields; the next test uses the fields
         ' ending in 1.
-        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker.Value Then
+        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
             MsgBox("Cant add on this date, Statement locked on this account.")
 
-        ElseIf LedStatementLockStatusTextBox1.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker1.Value Then
+        ElseIf LedStatementLockStatusTextBox1.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker1.Value.Date Then
             MsgBox("Cant add on this date, Statement locked on this account.")
         Else
             ' An opening voucher may hold only one line, so once the grid has any row, further
