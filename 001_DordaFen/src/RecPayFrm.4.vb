@@ -23,7 +23,7 @@ Partial Public Class RecPayFrm
         End If
 
         'ledger Account Lock----------------------------
-        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker.Value Then
+        If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
             ' Saving is refused only while the statement is Locked and the posting date is on or
             ' before the lock date. A later posting date is allowed.
             MsgBox("Cant save on this date, Statement locked on this account.")
