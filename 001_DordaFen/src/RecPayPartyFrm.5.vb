@@ -28,7 +28,7 @@ Partial Public Class RecPayPartyFrm
 
             ' A posting date on or before the lock date is refused while the statement is locked.
             ' VB's And evaluates both comparisons.
-            If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value <= LedStatementLockDateDateTimePicker.Value Then
+            If LedStatementLockStatusTextBox.Text = "Locked" And PostingDate.Value.Date <= LedStatementLockDateDateTimePicker.Value.Date Then
                 MsgForm.MsgLabel.Text = "Cant save on this date, Statement locked on this account."
                 MsgForm.Show()
                 MsgForm.TopMost = True
