@@ -52,6 +52,23 @@ Public Class VoucherTests
         Assert.Equal(275D, ledger("Cash").Item1)
     End Sub
 
+    ' G6: a cash Sales voucher dated on the lock date of the Cash ledger's statement is refused at
+    ' any time of day (the voucher date carries the time, the lock date does not), and nothing is saved.
+    <Fact>
+    Public Sub SaleOnTheCashLockDateIsRefused()
+        Dim item = NewItem(40, 100)
+        Dim party = NewParty("Customer")
+        StockIn(item, 10)
+        VExec("UPDATE LedgerHeadTbl SET LedStatementLockStatus = 'Locked', LedStatementLockDate = @p0 WHERE LedName = 'Cash'", Date.Today)
+        Try
+            Dim msgs = EnterAndSave("SalesToolStripMenuItem", "Sales", party, Line(item, 1))
+            Assert.Contains("Cant save on this date, Statement locked on this account.", msgs)
+            Assert.Equal(0, SavedLines("Sales", party).Rows.Count)
+        Finally
+            VExec("UPDATE LedgerHeadTbl SET LedStatementLockStatus = NULL, LedStatementLockDate = NULL WHERE LedName = 'Cash'")
+        End Try
+    End Sub
+
     ' Saving a voucher without lines is refused with the program's own message.
     <Fact>
     Public Sub EmptyVoucherIsRefused()
