@@ -281,20 +281,20 @@ Partial Public Class OrderProcessingFrm
                     Next
                     MainTransaction2.BillAmountNet.Text = ltaxx
                     ' The format pattern is built from the decimal setting text. If that text were
-                    ' N3, 1234.5 would become "1,234.500", then "1234.500" once commas are
-                    ' removed. CDbl throws if a field's text is not numeric.
+                    ' N3, 1234.5 would become "1,234.500", then "1234.500" once the culture's
+                    ' group separators are removed. CDbl throws if a field's text is not numeric.
                     Dim usThreeDecimal As String = "{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}"
                     MainTransaction2.BillAmountNet.Text = String.Format(usThreeDecimal, CDbl(MainTransaction2.BillAmountNet.Text))
-                    MainTransaction2.BillAmountNet.Text = MainTransaction2.BillAmountNet.Text.Replace(",", String.Empty)
+                    MainTransaction2.BillAmountNet.Text = MainTransaction2.BillAmountNet.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                     MainTransaction2.PurBillDiscountTextBox.Text = String.Format(usThreeDecimal, CDbl(MainTransaction2.PurBillDiscountTextBox.Text))
-                    MainTransaction2.PurBillDiscountTextBox.Text = MainTransaction2.PurBillDiscountTextBox.Text.Replace(",", String.Empty)
+                    MainTransaction2.PurBillDiscountTextBox.Text = MainTransaction2.PurBillDiscountTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                     MainTransaction2.TotalTaxTxt.Text = String.Format(usThreeDecimal, CDbl(MainTransaction2.TotalTaxTxt.Text))
-                    MainTransaction2.TotalTaxTxt.Text = MainTransaction2.TotalTaxTxt.Text.Replace(",", String.Empty)
+                    MainTransaction2.TotalTaxTxt.Text = MainTransaction2.TotalTaxTxt.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                     MainTransaction2.TotalBillAmt.Text = String.Format(usThreeDecimal, CDbl(MainTransaction2.TotalBillAmt.Text))
-                    MainTransaction2.TotalBillAmt.Text = MainTransaction2.TotalBillAmt.Text.Replace(",", String.Empty)
+                    MainTransaction2.TotalBillAmt.Text = MainTransaction2.TotalBillAmt.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
 
                     ' Header cell 5 changes only for these two states. Any other StatusTxt leaves
