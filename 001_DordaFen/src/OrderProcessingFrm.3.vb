@@ -23,7 +23,7 @@ Partial Public Class OrderProcessingFrm
                 ' MSProcessStatus ='Non Imported'and MSVoucherType ='Delivery Note'and MSBranch
                 ' ='Main'". The closing quote directly before "and" still parses as a valid filter
                 ' expression.
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 ' The grid becomes visible only after a fill has run. If the fill throws, this
                 ' line is skipped and the grid keeps its earlier visibility.
                 TransactionSingleTBLDataGridView.Visible = True
@@ -31,7 +31,7 @@ Partial Public Class OrderProcessingFrm
             If RadioButton2.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Delivery Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             ' "All" option: there is no status in either the query or the filter, so rows of every
@@ -42,13 +42,13 @@ Partial Public Class OrderProcessingFrm
                 ' "All" into a single-status listing.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Delivery Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
                 ' This filter leaves out MSProcessStatus to match the unfiltered fill above.
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Delivery Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Delivery Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
@@ -64,25 +64,25 @@ Partial Public Class OrderProcessingFrm
                 ' "Quotation" appears in the fill argument and again inside the filter text. Both
                 ' must use the same spelling.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton2.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton3.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Quotation", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Quotation'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
@@ -98,25 +98,25 @@ Partial Public Class OrderProcessingFrm
                 ' "Sales Order" is a different voucher type from the "Sales" listed by SalesBtn.
                 ' Equality matching keeps the two apart.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton2.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton3.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
@@ -132,25 +132,25 @@ Partial Public Class OrderProcessingFrm
                 ' The voucher type string "Job Card" contains a space, unlike the button name
                 ' JobcardBtn.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton2.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton3.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Job Card", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Job Card'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
@@ -164,25 +164,25 @@ Partial Public Class OrderProcessingFrm
             If RadioButton1.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton2.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton3.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Receipt Note", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Receipt Note'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
@@ -198,25 +198,25 @@ Partial Public Class OrderProcessingFrm
                 ' The branch comes from MdiMainFrm.branchlbl at click time, so switching branch on
                 ' the main form changes what the next click lists.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton2.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton3.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Purchase Order", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Purchase Order'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
@@ -232,7 +232,7 @@ Partial Public Class OrderProcessingFrm
                 ' The stored voucher type for this button is "Sales", not "Sale". The filter below
                 ' uses the same string.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Non Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Non Imported'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton2.Checked = True Then
@@ -240,7 +240,7 @@ Partial Public Class OrderProcessingFrm
                 ' Only rows whose status is exactly "Imported" are kept. Partially imported sales
                 ' appear only under RadioButton4 or the all-status option.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Imported'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton3.Checked = True Then
@@ -249,13 +249,13 @@ Partial Public Class OrderProcessingFrm
                 ' filter also omits MSProcessStatus, so every status for this party and branch is
                 ' shown.
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranch(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text)
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
             If RadioButton4.Checked = True Then
                 Me.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.TransactionSingleTBLTableAdapter.FillByMSVoucherTypeMSParytMSBranchMSProcessStatus(Me.DordaFenDBDataSet.TransactionSingleTBL, "Sales", MainTransaction2.PartyMain.Text, MdiMainFrm.branchlbl.Text, "Partially Imported")
-                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
+                TransactionSingleTBLBindingSource.Filter = "MSParyt = '" + MainTransaction2.PartyMain.Text.Replace("'", "''") + "'and MSProcessStatus ='Partially Imported'and MSVoucherType ='Sales'and MSBranch ='" + MdiMainFrm.branchlbl.Text + "'"
                 TransactionSingleTBLDataGridView.Visible = True
             End If
         End If
