@@ -329,8 +329,8 @@ L0:
 
             MainTransaction2.ParOtstLbl.Text = Balance.Text
             MainTransaction2.PartyMain.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            MainTransaction2.TaxNoTXT.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
-            MainTransaction2.PartyMOB.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            MainTransaction2.TaxNoTXT.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+            MainTransaction2.PartyMOB.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             MainTransaction2.PartyAddressTxt.Text = LedAddressLabel1.Text
             MainTransaction2.PricelistCombo.Text = LedDefaultPricelistLabel1.Text
             MainTransaction2.MSModeOfPaymentComboBox.Text = LedDefaultMOPLabel1.Text
@@ -428,45 +428,45 @@ L0:
         ElseIf NewProject.Visible = True And MainTransaction2.Visible = True And SelectWIP.Visible = True Then
             ' Project forms take only the name, the mobile number from Cells(3) and the address.
             NewProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            NewProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            NewProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             NewProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             NewProject.ProjectLocationTxt.Focus()
 
         ElseIf NewProject.Visible = True And Journalfrm3.Visible = True And SelectWIP.Visible = True Then
             NewProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            NewProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            NewProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             NewProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             NewProject.ProjectLocationTxt.Focus()
         ElseIf NewProject.Visible = True And RecPayFrm.Visible = True And SelectWIP.Visible = True Then
             NewProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            NewProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            NewProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             NewProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             NewProject.ProjectLocationTxt.Focus()
         ElseIf NewProject.Visible = True And RecPayPartyFrm.Visible = True And SelectWIP.Visible = True Then
             NewProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            NewProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            NewProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             NewProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             NewProject.ProjectLocationTxt.Focus()
         ElseIf NewProject.Visible = True And ProjectDashboard.Visible = True Then
             NewProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            NewProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            NewProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             NewProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             NewProject.ProjectLocationTxt.Focus()
         ElseIf NewProject.Visible = True And WIP_Dashboard.Visible = True Then
             NewProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            NewProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            NewProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             NewProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             NewProject.ProjectLocationTxt.Focus()
 
         ElseIf EditProject.Visible = True And WIP_Dashboard.Visible = True Then
             EditProject.CustomerNameTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-            EditProject.CustomerContactTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value
+            EditProject.CustomerContactTxt.Text = Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value)
             EditProject.CustomerAddress.Text = LedAddressLabel1.Text
             Me.Close()
             EditProject.ProjectLocationTxt.Focus()
