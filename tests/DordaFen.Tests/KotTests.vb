@@ -426,4 +426,39 @@ Public Class KotTests
         End Try
     End Sub
 
+    ' PartyList: once the only party found is deleted, OK has no party to take and the list stays open.
+    <Fact>
+    Public Sub PartyListOkAfterTheLastPartyFoundIsDeletedKeepsTheList()
+        Dim suffix = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim customer = "Guest " & suffix
+        Dim mobile = "9" & suffix
+        VExec("INSERT INTO PartyData (PartyName, PartyTAXNo, PartyContactNo, PartyAddress) VALUES (@p0, '', @p1, '')", customer, mobile)
+        Dim main = MainWindow.Open()
+        Dim kot = Forms.KOTfrm
+        Dim pl = Forms.PartyList
+        Try
+            main.OrdersToolStripMenuItem.PerformClick()
+            Pump(1)
+            kot.takeawaybtn.PerformClick()
+            Pump(0.5)
+            kot.AddNewBtn.PerformClick()
+            Pump(1, Function() pl.Visible)
+            Type(pl.SearchText2, mobile)
+            Pump(0.3)
+            Using AnswerYes()
+                pl.DeleteBtn.PerformClick()
+                Pump(0.5)
+            End Using
+            Assert.Equal(0, pl.PartyDataDataGridView.RowCount)
+            pl.OkBtn.PerformClick()
+            Pump(0.3)
+            Assert.True(pl.Visible)
+            Assert.Equal(0, VTable("SELECT OrderName FROM OrderMgmt WHERE OrderName = @p0", customer).Rows.Count)
+            Assert.Empty(Errors)
+        Finally
+            If pl.Visible Then pl.Close()
+            If kot.Visible Then kot.Close()
+            Pump(0.5)
+        End Try
+    End Sub
 End Class
