@@ -213,7 +213,7 @@ Partial Public Class RecPayPartyFrm
                     Outstanding2LBL.Text = TotalO
                     Dim OutstandingpreC As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
                     Outstanding2LBL.Text = String.Format(OutstandingpreC, CDbl(Outstanding2LBL.Text))
-                    Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(",", String.Empty)
+                    Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                 Else
                     MsgForm.MsgLabel.Text = "This voucher already settled."
@@ -282,7 +282,7 @@ Partial Public Class RecPayPartyFrm
                     Outstanding2LBL.Text = TotalO
                     Dim OutstandingpreC As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
                     Outstanding2LBL.Text = String.Format(OutstandingpreC, CDbl(Outstanding2LBL.Text))
-                    Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(",", String.Empty)
+                    Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
 
                 Else
@@ -419,7 +419,7 @@ Partial Public Class RecPayPartyFrm
                 Outstanding2LBL.Text = TotalO
                 Dim OutstandingpreC As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
                 Outstanding2LBL.Text = String.Format(OutstandingpreC, CDbl(Outstanding2LBL.Text))
-                Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(",", String.Empty)
+                Outstanding2LBL.Text = Outstanding2LBL.Text.Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
                 ' The panel is hidden and the amount is reset only after a successful settlement.
                 ' A refused amount leaves the panel open for correction.
                 Panel2.Visible = False
