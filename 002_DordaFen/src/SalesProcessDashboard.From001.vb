@@ -31,6 +31,9 @@ Partial Class SalesProcessDashboard
     Private Sub refreshBtn_Click(sender As Object, e As EventArgs) Handles refreshBtn.Click
         ' Every control is cleared and rebuilt from the designer, then Load runs again, returning
         ' grids, panels and totals to their start state.
+        For i As Integer = Me.Controls.Count - 1 To 0 Step -1
+            Me.Controls(i).Dispose()
+        Next
         Me.Controls.Clear()
         InitializeComponent()
         SalesProcessDashboard_Load(e, e)
