@@ -46,6 +46,8 @@ Partial Public Class StatementAllStd
         ff.Close()
 
 ReportError:
+        On Error GoTo -1
+        On Error GoTo ReportFailed
 
         ' The buttons are disabled during the run so it cannot be started again while rows are
         ' being appended. They are re-enabled at the end.
@@ -61,7 +63,7 @@ ReportError:
         Me.LedgerAllMainDataGridView.Columns(16).Visible = False
         Me.LedgerAllMainDataGridView.Columns(10).Visible = True
         Dim count11 As Integer = Me.LedgerHeadTblDataGridView.RowCount
-        Dim inc11 As Integer = count11 + 1
+        Dim inc11 As Integer = count11
         Me.LedgerHeadTblBindingSource.MoveFirst()
         For g = 1 To Val(inc11)
             If Me.AllCheck.Checked = False Then
@@ -128,7 +130,7 @@ ReportError:
                 ' Period filter is inclusive at both ends and matches the picker text, the ledger
                 ' name from the current heading row and the selected branch. Entries dated on
                 ' StartDate belong to the period, not to the opening balance.
-                Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + Me.StartDate.Text + "'and LedDate <='" + Me.EndDate.Text + "'and " & "LedLedgerName ='" & Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and " & "LedBranch ='" & Me.BranchCombo.Text & "'"
+                Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + Me.StartDate.Text + "'and LedDate <='" + Me.EndDate.Text + "'and " & "LedLedgerName ='" & Convert.ToString(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and " & "LedBranch ='" & Me.BranchCombo.Text.Replace("'", "''") & "'"
                 ' The rows are sorted by column 0 before the running balance is built, because the
                 ' balance builds up in this order.
                 Me.LedgerMainTBLDataGridView.Sort(Me.LedgerMainTBLDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -147,6 +149,8 @@ ReportError:
 
                 Next
 ReportError2:
+                On Error GoTo -1
+                On Error GoTo ReportFailed
             End If
             ' Same steps as the branch path, but without the LedBranch condition, so the opening
             ' balance and entries cover all branches.
@@ -215,6 +219,8 @@ ReportError2:
 
                 Next
 ReportError3:
+                On Error GoTo -1
+                On Error GoTo ReportFailed
             End If
             ' An account with no entries in the period adds nothing to the statement, not even its
             ' opening row.
@@ -233,7 +239,7 @@ ReportError3:
 
 
                 Dim count As Integer = Me.LedgerMainTBLDataGridView.RowCount
-                Dim inc As Integer = count + 1
+                Dim inc As Integer = count
                 Me.LedgerMainTBLBindingSource.MoveFirst()
                 For i As Integer = 1 To Val(inc)
                     Me.LedgerAllMainBindingSource.AddNew()
@@ -273,5 +279,10 @@ ReportError3:
         Me.Cursor = Cursors.Default
 
         Exit Sub
+ReportFailed:
+        MsgBox(Err.Description)
+        Button4.Enabled = True
+        billwisebtn.Enabled = True
+        Me.Cursor = Cursors.Default
     End Sub
 End Class
