@@ -258,18 +258,18 @@ L2:
         MenueFrm.Timer1.Enabled = True
     End Sub
     Private Sub LedgerVoucherTBLDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles LedgerVoucherTBLDataGridView.DataError
-        ' Context is compared for exact equality, so a value that combines several flags shows
-        ' none of these four messages.
-        If (e.Context = DataGridViewDataErrorContexts.Commit) Then
+        ' Context is tested flag by flag, so a value that combines several flags shows each
+        ' matching message.
+        If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then
             MessageBox.Show("Commit error")
         End If
-        If (e.Context = DataGridViewDataErrorContexts.CurrentCellChange) Then
+        If (e.Context And DataGridViewDataErrorContexts.CurrentCellChange) <> 0 Then
             MessageBox.Show("Cell change")
         End If
-        If (e.Context = DataGridViewDataErrorContexts.Parsing) Then
+        If (e.Context And DataGridViewDataErrorContexts.Parsing) <> 0 Then
             MessageBox.Show("parsing error")
         End If
-        If (e.Context = DataGridViewDataErrorContexts.LeaveControl) Then
+        If (e.Context And DataGridViewDataErrorContexts.LeaveControl) <> 0 Then
             MessageBox.Show("leave control error")
         End If
 
