@@ -7,16 +7,16 @@ Partial Public Class JournalAdvFrm
     Friend WithEvents loadclictimer As System.Windows.Forms.Timer
 
     Private Sub LedgerVoucherTBLDataGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles LedgerVoucherTBLDataGridView.DataError
-        If e.Context = DataGridViewDataErrorContexts.Commit Then
+        If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then
             MessageBox.Show("Commit error")
         End If
-        If e.Context = DataGridViewDataErrorContexts.CurrentCellChange Then
+        If (e.Context And DataGridViewDataErrorContexts.CurrentCellChange) <> 0 Then
             MessageBox.Show("Cell change")
         End If
-        If e.Context = DataGridViewDataErrorContexts.Parsing Then
+        If (e.Context And DataGridViewDataErrorContexts.Parsing) <> 0 Then
             MessageBox.Show("parsing error")
         End If
-        If e.Context = DataGridViewDataErrorContexts.LeaveControl Then
+        If (e.Context And DataGridViewDataErrorContexts.LeaveControl) <> 0 Then
             MessageBox.Show("leave control error")
         End If
 
