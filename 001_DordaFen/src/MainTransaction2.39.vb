@@ -416,10 +416,10 @@ L0:
 
     Private Sub TransactionsTBLDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles TransactionsTBLDataGridView.DataError
         ' Each context shows its own message before the exception type is checked.
-        If e.Context = DataGridViewDataErrorContexts.Commit Then MessageBox.Show("Commit error")
-        If e.Context = DataGridViewDataErrorContexts.CurrentCellChange Then MessageBox.Show("Cell change")
-        If e.Context = DataGridViewDataErrorContexts.Parsing Then MessageBox.Show("parsing error")
-        If e.Context = DataGridViewDataErrorContexts.LeaveControl Then MessageBox.Show("leave control error")
+        If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then MessageBox.Show("Commit error")
+        If (e.Context And DataGridViewDataErrorContexts.CurrentCellChange) <> 0 Then MessageBox.Show("Cell change")
+        If (e.Context And DataGridViewDataErrorContexts.Parsing) <> 0 Then MessageBox.Show("parsing error")
+        If (e.Context And DataGridViewDataErrorContexts.LeaveControl) <> 0 Then MessageBox.Show("leave control error")
 
         ' For a ConstraintException, the row and the cell get error text, so the grid shows its
         ' error markers, and the exception is not rethrown.
