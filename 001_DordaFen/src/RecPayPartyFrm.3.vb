@@ -459,30 +459,45 @@ L4:
         ' picks the column matched anywhere by LIKE.
         If VoucherTypeLabel1.Text = "Receipt (Customers)" Then
             If ItemSearchModeComboBox.Text = "Search By Name" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedName Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By ID" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedgID Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedgID Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By Mob" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedMobNo Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Customer'and LedMobNo Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
         End If
 
         If VoucherTypeLabel1.Text = "Payment (Suppliers)" Then
             If ItemSearchModeComboBox.Text = "Search By Name" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedName Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedName Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By ID" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedgID Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedgID Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
             If ItemSearchModeComboBox.Text = "Search By Mob" Then
-                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedMobNo Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+                LedgerHeadTblBindingSource.Filter = "LedLedgerType ='Supplier'and LedMobNo Like '%" & EscapeLikeValue(SearchText2.Text) & "%'"
             End If
         End If
 L0:
 
     End Sub
+
+    Private Function EscapeLikeValue(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub LedgerVoucherTBLDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles LedgerVoucherTBLDataGridView.CellContentClick
 
