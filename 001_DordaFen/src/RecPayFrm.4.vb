@@ -107,10 +107,11 @@ Partial Public Class RecPayFrm
             con23.Open()
             cmd23 = con23.CreateCommand
             cmd23.CommandType = CommandType.Text
-            cmd23.CommandText = "SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = @VoucherName and VoucherBranch = @Branch"
+            ' The stored last number is advanced and read in one transaction, so each save takes
+            ' its own number.
+            cmd23.CommandText = "BEGIN TRANSACTION; UPDATE VoucherSettingTBL SET LastINVNo = CAST(ISNULL(LastINVNo, '0') AS bigint) + 1 WHERE VoucherName = @VoucherName and VoucherBranch = @Branch; SELECT CAST(LastINVNo AS bigint) - 1 FROM VoucherSettingTBL WHERE VoucherName = @VoucherName and VoucherBranch = @Branch; COMMIT TRANSACTION"
             cmd23.Parameters.AddWithValue("@VoucherName", TittleHead.Text)
             cmd23.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-            cmd23.ExecuteNonQuery()
             Dim dr As SqlDataReader = cmd23.ExecuteReader()
             Dim RowIDinvn As String
             If dr.Read() Then
@@ -149,7 +150,7 @@ Partial Public Class RecPayFrm
             con16.Open()
             cmd16 = con16.CreateCommand
             cmd16.CommandType = CommandType.Text
-            cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @VoucherNo where VoucherName = @VoucherName and VoucherBranch = @Branch"
+            cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @VoucherNo where VoucherName = @VoucherName and VoucherBranch = @Branch and CAST(ISNULL(LastINVNo, '0') AS bigint) < CAST(@VoucherNo AS bigint)"
             cmd16.Parameters.AddWithValue("@VoucherNo", VcNoTxt.Text)
             cmd16.Parameters.AddWithValue("@VoucherName", TittleHead.Text)
             cmd16.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
