@@ -85,6 +85,36 @@ Public Class PosTests
         End Try
     End Sub
 
+    ' I1: a shift closed on the shift screen while the POS voucher is open leaves the voucher
+    ' without it, so its next sale is not posted to the closed shift.
+    <Fact>
+    Public Sub ClosedShiftIsNotLeftOnTheOpenVoucher()
+        CloseOpenShifts()
+        EnsureCounterCash()
+        Dim frm = OpenVoucher(Function(m) m.POSToolStripMenuItem, "POS")
+        Dim main = Forms.MdiMainFrm
+        Try
+            main.ShiftBtn.PerformClick()
+            Pump(1)
+            Forms.ShiftFrm.OpenShiftBtn.PerformClick()
+            Pump(0.5)
+            Dim shiftId = Forms.ShiftFrm.ShiftIDLabel1.Text
+            Forms.ShiftFrm.ContinueBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal(shiftId, frm.ShiftTXT.Text)
+            main.ShiftBtn.PerformClick()
+            Pump(1)
+            Forms.ShiftFrm.CloseShiftBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal("Closed", CStr(VTable("SELECT Status FROM Shifts WHERE ShiftID = @p0", CInt(shiftId)).Rows(0)(0)))
+            Assert.Equal("", frm.ShiftTXT.Text)
+        Finally
+            If Forms.ShiftFrm.Visible Then Forms.ShiftFrm.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
     ' C2: a sale at the POS counter (Transactions > POS): an item line and a customer, paid in cash;
     ' the line goes out of stock at the retail price and the bill is saved as a cash sale.
     <Fact>
