@@ -65,8 +65,8 @@ Public Class StatementRecon
     End Sub
 
     ''' <summary>
-    ''' Each update runs and commits on its own connection. If a later one throws, the earlier
-    ''' columns stay written and the grid row is not touched.
+    ''' The updates run in one transaction on con204. If one throws, all of them are rolled back
+    ''' and the grid row is not touched.
     ''' </summary>
     Private Sub ProcessBtn_Click(sender As Object, e As EventArgs) Handles ProcessBtn.Click
 
@@ -76,8 +76,12 @@ Public Class StatementRecon
         If con204.State = ConnectionState.Open Then
             con204.Close()
         End If
+        Dim tran204 As SqlTransaction = Nothing
+        Try
         con204.Open()
+        tran204 = con204.BeginTransaction()
         cmd204 = con204.CreateCommand
+        cmd204.Transaction = tran204
         cmd204.CommandType = CommandType.Text
 
         cmd204.CommandText = "Update LedgerMainTBL SET LedReconDate = @ReconDate Where LedID = @LedID;"
@@ -87,7 +91,6 @@ Public Class StatementRecon
         cmd204.Parameters.AddWithValue("@LedID", IDTxt.Text)
 
         cmd204.ExecuteNonQuery()
-        con204.Close()
 
         'LEDGER RECON STATUS
 
@@ -96,7 +99,8 @@ Public Class StatementRecon
             con205.Close()
         End If
         con205.Open()
-        cmd205 = con205.CreateCommand
+        cmd205 = con204.CreateCommand
+        cmd205.Transaction = tran204
         cmd205.CommandType = CommandType.Text
 
         cmd205.CommandText = "Update LedgerMainTBL SET LedReconStatus = @ReconStatus Where LedID = @LedID;"
@@ -112,7 +116,8 @@ Public Class StatementRecon
             con206.Close()
         End If
         con206.Open()
-        cmd206 = con206.CreateCommand
+        cmd206 = con204.CreateCommand
+        cmd206.Transaction = tran204
         cmd206.CommandType = CommandType.Text
 
         cmd206.CommandText = "Update LedgerMainTBL SET LedReconDescription = @ReconDescription Where LedID = @LedID;"
@@ -120,6 +125,7 @@ Public Class StatementRecon
         cmd206.Parameters.AddWithValue("@LedID", IDTxt.Text)
 
         cmd206.ExecuteNonQuery()
+        tran204.Commit()
         con206.Close()
         ' Cells 1 to 3 must be the date, status and note columns of the row being edited. The
         ' dialog closes only when StandardStatement is visible.
@@ -131,6 +137,16 @@ Public Class StatementRecon
             StandardStatement.LedgerMainTBLDataGridView.Focus()
 
         End If
+        Catch ex As Exception
+            If tran204 IsNot Nothing AndAlso tran204.Connection IsNot Nothing Then
+                tran204.Rollback()
+            End If
+            MsgBox(ex.Message)
+        Finally
+            con204.Close()
+            con205.Close()
+            con206.Close()
+        End Try
 
     End Sub
 
