@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Text.RegularExpressions
 ''' <summary>
 ''' Lets the user add stock locations to the current branch (MdiMainFrm.branchlbl). Permissions are
 ''' read once at load into the hidden perviewtxt, pernewtxt, peredittxt and perdeltxt boxes, and
@@ -118,11 +119,15 @@ Public Class StockLocationHeadFrm
         ' Limits the list to the current branch and to names containing the typed text. The
         ' characters stripped above would otherwise change this expression's quoting or add
         ' wildcards. Setting Text to a value it already has does not raise TextChanged again.
-        Me.StockLocationHeadBindingSource1.Filter = "StockLocBranch = " + "'" + MdiMainFrm.branchlbl.Text + "'" + "and" + " StockLocationName Like " & "'%" & BranchTxt.Text & "%'"
+        Me.StockLocationHeadBindingSource1.Filter = "StockLocBranch = " + "'" + MdiMainFrm.branchlbl.Text + "'" + "and" + " StockLocationName Like " & "'%" & Regex.Replace(BranchTxt.Text, "[\[\]]", "[$0]") & "%'"
         ' StockLocationNameTextBox1 shows the current row of the filtered list. Only an exact,
-        ' case-sensitive match with that row blocks Save. For example, "Main" is blocked if that
-        ' row is "Main", but not if it is "main".
-        If BranchTxt.Text = StockLocationNameTextBox1.Text Then
+        ' case-sensitive match with a row of the filtered list blocks Save. For example, "Main"
+        ' is blocked if a row is "Main", but not if it is "main".
+        Dim NameExists As Boolean = False
+        For Each RowView As DataRowView In Me.StockLocationHeadBindingSource1.List
+            If RowView("StockLocationName").ToString() = BranchTxt.Text Then NameExists = True
+        Next
+        If NameExists Then
             BranchTxt.BackColor = Color.LightPink
             SaveBtn2.Enabled = False
         Else
@@ -161,6 +166,15 @@ Public Class StockLocationHeadFrm
                     MsgBox("Successfully created")
                     ' Rebuilds the form and reruns Load, which refills the dataset, re-reads
                     ' permissions and restarts the permission timer.
+                    While Me.Controls.Count > 0
+                        Me.Controls(0).Dispose()
+                    End While
+                    PermissionTimer.Dispose()
+                    StockLocationHeadBindingSource1.Dispose()
+                    StockLocationHeadBindingSource.Dispose()
+                    StockLocationHeadTableAdapter.Dispose()
+                    TableAdapterManager.Dispose()
+                    DordaFenDBDataSet.Dispose()
                     Me.Controls.Clear()
                     InitializeComponent()
                     StockLocationHeadFrm_Load(e, e)
