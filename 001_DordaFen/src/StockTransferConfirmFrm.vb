@@ -72,16 +72,19 @@ Public Class StockTransferConfirmFrm
         TransactionsTBLDataGridView.CurrentRow.Cells(10).Value = TextBox1.Text
 
         con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
-        con.Open()
-        cmd = con.CreateCommand
-        cmd.CommandType = CommandType.Text
-        cmd.CommandText = "Update TransactionsTBL SET MTransferVerify = @verify where MID = @mid"
-        cmd.Parameters.AddWithValue("@verify", If(TransactionsTBLDataGridView.CurrentRow.Cells(10).Value, ""))
-        cmd.Parameters.AddWithValue("@mid", If(TransactionsTBLDataGridView.CurrentRow.Cells(0).Value, ""))
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd = con.CreateCommand
+            cmd.CommandType = CommandType.Text
+            cmd.CommandText = "Update TransactionsTBL SET MTransferVerify = @verify where MID = @mid"
+            cmd.Parameters.AddWithValue("@verify", If(TransactionsTBLDataGridView.CurrentRow.Cells(10).Value, ""))
+            cmd.Parameters.AddWithValue("@mid", If(TransactionsTBLDataGridView.CurrentRow.Cells(0).Value, ""))
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
 
-        Me.Cursor = Cursors.Default
+            Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
@@ -139,8 +142,8 @@ Public Class StockTransferConfirmFrm
                 con1.Close()
             End If
             con1.Open()
-            ' If an error occurs, the code jumps to ErrHand and skips binding and Close, so con1
-            ' can stay open. The State check before Open covers that case on the next click.
+            ' If an error occurs, the code jumps to ErrHand and skips binding and Close; the
+            ' handler then closes con1, clears the grid and reports the error.
             On Error GoTo ErrHand
             cmd1 = con1.CreateCommand
             cmd1.CommandType = CommandType.Text
@@ -156,6 +159,11 @@ Public Class StockTransferConfirmFrm
             TransactionsTBLDataGridView.DataSource = dtvariable
             con1.Close()
 ErrHand:
+            If Err.Number <> 0 Then
+                con1.Close()
+                TransactionsTBLDataGridView.DataSource = Nothing
+                MsgBox(Err.Description)
+            End If
             ' Columns(1) is MDate, so the newest rows are shown first.
             TransactionsTBLDataGridView.Sort(TransactionsTBLDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Descending)
             Me.Cursor = Cursors.Default
@@ -184,6 +192,11 @@ ErrHand:
             TransactionsTBLDataGridView.DataSource = dtvariable
             con1.Close()
 ErrHand2:
+            If Err.Number <> 0 Then
+                con1.Close()
+                TransactionsTBLDataGridView.DataSource = Nothing
+                MsgBox(Err.Description)
+            End If
             TransactionsTBLDataGridView.Sort(TransactionsTBLDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Descending)
             Me.Cursor = Cursors.Default
 
@@ -210,6 +223,11 @@ ErrHand2:
             TransactionsTBLDataGridView.DataSource = dtvariable
             con1.Close()
 ErrHand3:
+            If Err.Number <> 0 Then
+                con1.Close()
+                TransactionsTBLDataGridView.DataSource = Nothing
+                MsgBox(Err.Description)
+            End If
             TransactionsTBLDataGridView.Sort(TransactionsTBLDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Descending)
             Me.Cursor = Cursors.Default
 
