@@ -37,6 +37,7 @@ Partial Public Class StockTransferRequestDashboardFrm
     End Sub
 
     Private Sub GenerateBtn_Click(sender As Object, e As EventArgs) Handles GenerateBtn.Click
+        StockOrderRequestBindingSource.RemoveFilter()
         ' These comparisons must match the combo box item text exactly, including the spelling
         ' "Incomig".
         If RequestSelectionCmb.Text = "Incomig Requests" Then
@@ -57,7 +58,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                 Me.StockOrderRequestTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.StockOrderRequestTableAdapter.FillByoutreqbranch(Me.DordaFenDBDataSet.StockOrderRequest, BranchCmb.Text, "Requested")
                 ' The Filter stays on the binding source until another assignment replaces it.
-                ' Nothing in this method clears it.
+                ' It is removed at the start of this method.
                 StockOrderRequestBindingSource.Filter = "ORToBranch <> ''"
             End If
             If RadioButton2.Checked = True Then
@@ -93,7 +94,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                 ' MainTransaction2 is visible and its current voucher type is the matching one.
                 If MainTransaction2.Visible = True Then
                     If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
-                        StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text & "'"
+                        StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text.Replace("'", "''") & "'"
 
                     End If
                 End If
@@ -108,7 +109,7 @@ Partial Public Class StockTransferRequestDashboardFrm
 
                 If MainTransaction2.Visible = True Then
                     If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer" Then
-                        StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text & "'"
+                        StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text.Replace("'", "''") & "'"
 
                     End If
                 End If
@@ -161,7 +162,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                 ' selected on the transaction.
                 If MainTransaction2.Visible = True Then
                     If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Order" Then
-                        StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text & "'"
+                        StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'"
                     End If
                 End If
             End If
@@ -419,7 +420,7 @@ Partial Public Class StockTransferRequestDashboardFrm
 
         ' The chosen status opens the entry and is followed by the date, time, user, branch and
         ' the free-text note.
-        Dim transferredText As String = UpdateCmb.Text + "Date : " + currentDate + ", Time : " + currentTime + vbNewLine + "User : " & username & vbNewLine & "Branch : " & branchName & vbNewLine + vbNewLine + UpdateNote.Text + vbNewLine + vbNewLine + "-------------------------------------------------------"
+        Dim transferredText As String = UpdateCmb.Text + " - Date : " + currentDate + ", Time : " + currentTime + vbNewLine + "User : " & username & vbNewLine & "Branch : " & branchName & vbNewLine + vbNewLine + UpdateNote.Text + vbNewLine + vbNewLine + "-------------------------------------------------------"
 
         ' Append the transfer note to the existing note in ORNotesTextBox
         Dim updatedNote As String = existingNote + vbNewLine + vbNewLine + transferredText
