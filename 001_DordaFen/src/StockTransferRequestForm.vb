@@ -51,6 +51,7 @@ Public Class StockTransferRequestForm
         BranchHeadTblBindingSource.MoveFirst()
 
         For BC As Integer = 0 To columncount - 1
+            If Me.BranchHeadTblDataGridView.Rows(BC).IsNewRow Then Continue For
             Dim sBranch As String = Me.BranchHeadTblDataGridView.Rows(BC).Cells(0).Value.ToString().Replace("'", "''")
             Dim sItemCode As String = SelectedItem.Text.Replace("'", "''")
 
@@ -126,6 +127,7 @@ Public Class StockTransferRequestForm
             Dim sumAddQty As Decimal = 0
             Dim sumLessQty As Decimal = 0
             For Each row As DataGridViewRow In TransactionsTBLDataGridView.Rows
+                If row.IsNewRow Then Continue For
                 Dim addQtyCell As Decimal = 0
                 Dim lessQtyCell As Decimal = 0
 
@@ -201,7 +203,7 @@ Public Class StockTransferRequestForm
     ''' </summary>
     Private Function BranchPost() As String
 
-        Dim con As New Data.SqlClient.SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+        Using con As New Data.SqlClient.SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
         If con.State = Data.ConnectionState.Open Then
             con.Close()
         End If
@@ -249,6 +251,7 @@ Public Class StockTransferRequestForm
             End If
             con.Close()
         End Using
+        End Using
         ' Clears the item and quantity fields for the next request; branch, employee and date stay
         ' as chosen.
         RitemTxt.Text = ""
@@ -265,7 +268,7 @@ Public Class StockTransferRequestForm
     ''' and ORToLocation are filled.
     ''' </summary>
     Private Function LocationPost() As String
-        Dim con As New Data.SqlClient.SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+        Using con As New Data.SqlClient.SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
         If con.State = Data.ConnectionState.Open Then
             con.Close()
         End If
@@ -309,6 +312,7 @@ Public Class StockTransferRequestForm
 
             con.Close()
         End Using
+        End Using
 
         RitemTxt.Text = ""
         RitemCodeLBL.Text = ""
@@ -325,7 +329,7 @@ Public Class StockTransferRequestForm
     ''' </summary>
     Private Function SupplierPost() As String
 
-        Dim con As New Data.SqlClient.SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+        Using con As New Data.SqlClient.SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
         If con.State = Data.ConnectionState.Open Then
             con.Close()
         End If
@@ -367,6 +371,7 @@ Public Class StockTransferRequestForm
                 MsgForm.TopMost = True
             End If
             con.Close()
+        End Using
         End Using
         RitemTxt.Text = ""
         RitemCodeLBL.Text = ""
