@@ -203,32 +203,32 @@ Public Class StockValueFrm
         ' SUM with no GROUP BY always returns exactly one row. When nothing matches, that row
         ' holds NULL. ToString on that value gives an empty string and Val turns it into 0, so an
         ' empty range shows 0 rather than failing. The same holds for every block below.
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         ' Every total is limited to the branch shown in the main window's branch label.
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr As SqlDataReader = cmd.ExecuteReader
         Dim vtyp As String
         If dr.Read Then
-            vtyp = dr.Item(0).ToString
+            vtyp = Convert.ToString(dr.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        SalesAmtTxt.Text = Val(vtyp)
+        SalesAmtTxt.Text = Val(vtyp).ToString(Globalization.CultureInfo.InvariantCulture)
         'sales return amount
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales Return' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Sales Return' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr1 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp1 As String
         If dr1.Read Then
-            vtyp1 = dr1.Item(0).ToString
+            vtyp1 = Convert.ToString(dr1.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        SalesRtnTxt.Text = Val(vtyp1)
+        SalesRtnTxt.Text = Val(vtyp1).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '-------------------purchases-------------------
 
@@ -236,16 +236,16 @@ Public Class StockValueFrm
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr2 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp2 As String
         If dr2.Read Then
-            vtyp2 = dr2.Item(0).ToString
+            vtyp2 = Convert.ToString(dr2.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        PurchaseTot.Text = Val(vtyp2)
+        PurchaseTot.Text = Val(vtyp2).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '-------------------OpeningStock-------------------
 
@@ -253,16 +253,16 @@ Public Class StockValueFrm
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Opening Stock' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Opening Stock' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr3 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp3 As String
         If dr3.Read Then
-            vtyp3 = dr3.Item(0).ToString
+            vtyp3 = Convert.ToString(dr3.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        OpeningStkTxt.Text = Val(vtyp3)
+        OpeningStkTxt.Text = Val(vtyp3).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '------------Stok In--------------
 
@@ -270,16 +270,16 @@ Public Class StockValueFrm
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment IN' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment IN' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr4 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp4 As String
         If dr4.Read Then
-            vtyp4 = dr4.Item(0).ToString
+            vtyp4 = Convert.ToString(dr4.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        StockInTxt.Text = Val(vtyp4)
+        StockInTxt.Text = Val(vtyp4).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '-------------------purchases Return-------------------
 
@@ -287,16 +287,16 @@ Public Class StockValueFrm
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase Return' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Purchase Return' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr5 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp5 As String
         If dr5.Read Then
-            vtyp5 = dr5.Item(0).ToString
+            vtyp5 = Convert.ToString(dr5.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        PurchasertnTxt.Text = Val(vtyp5)
+        PurchasertnTxt.Text = Val(vtyp5).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '------------Stok Out--------------
 
@@ -304,61 +304,61 @@ Public Class StockValueFrm
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment OUT' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Stock Adjustment OUT' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr6 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp6 As String
         If dr6.Read Then
-            vtyp6 = dr6.Item(0).ToString
+            vtyp6 = Convert.ToString(dr6.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        StockOutTxt.Text = Val(vtyp6)
+        StockOutTxt.Text = Val(vtyp6).ToString(Globalization.CultureInfo.InvariantCulture)
         '---------------receipt notes---------
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Receipt Note' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Receipt Note' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr7 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp7 As String
         If dr7.Read Then
-            vtyp7 = dr7.Item(0).ToString
+            vtyp7 = Convert.ToString(dr7.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        ReceiptNotes.Text = Val(vtyp7)
+        ReceiptNotes.Text = Val(vtyp7).ToString(Globalization.CultureInfo.InvariantCulture)
         '---------------JobCard---------
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Job Card' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Job Card' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr8 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp8 As String
         If dr8.Read Then
-            vtyp8 = dr8.Item(0).ToString
+            vtyp8 = Convert.ToString(dr8.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        JobCardsTxt.Text = Val(vtyp8)
+        JobCardsTxt.Text = Val(vtyp8).ToString(Globalization.CultureInfo.InvariantCulture)
         '---------------Delivery Note---------
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Delivery Note' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MBranch = @Branch and MVoucherType = 'Delivery Note' and MProcessStatus = 'Non Imported' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr9 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp9 As String
         If dr9.Read Then
-            vtyp9 = dr9.Item(0).ToString
+            vtyp9 = Convert.ToString(dr9.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        DeliveryNoteTxt.Text = Val(vtyp9)
+        DeliveryNoteTxt.Text = Val(vtyp9).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '------------Stok transfer In--------------
 
@@ -370,16 +370,16 @@ Public Class StockValueFrm
         ' another branch. The transfer-out block uses the mirror condition. A transfer whose
         ' source and destination are both this branch matches neither block, so it adds nothing to
         ' either total.
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch = @Branch and MTransactionBranch <> @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch = @Branch and MTransactionBranch <> @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr10 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp10 As String
         If dr10.Read Then
-            vtyp10 = dr10.Item(0).ToString
+            vtyp10 = Convert.ToString(dr10.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        StockTransferInTxt.Text = Val(vtyp10)
+        StockTransferInTxt.Text = Val(vtyp10).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '------------Stok transfer Out--------------
 
@@ -387,25 +387,25 @@ Public Class StockValueFrm
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
-        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch <> @Branch and MTransactionBranch = @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & DateTimePicker1.Value.ToString("MM/dd/yyyy") & "' And '" & DateTimePicker2.Value.ToString("MM/dd/yyyy") & "'"
+        cmd.CommandText = "SELECT SUM(MTotalCost) FROM TransactionsTBL WHERE MDestinationBranch <> @Branch and MTransactionBranch = @Branch and MVoucherType = 'Stock Transfer' and MDate between '" & DateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And '" & DateTimePicker2.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
         cmd.ExecuteNonQuery()
         Dim dr11 As SqlDataReader = cmd.ExecuteReader
         Dim vtyp11 As String
         If dr11.Read Then
-            vtyp11 = dr11.Item(0).ToString
+            vtyp11 = Convert.ToString(dr11.Item(0), Globalization.CultureInfo.InvariantCulture)
         End If
         con.Close()
-        StoTranOutTxt.Text = Val(vtyp11)
+        StoTranOutTxt.Text = Val(vtyp11).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '------------Total Stock IN--------------------
-        TotStkinVal.Text = Val(PurchaseTot.Text) + Val(SalesRtnTxt.Text) + Val(OpeningStkTxt.Text) + Val(StockInTxt.Text) + Val(ReceiptNotes.Text) + Val(StockTransferInTxt.Text)
+        TotStkinVal.Text = (Val(PurchaseTot.Text) + Val(SalesRtnTxt.Text) + Val(OpeningStkTxt.Text) + Val(StockInTxt.Text) + Val(ReceiptNotes.Text) + Val(StockTransferInTxt.Text)).ToString(Globalization.CultureInfo.InvariantCulture)
 
         '------------Total Stock Out--------------------
-        TotStockoutVal.Text = Val(SalesAmtTxt.Text) + Val(PurchasertnTxt.Text) + Val(StockOutTxt.Text) + Val(JobCardsTxt.Text) + Val(DeliveryNoteTxt.Text) + Val(StoTranOutTxt.Text)
+        TotStockoutVal.Text = (Val(SalesAmtTxt.Text) + Val(PurchasertnTxt.Text) + Val(StockOutTxt.Text) + Val(JobCardsTxt.Text) + Val(DeliveryNoteTxt.Text) + Val(StoTranOutTxt.Text)).ToString(Globalization.CultureInfo.InvariantCulture)
 
         'STOCK VALUE TOTAL
-        StkValTot.Text = Val(TotStkinVal.Text) - Val(TotStockoutVal.Text)
+        StkValTot.Text = (Val(TotStkinVal.Text) - Val(TotStockoutVal.Text)).ToString(Globalization.CultureInfo.InvariantCulture)
     End Sub
 
 
