@@ -3,8 +3,15 @@ Imports Microsoft.Office.Interop
 Public Class SummariseItemWiseTransactions
     Sub ExportVisibleColumnsToExcel(ByVal dgv As DataGridView)
         Dim excelApp As New Excel.Application()
-        Dim workbook As Excel.Workbook = excelApp.Workbooks.Add()
-        Dim worksheet As Excel.Worksheet = workbook.Sheets(1)
+        Dim excelWorkbooks As Excel.Workbooks = excelApp.Workbooks
+        Dim workbook As Excel.Workbook = excelWorkbooks.Add()
+        Dim excelSheets As Excel.Sheets = workbook.Sheets
+        Dim worksheet As Excel.Worksheet = excelSheets(1)
+        Dim sheetCells As Excel.Range = Nothing
+        Dim startCell As Excel.Range = Nothing
+        Dim endCell As Excel.Range = Nothing
+        Dim writeRange As Excel.Range = Nothing
+        Dim sheetColumns As Excel.Range = Nothing
 
         Try
             excelApp.Visible = False ' Make Excel invisible
@@ -39,14 +46,16 @@ Public Class SummariseItemWiseTransactions
                 Next
             Next
 
-            Dim startCell As Excel.Range = worksheet.Cells(1, 1)
-            Dim endCell As Excel.Range = worksheet.Cells(totalRows + 1, totalColumns)
-            Dim writeRange As Excel.Range = worksheet.Range(startCell, endCell)
+            sheetCells = worksheet.Cells
+            startCell = sheetCells(1, 1)
+            endCell = sheetCells(totalRows + 1, totalColumns)
+            writeRange = worksheet.Range(startCell, endCell)
 
             ' One bulk write of the whole array. The range must be exactly (totalRows + 1) by
             ' totalColumns to match it.
             writeRange.Value2 = data
-            worksheet.Columns.AutoFit()
+            sheetColumns = worksheet.Columns
+            sheetColumns.AutoFit()
 
             ' Prompt user to choose save location
             Dim sfd As New SaveFileDialog
@@ -65,8 +74,15 @@ Public Class SummariseItemWiseTransactions
             workbook.Close(False)
             ' This cleanup also runs after a failure or a cancel.
             excelApp.Quit()
+            If writeRange IsNot Nothing Then ReleaseObject(writeRange)
+            If endCell IsNot Nothing Then ReleaseObject(endCell)
+            If startCell IsNot Nothing Then ReleaseObject(startCell)
+            If sheetColumns IsNot Nothing Then ReleaseObject(sheetColumns)
+            If sheetCells IsNot Nothing Then ReleaseObject(sheetCells)
             ReleaseObject(worksheet)
+            ReleaseObject(excelSheets)
             ReleaseObject(workbook)
+            ReleaseObject(excelWorkbooks)
             ReleaseObject(excelApp)
         End Try
     End Sub
