@@ -31,6 +31,13 @@ Public Class SupervisoryPassForm
     End Sub
     Private Sub CreateNumberPad()
         ' Clear existing buttons
+        For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+            Dim oldCtrl As Control = FlowLayoutPanel1.Controls(i)
+            Dim oldFont As Font = oldCtrl.Font
+            Dim ownFont As Boolean = oldFont IsNot FlowLayoutPanel1.Font
+            oldCtrl.Dispose()
+            If ownFont Then oldFont.Dispose()
+        Next
         FlowLayoutPanel1.Controls.Clear()
         ' Set FlowLayoutPanel properties
         FlowLayoutPanel1.FlowDirection = FlowDirection.LeftToRight
@@ -111,9 +118,9 @@ Public Class SupervisoryPassForm
         UserAcc2BindingSource.Filter = "UsrPin = '" & TextBox1.Text.Replace("'", "''") & "'"
         If UserAcc2DataGridView.RowCount <> 0 Then
             If TextBox1.Text = UserAcc2DataGridView.CurrentRow.Cells(2).Value Then
-                UsrPrmissBindingSource.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'and PVoucher ='" & PermissionTittleTxt.Text & "'"
+                UsrPrmissBindingSource.Filter = "PerUserName = '" & Convert.ToString(UserAcc2DataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and PVoucher ='" & PermissionTittleTxt.Text.Replace("'", "''") & "'"
             Else
-                UsrPrmissBindingSource.Filter = "PerUserName = '" & UserAcc2DataGridView.CurrentRow.Cells(0).Value & "'and PVoucher ='" & "no need to list anything" & "'"
+                UsrPrmissBindingSource.Filter = "PerUserName = '" & Convert.ToString(UserAcc2DataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and PVoucher ='" & "no need to list anything" & "'"
             End If
         Else
             UsrPrmissBindingSource.Filter = "PerUserName = 'noneed to list anything'"
