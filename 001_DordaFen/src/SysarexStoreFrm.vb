@@ -45,6 +45,8 @@ Public Class SysarexStoreFrm
                 Login02.ServerStatus.Text = "Offline"
                 MsgBox("Server Connection Failed")
                 Me.Close()
+            Finally
+                con.Close()
             End Try
         End If
 
@@ -144,7 +146,11 @@ Public Class SysarexStoreFrm
                 End If
             Catch ex As Exception
 
-                MsgBox("Computer not connected to the internet.")
+                If My.Computer.Network.IsAvailable AndAlso Not TypeOf ex Is NetworkInformation.PingException Then
+                    MsgBox(ex.Message)
+                Else
+                    MsgBox("Computer not connected to the internet.")
+                End If
             End Try
 
         End If
@@ -156,13 +162,20 @@ Public Class SysarexStoreFrm
     End Function
 
     Private Sub webclient_DownloadDataCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
-        MessageBox.Show("Enjoy!!!...  Successfully Installed")
+        DirectCast(sender, WebClient).Dispose()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message)
+        ElseIf e.Cancelled Then
+            MessageBox.Show("Download cancelled")
+        Else
+            MessageBox.Show("Enjoy!!!...  Successfully Installed")
+        End If
         Label1.Visible = False
         Button9.Enabled = True
         Button8.Enabled = True
         Cursor = Cursors.Default
 
-        If Button9.Text = "Download" Then
+        If Button9.Text = "Download" AndAlso e.Error Is Nothing AndAlso Not e.Cancelled Then
             Dim opendownload As String
             opendownload = My.Application.Info.DirectoryPath
             Dim declardownloadpath As String
