@@ -170,13 +170,12 @@ Public Class TaxClassListFrm
         con21.Close()
         If PEditc = "Block" Then
             MsgBox("User permission denied.")
-        Else
+        ElseIf TaxHeadTblDataGridView.CurrentRow IsNot Nothing Then
             EditTaxclass.MdiParent = MdiMainFrm
             EditTaxclass.TaxModeCmb.Text = MdiMainFrm.ComTaxTypeLabel1.Text
             ' The cell indexes follow the designer's column order: 0 is TaxSpecifcID, 1 to 6 are
             ' the rate columns, and 7 is TCDiscription. Reordering the grid columns changes what
-            ' the edit form receives. If the grid is empty, CurrentRow is Nothing and these lines
-            ' throw.
+            ' the edit form receives. These lines run only when the grid has a current row.
             EditTaxclass.TaxClassID.Text = TaxHeadTblDataGridView.CurrentRow.Cells(0).Value
             ' oldtaxclass keeps the ID as it was before editing, so the edit form still has the
             ' original key if the user changes TaxClassID.
@@ -184,8 +183,8 @@ Public Class TaxClassListFrm
             EditTaxclass.descriptiontxt.Text = TaxHeadTblDataGridView.CurrentRow.Cells(7).Value
             EditTaxclass.PvatText.Text = TaxHeadTblDataGridView.CurrentRow.Cells(1).Value
             EditTaxclass.SvatText.Text = TaxHeadTblDataGridView.CurrentRow.Cells(2).Value
-            EditTaxclass.SGSTper.Text = TaxHeadTblDataGridView.CurrentRow.Cells(3).Value
-            EditTaxclass.CGSTper.Text = TaxHeadTblDataGridView.CurrentRow.Cells(4).Value
+            EditTaxclass.CGSTper.Text = TaxHeadTblDataGridView.CurrentRow.Cells(3).Value
+            EditTaxclass.SGSTper.Text = TaxHeadTblDataGridView.CurrentRow.Cells(4).Value
             EditTaxclass.IGSTper.Text = TaxHeadTblDataGridView.CurrentRow.Cells(5).Value
             EditTaxclass.CESSper.Text = TaxHeadTblDataGridView.CurrentRow.Cells(6).Value
             EditTaxclass.Show()
@@ -213,7 +212,7 @@ Public Class TaxClassListFrm
         con23.Close()
         If PDeletec = "Block" Then
             MsgBox("User permission denied.")
-        Else
+        ElseIf TaxHeadTblDataGridView.CurrentRow IsNot Nothing Then
             ' Only Yes deletes. No and Cancel both leave the class untouched.
             Select Case MsgBox("Do You Want To Delete This Tax Class ?", MsgBoxStyle.YesNoCancel, "Message")
 
