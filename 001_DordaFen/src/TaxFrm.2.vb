@@ -40,7 +40,7 @@ Partial Public Class TaxFrm
         ProfitMarginTBLTableAdapter.FillByDateRange(DordaFenDBDataSet.ProfitMarginTBL, DateTimePicker1.Value, DateTimePicker2.Value)
         'Loding single taxable sale
         TransactionSingleTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
-        TransactionSingleTBLTableAdapter.FillByMSCustomsDate(DordaFenDBDataSet.TransactionSingleTBL, DateTimePicker2.Value, DateTimePicker2.Value)
+        TransactionSingleTBLTableAdapter.FillByMSCustomsDate(DordaFenDBDataSet.TransactionSingleTBL, DateTimePicker1.Value, DateTimePicker2.Value)
 
         TaxCategoryHeadBindingSource.Filter = "TAXCatShortNo = 'OUTPUT'"
         ' The filter on the line above must be set before RowCount is read, so the count covers
