@@ -65,6 +65,7 @@ Partial Public Class TaxFrm
             MSTmpCombo.Items.Add(System.IO.Path.GetFileNameWithoutExtension(file))
         Next
 L0:
+        On Error GoTo -1
         'PVReports
         On Error GoTo L1
         pvtemplatescmb.Items.Clear()
@@ -74,6 +75,7 @@ L0:
             pvtemplatescmb.Items.Add(System.IO.Path.GetFileNameWithoutExtension(file))
         Next
 L1:
+        On Error GoTo -1
         On Error GoTo L2
         PMTemplCombo.Items.Clear()
         Dim Folder1path1 As String = System.Environment.CurrentDirectory & "\Templates\Reports\GCCvatProfitMargin"
@@ -82,6 +84,7 @@ L1:
             PMTemplCombo.Items.Add(System.IO.Path.GetFileNameWithoutExtension(file1))
         Next
 L2:
+        On Error GoTo -1
         On Error GoTo L3
         SMRtemplatecmb.Items.Clear()
         Dim Folder1path12 As String = System.Environment.CurrentDirectory & "\Templates\Reports\GCCvatSummary"
