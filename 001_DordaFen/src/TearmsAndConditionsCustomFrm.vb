@@ -66,6 +66,7 @@ Public Class TearmsAndConditionsCustomFrm
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         ' RemoveCurrent only marks the row deleted; UpdateAll sends the delete, and the refill
         ' shows what the database now holds.
+        If CusTAndCBindingSource.Count = 0 Then Exit Sub
         CusTAndCBindingSource.RemoveCurrent()
         Me.Validate()
         Me.CusTAndCBindingSource.EndEdit()
@@ -94,6 +95,7 @@ Public Class TearmsAndConditionsCustomFrm
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If CusTAndCBindingSource.Count = 0 Then Exit Sub
         Me.CusTAndCBindingSource.RemoveCurrent()
         Me.Validate()
         Me.CusTAndCBindingSource.EndEdit()
@@ -103,6 +105,7 @@ Public Class TearmsAndConditionsCustomFrm
     End Sub
 
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
+        If CusTAndCDataGridView.CurrentRow Is Nothing Then Exit Sub
         EditTerms.MdiParent = MdiMainFrm
         ' Cells(0) is the only column, TandCName, and a current row must exist.
         EditTerms.nametxt.Text = CusTAndCDataGridView.CurrentRow.Cells(0).Value
