@@ -28,7 +28,10 @@ Public Class TouchItemsFrm
         'remove previously added buttons
         For index As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
             If FlowLayoutPanel1.Controls(index).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel1.Controls(index)
                 FlowLayoutPanel1.Controls.RemoveAt(index)
+                If oldCtl.BackgroundImage IsNot Nothing Then oldCtl.BackgroundImage.Dispose()
+                oldCtl.Dispose()
             End If
         Next
         x = 0
@@ -101,7 +104,10 @@ Public Class TouchItemsFrm
         'remove previously added buttons
         For index As Integer = FlowLayoutPanel2.Controls.Count - 1 To 0 Step -1
             If FlowLayoutPanel2.Controls(index).Text <> "5ldkjf sadjflsdaj flkdsaj flkjasd kflj sda jflksdj fsdl jsdlkfjklsd fj" Then
+                Dim oldCtl As Control = FlowLayoutPanel2.Controls(index)
                 FlowLayoutPanel2.Controls.RemoveAt(index)
+                If oldCtl.BackgroundImage IsNot Nothing Then oldCtl.BackgroundImage.Dispose()
+                oldCtl.Dispose()
             End If
         Next
         Dim x As Integer
