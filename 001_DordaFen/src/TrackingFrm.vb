@@ -96,15 +96,15 @@ Public Class TrackingFrm
         If Me.ComboBox1.Text = "All Vouchers" Then
             If BatchList.Visible = True Then
                 If CheckBox1.Checked = True Then
-                    Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MStkLocation ='" & stklocationcmb.Text & "'"
+                    Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MStkLocation ='" & FilterText(stklocationcmb.Text) & "'"
                 Else
-                    Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
                 End If
             Else
                 If CheckBox1.Checked = True Then
-                    Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MStkLocation ='" & stklocationcmb.Text & "'"
+                    Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MStkLocation ='" & FilterText(stklocationcmb.Text) & "'"
                 Else
-                    Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
+                    Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'"
                 End If
             End If
             ' Sorting by Date must come before the balance loop below, so the running balance
@@ -135,15 +135,15 @@ Public Class TrackingFrm
             Else
                 If BatchList.Visible = True Then
                     If CheckBox1.Checked = True Then
-                        Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'and MStkLocation ='" & stklocationcmb.Text & "'"
+                        Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'and MStkLocation ='" & FilterText(stklocationcmb.Text) & "'"
                     Else
-                        Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'"
+                        Me.TransactionsTBLBindingSource.Filter = "MBatchCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'"
                     End If
                 Else
                     If CheckBox1.Checked = True Then
-                        Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'and MStkLocation ='" & stklocationcmb.Text & "'"
+                        Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'and MStkLocation ='" & FilterText(stklocationcmb.Text) & "'"
                     Else
-                        Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & Me.ItemCodSerchTxt.Text & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'"
+                        Me.TransactionsTBLBindingSource.Filter = "MItemCode = '" & FilterText(Me.ItemCodSerchTxt.Text) & "'and MBranch ='" & MdiMainFrm.branchlbl.Text & "'and MVoucherType ='" & Me.ComboBox1.Text & "'"
                     End If
                 End If
                 Me.TransactionsTBLDataGridView.Sort(Me.TransactionsTBLDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -267,32 +267,32 @@ Public Class TrackingFrm
             If Me.ItemSearchModeComboBox.Text = "Invoice No" Then
                 ' Each search mode replaces the whole filter, including any item, voucher or
                 ' location filter. The Balance column is not recomputed here.
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MInvNo = '" & Me.SearchText2.Text & "'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MInvNo = '" & FilterText(Me.SearchText2.Text) & "'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Reference" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MReference Like '%" & Me.SearchText2.Text & "%'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MReference Like '%" & FilterText(Me.SearchText2.Text) & "%'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Party" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MParty Like '%" & Me.SearchText2.Text & "%'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MParty Like '%" & FilterText(Me.SearchText2.Text) & "%'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Item Name" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MItemName Like '%" & Me.SearchText2.Text & "%'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MItemName Like '%" & FilterText(Me.SearchText2.Text) & "%'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Item Code" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MItemCode Like '%" & Me.SearchText2.Text & "%'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MItemCode Like '%" & FilterText(Me.SearchText2.Text) & "%'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Barcode" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MBarcode Like '%" & Me.SearchText2.Text & "%'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MBarcode Like '%" & FilterText(Me.SearchText2.Text) & "%'"
             End If
             If Me.ItemSearchModeComboBox.Text = "IMEI Or Serial" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MLineDescription Like '%" & Me.SearchText2.Text & "%'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MLineDescription Like '%" & FilterText(Me.SearchText2.Text) & "%'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Qty" Then
                 ' Qty is matched as text, so the entry must equal the stored value exactly.
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MQty = '" & Me.SearchText2.Text & "'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MQty = '" & FilterText(Me.SearchText2.Text) & "'"
             End If
             If Me.ItemSearchModeComboBox.Text = "Batch" Then
-                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MBatchCode = '" & Me.SearchText2.Text & "'"
+                Me.TransactionsTBLBindingSource.Filter = "MBranch = '" & MdiMainFrm.branchlbl.Text & "'and MBatchCode = '" & FilterText(Me.SearchText2.Text) & "'"
             End If
         End If
 
@@ -324,6 +324,10 @@ Public Class TrackingFrm
         ItemHistoryBTN_Click(sender, e)
         Me.Timer1.Enabled = False
     End Sub
+
+    Private Function FilterText(value As String) As String
+        Return value.Replace("'", "''")
+    End Function
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
