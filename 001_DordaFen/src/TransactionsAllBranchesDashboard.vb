@@ -106,7 +106,7 @@ Public Class TransactionsAllBranchesDashboard
             While Movepos < Val(TotalRowCount)
                 ' CurrentRow follows BranchHeadTblBindingSource because the grid is bound to it,
                 ' so MoveNext below steps this filter and the cell writes to the next branch.
-                TransactionSingleTBLBindingSource.Filter = "MSBranch = '" & BranchHeadTblDataGridView.CurrentRow.Cells(0).Value & "'and MSVoucherType ='" & VoucherTypeCombo.Text & "'"
+                TransactionSingleTBLBindingSource.Filter = "MSBranch = '" & Convert.ToString(BranchHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and MSVoucherType ='" & VoucherTypeCombo.Text.Replace("'", "''") & "'"
                 ' The running sum is kept as text. VB's + with a string and a number adds
                 ' numerically, so "0" plus 12.5 gives 12.5, which is stored back as text.
                 Dim t3 As String = 0
@@ -252,7 +252,7 @@ Public Class TransactionsAllBranchesDashboard
     Private Sub BranchHeadTblDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles BranchHeadTblDataGridView.CellEnter
         ' The filter uses whatever the voucher combo holds now, so the transaction list can differ
         ' from the voucher type used for the branch totals.
-        TransactionSingleTBLBindingSource.Filter = "MSBranch = '" & BranchHeadTblDataGridView.CurrentRow.Cells(0).Value & "'and MSVoucherType ='" & VoucherTypeCombo.Text & "'"
+        TransactionSingleTBLBindingSource.Filter = "MSBranch = '" & Convert.ToString(BranchHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'and MSVoucherType ='" & VoucherTypeCombo.Text.Replace("'", "''") & "'"
 
 
     End Sub
