@@ -50,7 +50,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             ItemCodeChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(17).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(17).Width = Val(WItemCodeTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(17).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(17).MinimumWidth, Val(WItemCodeTextBox.Text))
         End If
     End Sub
 
@@ -82,7 +82,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             BarcodeChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(18).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(18).Width = Val(WBarCodeTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(18).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(18).MinimumWidth, Val(WBarCodeTextBox.Text))
         End If
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             BatchChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(24).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(24).Width = Val(WBatchCodeTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(24).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(24).MinimumWidth, Val(WBatchCodeTextBox.Text))
         End If
     End Sub
 
@@ -146,7 +146,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             DiscountPerChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(32).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(32).Width = Val(WDiscPerPerQtyTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(32).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(32).MinimumWidth, Val(WDiscPerPerQtyTextBox.Text))
         End If
     End Sub
 
@@ -178,7 +178,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             DiscountAmtChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(33).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(33).Width = Val(WDiscAmtPerQtyTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(33).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(33).MinimumWidth, Val(WDiscAmtPerQtyTextBox.Text))
         End If
     End Sub
 
@@ -210,7 +210,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             CostPriceChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(50).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(50).Width = Val(WCostRateTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(50).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(50).MinimumWidth, Val(WCostRateTextBox.Text))
         End If
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             CostPlusTaxChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(116).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(116).Width = Val(WCostPlusTaxTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(116).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(116).MinimumWidth, Val(WCostPlusTaxTextBox.Text))
         End If
     End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             EmployeeChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(10).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(10).Width = Val(WEmployeeTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(10).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(10).MinimumWidth, Val(WEmployeeTextBox.Text))
         End If
     End Sub
 
@@ -306,7 +306,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             LineDiscChk.Checked = True
             MainTransaction2.TransactionsTBLDataGridView.Columns(56).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(56).Width = Val(WLineDescriptionTextBox.Text)
+            MainTransaction2.TransactionsTBLDataGridView.Columns(56).Width = Math.Max(MainTransaction2.TransactionsTBLDataGridView.Columns(56).MinimumWidth, Val(WLineDescriptionTextBox.Text))
         End If
     End Sub
 
