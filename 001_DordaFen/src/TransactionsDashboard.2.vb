@@ -80,7 +80,7 @@ Partial Public Class TransactionsDashboard
 
         ' The permission check reads whichever grid row is current after this filter, so the
         ' filter must leave at least one row. A third cell of "Block" hides the totals.
-        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Today Sales'"
+        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text.Replace("'", "''") & "'and PVoucher ='Today Sales'"
         ' Only these two labels become "Hidden". The payment-mode and import-status figures keep
         ' their previous values.
         If MdiMainFrm.UsrPrmissDataGridView.CurrentRow IsNot Nothing AndAlso MdiMainFrm.UsrPrmissDataGridView.CurrentRow.Cells(2).Value = "Block" Then
@@ -120,7 +120,7 @@ Partial Public Class TransactionsDashboard
         ' becomes "1,234.50", and removing the commas leaves "1234.50".
         Dim NetDashSales As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
         DashSales.Text = String.Format(NetDashSales, CDbl(DashSales.Text))
-        DashSales.Text = DashSales.Text.Replace(",", String.Empty)
+        DashSales.Text = DashSales.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
 
         cndcon.ConnectionString = Form1.DTConText.Text + ";Persist Security Info=True"
