@@ -11,7 +11,7 @@ Partial Public Class TransactionsDashboard
     ''' </summary>
     Private Sub DashPaymentBTN_Click(sender As Object, e As EventArgs) Handles DashPaymentBTN.Click
         'If a user has a blocked permission Hide the function text and count to prevent the information disclosure
-        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text & "'and PVoucher ='Today Payments'"
+        MdiMainFrm.UsrPrmissBindingSource.Filter = "PerUserName = '" & MdiMainFrm.UserLBL.Text.Replace("'", "''") & "'and PVoucher ='Today Payments'"
         ' Expects the filter to leave a current row. Its third cell holds the permission value,
         ' and only the exact text "Block" hides the figures. The filter stays on the main form's
         ' binding source after this handler returns.
@@ -30,21 +30,21 @@ Partial Public Class TransactionsDashboard
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "SELECT SUM(LedSinAmount) FROM LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'Payment' and LedSinVoucherDate between @start And @end"
-            ' The branch is the text shown on the main form. AddWithValue gives these string
-            ' parameters a string type, so the dates are converted on the server when compared.
+            ' The branch is the text shown on the main form. AddWithValue gives the branch a
+            ' string type and the dates a date type.
             cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-            ' The picker's time of day is dropped. The server turns this month-first string back
-            ' into a date, which matches only under a month-day-year date format setting. BETWEEN
+            ' The picker's time of day is dropped. The dates are sent as date values, so the
+            ' server's date format setting does not affect them. BETWEEN
             ' includes both ends, so the range runs from the start day through the end day. A
             ' start later than the end matches nothing, which gives a zero total and a zero count.
-            cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-            cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+            cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+            cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
             ' The figures come from the reader opened on the next line.
             cmd.ExecuteNonQuery()
             Dim arslt As SqlDataReader = cmd.ExecuteReader
             Dim astr As String
             If arslt.Read Then
-                astr = arslt(0).ToString
+                astr = Convert.ToString(arslt(0), Globalization.CultureInfo.InvariantCulture)
             End If
             con.Close()
             ' SUM over no matching rows returns NULL, and that arrives here as an empty string.
@@ -75,8 +75,8 @@ Partial Public Class TransactionsDashboard
             cndcmd.CommandText = "Select COUNT(LedSinID) From LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'Payment' and LedSinVoucherDate between @start And @end"
             cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-            cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-            cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+            cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+            cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
             cndcmd.ExecuteNonQuery()
             Dim arnos As SqlDataReader = cndcmd.ExecuteReader
             Dim anos As Object
