@@ -182,6 +182,7 @@ Public Class TransactionsFromStore
     ''' exactly.
     ''' </summary>
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        If StoreTBLDataGridView.CurrentRow Is Nothing Then Return
         If TittleHead.Text = "Transactions Templates" Then
             ' This only ensures the category folder exists under the current directory. The
             ' download target itself is built from cell 3 under the application folder.
@@ -192,11 +193,12 @@ Public Class TransactionsFromStore
             End If
             ' The grid's column order fixes these indexes: 0 Product, 1 ProductCategory, 2
             ' ProductDownloadLink, 3 ProductSubCatetory. Reordering the columns in the designer
-            ' shifts them. With no rows loaded, CurrentRow is Nothing and this line throws before
-            ' the Try is entered.
+            ' shifts them. With no rows loaded, CurrentRow is Nothing and the click returns at the
+            ' top of this handler.
             Dim fileEntries As String = StoreTBLDataGridView.CurrentRow.Cells(2).Value
-            ' Every exception in this block reaches the one Catch below and shows the same
-            ' internet message. That includes a thrown ping, a name rejected by
+            ' Every exception in this block reaches the one Catch below, which restores the
+            ' controls and shows the internet message for a thrown ping and the error text
+            ' otherwise. That includes a thrown ping, a name rejected by
             ' ResolveInsideFolder, a link that is not an absolute URI, and a folder that cannot be
             ' created.
             Try
@@ -213,9 +215,8 @@ Public Class TransactionsFromStore
                     ' from it and can change at run time.
                     Dim WinPath As String = My.Application.Info.DirectoryPath
                     Dim fil As String = ResolveInsideFolder(WinPath, fname)
-                    ' From here on, only the completion handler restores the label, the button and
-                    ' the cursor. An exception after these lines leaves them as set, because the
-                    ' Catch below does not touch them.
+                    ' From here on, the completion handler restores the label, the button and the
+                    ' cursor, and the Catch below restores them after an exception.
                     Label1.Visible = True
                     ' Keeps a second click from starting another download while this one is still
                     ' running.
@@ -246,7 +247,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Journal Templates" Then
@@ -276,7 +277,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Standard Statement Templates" Then
@@ -306,7 +307,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Stock Report Templates" Then
@@ -336,7 +337,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Transactions Bill Wise Report Templates" Then
@@ -366,7 +367,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Transactions Item Wise Report Templates" Then
@@ -396,7 +397,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Barcode Templates" Then
@@ -426,7 +427,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "BatchCode Templates" Then
@@ -456,7 +457,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Bill Wise Statement Templates" Then
@@ -486,7 +487,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Accounts Report Templates" Then
@@ -516,7 +517,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "GCC VAT Transactions" Then
@@ -546,7 +547,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "GCC VAT Payments" Then
@@ -576,7 +577,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "GCC VAT ProfitMarginScheme" Then
@@ -606,7 +607,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "GCC VAT Summary" Then
@@ -636,7 +637,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Project Templates" Then
@@ -666,7 +667,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Sales Profit Item Wise Templates" Then
@@ -696,7 +697,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Sales Profit Bill Wise Templates" Then
@@ -726,7 +727,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "DailySummary" Then
@@ -756,7 +757,7 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
         If TittleHead.Text = "Statement Templates All" Then
@@ -786,20 +787,37 @@ Public Class TransactionsFromStore
                     ClientRef.DownloadFileAsync(FileUrl, filepath)
                 End If
             Catch ex As Exception
-                MsgBox("Computer not connected to the internet.")
+                ShowDownloadError(ex)
             End Try
         End If
     End Sub
     ''' <summary>
-    ''' Undoes the label, button and cursor changes made before the download, then closes the form.
-    ''' Each opened form therefore downloads at most one file.
+    ''' Undoes the label, button and cursor changes made before the download, then closes the form
+    ''' when the download succeeded. Each opened form therefore downloads at most one file.
     ''' </summary>
     Private Sub webclient_DownloadDataCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            ShowDownloadError(e.Error)
+            Return
+        End If
         MessageBox.Show("Enjoy!!!...  Successfully Downloaded")
         Label1.Visible = False
         Button9.Enabled = True
         Cursor = Cursors.Default
         Me.Close()
+    End Sub
+    ''' <summary>
+    ''' Restores the controls changed for a download and reports why it did not finish.
+    ''' </summary>
+    Private Sub ShowDownloadError(ex As Exception)
+        Label1.Visible = False
+        Button9.Enabled = True
+        Cursor = Cursors.Default
+        If TypeOf ex Is System.Net.NetworkInformation.PingException Then
+            MsgBox("Computer not connected to the internet.")
+        Else
+            MsgBox(ex.Message)
+        End If
     End Sub
     ''' <summary>
     ''' Stretches RectangleShape2 over the whole form on every activation, drawing a 6-pixel teal
