@@ -59,8 +59,8 @@ Partial Public Class TrialBalanceFrm
         ' L0 with whatever names were already added.
         On Error GoTo L0
         TemplateCmb.Items.Clear()
-        ' This path depends on the process working directory, not the executable's folder.
-        Dim strPath As String = Environment.CurrentDirectory & "\Templates\Reports\AccountsReport"
+        ' This path is taken from the executable's folder, not the process working directory.
+        Dim strPath As String = System.Windows.Forms.Application.StartupPath & "\Templates\Reports\AccountsReport"
 
         For Each fi As String In Directory.GetFiles(strPath)
             TemplateCmb.Items.Add(Path.GetFileNameWithoutExtension(fi))
