@@ -13,8 +13,8 @@ Partial Public Class TrialBalanceFrm
 
         PLBtn_Click(sender, e)
         Cursor = Cursors.WaitCursor
-        ' This handler stays in force for the rest of the Sub, so any later runtime error also
-        ' resumes at L0.
+        ' This handler covers only the row clearing below; it is switched off again just after
+        ' L0.
         On Error GoTo L0
         ' Removes row 0 Rows.Count - 1 times, which clears every row but the last one.
         For index As Integer = 0 To AccTBtblDataGridView.Rows.Count - 2
@@ -22,6 +22,7 @@ Partial Public Class TrialBalanceFrm
 
         Next
 L0:
+        On Error GoTo 0
         AccTBtblDataGridView.Columns(6).Visible = True
         Dim n As Integer
         ' n is RowCount + 1, so the loop below runs exactly RowCount times, once per ledger head.
