@@ -10,8 +10,8 @@ Partial Public Class TrialBalanceFrm
     ''' from Opening through Indirect Income, and a TOTAL row comes last.
     ''' </summary>
     Private Sub TBBtn_Click(sender As Object, e As EventArgs) Handles TBBtn.Click
-        ' Any runtime error in this handler transfers control to label 1, just after the
-        ' row-clearing loop.
+        ' Any runtime error in the row-clearing loop transfers control to label 1, just after
+        ' that loop.
         On Error GoTo 1
         Dim i, ii, iii, iiii As Integer
         ' These are all Strings, so every sum below goes through VB's implicit text-to-number
@@ -23,6 +23,7 @@ Partial Public Class TrialBalanceFrm
             AccTBtblDataGridView.Rows.RemoveAt(0)
         Next
 1:
+        On Error GoTo 0
         ' Column 6 of the result grid is hidden on every run.
         AccTBtblDataGridView.Columns(6).Visible = False
         ' AddNew makes the new item current, so CurrentRow on the next lines addresses the row
@@ -31,8 +32,8 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "OPENING"
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
-        ' The loop count is one more than the head grid's RowCount.
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        ' The loop count is the number of heads in the head binding source.
+        i = LedgerHeadTblBindingSource.Count
         ' Each pass reads the head grid's CurrentRow, so the walk must start at the first head and
         ' advance with MoveNext at the end of each pass.
         LedgerHeadTblBindingSource.MoveFirst()
@@ -62,7 +63,7 @@ Partial Public Class TrialBalanceFrm
                 ' Net is debit minus credit. For example, debits of 1500 and credits of 2000 give
                 ' −500. The result is written back into column 2 of the head grid, so each run
                 ' overwrites that column for every head it processes.
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 ' Both variables start as the text of the net. crs keeps the sign for the check
                 ' below, and drs becomes the unsigned amount.
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
@@ -77,7 +78,7 @@ Partial Public Class TrialBalanceFrm
                     Dim newString As String
                     ' Removes the minus sign, so "-500" becomes "500". The credit column then
                     ' shows the amount without a sign.
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -132,7 +133,7 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
         ' Same steps as the Opening loop, for heads whose group is "Assets".
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Assets" Then
@@ -150,7 +151,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -159,7 +160,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -205,7 +206,7 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
         ' Same steps as the Opening loop, for heads whose group is "Liabilities".
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Liabilities" Then
@@ -223,7 +224,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -232,7 +233,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -277,7 +278,7 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
         ' Same steps as the Opening loop, for heads whose group is "Capital".
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Capital" Then
@@ -295,7 +296,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -304,7 +305,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -347,7 +348,7 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
         ' Same steps as the Opening loop, for heads whose group is "Direct Expenses".
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Direct Expenses" Then
@@ -365,7 +366,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -374,7 +375,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -420,7 +421,7 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
         ' Same steps as the Opening loop, for heads whose group is "Indirect Expenses".
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Indirect Expenses" Then
@@ -438,7 +439,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -447,7 +448,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -493,7 +494,7 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
         ' Same steps as the Opening loop, for heads whose group is "Direct Income".
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Direct Income" Then
@@ -511,7 +512,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -520,7 +521,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -565,7 +566,7 @@ Partial Public Class TrialBalanceFrm
 
         ' Same steps as the Opening loop, for heads whose group is "Indirect Income". This is the
         ' last group before the totals.
-        i = LedgerHeadTblDataGridView.RowCount + 1
+        i = LedgerHeadTblBindingSource.Count
         LedgerHeadTblBindingSource.MoveFirst()
         For ii = 1 To Val(i)
             If LedgerHeadTblDataGridView.CurrentRow.Cells(4).Value = "Indirect Income" Then
@@ -583,7 +584,7 @@ Partial Public Class TrialBalanceFrm
                 Next
                 dbe = cr
 
-                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = Val(db) - Val(dbe)
+                LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value = CDbl(db) - CDbl(dbe)
                 crs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drs = LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value
                 drw = Microsoft.VisualBasic.Left(crs, 1)
@@ -592,7 +593,7 @@ Partial Public Class TrialBalanceFrm
                     Dim findString As String = drs
                     Dim replaceString As String = ""
                     Dim newString As String
-                    newString = Replace(findString, "-", replaceString, 1, -1, CompareMethod.Binary)
+                    newString = Replace(findString, "-", replaceString, 1, 1, CompareMethod.Binary)
                     drs = newString
                 End If
 
@@ -650,9 +651,9 @@ Partial Public Class TrialBalanceFrm
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
         AccTBtblBindingSource.AddNew()
         AccTBtblDataGridView.CurrentRow.Cells(2).Value = "TOTAL"
-        ' Val turns the text sums back into numbers for the TOTAL row.
-        AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(db11s)
-        AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(db11e)
+        ' CDbl turns the text sums back into numbers for the TOTAL row.
+        AccTBtblDataGridView.CurrentRow.Cells(4).Value = CDbl(db11s)
+        AccTBtblDataGridView.CurrentRow.Cells(5).Value = CDbl(db11e)
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
         AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
 
