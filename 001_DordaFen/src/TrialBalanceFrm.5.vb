@@ -2,8 +2,8 @@ Partial Public Class TrialBalanceFrm
     Inherits System.Windows.Forms.Form
 
     Private Sub PLBtn_Click(sender As Object, e As EventArgs) Handles PLBtn.Click
-        ' The handler stays in force for the whole sub, so an error anywhere below also resumes at
-        ' ClearDone and runs the report build again from there.
+        ' The handler covers only the clearing loop. It is turned off at ClearDone, so an error
+        ' in the report build below is raised to the caller.
         On Error GoTo ClearDone
 
 
@@ -15,6 +15,7 @@ Partial Public Class TrialBalanceFrm
 
 
 ClearDone:
+        On Error GoTo 0
         ' Column 6 carries the result figure on the Gross Profit and Net Profit rows.
         AccTBtblDataGridView.Columns(6).Visible = True
         ' With i starting at 1 and the test i < RowCount + 1, the loop runs once per ledger head.
@@ -33,7 +34,7 @@ ClearDone:
         Do While i < Val(LastRowNo)
             ' Rebuilt for every head, so LedgerMainTBLDataGridView shows only this ledger's
             ' entries for the branch and period. The sums below read that grid.
-            Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + StartDate.Text + "'and LedDate <='" + EndDate.Text + "'and LedLedgerName ='" + LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value + "'and LedBranch ='" + BranchCombo.Text + "'"
+            Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + StartDate.Text + "'and LedDate <='" + EndDate.Text + "'and LedLedgerName ='" + Replace(CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value), "'", "''") + "'and LedBranch ='" + Replace(BranchCombo.Text, "'", "''") + "'"
 
             DP = 0
             For c As Integer = 0 To LedgerMainTBLDataGridView.RowCount - 1
@@ -162,7 +163,7 @@ ClearDone:
         PLDRCR = Val(CPST) - Val(DPST)
 
         ' The gross figure is carried down once. A positive figure goes to column 5 as Gross
-        ' Profit. A negative one goes to column 4 as Gross Loss with its sign kept, e.g. -800.
+        ' Profit. A negative one goes to column 4 as Gross Loss as a positive figure, e.g. 800.
         ' Zero adds no row.
         If Val(PLDRCR) > 0 Then
             AccTBtblBindingSource.AddNew()
@@ -174,7 +175,7 @@ ClearDone:
         If Val(PLDRCR) < 0 Then
             AccTBtblBindingSource.AddNew()
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(PLDRCR)
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = -Val(PLDRCR)
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
         End If
 
@@ -190,7 +191,7 @@ ClearDone:
 
         Dim i2 As Integer = 1
         Do While i2 < Val(LastRowNo2)
-            Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + StartDate.Text + "'and LedDate <='" + EndDate.Text + "'and LedLedgerName ='" + LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value + "'and LedBranch ='" + BranchCombo.Text + "'"
+            Me.LedgerMainTBLBindingSource.Filter = "LedDate >= '" + StartDate.Text + "'and LedDate <='" + EndDate.Text + "'and LedLedgerName ='" + Replace(CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value), "'", "''") + "'and LedBranch ='" + Replace(BranchCombo.Text, "'", "''") + "'"
 
             DP2 = 0
             For c As Integer = 0 To LedgerMainTBLDataGridView.RowCount - 1
@@ -310,12 +311,13 @@ ClearDone:
 
 
 ClearDone:
+        On Error GoTo 0
         OpeningStockBtn_Click(sender, e)
 
         ' Company and title rows are filtered by the branch shown on the main form, not by
         ' BranchCombo.
-        CompanyTBLBindingSource.Filter = "ComBranch = '" + MdiMainFrm.branchlbl.Text + "'"
-        ReportTittleBindingSource.Filter = "RptBranch = '" + MdiMainFrm.branchlbl.Text + "'"
+        CompanyTBLBindingSource.Filter = "ComBranch = '" + Replace(MdiMainFrm.branchlbl.Text, "'", "''") + "'"
+        ReportTittleBindingSource.Filter = "RptBranch = '" + Replace(MdiMainFrm.branchlbl.Text, "'", "''") + "'"
         RptTittleTextBox.Text = HedderLabel.Text
         RptDateFrmAndToTextBox.Text = StartDate.Text + " To " + EndDate.Text
         RptBranchTextBox.Text = MdiMainFrm.branchlbl.Text
