@@ -45,6 +45,9 @@ Partial Public Class UnitConversionHead
             Exit Sub
         End If
         ' The current unit is removed and written to the database at once.
+        If Me.UnitConvertionHeadBindingSource.Current Is Nothing Then
+            Exit Sub
+        End If
         Me.UnitConvertionHeadBindingSource.RemoveCurrent()
         Me.Validate()
         Me.UnitConvertionHeadBindingSource.EndEdit()
@@ -158,6 +161,9 @@ Partial Public Class UnitConversionHead
     End Sub
 
     Private Sub NewConv_Click(sender As Object, e As EventArgs) Handles NewConv.Click
+        If ItemHeadTblDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         TabControl1.SelectedIndex = 1
         ' Cell 1 holds the item name. ConvName1 keeps the base name so BoxTxt can rebuild
         ' ConvNameTxt.
