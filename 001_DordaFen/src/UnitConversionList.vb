@@ -227,7 +227,11 @@ Public Class UnitConversionList
         Me.UnitConvertionHeadBindingSource.EndEdit()
         ' Each time a row is entered, the recalculated costs are written back to
         ' UnitConvertionHead in the database, not only shown on screen.
+        On Error GoTo L1
         Me.UnitConvertionHeadTableAdapter.Update(Me.DordaFenDBDataSet)
+        Exit Sub
+L1:
+        System.Windows.Forms.MessageBox.Show(Err.Description)
 L0:
     End Sub
 
@@ -237,9 +241,9 @@ L0:
 
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         Dim format As String = "{0:n2}" 'n2 indicates to format with 2 decimal points
-        ' The label is bound to ConvtedUnit. CDbl raises an exception if that text is empty or not
-        ' numeric.
-        ConvtedUnitLabel1.Text = String.Format(format, CDbl(ConvtedUnitLabel1.Text)) ' convert the string to double
+        ' The label is bound to ConvtedUnit. Text that is empty or not numeric is left as it is.
+        Dim convtedValue As Double
+        If Double.TryParse(ConvtedUnitLabel1.Text, convtedValue) Then ConvtedUnitLabel1.Text = String.Format(format, convtedValue) ' convert the string to double
         ' This strips the thousands separator that n2 adds. For example, 1200 becomes "1,200.00"
         ' and then "1200.00".
         ConvtedUnitLabel1.Text = ConvtedUnitLabel1.Text.Replace(",", String.Empty) 'Replacing any comma ',' with empty string
@@ -406,7 +410,7 @@ L0:
             ' unchanged copy.
             EditUnitConversion.oldbarcode.Text = DataGridView1.CurrentRow.Cells(7).Value
             EditUnitConversion.ConvNameTxt.Text = DataGridView1.CurrentRow.Cells(8).Value
-            NewUnitConversion.precentcost.Text = ItemHeadTblDataGridView.CurrentRow.Cells(4).Value
+            EditUnitConversion.precentcost.Text = ItemHeadTblDataGridView.CurrentRow.Cells(4).Value
             EditUnitConversion.Show()
             EditUnitConversion.TopMost = True
 
