@@ -148,6 +148,7 @@ L0:
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
 
         ' The default unit cannot be renamed, and it is checked before the permission query.
+        If UnitTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         If UnitTblDataGridView.CurrentRow.Cells(0).Value = "Unit Conversion" Then
             MsgBox("Can't Edit Default Unit")
             Exit Sub
@@ -186,6 +187,7 @@ L0:
 
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         ' The default unit is refused before any database work, including the permission query.
+        If UnitTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         If UnitTblDataGridView.CurrentRow.Cells(0).Value = "Unit Conversion" Then
             MsgBox("Can't Deete Default Unit")
             Exit Sub
