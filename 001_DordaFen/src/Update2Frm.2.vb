@@ -24,7 +24,7 @@ Partial Public Class Update2Frm
             ' The filter must be set before the comparison. If no setting exists for this voucher
             ' and branch, VoucherBranchTextBox will not show the branch name, and only then is a
             ' row added.
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Production'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Production'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 ' AddNew makes the new row current in the grid, so CurrentRow below is that new
                 ' row. The cell indexes follow the grid's column order.
@@ -42,7 +42,7 @@ Partial Public Class Update2Frm
             End If
 
             ' This block repeats the same check-then-add pattern for the next voucher type.
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Physical Stock'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Physical Stock'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Physical Stock"
@@ -55,7 +55,7 @@ Partial Public Class Update2Frm
                 VoucherSettingTBLTableAdapter.Update(DordaFenDBDataSet)
             End If
 
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Proforma Invoice'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Proforma Invoice'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Proforma Invoice"
@@ -67,7 +67,7 @@ Partial Public Class Update2Frm
                 VoucherSettingTBLBindingSource.EndEdit()
                 VoucherSettingTBLTableAdapter.Update(DordaFenDBDataSet)
             End If
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Project'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Project'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Project"
@@ -79,7 +79,7 @@ Partial Public Class Update2Frm
                 VoucherSettingTBLBindingSource.EndEdit()
                 VoucherSettingTBLTableAdapter.Update(DordaFenDBDataSet)
             End If
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Location Transfer'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Location Transfer'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Location Transfer"
@@ -91,7 +91,7 @@ Partial Public Class Update2Frm
                 VoucherSettingTBLBindingSource.EndEdit()
                 VoucherSettingTBLTableAdapter.Update(DordaFenDBDataSet)
             End If
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='JournalAdv'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='JournalAdv'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "JournalAdv"
@@ -105,7 +105,7 @@ Partial Public Class Update2Frm
             End If
             ' Receipt and Payment also get print and heading defaults in cells 3 to 7. The other
             ' voucher types fill only the name and branch.
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Receipt (Customers)'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Receipt (Customers)'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Receipt (Customers)"
@@ -121,7 +121,7 @@ Partial Public Class Update2Frm
                 VoucherSettingTBLTableAdapter.Update(DordaFenDBDataSet)
             End If
 
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Payment (Suppliers)'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Payment (Suppliers)'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Payment (Suppliers)"
@@ -137,7 +137,7 @@ Partial Public Class Update2Frm
                 VoucherSettingTBLTableAdapter.Update(DordaFenDBDataSet)
             End If
 
-            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Journal'and VoucherBranch ='" & BranchNameTextBox.Text & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName ='Journal'and VoucherBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If BranchNameTextBox.Text <> VoucherBranchTextBox.Text Then
                 SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                 VoucherSettingTBLDataGridView.CurrentRow.Cells(0).Value = "Journal"
@@ -152,7 +152,7 @@ Partial Public Class Update2Frm
 
             ' An empty StockLocBranchTextBox means this branch has no stock location, so a
             ' "<Default>" location is added. Cell 0 is not set here.
-            StockLocationHeadBindingSource.Filter = "StockLocBranch ='" & BranchNameTextBox.Text & "'"
+            StockLocationHeadBindingSource.Filter = "StockLocBranch ='" & BranchNameTextBox.Text.Replace("'", "''") & "'"
             If StockLocBranchTextBox.Text = "" Then
                 SelectNewRow(StockLocationHeadDataGridView, StockLocationHeadBindingSource.AddNew())
                 StockLocationHeadDataGridView.CurrentRow.Cells(1).Value = BranchNameTextBox.Text
