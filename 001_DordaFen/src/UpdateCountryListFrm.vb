@@ -20,6 +20,7 @@ Public Class UpdateCountryListFrm
     Private Sub UpdBtn_Click(sender As Object, e As EventArgs) Handles UpdBtn.Click
         Me.Cursor = Cursors.WaitCursor
         UpdBtn.Enabled = False
+        Try
 
         CountryListTBLBindingSource.Filter = "ConCountry ='BAHRAIN'"
         If ConCountryTextBox.Text <> "BAHRAIN" Then
@@ -876,8 +877,10 @@ Public Class UpdateCountryListFrm
             Me.StateListTBLTableAdapter.Update(Me.DordaFenDBDataSet)
         End If
 
+        Finally
         UpdBtn.Enabled = True
         Me.Cursor = Cursors.Default
+        End Try
 
         MsgBox("Country List Imported")
         Me.Close()
