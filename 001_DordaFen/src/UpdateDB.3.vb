@@ -2,14 +2,18 @@ Partial Public Class UpdateDB
     Inherits System.Windows.Forms.Form
 
     Private Sub UpdateDB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Any failure to connect or fill jumps to L0 without a message, leaving
-        ' LoadingTimeNumberTXT unset.
+        ' Any failure to connect or fill jumps to L0, which shows a message, leaves
+        ' LoadingTimeNumberTXT unset and disables the update controls.
         On Error GoTo L0
         ' The connection string has to be set before Fill runs.
         Me.DBverTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.DBverTBLTableAdapter.Fill(Me.DordaFenDBDataSet.DBverTBL)
         LoadingTimeNumberTXT.Text = UpdatingNumberTextBox.Text
+        Exit Sub
 L0:
+        MsgBox("Database could not be loaded: " & Err.Description)
+        Button1.Enabled = False
+        LinkLabel1.Enabled = False
     End Sub
 
     Private Sub DBverTBLBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles DBverTBLBindingNavigatorSaveItem.Click
@@ -38,8 +42,9 @@ L0:
             Label4.Visible = False
         Else
 
-            ' The only lock is this status text, and it is only as fresh as the Fill done when the
-            ' form loaded.
+            ' The only lock is this status text, so it is read again from the database just before
+            ' the check.
+            Me.DBverTBLTableAdapter.Fill(Me.DordaFenDBDataSet.DBverTBL)
             If DBUpdStatusTextBox.Text = "Started" Then
                 ' After this message, End stops the whole application, not just this form, so
                 ' nothing else gets to run.
@@ -79,7 +84,8 @@ L0:
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' If an upgrade is already marked running, none starts here; only the waiting panel and
-        ' Timer2 run.
+        ' Timer2 run. The status is read again from the database just before the check.
+        Me.DBverTBLTableAdapter.Fill(Me.DordaFenDBDataSet.DBverTBL)
         If DBUpdStatusTextBox.Text = "Started" Then
             startingpnl.Visible = True
             startingpnl.Dock = DockStyle.Fill
