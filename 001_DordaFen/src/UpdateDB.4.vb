@@ -12,8 +12,10 @@ Partial Public Class UpdateDB
             upcmd.Parameters.Clear()
             upcmd.Parameters.AddWithValue("@UpdatingNumber", Label1.Text)
             upcmd.ExecuteNonQuery()
-            upcon.Close()
         Catch ex As Exception
+            Throw
+        Finally
+            upcon.Close()
         End Try
     End Function
     Private Sub adminPass_TextChanged(sender As Object, e As EventArgs) Handles adminPass.TextChanged
