@@ -52,6 +52,7 @@ Public Class UpdateReminder
     ''' throws, the earlier columns stay saved and the form stays open.
     ''' </summary>
     Private Sub AddBtn_Click(sender As Object, e As EventArgs) Handles AddBtn.Click
+        Try
         con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
         If con.State = ConnectionState.Open Then
             con.Close()
@@ -114,6 +115,9 @@ Public Class UpdateReminder
         cmd.ExecuteNonQuery()
         con.Close()
         Me.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub UpdateReminder_Closed(sender As Object, e As EventArgs) Handles Me.Closed
