@@ -48,7 +48,7 @@ Public Class UpdateTotalCostValue
         For TRl = 1 To Val(TSRCu) - 1 Step 1
             ' Cell indexes follow the designer column order: cells 1 to 4 are voucher name, type,
             ' invoice number and branch.
-            Me.TransactionsTBLBindingSource.Filter = "MVoucherName ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherType ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value & "'and MInvNo ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value & "'and MBranch ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value & "'"
+            Me.TransactionsTBLBindingSource.Filter = "MVoucherName ='" & FilterText(TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value) & "'and MVoucherType ='" & FilterText(TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value) & "'and MInvNo ='" & FilterText(TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value) & "'and MBranch ='" & FilterText(TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value) & "'"
 
             Dim Inl As Integer
             For Inl = 0 To (TransactionsTBLDataGridView.RowCount - 1) Step 1
@@ -119,4 +119,8 @@ Public Class UpdateTotalCostValue
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Me.Hide()
     End Sub
+
+    Private Function FilterText(value As Object) As String
+        Return Convert.ToString(value).Replace("'", "''")
+    End Function
 End Class
