@@ -1858,6 +1858,9 @@ Partial Public Class UserAccount2
 
             Me.Cursor = Cursors.Default
             SvBtn.Enabled = True
+            For idx As Integer = Me.Controls.Count - 1 To 0 Step -1
+                Me.Controls(idx).Dispose()
+            Next
             Me.Controls.Clear()
             InitializeComponent()
             UserAccount2_Load(e, e)
@@ -1869,6 +1872,8 @@ Partial Public Class UserAccount2
             RectangleShape2.Top = 0
         Else
             MsgBox("Please Fill Compleatly")
+            Me.Cursor = Cursors.Default
+            SvBtn.Enabled = True
         End If
 
     End Sub
