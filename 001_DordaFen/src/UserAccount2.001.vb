@@ -33,6 +33,10 @@ Partial Public Class UserAccount2
         ' edit.
         Me.Validate()
         Me.UserAcc2BindingSource.EndEdit()
+        Me.UsrPrmissBindingSource.EndEdit()
+        Me.UsrPrmissBindingSource1.EndEdit()
+        Me.UsrPrmissBindingSource2.EndEdit()
+        Me.UsrPrmissBindingSource3.EndEdit()
         ' Writes every changed table in the DataSet, so permission edits are saved together with
         ' user edits.
         Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
