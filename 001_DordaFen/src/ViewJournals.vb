@@ -97,6 +97,7 @@ Public Class ViewJournals
     End Sub
 
     Private Sub LedgerVoucherTBLDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LedgerVoucherTBLDataGridView.CellDoubleClick
+        If Me.LedgerVoucherTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
         RecPayFrm.MdiParent = MdiMainFrm
         RecPayFrm.Show()
         ' Column 1 holds LedSinVoucherName and column 4 holds LedSinVoucherNo. Both are hidden but
