@@ -40,9 +40,13 @@ Public Class ViewTransactions
     Private Sub TransactionsTBLBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransactionsTBLBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push pending grid edits into the DataTable before UpdateAll writes
         ' it.
-        Me.Validate()
-        Me.TransactionsTBLBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
+        Try
+            Me.Validate()
+            Me.TransactionsTBLBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 
@@ -60,12 +64,13 @@ Public Class ViewTransactions
     End Sub
 
     ''' <summary>
-    ''' Timer1 starts enabled at 500 ms and disables itself at the end, so this load runs once after
+    ''' Timer1 starts enabled at 500 ms and disables itself first, so this load runs once after
     ''' the form opens. A MoveLbl text other than the four below loads nothing, and the totals come
     ''' from whatever rows the grid already holds.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim calskncTot As String
+        Timer1.Enabled = False
         ' The "Inventory" screen lists "Job Card" vouchers. Each branch sets the connection string
         ' from Form1 before filling.
         If MoveLbl.Text = "Inventory" Then
@@ -132,6 +137,7 @@ Public Class ViewTransactions
     End Sub
 
     Private Sub TransactionsTBLDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles TransactionsTBLDataGridView.DoubleClick
+        If TransactionsTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
         MainTransaction2.MdiParent = MdiMainFrm
         MainTransaction2.Width = MdiMainFrm.Width - 75
         MainTransaction2.Height = MdiMainFrm.Height - 125
