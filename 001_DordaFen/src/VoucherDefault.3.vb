@@ -28,7 +28,7 @@ Partial Public Class VoucherDefault
             ' Narrows the settings to the one row for this voucher name and branch. The
             ' Validate/EndEdit/Update below then save the edits made through this filtered binding
             ' source.
-            VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & Voucher22.Text & "'and VoucherBranch ='" & BranchHeadTblDataGridView.CurrentRow.Cells(0).Value & "'"
+            VoucherSettingTBLBindingSource.Filter = "VoucherName = '" & Voucher22.Text.Replace("'", "''") & "'and VoucherBranch ='" & Convert.ToString(BranchHeadTblDataGridView.CurrentRow.Cells(0).Value).Replace("'", "''") & "'"
 
             ' Only the exact texts "Vouchers" and "Journals" do anything. Any other value skips
             ' the save for every branch, but the menu still reloads and the form still closes.
