@@ -65,7 +65,7 @@ L0:
 L1:
         On Error GoTo -1
         'TO SHOW CURRENCY AS SELECTED PREFERENCES
-        On Error GoTo L2
+        On Error Resume Next
         Dim paths As String = My.Application.Info.DirectoryPath
         Dim fpaths As String = paths & "\Currency01.dll"
         Dim dscs As String
@@ -163,6 +163,7 @@ L1:
         dscs12 = gens12.ReadLine
         Currency12.Text = dscs12
         gens12.Close()
+        On Error GoTo L2
 L2:
         On Error GoTo -1
         ' "Save" on these labels marks that part of the shift as already saved, so its amounts are
