@@ -274,74 +274,92 @@ Partial Public Class ZReportPOS
         ZOpeningCashLabel2.Text = String.Format(myFormat, CDbl(ZOpeningCashLabel2.Text))
         ZOpeningCashLabel2.Text = ZOpeningCashLabel2.Text.Replace(",", "")
 L0:
+        On Error GoTo -1
         On Error GoTo L1
         ZCashSalesLabel1.Text = String.Format(myFormat, CDbl(ZCashSalesLabel1.Text))
         ZCashSalesLabel1.Text = ZCashSalesLabel1.Text.Replace(",", "")
 L1:
+        On Error GoTo -1
         On Error GoTo L2
         ZCashReturnLabel1.Text = String.Format(myFormat, CDbl(ZCashReturnLabel1.Text))
         ZCashReturnLabel1.Text = ZCashReturnLabel1.Text.Replace(",", "")
 L2:
+        On Error GoTo -1
         On Error GoTo L3
         ZNetCashSalesLabel1.Text = String.Format(myFormat, CDbl(ZNetCashSalesLabel1.Text))
         ZNetCashSalesLabel1.Text = ZNetCashSalesLabel1.Text.Replace(",", "")
 L3:
+        On Error GoTo -1
         On Error GoTo L4
         ZNetCashLabel1.Text = String.Format(myFormat, CDbl(ZNetCashLabel1.Text))
         ZNetCashLabel1.Text = ZNetCashLabel1.Text.Replace(",", "")
 L4:
+        On Error GoTo -1
         On Error GoTo L5
         ZOpeningBankLabel2.Text = String.Format(myFormat, CDbl(ZOpeningBankLabel2.Text))
         ZOpeningBankLabel2.Text = ZOpeningBankLabel2.Text.Replace(",", "")
 L5:
+        On Error GoTo -1
         On Error GoTo L6
         ZBankSalesLabel1.Text = String.Format(myFormat, CDbl(ZBankSalesLabel1.Text))
         ZBankSalesLabel1.Text = ZBankSalesLabel1.Text.Replace(",", "")
 L6:
+        On Error GoTo -1
         On Error GoTo L7
         ZBankReturnLabel1.Text = String.Format(myFormat, CDbl(ZBankReturnLabel1.Text))
         ZBankReturnLabel1.Text = ZBankReturnLabel1.Text.Replace(",", "")
 L7:
+        On Error GoTo -1
         On Error GoTo L8
         ZNetBankSalesLabel1.Text = String.Format(myFormat, CDbl(ZNetBankSalesLabel1.Text))
         ZNetBankSalesLabel1.Text = ZNetBankSalesLabel1.Text.Replace(",", "")
 L8:
+        On Error GoTo -1
         On Error GoTo L9
         ZNetBankLabel1.Text = String.Format(myFormat, CDbl(ZNetBankLabel1.Text))
         ZNetBankLabel1.Text = ZNetBankLabel1.Text.Replace(",", "")
 L9:
+        On Error GoTo -1
         On Error GoTo L10
         ZOpeningCashLabel4.Text = String.Format(myFormat, CDbl(ZOpeningCashLabel4.Text))
         ZOpeningCashLabel4.Text = ZOpeningCashLabel4.Text.Replace(",", "")
 L10:
+        On Error GoTo -1
         On Error GoTo L11
         ZOpeningBankLabel4.Text = String.Format(myFormat, CDbl(ZOpeningBankLabel4.Text))
         ZOpeningBankLabel4.Text = ZOpeningBankLabel4.Text.Replace(",", "")
 L11:
+        On Error GoTo -1
         On Error GoTo L12
         ZNetCashSalesLabel3.Text = String.Format(myFormat, CDbl(ZNetCashSalesLabel3.Text))
         ZNetCashSalesLabel3.Text = ZNetCashSalesLabel3.Text.Replace(",", "")
 L12:
+        On Error GoTo -1
         On Error GoTo L13
         ZNetBankSalesLabel3.Text = String.Format(myFormat, CDbl(ZNetBankSalesLabel3.Text))
         ZNetBankSalesLabel3.Text = ZNetBankSalesLabel3.Text.Replace(",", "")
 L13:
+        On Error GoTo -1
         On Error GoTo L14
         ZCollectionSysLabel1.Text = String.Format(myFormat, CDbl(ZCollectionSysLabel1.Text))
         ZCollectionSysLabel1.Text = ZCollectionSysLabel1.Text.Replace(",", "")
 L14:
+        On Error GoTo -1
         On Error GoTo L15
         ZClosingCashLabel2.Text = String.Format(myFormat, CDbl(ZClosingCashLabel2.Text))
         ZClosingCashLabel2.Text = ZClosingCashLabel2.Text.Replace(",", "")
 L15:
+        On Error GoTo -1
         On Error GoTo L16
         ZClosingBankLabel2.Text = String.Format(myFormat, CDbl(ZClosingBankLabel2.Text))
         ZClosingBankLabel2.Text = ZClosingBankLabel2.Text.Replace(",", "")
 L16:
+        On Error GoTo -1
         On Error GoTo L17
         ZCollectionCountedLabel1.Text = String.Format(myFormat, CDbl(ZCollectionCountedLabel1.Text))
         ZCollectionCountedLabel1.Text = ZCollectionCountedLabel1.Text.Replace(",", "")
 L17:
+        On Error GoTo -1
         On Error GoTo L18
         ZVariationsLabel1.Text = String.Format(myFormat, CDbl(ZVariationsLabel1.Text))
         ZVariationsLabel1.Text = ZVariationsLabel1.Text.Replace(",", "")
