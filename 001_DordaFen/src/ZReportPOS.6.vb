@@ -32,8 +32,8 @@ Partial Public Class ZReportPOS
         For i As Integer = 0 To DataGridView1.RowCount - 1
             'Transfer data to datagridveiw
             SelectNewRow(MOPSummaryDataGridView, MOPSummaryBindingSource.AddNew())
-            MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(i).Cells(4).Value
-            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(i).Cells(7).Value
+            MOPSummaryDataGridView.CurrentRow.Cells(0).Value = DataGridView1.Rows(i).Cells(7).Value
+            MOPSummaryDataGridView.CurrentRow.Cells(1).Value = DataGridView1.Rows(i).Cells(4).Value
         Next
 
         'remove duplicate rows
