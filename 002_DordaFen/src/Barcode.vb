@@ -15,6 +15,7 @@ Public Class Barcode
     Dim pic As New Bitmap(190, 190)
     Dim gfx As Graphics = Graphics.FromImage(pic)
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If String.IsNullOrEmpty(TextBox1.Text) Then Return
         Dim barWriter As New BarcodeWriter() With {.Format = BarcodeFormat.CODE_128}
         PictureBox1.Image = barWriter.Write(TextBox1.Text)
     End Sub
