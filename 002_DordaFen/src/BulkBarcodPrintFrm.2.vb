@@ -164,7 +164,7 @@ Partial Public Class BulkBarcodPrintFrm
             Return
         End If
 
-        SavePrintSelection("BulkBarcodeVoucher.dll", VoucherCmb.Text)
+        SavePrintSelection("BulkBarcodeVoucher.dll", VoucherCmb.GetItemText(VoucherCmb.SelectedItem))
     End Sub
 #End Region
 
