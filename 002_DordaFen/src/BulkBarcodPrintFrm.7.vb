@@ -11,6 +11,7 @@ Partial Public Class BulkBarcodPrintFrm
     Inherits Form
 
     Private Async Sub PrintRows(rows As IEnumerable, cancellationToken As CancellationToken)
+        Try
 
         For Each row As Object In rows
             cancellationToken.ThrowIfCancellationRequested()
@@ -52,6 +53,8 @@ Partial Public Class BulkBarcodPrintFrm
             cancellationToken.ThrowIfCancellationRequested()
 
         Next
+        Catch ex As OperationCanceledException
+        End Try
 
 
     End Sub
