@@ -504,14 +504,14 @@ Partial Public Class DayBookV2frm
 
     Private Sub PrintPreviewRenderingComplete(sender As Object, e As RenderingCompleteEventArgs) _
         Handles ReportViewer1.RenderingComplete
-        ' Ignores events after the preview was invalidated, while the form is closing, or from a
-        ' cancelled render.
-        If Not printPreviewReady OrElse IsDisposed OrElse Disposing OrElse TypeOf e.Exception Is OperationCanceledException Then
+        ' Ignores events after the preview was invalidated or while the form is closing. A
+        ' cancelled render only re-enables Print.
+        If Not printPreviewReady OrElse IsDisposed OrElse Disposing Then
             Return
         End If
         printPreviewRendering = False
         PrintBtn.Enabled = Not isLoading AndAlso LedgerMainTBLBindingSource.DataSource IsNot Nothing
-        If e.Exception IsNot Nothing Then
+        If e.Exception IsNot Nothing AndAlso Not TypeOf e.Exception Is OperationCanceledException Then
             printPreviewReady = False
             TabControl1.SelectedTab = TabPage1
             ShowReportMessage("Unable to render the daybook print preview. Click Print to retry.")
