@@ -100,33 +100,26 @@ Public Class EditRack
             con.Close()
         End If
         con.Open()
+        Dim tran As SqlTransaction = con.BeginTransaction()
+        Try
         cmd = con.CreateCommand
+        cmd.Transaction = tran
         cmd.CommandType = CommandType.Text
         cmd.CommandText = "Update TransactionsTBL SET MRack = @NewRack where MRack = @OldRack"
         cmd.Parameters.AddWithValue("@NewRack", RackTxt.Text)
         cmd.Parameters.AddWithValue("@OldRack", oldrack.Text)
         cmd.ExecuteNonQuery()
-        con.Close()
 
-        con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
-        If (con.State = ConnectionState.Open) Then
-            con.Close()
-        End If
-        con.Open()
         cmd = con.CreateCommand
+        cmd.Transaction = tran
         cmd.CommandType = CommandType.Text
         cmd.CommandText = "Update ItemHeadTbl SET ItemRack = @NewRack where ItemRack = @OldRack"
         cmd.Parameters.AddWithValue("@NewRack", RackTxt.Text)
         cmd.Parameters.AddWithValue("@OldRack", oldrack.Text)
         cmd.ExecuteNonQuery()
-        con.Close()
 
-        con.ConnectionString = Form1.DTConText.Text & ";Persist Security Info=True"
-        If (con.State = ConnectionState.Open) Then
-            con.Close()
-        End If
-        con.Open()
         cmd = con.CreateCommand
+        cmd.Transaction = tran
         cmd.CommandType = CommandType.Text
         ' The rack row is renamed last, after items and transactions. Every update matches on the
         ' name in oldrack, which sits outside the visible client area, so it must hold the current
@@ -135,6 +128,12 @@ Public Class EditRack
         cmd.Parameters.AddWithValue("@NewRack", RackTxt.Text)
         cmd.Parameters.AddWithValue("@OldRack", oldrack.Text)
         cmd.ExecuteNonQuery()
+        tran.Commit()
+        Catch
+        tran.Rollback()
+        con.Close()
+        Throw
+        End Try
         con.Close()
         ' Reloads the rack list only when it is open, so it shows the new name.
         If RackList.Visible = True Then
