@@ -7,6 +7,9 @@ Public Class FTP_MainFrm
     Private mousex As Integer
     Private mousey As Integer
     Private publicWebRoot As String
+    Private downloadFailed As Boolean
+    Private deleteFailed As Boolean
+    Private ftpFolders As New HashSet(Of String)()
     ''' <summary>
     ''' These initializers run once per form instance, so changes made later in the main form's FTP
     ''' fields are not seen by this instance.
@@ -135,7 +138,7 @@ Public Class FTP_MainFrm
         Return False
     End Function
     ''' <summary>
-    ''' The name is the last space-separated token of a LIST line, so "drwxr-xr-x 2 u g 4096 Mar 4
+    ''' The name is the rest of a LIST line after its fixed fields, so "drwxr-xr-x 2 u g 4096 Mar 4
     ''' 10:55 docs" yields "docs" and the tag becomes ftpPath &amp; "docs".
     ''' </summary>
     Private Sub LoadFTPSubItems(parentNode As TreeNode)
@@ -145,8 +148,8 @@ Public Class FTP_MainFrm
         Dim ftpItems = GetFTPListDetailed(ftpPath) ' ← dùng LIST thay vì NLST
 
         For Each itemDetail As String In ftpItems
-            Dim parts = itemDetail.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            Dim name As String = parts(parts.Length - 1) ' ← phần tên nằm cuối cùng
+            Dim parts = itemDetail.Split(New Char() {" "c}, If(itemDetail.Length > 0 AndAlso Char.IsDigit(itemDetail(0)), 4, 9), StringSplitOptions.RemoveEmptyEntries)
+            Dim name As String = parts(parts.Length - 1).TrimStart() ' ← phần tên nằm cuối cùng
             Dim fullPath As String = ftpPath & name
 
             Dim subNode As New TreeNode(name)
@@ -156,6 +159,9 @@ Public Class FTP_MainFrm
                 ' A folder gets one placeholder child so the tree shows an expand glyph, and its
                 ' real contents are fetched only on first expand.
                 subNode.Nodes.Add("Loading...") ' thêm giả lập nhằm hiện (+) để mở
+                ftpFolders.Add(fullPath)
+            Else
+                ftpFolders.Remove(fullPath)
             End If
 
             parentNode.Nodes.Add(subNode)
@@ -172,10 +178,11 @@ Public Class FTP_MainFrm
         End If
     End Sub
     ''' <summary>
-    ''' FileMode.Create replaces an existing local file of the same name. Failures are only reported
-    ''' by a message, and nothing is returned to the caller.
+    ''' FileMode.Create replaces an existing local file of the same name. Failures are reported
+    ''' by a message and recorded in downloadFailed.
     ''' </summary>
     Public Sub DownloadFileFromFTP(ftpFilePath As String, localSavePath As String)
+        downloadFailed = False
         Try
             Dim request As FtpWebRequest = DirectCast(WebRequest.Create(ftpFilePath), FtpWebRequest)
             request.Method = Net.WebRequestMethods.Ftp.DownloadFile
@@ -193,6 +200,7 @@ Public Class FTP_MainFrm
             End Using
 
         Catch ex As Exception
+            downloadFailed = True
             MessageBox.Show("Download Failed: " & ex.Message)
         End Try
     End Sub
@@ -212,6 +220,7 @@ Public Class FTP_MainFrm
                 Exit Sub
             End If
             DownloadFileFromFTP(ftpPath, localSavePath)
+            If downloadFailed Then Exit Sub
 
             MessageBox.Show("✅ Downloaded Successfully!" & vbCrLf & localSavePath)
         End If
@@ -281,6 +290,7 @@ Public Class FTP_MainFrm
 
                 ' Gọi tải file
                 DownloadFileFromFTP(ftpFilePath, savePath)
+                If downloadFailed Then Exit Sub
 
                 MessageBox.Show("✅ Download completed!" & vbCrLf & savePath,
                                 "FTP Download", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -305,6 +315,7 @@ Public Class FTP_MainFrm
         Return target
     End Function
     Public Sub DeleteFromFTP(ftpPath As String, isDirectory As Boolean)
+        deleteFailed = False
         Try
             Dim request As FtpWebRequest = DirectCast(WebRequest.Create(ftpPath), FtpWebRequest)
 
@@ -324,6 +335,7 @@ Public Class FTP_MainFrm
             End Using
 
         Catch ex As Exception
+            deleteFailed = True
             MessageBox.Show("❌ Delete Failed:" & vbCrLf & ex.Message)
         End Try
     End Sub
@@ -344,7 +356,7 @@ Public Class FTP_MainFrm
 
         Dim ftpPath As String = selectedNode.Tag.ToString()
 
-        Dim isFolder As Boolean = Not IO.Path.HasExtension(selectedNode.Text)
+        Dim isFolder As Boolean = ftpFolders.Contains(ftpPath)
 
         ' Confirm dialog
         Dim result = MessageBox.Show("Are you sure you want to delete:" & vbCrLf & selectedNode.Text,
@@ -362,7 +374,7 @@ Public Class FTP_MainFrm
         LoadFTPSubItems(parentNode)
         parentNode.Expand()
 
-        MessageBox.Show("✅ Deleted successfully!", "FTP Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If Not deleteFailed Then MessageBox.Show("✅ Deleted successfully!", "FTP Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub SelectBtn_Click(sender As Object, e As EventArgs) Handles SelectBtn.Click
