@@ -30,14 +30,14 @@ Partial Public Class FinanceReportFrm
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "TOTAL ASSETS"
         '***************************************************************************************
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & VB.Val(AssetDrBal)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & CDbl(AssetDrBal)
         '***************************************************************************************
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & VB.Val(AssetCrBal)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & CDbl(AssetCrBal)
         '***************************************************************************************
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' Net asset total is debit minus credit, e.g. Dr 500 and Cr 200 show "Total : 300".
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (VB.Val(AssetDrBal) - VB.Val(AssetCrBal))
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (CDbl(AssetDrBal) - CDbl(AssetCrBal))
         '***************************************************************************************
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
