@@ -27,9 +27,9 @@ Partial Public Class FinanceReportFrm
                 End If
             Next
 
-            ' Rows.Count includes the new-row placeholder when the grid allows adding rows, which
-            ' exports as a row of blanks.
-            Dim rowCount As Integer = dgv.Rows.Count
+            ' Rows.Count includes the new-row placeholder when the grid allows adding rows, so it
+            ' is left out of the count.
+            Dim rowCount As Integer = If(dgv.NewRowIndex >= 0, dgv.Rows.Count - 1, dgv.Rows.Count)
             Dim colCount As Integer = visibleColumnsIndices.Count
             ' VB array bounds are upper indices. Row 0 holds the headers and rows 1 to rowCount
             ' hold the data. For example, 10 rows and 3 visible columns give an 11 x 3 array.
