@@ -5,7 +5,7 @@ Partial Public Class FinanceReportFrm
 
 #Region "SetTittle"
     ''' <summary>
-    ''' Any exception, including one from the report build in ClearTbl, ends here without a message,
+    ''' Any exception, including one from the report build in ClearTbl, ends here with a message,
     ''' and a failed update skips the report build.
     ''' </summary>
     Private Sub SetTittle()
@@ -17,7 +17,7 @@ Partial Public Class FinanceReportFrm
 
                 Using command As New SqlCommand(query, connection)
                     ' Add parameters
-                    command.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+                    command.Parameters.AddWithValue("@Branch", BranchCombo.Text)
                     command.Parameters.AddWithValue("@Title", pvtittle.Text)
                     Dim dateRange As String = StartDate.Value.ToString("dd-MM-yyyy") & " To " & EndDate.Value.ToString("dd-MM-yyyy")
                     command.Parameters.AddWithValue("@DateRange", dateRange)
@@ -30,6 +30,7 @@ Partial Public Class FinanceReportFrm
             End Using
             ClearTbl()
         Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
         End Try
     End Sub
 
@@ -68,8 +69,8 @@ Partial Public Class FinanceReportFrm
 
         ' DataView filter date literals between # are read as month/day/year, hence this format
         ' rather than the dd-MM-yyyy used for display.
-        Dim FromDate As String = StartDate.Value.ToString("MM/dd/yyyy")
-        Dim ToDate As String = EndDate.Value.ToString("MM/dd/yyyy")
+        Dim FromDate As String = StartDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        Dim ToDate As String = EndDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         If AllCheck.Checked = True Then
             ' Prior-year balances apply only when StartDate equals a financial year's
@@ -125,8 +126,8 @@ Partial Public Class FinanceReportFrm
         Me.ReportTittleTableAdapter.Fill(DordaFenDBDataSet.ReportTittle)
         ReportTittleBindingSource.Filter = "RptBranch = '" & BranchCombo.Text & "'"
 
-        Dim FromDate As String = StartDate.Value.ToString("MM/dd/yyyy")
-        Dim ToDate As String = EndDate.Value.ToString("MM/dd/yyyy")
+        Dim FromDate As String = StartDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        Dim ToDate As String = EndDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         If AllCheck.Checked = True Then
             FinancialYearTBLBindingSource.Filter = "NextFyYearStartDate = #" & FromDate & "# AND Branch = 'All'"
