@@ -43,7 +43,7 @@ Partial Public Class FinanceReportFrm
                             openingStock = Convert.ToDecimal(result)
                         End If
 
-                        ' Any exception in this Try is caught and dropped, so no stock rows and no
+                        ' Any exception in this Try is caught and shown, and no stock rows and no
                         ' totals are added.
                         SqlConnection.Close()
 
@@ -62,6 +62,7 @@ Partial Public Class FinanceReportFrm
                 End Using
 
             Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show(ex.Message)
             End Try
         Else
             Try
@@ -105,6 +106,7 @@ Partial Public Class FinanceReportFrm
                 End Using
 
             Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show(ex.Message)
             End Try
 
         End If
@@ -158,6 +160,7 @@ Partial Public Class FinanceReportFrm
                 End Using
 
             Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show(ex.Message)
             End Try
         Else
             Try
@@ -201,6 +204,7 @@ Partial Public Class FinanceReportFrm
 
 
             Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
