@@ -134,7 +134,7 @@ Public Class FourceDeleteTransactions
         MdiMainFrm.MainDate.Value = CurrentDateTime
         MdiMainFrm.MainTime.Value = CurrentDateTime
         ' This uses the main form's connection text, not Form1's like the deletes.
-        Dim connection7 As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";" + "Persist Security Info=True")
+        Using connection7 As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";" + "Persist Security Info=True")
         If connection7.State = ConnectionState.Open Then
             connection7.Close()
         End If
@@ -170,6 +170,7 @@ Public Class FourceDeleteTransactions
             End If
             connection7.Close()
         End Using
+        End Using
     End Function
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         NoteLBL.Text = 2
@@ -182,10 +183,14 @@ Public Class FourceDeleteTransactions
         ' The number is increased before deleting, so the From number itself is skipped. For
         ' example, From 10 and To 13 deletes 11, 12 and 13. Val turns non-numeric text into 0, so
         ' an empty From starts at 1.
+        If Val(FromVCno.Text) >= Val(ToVcNo.Text) Then
+            Timer1.Enabled = False
+            Exit Sub
+        End If
         FromVCno.Text = Val(FromVCno.Text) + 1
         vcnotxt.Text = FromVCno.Text
         DeleteVC()
-        ' The timer stops only when the number equals To exactly.
+        ' The timer stops when the number equals To, or before deleting if it has already reached To.
         If Val(FromVCno.Text) = Val(ToVcNo.Text) Then
             Timer1.Enabled = False
             MsgBox("Deleted")
