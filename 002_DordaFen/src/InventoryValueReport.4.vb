@@ -121,7 +121,7 @@ Partial Public Class InventoryValueReport
         If previous IsNot Nothing AndAlso previous.Value IsNot Nothing Then
             ' FindIndex returns -1 when no option matches exactly. Math.Max below then selects
             ' index 0, the "All" option.
-            selectIndex = options.FindIndex(Function([option]) [option].Value = previous.Value)
+            selectIndex = options.FindIndex(Function([option]) [option].Value IsNot Nothing AndAlso StringComparer.CurrentCultureIgnoreCase.Equals([option].Value, previous.Value))
         End If
 
         combo.BeginUpdate()
