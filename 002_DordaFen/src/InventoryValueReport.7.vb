@@ -127,10 +127,10 @@ Partial Public Class InventoryValueReport
             If InventoryTrackingDecimal(ledger, If(debitDirection, "LedCr", "LedDr")) <> Decimal.Zero Then
                 Throw New InvalidOperationException("The Inventory ledger has an unexpected debit/credit direction. Reconcile the original voucher first.")
             End If
-            ' Sums every reported row on this branch, inbound and outbound alike, so a transfer's
+            ' Sums every reported non-service row on this branch, inbound and outbound alike, so a transfer's
             ' source ledger is valued from the outbound line and the destination ledger from the
             ' inbound line.
-            Dim ledgerCost = InventoryCostMoney(items.Rows.Cast(Of DataRow).Where(Function(r) {"Value", "Backtracking", "Tracking"}.Contains(r("MReportType")?.ToString(), StringComparer.Ordinal) AndAlso CStr(If(r.IsNull("MBranch"), "", r("MBranch"))) = ledgerBranch).Sum(Function(r) InventoryMovementValue(InventoryTrackingDecimal(r, "MTotalCost"))))
+            Dim ledgerCost = InventoryCostMoney(items.Rows.Cast(Of DataRow).Where(Function(r) {"Value", "Backtracking", "Tracking"}.Contains(r("MReportType")?.ToString(), StringComparer.Ordinal) AndAlso Not InventoryCostSameText(InventoryCostText(r, "MModeOfItem"), "SERVICES") AndAlso CStr(If(r.IsNull("MBranch"), "", r("MBranch"))) = ledgerBranch).Sum(Function(r) InventoryMovementValue(InventoryTrackingDecimal(r, "MTotalCost"))))
             ' Each branch's ledger must carry the inbound total. For example, a corrected cost of
             ' 120 must give 120 at both source and destination, or the plan is refused.
             If isTransfer AndAlso ledgerCost <> inventoryCost Then Throw New InvalidOperationException("Source and destination transfer costs differ. Reconcile the transfer before correcting its cost.")
