@@ -38,11 +38,6 @@ Partial Public Class InventoryValueReport
                                 item(column) = focRow(column)
                             Next
                         Next
-                        Dim touchedFocRows = correction.Items.Concat(correction.Ledgers).Concat({voucher})
-                        If Not touchedFocRows.Any(Function(r) r.Table.Columns.Cast(Of DataColumn)().Any(Function(c) c.AllowDBNull AndAlso
-                            (c.ColumnName.Equals("Date", StringComparison.OrdinalIgnoreCase) OrElse c.ColumnName.Equals("Time", StringComparison.OrdinalIgnoreCase) OrElse c.ColumnName.Equals("UserName", StringComparison.OrdinalIgnoreCase)))) Then
-                            Return correction.Items.Select(Function(r) CInt(r("MID"))).ToList()
-                        End If
                     End If
                     ' The inventory lock is checked only when ledger rows will change. A voucher
                     ' dated on or before the lock date is refused.
