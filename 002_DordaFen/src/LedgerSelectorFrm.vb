@@ -86,6 +86,10 @@ Public Class LedgerSelectorFrm
         If (MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase" Or MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Return") Then
 
 
+            If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
+
             ' AddNew makes the new row current, so every CurrentRow write below lands on the new
             ' line.
             MainTransaction2.TransactionsTBLBindingSource.AddNew()
@@ -191,15 +195,27 @@ Public Class LedgerSelectorFrm
         If ItemSearchModeComboBox.Text = ("Search By Name") Then
             ' Single quotes are doubled so that a quote typed in the search does not break the
             ' filter expression. Empty text gives '%%', which matches every non-null name.
-            LedgerHeadTblBindingSource.Filter = "LedName" & " Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedName" & " Like '%" & EscapeLikeValue(SearchText2.Text).Replace("'", "''") & "%'"
         End If
 
 
         ' If the mode matches neither item, the filter is left as it was.
         If ItemSearchModeComboBox.Text = ("Search By ID") Then
-            LedgerHeadTblBindingSource.Filter = "LedgID" & " Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+            LedgerHeadTblBindingSource.Filter = "LedgID" & " Like '%" & EscapeLikeValue(SearchText2.Text).Replace("'", "''") & "%'"
         End If
     End Sub
+
+    Private Function EscapeLikeValue(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub LedgerHeadTblDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles LedgerHeadTblDataGridView.CellContentClick
 
