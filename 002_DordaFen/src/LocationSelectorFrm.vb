@@ -39,13 +39,14 @@ Public Class LocationSelectorFrm
         ' empty cells are never removed.
         For i As Integer = StockLocationHeadDataGridView.Rows.Count - 1 To 0 Step -1
             Dim value As Object = StockLocationHeadDataGridView.Rows(i).Cells(0).Value
-            If value Is Nothing Then
+            If value Is Nothing OrElse IsDBNull(value) Then
                 Continue For
             End If
             If Not positionHash.Add(value.ToString()) Then
                 StockLocationHeadDataGridView.Rows.RemoveAt(i)
             End If
         Next
+        Me.DordaFenDBDataSet.StockLocationHead.AcceptChanges()
     End Sub
 
     Private Sub StockLocationHeadBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles StockLocationHeadBindingNavigatorSaveItem.Click
