@@ -169,13 +169,15 @@ Partial Public Class ModernDashboardFrm
             PopulateStatementAges()
             ' Capture the range text before the report loads, so the status line names the dates
             ' that were requested.
-            statementFrom = statementFromPicker.Value.ToString("dd MMM yyyy")
-            statementTo = statementToPicker.Value.ToString("dd MMM yyyy")
+            Dim fromDate = statementFromPicker.Value.Date
+            Dim toDate = statementToPicker.Value.Date
+            statementFrom = fromDate.ToString("dd MMM yyyy")
+            statementTo = toDate.ToString("dd MMM yyyy")
 
             report = Await Task.Run(
                 Function() LoadStatementReport(username, connection, choices.SelectedPartyId,
-                                                statementIsSupplier, statementFromPicker.Value.Date,
-                                                statementToPicker.Value.Date, cancellation.Token),
+                                                statementIsSupplier, fromDate,
+                                                toDate, cancellation.Token),
                 cancellation.Token)
             ' Same staleness check as for the choices, repeated after the second await.
             If statementRequest IsNot cancellation OrElse cancellation.IsCancellationRequested Then Return
@@ -184,9 +186,9 @@ Partial Public Class ModernDashboardFrm
             ApplyStatementSearch()
 
             SetBadge(statementBadge, "Ready", LegendText)
-            statementStatusLabel.Text = statementIsSupplier AndAlso statementVoucherMode _
+            Dim showPartyType As Boolean = statementIsSupplier AndAlso statementVoucherMode _
                                       AndAlso Madad.applyGL = True AndAlso Madad.applyStatement = True
-            statementStatusLabel.Text &= If(statementStatusLabel.Text, "Showing " & StatementPartyTypeName, "")
+            statementStatusLabel.Text = If(showPartyType, "Showing " & StatementPartyTypeName, "")
             statementStatusLabel.Text &= " Statement for " & statementFrom & " to " & statementTo
         Catch ex As OperationCanceledException
         Catch ex As Exception
