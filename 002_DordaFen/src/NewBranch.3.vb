@@ -6,6 +6,7 @@ Partial Public Class NewBranch
     Private Sub ApplyBranchBackgroundColor()
         ' A name that isn't a known colour gives a colour with ARGB value zero.
         Dim fillColor As Color = Color.FromName(BackColorCmb.Text)
+        If fillColor.A = 0 Then Return
 
         Me.BackColor = fillColor
 
