@@ -114,9 +114,9 @@ Public Class NewCategoryFrm2
             con2.Close()
 
 
-            ' Sname stays Nothing when no row matched, and VB string = treats Nothing as "". So an
-            ' empty name shows "Category already exist" before the fill check at 555 is reached.
-            If CategNewText.Text = Sname Then
+            ' Sname stays Nothing when no row matched, and VB string = treats Nothing as "". So the
+            ' name is compared only when a row was read, and an empty name reaches the fill check.
+            If Sname IsNot Nothing AndAlso CategNewText.Text = Sname Then
                 MsgBox("Category already exist")
             Else
                 If CategNewText.Text = "" Or ComboBox1.Text = "" Then
@@ -234,6 +234,8 @@ values(
                 NewFile = selPath + txtName
 
                 If NewImportImg.Text <> "" Then
+                    If ItemImagePictureBox1.Image IsNot Nothing Then ItemImagePictureBox1.Image.Dispose()
+                    ItemImagePictureBox1.Image = Nothing
                     ' With DoNothing, cancelling the overwrite prompt returns without an
                     ' exception.
                     FileIO.FileSystem.CopyFile _
@@ -335,7 +337,7 @@ L1:
             con2.Close()
 
 
-            If CategNewText.Text = Sname Then
+            If Sname IsNot Nothing AndAlso CategNewText.Text = Sname Then
                 MsgBox("Category already exist")
             Else
                 If CategNewText.Text = "" Or ComboBox1.Text = "" Then
