@@ -1293,7 +1293,7 @@ Partial Class NewPartyHead
         '
         Me.StreetTXT.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.StreetTXT.Location = New System.Drawing.Point(382, 133)
-        Me.StreetTXT.MaxLength = DatabaseTimeout
+        Me.StreetTXT.MaxLength = 60
         Me.StreetTXT.Name = "StreetTXT"
         Me.StreetTXT.Size = New System.Drawing.Size(143, 20)
         Me.StreetTXT.TabIndex = 16
