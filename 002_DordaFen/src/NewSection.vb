@@ -238,7 +238,7 @@ values(
                         ' Clearing and re-running InitializeComponent builds fresh controls, which
                         ' empties the name box for the next entry; the WithEvents fields rebind
                         ' the handlers to the new controls.
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewSection_Load(e, e)
                         ' Activated does not fire again while the form keeps focus, so the border
@@ -252,7 +252,7 @@ values(
                         EditItemFrm.SectionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                         EditItemFrm.SectionsTBLTableAdapter.Fill(EditItemFrm.DordaFenDBDataSet.SectionsTBL)
                         EditItemFrm.SectionCmb.Text = Me.ManufactTxt.Text
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewSection_Load(e, e)
                         RectangleShape2.Width = Me.Width
@@ -264,7 +264,7 @@ values(
                         NewProperty.SectionsTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                         NewProperty.SectionsTBLTableAdapter.Fill(NewProperty.DordaFenDBDataSet.SectionsTBL)
                         NewProperty.SectionCmb.Text = Me.ManufactTxt.Text
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewSection_Load(e, e)
                         RectangleShape2.Width = Me.Width
@@ -272,7 +272,7 @@ values(
                         RectangleShape2.Left = 0
                         RectangleShape2.Top = 0
                     Else
-                        Me.Controls.Clear()
+                        ClearAndDisposeControls()
                         InitializeComponent()
                         NewSection_Load(e, e)
                         RectangleShape2.Width = Me.Width
@@ -284,6 +284,16 @@ values(
             End If
         End If
 
+    End Sub
+
+    Private Sub ClearAndDisposeControls()
+        Dim removed(Me.Controls.Count - 1) As System.Windows.Forms.Control
+        Me.Controls.CopyTo(removed, 0)
+        Me.Controls.Clear()
+        ' The keyboard panel is kept: the keyboard piece puts it back after the rebuild.
+        For Each c As System.Windows.Forms.Control In removed
+            If c IsNot KeyBoardPanel Then c.Dispose()
+        Next
     End Sub
 
     Private Sub ManufactTxt_TextChanged(sender As Object, e As EventArgs) Handles ManufactTxt.TextChanged
