@@ -13,7 +13,7 @@ Partial Public Class PasteFrm
 
     End Sub
 
-    Private Sub PasteFrm_Load(sender As Object, e As EventArgs)
+    Private Sub PasteFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each adapter gets the connection string before its first Fill. Nothing here catches
         ' errors, so a failed connection or query throws out of Load.
         UserAcc2TableAdapter.Connection.ConnectionString = Form1.DTConText.Text
