@@ -374,7 +374,7 @@ values(
         Else
             ' For a converted item, the saved rates come from the last conversion level in use:
             ' the 2nd level when MoreConverChk is unchecked, the 3rd when it is checked and the
-            ' 4th unit name is empty, and the 4th when both the 3rd and 4th names are filled.
+            ' 4th unit name is empty, and the 4th when it is checked and the 4th name is filled.
             If MoreConverChk.Checked = False Then
                 cmd.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(Cost2nd.Text)
                 cmd.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Val(RetailAmt2nd.Text)
@@ -390,7 +390,7 @@ values(
                 cmd.Parameters.Add("@IItemMRPRate", SqlDbType.Money).Value = Val(MRPPrice3rd.Text)
             End If
 
-            If MoreConverChk.Checked = True And UnitName3rd.Text <> "" And UnitName4th.Text <> "" Then
+            If MoreConverChk.Checked = True And UnitName4th.Text <> "" Then
                 cmd.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(Cost4th.Text)
                 cmd.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Val(RetailAmt4th.Text)
                 cmd.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Val(WholeSale4th.Text)
@@ -423,12 +423,20 @@ values(
             con.Close()
         End If
 
-        con.Open()
-        If cmd.ExecuteNonQuery = 1 Then
-        Else
-            MsgBox("Error")
-        End If
-        con.Close()
+        Try
+            con.Open()
+            If cmd.ExecuteNonQuery = 1 Then
+            Else
+                MsgBox("Error")
+            End If
+        Catch
+            Me.Cursor = Cursors.Default
+            SaveBtn2.Enabled = True
+            saveandnew.Enabled = True
+            Throw
+        Finally
+            con.Close()
+        End Try
 
         conu.ConnectionString = Form1.DTConText.Text
         If conu.State = ConnectionState.Open Then
