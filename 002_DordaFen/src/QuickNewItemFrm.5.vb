@@ -97,7 +97,7 @@ Partial Public Class QuickNewItemFrm
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         'Save image in folder
-        On Error GoTo L0
+        On Error GoTo E0
         If MdiMainFrm.PathTxt.Text = "" Then
             MsgBox("Please Assign Document Directory On Application Settings. ")
         Else
@@ -122,6 +122,10 @@ Partial Public Class QuickNewItemFrm
                 End If
             End If
         End If
+        GoTo L0
+E0:
+        MsgBox("The image could not be saved: " & Err.Description)
+        Resume L0
 ' This reload runs after every branch above, including the message-only ones. A missing file or
 ' folder is swallowed by the jump to L1.
 L0:
@@ -132,10 +136,11 @@ L0:
         Dim Path2 As String
         ' The picture is cleared first, so a failed load leaves it empty rather than showing the
         ' previous item's image.
+        If ItemImagePictureBox1.Image IsNot Nothing Then ItemImagePictureBox1.Image.Dispose()
         ItemImagePictureBox1.Image = Nothing
         img = ItemCodeTxt.Text + ".jpg"
         Path2 = MdiMainFrm.PathTxt.Text + ("\Items\")
-        ItemImagePictureBox1.Image = Image.FromFile(Path2 + img)
+        ItemImagePictureBox1.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Path2 + img)))
 L1:
     End Sub
 
