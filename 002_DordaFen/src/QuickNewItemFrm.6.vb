@@ -221,6 +221,7 @@ Partial Public Class QuickNewItemFrm
                 ' Form1. Both must point to the same database for the duplicate checks to cover
                 ' these inserts.
                 Dim SqlConnection5 As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+                Try
                 Dim command5 As New SqlCommand("insert into ItemHeadTbl
 (ItemName,
 ItemNameOthLang,
@@ -333,8 +334,8 @@ values(
                 ' The four rate parameters come from different boxes depending on the unit
                 ' setting. Without unit conversion they come from the main rate boxes. With
                 ' conversion they come from the 2nd level when MoreConverChk is clear, the 3rd
-                ' level when it is checked and UnitName4th is empty, and the 4th level when both
-                ' UnitName3rd and UnitName4th are filled. For example, with MoreConverChk checked,
+                ' level when it is checked and UnitName4th is empty, and the 4th level when it is
+                ' checked and UnitName4th is filled. For example, with MoreConverChk checked,
                 ' UnitName3rd "Box" and UnitName4th empty, ItemCostRate is Val(Cost3rd.Text).
                 If UnitCmb.Text <> "Unit Conversion" Then
                     command5.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(CostRateTxt.Text)
@@ -354,7 +355,7 @@ values(
                         command5.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Val(WholeSale3rd.Text)
                         command5.Parameters.Add("@IItemMRPRate", SqlDbType.Money).Value = Val(MRPPrice3rd.Text)
                     End If
-                    If MoreConverChk.Checked = True And UnitName3rd.Text <> "" And UnitName4th.Text <> "" Then
+                    If MoreConverChk.Checked = True And UnitName4th.Text <> "" Then
                         command5.Parameters.Add("@IItemCostRate", SqlDbType.Money).Value = Val(Cost4th.Text)
                         command5.Parameters.Add("@IItemSaleRate", SqlDbType.Money).Value = Val(RetailAmt4th.Text)
                         command5.Parameters.Add("@IItemWholesaleRate", SqlDbType.Money).Value = Val(WholeSale4th.Text)
@@ -854,9 +855,12 @@ values(
                 End If
 
 
+                Finally
+                SqlConnection5.Dispose()
                 Cursor = Cursors.Default
                 SaveBtn2.Enabled = True
                 saveandnew.Enabled = True
+                End Try
 
                 ' The counters advance only after a save that got this far. Val turns the current
                 ' text into a number, so "1005" becomes 1006 and an empty box becomes 1. Validate
@@ -889,7 +893,12 @@ values(
                 ' control from the designer, so all fields, combo texts and check boxes return to
                 ' their design-time values without being cleared one by one. NewItemFrm_Load then
                 ' runs again to refill what the load handler sets up.
+                Dim oldControls(Controls.Count - 1) As Control
+                Controls.CopyTo(oldControls, 0)
                 Controls.Clear()
+                For Each oldControl As Control In oldControls
+                    oldControl.Dispose()
+                Next
                 InitializeComponent()
                 NewItemFrm_Load(e, e)
                 ' The rebuilt RectangleShape2 has its designer size, so it is stretched again to
