@@ -95,6 +95,27 @@ Public Class ProjectFinanceTests
         dash.Close()
     End Sub
 
+    ' J5: the dashboard's purchase list of a project without purchases: a double-click on the
+    ' empty list opens no voucher and raises no error.
+    <Fact>
+    Public Sub J5_DoubleClickOnAnEmptyPurchaseListOpensNothing()
+        Dim main = ReportsData.OpenMain()
+        main.ProjectManagementToolStripMenuItem.PerformClick()
+        Dim dash = Global.DordaFen.My.MyProject.Forms.ProjectDashboard
+        Pump(5, Function() Not dash.Timer1.Enabled)
+        dash.ProjVcNoTextBox.Text = CStr(New Random().Next(100000, 999999999))
+        dash.viewpurchasebtn.PerformClick()
+        Dim vt = Global.DordaFen.My.MyProject.Forms.ViewTransactions
+        Pump(5, Function() Not vt.Timer1.Enabled)
+        Assert.Equal(0, vt.TransactionsTBLDataGridView.RowCount)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vt.TransactionsTBLDataGridView, {EventArgs.Empty})
+        Pump(0.5)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is MainTransaction2)
+        Assert.Empty(Errors)
+        vt.Close()
+        dash.Close()
+    End Sub
+
     ' G4: a Sales voucher saved through the voucher screen, then Accounts > Trial Balance New (Beta)
     ' for that day and branch: choosing Trial Balance totals each ledger's postings of the period
     ' into its debit, credit and balance.
