@@ -29,11 +29,11 @@ Partial Public Class TrialBalanceFrm
         Dim DR As SqlDataReader = cmd.ExecuteReader
         If DR.Read Then
             ' SUM with no GROUP BY always returns one row, so Read succeeds. With no matching rows
-            ' the value is DBNull, whose text is empty, and Val turns it into 0 below.
+            ' the value is DBNull, whose text is empty, and it counts as 0 below.
             SalesAmtVal = DR.Item(0).ToString
         End If
         con.Close()
-        SalesAmtTxt.Text = Val(SalesAmtVal)
+        SalesAmtTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
         'SALES Return
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
@@ -47,7 +47,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR1.Item(0).ToString
         End If
         con.Close()
-        SalesRtnTxt.Text = Val(SalesAmtVal)
+        SalesRtnTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Purchase
         If con.State = ConnectionState.Open Then con.Close()
@@ -62,7 +62,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR2.Item(0).ToString
         End If
         con.Close()
-        PurchaseTot.Text = Val(SalesAmtVal)
+        PurchaseTot.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'OpeningStk
         If con.State = ConnectionState.Open Then con.Close()
@@ -77,7 +77,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR3.Item(0).ToString
         End If
         con.Close()
-        OpeningStkTxt.Text = Val(SalesAmtVal)
+        OpeningStkTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Stock In
         If con.State = ConnectionState.Open Then con.Close()
@@ -92,7 +92,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR4.Item(0).ToString
         End If
         con.Close()
-        StockInTxt.Text = Val(SalesAmtVal)
+        StockInTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Purchase Return 
         If con.State = ConnectionState.Open Then con.Close()
@@ -107,7 +107,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR5.Item(0).ToString
         End If
         con.Close()
-        PurchasertnTxt.Text = Val(SalesAmtVal)
+        PurchasertnTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Stock Out
         If con.State = ConnectionState.Open Then con.Close()
@@ -122,7 +122,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR6.Item(0).ToString
         End If
         con.Close()
-        StockOutTxt.Text = Val(SalesAmtVal)
+        StockOutTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Receipt Note
         If con.State = ConnectionState.Open Then con.Close()
@@ -137,7 +137,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR7.Item(0).ToString
         End If
         con.Close()
-        ReceiptNotes.Text = Val(SalesAmtVal)
+        ReceiptNotes.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'JobCards
         If con.State = ConnectionState.Open Then con.Close()
@@ -152,7 +152,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR13.Item(0).ToString
         End If
         con.Close()
-        JobCardsTxt.Text = Val(SalesAmtVal)
+        JobCardsTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Delivery Note
         If con.State = ConnectionState.Open Then con.Close()
@@ -167,7 +167,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR8.Item(0).ToString
         End If
         con.Close()
-        DeliveryNoteTxt.Text = Val(SalesAmtVal)
+        DeliveryNoteTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'stock transfer In
         If con.State = ConnectionState.Open Then con.Close()
@@ -185,7 +185,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR10.Item(0).ToString
         End If
         con.Close()
-        StockTransferInTxt.Text = Val(SalesAmtVal)
+        StockTransferInTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'stock transfer Out
         If con.State = ConnectionState.Open Then con.Close()
@@ -202,18 +202,17 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR11.Item(0).ToString
         End If
         con.Close()
-        StoTranOutTxt.Text = Val(SalesAmtVal)
+        StoTranOutTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
         ' Inward movements raise stock value. For example, purchases 1000, sales returns 50,
         ' opening stock 200, stock in 0, receipt notes 0 and transfers in 100 give 1350. The boxes
-        ' are read back with Val, which takes only leading digits with '.' as the decimal point,
-        ' so their text must stay in that plain form.
-        TotStkinVal.Text = Val(PurchaseTot.Text) + Val(SalesRtnTxt.Text) + Val(OpeningStkTxt.Text) + Val(StockInTxt.Text) + Val(ReceiptNotes.Text) + Val(StockTransferInTxt.Text)
+        ' are read back with CDbl, in the same number format they were written in.
+        TotStkinVal.Text = CDbl(PurchaseTot.Text) + CDbl(SalesRtnTxt.Text) + CDbl(OpeningStkTxt.Text) + CDbl(StockInTxt.Text) + CDbl(ReceiptNotes.Text) + CDbl(StockTransferInTxt.Text)
         ' Outward movements lower stock value. For example, sales 800, purchase returns 20, stock
         ' out 0, job cards 30, delivery notes 0 and transfers out 0 give 850.
-        TotStockoutVal.Text = Val(SalesAmtTxt.Text) + Val(PurchasertnTxt.Text) + Val(StockOutTxt.Text) + Val(JobCardsTxt.Text) + Val(DeliveryNoteTxt.Text) + Val(StoTranOutTxt.Text)
+        TotStockoutVal.Text = CDbl(SalesAmtTxt.Text) + CDbl(PurchasertnTxt.Text) + CDbl(StockOutTxt.Text) + CDbl(JobCardsTxt.Text) + CDbl(DeliveryNoteTxt.Text) + CDbl(StoTranOutTxt.Text)
         ' Net value is inward minus outward, so the figures above give 1350 - 850 = 500. It goes
         ' negative when recorded outflows in the range exceed inflows.
-        StkValTot.Text = Val(TotStkinVal.Text) - Val(TotStockoutVal.Text)
+        StkValTot.Text = CDbl(TotStkinVal.Text) - CDbl(TotStockoutVal.Text)
         OpeningStk.Text = StkValTot.Text
         ' This call reruns every query up to EndDate and overwrites each per-type box, so
         ' afterwards those boxes show closing figures. OpeningStk must be set before this call,
@@ -242,7 +241,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR.Item(0).ToString
         End If
         con.Close()
-        SalesAmtTxt.Text = Val(SalesAmtVal)
+        SalesAmtTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
         'SALES Return
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
@@ -256,7 +255,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR1.Item(0).ToString
         End If
         con.Close()
-        SalesRtnTxt.Text = Val(SalesAmtVal)
+        SalesRtnTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Purchase
         If con.State = ConnectionState.Open Then con.Close()
@@ -271,7 +270,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR2.Item(0).ToString
         End If
         con.Close()
-        PurchaseTot.Text = Val(SalesAmtVal)
+        PurchaseTot.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'OpeningStk
         If con.State = ConnectionState.Open Then con.Close()
@@ -286,7 +285,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR3.Item(0).ToString
         End If
         con.Close()
-        OpeningStkTxt.Text = Val(SalesAmtVal)
+        OpeningStkTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Stock In
         If con.State = ConnectionState.Open Then con.Close()
@@ -301,7 +300,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR4.Item(0).ToString
         End If
         con.Close()
-        StockInTxt.Text = Val(SalesAmtVal)
+        StockInTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Purchase Return 
         If con.State = ConnectionState.Open Then con.Close()
@@ -316,7 +315,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR5.Item(0).ToString
         End If
         con.Close()
-        PurchasertnTxt.Text = Val(SalesAmtVal)
+        PurchasertnTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Stock Out
         If con.State = ConnectionState.Open Then con.Close()
@@ -331,7 +330,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR6.Item(0).ToString
         End If
         con.Close()
-        StockOutTxt.Text = Val(SalesAmtVal)
+        StockOutTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Receipt Note
         If con.State = ConnectionState.Open Then con.Close()
@@ -346,7 +345,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR7.Item(0).ToString
         End If
         con.Close()
-        ReceiptNotes.Text = Val(SalesAmtVal)
+        ReceiptNotes.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'JobCards
         If con.State = ConnectionState.Open Then con.Close()
@@ -361,7 +360,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR8.Item(0).ToString
         End If
         con.Close()
-        JobCardsTxt.Text = Val(SalesAmtVal)
+        JobCardsTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'Delivery Note
         If con.State = ConnectionState.Open Then con.Close()
@@ -376,7 +375,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR9.Item(0).ToString
         End If
         con.Close()
-        DeliveryNoteTxt.Text = Val(SalesAmtVal)
+        DeliveryNoteTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'stock transfer In
         If con.State = ConnectionState.Open Then con.Close()
@@ -391,7 +390,7 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR10.Item(0).ToString
         End If
         con.Close()
-        StockTransferInTxt.Text = Val(SalesAmtVal)
+        StockTransferInTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
 
         'stock transfer Out
         If con.State = ConnectionState.Open Then con.Close()
@@ -406,10 +405,10 @@ Partial Public Class TrialBalanceFrm
             SalesAmtVal = DR11.Item(0).ToString
         End If
         con.Close()
-        StoTranOutTxt.Text = Val(SalesAmtVal)
-        TotStkinVal.Text = Val(PurchaseTot.Text) + Val(SalesRtnTxt.Text) + Val(OpeningStkTxt.Text) + Val(StockInTxt.Text) + Val(ReceiptNotes.Text) + Val(StockTransferInTxt.Text)
-        TotStockoutVal.Text = Val(SalesAmtTxt.Text) + Val(PurchasertnTxt.Text) + Val(StockOutTxt.Text) + Val(JobCardsTxt.Text) + Val(DeliveryNoteTxt.Text) + Val(StoTranOutTxt.Text)
-        StkValTot.Text = Val(TotStkinVal.Text) - Val(TotStockoutVal.Text)
+        StoTranOutTxt.Text = If(SalesAmtVal = "", 0, CDbl(SalesAmtVal))
+        TotStkinVal.Text = CDbl(PurchaseTot.Text) + CDbl(SalesRtnTxt.Text) + CDbl(OpeningStkTxt.Text) + CDbl(StockInTxt.Text) + CDbl(ReceiptNotes.Text) + CDbl(StockTransferInTxt.Text)
+        TotStockoutVal.Text = CDbl(SalesAmtTxt.Text) + CDbl(PurchasertnTxt.Text) + CDbl(StockOutTxt.Text) + CDbl(JobCardsTxt.Text) + CDbl(DeliveryNoteTxt.Text) + CDbl(StoTranOutTxt.Text)
+        StkValTot.Text = CDbl(TotStkinVal.Text) - CDbl(TotStockoutVal.Text)
         ClosingStk.Text = StkValTot.Text
         ' Each report handler is called with this method's sender and e once the closing totals
         ' are in the boxes.
