@@ -52,15 +52,15 @@ Partial Public Class TransactionsDashboard
             ' Val reads a period as the decimal point in any culture.
             DashPayment.Text = Val(astr)
             ' The text box supplies a .NET numeric format specifier. With N2 in a culture that
-            ' groups with commas, 1234.5 becomes "1,234.50", and after the comma removal below it
-            ' shows as "1234.50".
+            ' groups with commas, 1234.5 becomes "1,234.50", and after the group separator removal
+            ' below it shows as "1234.50".
             Dim adbl As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
             ' The Double from Val was written to Text with the current culture, and CDbl reads it
             ' back with the same culture. The value therefore survives the round trip before
             ' formatting.
             DashPayment.Text = String.Format(adbl, CDbl(DashPayment.Text))
             ' Removes the group separators so the button shows a plain number.
-            DashPayment.Text = DashPayment.Text.Replace(",", String.Empty)
+            DashPayment.Text = DashPayment.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
             'Count the numbers of payments------------------------------------------------------------------------------------
             If cndcon.State = ConnectionState.Open Then cndcon.Close()
