@@ -111,13 +111,13 @@ Partial Public Class TransactionsDashboard
         Dim SumValue As String
         If rdr3.Read Then
 
-            SumValue = (rdr3(0).ToString())
+            SumValue = Convert.ToString(rdr3(0), Globalization.CultureInfo.InvariantCulture)
 
         End If
         con.Close()
         DashSales.Text = Val(SumValue)
         ' The format comes from the company decimal-places box. For example, with "N2", 1234.5
-        ' becomes "1,234.50", and removing the commas leaves "1234.50".
+        ' becomes "1,234.50", and removing the group separators leaves "1234.50".
         Dim NetDashSales As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
         DashSales.Text = String.Format(NetDashSales, CDbl(DashSales.Text))
         DashSales.Text = DashSales.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
