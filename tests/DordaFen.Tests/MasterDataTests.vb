@@ -186,6 +186,32 @@ Public Class MasterDataTests
         list.Close()
     End Sub
 
+    ' B10: TAX Classifications, Edit of a GST class and Update: CGST and SGST keep their own rates.
+    <Fact>
+    Public Sub B10_EditGstTaxClassKeepsCgstAndSgst()
+        Dim name = Unique("GST")
+        Exec("INSERT INTO TaxHeadTbl (TaxSpecifcID, PurchaseVATPer, SalesVatPer, CGSTPer, SGSTPer, IGSTPer, CessPer, TCDiscription) VALUES (@p0, 0, 0, 2.5, 3, 5.5, 0, @p0)", name)
+        Dim main = OpenMain()
+        Dim taxType = main.ComTaxTypeLabel1.Text
+        main.ComTaxTypeLabel1.Text = "GST"
+        Try
+            main.TAXClassificationsToolStripMenuItem.PerformClick()
+            Pump(1)
+            Dim list = Global.DordaFen.My.MyProject.Forms.TaxClassListFrm
+            Type(list.SearchText2, name)
+            Assert.Equal(name, list.TaxHeadTblDataGridView.CurrentRow.Cells(0).Value)
+            list.EditBtn.PerformClick()
+            Pump(1)
+            Global.DordaFen.My.MyProject.Forms.EditTaxclass.SaveBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal(2.5D, CDec(Scalar("SELECT CGSTPer FROM TaxHeadTbl WHERE TaxSpecifcID = @p0", name)))
+            Assert.Equal(3D, CDec(Scalar("SELECT SGSTPer FROM TaxHeadTbl WHERE TaxSpecifcID = @p0", name)))
+            list.Close()
+        Finally
+            main.ComTaxTypeLabel1.Text = taxType
+        End Try
+    End Sub
+
     ' B1: Head Creation > Item Head opens the product list; New, the item's names, code, barcode,
     ' heads and prices, Save.
     <Fact>
