@@ -11,6 +11,7 @@ Partial Public Class StockTransferRequestDashboardFrm
     ''' and no column changes.
     ''' </summary>
     Private Function UpdateChainge() As String
+        StockOrderRequestBindingSource.RemoveFilter()
         If StatusCmb.Text = "Requested" Then
             ' The text must match the string set in the Load handler character for character. If
             ' either copy changes alone, incoming requests no longer load.
@@ -32,9 +33,8 @@ Partial Public Class StockTransferRequestDashboardFrm
                 If RadioButton1.Checked = True Then
                     Me.StockOrderRequestTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                     Me.StockOrderRequestTableAdapter.FillByoutreqbranch(Me.DordaFenDBDataSet.StockOrderRequest, BranchCmb.Text, "Requested")
-                    ' This keeps only the fetched rows whose ORToBranch is not empty. This method
-                    ' sets Filter but never clears it, so a filter stays on the BindingSource
-                    ' across later calls until another assignment here replaces it.
+                    ' This keeps only the fetched rows whose ORToBranch is not empty. The filter
+                    ' is removed at the start of this method.
                     StockOrderRequestBindingSource.Filter = "ORToBranch <> ''"
                 End If
                 If RadioButton2.Checked = True Then
@@ -64,11 +64,11 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(4).Visible = False
                     ' Rows are narrowed to the destination branch chosen in MainTransaction2 only
                     ' when that form is shown and its voucher grid's current row names "Stock
-                    ' Transfer". Otherwise any earlier filter stays. The check reads CurrentRow,
+                    ' Transfer". The check reads CurrentRow,
                     ' so that grid needs a current row whenever MainTransaction2 is visible.
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -81,7 +81,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                         ' Same as the branch case, for a "Location Transfer" voucher and the
                         ' destination location chosen in MainTransaction2.
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text.Replace("'", "''") & "'"
 
                         End If
                     End If
@@ -125,11 +125,10 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(5).Visible = False
                     Me.StockOrderRequestDataGridView.Columns(6).Visible = True
                     ' For outgoing supplier requests, rows are narrowed to the party chosen in
-                    ' MainTransaction2 when its current voucher is a "Purchase Order". Otherwise
-                    ' the filter from any earlier call stays in effect.
+                    ' MainTransaction2 when its current voucher is a "Purchase Order".
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Order" Then
-                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -177,7 +176,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(4).Visible = False
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -188,7 +187,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(5).Visible = False
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text.Replace("'", "''") & "'"
 
                         End If
                     End If
@@ -231,7 +230,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(6).Visible = True
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Order" Then
-                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -278,7 +277,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(4).Visible = False
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -289,7 +288,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(5).Visible = False
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text.Replace("'", "''") & "'"
 
                         End If
                     End If
@@ -332,7 +331,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(6).Visible = True
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Order" Then
-                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -380,7 +379,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(4).Visible = False
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Stock Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORBranch = '" & MainTransaction2.DestBranchCmb.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
@@ -391,7 +390,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(5).Visible = False
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Location Transfer" Then
-                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORLocation = '" & MainTransaction2.DestLocationCombo.Text.Replace("'", "''") & "'"
 
                         End If
                     End If
@@ -434,7 +433,7 @@ Partial Public Class StockTransferRequestDashboardFrm
                     Me.StockOrderRequestDataGridView.Columns(6).Visible = True
                     If MainTransaction2.Visible = True Then
                         If MainTransaction2.VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Purchase Order" Then
-                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text & "'"
+                            StockOrderRequestBindingSource.Filter = "ORToSupplier = '" & MainTransaction2.PartyMain.Text.Replace("'", "''") & "'"
                         End If
                     End If
                 End If
