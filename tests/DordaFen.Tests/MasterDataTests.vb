@@ -445,6 +445,22 @@ Public Class MasterDataTests
         frm.Close()
     End Sub
 
+    ' B12: Stock Location Head: a name that already exists in the branch blocks Save, also when a
+    ' longer name containing it comes first in the list.
+    <Fact>
+    Public Sub B12_StockLocationExistingNameBlocksSave()
+        Dim name = Unique("Store")
+        Exec("INSERT INTO StockLocationHead (StockLocBranch, StockLocationName) VALUES (@p0, @p1)", Branch, name & " Annex")
+        Exec("INSERT INTO StockLocationHead (StockLocBranch, StockLocationName) VALUES (@p0, @p1)", Branch, name)
+        Dim main = OpenMain()
+        main.StockLocationHeadToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.StockLocationHeadFrm
+        frm.BranchTxt.Text = name
+        Assert.False(frm.SaveBtn2.Enabled)
+        frm.Close()
+    End Sub
+
     ' B13: Head Creation > Account Groups Head: groups under Liabilities, made with Save And Close and
     ' Save And New, take its Cr side.
     <Fact>
