@@ -32,7 +32,7 @@ Public Class CustomsDeclaratonFrm
     End Sub
 
     ''' <summary>
-    ''' This rewrites every non-empty amount and both percentages in the shared decimal format.
+    ''' This rewrites every numeric amount and both percentages in the shared decimal format.
     ''' </summary>
     Private Function SetDecimals() As String
         ' ---------------------- SET DECIMALS -------------------------------------
@@ -57,28 +57,28 @@ Public Class CustomsDeclaratonFrm
             OtherChargesTXT.Text = String.Format(DecimalPlace, CDbl(OtherChargesTXT.Text))
             OtherChargesTXT.Text = OtherChargesTXT.Text.Replace(",", String.Empty)
         End If
-        If DutyCTXT.Text <> "" Then
+        If IsNumeric(DutyCTXT.Text) Then
             DutyCTXT.Text = String.Format(DecimalPlace, CDbl(DutyCTXT.Text))
             DutyCTXT.Text = DutyCTXT.Text.Replace(",", String.Empty)
         End If
-        If TaxableCTXT.Text <> "" Then
+        If IsNumeric(TaxableCTXT.Text) Then
             TaxableCTXT.Text = String.Format(DecimalPlace, CDbl(TaxableCTXT.Text))
             TaxableCTXT.Text = TaxableCTXT.Text.Replace(",", String.Empty)
         End If
-        If VATCTXT.Text <> "" Then
+        If IsNumeric(VATCTXT.Text) Then
             VATCTXT.Text = String.Format(DecimalPlace, CDbl(VATCTXT.Text))
             VATCTXT.Text = VATCTXT.Text.Replace(",", String.Empty)
         End If
-        If DefiniteTXT.Text <> "" Then
+        If IsNumeric(DefiniteTXT.Text) Then
             DefiniteTXT.Text = String.Format(DecimalPlace, CDbl(DefiniteTXT.Text))
             DefiniteTXT.Text = DefiniteTXT.Text.Replace(",", String.Empty)
         End If
 
-        If CustomsVATPercentageTextBox.Text <> "" Then
+        If IsNumeric(CustomsVATPercentageTextBox.Text) Then
             CustomsVATPercentageTextBox.Text = String.Format(DecimalPlace, CDbl(CustomsVATPercentageTextBox.Text))
             CustomsVATPercentageTextBox.Text = CustomsVATPercentageTextBox.Text.Replace(",", String.Empty)
         End If
-        If CustomsDutyPercentageTextBox.Text <> "" Then
+        If IsNumeric(CustomsDutyPercentageTextBox.Text) Then
             CustomsDutyPercentageTextBox.Text = String.Format(DecimalPlace, CDbl(CustomsDutyPercentageTextBox.Text))
             CustomsDutyPercentageTextBox.Text = CustomsDutyPercentageTextBox.Text.Replace(",", String.Empty)
         End If
