@@ -96,9 +96,16 @@ Partial Public Class EditBranch
 
             If dlg.ShowDialog() = DialogResult.OK Then
                 imgName = dlg.FileName
-                Dim img As Bitmap = New Bitmap(imgName)
+                ' The image is read into memory so the file stays free after loading.
+                Dim img As Bitmap = New Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(imgName)))
+                Dim oldImg As Image = LogoIMG.Image
                 LogoIMG.Image = img
+                ' Only a logo picked here before is disposed; the company's and the default logo stay.
+                If oldImg IsNot Nothing AndAlso oldImg IsNot ComLogoPictureBox.Image AndAlso oldImg IsNot PictureBox1.Image Then
+                    oldImg.Dispose()
+                End If
             End If
+            dlg.Dispose()
             dlg = Nothing
         Catch ex As ArgumentException
             ' The Bitmap constructor throws ArgumentException for a file that is not a readable
