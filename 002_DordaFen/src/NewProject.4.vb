@@ -11,6 +11,8 @@ Partial Public Class NewProject
             Exit Sub
         End If
         Dim VNO As String
+L1:
+        VNO = Nothing
         con23.ConnectionString = Form1.DTConText.Text
         If con23.State = ConnectionState.Open Then
             con23.Close()
@@ -39,11 +41,15 @@ Partial Public Class NewProject
         con16.Open()
         cmd16 = con16.CreateCommand
         cmd16.CommandType = CommandType.Text
-        cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @LastINVNo where VoucherName = 'Project'and VoucherBranch = @VoucherBranch"
+        ' The counter is written only if it still holds the value read; otherwise another save
+        ' took that number and the count is read again.
+        cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @LastINVNo where VoucherName = 'Project'and VoucherBranch = @VoucherBranch and ISNULL(LastINVNo, '') = @OldINVNo"
         cmd16.Parameters.Add("@LastINVNo", SqlDbType.VarChar).Value = ProjectNoTxt.Text
+        cmd16.Parameters.Add("@OldINVNo", SqlDbType.VarChar).Value = If(VNO, "")
         cmd16.Parameters.Add("@VoucherBranch", SqlDbType.VarChar).Value = MdiMainFrm.branchlbl.Text
-        cmd16.ExecuteNonQuery()
+        Dim UpdatedRows As Integer = cmd16.ExecuteNonQuery()
         con16.Close()
+        If UpdatedRows = 0 And VNO IsNot Nothing Then GoTo L1
         ' Any error in the template lookup jumps to L0 with DescriptionTxt already cleared. The
         ' name is then treated as new and inserted as a template.
         On Error GoTo L0
@@ -114,9 +120,9 @@ values(
             End If
             sqlconnection3.Close()
         End If
-        ' This runs separately from the insert above. With both conditions true, a new template is
-        ' inserted and the current template row is also overwritten with this form's values.
-        If ProjectDescriptionTextBox.Text <> "" Then
+        ' This runs separately from the insert above. The current template row is overwritten
+        ' with this form's values only when its name is the project name.
+        If ProjectDescriptionTextBox.Text <> "" And String.Equals(ProjectDescriptionTextBox.Text, ProjectNameTxt.Text, StringComparison.OrdinalIgnoreCase) Then
             Dim dat22 As Date = Date.Parse(EndDtTxt.Value)
             Dim dat23 As Date = Date.Parse(StartDtTxt.Value)
             Dim y As Long = DateDiff(DateInterval.Day, dat23, dat22)
