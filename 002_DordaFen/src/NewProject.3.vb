@@ -19,6 +19,8 @@ Partial Public Class NewProject
             Dim PNO As String
 
             'Fetch New Project No
+L1:
+            PNO = Nothing
             con23.ConnectionString = Form1.DTConText.Text
             If (con23.State = ConnectionState.Open) Then
                 con23.Close()
@@ -55,11 +57,15 @@ Partial Public Class NewProject
             ' The branch counter is advanced here, before any project row is written. A later
             ' failed insert leaves this number consumed. The same text is reused for ProjVcNo and
             ' for the note's WIPNoteNo.
-            cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @LastINVNo where VoucherName = 'Project'and VoucherBranch = @VoucherBranch"
+            ' It is written only if it still holds the value read; otherwise another save took
+            ' that number and the count is read again.
+            cmd16.CommandText = "Update VoucherSettingTBL SET LastINVNo = @LastINVNo where VoucherName = 'Project'and VoucherBranch = @VoucherBranch and ISNULL(LastINVNo, '') = @OldINVNo"
             cmd16.Parameters.Add("@LastINVNo", SqlDbType.VarChar).Value = ProjectNoTxt.Text
+            cmd16.Parameters.Add("@OldINVNo", SqlDbType.VarChar).Value = If(PNO, "")
             cmd16.Parameters.Add("@VoucherBranch", SqlDbType.VarChar).Value = MdiMainFrm.branchlbl.Text
-            cmd16.ExecuteNonQuery()
+            Dim UpdatedRows As Integer = cmd16.ExecuteNonQuery()
             con16.Close()
+            If UpdatedRows = 0 And PNO IsNot Nothing Then GoTo L1
 
 
             ' An error during the lookup below jumps to e with DescriptionTxt still empty, so the
@@ -166,9 +172,9 @@ values(
             End If
 
 
-            ' When the bound item record shows a description, the form values are copied into its
-            ' bound fields and saved through the table adapter.
-            If ProjectDescriptionTextBox.Text = "" Then
+            ' When the bound item record is the template of this project's name, the form values
+            ' are copied into its bound fields and saved through the table adapter.
+            If ProjectDescriptionTextBox.Text = "" Or Not String.Equals(ProjectDescriptionTextBox.Text, ProjectNameTxt.Text, StringComparison.OrdinalIgnoreCase) Then
             Else
 
                 Dim date1 As Date = Date.Parse(EndDtTxt.Value)
