@@ -126,6 +126,32 @@ Public Class AdminTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM ActivityMonitor2 WHERE AMVCNo = @p0 AND AMVCName = 'Sales'", CStr(no))))
     End Sub
 
+    ' L10: a range delete whose From number already equals To deletes nothing after To and stops.
+    <Fact>
+    Public Sub L10_ForceDeleteRangeStopsAtTo()
+        Dim no = New Random().Next(700000, 999999)
+        Scalar("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MBranch, MInvNo) VALUES ('Sales', 'Sales', @p0, @p1)", Branch, no + 1)
+        Dim main = OpenMain()
+        Dim stillRunning = True
+        WhenShown(Of FourceDeleteTransactions)(Sub(frm)
+                                                   frm.TabControl1.SelectedTab = frm.TabPage2
+                                                   frm.VouchersCmb.Text = "Sales"
+                                                   frm.BranchCombo.Text = Branch
+                                                   frm.FromVCno.Text = CStr(no)
+                                                   frm.ToVcNo.Text = CStr(no)
+                                                   frm.Button1.PerformClick()
+                                                   Pump(3.5)
+                                                   stillRunning = frm.Timer1.Enabled
+                                                   frm.Timer1.Enabled = False
+                                                   frm.TabControl1.SelectedTab = frm.TabPage1
+                                                   frm.Close()
+                                               End Sub)
+        main.ForceDeleteTransactionsToolStripMenuItem.PerformClick()
+        Pump(0.5)
+        Assert.False(stillRunning)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TransactionsTBL WHERE MInvNo = @p0 AND MVoucherName = 'Sales'", no + 1)))
+    End Sub
+
     ' L10: with no voucher number nothing is deleted and the screen says why.
     <Fact>
     Public Sub L10_ForceDeleteNeedsAVoucherNumber()
