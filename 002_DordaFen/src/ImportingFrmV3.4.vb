@@ -374,10 +374,10 @@ Partial Public Class ImportingFrmV3
                         End If
 
 
-                        ' This method never writes column 133. The flag is set from whatever value
-                        ' column 133 holds at this point, so zero means Imported and any other
-                        ' value means Non Imported.
-                        If TransactionsTBLDataGridView1.CurrentRow.Cells(133).Value = 0 Then
+                        ' This method never writes column 133. The flag is set from the balance
+                        ' left after this import, column 133 minus column 134, so zero means
+                        ' Imported and any other value means Non Imported.
+                        If Val(TransactionsTBLDataGridView1.CurrentRow.Cells(133).Value) - Val(TransactionsTBLDataGridView1.CurrentRow.Cells(134).Value) = 0 Then
                             TransactionsTBLDataGridView1.CurrentRow.Cells(62).Value = "Imported"
                         Else
                             TransactionsTBLDataGridView1.CurrentRow.Cells(62).Value = "Non Imported"
@@ -410,32 +410,35 @@ Partial Public Class ImportingFrmV3
                 MainTransaction2.ReferMain.Text = REMARKS1 & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & " : " & PrefixTextBox.Text & TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value & SuffixTextBox.Text
 
                 ' The handler stays in effect for the rest of the method, including the save. If
-                ' any reference field or the narration fails to convert to text, as a DBNull value
-                ' does, control jumps to ErrorLoad. The assignments after the failing one are
-                ' skipped and those boxes keep their earlier text.
+                ' any assignment below fails, control jumps to ErrorLoad; a DBNull field becomes
+                ' empty text. The assignments after a failing one are skipped and those boxes
+                ' keep their earlier text.
                 On Error GoTo ErrorLoad
-                MainTransaction2.RefTxt1.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(12).Value
-                MainTransaction2.RefTxt2.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(13).Value
-                MainTransaction2.RefTxt3.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(14).Value
-                MainTransaction2.RefTxt4.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(15).Value
-                MainTransaction2.RefTxt5.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(16).Value
-                MainTransaction2.RefTxt6.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(17).Value
-                MainTransaction2.RefTxt7.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(18).Value
-                MainTransaction2.RefTxt8.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(19).Value
-                MainTransaction2.RefTxt9.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(20).Value
-                MainTransaction2.RefTxt10.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(21).Value
+                MainTransaction2.RefTxt1.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(12).Value)
+                MainTransaction2.RefTxt2.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(13).Value)
+                MainTransaction2.RefTxt3.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(14).Value)
+                MainTransaction2.RefTxt4.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(15).Value)
+                MainTransaction2.RefTxt5.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(16).Value)
+                MainTransaction2.RefTxt6.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(17).Value)
+                MainTransaction2.RefTxt7.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(18).Value)
+                MainTransaction2.RefTxt8.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(19).Value)
+                MainTransaction2.RefTxt9.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(20).Value)
+                MainTransaction2.RefTxt10.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(21).Value)
 
-                MainTransaction2.NarrationTxt.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(24).Value
+                MainTransaction2.NarrationTxt.Text = Convert.ToString(TransactionSingleTBLDataGridView.CurrentRow.Cells(24).Value)
 ErrorLoad:
                 Dim balancecolAfter As Double = 0
 
-                ' The header flag is based on the balances of all source lines, including those
-                ' not imported in this run.
+                ' The header flag is based on the balances left on all source lines, including
+                ' those not imported in this run.
                 For Each row As DataGridViewRow In TransactionsTBLDataGridView1.Rows
                     If Not row.IsNewRow Then
                         ' Skip the new row placeholder
 
                         balancecolAfter += Val(row.Cells(133).Value)
+                        If Not IsDBNull(row.Cells(134).Value) AndAlso Val(row.Cells(134).Value) > 0 Then
+                            balancecolAfter -= Val(row.Cells(134).Value)
+                        End If
 
                     End If
                 Next
