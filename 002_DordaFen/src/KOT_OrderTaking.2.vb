@@ -299,6 +299,7 @@ L11: On Error GoTo -1
 
     End Sub
     Sub Dineinflow()
+        DisposePanelControls(DineinLayoutPanel1)
         DineinLayoutPanel1.Controls.Clear()
 
         For Each row As DataGridViewRow In KOT_OrderSectionHeadDataGridView.Rows
