@@ -210,6 +210,7 @@ Partial Public Class MdiMainFrm
 
 errHandler:
 
+        On Error GoTo -1
         On Error GoTo NextLine
 
         Dim PublicDirectory2 As String
@@ -226,6 +227,7 @@ errHandler:
 
 NextLine:
 
+        On Error GoTo -1
         On Error GoTo NextLine2
 
         Dim PublicDirectory3 As String
