@@ -192,18 +192,18 @@ Partial Public Class PasteFrm
         ' checked. These indices are columns of TransactionSingleTBLDataGridView and need not
         ' match the line grid's columns of the same number.
         If RadioButton2.Checked = True Then
-            ' On Error stays armed for the rest of this procedure. Inside the block, the first
+            ' On Error stays armed until OutMenuBatch. Inside the block, the first
             ' assignment that fails, such as a DBNull cell going into a Text property, jumps to
             ' OutMenuBatch. Fields set before it keep their new values and the rest keep their old
-            ' ones. A failure in the lines after the label also jumps back to OutMenuBatch, so
-            ' those lines may run again before the error reaches the caller.
+            ' ones. At the label any such error is shown to the user and the handler is turned
+            ' off.
             On Error GoTo OutMenuBatch
             ' With no header row, no header field is copied and the controls keep their current
             ' values.
             If Not TransactionSingleTBLDataGridView.RowCount = "0" Then
-                ' These controls change only after all pasted lines were written. The lines keep
-                ' the party, tax number, reference, date, price list and employee the controls
-                ' held before this block, while the controls now show the copied header's values.
+                ' These controls change only after all pasted lines were written. After
+                ' OutMenuBatch the lines' party, tax number, reference, date, price list and
+                ' employee are set again from these controls.
                 My.Forms.MainTransaction2.PartyMain.Text = TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value
                 My.Forms.MainTransaction2.TaxNoTXT.Text = Me.TransactionSingleTBLDataGridView.CurrentRow.Cells(5).Value
                 My.Forms.MainTransaction2.ReferMain.Text = Me.TransactionSingleTBLDataGridView.CurrentRow.Cells(6).Value
@@ -265,6 +265,16 @@ Partial Public Class PasteFrm
                 My.Forms.MainTransaction2.CreditLedgerCCmb.Text = Me.TransactionSingleTBLDataGridView.CurrentRow.Cells(93).Value
             End If
 OutMenuBatch:
+            If Err.Number <> 0 Then MsgBox("Header copy incomplete: " & Err.Description)
+            On Error GoTo 0
+            For rNo As Integer = 0 To My.Forms.MainTransaction2.TransactionsTBLDataGridView.RowCount - 1
+                My.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows(rNo).Cells(4).Value = My.Forms.MainTransaction2.PartyMain.Text
+                My.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows(rNo).Cells(5).Value = My.Forms.MainTransaction2.TaxNoTXT.Text
+                My.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows(rNo).Cells(6).Value = My.Forms.MainTransaction2.ReferMain.Text
+                My.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows(rNo).Cells(7).Value = My.Forms.MainTransaction2.DatePicMain.Value
+                My.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows(rNo).Cells(9).Value = My.Forms.MainTransaction2.PricelistCombo.Text
+                My.Forms.MainTransaction2.TransactionsTBLDataGridView.Rows(rNo).Cells(10).Value = My.Forms.MainTransaction2.EmployeeTxt.Text
+            Next
         End If
         ' This needs at least one row, which the paste loop has just added. Column 28 must be a
         ' visible column, since CurrentCell cannot be set to a hidden cell.
