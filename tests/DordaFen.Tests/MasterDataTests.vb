@@ -546,4 +546,37 @@ Public Class MasterDataTests
         If frm.Visible Then frm.Close()
     End Sub
 
+    ' B2: a unit-conversion item whose more conversions skip the 3rd unit and name a 4th is saved
+    ' with the 4th level's rates.
+    <Fact>
+    Public Sub B2_QuickCreateConversionItemWithFourthUnitOnly()
+        Dim cat As String = Nothing, unit As String = Nothing, brand As String = Nothing, rack As String = Nothing, tax As String = Nothing
+        NewHeads(cat, unit, brand, rack, tax)
+        ' The unit list's entry that marks a converted item.
+        Exec("INSERT INTO UnitTbl (UnitName) SELECT 'Unit Conversion' WHERE NOT EXISTS (SELECT 1 FROM UnitTbl WHERE UnitName = 'Unit Conversion')")
+        OpenMain()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.QuickNewItemFrm
+        frm.SearchModeTxt.Text = "Item Name Search"
+        frm.Show()
+        frm.TopMost = True
+        Pump(1)
+        Dim code = Unique("Q").Replace(" ", "")
+        frm.ItemNameTxt.Text = "Quick " & code
+        frm.ItemNameDefLangTxt.Text = "Quick " & code
+        frm.BarCodeTxt.Text = code
+        frm.ItemModeCmb.Text = "GOODS"
+        frm.UnitCmb.Text = "Unit Conversion"
+        Assert.Equal("Unit Conversion", frm.UnitCmb.Text)
+        frm.CategoryCmb.Text = cat
+        frm.TaxClassCmb.Text = tax
+        frm.MoreConverChk.Checked = True
+        frm.UnitName4th.Text = unit
+        frm.Cost4th.Text = "100"
+        frm.RetailAmt4th.Text = "150"
+        frm.SaveBtn2.PerformClick()
+        Pump(0.5)
+        Assert.Equal(150D, CDec(Scalar("SELECT ItemSaleRate FROM ItemHeadTbl WHERE ItemCode = @p0", code)))
+        If frm.Visible Then frm.Close()
+    End Sub
+
 End Class
