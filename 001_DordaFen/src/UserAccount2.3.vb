@@ -94,6 +94,9 @@ Partial Public Class UserAccount2
             Me.TableAdapterManager.UpdateAll(Me.DordaFenDBDataSet)
             ' The controls are removed and rebuilt from the designer, and Load runs again. This
             ' refreshes the screen with the saved data and resets every field.
+            For idx As Integer = Controls.Count - 1 To 0 Step -1
+                Controls(idx).Dispose()
+            Next
             Controls.Clear()
             InitializeComponent()
             Call UserAccount2_Load(e, e)
