@@ -1927,6 +1927,9 @@ Partial Public Class UserAccount2
         ' Anything set earlier on the old controls, such as cursor or button states, is not
         ' carried over to the new ones. State that must hold after the reload has to be set after
         ' this call.
+        For idx As Integer = Me.Controls.Count - 1 To 0 Step -1
+            Me.Controls(idx).Dispose()
+        Next
         Me.Controls.Clear()
         InitializeComponent()
         ' The load handler is called directly to refill the rebuilt form. dd is never assigned, so
