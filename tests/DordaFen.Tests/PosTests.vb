@@ -296,4 +296,31 @@ Public Class PosTests
         End Try
     End Sub
 
+    ' I1: the Z summary lists a sales return of the shift under its cash account, with the
+    ' returned amount in the return column.
+    <Fact>
+    Public Sub ZSummaryListsAReturnUnderItsCashAccount()
+        Dim day = New Date(2002, 1, 1).AddDays(New Random().Next(3000))
+        Dim till = "Till " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        VExec("INSERT INTO TransactionSingleTBL (MSVoucherName, MSVoucherType, MSBranch, MSUser, MSShift, MSDate, MSNetTotal, MSMOPCashAmt, MSMOPBankAmt, MSMOPCreditAmt, MSMOPCashAccount, MSMOPBankAccount, MSMOPCreditAccount) " &
+              "VALUES ('POS Return', 'Sales Return', @p0, @p1, 'Shift 1', @p2, 20, 20, 0, 0, @p3, '<Default>', '<Default>')", Branch, User, day, till)
+        OpenMain()
+        Dim z = Forms.ZReportPOS
+        Try
+            z.Show()
+            z.TabControl1.SelectedIndex = 2
+            Pump(0.5)
+            z.TransactionSingleTBLTableAdapter.Connection.ConnectionString = Forms.Form1.DTConText.Text
+            z.TransactionSingleTBLTableAdapter.FillByBranchUserShiftDate(z.DordaFenDBDataSet.TransactionSingleTBL, Branch, User, "Shift 1", day, day)
+            z.TransactionSingleTBLBindingSource.Filter = "MSVoucherType = 'Sales'"
+            z.TransactionSingleTBLBindingSource1.Filter = "MSVoucherType = 'Sales Return'"
+            z.SummaryBTN.PerformClick()
+            Dim row = z.MOPSummaryDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Equals(r.Cells(0).Value, till))
+            Assert.Equal(20D, CDec(row.Cells(2).Value))
+        Finally
+            z.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
 End Class
