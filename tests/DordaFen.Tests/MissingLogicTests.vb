@@ -240,6 +240,33 @@ Public Class MissingLogicTests
         frm.Close()
     End Sub
 
+    ' Under a culture with a decimal comma, the balance sheet's asset totals keep their fraction:
+    ' the Total Dr line shows the same sum as the assets' Dr box.
+    <Fact>
+    Public Sub BalanceSheetAssetTotalsKeepTheirFractionUnderADecimalComma()
+        Dim bank = ReportsData.Unique("Bank")
+        ChartNode(bank, ChartNode("ASSETS", 0))
+        ChartLedger({"ASSETS", bank, ""}, 300.25D, 0D)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim main = AccountingTests.OpenMain()
+            main.TrialBalanceNewBetaReleaseToolStripMenuItem.PerformClick()
+            Dim frm = Forms.FinanceReportFrm
+            Pump(1)
+            frm.StartDate.Value = Date.Today
+            frm.EndDate.Value = Date.Today
+            frm.BranchCombo.SelectedIndex = frm.BranchCombo.FindStringExact(Branch)
+            frm.BSRadio.Checked = True
+            Assert.True(Pump(60, Function() Shows(frm.BalanceSheetVerticalTBLBindingSource, "Total Dr : ")), String.Join("|", Errors))
+            Assert.Contains(",", frm.AssetDrTxt.Text)
+            Assert.True(Shows(frm.BalanceSheetVerticalTBLBindingSource, "Total Dr : " & frm.AssetDrTxt.Text & "|"), frm.AssetDrTxt.Text)
+            frm.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ' On a GST branch a line is added before any customer is chosen, with the item's SGST and CGST.
     <Fact>
     Public Sub GstLineIsAddedBeforeTheCustomer()
