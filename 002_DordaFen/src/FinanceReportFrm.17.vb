@@ -44,14 +44,14 @@ Partial Public Class FinanceReportFrm
         ' Rows that were already in the grid, including the asset rows, count in these sums, so
         ' the asset totals are subtracted to leave equity. For example, a grid debit of 5000 with
         ' AssetDrTxt at 3000 gives an equity debit of 2000.
-        EquityDrTxt.Text = (Val(EquityDr) - Val(AssetDrTxt.Text))
+        EquityDrTxt.Text = (CDbl(EquityDr) - CDbl(AssetDrTxt.Text))
 
         Sum1 = 0
         For j = 0 To Me.BalanceSheetVerticalTBLDataGridView.RowCount - 1
             Sum1 = Sum1 + BalanceSheetVerticalTBLDataGridView.Rows(j).Cells(7).Value
         Next
         EquityCr = Sum1
-        EquityCrTxt.Text = (Val(EquityCr) - Val(AssetCrTxt.Text))
+        EquityCrTxt.Text = (CDbl(EquityCr) - CDbl(AssetCrTxt.Text))
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
@@ -60,14 +60,14 @@ Partial Public Class FinanceReportFrm
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "TOTAL EQUITY / CAPITAL"
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(EquityDrTxt.Text)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & CDbl(EquityDrTxt.Text)
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(EquityCrTxt.Text)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & CDbl(EquityCrTxt.Text)
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' Debit minus credit, e.g. 2000 - 1500 gives 500.
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (Val(EquityDrTxt.Text) - Val(EquityCrTxt.Text))
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & (CDbl(EquityDrTxt.Text) - CDbl(EquityCrTxt.Text))
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
