@@ -20,7 +20,7 @@ Partial Public Class FinanceReportFrm
         ' Liability Dr is derived as the column-6 sum over every grid row minus the asset and
         ' equity Dr totals. This only holds if AssetDrTxt and EquityDrTxt are filled before this
         ' runs. For example, a sum of 1000 with assets 600 and equity 150 gives 250.
-        LiabilityDrTxt.Text = Val(y) - (Val(AssetDrTxt.Text) + Val(EquityDrTxt.Text))
+        LiabilityDrTxt.Text = CDbl(y) - (CDbl(AssetDrTxt.Text) + CDbl(EquityDrTxt.Text))
 
         Dim x As String
         Dim QR1 As String = 0
@@ -28,7 +28,7 @@ Partial Public Class FinanceReportFrm
             QR1 += BalanceSheetVerticalTBLDataGridView.Rows(I).Cells(7).Value
         Next
         x = QR1
-        LiabilityCrTxt.Text = Val(x) - (Val(AssetCrTxt.Text) + Val(EquityCrTxt.Text))
+        LiabilityCrTxt.Text = CDbl(x) - (CDbl(AssetCrTxt.Text) + CDbl(EquityCrTxt.Text))
 
         ' Each AddNew makes the new row current, so CurrentRow.Cells(2) writes into the row just
         ' added.
@@ -37,14 +37,14 @@ Partial Public Class FinanceReportFrm
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "TOTAL LIABILITIES"
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & Val(Me.LiabilityDrTxt.Text)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Dr : " & CDbl(Me.LiabilityDrTxt.Text)
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & Val(Me.LiabilityCrTxt.Text)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total Cr : " & CDbl(Me.LiabilityCrTxt.Text)
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         ' & binds more loosely than -, so the difference is computed first and then appended. For
         ' example, Dr 250 and Cr 400 give "     Total : -150".
-        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & Val(Me.LiabilityDrTxt.Text) - Val(Me.LiabilityCrTxt.Text)
+        BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "     Total : " & CDbl(Me.LiabilityDrTxt.Text) - CDbl(Me.LiabilityCrTxt.Text)
 
         MonoGrid.SelectNewRow(BalanceSheetVerticalTBLDataGridView, BalanceSheetVerticalTBLBindingSource.AddNew())
         BalanceSheetVerticalTBLDataGridView.CurrentRow.Cells(2).Value = "   "
