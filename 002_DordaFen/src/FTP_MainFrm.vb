@@ -7,8 +7,6 @@ Public Class FTP_MainFrm
     Private mousex As Integer
     Private mousey As Integer
     Private publicWebRoot As String
-    Private downloadFailed As Boolean
-    Private deleteFailed As Boolean
     Private ftpFolders As New HashSet(Of String)()
     ''' <summary>
     ''' These initializers run once per form instance, so changes made later in the main form's FTP
@@ -179,10 +177,9 @@ Public Class FTP_MainFrm
     End Sub
     ''' <summary>
     ''' FileMode.Create replaces an existing local file of the same name. Failures are reported
-    ''' by a message and recorded in downloadFailed.
+    ''' by a message and the result is False.
     ''' </summary>
-    Public Sub DownloadFileFromFTP(ftpFilePath As String, localSavePath As String)
-        downloadFailed = False
+    Public Function DownloadFileFromFTP(ftpFilePath As String, localSavePath As String) As Boolean
         Try
             Dim request As FtpWebRequest = DirectCast(WebRequest.Create(ftpFilePath), FtpWebRequest)
             request.Method = Net.WebRequestMethods.Ftp.DownloadFile
@@ -198,12 +195,13 @@ Public Class FTP_MainFrm
                     End Using
                 End Using
             End Using
+            Return True
 
         Catch ex As Exception
-            downloadFailed = True
             MessageBox.Show("Download Failed: " & ex.Message)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub FtpTreeView_NodeMouseDoubleClick(sender As Object, e As TreeNodeMouseClickEventArgs) Handles FtpTreeView.NodeMouseDoubleClick
         Dim ftpPath As String = e.Node.Tag.ToString()
@@ -219,8 +217,7 @@ Public Class FTP_MainFrm
                 MessageBox.Show("Invalid file name: " & e.Node.Text)
                 Exit Sub
             End If
-            DownloadFileFromFTP(ftpPath, localSavePath)
-            If downloadFailed Then Exit Sub
+            If Not DownloadFileFromFTP(ftpPath, localSavePath) Then Exit Sub
 
             MessageBox.Show("✅ Downloaded Successfully!" & vbCrLf & localSavePath)
         End If
@@ -289,8 +286,7 @@ Public Class FTP_MainFrm
                 End If
 
                 ' Gọi tải file
-                DownloadFileFromFTP(ftpFilePath, savePath)
-                If downloadFailed Then Exit Sub
+                If Not DownloadFileFromFTP(ftpFilePath, savePath) Then Exit Sub
 
                 MessageBox.Show("✅ Download completed!" & vbCrLf & savePath,
                                 "FTP Download", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -314,8 +310,7 @@ Public Class FTP_MainFrm
         If Not target.StartsWith(baseFull, StringComparison.OrdinalIgnoreCase) OrElse target.Length = baseFull.Length Then Return Nothing
         Return target
     End Function
-    Public Sub DeleteFromFTP(ftpPath As String, isDirectory As Boolean)
-        deleteFailed = False
+    Public Function DeleteFromFTP(ftpPath As String, isDirectory As Boolean) As Boolean
         Try
             Dim request As FtpWebRequest = DirectCast(WebRequest.Create(ftpPath), FtpWebRequest)
 
@@ -333,12 +328,13 @@ Public Class FTP_MainFrm
             Using response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
                 ' delete success
             End Using
+            Return True
 
         Catch ex As Exception
-            deleteFailed = True
             MessageBox.Show("❌ Delete Failed:" & vbCrLf & ex.Message)
+            Return False
         End Try
-    End Sub
+    End Function
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         If FtpTreeView.SelectedNode Is Nothing Then
             MessageBox.Show("Please select a file or folder to delete.", "Delete", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -364,7 +360,7 @@ Public Class FTP_MainFrm
         If result <> DialogResult.Yes Then Exit Sub
 
         ' Gọi xóa
-        DeleteFromFTP(ftpPath, isFolder)
+        Dim deleted As Boolean = DeleteFromFTP(ftpPath, isFolder)
 
         ' Load lại node cha
         Dim parentNode As TreeNode = selectedNode.Parent
@@ -374,7 +370,7 @@ Public Class FTP_MainFrm
         LoadFTPSubItems(parentNode)
         parentNode.Expand()
 
-        If Not deleteFailed Then MessageBox.Show("✅ Deleted successfully!", "FTP Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If deleted Then MessageBox.Show("✅ Deleted successfully!", "FTP Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub SelectBtn_Click(sender As Object, e As EventArgs) Handles SelectBtn.Click
