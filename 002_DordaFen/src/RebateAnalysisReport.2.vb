@@ -118,6 +118,7 @@ Partial Public Class RebateAnalysisReport
 
         ' RowCount + 1 with t2 starting at 1 makes the loop run once per summary row. For example,
         ' 3 rows give rws2 = 4, and t2 takes the values 1, 2 and 3.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         rws2 = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
         t2 = 1
