@@ -117,6 +117,8 @@ Partial Public Class RebateAnalysisReport
 
         ' The loop runs once per surviving category row, and walks them through the binding source
         ' position starting at the first row.
+        ' Any sort left from an earlier run is cleared so writing totals cannot reorder the rows.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         j = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
         For k = 1 To Val(j) - 1
