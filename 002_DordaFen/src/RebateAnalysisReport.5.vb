@@ -123,6 +123,7 @@ Partial Public Class RebateAnalysisReport
 
         ' The loop runs once per remaining employee row. MoveFirst and the MoveNext at the end of
         ' the loop step CurrentRow through them in order.
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         n1 = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
 
