@@ -125,6 +125,7 @@ Partial Public Class RebateAnalysisReport
         ' As with TRID0, the extra one lets a counter starting at 1 run once per remaining row.
         ' For example, 2 sections give TRID = 3 and passes with arn1 = 1 and 2.
         TRID = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
         arn1 = 1
         ' For each summary row, every listed row with the same column 21 value is added into
