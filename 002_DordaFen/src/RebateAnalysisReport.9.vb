@@ -119,6 +119,7 @@ Partial Public Class RebateAnalysisReport
         ' One more than the number of summary rows, so the loop below runs once per rack. With 3
         ' racks, c is 4 and k takes 1, 2, 3.
         Dim c As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
         k = 1
         While k < Val(c)
