@@ -69,6 +69,7 @@ Partial Public Class RebateAnalysisReport
             Dim saveFileDialog As New SaveFileDialog()
             saveFileDialog.Filter = "Excel Files (*.xlsx)|*.xlsx"
             saveFileDialog.FileName = "Report.xlsx"
+            saveFileDialog.RestoreDirectory = True
 
             If saveFileDialog.ShowDialog() = DialogResult.OK Then
                 excelBook.SaveAs(saveFileDialog.FileName)
@@ -325,8 +326,8 @@ L0:
         Me.CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         Me.CompanyTBLTableAdapter.Fill(Me.DordaFenDBDataSet.CompanyTBL)
 
-        CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text & "'"
-        ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text & "'"
+        CompanyTBLBindingSource.Filter = "ComBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
+        ReportTittleBindingSource.Filter = "RptBranch = '" & ComboBox1.Text.Replace("'", "''") & "'"
 
 
         ' Unchecked means only the branch in ComboBox1 is shown. If ConditionCmb holds neither
@@ -334,7 +335,7 @@ L0:
         If allbranchcheck.Checked = False Then
             If ConditionCmb.Text = "All Parties" Then
 
-                TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'" & "and MBranch ='" & ComboBox1.Text & "'" &
+                TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'" & "and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" &
                     "and MDate >= '" & DateTimePicker1.Text & "'" & "and MDate <='" & DateTimePicker2.Text & "'"
 
             End If
@@ -342,8 +343,8 @@ L0:
             If ConditionCmb.Text = "By Party" Then
 
                 ' By Party matches MRebateSupplier to column 0 of the selected supplier row.
-                TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'" & "and MBranch ='" & ComboBox1.Text & "'" &
-                    "and MDate >= '" & DateTimePicker1.Text & "'" & "and MDate <='" & DateTimePicker2.Text & "'" & "and MRebateSupplier ='" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value & "'"
+                TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text.Replace("'", "''") & "'" & "and MBranch ='" & ComboBox1.Text.Replace("'", "''") & "'" &
+                    "and MDate >= '" & DateTimePicker1.Text & "'" & "and MDate <='" & DateTimePicker2.Text & "'" & "and MRebateSupplier ='" & Replace("" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value, "'", "''") & "'"
 
             End If
         End If
@@ -352,7 +353,7 @@ L0:
                 TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
             End If
             If ConditionCmb.Text = "By Party" Then
-                TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MRebateSupplier ='" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value & "'"
+                TransactionsTBLBindingSource.Filter = "MVoucherName = '" & VoucherCmb.Text & "'and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MRebateSupplier ='" & Replace("" & LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value, "'", "''") & "'"
             End If
         End If
 
