@@ -10,7 +10,7 @@ Public Class ShowProfitFrm
 
     ''' <summary>
     ''' Activated fires every time the window regains focus, so the grid is rebuilt each time. It
-    ''' always uses cell 127, whichever radio button is checked.
+    ''' uses the cost cell of the checked radio button, or cell 127 when none is checked.
     ''' </summary>
     Private Sub ShowProfitFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
@@ -25,7 +25,7 @@ Public Class ShowProfitFrm
             Dim qty = row.Cells(28).Value
 
             ' نحاول نجيب العمود الجديد أولاً
-            Dim UCost = row.Cells(127).Value
+            Dim UCost = row.Cells(If(RadioButton2.Checked, 123, If(RadioButton3.Checked, 125, 127))).Value
             ' OrElse stops before ToString on Nothing. Zero or non-numeric text also falls back to
             ' cell 50, and the fallback value is not checked.
             If UCost Is Nothing OrElse IsDBNull(UCost) OrElse Val(UCost.ToString()) = 0 Then
