@@ -200,9 +200,9 @@ Partial Public Class StatementReconciliation
 
 
         ' This block runs last, so its result decides BranchCombo.Enabled. When branchlbl is
-        ' enabled, the combo is enabled even if AllCheck is checked.
+        ' enabled, the combo is enabled only if AllCheck is unchecked.
         If MdiMainFrm.branchlbl.Enabled = True Then
-            BranchCombo.Enabled = True
+            BranchCombo.Enabled = Not AllCheck.Checked
             AllCheck.Enabled = True
         Else
             BranchCombo.Enabled = False
