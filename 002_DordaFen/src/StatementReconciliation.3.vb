@@ -29,7 +29,7 @@ Partial Public Class StatementReconciliation
                                         connection.Close()
                                         ' SUM over no matching rows returns NULL, which becomes
                                         ' "0" here, so Val yields 0 rather than failing.
-                                        Return If(IsDBNull(result), "0", result.ToString())
+                                        Return If(IsDBNull(result), "0", Convert.ToString(result, System.Globalization.CultureInfo.InvariantCulture))
                                     End Using
                                 End Function
 
@@ -53,9 +53,9 @@ Partial Public Class StatementReconciliation
 
                 Dim ccb As Double = Val(pdcDrSumPickerTimes) - Val(pdcCrSumPickerTimes)
                 ' The decimal-places box supplies the format specifier. With "N2", 1234.5 formats
-                ' as "1,234.50", and the comma removal leaves "1234.50".
+                ' as "1,234.50", and removing the group separators leaves "1234.50".
                 Dim formatString As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-                pdcLBL.Text = String.Format(formatString, ccb).Replace(",", String.Empty)
+                pdcLBL.Text = String.Format(formatString, ccb).Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                 ' The adapter gets the connection text without the Persist Security Info suffix
                 ' added for con and con2.
@@ -72,7 +72,7 @@ Partial Public Class StatementReconciliation
                 Dim sortColumnIndex As Integer = If(CheckBox3.Checked, 1, 3)
                 LedgerMainTBLDataGridView.Sort(LedgerMainTBLDataGridView.Columns(sortColumnIndex), ListSortDirection.Ascending)
 
-                Dim balan = Val(OpBal.Text)
+                Dim balan = CDbl(OpBal.Text)
 
                 ' Cell 12 is the debit, 13 the credit and 14 the running balance. With an opening
                 ' balance of 300, a row with a debit of 100 gives 400, then a row with a credit of
@@ -123,7 +123,7 @@ Partial Public Class StatementReconciliation
 
                 Dim ccb As Double = Val(pdcDrSumPickerTimes) - Val(pdcCrSumPickerTimes)
                 Dim formatString As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-                pdcLBL.Text = String.Format(formatString, ccb).Replace(",", String.Empty)
+                pdcLBL.Text = String.Format(formatString, ccb).Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                 LedgerMainTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 LedgerMainTBLTableAdapter.FillByLedLedgerNameLedBranchLedDate(DordaFenDBDataSet.LedgerMainTBL, AccountNameLBL.Text, BranchCombo.Text, StartDate.Value, EndDate.Value)
@@ -132,7 +132,7 @@ Partial Public Class StatementReconciliation
 
 
 
-                Dim balan = Val(OpBal.Text)
+                Dim balan = CDbl(OpBal.Text)
 
 
                 For Each dr As DataGridViewRow In LedgerMainTBLDataGridView.Rows
@@ -180,7 +180,7 @@ Partial Public Class StatementReconciliation
                 Dim ccb As Double = Val(pdcDrSumPickerTimes) - Val(pdcCrSumPickerTimes)
 
                 Dim formatString As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-                pdcLBL.Text = String.Format(formatString, ccb).Replace(",", String.Empty)
+                pdcLBL.Text = String.Format(formatString, ccb).Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
                 LedgerMainTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 LedgerMainTBLTableAdapter.FillByLedLedgerNameLedBranchLedDate(DordaFenDBDataSet.LedgerMainTBL, AccountNameLBL.Text, BranchCombo.Text, StartDate.Value, EndDate.Value)
@@ -191,7 +191,7 @@ Partial Public Class StatementReconciliation
                 LedgerMainTBLDataGridView.Sort(LedgerMainTBLDataGridView.Columns(sortColumnIndex), System.ComponentModel.ListSortDirection.Ascending)
 
 
-                Dim balan = Val(OpBal.Text)
+                Dim balan = CDbl(OpBal.Text)
 
 
                 For Each dr As DataGridViewRow In LedgerMainTBLDataGridView.Rows
