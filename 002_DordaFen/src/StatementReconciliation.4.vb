@@ -55,7 +55,7 @@ Partial Public Class StatementReconciliation
                 pdcpicker.Value = EndDate.Value.AddDays(10000)
                 ' Post-dated entries run from the day after EndDate up to 10000 days later, about
                 ' 27 years. With EndDate on day D they cover D+1 to D+10000.
-                pdcpickerstart.Value = EndDate.Value.AddDays(1)
+                pdcpickerstart.Value = EndDate.Value.Date.AddDays(1)
 
                 'pDC
 
@@ -173,7 +173,7 @@ Partial Public Class StatementReconciliation
                 'END SELECT OPENING BALANCE TILL LAST DAY
 
                 pdcpicker.Value = EndDate.Value.AddDays(10000)
-                pdcpickerstart.Value = EndDate.Value.AddDays(1)
+                pdcpickerstart.Value = EndDate.Value.Date.AddDays(1)
 
                 'pDC
 
@@ -276,7 +276,7 @@ Partial Public Class StatementReconciliation
                 'END SELECT OPENING BALANCE TILL LAST DAY
 
                 pdcpicker.Value = EndDate.Value.AddDays(10000)
-                pdcpickerstart.Value = EndDate.Value.AddDays(1)
+                pdcpickerstart.Value = EndDate.Value.Date.AddDays(1)
 
                 'pDC
 
