@@ -218,7 +218,7 @@ Partial Public Class WIP_Dashboard
 
     Private Sub DeletStageBtn_Click(sender As Object, e As EventArgs) Handles DeletStageBtn.Click
         ' The same two default stages are also protected from deletion.
-        If WIPStagesDataGridView.CurrentRow.Cells(0).Value = "InTake" Or WIPStagesDataGridView.CurrentRow.Cells(0).Value = "Closed" Then
+        If WIPStagesDataGridView.CurrentRow IsNot Nothing AndAlso (WIPStagesDataGridView.CurrentRow.Cells(0).Value = "InTake" Or WIPStagesDataGridView.CurrentRow.Cells(0).Value = "Closed") Then
             MsgBox("Cannot delete default stages.")
         Else
             ' Ensure a row is selected
@@ -279,7 +279,10 @@ Partial Public Class WIP_Dashboard
                 StagePanel.Visible = False
             End If
         Else
-            MsgBox("Admin Only.")
+            If UpdateStagesChk.Checked Then
+                UpdateStagesChk.Checked = False
+                MsgBox("Admin Only.")
+            End If
         End If
     End Sub
 
