@@ -22,9 +22,9 @@ Partial Public Class WIP_Dashboard
 
         ' Column 0 holds the project reference used as the key for every fill below. Column 3
         ' holds the customer and column 2 the description.
-        WIPLabel.Text = ProjectHeadDataGridView.CurrentRow.Cells(0).Value
-        CutomerLBL.Text = ProjectHeadDataGridView.CurrentRow.Cells(3).Value
-        DescriptionLBL.Text = ProjectHeadDataGridView.CurrentRow.Cells(2).Value
+        WIPLabel.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(0).Value)
+        CutomerLBL.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(3).Value)
+        DescriptionLBL.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(2).Value)
 
 
         ' The button is enabled on entering any cell, even when WIPLabel ends up empty.
@@ -51,7 +51,7 @@ Partial Public Class WIP_Dashboard
                 ' Column 3 of the project row, the same value shown as the customer, is passed as
                 ' the ledger-name argument. The ledger grid therefore lists only that customer's
                 ' entries for this branch and project.
-                Me.LedgerMainTBLTableAdapter.FillByLedgerBranchWIPRef(Me.DordaFenDBDataSet.LedgerMainTBL, ProjectHeadDataGridView.CurrentRow.Cells(3).Value, MdiMainFrm.branchlbl.Text, ProjectHeadDataGridView.CurrentRow.Cells(0).Value)
+                Me.LedgerMainTBLTableAdapter.FillByLedgerBranchWIPRef(Me.DordaFenDBDataSet.LedgerMainTBL, Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(3).Value), MdiMainFrm.branchlbl.Text, ProjectHeadDataGridView.CurrentRow.Cells(0).Value)
 
                 Me.WIPNotesTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
                 Me.WIPNotesTableAdapter.FillByWIPNoBranch(Me.DordaFenDBDataSet.WIPNotes, ProjectHeadDataGridView.CurrentRow.Cells(0).Value, MdiMainFrm.branchlbl.Text)
