@@ -10,6 +10,7 @@ Partial Public Class WIP_Dashboard
     ''' </summary>
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
         If MdiMainFrm.UserRollLbl.Text = "Admin" Then
+            If ProjectHeadDataGridView.CurrentRow Is Nothing Then Exit Sub
             EditProject.MdiParent = MdiMainFrm
             EditProject.Show()
             ' Cells are read by position, not by column name, so these indexes must follow the
@@ -17,27 +18,27 @@ Partial Public Class WIP_Dashboard
             ' 14 and estimated amount 15. Moving or inserting a grid column puts the wrong value
             ' in the fields.
             EditProject.ProjectNoTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(0).Value
-            EditProject.JobRefNoTXT.Text = ProjectHeadDataGridView.CurrentRow.Cells(1).Value
-            EditProject.ProjectNameTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(2).Value
-            EditProject.CustomerNameTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(3).Value
+            EditProject.JobRefNoTXT.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(1).Value)
+            EditProject.ProjectNameTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(2).Value)
+            EditProject.CustomerNameTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(3).Value)
             ' Cell 3 fills both CustomerNameTxt and TempCustomerName.
-            EditProject.TempCustomerName.Text = ProjectHeadDataGridView.CurrentRow.Cells(3).Value
-            EditProject.CustomerContactTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(4).Value
-            EditProject.CustomerAddress.Text = ProjectHeadDataGridView.CurrentRow.Cells(9).Value
-            EditProject.ProjectLocationTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(10).Value
-            EditProject.StartDtTxt.Value = ProjectHeadDataGridView.CurrentRow.Cells(11).Value
-            EditProject.EndDtTxt.Value = ProjectHeadDataGridView.CurrentRow.Cells(12).Value
-            EditProject.ProjectRefTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(13).Value
-            EditProject.SupervoicerTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(6).Value
-            EditProject.EstimatedAmtTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(15).Value
-            EditProject.ProjectDescripTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(14).Value
-            EditProject.AssignedPersTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(7).Value
-            EditProject.ProjectStatusComboBox.Text = ProjectHeadDataGridView.CurrentRow.Cells(8).Value
-            EditProject.Custom1Txt.Text = ProjectHeadDataGridView.CurrentRow.Cells(16).Value
-            EditProject.Custom2Txt.Text = ProjectHeadDataGridView.CurrentRow.Cells(17).Value
-            EditProject.Custom3Txt.Text = ProjectHeadDataGridView.CurrentRow.Cells(18).Value
-            EditProject.Custom4Txt.Text = ProjectHeadDataGridView.CurrentRow.Cells(19).Value
-            EditProject.Custom5Txt.Text = ProjectHeadDataGridView.CurrentRow.Cells(20).Value
+            EditProject.TempCustomerName.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(3).Value)
+            EditProject.CustomerContactTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(4).Value)
+            EditProject.CustomerAddress.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(9).Value)
+            EditProject.ProjectLocationTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(10).Value)
+            If Not IsDBNull(ProjectHeadDataGridView.CurrentRow.Cells(11).Value) Then EditProject.StartDtTxt.Value = ProjectHeadDataGridView.CurrentRow.Cells(11).Value
+            If Not IsDBNull(ProjectHeadDataGridView.CurrentRow.Cells(12).Value) Then EditProject.EndDtTxt.Value = ProjectHeadDataGridView.CurrentRow.Cells(12).Value
+            EditProject.ProjectRefTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(13).Value)
+            EditProject.SupervoicerTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(6).Value)
+            EditProject.EstimatedAmtTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(15).Value)
+            EditProject.ProjectDescripTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(14).Value)
+            EditProject.AssignedPersTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(7).Value)
+            EditProject.ProjectStatusComboBox.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(8).Value)
+            EditProject.Custom1Txt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(16).Value)
+            EditProject.Custom2Txt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(17).Value)
+            EditProject.Custom3Txt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(18).Value)
+            EditProject.Custom4Txt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(19).Value)
+            EditProject.Custom5Txt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(20).Value)
 
 
         Else
