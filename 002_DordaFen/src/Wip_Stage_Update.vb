@@ -83,14 +83,16 @@ Public Class Wip_Stage_Update
                     Dim rowsAffected As Integer = cmd.ExecuteNonQuery()
 
                     ' Zero rows means no ProjectHead row has this number. The history note below
-                    ' is still written whatever happens here.
+                    ' is only written when the stage update succeeded.
                     If rowsAffected > 0 Then
 
                     Else
                         MessageBox.Show("Project VC No not found.", "Not Found", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Return
                     End If
                 Catch ex As Exception
                     MessageBox.Show("Error: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
                 End Try
             End Using
         End Using
