@@ -264,5 +264,31 @@ Public Class VoucherMoreTests
         Assert.Equal("Non Settled", CStr(led.Rows(0)(2)))
     End Sub
 
+    ' Show Profit (F1) of the voucher screen: with Based On Last Purchase Cost checked, the window
+    ' activated again still shows the line's last purchase cost, not its landed cost.
+    <Fact>
+    Public Sub ShowProfitKeepsTheCheckedCostWhenActivatedAgain()
+        Dim item = NewItem(40, 100)
+        VExec("UPDATE ItemHeadTbl SET ItemLastCost = 30, ItemLandingCost = 45 WHERE ItemName = @p0", item)
+        StockIn(item, 10)
+        Dim frm = OpenSales()
+        Dim profit = Global.DordaFen.My.MyProject.Forms.ShowProfitFrm
+        Try
+            AddLine(frm, item, 2)
+            frm.ShowProfitF1ToolStripMenuItem.PerformClick()
+            Pump(0.5)
+            profit.RadioButton2.Checked = True
+            Assert.Equal(30D, CDec(profit.DataGridView1.Rows(0).Cells(2).Value))
+            ' Without a window manager (Xvfb) the form is not activated again when the focus comes
+            ' back: the activation is raised as a window manager would.
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(profit, {EventArgs.Empty})
+            Assert.Equal(30D, CDec(profit.DataGridView1.Rows(0).Cells(2).Value))
+        Finally
+            profit.Close()
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
 End Class
 
