@@ -119,6 +119,7 @@ Partial Public Class RebateAnalysisReport
                 End If
             Next
         Next
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         ' k is the summary row count plus one, so the loop runs once per remaining row, and
         ' CurrentRow follows the binding source as MoveNext advances it. It runs after duplicate
         ' removal, so each manufacturer gets its totals once.
