@@ -113,6 +113,7 @@ Partial Public Class RebateAnalysisReport
                 End If
             Next
         Next
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         ' Recounted after duplicates are removed, so the loop below runs once per tax class.
         K2 = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
         SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
