@@ -108,6 +108,7 @@ Partial Public Class RebateAnalysisReport
             Next
         Next
         ''ADDING QTY AND AMOUNT WHOSE PARTY IS SAME
+        SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
         Dim ik1 As Integer = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
         ' Walks every remaining summary row once through the binding source. With 4 parties left,
         ' ik1 is 5 and j1 runs from 1 to 4.
