@@ -105,6 +105,7 @@ Namespace Global.DordaFen
                     End If
                 Next
             Next
+            SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
             i = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
             SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
             For m As Integer = 1 To Convert.ToInt32(i) - 1
