@@ -64,4 +64,48 @@ Public Class RebateTests
         frm.Close()
     End Sub
 
+    ' By Item run twice while the summary window stays open, sorted by quantity from the first run:
+    ' item 1's total (2 + 2) moves it above item 3's single line of 3, yet every item is totalled once.
+    <Fact>
+    Public Sub F16_SecondItemSummaryOverTheSortedWindowTotalsEveryItem()
+        Dim supplier = NewParty("Supplier"), customer = NewParty("Customer")
+        Dim item1 = RebateItem(50D, supplier), item2 = RebateItem(30D, supplier), item3 = RebateItem(20D, supplier)
+        For Each withItem3 In {False, True}
+            Dim voucher = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+            AddLine(voucher, item1, 2D)
+            AddLine(voucher, item2, 1D)
+            If withItem3 Then AddLine(voucher, item3, 3D)
+            voucher.PartyMain.Text = customer
+            SaveVoucher(voucher)
+            voucher.Close()
+            Pump(0.5)
+        Next
+
+        Dim main = OpenMain()
+        main.RebateAnalysisReportToolStripMenuItem.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.RebateAnalysisReport
+        Pump(3, Function() Not frm.Timer1.Enabled)
+        frm.VoucherCmb.Text = "Sales"
+        frm.ConditionCmb.Text = "By Party"
+        frm.DateTimePicker1.Value = Date.Today
+        frm.DateTimePicker2.Value = Date.Today
+        Dim grid = frm.LedgerHeadTblDataGridView
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = supplier).Cells(0)
+        frm.Button3.PerformClick()
+        Pump(1)
+        Assert.Equal(5, frm.TransactionsTBLDataGridView.RowCount)
+        Dim summary = Global.DordaFen.My.MyProject.Forms.SummariseItemWiseTransactions
+        frm.ByItemSummarizedToolStripMenuItem.PerformClick()
+        Pump(1)
+        frm.ByItemSummarizedToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim rows = summary.TransactionsTBLDataGridView.Rows.Cast(Of DataGridViewRow)().ToList()
+        Assert.Equal(3, rows.Count)
+        Assert.Equal(200D, CDec(rows.Single(Function(r) CStr(r.Cells(12).Value) = item1).Cells(42).Value))
+        Assert.Equal(60D, CDec(rows.Single(Function(r) CStr(r.Cells(12).Value) = item2).Cells(42).Value))
+        Assert.Equal(60D, CDec(rows.Single(Function(r) CStr(r.Cells(12).Value) = item3).Cells(42).Value))
+        summary.Close()
+        frm.Close()
+    End Sub
+
 End Class
