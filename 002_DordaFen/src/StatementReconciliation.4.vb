@@ -85,7 +85,7 @@ Partial Public Class StatementReconciliation
                     Dim formatString2 As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
                     ' Group separators are removed so the text stays readable by Val, which stops
                     ' at the first comma: Val("1,234.50") gives 1.
-                    Dim pdcformatted As String = String.Format(formatString2, pdcBal).Replace(",", "")
+                    Dim pdcformatted As String = String.Format(formatString2, pdcBal).Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, "")
                     pdcLBL.Text = pdcformatted
 
                 End Using
@@ -110,7 +110,7 @@ Partial Public Class StatementReconciliation
                 ' Label2 carries the running balance through the loop and ends holding the closing
                 ' balance that CalcStatement copies into bal, so CalcStatement must run after the
                 ' loop.
-                Label2.Text = Val(OpBal.Text)
+                Label2.Text = CDbl(OpBal.Text)
                 For Each row As DataGridViewRow In LedgerMainTBLDataGridView.Rows
 
                     If row.IsNewRow Then Continue For
@@ -121,7 +121,7 @@ Partial Public Class StatementReconciliation
                     ' up to and including that row, so it depends on the sort just applied.
                     ' Opening 1100, then a row with Dr 200 gives 1300, then a row with Cr 50 gives
                     ' 1250.
-                    Label2.Text = Val(Label2.Text) + Val(row.Cells(12).Value) - Val(row.Cells(13).Value)
+                    Label2.Text = CDbl(Label2.Text) + Val(row.Cells(12).Value) - Val(row.Cells(13).Value)
 
                     row.Cells(14).Value = Label2.Text
                 Next row
@@ -202,7 +202,7 @@ Partial Public Class StatementReconciliation
 
                     Dim pdcBal = totDpdc - totCpdc
                     Dim formatString2 As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-                    Dim pdcformatted As String = String.Format(formatString2, pdcBal).Replace(",", "")
+                    Dim pdcformatted As String = String.Format(formatString2, pdcBal).Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, "")
                     pdcLBL.Text = pdcformatted
 
                 End Using
@@ -218,14 +218,14 @@ Partial Public Class StatementReconciliation
                 LedgerMainTBLDataGridView.Sort(LedgerMainTBLDataGridView.Columns(sortDirection), ListSortDirection.Ascending)
 
 
-                Label2.Text = Val(OpBal.Text)
+                Label2.Text = CDbl(OpBal.Text)
                 For Each row As DataGridViewRow In LedgerMainTBLDataGridView.Rows
 
                     If row.IsNewRow Then Continue For
 
                     row.Cells(14).Value = "0"
 
-                    Label2.Text = Val(Label2.Text) + Val(row.Cells(12).Value) - Val(row.Cells(13).Value)
+                    Label2.Text = CDbl(Label2.Text) + Val(row.Cells(12).Value) - Val(row.Cells(13).Value)
 
                     row.Cells(14).Value = Label2.Text
                 Next row
@@ -305,7 +305,7 @@ Partial Public Class StatementReconciliation
 
                     Dim pdcBal = totDpdc - totCpdc
                     Dim formatString2 As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-                    Dim pdcformatted As String = String.Format(formatString2, pdcBal).Replace(",", "")
+                    Dim pdcformatted As String = String.Format(formatString2, pdcBal).Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, "")
                     pdcLBL.Text = pdcformatted
 
                 End Using
@@ -325,14 +325,14 @@ Partial Public Class StatementReconciliation
 
 
 
-                Label2.Text = Val(OpBal.Text)
+                Label2.Text = CDbl(OpBal.Text)
                 For Each row As DataGridViewRow In LedgerMainTBLDataGridView.Rows
 
                     If row.IsNewRow Then Continue For
 
                     row.Cells(14).Value = "0"
 
-                    Label2.Text = Val(Label2.Text) + Val(row.Cells(12).Value) - Val(row.Cells(13).Value)
+                    Label2.Text = CDbl(Label2.Text) + Val(row.Cells(12).Value) - Val(row.Cells(13).Value)
 
                     row.Cells(14).Value = Label2.Text
                 Next row
@@ -404,23 +404,23 @@ ErrorHandler:
 
 
         ' Takes the closing running balance that the calling branch left in Label2.
-        bal.Text = Val(Label2.Text)
+        bal.Text = CDbl(Label2.Text)
 
 
         ' The format comes from ComDesimalPlsTextBox. With "N2", 1234.5 formats as "1,234.50" and
         ' is stored as "1234.50".
         Dim formatString As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-        Dim formatted As String = String.Format(formatString, Val(totaldr.Text))
-        totaldr.Text = formatted.Replace(",", String.Empty)
+        Dim formatted As String = String.Format(formatString, CDbl(totaldr.Text))
+        totaldr.Text = formatted.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
-        formatted = String.Format(formatString, Val(totalcr.Text))
-        totalcr.Text = formatted.Replace(",", String.Empty)
+        formatted = String.Format(formatString, CDbl(totalcr.Text))
+        totalcr.Text = formatted.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
-        formatted = String.Format(formatString, Val(openingg.Text))
-        openingg.Text = formatted.Replace(",", String.Empty)
+        formatted = String.Format(formatString, CDbl(openingg.Text))
+        openingg.Text = formatted.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
-        formatted = String.Format(formatString, Val(bal.Text))
-        bal.Text = formatted.Replace(",", String.Empty)
+        formatted = String.Format(formatString, CDbl(bal.Text))
+        bal.Text = formatted.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
 
         Me.Cursor = Cursors.Default
 
@@ -461,7 +461,7 @@ ErrorHandler:
         If String.IsNullOrWhiteSpace(decimalFormat) Then decimalFormat = "N2"
 
         Dim formatString = "{0:" & decimalFormat & "}"
-        Return String.Format(CultureInfo.CurrentCulture, formatString, amount).Replace(",", String.Empty)
+        Return String.Format(CultureInfo.CurrentCulture, formatString, amount).Replace(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
     End Function
 
     Private Sub UpdateReconciliationTotals()
