@@ -419,15 +419,15 @@ Partial Public Class ProjectDashboard
                 EditProject.JobRefNoTXT.Text = ProjectRefNoTextBox.Text
                 ' Cells 2 to 4 are read by position, so changing the grid's column order changes
                 ' which values land in name, customer and contact.
-                EditProject.ProjectNameTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(2).Value
-                EditProject.CustomerNameTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(3).Value
-                EditProject.CustomerContactTxt.Text = ProjectHeadDataGridView.CurrentRow.Cells(4).Value
+                EditProject.ProjectNameTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(2).Value)
+                EditProject.CustomerNameTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(3).Value)
+                EditProject.CustomerContactTxt.Text = Convert.ToString(ProjectHeadDataGridView.CurrentRow.Cells(4).Value)
                 EditProject.CustomerAddress.Text = ProjectCustomerAddressLabel1.Text
                 EditProject.ProjectLocationTxt.Text = ProjectLocationLabel1.Text
-                ' The label text is converted to a Date when assigned to Value. Empty or
-                ' unparsable text throws here.
-                EditProject.StartDtTxt.Value = ProjectStartDateLabel1.Text
-                EditProject.EndDtTxt.Value = ProjectEndDateLabel1.Text
+                ' The label text is converted to a Date when assigned to Value. An empty label (no
+                ' date stored) leaves the picker as it is; unparsable text throws here.
+                If ProjectStartDateLabel1.Text <> "" Then EditProject.StartDtTxt.Value = ProjectStartDateLabel1.Text
+                If ProjectEndDateLabel1.Text <> "" Then EditProject.EndDtTxt.Value = ProjectEndDateLabel1.Text
                 EditProject.ProjectRefTxt.Text = ProjectReferenceLabel1.Text
                 EditProject.SupervoicerTxt.Text = ProjectSupervaisorLabel1.Text
                 EditProject.EstimatedAmtTxt.Text = ProjectEstimatedAmountLabel1.Text
