@@ -151,6 +151,7 @@ Partial Public Class WIP_Dashboard
     End Sub
 
     Private Sub EditStageBtn_Click(sender As Object, e As EventArgs) Handles EditStageBtn.Click
+        If WIPStagesDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' InTake and Closed are the fixed default stages and cannot be renamed.
         If WIPStagesDataGridView.CurrentRow.Cells(0).Value = "InTake" Or WIPStagesDataGridView.CurrentRow.Cells(0).Value = "Closed" Then
             MsgBox("Cannot edit default stages.")
