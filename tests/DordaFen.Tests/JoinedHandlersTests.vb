@@ -171,6 +171,39 @@ Public Class JoinedHandlersTests
         frm.Close()
     End Sub
 
+    ' J6: Edit on the WIP dashboard opens the job in the project editor, also a job whose optional
+    ' fields (job ref, contact, address, dates, custom fields) are empty in the database.
+    <Fact>
+    Public Sub J6_WipDashboardEditOpensAJobWithEmptyFields()
+        Dim category = Unique("WIP")
+        Exec("INSERT INTO WIPCategoryHead (WIPCategory) VALUES (@c)", "@c", category)
+        Exec("INSERT INTO WIPStages (WIPStage, SortOrder, WIPCategory) VALUES ('Cutting', 1, @c)", "@c", category)
+        Dim no = New Random().Next(100000, 900000)
+        Exec("INSERT INTO ProjectHead (ProjVcNo, ProjBranch, ProjectDescription, ProjectCustomer, ProjectStatus, ProjectWIPCategory) VALUES (@n, @b, 'Coat', 'Rahim', 'Cutting', @c)", "@n", no, "@b", Branch, "@c", category)
+        OpenMain()
+        Dim home = Forms.MenueFrm
+        Assert.True(Pump(3, Function() home.Visible))
+        If Not home.Panel1.Visible Then home.ToolBtn2.PerformClick()
+        home.WipBtn.PerformClick()
+        Dim frm = Forms.WIP_Dashboard
+        Assert.True(Pump(2, Function() frm.Visible))
+        frm.ComboBox1.Text = category
+        Pump(0.3)
+        frm.WIPStagesDataGridView.CurrentCell = frm.WIPStagesDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Cutting").Cells(0)
+        Pump(0.3)
+        frm.ProjectHeadDataGridView.CurrentCell = frm.ProjectHeadDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(0).Value) = CStr(no)).Cells(2)
+        frm.EditBtn.PerformClick()
+        Dim edit = Forms.EditProject
+        Assert.True(Pump(2, Function() edit.Visible))
+        Assert.Equal(CStr(no), edit.ProjectNoTxt.Text)
+        Assert.Equal("Coat", edit.ProjectNameTxt.Text)
+        Assert.Equal("Rahim", edit.CustomerNameTxt.Text)
+        Assert.Equal("", edit.JobRefNoTXT.Text)
+        Assert.Equal("", edit.Custom5Txt.Text)
+        edit.Close()
+        frm.Close()
+    End Sub
+
     ' K3: Settings > Application Settings > FTP opens the FTP settings, which save into FTP_Tbl.
     <Fact>
     Public Sub K3_FtpSettingsOpenFromApplicationSettingsAndSave()
