@@ -10,9 +10,7 @@ Imports System.IO.StringReader
 Public Class StatementRecon
     Dim con204 As New SqlConnection
     Dim cmd204 As New SqlCommand
-    Dim con205 As New SqlConnection
     Dim cmd205 As New SqlCommand
-    Dim con206 As New SqlConnection
     Dim cmd206 As New SqlCommand
     Dim drag As Boolean
     Dim mousex As Integer
@@ -94,11 +92,6 @@ Public Class StatementRecon
 
         'LEDGER RECON STATUS
 
-        con205.ConnectionString = Form1.DTConText.Text + ";Persist Security Info=True"
-        If con205.State = ConnectionState.Open Then
-            con205.Close()
-        End If
-        con205.Open()
         cmd205 = con204.CreateCommand
         cmd205.Transaction = tran204
         cmd205.CommandType = CommandType.Text
@@ -108,14 +101,8 @@ Public Class StatementRecon
         cmd205.Parameters.AddWithValue("@LedID", IDTxt.Text)
 
         cmd205.ExecuteNonQuery()
-        con205.Close()
 
         'LEDGER RECON DESCRIPTION
-        con206.ConnectionString = Form1.DTConText.Text + ";Persist Security Info=True"
-        If con206.State = ConnectionState.Open Then
-            con206.Close()
-        End If
-        con206.Open()
         cmd206 = con204.CreateCommand
         cmd206.Transaction = tran204
         cmd206.CommandType = CommandType.Text
@@ -126,7 +113,6 @@ Public Class StatementRecon
 
         cmd206.ExecuteNonQuery()
         tran204.Commit()
-        con206.Close()
         ' Cells 1 to 3 must be the date, status and note columns of the row being edited. The
         ' dialog closes only when StandardStatement is visible.
         If StandardStatement.Visible = True Then
@@ -144,8 +130,6 @@ Public Class StatementRecon
             MsgBox(ex.Message)
         Finally
             con204.Close()
-            con205.Close()
-            con206.Close()
         End Try
 
     End Sub
