@@ -1,4 +1,0 @@
-Partial Class KOTfrm
-    Inherits System.Windows.Forms.Form
-
-End Class
