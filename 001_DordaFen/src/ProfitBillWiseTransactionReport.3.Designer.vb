@@ -1,4 +1,0 @@
-Partial Class ProfitBillWiseTransactionReport
-    Inherits System.Windows.Forms.Form
-
-End Class
