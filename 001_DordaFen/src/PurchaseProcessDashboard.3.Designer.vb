@@ -1,4 +1,0 @@
-Partial Class PurchaseProcessDashboard
-    Inherits System.Windows.Forms.Form
-
-End Class
