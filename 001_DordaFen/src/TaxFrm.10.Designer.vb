@@ -1,4 +1,0 @@
-Partial Class TaxFrm
-    Inherits System.Windows.Forms.Form
-
-End Class
