@@ -1,4 +1,0 @@
-Partial Class TransactionsColumnWidthSettings
-    Inherits System.Windows.Forms.Form
-
-End Class
