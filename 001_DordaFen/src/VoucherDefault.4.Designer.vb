@@ -1,4 +1,0 @@
-Partial Class VoucherDefault
-    Inherits System.Windows.Forms.Form
-
-End Class
