@@ -1,6 +1,0 @@
-Namespace Global.DordaFen
-Partial Class TransactionsColumnWidthSettings
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
