@@ -1,7 +1,7 @@
 Partial Public Class BillWiseTransactionReport
 
     'The To Excel button's handler and export that only the 002 C# copy holds
-    '(BillWiseTransactionReport.2.Designer.cs), ported to VB.
+    '(BillWiseTransactionReport.ExcelExport.Designer.cs), ported to VB.
     Private Sub ToExcel_Click(sender As Object, e As EventArgs) Handles ToExcel.Click
         ExportVisibleColumnsToExcel(TransactionSingleTBLDataGridView)
     End Sub

@@ -1,4 +1,4 @@
-' Layout of GSTanalysisFrm, written in Visual Basic from the designer code of the C# copy (GSTanalysisFrm.2.Designer.cs).
+' Layout of GSTanalysisFrm, written in Visual Basic from the designer code of the C# copy (GSTanalysisFrm.Layout.Designer.cs).
 Partial Class GSTanalysisFrm
 
     <System.Diagnostics.DebuggerStepThrough()>

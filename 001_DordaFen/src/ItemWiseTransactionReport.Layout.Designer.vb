@@ -1,4 +1,4 @@
-' Layout of ItemWiseTransactionReport, written in Visual Basic from the designer code of the C# copy (ItemWiseTransactionReport.2.Designer.cs).
+' Layout of ItemWiseTransactionReport, written in Visual Basic from the designer code of the C# copy (ItemWiseTransactionReport.Layout.Designer.cs).
 Partial Class ItemWiseTransactionReport
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -454,7 +454,7 @@ values(
                 ' first line again and again.
                 TransactionsTBLBindingSource.MoveNext()
             Next
-            ' A failing line rolls back the lines already inserted (MainTransaction2.11.vb).
+            ' A failing line rolls back the lines already inserted (MainTransaction2.PostItems.vb).
             InsertLinesInOneTransaction(connection8, lineCommands)
             ' Returns the position to the first record, so the grid is left where the loop
             ' started.

@@ -472,7 +472,7 @@ values(
 
             Next
 
-            ' A failing line rolls back the lines already inserted (MainTransaction2.11.vb).
+            ' A failing line rolls back the lines already inserted (MainTransaction2.PostItems.vb).
             InsertLinesInOneTransaction(connection7, lineCommands)
             ' This resets the position to the first line once all lines have been written.
             TransactionsTBLBindingSource.MoveFirst()

@@ -1,6 +1,6 @@
 Partial Public Class MenueFrm
 
-    'The WIP button that only the 002 C# copy holds (MenueFrm.Designer.cs / MenueFrm.4.Designer.cs), ported to VB.
+    'The WIP button that only the 002 C# copy holds (MenueFrm.Designer.cs / MenueFrm.BillAdjustments.Designer.cs), ported to VB.
     Friend WithEvents WipBtn As System.Windows.Forms.Button
 
     Private Sub WipBtn_Click(sender As Object, e As EventArgs) Handles WipBtn.Click

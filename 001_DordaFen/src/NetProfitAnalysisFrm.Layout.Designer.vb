@@ -1,4 +1,4 @@
-' Layout of NetProfitAnalysisFrm, written in Visual Basic from the designer code of the C# copy (NetProfitAnalysisFrm.2.Designer.cs).
+' Layout of NetProfitAnalysisFrm, written in Visual Basic from the designer code of the C# copy (NetProfitAnalysisFrm.Layout.Designer.cs).
 Partial Class NetProfitAnalysisFrm
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,9 +1,10 @@
 ' Members of the KOT screen that only 001's copy of this class has, copied verbatim from it
-' (001_DordaFen/src/KOT_OrderTaking.vb, .2.vb, .4.vb, .6.vb): the helpers that the KOT billing piece
-' (001_DordaFen/src/KOT_OrderTaking.5.001.vb) calls, the line and order totals that AddOns and
+' (001_DordaFen/src/KOT_OrderTaking.vb, .OlderOrderEntry.vb, .OlderKotPrinting.vb,
+' .OlderCategorySearch.vb): the helpers that the KOT billing piece
+' (001_DordaFen/src/KOT_OrderTaking.OrderFlows.vb) calls, the line and order totals that AddOns and
 ' QtyPOSFrm recalculate through CalculateTotals, the view switch of the two radio buttons, and the
-' settings button that opens the tables and counters (.4.vb's SectionBtn).
-' Their controls are created in KOT_OrderTaking.From001.Designer.vb.
+' settings button that opens the tables and counters (.OlderKotPrinting.vb's SectionBtn).
+' Their controls are created in KOT_OrderTaking.BillingLayout.Designer.vb.
 Namespace Global.DordaFen
 Partial Public Class KOT_OrderTaking
     Inherits System.Windows.Forms.Form

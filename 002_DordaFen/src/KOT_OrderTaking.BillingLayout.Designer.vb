@@ -1,5 +1,5 @@
 ' Controls of the KOT screen that only 001's copy of this class has (001_DordaFen/src/
-' KOT_OrderTaking.4.Designer.vb and KOT_OrderTaking.vb declare them), placed in this copy's layout:
+' KOT_OrderTaking.OlderBillingFields.Designer.vb and KOT_OrderTaking.vb declare them), placed in this copy's layout:
 ' the order view and billing strip under the order items on GetStartTab, the order total under the
 ' items being ordered, one button panel on each of the Delivery, Takeaway, Drive-through and
 ' Platforms tabs, the two permission texts with the other data fields on DataTab, and the button
@@ -10,11 +10,11 @@ Partial Public Class KOT_OrderTaking
 
     Public Sub New()
         InitializeComponent()
-        InitializeFrom001()
+        InitializeBillingLayout()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeFrom001()
+    Private Sub InitializeBillingLayout()
         Me.Panel10 = New System.Windows.Forms.Panel()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()

@@ -1,4 +1,4 @@
-' New and Dispose of NewProject that only 001 has (001_DordaFen/src/NewProject.2.vb), brought into the built 002
+' New and Dispose of NewProject that only 001 has (001_DordaFen/src/NewProject.OlderConstructor.vb), brought into the built 002
 ' copy as a piece of the partial class.
 Namespace Global.DordaFen
 Partial Class NewProject

@@ -1,7 +1,7 @@
 ' 001's field checks, price percentages and last-value buttons of QuickNewItemFrm
-' (001_DordaFen/src/QuickNewItemFrm.4.vb and .5.vb), brought into the built 002 copy as a piece of the
-' partial class. The Handles clauses of the handlers that 001 left unjoined are the joins that
-' docs/event-joins.md names for the 002 form.
+' (001_DordaFen/src/QuickNewItemFrm.OlderFieldChecks.vb and .OlderPackUnits.vb), brought into the
+' built 002 copy as a piece of the partial class. The handlers that 001 left unjoined are joined to
+' the 002 form's controls by their Handles clauses.
 Namespace Global.DordaFen
 Partial Class QuickNewItemFrm
     Private Sub ItemNameTxt_TextChanged(sender As Object, e As EventArgs) Handles ItemNameTxt.TextChanged

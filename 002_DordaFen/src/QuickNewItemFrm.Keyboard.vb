@@ -1,6 +1,6 @@
 ' 001's on-screen keyboard of QuickNewItemFrm, brought into the built 002 copy as a piece of the
-' partial class. Its keys are handled by QuickNewItemFrm.3.001.vb; 001 declares the panel and these
-' fields (001_DordaFen/src/QuickNewItemFrm.vb, .2.vb and the designer) but holds no code that builds
+' partial class. Its keys are handled by QuickNewItemFrm.KeyboardKeys.vb; 001 declares the panel and these
+' fields (001_DordaFen/src/QuickNewItemFrm.vb, .OlderConstructor.vb and the designer) but holds no code that builds
 ' the keys, so CreateKeyboard, AddHandlerToInputs and Input_GotFocus are 001's NewSection copies.
 Namespace Global.DordaFen
 Partial Class QuickNewItemFrm

@@ -1,4 +1,4 @@
-' Members of SalesProcessDashboard that only 001 has (001_DordaFen/src/SalesProcessDashboard.2.vb and
+' Members of SalesProcessDashboard that only 001 has (001_DordaFen/src/SalesProcessDashboard.OlderViews.vb and
 ' its designer), brought into the built 002 copy as a piece of the partial class.
 Namespace Global.DordaFen
 Partial Class SalesProcessDashboard
