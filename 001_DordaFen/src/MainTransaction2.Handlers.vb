@@ -1,7 +1,7 @@
 Imports System.IO.Ports
 
-' Handlers of the voucher screen that no other piece of this class holds: the events of
-' docs/event-joins.md and the methods the other pieces call (EnableBtns, the round-off buttons).
+' Handlers of the voucher screen that no other piece of this class holds: the events that no
+' handler was joined to, and the methods the other pieces call (EnableBtns, the round-off buttons).
 Partial Public Class MainTransaction2
     Inherits System.Windows.Forms.Form
 
