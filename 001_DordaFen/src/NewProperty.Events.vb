@@ -247,7 +247,7 @@ Partial Class NewProperty
     Private Sub OpenLastValue_Click(sender As Object, e As EventArgs) Handles OpenLastValue.Click
         Try
             Dim Dir As String = My.Application.Info.DirectoryPath
-            Dim lStr As String = CStr(Dir + "\ModeOfItem.dll")
+            Dim lStr As String = Dir + "\ModeOfItem.dll"
             Dim Obj = My.Computer.FileSystem.OpenTextFileReader(lStr)
             Dim s As String = Obj.ReadLine()
             If String.Compare(s, "", False) <> 0 Then
@@ -255,7 +255,7 @@ Partial Class NewProperty
             End If
             Obj.Close()
             Dim Dir1 As String = My.Application.Info.DirectoryPath
-            Dim Str1 As String = CStr(Dir1 + "\Unit.dll")
+            Dim Str1 As String = Dir1 + "\Unit.dll"
             Dim Obj1 = My.Computer.FileSystem.OpenTextFileReader(Str1)
             Dim s2 As String = Obj1.ReadLine()
             If String.Compare(s2, "", False) <> 0 Then
@@ -263,7 +263,7 @@ Partial Class NewProperty
             End If
             Obj1.Close()
             Dim Dir2 As String = My.Application.Info.DirectoryPath
-            Dim Str2 As String = CStr(Dir1 + "\Manufacturer.dll")
+            Dim Str2 As String = Dir1 + "\Manufacturer.dll"
             Dim Obj2 = My.Computer.FileSystem.OpenTextFileReader(Str2)
             Dim s4 As String = Obj2.ReadLine()
             If String.Compare(s4, "", False) <> 0 Then
@@ -271,7 +271,7 @@ Partial Class NewProperty
             End If
             Obj2.Close()
             Dim Dir3 As String = My.Application.Info.DirectoryPath
-            Dim Str3 As String = CStr(Dir3 + "\Category.dll")
+            Dim Str3 As String = Dir3 + "\Category.dll"
             Dim Obj3 = My.Computer.FileSystem.OpenTextFileReader(Str3)
             Dim s6 As String = Obj3.ReadLine()
             If String.Compare(s6, "", False) <> 0 Then
@@ -279,7 +279,7 @@ Partial Class NewProperty
             End If
             Obj3.Close()
             Dim Dir4 As String = My.Application.Info.DirectoryPath
-            Dim Str4 As String = CStr(Dir4 + "\Rack.dll")
+            Dim Str4 As String = Dir4 + "\Rack.dll"
             Dim Obj4 = My.Computer.FileSystem.OpenTextFileReader(Str4)
             Dim s8 As String = Obj4.ReadLine()
             If String.Compare(s8, "", False) <> 0 Then
@@ -287,7 +287,7 @@ Partial Class NewProperty
             End If
             Obj4.Close()
             Dim Dir5 As String = My.Application.Info.DirectoryPath
-            Dim Str5 As String = CStr(Dir5 + "\TaxClass.dll")
+            Dim Str5 As String = Dir5 + "\TaxClass.dll"
             Dim Obj5 = My.Computer.FileSystem.OpenTextFileReader(Str5)
             Dim s10 As String = Obj5.ReadLine()
             If String.Compare(s10, "", False) <> 0 Then
@@ -295,7 +295,7 @@ Partial Class NewProperty
             End If
             Obj5.Close()
             Dim Dir6 As String = My.Application.Info.DirectoryPath
-            Dim Str6 As String = CStr(Dir6 + "\ExpiryDT.dll")
+            Dim Str6 As String = Dir6 + "\ExpiryDT.dll"
             Dim Obj6 = My.Computer.FileSystem.OpenTextFileReader(Str6)
             Dim s12 As String = Obj6.ReadLine()
             If String.Compare(s12, "", False) <> 0 Then
