@@ -4,7 +4,7 @@ Partial Class FinalAccountsFrm
         If TemplateCmb.Text = "" Then
             MsgBox("Please select a template")
         Else
-            ReportViewer1.LocalReport.ReportPath = CStr(My.Application.Info.DirectoryPath + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc")
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\AccountsReport\" + TemplateCmb.Text + ".rdlc"
             ReportViewer1.RefreshReport()
             ReportViewer1.Visible = True
         End If
