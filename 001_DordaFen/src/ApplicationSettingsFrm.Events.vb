@@ -122,9 +122,9 @@ Partial Class ApplicationSettingsFrm
             End If
         Catch ex As ArgumentException
             imgName = " "
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         Catch exception3 As Exception
-            MessageBox.Show(exception3.Message.ToString())
+            MessageBox.Show(exception3.Message)
         End Try
     End Sub
 
