@@ -117,8 +117,7 @@ Partial Class ApplicationSettingsFrm
             Dim dialog As FileDialog = New OpenFileDialog With {.Filter = "Image IO.File (*.jpg;*.bmp;*.gif)|*.jpg;*.bmp;*.gif"}
             If dialog.ShowDialog() = DialogResult.OK Then
                 imgName = dialog.FileName
-                Dim image As Bitmap = New Bitmap(imgName)
-                ComLogoPictureBox.Image = image
+                ComLogoPictureBox.Image = New Bitmap(imgName)
             End If
         Catch ex As ArgumentException
             imgName = " "
