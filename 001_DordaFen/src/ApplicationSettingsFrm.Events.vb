@@ -122,8 +122,8 @@ Partial Class ApplicationSettingsFrm
         Catch ex As ArgumentException
             imgName = " "
             MessageBox.Show(ex.Message)
-        Catch exception3 As Exception
-            MessageBox.Show(exception3.Message)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
