@@ -17,8 +17,7 @@ Partial Class FinalAccountsFrm
     Private Sub PLBtn_Click(sender As Object, e As EventArgs) Handles PLBtn.Click
         Dim grossLossValue As Object = Nothing
         Try
-            Dim num As Integer = ((AccTBtblDataGridView.Rows.Count - 2))
-            For i As Integer = 0 To num
+            For i As Integer = 0 To AccTBtblDataGridView.Rows.Count - 2
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             AccTBtblDataGridView.Columns(6).Visible = True
@@ -66,13 +65,11 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
             Dim text3 As String = "0"
-            Dim num3 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num3
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
             Dim text5 As String = "0"
-            Dim num4 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num4
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -140,13 +137,11 @@ Partial Class FinalAccountsFrm
                 LedgerHeadTblBindingSource.MoveNext()
             Next
             Dim text10 As String = "0"
-            Dim num6 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num6
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
             Dim text12 As String = "0"
-            Dim num7 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num7
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -211,13 +206,11 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
             Dim text3 As String = "0"
-            Dim num3 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num3
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
             Dim text5 As String = "0"
-            Dim num4 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num4
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -285,13 +278,11 @@ Partial Class FinalAccountsFrm
                 LedgerHeadTblBindingSource.MoveNext()
             Next
             Dim text10 As String = "0"
-            Dim num6 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num6
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
             Dim text12 As String = "0"
-            Dim num7 As Integer = ((AccTBtblDataGridView.RowCount - 1))
-            For j As Integer = 0 To num7
+            For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
                 text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
@@ -329,9 +320,7 @@ Partial Class FinalAccountsFrm
         ViewReport.Enabled = False
         Cursor = Cursors.WaitCursor
         Try
-            Dim i As Integer = Nothing
-            Dim loopTo = CInt(AccTBtblDataGridView.Rows.Count - 2)
-            For i = 0 To loopTo
+            For i As Integer = 0 To AccTBtblDataGridView.Rows.Count - 2
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             DRBtn_Click((sender), e)
