@@ -24,21 +24,21 @@ Partial Class FinalAccountsFrm
             Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num2) - 1
-                Dim text As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim value As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim text2 As String = Strings.Left(text, 1)
-                If text2 = "-" Then
-                    value = Replace(value, "-", "", 1, -1, CompareMethod.Binary)
+                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim sign As String = Strings.Left(balance, 1)
+                If sign = "-" Then
+                    amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text2 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
@@ -46,11 +46,11 @@ Partial Class FinalAccountsFrm
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text2 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
@@ -64,37 +64,37 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
-            Dim text3 As String = "0"
+            Dim debitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                debitTotal = CStr((debitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text5 As String = "0"
+            Dim creditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                creditTotal = CStr((creditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(text3)
-            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(text5)
-            AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(text5) - Val(text3)
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(debitTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(creditTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(creditTotal) - Val(debitTotal)
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             LedgerHeadTblBindingSource.MoveFirst()
-            Dim value3 As String = CStr(Val(text5) - Val(text3))
-            If Val(value3) > 0.0 Then
+            Dim grossProfit As String = CStr(Val(creditTotal) - Val(debitTotal))
+            If Val(grossProfit) > 0.0 Then
                 SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = 0
-                AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
+                AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(grossProfit)
             End If
-            If Val(value3) < 0.0 Then
-                Dim text8 As String = Strings.Left(value3, 1)
-                If text8 = "-" Then
-                    grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
+            If Val(grossProfit) < 0.0 Then
+                Dim sign As String = Strings.Left(grossProfit, 1)
+                If sign = "-" Then
+                    grossLossValue = Replace(grossProfit, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
@@ -104,21 +104,21 @@ Partial Class FinalAccountsFrm
             Dim num5 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num5) - 1
-                Dim text9 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim value5 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim text8 As String = Strings.Left(text9, 1)
-                If text8 = "-" Then
-                    value5 = Replace(value5, "-", "", 1, -1, CompareMethod.Binary)
+                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim sign As String = Strings.Left(balance, 1)
+                If sign = "-" Then
+                    amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text8 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
@@ -126,30 +126,30 @@ Partial Class FinalAccountsFrm
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text8 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
                 LedgerHeadTblBindingSource.MoveNext()
             Next
-            Dim text10 As String = "0"
+            Dim allDebitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                allDebitTotal = CStr((allDebitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text12 As String = "0"
+            Dim allCreditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                allCreditTotal = CStr((allCreditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(text10) - Val(text3) - Val(text3))
-            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(text12) - Val(text5) - Val(text5))
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(allDebitTotal) - Val(debitTotal) - Val(debitTotal))
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(allCreditTotal) - Val(creditTotal) - Val(creditTotal))
             AccTBtblDataGridView.CurrentRow.Cells(6).Value = (AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
             NetProfitTxt.Text = CStr((AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value))
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
@@ -165,21 +165,21 @@ Partial Class FinalAccountsFrm
             Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num2) - 1
-                Dim text As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim value As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim text2 As String = Strings.Left(text, 1)
-                If text2 = "-" Then
-                    value = Replace(value, "-", "", 1, -1, CompareMethod.Binary)
+                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim sign As String = Strings.Left(balance, 1)
+                If sign = "-" Then
+                    amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text2 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
@@ -187,11 +187,11 @@ Partial Class FinalAccountsFrm
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text2 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
@@ -205,37 +205,37 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Closing Stock"
             AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
-            Dim text3 As String = "0"
+            Dim debitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text3 = CStr((text3 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                debitTotal = CStr((debitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text5 As String = "0"
+            Dim creditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text5 = CStr((text5 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                creditTotal = CStr((creditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(text3)
-            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(text5)
-            AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(text5) - Val(text3)
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(debitTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(creditTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = Val(creditTotal) - Val(debitTotal)
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             LedgerHeadTblBindingSource.MoveFirst()
-            Dim value3 As String = CStr(Val(text5) - Val(text3))
-            If Val(value3) > 0.0 Then
+            Dim grossProfit As String = CStr(Val(creditTotal) - Val(debitTotal))
+            If Val(grossProfit) > 0.0 Then
                 SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Profit"
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = 0
-                AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(value3)
+                AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(grossProfit)
             End If
-            If Val(value3) < 0.0 Then
-                Dim text8 As String = Strings.Left(value3, 1)
-                If text8 = "-" Then
-                    grossLossValue = Replace(value3, "-", "", 1, -1, CompareMethod.Binary)
+            If Val(grossProfit) < 0.0 Then
+                Dim sign As String = Strings.Left(grossProfit, 1)
+                If sign = "-" Then
+                    grossLossValue = Replace(grossProfit, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
@@ -245,21 +245,21 @@ Partial Class FinalAccountsFrm
             Dim num5 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num5) - 1
-                Dim text9 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim value5 As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim text8 As String = Strings.Left(text9, 1)
-                If text8 = "-" Then
-                    value5 = Replace(value5, "-", "", 1, -1, CompareMethod.Binary)
+                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
+                Dim sign As String = Strings.Left(balance, 1)
+                If sign = "-" Then
+                    amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text8 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
@@ -267,30 +267,30 @@ Partial Class FinalAccountsFrm
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                     AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
                     AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
-                    If text8 = "-" Then
+                    If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
-                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
                     Else
-                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = value5
+                        AccTBtblDataGridView.CurrentRow.Cells(4).Value = amount
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = "0"
                     End If
                 End If
                 LedgerHeadTblBindingSource.MoveNext()
             Next
-            Dim text10 As String = "0"
+            Dim allDebitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text10 = CStr((text10 + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                allDebitTotal = CStr((allDebitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
             Next
-            Dim text12 As String = "0"
+            Dim allCreditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                text12 = CStr((text12 + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                allCreditTotal = CStr((allCreditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(text10) - Val(text3) - Val(text3))
-            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(text12) - Val(text5) - Val(text5))
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(allDebitTotal) - Val(debitTotal) - Val(debitTotal))
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(allCreditTotal) - Val(creditTotal) - Val(creditTotal))
             AccTBtblDataGridView.CurrentRow.Cells(6).Value = (AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
             NetProfitTxt.Text = CStr((AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value))
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
