@@ -251,24 +251,24 @@ Partial Class ProfitBillWiseTransactionReport
     End Sub
 
     Private Sub ColumnsBtn_Click(sender As Object, e As System.EventArgs) Handles ColumnsBtn.Click
-        Dim num As Integer = (TransactionSingleTBLDataGridView.Columns.Count - 1)
-        Dim num2 As Integer = 0
+        Dim lastColumn As Integer = (TransactionSingleTBLDataGridView.Columns.Count - 1)
+        Dim column As Integer = 0
         While True
-            If num2 <= num Then
+            If column <= lastColumn Then
                 Dim obj As Object = Nothing
                 If CLTraSingleRptDataGridView.CurrentRow IsNot Nothing Then
-                    If num2 < CLTraSingleRptDataGridView.CurrentRow.Cells.Count Then
-                        obj = (CLTraSingleRptDataGridView.CurrentRow.Cells(num2).Value)
+                    If column < CLTraSingleRptDataGridView.CurrentRow.Cells.Count Then
+                        obj = (CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value)
                     End If
                 End If
-                Dim flag3 As Boolean = False
+                Dim shown As Boolean = False
                 If obj IsNot Nothing AndAlso Not IsDBNull((obj)) Then
                     If obj.ToString().Trim().ToUpper() = "SHOW" Then
-                        flag3 = True
+                        shown = True
                     End If
                 End If
-                TransactionSingleTBLDataGridView.Columns(num2).Visible = flag3
-                num2 += 1
+                TransactionSingleTBLDataGridView.Columns(column).Visible = shown
+                column += 1
                 Continue While
             End If
             Exit While
