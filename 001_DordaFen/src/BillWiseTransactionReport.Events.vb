@@ -228,15 +228,15 @@ Partial Class BillWiseTransactionReport
         Dim column As Integer = 0
         While True
             If column <= lastColumn Then
-                Dim obj As Object = Nothing
+                Dim setting As Object = Nothing
                 If CLTraSingleRptDataGridView.CurrentRow IsNot Nothing Then
                     If column < CLTraSingleRptDataGridView.CurrentRow.Cells.Count Then
-                        obj = (CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value)
+                        setting = (CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value)
                     End If
                 End If
                 Dim shown As Boolean = False
-                If obj IsNot Nothing AndAlso Not IsDBNull((obj)) Then
-                    If obj.ToString().Trim().ToUpper() = "SHOW" Then
+                If setting IsNot Nothing AndAlso Not IsDBNull((setting)) Then
+                    If setting.ToString().Trim().ToUpper() = "SHOW" Then
                         shown = True
                     End If
                 End If
