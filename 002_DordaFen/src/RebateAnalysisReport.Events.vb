@@ -217,8 +217,8 @@ Namespace Global.DordaFen
         Private Sub FillByMVoucherNameDateRangeToolStripButton_Click(sender As Object, e As EventArgs) Handles FillByMVoucherNameDateRangeToolStripButton.Click
             Try
                 TransactionsTBLTableAdapter.FillByMVoucherNameDateRange(DordaFenDBDataSet.TransactionsTBL, MVoucherNameToolStripTextBox.Text, MDateToolStripTextBox1.Text, MDate2ToolStripTextBox1.Text)
-            Catch exception1 As Exception
-                MessageBox.Show(exception1.Message)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End Sub
 
