@@ -53,7 +53,7 @@ Public Class JournalReportFrm
             topLeft = CType(allCells(1, 1), Excel.Range)
             bottomRight = CType(allCells(totalRows + 1, totalCols), Excel.Range)
             ' The worksheet's Range call returns the range spanning the two corner cells.
-            writeRange = CType(xlWorkSheet.Range(topLeft, bottomRight), Excel.Range)
+            writeRange = xlWorkSheet.Range(topLeft, bottomRight)
 
             ' The whole block is written in one COM call rather than one call per cell.
             writeRange.Value2 = dataArray
