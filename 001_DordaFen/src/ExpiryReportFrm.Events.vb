@@ -32,15 +32,13 @@ Partial Class ExpiryReportFrm
         TransactionsTBLBindingSource.Filter = "MItemCode = '" + BatchHeadDataGridView.CurrentRow.Cells(0).Value + "'and MBranch ='" + BranchCmb.Text + "'and MBatchCode ='" + BatchHeadDataGridView.CurrentRow.Cells(2).Value + "'"
         Dim tr As String
         tr = "0"
-        Dim loopTo As Integer = TransactionsTBLDataGridView.RowCount - 1
-        For i As Integer = 0 To loopTo
+        For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
             tr = CStr((tr + TransactionsTBLDataGridView.Rows(i).Cells(29).Value))
         Next
         StkInTxt.Text = tr
         Dim tr1 As String
         tr1 = "0"
-        Dim loopTo1 As Integer = TransactionsTBLDataGridView.RowCount - 1
-        For i1 As Integer = 0 To loopTo1
+        For i1 As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
             tr1 = CStr((tr1 + TransactionsTBLDataGridView.Rows(i1).Cells(30).Value))
         Next
         StkOutTxt.Text = tr1
