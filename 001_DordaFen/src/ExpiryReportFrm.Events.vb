@@ -30,18 +30,18 @@ Partial Class ExpiryReportFrm
 
     Private Sub BatchHeadDataGridView_CellEnter(sender As System.Object, e As DataGridViewCellEventArgs) Handles BatchHeadDataGridView.CellEnter
         TransactionsTBLBindingSource.Filter = "MItemCode = '" + BatchHeadDataGridView.CurrentRow.Cells(0).Value + "'and MBranch ='" + BranchCmb.Text + "'and MBatchCode ='" + BatchHeadDataGridView.CurrentRow.Cells(2).Value + "'"
-        Dim tr As String
-        tr = "0"
+        Dim stockIn As String
+        stockIn = "0"
         For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-            tr = CStr((tr + TransactionsTBLDataGridView.Rows(i).Cells(29).Value))
+            stockIn = CStr((stockIn + TransactionsTBLDataGridView.Rows(i).Cells(29).Value))
         Next
-        StkInTxt.Text = tr
-        Dim tr1 As String
-        tr1 = "0"
-        For i1 As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-            tr1 = CStr((tr1 + TransactionsTBLDataGridView.Rows(i1).Cells(30).Value))
+        StkInTxt.Text = stockIn
+        Dim stockOut As String
+        stockOut = "0"
+        For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
+            stockOut = CStr((stockOut + TransactionsTBLDataGridView.Rows(i).Cells(30).Value))
         Next
-        StkOutTxt.Text = tr1
+        StkOutTxt.Text = stockOut
         AvailableQtyTxt.Text = CStr(Val(StkInTxt.Text) - Val(StkOutTxt.Text))
         If MdiMainFrm.VoucherTypeTextBox.Text = "Purchase" Or MdiMainFrm.VoucherTypeTextBox.Text = "Receipt Note" Or MdiMainFrm.VoucherTypeTextBox.Text = "Stock Adjustment IN" Or MdiMainFrm.VoucherTypeTextBox.Text = "Opening Stock" Or MdiMainFrm.VoucherTypeTextBox.Text = "Sales Return" Then
             AvailableQtyEntered.Text = CStr(Val(StkInTxt.Text) - Val(StkOutTxt.Text) + Val(EnterdQty.Text))
