@@ -1,5 +1,5 @@
-' Handlers and openers that nothing joined, each job run from the main window as a user
-' runs it and its result read back.
+' Jobs that start in the handler of a button, link or menu item, each run from the main window as
+' a user runs it and its result read back.
 Public Class JoinedHandlersTests
     Inherits ReportsData
 

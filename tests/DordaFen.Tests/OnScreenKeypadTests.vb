@@ -1,6 +1,6 @@
-' The classes that stood in both parts are built from 002's copy with 001's on-screen
-' keyboards, number pads and KOT billing brought in as pieces; one job of each, as a user does it.
-Public Class DivergedTests
+' The on-screen number pads and keyboards of the POS rate, POS discount and quick item screens,
+' each used as a user does.
+Public Class OnScreenKeypadTests
 
     Private Shared ReadOnly Property Forms As Global.DordaFen.My.MyProject.MyForms
         Get

@@ -1,6 +1,6 @@
-' Members both languages have where the C# copy shows logic; each test does the
-' job that logic serves through the program's own forms and reads the result back.
-Public Class CsharpLogicTests
+' The item edit screen: alternatives kept on save and the unit button's unit added, each done
+' through the program's own forms and read back.
+Public Class ItemEditTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)

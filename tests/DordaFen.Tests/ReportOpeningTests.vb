@@ -1,6 +1,7 @@
-' The small form mends: the expiry report loads its data when it opens, the statement
-' selector offers its branches, and the item-wise transaction report runs its Button3.
-Public Class FormMendsTests
+' Reports that fill as they open or from their one button: the expiry report loads its data when
+' it opens, the statement selector offers its branches, and the item-wise transaction report runs
+' its Button3.
+Public Class ReportOpeningTests
     Inherits ReportsData
 
     ' Reports > Expiry Report: opening it loads the batches, and a batch in stock that expires

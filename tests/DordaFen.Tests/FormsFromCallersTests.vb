@@ -1,6 +1,6 @@
-' Jobs that run through forms no other test opened: each is opened as its caller opens it (the
-' caller's menu item or button), does its one thing, and the result is read back.
-Public Class MissingClassesTests
+' Jobs that run through forms opened from another screen: each is opened as its caller opens it
+' (the caller's menu item or button), does its one thing, and the result is read back.
+Public Class FormsFromCallersTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)

@@ -1,5 +1,6 @@
-' Jobs whose logic was missing or slipped, each run from the main window's menu.
-Public Class MissingLogicTests
+' Shift close, the day summary PDF, past Z reports, area renames, statements, the balance sheet and
+' voucher rules, each run from the main window's menu.
+Public Class MenuJobsTests
 
     Private Shared ReadOnly Property Forms As Global.DordaFen.My.MyProject.MyForms
         Get
