@@ -43,40 +43,35 @@ Partial Class ApplicationSettingsFrm
         Dim writer As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path, True)
         writer.WriteLine(PortCombo.Text)
         writer.Close()
-        Dim str2 As String = My.Application.Info.DirectoryPath
-        Dim baudRateFile As String = str2 + "\BAUNDRATE.dll"
+        Dim baudRateFile As String = directoryPath + "\BAUNDRATE.dll"
         If IO.File.Exists(baudRateFile) Then
             IO.File.Delete(baudRateFile)
         End If
         Dim writer2 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(baudRateFile, True)
         writer2.WriteLine(BndrateCombo.Text)
         writer2.Close()
-        Dim str5 As String = My.Application.Info.DirectoryPath
-        Dim dataBitsFile As String = str5 + "\DATABITS.dll"
+        Dim dataBitsFile As String = directoryPath + "\DATABITS.dll"
         If IO.File.Exists(dataBitsFile) Then
             IO.File.Delete(dataBitsFile)
         End If
         Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(dataBitsFile, True)
         writer3.WriteLine(DataBitsCombo.Text)
         writer3.Close()
-        Dim str8 As String = My.Application.Info.DirectoryPath
-        Dim parityFile As String = str8 + "\PARITY.dll"
+        Dim parityFile As String = directoryPath + "\PARITY.dll"
         If IO.File.Exists(parityFile) Then
             IO.File.Delete(parityFile)
         End If
         Dim writer4 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(parityFile, True)
         writer4.WriteLine(PartyCombo.Text)
         writer4.Close()
-        Dim str11 As String = My.Application.Info.DirectoryPath
-        Dim stopBitsFile As String = str11 + "\STOPBITS.dll"
+        Dim stopBitsFile As String = directoryPath + "\STOPBITS.dll"
         If IO.File.Exists(stopBitsFile) Then
             IO.File.Delete(stopBitsFile)
         End If
         Dim writer5 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(stopBitsFile, True)
         writer5.WriteLine(StopBitsCmbo.Text)
         writer5.Close()
-        Dim str14 As String = My.Application.Info.DirectoryPath
-        Dim linesFile As String = str14 + "\Lines.dll"
+        Dim linesFile As String = directoryPath + "\Lines.dll"
         If IO.File.Exists(linesFile) Then
             IO.File.Delete(linesFile)
         End If
@@ -161,30 +156,25 @@ Partial Class ApplicationSettingsFrm
             Dim reader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
             PortCombo.Text = reader.ReadLine()
             reader.Close()
-            Dim str2 As String = My.Application.Info.DirectoryPath
-            Path = str2 + "\BAUNDRATE.dll"
+            Path = directoryPath + "\BAUNDRATE.dll"
             Dim reader2 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
             BndrateCombo.Text = reader2.ReadLine()
             reader2.Close()
-            Dim str3 As String = My.Application.Info.DirectoryPath
-            Path = str3 + "\DATABITS.dll"
+            Path = directoryPath + "\DATABITS.dll"
             Dim reader3 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
             DataBitsCombo.Text = reader3.ReadLine()
             reader3.Close()
-            Dim str4 As String = My.Application.Info.DirectoryPath
-            Path = str4 + "\PARITY.dll"
+            Path = directoryPath + "\PARITY.dll"
             Dim reader4 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
             PartyCombo.Text = reader4.ReadLine()
             reader4.Close()
-            Dim str5 As String = My.Application.Info.DirectoryPath
-            Path = str5 + "\STOPBITS.dll"
+            Path = directoryPath + "\STOPBITS.dll"
             If IO.File.Exists(Path) Then
                 Dim reader5 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
                 StopBitsCmbo.Text = reader5.ReadLine()
                 reader5.Close()
             End If
-            Dim str7 As String = My.Application.Info.DirectoryPath
-            Path = str7 + "\Lines.dll"
+            Path = directoryPath + "\Lines.dll"
             If IO.File.Exists(Path) Then
                 Dim reader6 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
                 LineCombo.Text = reader6.ReadLine()
