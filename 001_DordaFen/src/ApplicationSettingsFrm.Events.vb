@@ -79,7 +79,7 @@ Partial Class ApplicationSettingsFrm
         writer6.WriteLine(LineCombo.Text)
         writer6.Close()
         MsgBox("Saved, Please Re-Open DordaFen", MsgBoxStyle.OkOnly, Nothing)
-        RestartBtn_Click((sender), e)
+        RestartBtn_Click(sender, e)
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
@@ -205,7 +205,7 @@ Partial Class ApplicationSettingsFrm
         writer.WriteLine(PathTxt.Text)
         writer.Close()
         MsgBox("Saved, Please Re-Open DordaFen", MsgBoxStyle.OkOnly, Nothing)
-        RestartBtn_Click((sender), e)
+        RestartBtn_Click(sender, e)
     End Sub
 
 End Class
