@@ -19,7 +19,7 @@ Partial Class ApplicationSettingsFrm
             Dim reader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
             PathTxt.Text = reader.ReadLine()
             reader.Close()
-        Catch exception As Exception
+        Catch ex As Exception
         End Try
         If ComDesimalPlsTextBox.Text = "n2" Then CmbDesimal.Text = "00"
         If ComDesimalPlsTextBox.Text = "n3" Then CmbDesimal.Text = "000"
@@ -180,7 +180,7 @@ Partial Class ApplicationSettingsFrm
                 LineCombo.Text = reader6.ReadLine()
                 reader6.Close()
             End If
-        Catch exception As Exception
+        Catch ex As Exception
         End Try
     End Sub
 
