@@ -193,7 +193,7 @@ Partial Class BillWiseTransactionReport
                 cesstxt.Text = cesstxt.Text.Replace(", ", String.Empty)
                 totalgst.Text = String.Format(DesVal, CDbl(totalgst.Text))
                 totalgst.Text = totalgst.Text.Replace(", ", String.Empty)
-                ColumnsBtn_Click((sender), e)
+                ColumnsBtn_Click(sender, e)
                 Cursor = Cursors.Default
             End If
         End If
