@@ -323,7 +323,7 @@ Partial Class FinalAccountsFrm
             For i As Integer = 0 To AccTBtblDataGridView.Rows.Count - 2
                 AccTBtblBindingSource.RemoveAt(0)
             Next
-            DRBtn_Click((sender), e)
+            DRBtn_Click(sender, e)
             CompanyTBLBindingSource.Filter = "ComBranch = '" + MdiMainFrm.branchlbl.Text + "'"
             ReportTittleBindingSource.Filter = "RptBranch = '" + MdiMainFrm.branchlbl.Text + "'"
             RptTittleTextBox.Text = HedderLabel.Text
@@ -335,7 +335,7 @@ Partial Class FinalAccountsFrm
             PictureBox1.Visible = False
             ReportViewer1.Visible = False
         Catch ex As Exception
-            DRBtn_Click((sender), e)
+            DRBtn_Click(sender, e)
             CompanyTBLBindingSource.Filter = "ComBranch = '" + MdiMainFrm.branchlbl.Text + "'"
             ReportTittleBindingSource.Filter = "RptBranch = '" + MdiMainFrm.branchlbl.Text + "'"
             RptTittleTextBox.Text = HedderLabel.Text
