@@ -198,9 +198,9 @@ Partial Class ItemWiseTransactionReport
                 qtytxt.Text = String.Format(fmt, CDbl(qtytxt.Text))
                 qtytxt.Text = qtytxt.Text.Replace(", ", String.Empty)
                 If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso CLTraItmRptDataGridView.CurrentRow.Cells.Count > 56 AndAlso CLTraItmRptDataGridView.CurrentRow.Cells(56).Value = "Show" Then
-                    StockBtn_Click((sender), e)
+                    StockBtn_Click(sender, e)
                 End If
-                ColumnsBtn_Click((sender), e)
+                ColumnsBtn_Click(sender, e)
                 Cursor = Cursors.Default
             End If
         End If
