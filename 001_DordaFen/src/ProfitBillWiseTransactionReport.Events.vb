@@ -221,7 +221,7 @@ Partial Class ProfitBillWiseTransactionReport
             totalgst.Text = totalgst.Text.Replace(", ", String.Empty)
             ProfitLBL.Text = String.Format(amountFormat, CDbl(ProfitLBL.Text))
             ProfitLBL.Text = ProfitLBL.Text.Replace(", ", String.Empty)
-            ColumnsBtn_Click((sender), e)
+            ColumnsBtn_Click(sender, e)
             Cursor = Cursors.Default
         End If
     End Sub
