@@ -182,9 +182,9 @@ Partial Class ProfitItemWiseTransactionReport
                 qtytxt.Text = qtytxt.Text.Replace(", ", String.Empty)
                 ProfitTxt.Text = String.Format(numberFormat, CDbl(ProfitTxt.Text))
                 ProfitTxt.Text = ProfitTxt.Text.Replace(", ", String.Empty)
-                ColumnsBtn_Click((sender), e)
+                ColumnsBtn_Click(sender, e)
                 If ProfInclVATBtn.Text = "Enable" Then
-                    ProfInclVATBtn_Click((sender), e)
+                    ProfInclVATBtn_Click(sender, e)
                 End If
                 Cursor = Cursors.Default
             End If
