@@ -119,7 +119,7 @@ Partial Class ProjectDashboard
 
     Private Sub ProjectHeadDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles ProjectHeadDataGridView.CellEnter
         If ProjectHeadDataGridView.RowCount <> 0 Then
-            calcbtn_Click((sender), e)
+            calcbtn_Click(sender, e)
         End If
     End Sub
 
