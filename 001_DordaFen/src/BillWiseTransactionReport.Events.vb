@@ -251,8 +251,8 @@ Partial Class BillWiseTransactionReport
     Private Sub FillByMSVoucherNameDateRangeToolStripButton_Click(sender As Object, e As EventArgs) Handles FillByMSVoucherNameDateRangeToolStripButton.Click
         Try
             TransactionSingleTBLTableAdapter.FillByMSVoucherNameDateRange(DordaFenDBDataSet.TransactionSingleTBL, MSVoucherNameToolStripTextBox.Text, MSDateToolStripTextBox.Text, MSDate2ToolStripTextBox.Text)
-        Catch exception As Exception
-            MessageBox.Show(exception.Message, "", MessageBoxButtons.OK)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
         End Try
     End Sub
 
