@@ -210,7 +210,7 @@ Namespace Global.DordaFen
                 IO.File.Delete(path)
                 MsgBox("Successfully Deleted.", MsgBoxStyle.OkOnly, Nothing)
                 Close()
-            Catch exception As Exception
+            Catch ex As Exception
             End Try
         End Sub
 
