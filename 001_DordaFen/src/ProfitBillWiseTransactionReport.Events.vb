@@ -278,8 +278,8 @@ Partial Class ProfitBillWiseTransactionReport
     Private Sub FillByMSVoucherNameDateRangeToolStripButton_Click(sender As Object, e As System.EventArgs) Handles FillByMSVoucherNameDateRangeToolStripButton.Click
         Try
             TransactionSingleTBLTableAdapter.FillByMSVoucherNameDateRange(DordaFenDBDataSet.TransactionSingleTBL, MSVoucherNameToolStripTextBox.Text, MSDateToolStripTextBox.Text, MSDate2ToolStripTextBox.Text)
-        Catch ex2 As System.Exception
-            MessageBox.Show(ex2.Message)
+        Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
