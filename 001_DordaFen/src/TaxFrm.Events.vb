@@ -5,7 +5,7 @@ Partial Class TaxFrm
             If DataGridView1.Columns(e.ColumnIndex).Name = "ViewP" Then
                 PurchaseContextMenu.Show(Control.MousePosition.X, Control.MousePosition.Y)
             End If
-        Catch ex2 As Exception
+        Catch ex As Exception
         End Try
     End Sub
 
