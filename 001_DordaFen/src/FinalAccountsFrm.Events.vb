@@ -21,7 +21,7 @@ Partial Class FinalAccountsFrm
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             AccTBtblDataGridView.Columns(6).Visible = True
-            Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            Dim num2 As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num2) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
@@ -32,8 +32,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -44,8 +44,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -66,11 +66,11 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
             Dim debitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                debitTotal = CStr((debitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                debitTotal = CStr(debitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value)
             Next
             Dim creditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                creditTotal = CStr((creditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                creditTotal = CStr(creditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value)
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
@@ -98,10 +98,10 @@ Partial Class FinalAccountsFrm
                 End If
                 SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
-                AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val((grossLossValue))
+                AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(grossLossValue)
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
             End If
-            Dim num5 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            Dim num5 As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num5) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
@@ -112,8 +112,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -124,8 +124,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -138,20 +138,20 @@ Partial Class FinalAccountsFrm
             Next
             Dim allDebitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                allDebitTotal = CStr((allDebitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                allDebitTotal = CStr(allDebitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value)
             Next
             Dim allCreditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                allCreditTotal = CStr((allCreditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                allCreditTotal = CStr(allCreditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value)
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(allDebitTotal) - Val(debitTotal) - Val(debitTotal))
-            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(allCreditTotal) - Val(creditTotal) - Val(creditTotal))
-            AccTBtblDataGridView.CurrentRow.Cells(6).Value = (AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
-            NetProfitTxt.Text = CStr((AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value))
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(allDebitTotal) - Val(debitTotal) - Val(debitTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(allCreditTotal) - Val(creditTotal) - Val(creditTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value
+            NetProfitTxt.Text = CStr(AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
             LedgerHeadTblBindingSource.MoveFirst()
@@ -162,7 +162,7 @@ Partial Class FinalAccountsFrm
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             AccTBtblDataGridView.Columns(6).Visible = True
-            Dim num2 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            Dim num2 As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num2) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
@@ -173,8 +173,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -185,8 +185,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Direct Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -207,11 +207,11 @@ Partial Class FinalAccountsFrm
             AccTBtblDataGridView.CurrentRow.Cells(5).Value = ClosingStk.Text
             Dim debitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                debitTotal = CStr((debitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                debitTotal = CStr(debitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value)
             Next
             Dim creditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                creditTotal = CStr((creditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                creditTotal = CStr(creditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value)
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
@@ -239,10 +239,10 @@ Partial Class FinalAccountsFrm
                 End If
                 SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
                 AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Gross Loss"
-                AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val((grossLossValue))
+                AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(grossLossValue)
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
             End If
-            Dim num5 As Integer = ((LedgerHeadTblDataGridView.RowCount + 1))
+            Dim num5 As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(num5) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
@@ -253,8 +253,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Expenses" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -265,8 +265,8 @@ Partial Class FinalAccountsFrm
                 End If
                 If LedgerHeadTblDataGridView.CurrentRow.Cells(3).Value = "Indirect Income" AndAlso LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value <> "0" Then
                     SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
-                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value)
-                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = (LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value)
+                    AccTBtblDataGridView.CurrentRow.Cells(2).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
+                    AccTBtblDataGridView.CurrentRow.Cells(3).Value = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
                     If sign = "-" Then
                         AccTBtblDataGridView.CurrentRow.Cells(4).Value = "0"
                         AccTBtblDataGridView.CurrentRow.Cells(5).Value = amount
@@ -279,20 +279,20 @@ Partial Class FinalAccountsFrm
             Next
             Dim allDebitTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                allDebitTotal = CStr((allDebitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value))
+                allDebitTotal = CStr(allDebitTotal + AccTBtblDataGridView.Rows(j).Cells(4).Value)
             Next
             Dim allCreditTotal As String = "0"
             For j As Integer = 0 To AccTBtblDataGridView.RowCount - 1
-                allCreditTotal = CStr((allCreditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value))
+                allCreditTotal = CStr(allCreditTotal + AccTBtblDataGridView.Rows(j).Cells(5).Value)
             Next
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = ""
             SelectNewRow(AccTBtblDataGridView, AccTBtblBindingSource.AddNew())
             AccTBtblDataGridView.CurrentRow.Cells(2).Value = "Net Profit"
-            AccTBtblDataGridView.CurrentRow.Cells(4).Value = (Val(allDebitTotal) - Val(debitTotal) - Val(debitTotal))
-            AccTBtblDataGridView.CurrentRow.Cells(5).Value = (Val(allCreditTotal) - Val(creditTotal) - Val(creditTotal))
-            AccTBtblDataGridView.CurrentRow.Cells(6).Value = (AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
-            NetProfitTxt.Text = CStr((AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value))
+            AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(allDebitTotal) - Val(debitTotal) - Val(debitTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(5).Value = Val(allCreditTotal) - Val(creditTotal) - Val(creditTotal)
+            AccTBtblDataGridView.CurrentRow.Cells(6).Value = AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value
+            NetProfitTxt.Text = CStr(AccTBtblDataGridView.CurrentRow.Cells(5).Value - AccTBtblDataGridView.CurrentRow.Cells(4).Value)
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.BackColor = Color.Teal
             AccTBtblDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.White
             LedgerHeadTblBindingSource.MoveFirst()
