@@ -21,9 +21,9 @@ Partial Class FinalAccountsFrm
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             AccTBtblDataGridView.Columns(6).Visible = True
-            Dim num2 As Integer = LedgerHeadTblDataGridView.RowCount + 1
+            Dim directLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
-            For j As Integer = 1 To Val(num2) - 1
+            For j As Integer = 1 To Val(directLedgerRowBound) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim sign As String = Strings.Left(balance, 1)
@@ -101,9 +101,9 @@ Partial Class FinalAccountsFrm
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(grossLossValue)
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
             End If
-            Dim num5 As Integer = LedgerHeadTblDataGridView.RowCount + 1
+            Dim indirectLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
-            For j As Integer = 1 To Val(num5) - 1
+            For j As Integer = 1 To Val(indirectLedgerRowBound) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim sign As String = Strings.Left(balance, 1)
@@ -162,9 +162,9 @@ Partial Class FinalAccountsFrm
                 AccTBtblBindingSource.RemoveAt(0)
             Next
             AccTBtblDataGridView.Columns(6).Visible = True
-            Dim num2 As Integer = LedgerHeadTblDataGridView.RowCount + 1
+            Dim directLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
-            For j As Integer = 1 To Val(num2) - 1
+            For j As Integer = 1 To Val(directLedgerRowBound) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim sign As String = Strings.Left(balance, 1)
@@ -242,9 +242,9 @@ Partial Class FinalAccountsFrm
                 AccTBtblDataGridView.CurrentRow.Cells(4).Value = Val(grossLossValue)
                 AccTBtblDataGridView.CurrentRow.Cells(5).Value = 0
             End If
-            Dim num5 As Integer = LedgerHeadTblDataGridView.RowCount + 1
+            Dim indirectLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
-            For j As Integer = 1 To Val(num5) - 1
+            For j As Integer = 1 To Val(indirectLedgerRowBound) - 1
                 Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim sign As String = Strings.Left(balance, 1)
