@@ -262,7 +262,7 @@ Partial Class ProfitBillWiseTransactionReport
                     End If
                 End If
                 Dim shown As Boolean = False
-                If setting IsNot Nothing AndAlso Not IsDBNull((setting)) Then
+                If setting IsNot Nothing AndAlso Not IsDBNull(setting) Then
                     If setting.ToString().Trim().ToUpper() = "SHOW" Then
                         shown = True
                     End If
