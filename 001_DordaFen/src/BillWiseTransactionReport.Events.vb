@@ -78,86 +78,72 @@ Partial Class BillWiseTransactionReport
                 Panel3.Visible = False
                 Panel12.Visible = True
                 Dim grandTotalSum As String = "0"
-                Dim grandTotalLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To grandTotalLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     grandTotalSum = CStr((grandTotalSum + TransactionSingleTBLDataGridView.Rows(index).Cells(13).Value))
                 Next
                 grandtotaltxt.Text = grandTotalSum
                 Dim discountSum As String = "0"
-                Dim discountLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To discountLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     discountSum = CStr((discountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(14).Value))
                 Next
                 discoundtxt.Text = discountSum
                 Dim taxableSum As String = "0"
-                Dim taxableLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To taxableLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     taxableSum = CStr((taxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(15).Value))
                 Next
                 taxabletxt.Text = taxableSum
                 Dim nonTaxableSum As String = "0"
-                Dim nonTaxableLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To nonTaxableLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     nonTaxableSum = CStr((nonTaxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(16).Value))
                 Next
                 nontaxabletxt.Text = nonTaxableSum
                 Dim taxSum As String = "0"
-                Dim taxLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To taxLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     taxSum = CStr((taxSum + TransactionSingleTBLDataGridView.Rows(index).Cells(17).Value))
                 Next
                 taxtxt.Text = taxSum
                 Dim netSum As String = "0"
-                Dim netLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To netLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     netSum = CStr((netSum + TransactionSingleTBLDataGridView.Rows(index).Cells(18).Value))
                 Next
                 netamt.Text = netSum
                 Dim cashSum As String = "0"
-                Dim cashLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To cashLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     cashSum = CStr((cashSum + TransactionSingleTBLDataGridView.Rows(index).Cells(21).Value))
                 Next
                 cashamt.Text = cashSum
                 Dim bankSum As String = "0"
-                Dim bankLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To bankLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     bankSum = CStr((bankSum + TransactionSingleTBLDataGridView.Rows(index).Cells(23).Value))
                 Next
                 bankamt.Text = bankSum
                 Dim creditSum As String = "0"
-                Dim creditLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To creditLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     creditSum = CStr((creditSum + TransactionSingleTBLDataGridView.Rows(index).Cells(25).Value))
                 Next
                 creditamt.Text = creditSum
                 Dim extraAccountSum As String = "0"
-                Dim extraAccountLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To extraAccountLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     extraAccountSum = CStr((extraAccountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(28).Value))
                 Next
                 extraaccamt.Text = extraAccountSum
                 Dim sgstSum As String = "0"
-                Dim sgstLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To sgstLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     sgstSum = CStr((sgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(32).Value))
                 Next
                 sgst.Text = sgstSum
                 Dim cgstSum As String = "0"
-                Dim cgstLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To cgstLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     cgstSum = CStr((cgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(33).Value))
                 Next
                 cgst.Text = cgstSum
                 Dim igstSum As String = "0"
-                Dim igstLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To igstLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     igstSum = CStr((igstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(34).Value))
                 Next
                 igsttxt.Text = igstSum
                 Dim cessSum As String = "0"
-                Dim cessLast As Integer = (TransactionSingleTBLDataGridView.RowCount - 1)
-                For index As Integer = 0 To cessLast
+                For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                     cessSum = CStr((cessSum + TransactionSingleTBLDataGridView.Rows(index).Cells(35).Value))
                 Next
                 cesstxt.Text = cessSum
