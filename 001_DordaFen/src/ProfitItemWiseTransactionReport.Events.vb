@@ -72,85 +72,73 @@ Partial Class ProfitItemWiseTransactionReport
                 pvdatebetween.Visible = True
                 pvrptgenat.Visible = True
                 Dim qtySum As String = "0"
-                Dim qtyLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim qtyRow As Integer
-                For qtyRow = 0 To qtyLastRow
+                For qtyRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     qtySum = CStr((qtySum + TransactionsTBLDataGridView.Rows(qtyRow).Cells(27).Value))
                 Next
                 qtytxt.Text = qtySum
                 Dim sgstSum As String = "0"
-                Dim sgstLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim sgstRow As Integer
-                For sgstRow = 0 To sgstLastRow
+                For sgstRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     sgstSum = CStr((sgstSum + TransactionsTBLDataGridView.Rows(sgstRow).Cells(35).Value))
                 Next
                 sgst.Text = sgstSum
                 Dim cgstSum As String = "0"
-                Dim cgstLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim cgstRow As Integer
-                For cgstRow = 0 To cgstLastRow
+                For cgstRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     cgstSum = CStr((cgstSum + TransactionsTBLDataGridView.Rows(cgstRow).Cells(37).Value))
                 Next
                 cgst.Text = cgstSum
                 Dim igstSum As String = "0"
-                Dim igstLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim igstRow As Integer
-                For igstRow = 0 To igstLastRow
+                For igstRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     igstSum = CStr((igstSum + TransactionsTBLDataGridView.Rows(igstRow).Cells(39).Value))
                 Next
                 igsttxt.Text = igstSum
                 Dim cessSum As String = "0"
-                Dim cessLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim cessRow As Integer
-                For cessRow = 0 To cessLastRow
+                For cessRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     cessSum = CStr((cessSum + TransactionsTBLDataGridView.Rows(cessRow).Cells(41).Value))
                 Next
                 cesstxt.Text = cessSum
                 Dim grandTotalSum As String = "0"
-                Dim grandTotalLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim grandTotalRow As Integer
-                For grandTotalRow = 0 To grandTotalLastRow
+                For grandTotalRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     grandTotalSum = CStr((grandTotalSum + TransactionsTBLDataGridView.Rows(grandTotalRow).Cells(42).Value))
                 Next
                 grandtotaltxt.Text = grandTotalSum
                 Dim discountSum As String = "0"
-                Dim discountLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim discountRow As Integer
-                For discountRow = 0 To discountLastRow
+                For discountRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     discountSum = CStr((discountSum + TransactionsTBLDataGridView.Rows(discountRow).Cells(43).Value))
                 Next
                 discoundtxt.Text = discountSum
                 Dim taxableSum As String = "0"
-                Dim taxableLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim taxableRow As Integer
-                For taxableRow = 0 To taxableLastRow
+                For taxableRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     taxableSum = CStr((taxableSum + TransactionsTBLDataGridView.Rows(taxableRow).Cells(44).Value))
                 Next
                 taxabletxt.Text = taxableSum
                 Dim taxSum As String = "0"
-                Dim taxLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim taxRow As Integer
-                For taxRow = 0 To taxLastRow
+                For taxRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     taxSum = CStr((taxSum + TransactionsTBLDataGridView.Rows(taxRow).Cells(45).Value))
                 Next
                 taxtxt.Text = taxSum
                 Dim netSum As String = "0"
-                Dim netLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim netRow As Integer
-                For netRow = 0 To netLastRow
+                For netRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     netSum = CStr((netSum + TransactionsTBLDataGridView.Rows(netRow).Cells(46).Value))
                 Next
                 netamt.Text = netSum
                 Dim profitSum As String = "0"
-                Dim profitLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
                 Dim profitRow As Integer
-                For profitRow = 0 To profitLastRow
+                For profitRow = 0 To TransactionsTBLDataGridView.RowCount - 1
                     profitSum = CStr((profitSum + TransactionsTBLDataGridView.Rows(profitRow).Cells(51).Value))
                 Next
                 ProfitTxt.Text = profitSum
                 Dim nonTaxableSum As String = "0"
-                Dim nonTaxableLastRow As Integer = (TransactionsTBLDataGridView.RowCount - 1)
-                For nonTaxableRow As Integer = 0 To nonTaxableLastRow
+                For nonTaxableRow As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     nonTaxableSum = CStr((nonTaxableSum + TransactionsTBLDataGridView.Rows(nonTaxableRow).Cells(53).Value))
                 Next
                 nontaxabletxt.Text = nonTaxableSum
