@@ -47,14 +47,14 @@ Partial Class AdditionalVouchers
 
     Private Sub MoveLbl_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MoveLbl.MouseDown
         drag = True
-        mousex = (Cursor.Position.X - Left)
-        mousey = (Cursor.Position.Y - Top)
+        mousex = Cursor.Position.X - Left
+        mousey = Cursor.Position.Y - Top
     End Sub
 
     Private Sub MoveLbl_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MoveLbl.MouseMove
         If drag Then
-            Top = (Cursor.Position.Y - mousey)
-            Left = (Cursor.Position.X - mousex)
+            Top = Cursor.Position.Y - mousey
+            Left = Cursor.Position.X - mousex
         End If
     End Sub
 
@@ -77,22 +77,22 @@ Partial Class AdditionalVouchers
             If VoucherNameTextBox.Text = VoucherName.Text Then
                 MsgBox("This Voucher Already Exist")
             Else
-                Dim num As Integer = (BranchHeadTblDataGridView.RowCount + 1)
+                Dim num As Integer = BranchHeadTblDataGridView.RowCount + 1
                 BranchHeadTblBindingSource.MoveFirst()
                 Dim num2 As Integer = 1
                 While num2 < Val(num)
                     SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = VoucherTypeCombo.Text
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = VoucherName.Text
-                    VoucherSettingTBLDataGridView.CurrentRow.Cells(3).Value = (BranchHeadTblDataGridView.CurrentRow.Cells(0).Value)
+                    VoucherSettingTBLDataGridView.CurrentRow.Cells(3).Value = BranchHeadTblDataGridView.CurrentRow.Cells(0).Value
                     Validate()
                     VoucherSettingTBLBindingSource.EndEdit()
                     TableAdapterManager.UpdateAll(DordaFenDBDataSet)
                     BranchHeadTblBindingSource.MoveNext()
-                    num2 = (num2 + 1)
+                    num2 = num2 + 1
                 End While
                 BranchHeadTblBindingSource.MoveFirst()
-                Dim num3 As Integer = (UserAcc2DataGridView.RowCount + 1)
+                Dim num3 As Integer = UserAcc2DataGridView.RowCount + 1
                 UserAcc2BindingSource.MoveFirst()
                 For num4 As Integer = 1 To Val(num3) - 1
                     SelectNewRow(UsrPrmissDataGridView, UsrPrmissBindingSource.AddNew())
@@ -102,7 +102,7 @@ Partial Class AdditionalVouchers
                     Else
                         UsrPrmissDataGridView.CurrentRow.Cells(1).Value = "Vouchers"
                     End If
-                    UsrPrmissDataGridView.CurrentRow.Cells(2).Value = (UserAcc2DataGridView.CurrentRow.Cells(0).Value)
+                    UsrPrmissDataGridView.CurrentRow.Cells(2).Value = UserAcc2DataGridView.CurrentRow.Cells(0).Value
                     UsrPrmissDataGridView.CurrentRow.Cells(3).Value = "Allow"
                     UsrPrmissDataGridView.CurrentRow.Cells(4).Value = "Allow"
                     UsrPrmissDataGridView.CurrentRow.Cells(5).Value = "Allow"
