@@ -124,14 +124,14 @@ Partial Class ApplicationSettingsFrm
 
     Private Sub Panel2_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel2.MouseDown
         drag = True
-        mousex = (Cursor.Position.X - MyBase.Left)
-        mousey = (Cursor.Position.Y - MyBase.Top)
+        mousex = Cursor.Position.X - MyBase.Left
+        mousey = Cursor.Position.Y - MyBase.Top
     End Sub
 
     Private Sub Panel2_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel2.MouseMove
         If drag Then
-            MyBase.Top = (Cursor.Position.Y - mousey)
-            MyBase.Left = (Cursor.Position.X - mousex)
+            MyBase.Top = Cursor.Position.Y - mousey
+            MyBase.Left = Cursor.Position.X - mousex
         End If
     End Sub
 
