@@ -79,72 +79,72 @@ Partial Class BillWiseTransactionReport
                 Panel12.Visible = True
                 Dim grandTotalSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    grandTotalSum = CStr((grandTotalSum + TransactionSingleTBLDataGridView.Rows(index).Cells(13).Value))
+                    grandTotalSum = CStr(grandTotalSum + TransactionSingleTBLDataGridView.Rows(index).Cells(13).Value)
                 Next
                 grandtotaltxt.Text = grandTotalSum
                 Dim discountSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    discountSum = CStr((discountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(14).Value))
+                    discountSum = CStr(discountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(14).Value)
                 Next
                 discoundtxt.Text = discountSum
                 Dim taxableSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    taxableSum = CStr((taxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(15).Value))
+                    taxableSum = CStr(taxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(15).Value)
                 Next
                 taxabletxt.Text = taxableSum
                 Dim nonTaxableSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    nonTaxableSum = CStr((nonTaxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(16).Value))
+                    nonTaxableSum = CStr(nonTaxableSum + TransactionSingleTBLDataGridView.Rows(index).Cells(16).Value)
                 Next
                 nontaxabletxt.Text = nonTaxableSum
                 Dim taxSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    taxSum = CStr((taxSum + TransactionSingleTBLDataGridView.Rows(index).Cells(17).Value))
+                    taxSum = CStr(taxSum + TransactionSingleTBLDataGridView.Rows(index).Cells(17).Value)
                 Next
                 taxtxt.Text = taxSum
                 Dim netSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    netSum = CStr((netSum + TransactionSingleTBLDataGridView.Rows(index).Cells(18).Value))
+                    netSum = CStr(netSum + TransactionSingleTBLDataGridView.Rows(index).Cells(18).Value)
                 Next
                 netamt.Text = netSum
                 Dim cashSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    cashSum = CStr((cashSum + TransactionSingleTBLDataGridView.Rows(index).Cells(21).Value))
+                    cashSum = CStr(cashSum + TransactionSingleTBLDataGridView.Rows(index).Cells(21).Value)
                 Next
                 cashamt.Text = cashSum
                 Dim bankSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    bankSum = CStr((bankSum + TransactionSingleTBLDataGridView.Rows(index).Cells(23).Value))
+                    bankSum = CStr(bankSum + TransactionSingleTBLDataGridView.Rows(index).Cells(23).Value)
                 Next
                 bankamt.Text = bankSum
                 Dim creditSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    creditSum = CStr((creditSum + TransactionSingleTBLDataGridView.Rows(index).Cells(25).Value))
+                    creditSum = CStr(creditSum + TransactionSingleTBLDataGridView.Rows(index).Cells(25).Value)
                 Next
                 creditamt.Text = creditSum
                 Dim extraAccountSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    extraAccountSum = CStr((extraAccountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(28).Value))
+                    extraAccountSum = CStr(extraAccountSum + TransactionSingleTBLDataGridView.Rows(index).Cells(28).Value)
                 Next
                 extraaccamt.Text = extraAccountSum
                 Dim sgstSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    sgstSum = CStr((sgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(32).Value))
+                    sgstSum = CStr(sgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(32).Value)
                 Next
                 sgst.Text = sgstSum
                 Dim cgstSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    cgstSum = CStr((cgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(33).Value))
+                    cgstSum = CStr(cgstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(33).Value)
                 Next
                 cgst.Text = cgstSum
                 Dim igstSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    igstSum = CStr((igstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(34).Value))
+                    igstSum = CStr(igstSum + TransactionSingleTBLDataGridView.Rows(index).Cells(34).Value)
                 Next
                 igsttxt.Text = igstSum
                 Dim cessSum As String = "0"
                 For index As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
-                    cessSum = CStr((cessSum + TransactionSingleTBLDataGridView.Rows(index).Cells(35).Value))
+                    cessSum = CStr(cessSum + TransactionSingleTBLDataGridView.Rows(index).Cells(35).Value)
                 Next
                 cesstxt.Text = cessSum
                 totalgst.Text = CStr(Val(sgst.Text) + Val(cgst.Text) + Val(igsttxt.Text) + Val(cesstxt.Text))
@@ -210,14 +210,14 @@ Partial Class BillWiseTransactionReport
     End Sub
 
     Private Sub ColumnsBtn_Click(sender As Object, e As System.EventArgs) Handles ColumnsBtn.Click
-        Dim lastColumn As Integer = (TransactionSingleTBLDataGridView.Columns.Count - 1)
+        Dim lastColumn As Integer = TransactionSingleTBLDataGridView.Columns.Count - 1
         Dim column As Integer = 0
         While True
             If column <= lastColumn Then
                 Dim setting As Object = Nothing
                 If CLTraSingleRptDataGridView.CurrentRow IsNot Nothing Then
                     If column < CLTraSingleRptDataGridView.CurrentRow.Cells.Count Then
-                        setting = (CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value)
+                        setting = CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value
                     End If
                 End If
                 Dim shown As Boolean = False
