@@ -33,13 +33,13 @@ Partial Class ExpiryReportFrm
         Dim stockIn As String
         stockIn = "0"
         For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-            stockIn = CStr((stockIn + TransactionsTBLDataGridView.Rows(i).Cells(29).Value))
+            stockIn = CStr(stockIn + TransactionsTBLDataGridView.Rows(i).Cells(29).Value)
         Next
         StkInTxt.Text = stockIn
         Dim stockOut As String
         stockOut = "0"
         For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-            stockOut = CStr((stockOut + TransactionsTBLDataGridView.Rows(i).Cells(30).Value))
+            stockOut = CStr(stockOut + TransactionsTBLDataGridView.Rows(i).Cells(30).Value)
         Next
         StkOutTxt.Text = stockOut
         AvailableQtyTxt.Text = CStr(Val(StkInTxt.Text) - Val(StkOutTxt.Text))
