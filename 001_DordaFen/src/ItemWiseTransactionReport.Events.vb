@@ -118,57 +118,57 @@ Partial Class ItemWiseTransactionReport
                 pvrptgenat.Visible = True
                 Dim qtySum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    qtySum = CStr((qtySum + TransactionsTBLDataGridView.Rows(i).Cells(27).Value))
+                    qtySum = CStr(qtySum + TransactionsTBLDataGridView.Rows(i).Cells(27).Value)
                 Next
                 qtytxt.Text = qtySum
                 Dim sgstSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    sgstSum = CStr((sgstSum + TransactionsTBLDataGridView.Rows(i).Cells(35).Value))
+                    sgstSum = CStr(sgstSum + TransactionsTBLDataGridView.Rows(i).Cells(35).Value)
                 Next
                 sgst.Text = sgstSum
                 Dim cgstSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    cgstSum = CStr((cgstSum + TransactionsTBLDataGridView.Rows(i).Cells(37).Value))
+                    cgstSum = CStr(cgstSum + TransactionsTBLDataGridView.Rows(i).Cells(37).Value)
                 Next
                 cgst.Text = cgstSum
                 Dim igstSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    igstSum = CStr((igstSum + TransactionsTBLDataGridView.Rows(i).Cells(39).Value))
+                    igstSum = CStr(igstSum + TransactionsTBLDataGridView.Rows(i).Cells(39).Value)
                 Next
                 igsttxt.Text = igstSum
                 Dim cessSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    cessSum = CStr((cessSum + TransactionsTBLDataGridView.Rows(i).Cells(41).Value))
+                    cessSum = CStr(cessSum + TransactionsTBLDataGridView.Rows(i).Cells(41).Value)
                 Next
                 cesstxt.Text = cessSum
                 Dim grandSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    grandSum = CStr((grandSum + TransactionsTBLDataGridView.Rows(i).Cells(42).Value))
+                    grandSum = CStr(grandSum + TransactionsTBLDataGridView.Rows(i).Cells(42).Value)
                 Next
                 grandtotaltxt.Text = grandSum
                 Dim discSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    discSum = CStr((discSum + TransactionsTBLDataGridView.Rows(i).Cells(43).Value))
+                    discSum = CStr(discSum + TransactionsTBLDataGridView.Rows(i).Cells(43).Value)
                 Next
                 discoundtxt.Text = discSum
                 Dim taxableSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    taxableSum = CStr((taxableSum + TransactionsTBLDataGridView.Rows(i).Cells(44).Value))
+                    taxableSum = CStr(taxableSum + TransactionsTBLDataGridView.Rows(i).Cells(44).Value)
                 Next
                 taxabletxt.Text = taxableSum
                 Dim taxSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    taxSum = CStr((taxSum + TransactionsTBLDataGridView.Rows(i).Cells(45).Value))
+                    taxSum = CStr(taxSum + TransactionsTBLDataGridView.Rows(i).Cells(45).Value)
                 Next
                 taxtxt.Text = taxSum
                 Dim netSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    netSum = CStr((netSum + TransactionsTBLDataGridView.Rows(i).Cells(46).Value))
+                    netSum = CStr(netSum + TransactionsTBLDataGridView.Rows(i).Cells(46).Value)
                 Next
                 netamt.Text = netSum
                 Dim nonTaxSum As String = "0"
                 For i As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    nonTaxSum = CStr((nonTaxSum + TransactionsTBLDataGridView.Rows(i).Cells(53).Value))
+                    nonTaxSum = CStr(nonTaxSum + TransactionsTBLDataGridView.Rows(i).Cells(53).Value)
                 Next
                 nontaxabletxt.Text = nonTaxSum
                 totalgst.Text = CStr(Val(sgst.Text) + Val(cgst.Text) + Val(igsttxt.Text) + Val(cesstxt.Text))
