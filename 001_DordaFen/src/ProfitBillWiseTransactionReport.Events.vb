@@ -73,7 +73,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim grandTotalLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim index As Integer = 0
             While index <= grandTotalLast
-                grandTotalSum = CStr((grandTotalSum + TransactionSingleTBLDataGridView.Rows(index).Cells(13).Value))
+                grandTotalSum = CStr(grandTotalSum + TransactionSingleTBLDataGridView.Rows(index).Cells(13).Value)
                 index += 1
             End While
             grandtotaltxt.Text = grandTotalSum
@@ -81,7 +81,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim discountLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim discountRow As Integer = 0
             While discountRow <= discountLast
-                discountSum = CStr((discountSum + TransactionSingleTBLDataGridView.Rows(discountRow).Cells(14).Value))
+                discountSum = CStr(discountSum + TransactionSingleTBLDataGridView.Rows(discountRow).Cells(14).Value)
                 discountRow += 1
             End While
             discoundtxt.Text = discountSum
@@ -89,7 +89,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim taxableLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim taxableRow As Integer = 0
             While taxableRow <= taxableLast
-                taxableSum = CStr((taxableSum + TransactionSingleTBLDataGridView.Rows(taxableRow).Cells(15).Value))
+                taxableSum = CStr(taxableSum + TransactionSingleTBLDataGridView.Rows(taxableRow).Cells(15).Value)
                 taxableRow += 1
             End While
             taxabletxt.Text = taxableSum
@@ -97,7 +97,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim nonTaxableLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim nonTaxableRow As Integer = 0
             While nonTaxableRow <= nonTaxableLast
-                nonTaxableSum = CStr((nonTaxableSum + TransactionSingleTBLDataGridView.Rows(nonTaxableRow).Cells(16).Value))
+                nonTaxableSum = CStr(nonTaxableSum + TransactionSingleTBLDataGridView.Rows(nonTaxableRow).Cells(16).Value)
                 nonTaxableRow += 1
             End While
             nontaxabletxt.Text = nonTaxableSum
@@ -105,7 +105,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim taxLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim taxRow As Integer = 0
             While taxRow <= taxLast
-                taxSum = CStr((taxSum + TransactionSingleTBLDataGridView.Rows(taxRow).Cells(17).Value))
+                taxSum = CStr(taxSum + TransactionSingleTBLDataGridView.Rows(taxRow).Cells(17).Value)
                 taxRow += 1
             End While
             taxtxt.Text = taxSum
@@ -113,7 +113,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim netLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim netRow As Integer = 0
             While netRow <= netLast
-                netSum = CStr((netSum + TransactionSingleTBLDataGridView.Rows(netRow).Cells(18).Value))
+                netSum = CStr(netSum + TransactionSingleTBLDataGridView.Rows(netRow).Cells(18).Value)
                 netRow += 1
             End While
             netamt.Text = netSum
@@ -121,7 +121,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim cashLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim cashRow As Integer = 0
             While cashRow <= cashLast
-                cashSum = CStr((cashSum + TransactionSingleTBLDataGridView.Rows(cashRow).Cells(21).Value))
+                cashSum = CStr(cashSum + TransactionSingleTBLDataGridView.Rows(cashRow).Cells(21).Value)
                 cashRow += 1
             End While
             cashamt.Text = cashSum
@@ -129,7 +129,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim bankLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim bankRow As Integer = 0
             While bankRow <= bankLast
-                bankSum = CStr((bankSum + TransactionSingleTBLDataGridView.Rows(bankRow).Cells(23).Value))
+                bankSum = CStr(bankSum + TransactionSingleTBLDataGridView.Rows(bankRow).Cells(23).Value)
                 bankRow += 1
             End While
             bankamt.Text = bankSum
@@ -137,7 +137,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim creditLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim creditRow As Integer = 0
             While creditRow <= creditLast
-                creditSum = CStr((creditSum + TransactionSingleTBLDataGridView.Rows(creditRow).Cells(25).Value))
+                creditSum = CStr(creditSum + TransactionSingleTBLDataGridView.Rows(creditRow).Cells(25).Value)
                 creditRow += 1
             End While
             creditamt.Text = creditSum
@@ -145,7 +145,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim extraLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim extraRow As Integer = 0
             While extraRow <= extraLast
-                extraSum = CStr((extraSum + TransactionSingleTBLDataGridView.Rows(extraRow).Cells(28).Value))
+                extraSum = CStr(extraSum + TransactionSingleTBLDataGridView.Rows(extraRow).Cells(28).Value)
                 extraRow += 1
             End While
             extraaccamt.Text = extraSum
@@ -153,7 +153,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim sgstLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim sgstRow As Integer = 0
             While sgstRow <= sgstLast
-                sgstSum = CStr((sgstSum + TransactionSingleTBLDataGridView.Rows(sgstRow).Cells(32).Value))
+                sgstSum = CStr(sgstSum + TransactionSingleTBLDataGridView.Rows(sgstRow).Cells(32).Value)
                 sgstRow += 1
             End While
             sgst.Text = sgstSum
@@ -161,7 +161,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim cgstLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim cgstRow As Integer = 0
             While cgstRow <= cgstLast
-                cgstSum = CStr((cgstSum + TransactionSingleTBLDataGridView.Rows(cgstRow).Cells(33).Value))
+                cgstSum = CStr(cgstSum + TransactionSingleTBLDataGridView.Rows(cgstRow).Cells(33).Value)
                 cgstRow += 1
             End While
             cgst.Text = cgstSum
@@ -169,7 +169,7 @@ Partial Class ProfitBillWiseTransactionReport
             Dim igstLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim igstRow As Integer = 0
             While igstRow <= igstLast
-                igstSum = CStr((igstSum + TransactionSingleTBLDataGridView.Rows(igstRow).Cells(34).Value))
+                igstSum = CStr(igstSum + TransactionSingleTBLDataGridView.Rows(igstRow).Cells(34).Value)
                 igstRow += 1
             End While
             igsttxt.Text = igstSum
@@ -177,14 +177,14 @@ Partial Class ProfitBillWiseTransactionReport
             Dim cessLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             Dim cessRow As Integer = 0
             While cessRow <= cessLast
-                cessSum = CStr((cessSum + TransactionSingleTBLDataGridView.Rows(cessRow).Cells(35).Value))
+                cessSum = CStr(cessSum + TransactionSingleTBLDataGridView.Rows(cessRow).Cells(35).Value)
                 cessRow += 1
             End While
             cesstxt.Text = cessSum
             Dim profitSum As String = "0"
             Dim profitLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
             For i As Integer = 0 To profitLast
-                profitSum = CStr((profitSum + TransactionSingleTBLDataGridView.Rows(i).Cells(40).Value))
+                profitSum = CStr(profitSum + TransactionSingleTBLDataGridView.Rows(i).Cells(40).Value)
             Next
             ProfitLBL.Text = profitSum
             totalgst.Text = CStr(((Val(sgst.Text) + Val(cgst.Text)) + Val(igsttxt.Text)) + Val(cesstxt.Text))
@@ -251,14 +251,14 @@ Partial Class ProfitBillWiseTransactionReport
     End Sub
 
     Private Sub ColumnsBtn_Click(sender As Object, e As System.EventArgs) Handles ColumnsBtn.Click
-        Dim lastColumn As Integer = (TransactionSingleTBLDataGridView.Columns.Count - 1)
+        Dim lastColumn As Integer = TransactionSingleTBLDataGridView.Columns.Count - 1
         Dim column As Integer = 0
         While True
             If column <= lastColumn Then
                 Dim setting As Object = Nothing
                 If CLTraSingleRptDataGridView.CurrentRow IsNot Nothing Then
                     If column < CLTraSingleRptDataGridView.CurrentRow.Cells.Count Then
-                        setting = (CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value)
+                        setting = CLTraSingleRptDataGridView.CurrentRow.Cells(column).Value
                     End If
                 End If
                 Dim shown As Boolean = False
