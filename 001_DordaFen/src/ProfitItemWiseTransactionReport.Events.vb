@@ -74,72 +74,72 @@ Partial Class ProfitItemWiseTransactionReport
                 Dim qtySum As String = "0"
                 Dim qtyRow As Integer
                 For qtyRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    qtySum = CStr((qtySum + TransactionsTBLDataGridView.Rows(qtyRow).Cells(27).Value))
+                    qtySum = CStr(qtySum + TransactionsTBLDataGridView.Rows(qtyRow).Cells(27).Value)
                 Next
                 qtytxt.Text = qtySum
                 Dim sgstSum As String = "0"
                 Dim sgstRow As Integer
                 For sgstRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    sgstSum = CStr((sgstSum + TransactionsTBLDataGridView.Rows(sgstRow).Cells(35).Value))
+                    sgstSum = CStr(sgstSum + TransactionsTBLDataGridView.Rows(sgstRow).Cells(35).Value)
                 Next
                 sgst.Text = sgstSum
                 Dim cgstSum As String = "0"
                 Dim cgstRow As Integer
                 For cgstRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    cgstSum = CStr((cgstSum + TransactionsTBLDataGridView.Rows(cgstRow).Cells(37).Value))
+                    cgstSum = CStr(cgstSum + TransactionsTBLDataGridView.Rows(cgstRow).Cells(37).Value)
                 Next
                 cgst.Text = cgstSum
                 Dim igstSum As String = "0"
                 Dim igstRow As Integer
                 For igstRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    igstSum = CStr((igstSum + TransactionsTBLDataGridView.Rows(igstRow).Cells(39).Value))
+                    igstSum = CStr(igstSum + TransactionsTBLDataGridView.Rows(igstRow).Cells(39).Value)
                 Next
                 igsttxt.Text = igstSum
                 Dim cessSum As String = "0"
                 Dim cessRow As Integer
                 For cessRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    cessSum = CStr((cessSum + TransactionsTBLDataGridView.Rows(cessRow).Cells(41).Value))
+                    cessSum = CStr(cessSum + TransactionsTBLDataGridView.Rows(cessRow).Cells(41).Value)
                 Next
                 cesstxt.Text = cessSum
                 Dim grandTotalSum As String = "0"
                 Dim grandTotalRow As Integer
                 For grandTotalRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    grandTotalSum = CStr((grandTotalSum + TransactionsTBLDataGridView.Rows(grandTotalRow).Cells(42).Value))
+                    grandTotalSum = CStr(grandTotalSum + TransactionsTBLDataGridView.Rows(grandTotalRow).Cells(42).Value)
                 Next
                 grandtotaltxt.Text = grandTotalSum
                 Dim discountSum As String = "0"
                 Dim discountRow As Integer
                 For discountRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    discountSum = CStr((discountSum + TransactionsTBLDataGridView.Rows(discountRow).Cells(43).Value))
+                    discountSum = CStr(discountSum + TransactionsTBLDataGridView.Rows(discountRow).Cells(43).Value)
                 Next
                 discoundtxt.Text = discountSum
                 Dim taxableSum As String = "0"
                 Dim taxableRow As Integer
                 For taxableRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    taxableSum = CStr((taxableSum + TransactionsTBLDataGridView.Rows(taxableRow).Cells(44).Value))
+                    taxableSum = CStr(taxableSum + TransactionsTBLDataGridView.Rows(taxableRow).Cells(44).Value)
                 Next
                 taxabletxt.Text = taxableSum
                 Dim taxSum As String = "0"
                 Dim taxRow As Integer
                 For taxRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    taxSum = CStr((taxSum + TransactionsTBLDataGridView.Rows(taxRow).Cells(45).Value))
+                    taxSum = CStr(taxSum + TransactionsTBLDataGridView.Rows(taxRow).Cells(45).Value)
                 Next
                 taxtxt.Text = taxSum
                 Dim netSum As String = "0"
                 Dim netRow As Integer
                 For netRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    netSum = CStr((netSum + TransactionsTBLDataGridView.Rows(netRow).Cells(46).Value))
+                    netSum = CStr(netSum + TransactionsTBLDataGridView.Rows(netRow).Cells(46).Value)
                 Next
                 netamt.Text = netSum
                 Dim profitSum As String = "0"
                 Dim profitRow As Integer
                 For profitRow = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    profitSum = CStr((profitSum + TransactionsTBLDataGridView.Rows(profitRow).Cells(51).Value))
+                    profitSum = CStr(profitSum + TransactionsTBLDataGridView.Rows(profitRow).Cells(51).Value)
                 Next
                 ProfitTxt.Text = profitSum
                 Dim nonTaxableSum As String = "0"
                 For nonTaxableRow As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
-                    nonTaxableSum = CStr((nonTaxableSum + TransactionsTBLDataGridView.Rows(nonTaxableRow).Cells(53).Value))
+                    nonTaxableSum = CStr(nonTaxableSum + TransactionsTBLDataGridView.Rows(nonTaxableRow).Cells(53).Value)
                 Next
                 nontaxabletxt.Text = nonTaxableSum
                 totalgst.Text = CStr(Val(sgst.Text) + Val(cgst.Text) + Val(igsttxt.Text) + Val(cesstxt.Text))
@@ -184,8 +184,8 @@ Partial Class ProfitItemWiseTransactionReport
             If TransactionsTBLDataGridView.CurrentRow Is Nothing Then Exit Sub
             WindowState = FormWindowState.Minimized
             MainTransaction2.MdiParent = MdiMainFrm
-            MainTransaction2.Width = (MdiMainFrm.Width - 75)
-            MainTransaction2.Height = (MdiMainFrm.Height - 125)
+            MainTransaction2.Width = MdiMainFrm.Width - 75
+            MainTransaction2.Height = MdiMainFrm.Height - 125
             MainTransaction2.StartPosition = FormStartPosition.CenterScreen
             MainTransaction2.Show()
             MainTransaction2.TittleHead.Text = VoucherCmb.Text
@@ -204,7 +204,7 @@ Partial Class ProfitItemWiseTransactionReport
     End Sub
 
     Private Sub ColumnsBtn_Click(sender As Object, e As EventArgs) Handles ColumnsBtn.Click
-        Dim lastColumn As Integer = (TransactionsTBLDataGridView.Columns.Count - 1)
+        Dim lastColumn As Integer = TransactionsTBLDataGridView.Columns.Count - 1
         For i As Integer = 0 To lastColumn
             Dim setting As Object = Nothing
             If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso i < CLTraItmRptDataGridView.CurrentRow.Cells.Count Then
@@ -261,8 +261,8 @@ Partial Class ProfitItemWiseTransactionReport
             If ComboBox1.Text = MdiMainFrm.branchlbl.Text Then
                 WindowState = FormWindowState.Minimized
                 MainTransaction2.MdiParent = MdiMainFrm
-                MainTransaction2.Width = (MdiMainFrm.Width - 75)
-                MainTransaction2.Height = (MdiMainFrm.Height - 125)
+                MainTransaction2.Width = MdiMainFrm.Width - 75
+                MainTransaction2.Height = MdiMainFrm.Height - 125
                 MainTransaction2.StartPosition = FormStartPosition.CenterScreen
                 MainTransaction2.Show()
                 MainTransaction2.TittleHead.Text = VoucherCmb.Text
