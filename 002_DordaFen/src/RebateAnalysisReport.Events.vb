@@ -112,56 +112,56 @@ Namespace Global.DordaFen
                 Dim q1 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q1 = CStr((q1 + TransactionsTBLDataGridView.Rows(w).Cells(27).Value))
+                        q1 = CStr(q1 + TransactionsTBLDataGridView.Rows(w).Cells(27).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(27).Value = q1
                 Dim q2 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q2 = CStr((q2 + TransactionsTBLDataGridView.Rows(w).Cells(42).Value))
+                        q2 = CStr(q2 + TransactionsTBLDataGridView.Rows(w).Cells(42).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(42).Value = q2
                 Dim q3 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q3 = CStr((q3 + TransactionsTBLDataGridView.Rows(w).Cells(43).Value))
+                        q3 = CStr(q3 + TransactionsTBLDataGridView.Rows(w).Cells(43).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(43).Value = q3
                 Dim q4 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q4 = CStr((q4 + TransactionsTBLDataGridView.Rows(w).Cells(44).Value))
+                        q4 = CStr(q4 + TransactionsTBLDataGridView.Rows(w).Cells(44).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(44).Value = q4
                 Dim q5 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q5 = CStr((q5 + TransactionsTBLDataGridView.Rows(w).Cells(45).Value))
+                        q5 = CStr(q5 + TransactionsTBLDataGridView.Rows(w).Cells(45).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(45).Value = q5
                 Dim q6 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q6 = CStr((q6 + TransactionsTBLDataGridView.Rows(w).Cells(46).Value))
+                        q6 = CStr(q6 + TransactionsTBLDataGridView.Rows(w).Cells(46).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(46).Value = q6
                 Dim q7 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q7 = CStr((q7 + TransactionsTBLDataGridView.Rows(w).Cells(53).Value))
+                        q7 = CStr(q7 + TransactionsTBLDataGridView.Rows(w).Cells(53).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(53).Value = q7
                 Dim q8 As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q8 = CStr((q8 + TransactionsTBLDataGridView.Rows(w).Cells(54).Value))
+                        q8 = CStr(q8 + TransactionsTBLDataGridView.Rows(w).Cells(54).Value)
                     End If
                 Next
                 SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(54).Value = q8
