@@ -109,62 +109,62 @@ Namespace Global.DordaFen
             i = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
             SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
             For m As Integer = 1 To Convert.ToInt32(i) - 1
-                Dim q1 As String = "0"
+                Dim qtySum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q1 = CStr(q1 + TransactionsTBLDataGridView.Rows(w).Cells(27).Value)
+                        qtySum = CStr(qtySum + TransactionsTBLDataGridView.Rows(w).Cells(27).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(27).Value = q1
-                Dim q2 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(27).Value = qtySum
+                Dim grandTotalSum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q2 = CStr(q2 + TransactionsTBLDataGridView.Rows(w).Cells(42).Value)
+                        grandTotalSum = CStr(grandTotalSum + TransactionsTBLDataGridView.Rows(w).Cells(42).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(42).Value = q2
-                Dim q3 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(42).Value = grandTotalSum
+                Dim discountSum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q3 = CStr(q3 + TransactionsTBLDataGridView.Rows(w).Cells(43).Value)
+                        discountSum = CStr(discountSum + TransactionsTBLDataGridView.Rows(w).Cells(43).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(43).Value = q3
-                Dim q4 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(43).Value = discountSum
+                Dim taxableSum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q4 = CStr(q4 + TransactionsTBLDataGridView.Rows(w).Cells(44).Value)
+                        taxableSum = CStr(taxableSum + TransactionsTBLDataGridView.Rows(w).Cells(44).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(44).Value = q4
-                Dim q5 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(44).Value = taxableSum
+                Dim taxSum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q5 = CStr(q5 + TransactionsTBLDataGridView.Rows(w).Cells(45).Value)
+                        taxSum = CStr(taxSum + TransactionsTBLDataGridView.Rows(w).Cells(45).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(45).Value = q5
-                Dim q6 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(45).Value = taxSum
+                Dim netSum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q6 = CStr(q6 + TransactionsTBLDataGridView.Rows(w).Cells(46).Value)
+                        netSum = CStr(netSum + TransactionsTBLDataGridView.Rows(w).Cells(46).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(46).Value = q6
-                Dim q7 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(46).Value = netSum
+                Dim nonTaxableSum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q7 = CStr(q7 + TransactionsTBLDataGridView.Rows(w).Cells(53).Value)
+                        nonTaxableSum = CStr(nonTaxableSum + TransactionsTBLDataGridView.Rows(w).Cells(53).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(53).Value = q7
-                Dim q8 As String = "0"
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(53).Value = nonTaxableSum
+                Dim freeQtySum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
-                        q8 = CStr(q8 + TransactionsTBLDataGridView.Rows(w).Cells(54).Value)
+                        freeQtySum = CStr(freeQtySum + TransactionsTBLDataGridView.Rows(w).Cells(54).Value)
                     End If
                 Next
-                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(54).Value = q8
+                SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(54).Value = freeQtySum
                 SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveNext()
             Next
             SummariseItemWiseTransactions.TransactionsTBLDataGridView.Columns(11).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
