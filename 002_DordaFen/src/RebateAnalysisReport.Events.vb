@@ -27,10 +27,10 @@ Namespace Global.DordaFen
             Dim n As Integer
             Dim aa As Integer
             If Not (SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount = 0) Then
-                n = Convert.ToInt32(SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount.ToString()) + 1
+                n = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
                 SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
                 aa = 1
-                For aa = 1 To Convert.ToInt32(n) - 1
+                For aa = 1 To n - 1
                     SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveCurrent()
                     SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveNext()
                 Next
@@ -108,7 +108,7 @@ Namespace Global.DordaFen
             SummariseItemWiseTransactions.TransactionsTBLBindingSource.RemoveSort()
             i = SummariseItemWiseTransactions.TransactionsTBLDataGridView.RowCount + 1
             SummariseItemWiseTransactions.TransactionsTBLBindingSource.MoveFirst()
-            For m As Integer = 1 To Convert.ToInt32(i) - 1
+            For m As Integer = 1 To i - 1
                 Dim qtySum As String = "0"
                 For w As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1
                     If TransactionsTBLDataGridView.Rows(w).Cells(11).Value = SummariseItemWiseTransactions.TransactionsTBLDataGridView.CurrentRow.Cells(11).Value Then
