@@ -77,10 +77,10 @@ Partial Class AdditionalVouchers
             If VoucherNameTextBox.Text = VoucherName.Text Then
                 MsgBox("This Voucher Already Exist")
             Else
-                Dim num As Integer = BranchHeadTblDataGridView.RowCount + 1
+                Dim branchRowBound As Integer = BranchHeadTblDataGridView.RowCount + 1
                 BranchHeadTblBindingSource.MoveFirst()
-                Dim num2 As Integer = 1
-                While num2 < Val(num)
+                Dim branchNumber As Integer = 1
+                While branchNumber < Val(branchRowBound)
                     SelectNewRow(VoucherSettingTBLDataGridView, VoucherSettingTBLBindingSource.AddNew())
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = VoucherTypeCombo.Text
                     VoucherSettingTBLDataGridView.CurrentRow.Cells(2).Value = VoucherName.Text
@@ -89,12 +89,12 @@ Partial Class AdditionalVouchers
                     VoucherSettingTBLBindingSource.EndEdit()
                     TableAdapterManager.UpdateAll(DordaFenDBDataSet)
                     BranchHeadTblBindingSource.MoveNext()
-                    num2 = num2 + 1
+                    branchNumber = branchNumber + 1
                 End While
                 BranchHeadTblBindingSource.MoveFirst()
-                Dim num3 As Integer = UserAcc2DataGridView.RowCount + 1
+                Dim userRowBound As Integer = UserAcc2DataGridView.RowCount + 1
                 UserAcc2BindingSource.MoveFirst()
-                For num4 As Integer = 1 To Val(num3) - 1
+                For userNumber As Integer = 1 To Val(userRowBound) - 1
                     SelectNewRow(UsrPrmissDataGridView, UsrPrmissBindingSource.AddNew())
                     UsrPrmissDataGridView.CurrentRow.Cells(0).Value = VoucherName.Text
                     If VoucherTypeCombo.Text = "Receipt" Or VoucherTypeCombo.Text = "Payment" Or VoucherTypeCombo.Text = "Contra" Or VoucherTypeCombo.Text = "Opening" Or VoucherTypeCombo.Text = "Journal" Then
