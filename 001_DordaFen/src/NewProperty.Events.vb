@@ -254,48 +254,42 @@ Partial Class NewProperty
                 ItemModeCmb.Text = s
             End If
             Obj.Close()
-            Dim Dir1 As String = My.Application.Info.DirectoryPath
-            Dim Str1 As String = Dir1 + "\Unit.dll"
+            Dim Str1 As String = Dir + "\Unit.dll"
             Dim Obj1 = My.Computer.FileSystem.OpenTextFileReader(Str1)
             Dim s2 As String = Obj1.ReadLine()
             If String.Compare(s2, "", False) <> 0 Then
                 UnitCmb.Text = s2
             End If
             Obj1.Close()
-            Dim Dir2 As String = My.Application.Info.DirectoryPath
-            Dim Str2 As String = Dir1 + "\Manufacturer.dll"
+            Dim Str2 As String = Dir + "\Manufacturer.dll"
             Dim Obj2 = My.Computer.FileSystem.OpenTextFileReader(Str2)
             Dim s4 As String = Obj2.ReadLine()
             If String.Compare(s4, "", False) <> 0 Then
                 ManufactCmb.Text = s4
             End If
             Obj2.Close()
-            Dim Dir3 As String = My.Application.Info.DirectoryPath
-            Dim Str3 As String = Dir3 + "\Category.dll"
+            Dim Str3 As String = Dir + "\Category.dll"
             Dim Obj3 = My.Computer.FileSystem.OpenTextFileReader(Str3)
             Dim s6 As String = Obj3.ReadLine()
             If String.Compare(s6, "", False) <> 0 Then
                 CategoryCmb.Text = s6
             End If
             Obj3.Close()
-            Dim Dir4 As String = My.Application.Info.DirectoryPath
-            Dim Str4 As String = Dir4 + "\Rack.dll"
+            Dim Str4 As String = Dir + "\Rack.dll"
             Dim Obj4 = My.Computer.FileSystem.OpenTextFileReader(Str4)
             Dim s8 As String = Obj4.ReadLine()
             If String.Compare(s8, "", False) <> 0 Then
                 RackCmb.Text = s8
             End If
             Obj4.Close()
-            Dim Dir5 As String = My.Application.Info.DirectoryPath
-            Dim Str5 As String = Dir5 + "\TaxClass.dll"
+            Dim Str5 As String = Dir + "\TaxClass.dll"
             Dim Obj5 = My.Computer.FileSystem.OpenTextFileReader(Str5)
             Dim s10 As String = Obj5.ReadLine()
             If String.Compare(s10, "", False) <> 0 Then
                 TaxClassCmb.Text = s10
             End If
             Obj5.Close()
-            Dim Dir6 As String = My.Application.Info.DirectoryPath
-            Dim Str6 As String = Dir6 + "\ExpiryDT.dll"
+            Dim Str6 As String = Dir + "\ExpiryDT.dll"
             Dim Obj6 = My.Computer.FileSystem.OpenTextFileReader(Str6)
             Dim s12 As String = Obj6.ReadLine()
             If String.Compare(s12, "", False) <> 0 Then
@@ -329,48 +323,42 @@ Partial Class NewProperty
         Dim Obj = My.Computer.FileSystem.OpenTextFileWriter(lStr, True)
         Obj.WriteLine(ItemModeCmb.Text)
         Obj.Close()
-        Dim Dir1 As String = My.Application.Info.DirectoryPath
-        Dim Str1 As String = Dir1 + "\Unit.dll"
+        Dim Str1 As String = Dir + "\Unit.dll"
         If IO.File.Exists(Str1) = True Then
             IO.File.Delete(Str1)
         End If
         Dim Obj1 = My.Computer.FileSystem.OpenTextFileWriter(Str1, True)
         Obj1.WriteLine(UnitCmb.Text)
         Obj1.Close()
-        Dim Dir2 As String = My.Application.Info.DirectoryPath
-        Dim Str2 As String = Dir2 + "\Manufacturer.dll"
+        Dim Str2 As String = Dir + "\Manufacturer.dll"
         If IO.File.Exists(Str2) = True Then
             IO.File.Delete(Str2)
         End If
         Dim Obj2 = My.Computer.FileSystem.OpenTextFileWriter(Str2, True)
         Obj2.WriteLine(ManufactCmb.Text)
         Obj2.Close()
-        Dim Dir3 As String = My.Application.Info.DirectoryPath
-        Dim Str3 As String = Dir3 + "\Category.dll"
+        Dim Str3 As String = Dir + "\Category.dll"
         If IO.File.Exists(Str3) = True Then
             IO.File.Delete(Str3)
         End If
         Dim Obj3 = My.Computer.FileSystem.OpenTextFileWriter(Str3, True)
         Obj3.WriteLine(CategoryCmb.Text)
         Obj3.Close()
-        Dim Dir4 As String = My.Application.Info.DirectoryPath
-        Dim Str4 As String = Dir4 + "\Rack.dll"
+        Dim Str4 As String = Dir + "\Rack.dll"
         If IO.File.Exists(Str4) = True Then
             IO.File.Delete(Str4)
         End If
         Dim Obj4 = My.Computer.FileSystem.OpenTextFileWriter(Str4, True)
         Obj4.WriteLine(RackCmb.Text)
         Obj4.Close()
-        Dim Dir5 As String = My.Application.Info.DirectoryPath
-        Dim Str5 As String = Dir5 + "\TaxClass.dll"
+        Dim Str5 As String = Dir + "\TaxClass.dll"
         If IO.File.Exists(Str5) = True Then
             IO.File.Delete(Str5)
         End If
         Dim Obj5 = My.Computer.FileSystem.OpenTextFileWriter(Str5, True)
         Obj5.WriteLine(TaxClassCmb.Text)
         Obj5.Close()
-        Dim Dir6 As String = My.Application.Info.DirectoryPath
-        Dim Str6 As String = Dir6 + "\ExpiryDT.dll"
+        Dim Str6 As String = Dir + "\ExpiryDT.dll"
         If IO.File.Exists(Str6) = True Then
             IO.File.Delete(Str6)
         End If
