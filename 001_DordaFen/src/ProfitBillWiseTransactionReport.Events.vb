@@ -294,11 +294,11 @@ Partial Class ProfitBillWiseTransactionReport
 
     Private Sub PrintBtn_Click(sender As Object, e As System.EventArgs) Handles PrintBtn.Click
         Dim directoryPath As String = My.Application.Info.DirectoryPath
-        Dim text As String = directoryPath + "\SaleProfitBill.dll"
-        If System.IO.File.Exists(text) Then
-            System.IO.File.Delete(text)
+        Dim templateFile As String = directoryPath + "\SaleProfitBill.dll"
+        If System.IO.File.Exists(templateFile) Then
+            System.IO.File.Delete(templateFile)
         End If
-        Dim streamWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(text, True)
+        Dim streamWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(templateFile, True)
         streamWriter.WriteLine(pvtemplatescmb.Text)
         streamWriter.Close()
         Panel9.Visible = False
