@@ -182,8 +182,7 @@ Partial Class ProfitBillWiseTransactionReport
             End While
             cesstxt.Text = cessSum
             Dim profitSum As String = "0"
-            Dim profitLast As Integer = TransactionSingleTBLDataGridView.RowCount - 1
-            For i As Integer = 0 To profitLast
+            For i As Integer = 0 To TransactionSingleTBLDataGridView.RowCount - 1
                 profitSum = CStr(profitSum + TransactionSingleTBLDataGridView.Rows(i).Cells(40).Value)
             Next
             ProfitLBL.Text = profitSum
