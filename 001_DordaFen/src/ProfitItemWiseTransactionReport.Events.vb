@@ -204,8 +204,7 @@ Partial Class ProfitItemWiseTransactionReport
     End Sub
 
     Private Sub ColumnsBtn_Click(sender As Object, e As EventArgs) Handles ColumnsBtn.Click
-        Dim lastColumn As Integer = TransactionsTBLDataGridView.Columns.Count - 1
-        For i As Integer = 0 To lastColumn
+        For i As Integer = 0 To TransactionsTBLDataGridView.Columns.Count - 1
             Dim setting As Object = Nothing
             If CLTraItmRptDataGridView.CurrentRow IsNot Nothing AndAlso i < CLTraItmRptDataGridView.CurrentRow.Cells.Count Then
                 setting = CLTraItmRptDataGridView.CurrentRow.Cells(i).Value
