@@ -186,7 +186,7 @@ Partial Class ProfitBillWiseTransactionReport
                 profitSum = CStr(profitSum + TransactionSingleTBLDataGridView.Rows(i).Cells(40).Value)
             Next
             ProfitLBL.Text = profitSum
-            totalgst.Text = CStr(((Val(sgst.Text) + Val(cgst.Text)) + Val(igsttxt.Text)) + Val(cesstxt.Text))
+            totalgst.Text = CStr(Val(sgst.Text) + Val(cgst.Text) + Val(igsttxt.Text) + Val(cesstxt.Text))
             Dim amountFormat As String = "{0:" + MdiMainFrm.ComDesimalPlsTextBox.Text + "}"
             grandtotaltxt.Text = String.Format(amountFormat, CDbl(grandtotaltxt.Text))
             grandtotaltxt.Text = grandtotaltxt.Text.Replace(", ", String.Empty)
