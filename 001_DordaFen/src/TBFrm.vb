@@ -118,8 +118,7 @@ Public Class TBFrm
     End Function
 
     Private Function Decimals(value As String) As String
-        Dim str As String = "{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}"
-        Return String.Format(str, CDbl(value)).Replace(",", "")
+        Return String.Format("{0:" & MdiMainFrm.ComDesimalPlsTextBox.Text & "}", CDbl(value)).Replace(",", "")
     End Function
 
     Private Sub AddHeading(caption As String)
