@@ -218,11 +218,11 @@ L0:
     ' Words for a whole number in the company's currency mode (International or Asian grouping).
     Private Function AmountInWords(digits As String) As String
         If digits = String.Empty Then Return String.Empty
-        Dim num As Long = digits
+        Dim wholeNumber As Long = digits
         If MdiMainFrm.ComCurrencyModeTextBox.Text = "Asian" Then
-            Return New Converter(num, Converter.ConvertStyle.Asian).Convert()
+            Return New Converter(wholeNumber, Converter.ConvertStyle.Asian).Convert()
         End If
-        Return New Converter(num, Converter.ConvertStyle.English).Convert()
+        Return New Converter(wholeNumber, Converter.ConvertStyle.English).Convert()
     End Function
 
     ' Mono's grid adds a second row when the pending new row of its BindingSource is committed,
