@@ -247,55 +247,55 @@ Partial Class NewProperty
     Private Sub OpenLastValue_Click(sender As Object, e As EventArgs) Handles OpenLastValue.Click
         Try
             Dim Dir As String = My.Application.Info.DirectoryPath
-            Dim lStr As String = Dir + "\ModeOfItem.dll"
-            Dim Obj = My.Computer.FileSystem.OpenTextFileReader(lStr)
-            Dim s As String = Obj.ReadLine()
-            If String.Compare(s, "", False) <> 0 Then
-                ItemModeCmb.Text = s
+            Dim modeFile As String = Dir + "\ModeOfItem.dll"
+            Dim modeReader = My.Computer.FileSystem.OpenTextFileReader(modeFile)
+            Dim mode As String = modeReader.ReadLine()
+            If String.Compare(mode, "", False) <> 0 Then
+                ItemModeCmb.Text = mode
             End If
-            Obj.Close()
-            Dim Str1 As String = Dir + "\Unit.dll"
-            Dim Obj1 = My.Computer.FileSystem.OpenTextFileReader(Str1)
-            Dim s2 As String = Obj1.ReadLine()
-            If String.Compare(s2, "", False) <> 0 Then
-                UnitCmb.Text = s2
+            modeReader.Close()
+            Dim unitFile As String = Dir + "\Unit.dll"
+            Dim unitReader = My.Computer.FileSystem.OpenTextFileReader(unitFile)
+            Dim unit As String = unitReader.ReadLine()
+            If String.Compare(unit, "", False) <> 0 Then
+                UnitCmb.Text = unit
             End If
-            Obj1.Close()
-            Dim Str2 As String = Dir + "\Manufacturer.dll"
-            Dim Obj2 = My.Computer.FileSystem.OpenTextFileReader(Str2)
-            Dim s4 As String = Obj2.ReadLine()
-            If String.Compare(s4, "", False) <> 0 Then
-                ManufactCmb.Text = s4
+            unitReader.Close()
+            Dim manufacturerFile As String = Dir + "\Manufacturer.dll"
+            Dim manufacturerReader = My.Computer.FileSystem.OpenTextFileReader(manufacturerFile)
+            Dim manufacturer As String = manufacturerReader.ReadLine()
+            If String.Compare(manufacturer, "", False) <> 0 Then
+                ManufactCmb.Text = manufacturer
             End If
-            Obj2.Close()
-            Dim Str3 As String = Dir + "\Category.dll"
-            Dim Obj3 = My.Computer.FileSystem.OpenTextFileReader(Str3)
-            Dim s6 As String = Obj3.ReadLine()
-            If String.Compare(s6, "", False) <> 0 Then
-                CategoryCmb.Text = s6
+            manufacturerReader.Close()
+            Dim categoryFile As String = Dir + "\Category.dll"
+            Dim categoryReader = My.Computer.FileSystem.OpenTextFileReader(categoryFile)
+            Dim category As String = categoryReader.ReadLine()
+            If String.Compare(category, "", False) <> 0 Then
+                CategoryCmb.Text = category
             End If
-            Obj3.Close()
-            Dim Str4 As String = Dir + "\Rack.dll"
-            Dim Obj4 = My.Computer.FileSystem.OpenTextFileReader(Str4)
-            Dim s8 As String = Obj4.ReadLine()
-            If String.Compare(s8, "", False) <> 0 Then
-                RackCmb.Text = s8
+            categoryReader.Close()
+            Dim rackFile As String = Dir + "\Rack.dll"
+            Dim rackReader = My.Computer.FileSystem.OpenTextFileReader(rackFile)
+            Dim rack As String = rackReader.ReadLine()
+            If String.Compare(rack, "", False) <> 0 Then
+                RackCmb.Text = rack
             End If
-            Obj4.Close()
-            Dim Str5 As String = Dir + "\TaxClass.dll"
-            Dim Obj5 = My.Computer.FileSystem.OpenTextFileReader(Str5)
-            Dim s10 As String = Obj5.ReadLine()
-            If String.Compare(s10, "", False) <> 0 Then
-                TaxClassCmb.Text = s10
+            rackReader.Close()
+            Dim taxClassFile As String = Dir + "\TaxClass.dll"
+            Dim taxClassReader = My.Computer.FileSystem.OpenTextFileReader(taxClassFile)
+            Dim taxClass As String = taxClassReader.ReadLine()
+            If String.Compare(taxClass, "", False) <> 0 Then
+                TaxClassCmb.Text = taxClass
             End If
-            Obj5.Close()
-            Dim Str6 As String = Dir + "\ExpiryDT.dll"
-            Dim Obj6 = My.Computer.FileSystem.OpenTextFileReader(Str6)
-            Dim s12 As String = Obj6.ReadLine()
-            If String.Compare(s12, "", False) <> 0 Then
-                ExpiryCmb.Text = s12
+            taxClassReader.Close()
+            Dim expiryFile As String = Dir + "\ExpiryDT.dll"
+            Dim expiryReader = My.Computer.FileSystem.OpenTextFileReader(expiryFile)
+            Dim expiry As String = expiryReader.ReadLine()
+            If String.Compare(expiry, "", False) <> 0 Then
+                ExpiryCmb.Text = expiry
             End If
-            Obj6.Close()
+            expiryReader.Close()
         Catch ex As Exception
         End Try
     End Sub
