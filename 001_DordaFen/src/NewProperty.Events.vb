@@ -316,55 +316,55 @@ Partial Class NewProperty
 
     Private Sub SaveLastValue_Click(sender As Object, e As EventArgs) Handles SaveLastValue.Click
         Dim Dir As String = My.Application.Info.DirectoryPath
-        Dim lStr As String = Dir + "\ModeOfItem.dll"
-        If IO.File.Exists(lStr) = True Then
-            IO.File.Delete(lStr)
+        Dim modeFile As String = Dir + "\ModeOfItem.dll"
+        If IO.File.Exists(modeFile) = True Then
+            IO.File.Delete(modeFile)
         End If
-        Dim Obj = My.Computer.FileSystem.OpenTextFileWriter(lStr, True)
-        Obj.WriteLine(ItemModeCmb.Text)
-        Obj.Close()
-        Dim Str1 As String = Dir + "\Unit.dll"
-        If IO.File.Exists(Str1) = True Then
-            IO.File.Delete(Str1)
+        Dim modeWriter = My.Computer.FileSystem.OpenTextFileWriter(modeFile, True)
+        modeWriter.WriteLine(ItemModeCmb.Text)
+        modeWriter.Close()
+        Dim unitFile As String = Dir + "\Unit.dll"
+        If IO.File.Exists(unitFile) = True Then
+            IO.File.Delete(unitFile)
         End If
-        Dim Obj1 = My.Computer.FileSystem.OpenTextFileWriter(Str1, True)
-        Obj1.WriteLine(UnitCmb.Text)
-        Obj1.Close()
-        Dim Str2 As String = Dir + "\Manufacturer.dll"
-        If IO.File.Exists(Str2) = True Then
-            IO.File.Delete(Str2)
+        Dim unitWriter = My.Computer.FileSystem.OpenTextFileWriter(unitFile, True)
+        unitWriter.WriteLine(UnitCmb.Text)
+        unitWriter.Close()
+        Dim manufacturerFile As String = Dir + "\Manufacturer.dll"
+        If IO.File.Exists(manufacturerFile) = True Then
+            IO.File.Delete(manufacturerFile)
         End If
-        Dim Obj2 = My.Computer.FileSystem.OpenTextFileWriter(Str2, True)
-        Obj2.WriteLine(ManufactCmb.Text)
-        Obj2.Close()
-        Dim Str3 As String = Dir + "\Category.dll"
-        If IO.File.Exists(Str3) = True Then
-            IO.File.Delete(Str3)
+        Dim manufacturerWriter = My.Computer.FileSystem.OpenTextFileWriter(manufacturerFile, True)
+        manufacturerWriter.WriteLine(ManufactCmb.Text)
+        manufacturerWriter.Close()
+        Dim categoryFile As String = Dir + "\Category.dll"
+        If IO.File.Exists(categoryFile) = True Then
+            IO.File.Delete(categoryFile)
         End If
-        Dim Obj3 = My.Computer.FileSystem.OpenTextFileWriter(Str3, True)
-        Obj3.WriteLine(CategoryCmb.Text)
-        Obj3.Close()
-        Dim Str4 As String = Dir + "\Rack.dll"
-        If IO.File.Exists(Str4) = True Then
-            IO.File.Delete(Str4)
+        Dim categoryWriter = My.Computer.FileSystem.OpenTextFileWriter(categoryFile, True)
+        categoryWriter.WriteLine(CategoryCmb.Text)
+        categoryWriter.Close()
+        Dim rackFile As String = Dir + "\Rack.dll"
+        If IO.File.Exists(rackFile) = True Then
+            IO.File.Delete(rackFile)
         End If
-        Dim Obj4 = My.Computer.FileSystem.OpenTextFileWriter(Str4, True)
-        Obj4.WriteLine(RackCmb.Text)
-        Obj4.Close()
-        Dim Str5 As String = Dir + "\TaxClass.dll"
-        If IO.File.Exists(Str5) = True Then
-            IO.File.Delete(Str5)
+        Dim rackWriter = My.Computer.FileSystem.OpenTextFileWriter(rackFile, True)
+        rackWriter.WriteLine(RackCmb.Text)
+        rackWriter.Close()
+        Dim taxClassFile As String = Dir + "\TaxClass.dll"
+        If IO.File.Exists(taxClassFile) = True Then
+            IO.File.Delete(taxClassFile)
         End If
-        Dim Obj5 = My.Computer.FileSystem.OpenTextFileWriter(Str5, True)
-        Obj5.WriteLine(TaxClassCmb.Text)
-        Obj5.Close()
-        Dim Str6 As String = Dir + "\ExpiryDT.dll"
-        If IO.File.Exists(Str6) = True Then
-            IO.File.Delete(Str6)
+        Dim taxClassWriter = My.Computer.FileSystem.OpenTextFileWriter(taxClassFile, True)
+        taxClassWriter.WriteLine(TaxClassCmb.Text)
+        taxClassWriter.Close()
+        Dim expiryFile As String = Dir + "\ExpiryDT.dll"
+        If IO.File.Exists(expiryFile) = True Then
+            IO.File.Delete(expiryFile)
         End If
-        Dim Obj6 = My.Computer.FileSystem.OpenTextFileWriter(Str6, True)
-        Obj6.WriteLine(ExpiryCmb.Text)
-        Obj6.Close()
+        Dim expiryWriter = My.Computer.FileSystem.OpenTextFileWriter(expiryFile, True)
+        expiryWriter.WriteLine(ExpiryCmb.Text)
+        expiryWriter.Close()
     End Sub
 
     Private Sub ShortKeysToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShortKeysToolStripMenuItem.Click
