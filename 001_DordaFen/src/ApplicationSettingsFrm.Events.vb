@@ -40,44 +40,44 @@ Partial Class ApplicationSettingsFrm
         If IO.File.Exists(path) Then
             IO.File.Delete(path)
         End If
-        Dim writer As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path, True)
-        writer.WriteLine(PortCombo.Text)
-        writer.Close()
+        Dim portNameWriter As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Path, True)
+        portNameWriter.WriteLine(PortCombo.Text)
+        portNameWriter.Close()
         Dim baudRateFile As String = directoryPath + "\BAUNDRATE.dll"
         If IO.File.Exists(baudRateFile) Then
             IO.File.Delete(baudRateFile)
         End If
-        Dim writer2 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(baudRateFile, True)
-        writer2.WriteLine(BndrateCombo.Text)
-        writer2.Close()
+        Dim baudRateWriter As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(baudRateFile, True)
+        baudRateWriter.WriteLine(BndrateCombo.Text)
+        baudRateWriter.Close()
         Dim dataBitsFile As String = directoryPath + "\DATABITS.dll"
         If IO.File.Exists(dataBitsFile) Then
             IO.File.Delete(dataBitsFile)
         End If
-        Dim writer3 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(dataBitsFile, True)
-        writer3.WriteLine(DataBitsCombo.Text)
-        writer3.Close()
+        Dim dataBitsWriter As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(dataBitsFile, True)
+        dataBitsWriter.WriteLine(DataBitsCombo.Text)
+        dataBitsWriter.Close()
         Dim parityFile As String = directoryPath + "\PARITY.dll"
         If IO.File.Exists(parityFile) Then
             IO.File.Delete(parityFile)
         End If
-        Dim writer4 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(parityFile, True)
-        writer4.WriteLine(PartyCombo.Text)
-        writer4.Close()
+        Dim parityWriter As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(parityFile, True)
+        parityWriter.WriteLine(PartyCombo.Text)
+        parityWriter.Close()
         Dim stopBitsFile As String = directoryPath + "\STOPBITS.dll"
         If IO.File.Exists(stopBitsFile) Then
             IO.File.Delete(stopBitsFile)
         End If
-        Dim writer5 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(stopBitsFile, True)
-        writer5.WriteLine(StopBitsCmbo.Text)
-        writer5.Close()
+        Dim stopBitsWriter As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(stopBitsFile, True)
+        stopBitsWriter.WriteLine(StopBitsCmbo.Text)
+        stopBitsWriter.Close()
         Dim linesFile As String = directoryPath + "\Lines.dll"
         If IO.File.Exists(linesFile) Then
             IO.File.Delete(linesFile)
         End If
-        Dim writer6 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(linesFile, True)
-        writer6.WriteLine(LineCombo.Text)
-        writer6.Close()
+        Dim linesWriter As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(linesFile, True)
+        linesWriter.WriteLine(LineCombo.Text)
+        linesWriter.Close()
         MsgBox("Saved, Please Re-Open DordaFen", MsgBoxStyle.OkOnly, Nothing)
         RestartBtn_Click(sender, e)
     End Sub
