@@ -153,32 +153,32 @@ Partial Class ApplicationSettingsFrm
         Try
             Dim directoryPath As String = My.Application.Info.DirectoryPath
             Dim Path As String = directoryPath + "\PORTNAME.dll"
-            Dim reader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
-            PortCombo.Text = reader.ReadLine()
-            reader.Close()
+            Dim portNameReader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            PortCombo.Text = portNameReader.ReadLine()
+            portNameReader.Close()
             Path = directoryPath + "\BAUNDRATE.dll"
-            Dim reader2 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
-            BndrateCombo.Text = reader2.ReadLine()
-            reader2.Close()
+            Dim baudRateReader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            BndrateCombo.Text = baudRateReader.ReadLine()
+            baudRateReader.Close()
             Path = directoryPath + "\DATABITS.dll"
-            Dim reader3 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
-            DataBitsCombo.Text = reader3.ReadLine()
-            reader3.Close()
+            Dim dataBitsReader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            DataBitsCombo.Text = dataBitsReader.ReadLine()
+            dataBitsReader.Close()
             Path = directoryPath + "\PARITY.dll"
-            Dim reader4 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
-            PartyCombo.Text = reader4.ReadLine()
-            reader4.Close()
+            Dim parityReader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+            PartyCombo.Text = parityReader.ReadLine()
+            parityReader.Close()
             Path = directoryPath + "\STOPBITS.dll"
             If IO.File.Exists(Path) Then
-                Dim reader5 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
-                StopBitsCmbo.Text = reader5.ReadLine()
-                reader5.Close()
+                Dim stopBitsReader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+                StopBitsCmbo.Text = stopBitsReader.ReadLine()
+                stopBitsReader.Close()
             End If
             Path = directoryPath + "\Lines.dll"
             If IO.File.Exists(Path) Then
-                Dim reader6 As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
-                LineCombo.Text = reader6.ReadLine()
-                reader6.Close()
+                Dim linesReader As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Path)
+                LineCombo.Text = linesReader.ReadLine()
+                linesReader.Close()
             End If
         Catch ex As Exception
         End Try
