@@ -185,14 +185,14 @@ Partial Class ApplicationSettingsFrm
     End Sub
 
     Private Sub ViewReport_Click(sender As Object, e As EventArgs) Handles ViewReport.Click
-        Dim text As String = ComCurrencyModeComboBox.Text
+        Dim currencyMode As String = ComCurrencyModeComboBox.Text
         If ComCurrencyModeComboBox.Text = "International" Then
             ComCurrencyModeComboBox.Text = "Asian"
         End If
         If ComCurrencyModeComboBox.Text = "Asian" Then
             ComCurrencyModeComboBox.Text = "International"
         End If
-        ComCurrencyModeComboBox.Text = text
+        ComCurrencyModeComboBox.Text = currencyMode
         Validate()
         CompanyTBLBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(DordaFenDBDataSet)
