@@ -1086,10 +1086,10 @@ Partial Class MenueFrm
         Me.ReceiptNoteBtn3.Size = New System.Drawing.Size(125, 58)
         Me.ReceiptNoteBtn3.TabIndex = 21
         Me.ReceiptNoteBtn3.Text = "Receipt Note"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeTransactionLayout()
+        InitializeSubMenuLayout()
+        InitializeHeadSettingsLayout()
+        InitializeLedgerLayout()
     End Sub
 
 End Class

@@ -2,7 +2,7 @@ Partial Class MenueFrm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeHeadSettingsLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MenueFrm))
         Me.SalesRptbtn.FlatAppearance.CheckedBackColor = System.Drawing.Color.Transparent
         Me.SalesRptbtn.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent

@@ -5,7 +5,7 @@ Partial Class MenueFrm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeSubMenuLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MenueFrm))
         Me.ProformaInvBtn.UseVisualStyleBackColor = False
         Me.Button15.BackColor = System.Drawing.Color.Azure

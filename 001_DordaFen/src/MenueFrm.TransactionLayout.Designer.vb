@@ -5,7 +5,7 @@ Partial Class MenueFrm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeTransactionLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MenueFrm))
         Me.ReceiptNoteBtn3.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.ReceiptNoteBtn3.UseVisualStyleBackColor = False
