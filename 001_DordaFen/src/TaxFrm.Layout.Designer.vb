@@ -412,10 +412,10 @@ Partial Class TaxFrm
         Me.SalesContextMenue.SuspendLayout()
         Me.PurchaseContextMenu.SuspendLayout()
         Me.SuspendLayout()
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeSummaryLayout()
+        Me.InitializeDetailTabsLayout()
+        Me.InitializeMarginTabsLayout()
+        Me.InitializeContextMenusLayout()
     End Sub
 
 End Class
