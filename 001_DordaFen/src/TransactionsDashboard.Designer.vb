@@ -1142,9 +1142,9 @@ Partial Class TransactionsDashboard
         Me.Button30.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Brown
         Me.Button30.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Brown
         Me.Button30.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeReturnsJournalsLayout()
+        InitializeOrdersLayout()
+        InitializeImportCountsLayout()
 
     End Sub
 End Class

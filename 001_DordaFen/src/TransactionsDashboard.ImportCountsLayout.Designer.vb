@@ -2,7 +2,7 @@ Partial Class TransactionsDashboard
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeImportCountsLayout()
         '
         'Button13
         '

@@ -2,7 +2,7 @@ Partial Class TransactionsDashboard
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeOrdersLayout()
         Me.rntotal.Location = New System.Drawing.Point(905, 161)
         Me.rntotal.Name = "rntotal"
         Me.rntotal.Size = New System.Drawing.Size(195, 65)

@@ -5,7 +5,7 @@ Partial Class TransactionsDashboard
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeReturnsJournalsLayout()
         Me.Button30.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button30.ForeColor = System.Drawing.Color.White
         Me.Button30.Location = New System.Drawing.Point(366, 356)
