@@ -114,7 +114,7 @@ Public Class AccountingTests
         If Forms.Journalfrm3.Visible Then Forms.Journalfrm3.Close()
         Dim frm = Forms.Journalfrm3
         main.OpeningBalanceToolStripMenuItem1.PerformClick()
-        Assert.True(Pump(10, Function() frm.Visible AndAlso Not frm.Timer1.Enabled), String.Join("|", Messages))
+        Assert.True(Pump(10, Function() frm.Visible AndAlso Not frm.Timer1.Enabled AndAlso Not frm.loadclicktimer.Enabled), String.Join("|", Messages))
         Assert.Equal("Opening", frm.TittleHead.Text)
         Pick(frm.PayFromCombo, other)
         Pick(frm.LedgerCombo, furniture)
