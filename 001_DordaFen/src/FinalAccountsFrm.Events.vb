@@ -24,9 +24,8 @@ Partial Class FinalAccountsFrm
             Dim directLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(directLedgerRowBound) - 1
-                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim sign As String = Strings.Left(balance, 1)
+                Dim sign As String = Strings.Left(amount, 1)
                 If sign = "-" Then
                     amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
@@ -104,9 +103,8 @@ Partial Class FinalAccountsFrm
             Dim indirectLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(indirectLedgerRowBound) - 1
-                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim sign As String = Strings.Left(balance, 1)
+                Dim sign As String = Strings.Left(amount, 1)
                 If sign = "-" Then
                     amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
@@ -165,9 +163,8 @@ Partial Class FinalAccountsFrm
             Dim directLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(directLedgerRowBound) - 1
-                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim sign As String = Strings.Left(balance, 1)
+                Dim sign As String = Strings.Left(amount, 1)
                 If sign = "-" Then
                     amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
@@ -245,9 +242,8 @@ Partial Class FinalAccountsFrm
             Dim indirectLedgerRowBound As Integer = LedgerHeadTblDataGridView.RowCount + 1
             LedgerHeadTblBindingSource.MoveFirst()
             For j As Integer = 1 To Val(indirectLedgerRowBound) - 1
-                Dim balance As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
                 Dim amount As String = CStr(LedgerHeadTblDataGridView.CurrentRow.Cells(2).Value)
-                Dim sign As String = Strings.Left(balance, 1)
+                Dim sign As String = Strings.Left(amount, 1)
                 If sign = "-" Then
                     amount = Replace(amount, "-", "", 1, -1, CompareMethod.Binary)
                 End If
