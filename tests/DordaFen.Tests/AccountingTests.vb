@@ -21,14 +21,15 @@ Public Class AccountingTests
         Return main
     End Function
 
-    ' Opens Journalfrm3 from the given menu item and waits for its one-time setup (number, rights).
+    ' Opens Journalfrm3 from the given menu item and waits for its one-time setup (number, rights)
+    ' and for the voucher load that setting the number defers to loadclicktimer.
     Private Shared Function OpenJournal(item As ToolStripMenuItem) As Journalfrm3
         Dim main = OpenMain()
         If Forms.Journalfrm3.Visible Then Forms.Journalfrm3.Close()
         item = If(item, main.JournalToolStripMenuItem)
         item.PerformClick()
         Dim frm = Forms.Journalfrm3
-        Assert.True(Pump(10, Function() Not frm.Timer1.Enabled), "journal setup did not run: " & String.Join("|", Messages))
+        Assert.True(Pump(10, Function() Not frm.Timer1.Enabled AndAlso Not frm.loadclicktimer.Enabled), "journal setup did not run: " & String.Join("|", Messages))
         Return frm
     End Function
 
@@ -37,7 +38,6 @@ Public Class AccountingTests
         Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
         Dim capital = NewLedger("Capital", "Capital", "Capital Account")
         Dim frm = OpenJournal(Nothing)
-        Pump(3, Function() Not frm.loadclicktimer.Enabled)
         Dim vcNo = frm.VcNoTxt.Text
         For Each amount In {"125.5", "20", "4.5"}
             Pick(frm.PayFromCombo, capital)
@@ -110,11 +110,8 @@ Public Class AccountingTests
         Dim opening = "Opening"
         Dim furniture = NewLedger("Furniture", "Fixed Assets", "Fixed Assets")
         Dim other = NewLedger("Capital", "Capital", "Capital Account")
-        Dim main = OpenMain()
-        If Forms.Journalfrm3.Visible Then Forms.Journalfrm3.Close()
-        Dim frm = Forms.Journalfrm3
-        main.OpeningBalanceToolStripMenuItem1.PerformClick()
-        Assert.True(Pump(10, Function() frm.Visible AndAlso Not frm.Timer1.Enabled AndAlso Not frm.loadclicktimer.Enabled), String.Join("|", Messages))
+        Dim frm = OpenJournal(OpenMain().OpeningBalanceToolStripMenuItem1)
+        Assert.True(frm.Visible, String.Join("|", Messages))
         Assert.Equal("Opening", frm.TittleHead.Text)
         Pick(frm.PayFromCombo, other)
         Pick(frm.LedgerCombo, furniture)
