@@ -379,7 +379,7 @@ L0:
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
-        If TextBox1.Text = "admin" Then
+        If IsAdminPassword(TextBox1.Text) Then
             UpdateTaxBtn.Enabled = True
         Else
             UpdateTaxBtn.Enabled = False
@@ -387,10 +387,20 @@ L0:
     End Sub
 
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
-        If TextBox2.Text = "admin" Then
+        If IsAdminPassword(TextBox2.Text) Then
             Button8.Enabled = True
         Else
             Button8.Enabled = False
         End If
     End Sub
+
+    ' The bulk updates unlock with the password of an Admin account, compared as the login compares it.
+    Private Function IsAdminPassword(word As String) As Boolean
+        Dim admins As New DataTable()
+        Using adp As New SqlDataAdapter("SELECT Password FROM UserAcc2 WHERE UserRoll = 'Admin' AND Password = @Password", Form1.DTConText.Text)
+            adp.SelectCommand.Parameters.AddWithValue("@Password", word)
+            adp.Fill(admins)
+        End Using
+        Return admins.Select().Any(Function(r) r("Password").ToString = word)
+    End Function
 End Class

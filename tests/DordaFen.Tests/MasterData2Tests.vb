@@ -303,8 +303,8 @@ Public Class MasterData2Tests
     End Sub
 
     ' B24: retail prices of the listed items are raised 20 % over cost and saved (the update
-    ' button unlocks with the confirmation word "admin"); min/max rates without their
-    ' percentages are refused.
+    ' button unlocks with the password of the admin account, "admin"); min/max rates without
+    ' their percentages are refused.
     <Fact>
     Public Sub B24_PricesAreUpdatedInBulk()
         Dim tag = Unique("Bulk")
@@ -330,6 +330,39 @@ Public Class MasterData2Tests
         Assert.Equal(12D, CDec(Scalar("SELECT ItemSaleRate FROM ItemHeadTbl WHERE ItemCode = @p0", tag & " A")))
         Assert.Equal(30D, CDec(Scalar("SELECT ItemSaleRate FROM ItemHeadTbl WHERE ItemCode = @p0", tag & " B")))
         Assert.Equal("Disabled", CStr(Scalar("SELECT ItemMinMaxStatus FROM ItemHeadTbl WHERE ItemCode = @p0", tag & " B")))
+        frm.Close()
+    End Sub
+
+    ' B24: the tax and price update buttons unlock with the password of an Admin account made in
+    ' User Accounts, and lock again on another word.
+    <Fact>
+    Public Sub B24_UpdateButtonsUnlockWithAnAdminPassword()
+        Dim main = OpenMain()
+        Dim pass = Unique("pw")
+        main.UserAccountsToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim users = Forms.UserAccount2
+        users.NewUsr.PerformClick()
+        users.NewUserBtn.PerformClick()
+        users.UnameTxt.Text = Unique("Boss")
+        users.PassTxt.Text = pass
+        users.pintxt.Text = "4444"
+        users.BranchTxt.Text = Branch
+        users.RollTxt.SelectedItem = "Admin"
+        users.BranchAccCmb.Text = "All Branches"
+        users.SvBtn.PerformClick()
+        users.Close()
+        main.PriceUpdaterToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim frm = Forms.PriceUpdaterFrm
+        frm.TextBox1.Text = pass
+        frm.TextBox2.Text = pass
+        Assert.True(frm.UpdateTaxBtn.Enabled)
+        Assert.True(frm.Button8.Enabled)
+        frm.TextBox1.Text = pass & "x"
+        frm.TextBox2.Text = pass & "x"
+        Assert.False(frm.UpdateTaxBtn.Enabled)
+        Assert.False(frm.Button8.Enabled)
         frm.Close()
     End Sub
 
