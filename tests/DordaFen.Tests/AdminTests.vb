@@ -102,6 +102,37 @@ Public Class AdminTests
         frm.Close()
     End Sub
 
+    ' L7: Update DB's own update and Force Update unlock with the password of an Admin account made
+    ' in User Accounts, not with another word.
+    <Fact>
+    Public Sub L7_UpdateDbUnlocksWithAnAdminPassword()
+        Dim main = OpenMain()
+        Dim pass = Unique("pw")
+        main.UserAccountsToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim users = Global.DordaFen.My.MyProject.Forms.UserAccount2
+        users.NewUsr.PerformClick()
+        users.NewUserBtn.PerformClick()
+        users.UnameTxt.Text = Unique("Boss")
+        users.PassTxt.Text = pass
+        users.pintxt.Text = "4444"
+        users.BranchTxt.Text = Branch
+        users.RollTxt.SelectedItem = "Admin"
+        users.BranchAccCmb.Text = "All Branches"
+        users.SvBtn.PerformClick()
+        users.Close()
+        main.UpdateDBToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.UpdateDB
+        frm.CheckBox1.Checked = True
+        frm.adminPass.Text = pass & "x"
+        Assert.False(frm.LinkLabel1.Enabled)
+        frm.adminPass.Text = pass
+        Assert.True(frm.LinkLabel1.Enabled)
+        Assert.True(frm.CheckBox2.Enabled)
+        frm.Close()
+    End Sub
+
     ' L10: Administration > Force Delete Transactions removes every row of one voucher and logs it.
     <Fact>
     Public Sub L10_ForceDeleteRemovesAVoucher()
