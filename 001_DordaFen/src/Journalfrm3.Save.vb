@@ -94,37 +94,34 @@ Partial Public Class Journalfrm3
 
         ' On edit, every LedgerVoucherTBL and LedgerMainTBL row for this voucher number, branch
         ' and name is deleted. The rows are then re-inserted below under the same number. This is
-        ' why the settlement check must come first.
+        ' why the settlement check must come first. The deletes and the ledger inserts below run
+        ' on con2 in one transaction, so an insert that throws rolls the deletes back too.
+        con2.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
+        If con2.State = ConnectionState.Open Then
+            con2.Close()
+        End If
+        con2.Open()
+        Using saveTrans As SqlTransaction = con2.BeginTransaction()
         If Alter.Checked = True Then
             ''''''''''''''''''ledgervoucher delete'''''''''''''''''''
-            con2.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-            If con2.State = ConnectionState.Open Then
-                con2.Close()
-            End If
-            con2.Open()
             cmd2 = con2.CreateCommand
+            cmd2.Transaction = saveTrans
             cmd2.CommandType = CommandType.Text
             cmd2.CommandText = "delete FROM LedgerVoucherTBL where LedSinVoucherNo = @VCNo and LedSinBranch = @Branch and LedSinVoucherName = @VCName"
             cmd2.Parameters.AddWithValue("@VCNo", VcNoTxt.Text)
             cmd2.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
             cmd2.Parameters.AddWithValue("@VCName", TittleHead.Text)
             cmd2.ExecuteNonQuery()
-            con2.Close()
 
             '''''''''''''''''''ledgermain delete''''''''''''''
-            con3.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-            If con3.State = ConnectionState.Open Then
-                con3.Close()
-            End If
-            con3.Open()
-            cmd3 = con3.CreateCommand
+            cmd3 = con2.CreateCommand
+            cmd3.Transaction = saveTrans
             cmd3.CommandType = CommandType.Text
             cmd3.CommandText = "delete FROM LedgerMainTBL where LedVoucherNumber = @VCNo and LedBranch = @Branch and LedVoucherName = @VCName"
             cmd3.Parameters.AddWithValue("@VCNo", VcNoTxt.Text)
             cmd3.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
             cmd3.Parameters.AddWithValue("@VCName", TittleHead.Text)
             cmd3.ExecuteNonQuery()
-            con3.Close()
 
         End If
         ' A new voucher takes the last number plus one, so a LastINVNo of "41" gives 42. If no
@@ -335,7 +332,7 @@ values(
 @LLedSingUnderLed2,
 @LLedSingChqNo,
 @LLedSinDateTime,
-@LLedSinEmployee)", connection3)
+@LLedSinEmployee)", con2, saveTrans)
 
             cmd1NNNM.Parameters.Add("@LLedSinVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
             cmd1NNNM.Parameters.Add("@LLedSinVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -358,10 +355,8 @@ values(
             cmd1NNNM.Parameters.Add("@LLedSingChqNo", SqlDbType.VarChar).Value = LedgerVoucherTBLDataGridView.CurrentRow.Cells(18).Value
             cmd1NNNM.Parameters.Add("@LLedSinEmployee", SqlDbType.VarChar).Value = LedgerVoucherTBLDataGridView.CurrentRow.Cells(19).Value
             cmd1NNNM.Parameters.Add("@LLedSinDateTime", SqlDbType.VarChar).Value = VCDate.Text + " - " + TimePicker.Text
-            ' Each row uses its own open and close, with no surrounding transaction. An exception
-            ' partway through leaves the rows already inserted in place.
-            connection3.Open()
-
+            ' Each row runs in the save's transaction on con2. An exception partway through rolls
+            ' back the rows already inserted and the deletes above.
             Dim Reg6 As Integer
             Reg6 = cmd1NNNM.ExecuteNonQuery
             If Reg6 = 1 Then
@@ -369,7 +364,6 @@ values(
             Else
                 MsgBox("Error")
             End If
-            connection3.Close()
             LedgerVoucherTBLBindingSource.MoveNext()
         Next
         LedgerVoucherTBLBindingSource.MoveFirst()
@@ -434,7 +428,7 @@ values(
 @LLedChqDate,
 @LLedIdendify,
 @LLedger2,
-@LLedEmployee)", connection4)
+@LLedEmployee)", con2, saveTrans)
 
 
             cmd11NM.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
@@ -463,8 +457,6 @@ values(
             cmd11NM.Parameters.Add("@LLedger2", SqlDbType.VarChar).Value = LedgerVoucherTBLDataGridView.CurrentRow.Cells(9).Value
             cmd11NM.Parameters.Add("@LLedEmployee", SqlDbType.VarChar).Value = ComboBox2.Text
 
-            connection4.Open()
-
             Dim Reg67 As Integer
             Reg67 = cmd11NM.ExecuteNonQuery
             If Reg67 = 1 Then
@@ -472,7 +464,6 @@ values(
             Else
                 MsgBox("Error")
             End If
-            connection4.Close()
             LedgerVoucherTBLBindingSource.MoveNext()
         Next
         LedgerVoucherTBLBindingSource.MoveFirst()
@@ -538,7 +529,7 @@ values(
 @LLedChqDate,
 @LLedIdendify,
 @LLedger2,
-@LLedEmployee)", connection5)
+@LLedEmployee)", con2, saveTrans)
 
 
             cmd11NMMM.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
@@ -565,8 +556,6 @@ values(
             cmd11NMMM.Parameters.Add("@LLedger2", SqlDbType.VarChar).Value = LedgerVoucherTBLDataGridView.CurrentRow.Cells(8).Value
             cmd11NMMM.Parameters.Add("@LLedEmployee", SqlDbType.VarChar).Value = ComboBox2.Text
 
-            connection5.Open()
-
             Dim Reg1111 As Integer
             Reg1111 = cmd11NMMM.ExecuteNonQuery
             If Reg1111 = 1 Then
@@ -574,10 +563,12 @@ values(
             Else
                 MsgBox("Error")
             End If
-            connection5.Close()
             LedgerVoucherTBLBindingSource.MoveNext()
         Next
         LedgerVoucherTBLBindingSource.MoveFirst()
+        saveTrans.Commit()
+        End Using
+        con2.Close()
 
         ' Only a single-entry voucher whose credit group (cell 10) is "Customer" or whose debit
         ' group (cell 16) is "Supplier" opens bill-wise settlement. The print mode is passed to

@@ -134,4 +134,28 @@ Public Class AccountingTests
         If Not frm.IsDisposed Then frm.Close()
     End Sub
 
+    ' An edit whose lines can't be stored (a cheque number longer than the lines' column) leaves
+    ' the saved journal as it was.
+    <Fact>
+    Public Sub JournalEditThatCannotBeStoredKeepsTheSavedJournal()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim capital = NewLedger("Capital", "Capital", "Capital Account")
+        Dim frm = OpenJournal(Nothing)
+        Dim vcNo = frm.VcNoTxt.Text
+        Pick(frm.PayFromCombo, capital)
+        Pick(frm.LedgerCombo, rent)
+        frm.AmountTxt.Text = "60" : frm.DescriptionTxt.Text = "Rent for May"
+        frm.AddBtn.PerformClick()
+        frm.SaveBtn2.PerformClick()
+        Assert.True(Pump(10, Function() Not frm.Visible), String.Join("|", Messages))
+        frm = OpenJournal(Nothing)
+        frm.VcNoTxt.Text = vcNo
+        Assert.True(Pump(5, Function() frm.Alter.Checked AndAlso Not frm.loadclicktimer.Enabled), String.Join("|", Messages))
+        frm.ChqNoTxt.Text = "Cheque 004512 of the First National Bank, Main Street branch"
+        Assert.ThrowsAny(Of Exception)(Sub() frm.SaveBtn2.PerformClick())
+        Assert.Equal(1, CInt(Table("SELECT COUNT(*) FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'Journal' AND LedSinVoucherNo = @p0", vcNo).Rows(0)(0)))
+        Assert.Equal(2, CInt(Table("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Journal' AND LedVoucherNumber = @p0", vcNo).Rows(0)(0)))
+        frm.Close()
+    End Sub
+
 End Class
