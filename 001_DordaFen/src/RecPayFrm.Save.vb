@@ -52,18 +52,22 @@ Partial Public Class RecPayFrm
 
         '---------------------------------Back Updation  LED-------------------------
         'Ledger&invoice-Backupdation whilee alter is checkeed
+        con2.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
+        ' Opening a SqlConnection that is already open throws, so a shared connection left
+        ' open elsewhere is closed before it is reopened.
+        If con2.State = ConnectionState.Open Then
+            con2.Close()
+        End If
+        con2.Open()
+        ' The deletes, the lines and the postings below run on con2 in one transaction, so an
+        ' insert that throws rolls the deletes back too and an edited voucher keeps its rows.
+        Using saveTrans As SqlTransaction = con2.BeginTransaction()
         If Alter.Checked = True Then
 
 
             'VOUCHER SUB TABLE()
-            con2.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-            ' Opening a SqlConnection that is already open throws, so a shared connection left
-            ' open elsewhere is closed before it is reopened.
-            If con2.State = ConnectionState.Open Then
-                con2.Close()
-            End If
-            con2.Open()
             cmd2 = con2.CreateCommand
+            cmd2.Transaction = saveTrans
             cmd2.CommandType = CommandType.Text
             ' An edit removes every stored line of this voucher before the grid is inserted again.
             ' The inserts below then replace the lines instead of adding to them, so this delete
@@ -73,14 +77,9 @@ Partial Public Class RecPayFrm
             cmd2.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
             cmd2.Parameters.AddWithValue("@VoucherName", TittleHead.Text)
             cmd2.ExecuteNonQuery()
-            con2.Close()
             'LEDGER TABLE
-            con3.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-            If con3.State = ConnectionState.Open Then
-                con3.Close()
-            End If
-            con3.Open()
-            cmd3 = con3.CreateCommand
+            cmd3 = con2.CreateCommand
+            cmd3.Transaction = saveTrans
             cmd3.CommandType = CommandType.Text
             ' Tax postings are keyed by the same voucher name, number and branch, so this delete
             ' also clears the DUTY AND TAXES rows from the earlier save. Re-running the tax block
@@ -90,7 +89,6 @@ Partial Public Class RecPayFrm
             cmd3.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
             cmd3.Parameters.AddWithValue("@VoucherName", TittleHead.Text)
             cmd3.ExecuteNonQuery()
-            con3.Close()
 
         End If
 
@@ -291,7 +289,6 @@ values(
 
 
         '----voucher sub table-------------
-        Dim con As New SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
 
         Dim i As Integer
         i = (LedgerVoucherTBLDataGridView.RowCount() + 1)
@@ -362,7 +359,7 @@ values(
 @LLedTAXCatShortNo,
 @LLedPaymentStatus,
 @LLedSinDateTime,
-@LLedSinEmployee)", con)
+@LLedSinEmployee)", con2, saveTrans)
 
 
             'adding parameter
@@ -409,9 +406,8 @@ values(
             newCMD.Parameters.Add("@LLedSinDateTime", SqlDbType.VarChar).Value = VCDate.Text + " - " + TimePicker.Text
 
 
-            ' Each line opens and closes the connection itself, so the open and close must stay
-            ' inside the loop.
-            con.Open()
+            ' Each line runs in the save's transaction on con2, so an insert that throws rolls
+            ' back the lines already written and the deletes above.
 
             'check i true so i can execute
             If newCMD.ExecuteNonQuery = 1 Then
@@ -420,15 +416,12 @@ values(
                 MsgBox("Error")
 
             End If
-            'close connections
-            con.Close()
 
             LedgerVoucherTBLBindingSource.MoveNext()
         Next
 
         LedgerVoucherTBLBindingSource.MoveFirst()
         '---LEDGER TABLE-----------------
-        Dim cor As New SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
         'adding command
         Dim nr As Integer
         nr = (LedgerVoucherTBLDataGridView.RowCount() + 1)
@@ -491,7 +484,7 @@ values(
 @LLedChqDate,
 @LLedIdendify,
 @LLedger2,
-@LLedEmployee)", cor)
+@LLedEmployee)", con2, saveTrans)
 
 
             'adding parameter
@@ -527,8 +520,6 @@ values(
 
             '-----------------insertcommands---------
 
-            cor.Open()
-
             'check i true so i can execute
             If newCMD2.ExecuteNonQuery = 1 Then
 
@@ -536,15 +527,12 @@ values(
                 MsgBox("Error")
 
             End If
-            'close connections
-            cor.Close()
 
             LedgerVoucherTBLBindingSource.MoveNext()
         Next
 
         LedgerVoucherTBLBindingSource.MoveFirst()
         '  NEXT LEDGER TABLE ENTRY<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<
-        Dim con20 As New SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
         'adding command
         Dim n As Integer
         n = (LedgerVoucherTBLDataGridView.RowCount() + 1)
@@ -608,7 +596,7 @@ values(
 @LLedChqDate,
 @LLedIdendify,
 @LLedger2,
-@LLedEmployee)", con20)
+@LLedEmployee)", con2, saveTrans)
 
 
             'adding parameter
@@ -640,8 +628,6 @@ values(
 
             '-----------------insertcommands---------
 
-            con20.Open()
-
             'check i true so i can execute
             If newCMD3.ExecuteNonQuery = 1 Then
 
@@ -649,8 +635,6 @@ values(
                 MsgBox("Error")
 
             End If
-            'close connections
-            con20.Close()
 
             LedgerVoucherTBLBindingSource.MoveNext()
         Next
@@ -677,11 +661,6 @@ values(
                 If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Receipt" Then
 
                     '----------------------------------Receipt
-                    con18.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-                    If con18.State = ConnectionState.Open Then
-                        con18.Close()
-                    End If
-                    con18.Open()
                     '----------------------------------
                     Dim newCMD As New SqlCommand("insert into LedgerMainTBL
 (LedVoucherName,
@@ -733,7 +712,7 @@ values(
 @LLedBank,
 @LLedChqNo,
 @LLedChqDate,
-@LLedIdendify)", con18)
+@LLedIdendify)", con2, saveTrans)
                     'adding parameter
                     newCMD.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                     newCMD.Parameters.Add("@LLedVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -764,12 +743,6 @@ values(
                     newCMD.Parameters.Add("@LLedChqNo", SqlDbType.VarChar).Value = ChqNoTxt.Text
                     newCMD.Parameters.Add("@LLedChqDate", SqlDbType.Date).Value = PostingDate.Value
                     newCMD.Parameters.Add("@LLedIdendify", SqlDbType.VarChar).Value = "NormalAccounts"
-                    ' The connection opened above is closed and opened again before the insert.
-                    ' Both steps are needed for the insert to run on an open connection.
-                    If con18.State = ConnectionState.Open Then
-                        con18.Close()
-                    End If
-                    con18.Open()
 
                     'check i true so i can execute
                     If newCMD.ExecuteNonQuery = 1 Then
@@ -778,17 +751,8 @@ values(
                         MsgBox("Error")
 
                     End If
-                    'close connections
-                    con18.Close()
 
                     '-----------------2nd item--------------
-
-                    con19.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-
-                    If con19.State = ConnectionState.Open Then
-                        con19.Close()
-                    End If
-                    con19.Open()
 
                     'adding command
 
@@ -842,7 +806,7 @@ values(
 @LLedBank,
 @LLedChqNo,
 @LLedChqDate,
-@LLedIdendify)", con19)
+@LLedIdendify)", con2, saveTrans)
                     'adding parameter
                     newCMD1.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                     newCMD1.Parameters.Add("@LLedVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -868,12 +832,6 @@ values(
                     newCMD1.Parameters.Add("@LLedIdendify", SqlDbType.VarChar).Value = "NormalAccounts"
                     '-----------------insertcommands---------
 
-
-                    If con19.State = ConnectionState.Open Then
-                        con19.Close()
-                    End If
-                    con19.Open()
-
                     'check i true so i can execute
                     If newCMD1.ExecuteNonQuery = 1 Then
 
@@ -881,8 +839,6 @@ values(
                         MsgBox("Error")
 
                     End If
-                    'close connections
-                    con19.Close()
 
 
                 End If
@@ -891,11 +847,6 @@ values(
                 If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Payment" Then
 
                     '----------------------------------Payment
-                    con18.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-                    If con18.State = ConnectionState.Open Then
-                        con18.Close()
-                    End If
-                    con18.Open()
                     '----------------------------------
                     Dim newCMD As New SqlCommand("insert into LedgerMainTBL
 (LedVoucherName,
@@ -947,7 +898,7 @@ values(
 @LLedBank,
 @LLedChqNo,
 @LLedChqDate,
-@LLedIdendify)", con18)
+@LLedIdendify)", con2, saveTrans)
                     'adding parameter
                     newCMD.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                     newCMD.Parameters.Add("@LLedVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -973,10 +924,6 @@ values(
                     newCMD.Parameters.Add("@LLedChqNo", SqlDbType.VarChar).Value = ChqNoTxt.Text
                     newCMD.Parameters.Add("@LLedChqDate", SqlDbType.Date).Value = PostingDate.Value
                     newCMD.Parameters.Add("@LLedIdendify", SqlDbType.VarChar).Value = "NormalAccounts"
-                    If con18.State = ConnectionState.Open Then
-                        con18.Close()
-                    End If
-                    con18.Open()
 
                     'check i true so i can execute
                     If newCMD.ExecuteNonQuery = 1 Then
@@ -985,17 +932,8 @@ values(
                         MsgBox("Error")
 
                     End If
-                    'close connections
-                    con18.Close()
 
                     '-----------------2nd item--------------
-
-                    con19.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-
-                    If con19.State = ConnectionState.Open Then
-                        con19.Close()
-                    End If
-                    con19.Open()
 
                     'adding command
 
@@ -1049,7 +987,7 @@ values(
 @LLedBank,
 @LLedChqNo,
 @LLedChqDate,
-@LLedIdendify)", con19)
+@LLedIdendify)", con2, saveTrans)
                     'adding parameter
                     newCMD1.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                     newCMD1.Parameters.Add("@LLedVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -1075,12 +1013,6 @@ values(
                     newCMD1.Parameters.Add("@LLedIdendify", SqlDbType.VarChar).Value = "NormalAccounts"
                     '-----------------insertcommands---------
 
-
-                    If con19.State = ConnectionState.Open Then
-                        con19.Close()
-                    End If
-                    con19.Open()
-
                     'check i true so i can execute
                     If newCMD1.ExecuteNonQuery = 1 Then
 
@@ -1088,8 +1020,6 @@ values(
                         MsgBox("Error")
 
                     End If
-                    'close connections
-                    con19.Close()
 
 
                 End If
@@ -1100,6 +1030,9 @@ values(
             LedgerVoucherTBLBindingSource.MoveFirst()
 
         End If
+        saveTrans.Commit()
+        End Using
+        con2.Close()
         ' Bill-wise settlement is offered only for a single-line voucher. With more lines the save
         ' goes straight to the print handling in the Else branch.
         If LedgerVoucherTBLDataGridView.RowCount = "1" Then

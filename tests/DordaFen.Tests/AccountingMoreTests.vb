@@ -94,6 +94,30 @@ Public Class AccountingMoreTests
         If Not frm.IsDisposed Then frm.Close()
     End Sub
 
+    ' An edit whose lines can't be stored (a cheque number longer than the lines' column) leaves
+    ' the saved receipt as it was.
+    <Fact>
+    Public Sub E1_ReceiptEditThatCannotBeStoredKeepsTheSavedReceipt()
+        Dim commission = NewLedger("Commission", "Income", "Indirect Income")
+        Dim cash = NewLedger("Cash", "Cash", "Cash In Hand", "CashOrBank")
+        Dim frm = OpenRecPay(True)
+        frm.Accounts.SelectedIndex = frm.Accounts.FindStringExact(cash)
+        AddLine(frm, commission, "120")
+        frm.SaveBtn2.PerformClick()
+        frm.SaveBtnn.PerformClick()
+        Pump(1)
+        Dim vcNo = CStr(Table("SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = 'Receipt' AND VoucherBranch = @p0", Branch).Rows(0)(0))
+        frm = OpenRecPay(True)
+        frm.VcNoTxt.Text = vcNo
+        Assert.True(Pump(5, Function() frm.Alter.Checked AndAlso Not frm.loadclktimer.Enabled), String.Join("|", Messages))
+        frm.ChqNoTxt.Text = "Cheque 004512 of the First National Bank, Main Street branch"
+        frm.SaveBtn2.PerformClick()
+        Assert.ThrowsAny(Of Exception)(Sub() frm.SaveBtnn.PerformClick())
+        Assert.Equal(1, CInt(Table("SELECT COUNT(*) FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'Receipt' AND LedSinVoucherNo = @p0", vcNo).Rows(0)(0)))
+        Assert.Equal(2, CInt(Table("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Receipt' AND LedVoucherNumber = @p0", vcNo).Rows(0)(0)))
+        frm.Close()
+    End Sub
+
     ' Opens RecPayPartyFrm ("Receipt (Customers)" or "Payment (Suppliers)") from its menu item.
     Private Shared Function OpenParty(receipt As Boolean, Optional item As Func(Of MdiMainFrm, ToolStripMenuItem) = Nothing) As RecPayPartyFrm
         Dim main = AccountingTests.OpenMain()
