@@ -105,8 +105,9 @@ Partial Public Class InvoiceQPFrm
         End If
         ' Cells(1) of the current VoucherSetting row is compared as text against fixed
         ' voucher-type names. A type not named in any block below keeps whatever the controls
-        ' already show. If the filter above matched no row, CurrentRow is Nothing and this line
-        ' throws, with no On Error handler active yet.
+        ' already show. If the filter above matched no row, CurrentRow is Nothing and no block
+        ' applies, so the load goes straight on to the template below.
+        If VoucherSettingTBLDataGridView.CurrentRow Is Nothing Then GoTo SettingsRead
         If VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value = "Sales" Then
             ' Each read gets its own On Error GoTo that points at the label just after it. A
             ' failure opening or reading one file then skips only that setting, and the next read
@@ -1340,6 +1341,7 @@ L88:
             End If
 L89:
         End If
+SettingsRead:
         ' Called only after the template, page size, both printers and the second-print option
         ' have been restored into the controls.
         Button3_Click(sender, e)

@@ -86,6 +86,14 @@ Public Class PrintTests
                 Assert.Equal(item, line("MItemName"))
                 quick.Closse.PerformClick()
                 Pump(0.5)
+                ' Opened as the KOT screen's Print opens it, for a voucher name without settings in
+                ' this branch, the form still loads once and stops its load timer.
+                quick = forms.InvoiceQPFrm
+                quick.VcNameTxt.Text = "No Settings"
+                quick.VcNoTxt.Text = CStr(number)
+                quick.Timer1.Enabled = True
+                quick.Show()
+                Assert.True(Pump(5, Function() Not quick.Timer1.Enabled), "the load repeats: " & String.Join("|", Errors))
             Finally
                 If forms.InvoiceQPFrm.Visible Then forms.InvoiceQPFrm.Close()
                 frm.Close()
