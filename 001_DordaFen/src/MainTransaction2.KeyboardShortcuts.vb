@@ -291,8 +291,8 @@ Partial Public Class MainTransaction2
 
             TransactionsTBLDataGridView.Focus()
             ' This needs a current row with at least 29 cells. On an empty grid CurrentRow is
-            ' Nothing and this line throws.
-            Me.TransactionsTBLDataGridView.CurrentCell = Me.TransactionsTBLDataGridView.CurrentRow.Cells(28)
+            ' Nothing and the current cell is left as it is.
+            If Me.TransactionsTBLDataGridView.CurrentRow IsNot Nothing Then Me.TransactionsTBLDataGridView.CurrentCell = Me.TransactionsTBLDataGridView.CurrentRow.Cells(28)
 
         End If
 

@@ -74,6 +74,8 @@ Public Class VoucherTests
     Public Sub EmptyVoucherIsRefused()
         Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
         Try
+            ' Ctrl+Q (to the line's quantity) on the empty bill moves nowhere.
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(Keys.Control Or Keys.Q)})
             frm.SaveButn.PerformClick()
             Pump(1)
             Assert.Contains("Cant Save without entries.", Messages)
