@@ -464,9 +464,10 @@ Partial Public Class MainTransaction2
 
         End If
 
-        If e.Alt = True And e.KeyCode = Keys.V Then
+        If e.Alt = True And e.KeyCode = Keys.V AndAlso Me.TransactionsTBLDataGridView.CurrentRow IsNot Nothing Then
 
-            ' This needs a current row. Cells 15 and 17 are copied into the alternatives form.
+            ' This needs a current row, so an empty bill opens nothing. Cells 15 and 17 are copied
+            ' into the alternatives form.
             ViewAlternatives.itemname.Text = Me.TransactionsTBLDataGridView.CurrentRow.Cells(15).Value
             ViewAlternatives.ittemcode.Text = Me.TransactionsTBLDataGridView.CurrentRow.Cells(17).Value
             ViewAlternatives.Show()

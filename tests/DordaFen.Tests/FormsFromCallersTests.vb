@@ -285,6 +285,8 @@ Public Class FormsFromCallersTests
         StockIn(plain, 5)
         Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
         Try
+            ' On the empty bill there is no line to list alternatives for.
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(Keys.Alt Or Keys.V)})
             AddLine(frm, master, 1)
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(Keys.Alt Or Keys.V)})
             Dim alt = Forms.ViewAlternatives
