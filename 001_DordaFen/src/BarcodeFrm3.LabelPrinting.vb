@@ -477,6 +477,7 @@ L2:
         ComboBox1.Text = line2
         k2.Close()
 L0:
+        On Error GoTo -1
 
         On Error GoTo L1
 
@@ -491,6 +492,7 @@ L0:
         PrintWidthTextBox.Text = line4
         k4.Close()
 L1:
+        On Error GoTo -1
 
         On Error GoTo L2
 

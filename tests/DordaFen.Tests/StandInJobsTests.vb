@@ -48,6 +48,32 @@ Public Class StandInJobsTests
         frm.Close()
     End Sub
 
+    ' B27, Batch Code Print before any batch label was printed (no BatchCode.dll, no
+    ' BarcodeWidth.dll): the batch tab opens, each missing file leaving its box as it is.
+    <Fact>
+    Public Sub B27_BatchCodePrintOpensBeforeAnyBatchLabel()
+        Dim dir = IO.Path.GetDirectoryName(GetType(MdiMainFrm).Assembly.Location)
+        Dim files = {"BatchCode.dll", "BarcodeWidth.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
+        Array.ForEach(files, AddressOf IO.File.Delete)
+        Try
+            OpenMain()
+            Dim home = Global.DordaFen.My.MyProject.Forms.MenueFrm
+            Assert.True(Pump(3, Function() home.Visible))
+            If Not home.SettingPnl.Visible Then home.Button4.PerformClick()
+            home.Bmanagebtn.PerformClick()
+            Pump(1)
+            Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm3
+            Assert.Null(Record.Exception(Sub() frm.BatchCodePrint.PerformClick()))
+            Assert.Same(frm.TabPage2, frm.TabControl1.SelectedTab)
+            frm.Close()
+        Finally
+            For i = 0 To files.Length - 1
+                If saved(i) IsNot Nothing Then IO.File.WriteAllBytes(files(i), saved(i))
+            Next
+        End Try
+    End Sub
+
     ' F2 with Excel: the Receipt Report's To Excel writes the grid's visible columns through Excel
     ' (the stand-in) to the file chosen in the save dialog; the .xlsx holds the header row and the
     ' receipt.
