@@ -334,7 +334,7 @@ L2:
 
         If TabPage4.Visible = True Then
             Label5.Text = "BatchCode"
-            txtDataToEncode.Text = TransactionsTBLDataGridView.CurrentRow.Cells(18).Value
+            txtDataToEncode.Text = TransactionsTBLDataGridView.CurrentRow.Cells(24).Value
         End If
         Barcode1.DataToEncode = txtDataToEncode.Text
         Barcode1.ShowText = False

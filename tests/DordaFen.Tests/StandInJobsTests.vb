@@ -74,6 +74,39 @@ Public Class StandInJobsTests
         End Try
     End Sub
 
+    ' B27, Batch Code Print of a sales invoice's line (Voucher Search tab): the label encodes the
+    ' line's batch code, not its barcode.
+    <Fact>
+    Public Sub B27_BatchLabelOfAnInvoiceLineEncodesItsBatchCode()
+        Dim item = Unique("Batch Item"), batch = Unique("LOT").Replace(" ", "")
+        Dim no = AddBill("Sales", "Sales", "Cash", item, Date.Today, 1D, 10D, 0D, 5D, batch:=batch)
+        Exec("UPDATE TransactionsTBL SET MBarcode = @c WHERE MItemCode = @i", "@c", Unique("BC").Replace(" ", ""), "@i", item)
+        OpenMain()
+        Dim home = Global.DordaFen.My.MyProject.Forms.MenueFrm
+        Assert.True(Pump(3, Function() home.Visible))
+        If Not home.SettingPnl.Visible Then home.Button4.PerformClick()
+        home.Bmanagebtn.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm3
+        frm.BatchCodePrint.PerformClick()
+        frm.TabControl2.SelectedTab = frm.TabPage4
+        ' On Mono the voucher combo, bound before the form has a binding context, stays empty; the
+        ' voucher is put in as the user picks it.
+        frm.ComboBox3.DataSource = Nothing
+        frm.ComboBox3.Items.Add("Sales")
+        frm.ComboBox3.SelectedIndex = 0
+        frm.VcNoTxt.Text = CStr(no)
+        frm.LoadBtn.PerformClick()
+        Pump(0.3)
+        Dim grid = frm.TransactionsTBLDataGridView
+        grid.CurrentCell = grid.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        frm.ComboBox1.Text = "Standard"
+        frm.Button1.PerformClick()
+        Assert.Equal(batch, frm.txtDataToEncode.Text)
+        Assert.True(Pump(10, Function() Not frm.Timer1.Enabled))
+        frm.Close()
+    End Sub
+
     ' F2 with Excel: the Receipt Report's To Excel writes the grid's visible columns through Excel
     ' (the stand-in) to the file chosen in the save dialog; the .xlsx holds the header row and the
     ' receipt.
