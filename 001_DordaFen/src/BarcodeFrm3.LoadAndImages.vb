@@ -118,6 +118,7 @@ Partial Public Class BarcodeFrm3
             ComboBox1.Items.Add(Path.GetFileNameWithoutExtension(strFileName))
         Next
 louDone:
+        On Error GoTo -1
         ' If Barcode.dll cannot be opened, jump past the read so the form still finishes loading.
         On Error GoTo louDone2
         Dim DirPath As String

@@ -48,6 +48,32 @@ Public Class StandInJobsTests
         frm.Close()
     End Sub
 
+    ' B27, Barcode Manager started from another folder (no Templates there) before any label was
+    ' printed (no Barcode.dll): the form still finishes its load.
+    <Fact>
+    Public Sub B27_BarcodeManagerLoadsOutsideItsFolderBeforeAnyLabel()
+        Dim saved = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MdiMainFrm).Assembly.Location), "Barcode.dll")
+        Dim old = If(IO.File.Exists(saved), IO.File.ReadAllBytes(saved), Nothing)
+        Dim cwd = Environment.CurrentDirectory
+        IO.File.Delete(saved)
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Unique("cwd").Replace(" ", ""))).FullName
+        Try
+            OpenMain()
+            Dim home = Global.DordaFen.My.MyProject.Forms.MenueFrm
+            Assert.True(Pump(3, Function() home.Visible))
+            If Not home.SettingPnl.Visible Then home.Button4.PerformClick()
+            Assert.Null(Record.Exception(Sub() home.Bmanagebtn.PerformClick()))
+            Pump(1)
+            Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm3
+            Assert.True(frm.Visible)
+            Assert.Equal("Item Name Search", frm.ItemSearchModeComboBox.Text)
+            frm.Close()
+        Finally
+            Environment.CurrentDirectory = cwd
+            If old IsNot Nothing Then IO.File.WriteAllBytes(saved, old)
+        End Try
+    End Sub
+
     ' B27, Batch Code Print before any batch label was printed (no BatchCode.dll, no
     ' BarcodeWidth.dll): the batch tab opens, each missing file leaving its box as it is.
     <Fact>
