@@ -127,6 +127,7 @@ skipman3:
         Me.dateselectcmb.Text = aLine3
         aFile3.Close()
 skipman:
+        On Error GoTo -1
 
         On Error GoTo skipman3
         Dim DirName9 As String = My.Application.Info.DirectoryPath
@@ -233,6 +234,7 @@ skipma2:
         End If
         aFile9.Close()
 skipman3:
+        On Error GoTo -1
 
         On Error GoTo skip
         Dim DirName As String = My.Application.Info.DirectoryPath

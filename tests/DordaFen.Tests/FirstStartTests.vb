@@ -271,11 +271,11 @@ Public Module ProgramRestart
         End Try
     End Sub
 
-    ' Application Settings' Save writes these settings files beside the exe; a test that saves puts
-    ' them back afterwards.
+    ' Application Settings writes these settings files beside the exe (its Save, the Stock tab's
+    ' boxes); a test that saves or removes them puts them back afterwards.
     Public Sub KeepingSettingsFiles(action As Action)
         Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
-        Dim files = {"AutoBackup.dll", "ManageItemList.dll", "TransactionsDateSelection.dll", "AppInterface.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+        Dim files = {"AutoBackup.dll", "ManageItemList.dll", "TransactionsDateSelection.dll", "AppInterface.dll", "ASCheck.dll", "EditableCost.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
         Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
         Try
             action()

@@ -46,6 +46,35 @@ Public Class SettingsFormsTests
         End Try
     End Sub
 
+    ' Settings > Application Settings on an install without its settings files (AutoBackup.dll,
+    ' AppInterface.dll, ASCheck.dll, EditableCost.dll): the General and Stock tabs open, each
+    ' missing file leaving its box as it is.
+    <Fact>
+    Public Sub ApplicationSettingsTabsOpenWithoutTheirSettingsFiles()
+        KeepingSettingsFiles(Sub()
+                                 Dim main = OpenMain()
+                                 main.ApplicationSettingsToolStripMenuItem.PerformClick()
+                                 Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
+                                 Pump(2, Function() frm.Visible)
+                                 Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+                                 IO.File.Delete(IO.Path.Combine(dir, "AutoBackup.dll"))
+                                 IO.File.Delete(IO.Path.Combine(dir, "AppInterface.dll"))
+                                 IO.File.Delete(IO.Path.Combine(dir, "ASCheck.dll"))
+                                 IO.File.Delete(IO.Path.Combine(dir, "EditableCost.dll"))
+                                 Try
+                                     Assert.Null(Record.Exception(Sub()
+                                                                      frm.TabControl1.SelectedTab = frm.TabPage3
+                                                                      Pump(0.3)
+                                                                      frm.TabControl1.SelectedTab = frm.TabPage4
+                                                                      Pump(0.3)
+                                                                  End Sub))
+                                     Assert.DoesNotContain(Errors, Function(x) x.StackTrace.Contains("ApplicationSettingsFrm"))
+                                 Finally
+                                     frm.Close()
+                                 End Try
+                             End Sub)
+    End Sub
+
     ' Administration > Update DB on a database whose version row is older: the update runs, hands on
     ' to the updater (Update2Frm), whose steps add only the default rows missing and then store this
     ' program's version (the restart that follows fails here: its exe is set aside).
