@@ -134,9 +134,9 @@ x:
             MsgBox("Please Select A Budget.")
             Return
         End If
-        ' This filter uses the budget name alone, replacing the branch-limited filter set when a
-        ' budget cell is entered.
-        BudgetAssignBindingSource.Filter = "BudgetAssignName = '" & FilterValue(BudgetMainDataGridView.CurrentRow.Cells(0).Value) & "'"
+        ' Shows only assignments of the selected budget in the current branch, as when a budget
+        ' cell is entered.
+        BudgetAssignBindingSource.Filter = "BudgetAssignName = '" & FilterValue(BudgetMainDataGridView.CurrentRow.Cells(0).Value) & "'and BudAssignBranch =" & "'" & FilterValue(MdiMainFrm.branchlbl.Text) & "'"
         Dim RowCntr2 As Integer
         ' The loop runs once per assignment row: with 3 rows, X takes the values 1, 2 and 3.
         RowCntr2 = BudgetAssignDataGridView.RowCount + 1

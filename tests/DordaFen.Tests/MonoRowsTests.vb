@@ -53,6 +53,31 @@ Public Class MonoRowsTests
         assign.Close()
     End Sub
 
+    ' E11: Show lists and totals only this branch's assignments of a budget whose name another
+    ' branch's budget also has.
+    <Fact>
+    Public Sub E11_ShowKeepsToTheBranchsAssignments()
+        Dim rent = NewLedger("Rent", "Expense", "Indirect Expenses")
+        Dim budget = "Bud " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Exec("INSERT INTO BudgetMain (BudgetName, BudgetAmt, BudMainBranch) VALUES (@p0, 900, @p1), (@p0, 400, 'Other Branch')", budget, Branch)
+        Exec("INSERT INTO BudgetAssign (BudgetAssignName, BudgetAssiLedger, BudgetAssiAssignedAmt, BudgetAssiConsumendAmt, BudgetAssiBalanceAmt, BudAssignBranch) VALUES (@p0, @p1, 600, 0, 600, @p2), (@p0, @p1, 400, 0, 400, 'Other Branch')", budget, rent, Branch)
+        Dim main = AccountingTests.OpenMain()
+        main.BudgetAndControllingToolStripMenuItem.PerformClick()
+        Dim assign = Forms.BudgetAssign
+        Assert.True(Pump(3, Function() assign.Visible))
+        Try
+            Dim row = assign.BudgetMainDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = budget)
+            assign.BudgetMainDataGridView.CurrentCell = row.Cells(0)
+            Pump(0.3)
+            assign.ShowBtn.PerformClick()
+            Pump(0.3)
+            Assert.Equal(1, assign.BudgetAssignBindingSource.Count)
+            Assert.Equal("600", assign.AssignedTot.Text)
+        Finally
+            assign.Close()
+        End Try
+    End Sub
+
     ' G5: End Of The Year: the closing balances of a year are generated and the year closed. Close
     ' ends with End (the program stops), so its three steps before that are run as its handler runs
     ' them. The year row and one balance row per ledger with a balance are kept, and the year's
