@@ -61,7 +61,7 @@ Partial Public Class PandL
         End If
 
         If AllCheck.Checked = True Then
-            Dim allbb As String = "displayallbranch"
+            Dim allbb As String = "displayallbranches"
             Dim beg10 As String = " BEGIN"
             ' With all branches selected, every movement counts except rows whose MBranch equals
             ' the literal in allbb.
