@@ -55,6 +55,34 @@ Public Class ReportOpeningTests
         Global.DordaFen.My.MyProject.Forms.FinalAccountsFrm = Nothing
     End Sub
 
+    ' Reports > Account Head Report, bill-wise statement of a supplier: its settled vouchers list
+    ' the settled bill, not the payment that settled it.
+    <Fact>
+    Public Sub StatementSelectorBillWiseSettledSupplierLeavesOutPayments()
+        Dim main = OpenMain()
+        Dim ledger = NewLedger("BW Supplier", "Supplier", "Sundry Creditors")
+        AddLedgerLine("Purchase", "Purchase", 1, Date.Today, ledger, 0D, 300D, status:="Settled")
+        AddLedgerLine("Payment", "Payment", 1, Date.Today, ledger, 300D, 0D, status:="Settled")
+        main.AccountHeadReportToolStripMenuItem.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.StatementOfAccSelectorFRm
+        Pump(1)
+        frm.LrdSrchTxt.Text = ledger
+        Pump(0.5)
+        frm.Button6.PerformClick()
+        Dim bw = Global.DordaFen.My.MyProject.Forms.BillWisePrintForm
+        Try
+            Assert.True(Pump(10, Function() Not bw.showtimer.Enabled), String.Join("|", Messages))
+            bw.ComboBox1.Text = "Settled Vouchers"
+            bw.Button3.PerformClick()
+            Pump(0.5)
+            Dim types = bw.LedgerMainTBLBindingSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("LedVoucherType"))).ToArray()
+            Assert.Equal({"Purchase"}, types)
+        Finally
+            bw.Close()
+            frm.Close()
+        End Try
+    End Sub
+
     ' Reports > Sales Report, item-wise by item: Button3 lists the item's lines of the day and
     ' totals them.
     <Fact>
