@@ -84,7 +84,7 @@ Public Class ActivityMonitorFrm
         Me.ActivityMonitor2TableAdapter.Connection.ConnectionString = MdiMainFrm.DTConText.Text
         Me.ActivityMonitor2TableAdapter.FillByDateRange(Me.DordaFenDBDataSet.ActivityMonitor2, DateTimePicker1.Value, DateTimePicker2.Value)
 
-        ActivityMonitor2BindingSource.Filter = "AMDate >= '" & DateTimePicker1.Text & "'and AMDate <='" & DateTimePicker2.Text & "'and AMVCName Like '%" & VoucherCmb.Text & "'and AMBranch Like '%" & ComboBox1.Text & "'and AMAction Like '%" & ComboBox2.Text & "'and AMUser Like '%" & ComboBox3.Text & "%'"
+        ActivityMonitor2BindingSource.Filter = "AMDate >= '" & DateTimePicker1.Text & "'and AMDate <='" & DateTimePicker2.Text & "'and AMVCName Like '%" & VoucherCmb.Text.Replace("'", "''") & "'and AMBranch Like '%" & ComboBox1.Text.Replace("'", "''") & "'and AMAction Like '%" & ComboBox2.Text.Replace("'", "''") & "'and AMUser Like '%" & ComboBox3.Text.Replace("'", "''") & "%'"
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged

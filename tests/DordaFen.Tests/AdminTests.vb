@@ -72,6 +72,14 @@ Public Class AdminTests
         Pump(0.5)
         Assert.Equal(1, frm.ActivityMonitor2BindingSource.Count)
         Assert.Equal("Login", CStr(CType(frm.ActivityMonitor2BindingSource(0), DataRowView)("AMAction")))
+        ' A user name with an apostrophe is listed the same way.
+        Dim named = Unique("O'Neil")
+        Scalar("INSERT INTO ActivityMonitor2 (AMDate, AMDateTime, AMPCName, AMUser, AMAction, AMBranch, AMVCType, AMVCName, AMVCNo, AMNotes) VALUES (@p0, 'now', 'PC', @p1, 'Logout', @p2, '', '', '', '')", Date.Today, named, Branch)
+        frm.ComboBox3.Text = named
+        frm.DtWiseLoadBtn.PerformClick()
+        Pump(0.5)
+        Assert.Equal(1, frm.ActivityMonitor2BindingSource.Count)
+        Assert.Equal("Logout", CStr(CType(frm.ActivityMonitor2BindingSource(0), DataRowView)("AMAction")))
         frm.Close()
     End Sub
 
