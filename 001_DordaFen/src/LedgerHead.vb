@@ -368,6 +368,7 @@ L0:
     End Sub
 
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Default ledgers are recognised by name in column 0. Column order comes from the
         ' designer: 0 is LedName, 1 is LedgID, and 5 is DisplayMOP.
         If LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Purchase" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Purchase Return" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Sales" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Sales Return" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Discount" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Round Off" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Opening" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "DUTY AND TAXES" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "PROFIT AND LOSS ACCOUNT" Then
@@ -400,6 +401,7 @@ L0:
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim LedgerDr As String
         Dim LedgerCr As String
         Cursor = Cursors.WaitCursor
@@ -465,6 +467,7 @@ L0:
     ''' name throughout, so the name in column 0 is the key.
     ''' </summary>
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' This default list is wider than the one in EditBtn_Click. Cash, Bank, Employee,
         ' Customer, Supplier, Other Expenses and Other Incomes can be edited but not deleted.
         If LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Cash" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Bank" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Purchase" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Purchase Return" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Sales" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Sales Return" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Discount" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Round Off" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Opening" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Employee" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Customer" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Supplier" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Other Expenses" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "Other Incomes" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "DUTY AND TAXES" Or LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value = "PROFIT AND LOSS ACCOUNT" Then
@@ -637,6 +640,7 @@ L0:
     End Sub
 
     Private Sub StandardStatBttn_Click(sender As Object, e As EventArgs) Handles StandardStatBttn.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
 
         con21.ConnectionString = Form1.DTConText.Text
         If con21.State = ConnectionState.Open Then
@@ -703,6 +707,7 @@ L0:
     ''' end this handler, so every later block whose form is visible still runs.
     ''' </summary>
     Private Sub OkBtn_Click(sender As Object, e As EventArgs) Handles OkBtn.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         If projectselLBL.Text = "Supervisor" And NewProject.Visible = True Then
             If NewProject.SupervoicerTxt.Text = "" Then
                 NewProject.SupervoicerTxt.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
@@ -778,6 +783,7 @@ L0:
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        If LedgerHeadTblDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Documents need a directory set in application settings. The ledger name is passed as the
         ' document number, under the "Ledgers" head.
         If MdiMainFrm.PathTxt.Text = "" Then

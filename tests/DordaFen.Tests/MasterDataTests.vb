@@ -513,6 +513,27 @@ Public Class MasterDataTests
         list.Close()
     End Sub
 
+    ' B14: a search that finds no employee leaves the list empty; Edit, Delete and Show Balance
+    ' then do nothing.
+    <Fact>
+    Public Sub B14_EmptySearchLeavesEditAndDeleteIdle()
+        Dim main = OpenMain()
+        main.EmployeesToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim list = Global.DordaFen.My.MyProject.Forms.LedgerHead
+        list.SearchText2.Text = Unique("NoSuchEmp")
+        Pump(0.3)
+        Try
+            Assert.Equal(0, list.LedgerHeadTblDataGridView.RowCount)
+            list.EditBtn.PerformClick()
+            list.DeleteBtn.PerformClick()
+            list.Button2.PerformClick()
+            Pump(0.3)
+        Finally
+            list.Close()
+        End Try
+    End Sub
+
     ' B2: the voucher's Create Item (Ctrl+I) opens the quick item form (opened here as that handler,
     ' MainTransaction2.CreateItemBtn_Click, does); the item, coded by its barcode, is saved with its
     ' heads and price.
