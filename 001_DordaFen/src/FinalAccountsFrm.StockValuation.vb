@@ -225,7 +225,7 @@ Partial Public Class FinalAccountsFrm
         End If
         If AllCheck.Checked = True Then
             ' Every transaction counts except one whose MBranch equals this literal.
-            Dim B1 As String = "displayallbranch"
+            Dim B1 As String = "displayallbranches"
 
             Dim S1 As String = (" BEGIN")
             Dim S2 As String = (" UPDATE ItemHeadTbl SET StockIN = (SELECT SUM(MQtyIN) FROM TransactionsTBL WHERE MItemCode = ItemCode AND MBranch <> '" & B1 & "' and MDate between '" + Me.OldDate.Value.ToString("yyyyMMdd") + "' And '" + Me.OpeningstkLastDate.Value.ToString("yyyyMMdd") + "');")
