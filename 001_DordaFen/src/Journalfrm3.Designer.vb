@@ -20,9 +20,6 @@ Partial Class Journalfrm3
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Dim connection3 As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
-    Dim connection4 As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
-    Dim connection5 As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
     Dim connectionAM As New SqlClient.SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
     Dim con1 As New SqlClient.SqlConnection
     Private cmd1 As New SqlClient.SqlCommand

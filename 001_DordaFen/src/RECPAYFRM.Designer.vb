@@ -47,9 +47,7 @@ Partial Class RecPayFrm
     Private cmd23 As New SqlClient.SqlCommand
 
 
-    Private con18 As New SqlClient.SqlConnection
     Private cmd18 As New SqlClient.SqlCommand
-    Private con19 As New SqlClient.SqlConnection
     Private cmd19 As New SqlClient.SqlCommand
 
     Private cndcon As New SqlClient.SqlConnection
