@@ -394,8 +394,9 @@ L0:
         End If
     End Sub
 
-    ' The bulk updates unlock with the password of an Admin account, compared as the login compares it.
-    Private Function IsAdminPassword(word As String) As Boolean
+    ' The bulk updates here and UpdateDB's update from a chosen step unlock with the password of an
+    ' Admin account, compared as the login compares it.
+    Friend Shared Function IsAdminPassword(word As String) As Boolean
         Dim admins As New DataTable()
         Using adp As New SqlDataAdapter("SELECT Password FROM UserAcc2 WHERE UserRoll = 'Admin' AND Password = @Password", Form1.DTConText.Text)
             adp.SelectCommand.Parameters.AddWithValue("@Password", word)

@@ -19,14 +19,8 @@ Partial Public Class UpdateDB
         End Try
     End Function
     Private Sub adminPass_TextChanged(sender As Object, e As EventArgs) Handles adminPass.TextChanged
-        ' The update from a chosen step unlocks with the password of an Admin account, compared as
-        ' the login compares it.
-        Dim admins As New DataTable()
-        Using adp As New SqlDataAdapter("SELECT Password FROM UserAcc2 WHERE UserRoll = 'Admin' AND Password = @Password", Form1.DTConText.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@Password", adminPass.Text)
-            adp.Fill(admins)
-        End Using
-        If admins.Select().Any(Function(r) r("Password").ToString = adminPass.Text) Then
+        ' The update from a chosen step unlocks with the password of an Admin account.
+        If PriceUpdaterFrm.IsAdminPassword(adminPass.Text) Then
             LinkLabel1.Enabled = True
             CheckBox2.Enabled = True
         End If
