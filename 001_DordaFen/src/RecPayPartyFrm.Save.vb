@@ -50,42 +50,39 @@ Partial Public Class RecPayPartyFrm
                     If Alter.Checked = False Then
                         TimePicker.Value = DateTime.Now
                     End If
+                    con2.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
+                    If con2.State = ConnectionState.Open Then
+                        con2.Close()
+                    End If
+                    con2.Open()
+                    ' The deletes, the lines and the postings below run on con2 in one transaction, so
+                    ' an insert that throws rolls the deletes back too and an edited voucher keeps its
+                    ' rows.
+                    Using saveTrans As SqlTransaction = con2.BeginTransaction()
                     ' Editing deletes every stored line of this voucher number, branch and name
                     ' from both tables. The inserts below then replace the voucher instead of
                     ' adding a second copy of it.
                     If Alter.Checked = True Then
 
 
-                        con2.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-                        If con2.State = ConnectionState.Open Then
-                            con2.Close()
-                        End If
-                        con2.Open()
-
                         cmd2 = con2.CreateCommand
+                        cmd2.Transaction = saveTrans
                         cmd2.CommandType = CommandType.Text
                         cmd2.CommandText = "delete FROM LedgerVoucherTBL where LedSinVoucherNo = @VcNo and LedSinBranch = @Branch and LedSinVoucherName = @VcName"
                         cmd2.Parameters.AddWithValue("@VcNo", VcNoTxt.Text)
                         cmd2.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
                         cmd2.Parameters.AddWithValue("@VcName", TittleHead.Text)
                         cmd2.ExecuteNonQuery()
-                        con2.Close()
 
 
-                        con3.ConnectionString = MdiMainFrm.DTConText.Text + ";Persist Security Info=True"
-                        If con3.State = ConnectionState.Open Then
-                            con3.Close()
-                        End If
-                        con3.Open()
-
-                        cmd3 = con3.CreateCommand
+                        cmd3 = con2.CreateCommand
+                        cmd3.Transaction = saveTrans
                         cmd3.CommandType = CommandType.Text
                         cmd3.CommandText = "delete FROM LedgerMainTBL where LedVoucherNumber = @VcNo and LedBranch = @Branch and LedVoucherName = @VcName"
                         cmd3.Parameters.AddWithValue("@VcNo", VcNoTxt.Text)
                         cmd3.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
                         cmd3.Parameters.AddWithValue("@VcName", TittleHead.Text)
                         cmd3.ExecuteNonQuery()
-                        con3.Close()
 
                     End If
 
@@ -324,13 +321,12 @@ values(
                     accon5.Close()
 
                     'MAIN TABLE FOR SINGLE ENTRY'
-                    Dim Dcon3 As New SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
 
 
                     Dim Dcount3 As Integer
                     Dim u As Integer
-                    ' One LedgerVoucherTBL row is inserted per grid row. The same connection is
-                    ' opened and closed on every pass.
+                    ' One LedgerVoucherTBL row is inserted per grid row, in the save's transaction
+                    ' on con2.
                     Dcount3 = LedgerVoucherTBLDataGridView.RowCount + 1
 
                     LedgerVoucherTBLBindingSource.MoveFirst()
@@ -400,7 +396,7 @@ values(
 @LLedPaymentStatus,
 @LLedSinDateTime,
 @LLedSinEmployee,
-@LLedSinAct)", Dcon3)
+@LLedSinAct)", con2, saveTrans)
 
                         Dcmd3.Parameters.Add("@LLedSinVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                         Dcmd3.Parameters.Add("@LLedSinVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -439,7 +435,6 @@ values(
                         Dcmd3.Parameters.Add("@LLedSinAct", SqlDbType.VarChar).Value = ActLBL.Text
 
 
-                        Dcon3.Open()
                         Dim DReg3 As Integer
                         DReg3 = Dcmd3.ExecuteNonQuery()
                         If DReg3 = 1 Then
@@ -449,7 +444,6 @@ values(
                             MsgForm.Show()
                             MsgForm.TopMost = True
                         End If
-                        Dcon3.Close()
 
 
                         LedgerVoucherTBLBindingSource.MoveNext()
@@ -460,7 +454,6 @@ values(
 
                     'TAKING LEDGER DETAILS..............................................
                     'FOR FIRST LEDGER
-                    Dim Ledcon As New SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
 
 
                     Dim Legcount As Integer
@@ -527,7 +520,7 @@ values(
 @LLedChqDate,
 @LLedIdendify,
 @LLedger2,
-@LLedEmployee)", Ledcon)
+@LLedEmployee)", con2, saveTrans)
 
                         Ledcmd.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                         Ledcmd.Parameters.Add("@LLedVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -554,7 +547,6 @@ values(
                         Ledcmd.Parameters.Add("@LLedIdendify", SqlDbType.VarChar).Value = "NormalAccounts"
                         Ledcmd.Parameters.Add("@LLedger2", SqlDbType.VarChar).Value = LedgerVoucherTBLDataGridView.CurrentRow.Cells(9).Value
                         Ledcmd.Parameters.Add("@LLedEmployee", SqlDbType.VarChar).Value = ComboBox2.Text
-                        Ledcon.Open()
                         Dim Legreg As Integer
                         Legreg = Ledcmd.ExecuteNonQuery()
                         If Legreg = 1 Then
@@ -564,7 +556,6 @@ values(
                             MsgForm.Show()
                             MsgForm.TopMost = True
                         End If
-                        Ledcon.Close()
 
                         LedgerVoucherTBLBindingSource.MoveNext()
 
@@ -573,7 +564,6 @@ values(
                     LedgerVoucherTBLBindingSource.MoveFirst()
 
                     'FOR SECOND LEDGER
-                    Dim LedcoN2 As New SqlConnection(MdiMainFrm.DTConText.Text + ";Persist Security Info=True")
 
 
                     Dim LegcounT2 As Integer
@@ -639,7 +629,7 @@ values(
 @LLedChqDate,
 @LLedIdendify,
 @LLedger2,
-@LLedEmployee)", LedcoN2)
+@LLedEmployee)", con2, saveTrans)
 
                         LedcmD2.Parameters.Add("@LLedVoucherName", SqlDbType.VarChar).Value = TittleHead.Text
                         LedcmD2.Parameters.Add("@LLedVoucherType", SqlDbType.VarChar).Value = VoucherSettingTBLDataGridView.CurrentRow.Cells(1).Value
@@ -664,7 +654,6 @@ values(
                         LedcmD2.Parameters.Add("@LLedIdendify", SqlDbType.VarChar).Value = "NormalAccounts"
                         LedcmD2.Parameters.Add("@LLedger2", SqlDbType.VarChar).Value = LedgerVoucherTBLDataGridView.CurrentRow.Cells(8).Value
                         LedcmD2.Parameters.Add("@LLedEmployee", SqlDbType.VarChar).Value = ComboBox2.Text
-                        LedcoN2.Open()
                         Dim Legred As Integer
                         Legred = LedcmD2.ExecuteNonQuery()
                         If Legred = 1 Then
@@ -674,13 +663,15 @@ values(
                             MsgForm.Show()
                             MsgForm.TopMost = True
                         End If
-                        LedcoN2.Close()
 
                         LedgerVoucherTBLBindingSource.MoveNext()
 
 
                     Next
                     LedgerVoucherTBLBindingSource.MoveFirst()
+                    saveTrans.Commit()
+                    End Using
+                    con2.Close()
 
                     'TAKING LEDGER DETAILS END.....................................................
                     Validate()

@@ -269,4 +269,30 @@ Public Class AccountingMoreTests
         Exec("DELETE FROM AccountGroupHead WHERE GroupName = @p0", drawings)
     End Sub
 
+    ' A customer receipt edit whose lines can't be stored (an amount past the money range) leaves
+    ' the saved receipt as it was.
+    <Fact>
+    Public Sub E2_CustomerReceiptEditThatCannotBeStoredKeepsTheSavedReceipt()
+        Dim customer = NewLedger("Customer", "Customer", "Sundry Debtors")
+        Dim cash = NewLedger("Cash", "Cash", "Cash In Hand", "CashOrBank")
+        PostParty(OpenParty(True), customer, cash, "80")
+        Dim vcNo = CStr(Table("SELECT LastINVNo FROM VoucherSettingTBL WHERE VoucherName = 'Receipt (Customers)' AND VoucherBranch = @p0", Branch).Rows(0)(0))
+        Dim frm = OpenParty(True)
+        frm.VcNoTxt.Text = vcNo
+        frm.LoadBtn.PerformClick()
+        Assert.True(Pump(5, Function() frm.Alter.Checked), String.Join("|", Messages))
+        Dim grid = frm.LedgerVoucherTBLDataGridView
+        grid.CurrentCell = grid.Rows(0).Cells(16)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "1000000000000000"
+        grid.EndEdit()
+        Pump(0.2)
+        frm.SaveBtn2.PerformClick()
+        Assert.True(frm.GroupBox2.Visible, String.Join("|", Messages))
+        Assert.ThrowsAny(Of Exception)(Sub() frm.SaveBtnn.PerformClick())
+        Assert.Equal(1, CInt(Table("SELECT COUNT(*) FROM LedgerVoucherTBL WHERE LedSinVoucherName = 'Receipt (Customers)' AND LedSinVoucherNo = @p0", vcNo).Rows(0)(0)))
+        Assert.Equal(2, CInt(Table("SELECT COUNT(*) FROM LedgerMainTBL WHERE LedVoucherName = 'Receipt (Customers)' AND LedVoucherNumber = @p0", vcNo).Rows(0)(0)))
+        frm.Close()
+    End Sub
+
 End Class
