@@ -209,13 +209,11 @@ Partial Public Class EditItemFrm
                             Exit Sub
                         Else
 
-                            ' The wait cursor and the disabled Save button are restored only at
-                            ' the end of this path. The method has no exception handler, so a
-                            ' failing statement leaves both as they are. Each statement runs on
-                            ' its own connection with no transaction, so the updates that ran
-                            ' before a failure stay written.
+                            ' The wait cursor and the disabled Save button are restored when the
+                            ' statements below end, whether they went through or failed.
                             Cursor = Cursors.WaitCursor
                             SaveBtn2.Enabled = False
+                            Try
 
                             ' Each field is written by its own UPDATE that finds the row by
                             ' itemcodeedit. Matching on the old code keeps the row reachable while
@@ -226,7 +224,11 @@ Partial Public Class EditItemFrm
                                 con.Close()
                             End If
                             con.Open()
+                            ' The statements below run on con in one transaction, so one that throws
+                            ' rolls back those before it and the item keeps its stored values.
+                            Using saveTrans As SqlTransaction = con.BeginTransaction()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' BatchHead, ItemGroupTbl and AlternativeItems each keep their own
                             ' copy of the item name, so they are updated alongside ItemHeadTbl.
@@ -234,68 +236,43 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update BatchHead SET BatchSection = @Value where BatchItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SectionCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemGroupTbl SET GPItemName = @Value where GPItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemName = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update AlternativeItems SET AlItemName = @Value where AlItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
 
                             Dim ItemAnywareSearch As String
@@ -310,14 +287,9 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemAnywareSearch)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' TransactionsTBL lines for this item get the new other-language name
                             ' here, and below they get the barcode, country, category, section,
@@ -326,15 +298,10 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemNameDefLangTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' BatchHead keeps its own other-language name, barcode and section for
                             ' the item.
@@ -342,354 +309,218 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemNameDefLangTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemNameOthLang = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemNameDefLangTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update TransactionsTBL SET MBarcode = @Value where MItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", BarCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update BatchHead SET BatchItemBarcode = @Value where BatchItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", BarCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemBarcode = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", BarCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update TransactionsTBL SET MCountryOfOrigin = @Value where MItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", CountryofOrgintxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemCountryOfOrigin = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", CountryofOrgintxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemMode = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemModeCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemUnit = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", UnitCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
                             ' ItemUnitConv holds one of two literal texts, 'Conversion Enabled' or
                             ' 'Conversion Disabled', chosen only by the unit combo.
                             If UnitCmb.Text = "Unit Conversion" Then
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemUnitConv = 'Conversion Enabled' where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
                             Else
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemUnitConv = 'Conversion Disabled' where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
                             End If
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemManufacturer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ManufactCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemCategory = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", CategoryCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update TransactionsTBL SET MCategory = @Value where MItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", CategoryCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemRack = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", RackCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemTAXClass = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", TaxClassCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemPurchaseVatPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", PurchaseVATPerTextBox.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemSalesVatPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SalesVatPerTextBox.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemSGSTPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SGSTPerTextBox.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemCGSTPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", CGSTPerTextBox.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemIGSTPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", IGSTPerTextBox.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemCESSPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", CessPerTextBox.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemBatchStatus = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ExpiryCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
                             ' Without unit conversion, the header prices come straight from the
                             ' rate fields. These were set to "0" above when blank. ItemLastCost
                             ' gets the same value as ItemCostRate.
                             If UnitCmb.Text <> "Unit Conversion" Then
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemCostRate = @Value where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", CostRateTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
 
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemLastCost = @Value where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", CostRateTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemSaleRate = @Value where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", SalesRateTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemWholesaleRate = @Value where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", WholeSaleRateTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
 
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update ItemHeadTbl SET ItemMRPRate = @Value where ItemCode = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", MRPTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
                             Else
                                 ' With unit conversion, the header prices are copied from one tier
                                 ' row. The 2nd tier is used when MoreConverChk is off. The 3rd is
@@ -700,399 +531,245 @@ Partial Public Class EditItemFrm
                                 ' prices stay as they were. The bigger-unit row never feeds these
                                 ' columns.
                                 If MoreConverChk.Checked = False Then
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemCostRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", Cost2nd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemLastCost = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", Cost2nd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemSaleRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", RetailAmt2nd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemWholesaleRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", WholeSale2nd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemMRPRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", MRPPrice2nd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
                                 End If
                                 ' 3rd-tier prices become the header prices. Cost3rd is written to
                                 ' both ItemCostRate and ItemLastCost.
                                 If MoreConverChk.Checked And UnitName4th.Text = "" Then
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemCostRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", Cost3rd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemLastCost = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", Cost3rd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemSaleRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", RetailAmt3rd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemWholesaleRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", WholeSale3rd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemMRPRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", MRPPrice3rd.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
                                 End If
                                 ' 4th-tier prices become the header prices. Cost4th is written to
                                 ' both ItemCostRate and ItemLastCost.
                                 If MoreConverChk.Checked And UnitName3rd.Text <> "" And UnitName4th.Text <> "" Then
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemCostRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", Cost4th.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemLastCost = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", Cost4th.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemSaleRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", RetailAmt4th.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemWholesaleRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", WholeSale4th.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
 
-                                    con.ConnectionString = Form1.DTConText.Text
-                                    If con.State = ConnectionState.Open Then
-                                        con.Close()
-                                    End If
-                                    con.Open()
                                     cmd = con.CreateCommand
+                                    cmd.Transaction = saveTrans
                                     cmd.CommandType = CommandType.Text
                                     cmd.CommandText = "Update ItemHeadTbl SET ItemMRPRate = @Value where ItemCode = @OldCode"
                                     cmd.Parameters.AddWithValue("@Value", MRPPrice4th.Text)
                                     cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                     cmd.ExecuteNonQuery()
-                                    con.Close()
                                 End If
 
                             End If
 
                             ' From here on, the fields are written in both unit modes.
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemMinRate = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", MinRateTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemMaxRate = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", MaxRateTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemMinMaxStatus = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", MinMaxStatusCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemReOrderLevel = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ReOrderLevelTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemSupplier = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SupplierCMB.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemRebatePer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", RebatePer.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemDiscountPer = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", DiscountPerTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemDescription = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", DescriptionTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemSection = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SectionCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update TransactionsTBL SET MSection = @Value where MItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SectionCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update TransactionsTBL SET MRebateSupplier = @Value where MItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SupplierCMB.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemServiceReminder = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SrvRemindercmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemServiceRemindDays = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", SrvReminderTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemHeadTbl SET ItemDueTittle = @Value where ItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", DueTittleCmb.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
                             ' In this mode the item also has a ledger whose LedgID is the item
                             ' code. LedName is updated while LedgID still holds the old code, and
                             ' the ID is changed in the next statement. LedgerMainTBL rows are
                             ' found by the old name in ItmNameTmpTxt, not by code.
                             If ItemModeCmb.Text = "FIXED ASSET" Then
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update LedgerHeadTbl SET LedName = @Value where LedgID = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 ' This has to stay after the LedName update, which finds the
                                 ' ledger row by the old code.
@@ -1100,13 +777,8 @@ Partial Public Class EditItemFrm
                                 cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 ' The match is by name, so every LedgerMainTBL row whose
                                 ' LedLedgerName equals the old name gets the new name.
@@ -1114,29 +786,19 @@ Partial Public Class EditItemFrm
                                 cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldName", ItmNameTmpTxt.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
                             End If
                             ' Same three ledger updates as for FIXED ASSET, in the same order and
                             ' for the same reason.
                             If ItemModeCmb.Text = "CONSUMABLES" Then
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update LedgerHeadTbl SET LedName = @Value where LedgID = @OldCode"
                                 cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 ' This has to stay after the LedName update above, which finds the
                                 ' row by the old code.
@@ -1144,30 +806,20 @@ Partial Public Class EditItemFrm
                                 cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
-                                con.ConnectionString = Form1.DTConText.Text
-                                If con.State = ConnectionState.Open Then
-                                    con.Close()
-                                End If
-                                con.Open()
                                 cmd = con.CreateCommand
+                                cmd.Transaction = saveTrans
                                 cmd.CommandType = CommandType.Text
                                 cmd.CommandText = "Update LedgerMainTBL SET LedLedgerName = @Value where LedLedgerName = @OldName"
                                 cmd.Parameters.AddWithValue("@Value", ItemNameTxt.Text)
                                 cmd.Parameters.AddWithValue("@OldName", ItmNameTmpTxt.Text)
                                 cmd.ExecuteNonQuery()
-                                con.Close()
                             End If
 
                             ' From here on, the old item code in each linked table is replaced
                             ' with the new one. Every column update above finds its rows by
                             ' itemcodeedit, so these renames have to stay after all of them.
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' Existing transaction lines move to the new code. This runs after
                             ' every other TransactionsTBL update that finds lines by the old code.
@@ -1175,13 +827,8 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' This runs after the BatchHead name, section, other-language name and
                             ' barcode updates, which find rows by the old code.
@@ -1189,25 +836,15 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update UnitConvertionHead SET ConvItemCode = @Value where ConvItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' The item code can sit in either ItemGroupTbl column, so GPItemCode
                             ' here and BPMainItemCode next are both renamed.
@@ -1215,25 +852,15 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemGroupTbl SET BPMainItemCode = @Value where BPMainItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' ItemHeadTbl's own key is changed only here, after every ItemHeadTbl
                             ' update above has found its row by itemcodeedit. Moving this
@@ -1243,13 +870,8 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' Both AlternativeItems columns can hold the item code, so each is
                             ' renamed.
@@ -1257,43 +879,27 @@ Partial Public Class EditItemFrm
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update AlternativeItems SET AlItemCode = @Value where AlItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
-                            con.ConnectionString = Form1.DTConText.Text
-                            If con.State = ConnectionState.Open Then
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             cmd.CommandText = "Update ItemAddons SET AddItemCode = @Value where AddItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@Value", ItemCodeTxt.Text)
                             cmd.Parameters.AddWithValue("@OldCode", itemcodeedit.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
                             '####################  delete UnitConvertionHead by product code
 
-                            If con.State = ConnectionState.Open Then
-                                ' The connection string is still the one set for the previous
-                                ' statement, which is why it is not assigned again before Open.
-                                con.Close()
-                            End If
-                            con.Open()
                             cmd = con.CreateCommand
+                            cmd.Transaction = saveTrans
                             cmd.CommandType = CommandType.Text
                             ' This delete matches on ItemCodeTxt, the code the rename above gave
                             ' the conversion rows. Conversion rows are inserted again below only
@@ -1302,7 +908,6 @@ Partial Public Class EditItemFrm
                             cmd.CommandText = "delete FROM UnitConvertionHead where ConvItemCode = @OldCode"
                             cmd.Parameters.AddWithValue("@OldCode", ItemCodeTxt.Text)
                             cmd.ExecuteNonQuery()
-                            con.Close()
 
 
                             ' Conversion rows are written only for Unit Conversion. Each of the
@@ -1312,10 +917,7 @@ Partial Public Class EditItemFrm
                             ' may be written as "". Every value is sent as VarChar text.
                             If UnitCmb.Text = "Unit Conversion" Then
                                 If ItemCodeTxt.Text <> "" And UnitNameBigger.Text <> "" And QtyBigger.Text <> "" And ConvUnitBigger.Text <> "" And CostBigger.Text <> "" And RetailAmtBigger.Text <> "" And WholeSaleBigger.Text <> "" And MRPPriceBigger.Text <> "" And BarcodeBigger.Text <> "" And ItemNameBigger.Text <> "" Then
-                                    ' Each tier opens its own connection built from
-                                    ' MdiMainFrm.DTConText plus ";Persist Security Info=True", not
-                                    ' from Form1.DTConText as the statements above do.
-                                    Dim conitemheadtbl11 As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
+                                    ' Each tier is inserted on con in the save's transaction.
                                     Dim cmditemheadtbl11 As SqlCommand = New SqlCommand("insert into UnitConvertionHead
 (ConvItemCode,
 ConvMainUnit,
@@ -1347,7 +949,7 @@ values(
 @CConvItemName,
 @CConvLastCost,
 @CConvAverageCost,
-@CConvLandingCost)", conitemheadtbl11)
+@CConvLandingCost)", con, saveTrans)
                                     cmditemheadtbl11.Parameters.Add("@CConvItemCode", SqlDbType.VarChar).Value = ItemCodeTxt.Text
                                     cmditemheadtbl11.Parameters.Add("@CConvMainUnit", SqlDbType.VarChar).Value = UnitNameBigger.Text
                                     cmditemheadtbl11.Parameters.Add("@CConvtedUnit", SqlDbType.VarChar).Value = QtyBigger.Text
@@ -1362,10 +964,6 @@ values(
                                     cmditemheadtbl11.Parameters.Add("@CConvLastCost", SqlDbType.VarChar).Value = CostBigger.Text
                                     cmditemheadtbl11.Parameters.Add("@CConvAverageCost", SqlDbType.VarChar).Value = AvgCostBigger.Text
                                     cmditemheadtbl11.Parameters.Add("@CConvLandingCost", SqlDbType.VarChar).Value = LandedCostBigger.Text
-                                    If conitemheadtbl11.State = ConnectionState.Open Then
-                                        conitemheadtbl11.Close()
-                                    End If
-                                    conitemheadtbl11.Open()
                                     Dim j121 As Integer
                                     j121 = cmditemheadtbl11.ExecuteNonQuery()
                                     ' An INSERT ... VALUES of one row reports 1. Any other count
@@ -1375,12 +973,10 @@ values(
                                     Else
                                         MsgBox("Error")
                                     End If
-                                    conitemheadtbl11.Close()
                                 End If
                                 ' The 2nd tier is also the source of the header prices when
                                 ' MoreConverChk is off.
                                 If ItemCodeTxt.Text <> "" And UnitName2nd.Text <> "" And Qty2nd.Text <> "" And ConvUnit2nd.Text <> "" And Cost2nd.Text <> "" And RetailAmt2nd.Text <> "" And WholeSale2nd.Text <> "" And MRPPrice2nd.Text <> "" And Barcode2nd.Text <> "" And ItemName2nd.Text <> "" Then
-                                    Dim conitemheadtbl22 As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
                                     Dim cmditemheadtbl22 As SqlCommand = New SqlCommand("insert into UnitConvertionHead
 (ConvItemCode,
 ConvMainUnit,
@@ -1412,7 +1008,7 @@ values(
 @CConvItemName,
 @CConvLastCost,
 @CConvAverageCost,
-@CConvLandingCost)", conitemheadtbl22)
+@CConvLandingCost)", con, saveTrans)
                                     cmditemheadtbl22.Parameters.Add("@CConvItemCode", SqlDbType.VarChar).Value = ItemCodeTxt.Text
                                     cmditemheadtbl22.Parameters.Add("@CConvMainUnit", SqlDbType.VarChar).Value = UnitName2nd.Text
                                     cmditemheadtbl22.Parameters.Add("@CConvtedUnit", SqlDbType.VarChar).Value = Qty2nd.Text
@@ -1426,22 +1022,16 @@ values(
                                     cmditemheadtbl22.Parameters.Add("@CConvLastCost", SqlDbType.VarChar).Value = Cost2nd.Text
                                     cmditemheadtbl22.Parameters.Add("@CConvAverageCost", SqlDbType.VarChar).Value = AvgCost2nd.Text
                                     cmditemheadtbl22.Parameters.Add("@CConvLandingCost", SqlDbType.VarChar).Value = LandedCost2nd.Text
-                                    If conitemheadtbl22.State = ConnectionState.Open Then
-                                        conitemheadtbl22.Close()
-                                    End If
-                                    conitemheadtbl22.Open()
                                     Dim j222 As Integer
                                     j222 = cmditemheadtbl22.ExecuteNonQuery()
                                     If j222 = 1 Then
                                     Else
                                         MsgBox("Error")
                                     End If
-                                    conitemheadtbl22.Close()
                                 End If
                                 ' The 3rd tier is the source of the header prices when
                                 ' MoreConverChk is on and UnitName4th is empty.
                                 If ItemCodeTxt.Text <> "" And UnitName3rd.Text <> "" And Qty3rd.Text <> "" And ConvUnit3rd.Text <> "" And Cost3rd.Text <> "" And RetailAmt3rd.Text <> "" And WholeSale3rd.Text <> "" And MRPPrice3rd.Text <> "" And Barcode3rd.Text <> "" And ItemName3rd.Text <> "" Then
-                                    Dim conitemheadtbl33 As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
                                     Dim cmditemheadtbl33 As SqlCommand = New SqlCommand("insert into UnitConvertionHead
 (ConvItemCode,
 ConvMainUnit,
@@ -1473,7 +1063,7 @@ values(
 @CConvItemName,
 @CConvLastCost,
 @CConvAverageCost,
-@CConvLandingCost)", conitemheadtbl33)
+@CConvLandingCost)", con, saveTrans)
                                     cmditemheadtbl33.Parameters.Add("@CConvItemCode", SqlDbType.VarChar).Value = ItemCodeTxt.Text
                                     cmditemheadtbl33.Parameters.Add("@CConvMainUnit", SqlDbType.VarChar).Value = UnitName3rd.Text
                                     cmditemheadtbl33.Parameters.Add("@CConvtedUnit", SqlDbType.VarChar).Value = Qty3rd.Text
@@ -1487,23 +1077,17 @@ values(
                                     cmditemheadtbl33.Parameters.Add("@CConvLastCost", SqlDbType.VarChar).Value = Cost3rd.Text
                                     cmditemheadtbl33.Parameters.Add("@CConvAverageCost", SqlDbType.VarChar).Value = AvgCost3rd.Text
                                     cmditemheadtbl33.Parameters.Add("@CConvLandingCost", SqlDbType.VarChar).Value = LandedCost3rd.Text
-                                    If conitemheadtbl33.State = ConnectionState.Open Then
-                                        conitemheadtbl33.Close()
-                                    End If
-                                    conitemheadtbl33.Open()
                                     Dim j333 As Integer
                                     j333 = cmditemheadtbl33.ExecuteNonQuery()
                                     If j333 = 1 Then
                                     Else
                                         MsgBox("Error")
                                     End If
-                                    conitemheadtbl33.Close()
                                 End If
                                 ' The 4th tier is the source of the header prices when
                                 ' MoreConverChk is on and both UnitName3rd and UnitName4th are
                                 ' filled.
                                 If ItemCodeTxt.Text <> "" And UnitName4th.Text <> "" And Qty4th.Text <> "" And ConvUnit4th.Text <> "" And Cost4th.Text <> "" And RetailAmt4th.Text <> "" And WholeSale4th.Text <> "" And MRPPrice4th.Text <> "" And Barcode4th.Text <> "" And ItemName4th.Text <> "" Then
-                                    Dim conitemheadtbl44 As New SqlConnection(MdiMainFrm.DTConText.Text & ";Persist Security Info=True")
                                     Dim cmditemheadtbl44 As SqlCommand = New SqlCommand("insert into UnitConvertionHead
 (ConvItemCode,
 ConvMainUnit,
@@ -1535,7 +1119,7 @@ values(
 @CConvItemName,
 @CConvLastCost,
 @CConvAverageCost,
-@CConvLandingCost)", conitemheadtbl44)
+@CConvLandingCost)", con, saveTrans)
                                     cmditemheadtbl44.Parameters.Add("@CConvItemCode", SqlDbType.VarChar).Value = ItemCodeTxt.Text
                                     cmditemheadtbl44.Parameters.Add("@CConvMainUnit", SqlDbType.VarChar).Value = UnitName4th.Text
                                     cmditemheadtbl44.Parameters.Add("@CConvtedUnit", SqlDbType.VarChar).Value = Qty4th.Text
@@ -1549,24 +1133,23 @@ values(
                                     cmditemheadtbl44.Parameters.Add("@CConvLastCost", SqlDbType.VarChar).Value = Cost4th.Text
                                     cmditemheadtbl44.Parameters.Add("@CConvAverageCost", SqlDbType.VarChar).Value = AvgCost4th.Text
                                     cmditemheadtbl44.Parameters.Add("@CConvLandingCost", SqlDbType.VarChar).Value = LandedCost4th.Text
-                                    If conitemheadtbl44.State = ConnectionState.Open Then
-                                        conitemheadtbl44.Close()
-                                    End If
-                                    conitemheadtbl44.Open()
                                     Dim j444 As Integer
                                     j444 = cmditemheadtbl44.ExecuteNonQuery()
                                     If j444 = 1 Then
                                     Else
                                         MsgBox("Error")
                                     End If
-                                    conitemheadtbl44.Close()
                                 End If
                             End If
 
-                            ' This is reached only when every statement above ran without an
-                            ' exception.
+                            saveTrans.Commit()
+                            End Using
+                            con.Close()
+                            Finally
+                            ' A failed save can be corrected and saved again.
                             Cursor = Cursors.Default
                             SaveBtn2.Enabled = True
+                            End Try
 
                             ' The product list is refilled only while it is open. Both tables are
                             ' reloaded because this save can change ItemHeadTbl and

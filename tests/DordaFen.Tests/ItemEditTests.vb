@@ -103,4 +103,30 @@ Public Class ItemEditTests
         Assert.Equal(1, VTable("SELECT UnitID FROM UnitTbl WHERE UnitName = @p0", unit).Rows.Count)
         Assert.Equal(unit, shown)
     End Sub
+    ' EditItemFrm.SaveBtn2_Click: an edit whose cost rate can't be stored (a letter typed into it)
+    ' changes nothing of the item, and Save is offered again for the corrected rate.
+    <Fact>
+    Public Sub EditThatCannotBeStoredLeavesTheItemAsItWas()
+        Dim main = MainWindow.Open()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Dim unit = Unique("U"), tax = Unique("TX")
+        VExec("INSERT INTO UnitTbl (UnitName) VALUES (@p0)", unit)
+        VExec("INSERT INTO TaxHeadTbl (TaxSpecifcID, PurchaseVATPer, SalesVatPer, SGSTPer, CGSTPer, IGSTPer, CessPer) VALUES (@p0, 0, 0, 0, 0, 0, 0)", tax)
+        Dim item = NewItem(10, 12)
+        Dim code = CStr(VTable("SELECT ItemCode FROM ItemHeadTbl WHERE ItemName = @p0", item).Rows(0)(0))
+        VExec("UPDATE ItemHeadTbl SET ItemUnit = @p0, ItemTAXClass = @p1 WHERE ItemCode = @p2", unit, tax, code)
+        Dim frm = EditFromItemList(main, code)
+        Pump(1)
+        frm.ItemNameTxt.Text = item & " New"
+        frm.CostRateTxt.Text = "1O"
+        Dim failed = Record.Exception(Sub() frm.SaveBtn2.PerformClick())
+        Dim canSave = frm.SaveBtn2.Enabled
+        frm.Close()
+        forms.ProductListFrm.Close()
+        Pump(0.5)
+
+        Assert.NotNull(failed)
+        Assert.Equal(item, VTable("SELECT ItemName FROM ItemHeadTbl WHERE ItemCode = @p0", code).Rows(0)(0))
+        Assert.True(canSave)
+    End Sub
 End Class
