@@ -15,6 +15,7 @@ Partial Class BillWiseTransactionReport
         cmd21.Parameters.AddWithValue("@PVoucher", pvtittle.Text)
         cmd21.ExecuteNonQuery()
         Dim reader As SqlClient.SqlDataReader = cmd21.ExecuteReader()
+        ViewTxt.Text = ""
         If reader.Read() Then
             ViewTxt.Text = reader(0).ToString()
         End If

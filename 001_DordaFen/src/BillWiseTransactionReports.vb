@@ -31,8 +31,10 @@ Partial Public Class BillWiseTransactionReport
         End With
         Dim readerr As SqlDataReader
         readerr = cmd21.ExecuteReader
-        ' When no permission row matches, ViewTxt keeps the text it already held. Only the exact
-        ' value "Block" stops the report; any other value lets it run.
+        ' ViewTxt is cleared first, so when no permission row matches it is empty and the value
+        ' of an earlier voucher is not used. Only the exact value "Block" stops the report; any
+        ' other value lets it run.
+        ViewTxt.Text = ""
         If readerr.Read Then
             ViewTxt.Text = readerr.Item(0).ToString
         End If

@@ -95,4 +95,33 @@ Public Class ReportsTests
         frm.Close()
     End Sub
 
+    ' F1: after a voucher whose report is blocked for the user, a voucher with no permission row
+    ' for its report is listed, not refused with the blocked voucher's value.
+    <Fact>
+    Public Sub F1_VoucherWithoutPermissionRowIsListedAfterABlockedOne()
+        Dim main = OpenMain()
+        main.SalesReportToolStripMenuItem.PerformClick()
+        Dim selector = Global.DordaFen.My.MyProject.Forms.TransactionReportSelector
+        Pump(1)
+        selector.ListBox2.SelectedItem = "By Party"
+        selector.SaveAndNew.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.BillWiseTransactionReport
+        Pump(2, Function() Not frm.Timer1.Enabled)
+        Exec("UPDATE UsrPrmiss SET PView = 'Block' WHERE PerUserName = @u AND PVoucher = 'Sales Report'", "@u", User)
+        Try
+            frm.Button3.PerformClick()
+            Pump(0.5)
+            Assert.Equal("User permission denied.", Global.DordaFen.My.MyProject.Forms.MsgForm.MsgLabel.Text)
+            Global.DordaFen.My.MyProject.Forms.MsgForm.Close()
+            frm.VoucherCmb.Text = "Proforma Invoice"
+            frm.Button3.PerformClick()
+            Pump(0.5)
+            Assert.Equal("Proforma Invoice Report Bill Wise", frm.Text)
+        Finally
+            Exec("UPDATE UsrPrmiss SET PView = 'Allow' WHERE PerUserName = @u AND PVoucher = 'Sales Report'", "@u", User)
+            frm.Close()
+            selector.Close()
+        End Try
+    End Sub
+
 End Class
