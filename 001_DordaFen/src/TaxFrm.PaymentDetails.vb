@@ -6,8 +6,8 @@ Partial Public Class TaxFrm
 
     ''' <summary>
     ''' Acts only on clicks in the ViewPY column. Cell 0 of the current row must exactly match one
-    ''' of the five category strings below, or nothing happens. Any exception is caught and dropped,
-    ''' so a failing step skips the rest without a message.
+    ''' of the five category strings below, or nothing happens. Any exception is caught and its
+    ''' message shown, so a failing step skips the rest and the user sees why.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
         Try
@@ -199,7 +199,7 @@ Partial Public Class TaxFrm
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -348,4 +348,31 @@ Public Class JoinedHandlersTests
             If Not relogin.IsDisposed Then relogin.Close()
         End Try
     End Sub
+    ' H1: on the VAT return, a payment category's view lists the category's payments of the period
+    ' through the chosen template, under the category's title.
+    <Fact>
+    Public Sub H1_VatReturnPaymentCategoryPreviewsItsPayments()
+        Dim day = New Date(2001, 1, 1).AddDays(New Random().Next(3000))
+        Dim ledger = Unique("H1 Expense")
+        Exec("INSERT INTO LedgerVoucherTBL (LedSinVoucherName, LedSinVoucherType, LedSinBranch, LedSinVoucherNo, LedSinVoucherDate, LedSinSno, LedSinDebitLedger, LedSinCreditLedger, LedSinAmount, LedSinUser, LedTAXCatShortNo) VALUES ('Payment', 'Payment', @b, 1, @d, 1, @l, 'Cash', 40, @u, 'Standard Rated Domestic')",
+             "@b", Branch, "@d", day, "@l", ledger, "@u", User)
+        Dim main = OpenMain()
+        main.TAXReportToolStripMenuItem.PerformClick()
+        Dim frm = Forms.TaxFrm
+        Pump(1)
+        frm.DateTimePicker1.Value = day
+        frm.DateTimePicker2.Value = day
+        frm.ViewReport.PerformClick()
+        Pump(0.5)
+        Dim row = frm.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Standard Rated Domestic")
+        frm.DataGridView2.CurrentCell = row.Cells(0)
+        frm.pvtemplatescmb.Text = "Standard"
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.DataGridView2, {New DataGridViewCellEventArgs(frm.DataGridView2.Columns("ViewPY").Index, row.Index)})
+        Pump(1)
+        Assert.Empty(Messages)
+        Assert.Equal("Standard Rated Domestic Payments", frm.pvtittle.Text)
+        Assert.Equal(ledger, CStr(Assert.Single(Exported(frm.ReportViewer2.LocalReport, "Table"))("LedSinDebitLedger")))
+        frm.Close()
+    End Sub
+
 End Class
