@@ -436,13 +436,15 @@ Public Class EditPartyHead
             Me.Cursor = Cursors.WaitCursor
             saveclose.Enabled = False
 
+            Try
+            Using scope As New System.Transactions.TransactionScope()
             con.ConnectionString = Form1.DTConText.Text
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
-            ' Each statement here opens the connection, runs and closes it on its own, with no
-            ' transaction around the sequence. Each update is therefore committed as soon as it
-            ' runs. If one throws, the earlier ones stay written and the later ones do not run.
+            ' Each statement here opens the connection, runs and closes it on its own, all inside
+            ' one transaction scope. If one throws, the scope ends without Complete, the earlier
+            ' updates are rolled back and the message is shown with the form ready to save again.
             con.Open()
             ' cmd is replaced by a fresh command for every statement, so the parameters added for
             ' one update never carry over to the next.
@@ -1393,6 +1395,14 @@ Public Class EditPartyHead
             cmd.Parameters.AddWithValue("@party", PartyNameTxtMain.Text)
             cmd.ExecuteNonQuery()
             con.Close()
+            scope.Complete()
+            End Using
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                saveclose.Enabled = True
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
 
             ' The cursor and button are restored before the list refresh and close. If the form
             ' were kept open, it would be ready for another save.
