@@ -94,22 +94,22 @@ Partial Public Class SMSSettingFrm
 
 
         ' The URL is built by joining the saved API fragments around the user name, password,
-        ' message, country code and number. The fragments must carry the query separators and
-        ' parameter names themselves.
+        ' message (escaped for the query string), country code and number. The fragments must
+        ' carry the query separators and parameter names themselves.
         If SMSSetWebsiteTextBox.Text = "https://www.bahrainsms.net" Then
-            ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSetAPI3TextBox.Text & SMStxt.Text & SMSSetAPI4TextBox.Text & SMSConCode.Text & SMSMobNo.Text & SMSSetAPI5TextBox.Text
+            ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSetAPI3TextBox.Text & Uri.EscapeDataString(SMStxt.Text) & SMSSetAPI4TextBox.Text & SMSConCode.Text & SMSMobNo.Text & SMSSetAPI5TextBox.Text
 
         End If
 
         If SMSSetWebsiteTextBox.Text = "http://bhashsms.com" Then
             ' This gateway takes the number straight from MobnoTxt with no country code, and the
             ' sender code and sender name sit between the password and the number.
-            ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSenderCodeTextBox.Text & SMSSenderTextBox.Text & SMSSetAPI3TextBox.Text & MobnoTxt.Text & "&text=" & SMStxt.Text & "&priority=ndnd&stype=normal"
+            ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSenderCodeTextBox.Text & SMSSenderTextBox.Text & SMSSetAPI3TextBox.Text & MobnoTxt.Text & "&text=" & Uri.EscapeDataString(SMStxt.Text) & "&priority=ndnd&stype=normal"
         End If
         ' This gateway takes its country code from SMSSettCountryCodeTextBox, while the logged
         ' number below uses SMSConCode.
         If SMSSetWebsiteTextBox.Text = "https://bhsms.net" Then
-            ApiLindSentTxt.Text = "https://bhsms.net/httpget/?username=" & SMSSetUserNameTextBox.Text & "&apikey=" & SMSSetPasswordTextBox.Text & "&to=" & SMSSettCountryCodeTextBox.Text & SMSMobNo.Text & "&sender=" & SMSSenderTextBox.Text & "&text=" & SMStxt.Text
+            ApiLindSentTxt.Text = "https://bhsms.net/httpget/?username=" & SMSSetUserNameTextBox.Text & "&apikey=" & SMSSetPasswordTextBox.Text & "&to=" & SMSSettCountryCodeTextBox.Text & SMSMobNo.Text & "&sender=" & SMSSenderTextBox.Text & "&text=" & Uri.EscapeDataString(SMStxt.Text)
         End If
 
         ' Navigate returns before the gateway answers, and the log row below is written whatever
@@ -262,15 +262,15 @@ values(
         Else
 
             If SMSSetWebsiteTextBox.Text = "https://www.bahrainsms.net" Then
-                ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSetAPI3TextBox.Text & SMStxt.Text & SMSSetAPI4TextBox.Text & SMSConCode.Text & SMSMobNo.Text & SMSSetAPI5TextBox.Text
+                ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSetAPI3TextBox.Text & Uri.EscapeDataString(SMStxt.Text) & SMSSetAPI4TextBox.Text & SMSConCode.Text & SMSMobNo.Text & SMSSetAPI5TextBox.Text
 
             End If
 
             If SMSSetWebsiteTextBox.Text = "http://bhashsms.com" Then
-                ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSenderCodeTextBox.Text & SMSSenderTextBox.Text & SMSSetAPI3TextBox.Text & SMSMobNo.Text & "&text=" & SMStxt.Text & "&priority=ndnd&stype=normal"
+                ApiLindSentTxt.Text = SMSSetAPI1TextBox.Text & SMSSetUserNameTextBox.Text & SMSSetAPI2TextBox.Text & SMSSetPasswordTextBox.Text & SMSSenderCodeTextBox.Text & SMSSenderTextBox.Text & SMSSetAPI3TextBox.Text & SMSMobNo.Text & "&text=" & Uri.EscapeDataString(SMStxt.Text) & "&priority=ndnd&stype=normal"
             End If
             If SMSSetWebsiteTextBox.Text = "https://bhsms.net" Then
-                ApiLindSentTxt.Text = "https://bhsms.net/httpget/?username=" & SMSSetUserNameTextBox.Text & "&apikey=" & SMSSetPasswordTextBox.Text & "&to=" & SMSSettCountryCodeTextBox.Text & SMSMobNo.Text & "&sender=" & SMSSenderTextBox.Text & "&text=" & SMStxt.Text
+                ApiLindSentTxt.Text = "https://bhsms.net/httpget/?username=" & SMSSetUserNameTextBox.Text & "&apikey=" & SMSSetPasswordTextBox.Text & "&to=" & SMSSettCountryCodeTextBox.Text & SMSMobNo.Text & "&sender=" & SMSSenderTextBox.Text & "&text=" & Uri.EscapeDataString(SMStxt.Text)
             End If
             WebBrowser1.Navigate(ApiLindSentTxt.Text)
 

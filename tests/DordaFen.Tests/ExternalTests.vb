@@ -83,7 +83,7 @@ Public Class ExternalTests
         Assert.Equal(text, frm.SMStxt.Text)
         frm.SendSingleBtn.PerformClick()
         Pump(0.5)
-        Assert.Equal("http://127.0.0.1:9/api/?username=" & user & "&password=secret&sms=" & text & "&mobile=97333445566&binary=0", frm.ApiLindSentTxt.Text)
+        Assert.Equal("http://127.0.0.1:9/api/?username=" & user & "&password=secret&sms=" & Uri.EscapeDataString(text) & "&mobile=97333445566&binary=0", frm.ApiLindSentTxt.Text)
         Assert.Equal("97333445566", Scalar("SELECT SMSStrMobno FROM SMSStoreTBL WHERE SMSStrSMSTxt = @p0", text))
         frm.Close()
     End Sub
@@ -140,5 +140,35 @@ Public Class ExternalTests
         Pump(0.5)
         Assert.Contains("Computer not connected to the internet.", Messages)
         Assert.False(IO.File.Exists(IO.Path.Combine(My.Application.Info.DirectoryPath, "RemoteSupport.exe")))
+    End Sub
+
+    ' Points the gateway of the open SMS screen at a closed port of this machine.
+    Private Shared Sub PointGatewayHere(frm As SMSSettingFrm)
+        frm.SMSSetWebsiteTextBox.Text = "https://www.bahrainsms.net"
+        frm.SMSSetAPI1TextBox.Text = "http://127.0.0.1:9/api/?username="
+        frm.SMSSetUserNameTextBox.Text = "shop"
+        frm.SMSSetAPI2TextBox.Text = "&password="
+        frm.SMSSetPasswordTextBox.Text = "secret"
+        frm.SMSSetAPI3TextBox.Text = "&sms="
+        frm.SMSSetAPI4TextBox.Text = "&mobile="
+        frm.SMSSetAPI5TextBox.Text = "&binary=0"
+    End Sub
+
+    ' K1: a message with an ampersand, a hash sign and an accented letter goes into the gateway's
+    ' address escaped, so the gateway gets all of it, and the log keeps the text as typed.
+    <Fact>
+    Public Sub K1_SmsTextIsEscapedInTheGatewayAddress()
+        Dim frm = OpenSmsSettings()
+        frm.SMSBtn.PerformClick()
+        PointGatewayHere(frm)
+        frm.SMSSettCountryCodeTextBox1.Text = "973"
+        frm.MobnoTxt.Text = "33445566"
+        Dim text = "Tea & cake #2 café " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        frm.SMStxt.Text = text
+        frm.SendSingleBtn.PerformClick()
+        Pump(0.5)
+        Assert.Equal("http://127.0.0.1:9/api/?username=shop&password=secret&sms=Tea%20%26%20cake%20%232%20caf%C3%A9%20" & text.Substring(text.Length - 6) & "&mobile=97333445566&binary=0", frm.ApiLindSentTxt.Text)
+        Assert.Equal(text, Scalar("SELECT SMSStrSMSTxt FROM SMSStoreTBL WHERE SMSStrSMSTxt LIKE @p0", "%" & text.Substring(text.Length - 6)))
+        frm.Close()
     End Sub
 End Class
