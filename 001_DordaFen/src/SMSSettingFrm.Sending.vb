@@ -252,9 +252,9 @@ values(
 
 
         ' Column 0 must hold the party name and column 1 the mobile number, in the grid's column
-        ' order.
+        ' order. A party without a number reads as a blank number.
         PartyName.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(0).Value
-        SMSMobNo.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value
+        SMSMobNo.Text = LedgerHeadTblDataGridView.CurrentRow.Cells(1).Value & ""
 
         ' A row with a blank number or empty message sends and logs nothing, but it is still moved
         ' past and counted, so the run still reaches the total.

@@ -171,4 +171,30 @@ Public Class ExternalTests
         Assert.Equal(text, Scalar("SELECT SMSStrSMSTxt FROM SMSStoreTBL WHERE SMSStrSMSTxt LIKE @p0", "%" & text.Substring(text.Length - 6)))
         frm.Close()
     End Sub
+
+    ' K2: Bulk SMS to the customers goes past a customer without a mobile number and runs to the
+    ' end of the list, logging the customer that has one.
+    <Fact>
+    Public Sub K2_BulkSmsGoesPastACustomerWithoutMobile()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        For Each mobile In {Nothing, "33445566"}
+            Scalar("INSERT INTO LedgerHeadTbl (LedName, LedLedgerType, LedgerUnder, LedAccountSpecific, LedAct, LedStatementLockStatus, LedMobNo) VALUES (@p0, 'Customer', 'Customer', '', 'Active', '', @p1)", "Bulk " & tag & If(mobile, "-"), If(mobile, CObj(DBNull.Value)))
+        Next
+        Dim frm = OpenSmsSettings()
+        Try
+            Errors.Clear()
+            PointGatewayHere(frm)
+            frm.BulkSmsBtn.PerformClick()
+            frm.LoadBtn.PerformClick()
+            frm.SMStxt.Text = "Sale " & tag
+            frm.TextBox1.Text = "1"
+            frm.Button3.PerformClick()
+            Assert.True(Pump(60, Function() Errors.Count > 0 OrElse (frm.LineCountLBL.Text = frm.TotalCountLBL.Text AndAlso Not frm.BulkSMSTimer.Enabled)))
+            Assert.Empty(Errors)
+            Assert.Equal("Bulk " & tag & "33445566", Scalar("SELECT SMSStrToName FROM SMSStoreTBL WHERE SMSStrSMSTxt = @p0 AND SMSStrMobno LIKE '%33445566'", "Sale " & tag))
+        Finally
+            frm.BulkSMSTimer.Enabled = False
+            frm.Close()
+        End Try
+    End Sub
 End Class
