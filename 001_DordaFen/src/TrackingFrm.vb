@@ -216,7 +216,8 @@ Public Class TrackingFrm
         ' Column 3 is the voucher name.
         If Me.TransactionsTBLDataGridView.CurrentRow.Cells(3).Value = "Stock Transfer" Then
 
-            If Me.TransactionsTBLDataGridView.CurrentRow.Cells(15).Value = MdiMainFrm.branchlbl.Text Then
+            ' Column 16 is MTransactionBranch, the branch the transfer was made in.
+            If Me.TransactionsTBLDataGridView.CurrentRow.Cells(16).Value = MdiMainFrm.branchlbl.Text Then
 
                 MainTransaction2.MdiParent = MdiMainFrm
                 MainTransaction2.Width = (MdiMainFrm.Width - 75)

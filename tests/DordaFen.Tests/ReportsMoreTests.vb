@@ -106,4 +106,44 @@ Public Class ReportsMoreTests
         frm.Close()
     End Sub
 
+    ' F5: Stock Report > Tracking of an item: a double click on the branch's own Stock Transfer row
+    ' opens the voucher, after the item's history has worked out its running balance.
+    <Fact>
+    Public Sub F5_TrackingOpensTheBranchsStockTransfer()
+        Dim main = OpenMain()
+        Dim item = Unique("F5T Item")
+        AddItem(item, 4D)
+        Dim no = AddBill("Stock Transfer", "Stock Transfer", "", item, Date.Today, 3D, 4D, 0D, 4D)
+        main.StockReportToolStripMenuItem.PerformClick()
+        Dim report = Global.DordaFen.My.MyProject.Forms.StockRptFrm
+        Pump(1)
+        report.OldDate.Value = Date.Today.AddDays(-1)
+        report.NewDate.Value = Date.Today
+        report.ViewReport.PerformClick()
+        Pump(10, Function() report.ItemHeadTblBindingSource.Count > 0)
+        Dim itemRow = report.ItemHeadTblDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("ItemCode").Value) = item)
+        report.ItemHeadTblDataGridView.CurrentCell = itemRow.Cells("ItemCode")
+        report.Button9.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.TrackingFrm
+        Assert.True(Pump(3, Function() frm.Visible))
+        Dim voucher = Global.DordaFen.My.MyProject.Forms.MainTransaction2
+        Try
+            frm.ComboBox1.Text = "All Vouchers"
+            frm.ItemHistoryBTN.PerformClick()
+            Dim grid = frm.TransactionsTBLDataGridView
+            Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CStr(r.Cells(3).Value) = "Stock Transfer")
+            Assert.Equal(-3.0, CDbl(row.Cells(15).Value))
+            grid.CurrentCell = row.Cells(0)
+            GetType(DataGridView).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+            Assert.True(Pump(3, Function() voucher.Visible))
+            Assert.Equal("Stock Transfer", voucher.TittleHead.Text)
+            Assert.Equal(CStr(no), voucher.TempVcno.Text)
+        Finally
+            If voucher.Visible Then voucher.Close()
+            frm.Close()
+            report.Close()
+            If Global.DordaFen.My.MyProject.Forms.MsgForm.Visible Then Global.DordaFen.My.MyProject.Forms.MsgForm.Close()
+        End Try
+    End Sub
+
 End Class
