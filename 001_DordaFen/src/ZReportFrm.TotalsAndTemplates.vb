@@ -65,46 +65,60 @@ Partial Public Class ZReportFrm
         On Error GoTo L0
         ZOpeningCashLabel2.Text = String.Format(str, CDbl(ZOpeningCashLabel2.Text))
         ZOpeningCashLabel2.Text = ZOpeningCashLabel2.Text.Replace(",", String.Empty)
-L0:     On Error GoTo L1
+L0:     On Error GoTo -1
+        On Error GoTo L1
         ZCashSalesLabel1.Text = String.Format(str, CDbl(ZCashSalesLabel1.Text))
         ZCashSalesLabel1.Text = ZCashSalesLabel1.Text.Replace(",", String.Empty)
-L1:     On Error GoTo L2
+L1:     On Error GoTo -1
+        On Error GoTo L2
         ZCashReturnLabel1.Text = String.Format(str, CDbl(ZCashReturnLabel1.Text))
         ZCashReturnLabel1.Text = ZCashReturnLabel1.Text.Replace(",", String.Empty)
-L2:     On Error GoTo L3
+L2:     On Error GoTo -1
+        On Error GoTo L3
         ZNetCashSalesLabel1.Text = String.Format(str, CDbl(ZNetCashSalesLabel1.Text))
         ZNetCashSalesLabel1.Text = ZNetCashSalesLabel1.Text.Replace(",", String.Empty)
-L3:     On Error GoTo L4
+L3:     On Error GoTo -1
+        On Error GoTo L4
         ZNetCashLabel1.Text = String.Format(str, CDbl(ZNetCashLabel1.Text))
         ZNetCashLabel1.Text = ZNetCashLabel1.Text.Replace(",", String.Empty)
-L4:     On Error GoTo L5
+L4:     On Error GoTo -1
+        On Error GoTo L5
         ZOpeningBankLabel2.Text = String.Format(str, CDbl(ZOpeningBankLabel2.Text))
         ZOpeningBankLabel2.Text = ZOpeningBankLabel2.Text.Replace(",", String.Empty)
-L5:     On Error GoTo L6
+L5:     On Error GoTo -1
+        On Error GoTo L6
         ZBankSalesLabel1.Text = String.Format(str, CDbl(ZBankSalesLabel1.Text))
         ZBankSalesLabel1.Text = ZBankSalesLabel1.Text.Replace(",", String.Empty)
-L6:     On Error GoTo L7
+L6:     On Error GoTo -1
+        On Error GoTo L7
         ZBankReturnLabel1.Text = String.Format(str, CDbl(ZBankReturnLabel1.Text))
         ZBankReturnLabel1.Text = ZBankReturnLabel1.Text.Replace(",", String.Empty)
-L7:     On Error GoTo L8
+L7:     On Error GoTo -1
+        On Error GoTo L8
         ZNetBankSalesLabel1.Text = String.Format(str, CDbl(ZNetBankSalesLabel1.Text))
         ZNetBankSalesLabel1.Text = ZNetBankSalesLabel1.Text.Replace(",", String.Empty)
-L8:     On Error GoTo L9
+L8:     On Error GoTo -1
+        On Error GoTo L9
         ZNetBankLabel1.Text = String.Format(str, CDbl(ZNetBankLabel1.Text))
         ZNetBankLabel1.Text = ZNetBankLabel1.Text.Replace(",", String.Empty)
-L9:     On Error GoTo L10
+L9:     On Error GoTo -1
+        On Error GoTo L10
         ZCollectionSysLabel1.Text = String.Format(str, CDbl(ZCollectionSysLabel1.Text))
         ZCollectionSysLabel1.Text = ZCollectionSysLabel1.Text.Replace(",", String.Empty)
-L10:    On Error GoTo L11
+L10:    On Error GoTo -1
+        On Error GoTo L11
         ZClosingCashLabel2.Text = String.Format(str, CDbl(ZClosingCashLabel2.Text))
         ZClosingCashLabel2.Text = ZClosingCashLabel2.Text.Replace(",", String.Empty)
-L11:    On Error GoTo L12
+L11:    On Error GoTo -1
+        On Error GoTo L12
         ZClosingBankLabel2.Text = String.Format(str, CDbl(ZClosingBankLabel2.Text))
         ZClosingBankLabel2.Text = ZClosingBankLabel2.Text.Replace(",", String.Empty)
-L12:    On Error GoTo L13
+L12:    On Error GoTo -1
+        On Error GoTo L13
         ZCollectionCountedLabel1.Text = String.Format(str, CDbl(ZCollectionCountedLabel1.Text))
         ZCollectionCountedLabel1.Text = ZCollectionCountedLabel1.Text.Replace(",", String.Empty)
-L13:    On Error GoTo L14
+L13:    On Error GoTo -1
+        On Error GoTo L14
         ZVariationsLabel1.Text = String.Format(str, CDbl(ZVariationsLabel1.Text))
         ZVariationsLabel1.Text = ZVariationsLabel1.Text.Replace(",", String.Empty)
 L14:
