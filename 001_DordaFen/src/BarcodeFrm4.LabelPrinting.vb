@@ -35,6 +35,7 @@ Partial Public Class BarcodeFrm4
 10:
         End If
         If PrintWidthTextBox.Text <> "" Then
+            On Error GoTo -1
             On Error GoTo 11
             Dim InfoDir As String = My.Application.Info.DirectoryPath
             Dim path As String = InfoDir + "\BarcodeWidth.dll"
@@ -49,6 +50,7 @@ Partial Public Class BarcodeFrm4
 11:
         End If
         If PrintHeightTextBox.Text <> "" Then
+            On Error GoTo -1
             On Error GoTo 12
             Dim InfoDir As String = My.Application.Info.DirectoryPath
             Dim path As String = InfoDir + "\BarcodeHeight.dll"
@@ -63,6 +65,7 @@ Partial Public Class BarcodeFrm4
 12:
         End If
         If ComboBox2.Text <> "" Then
+            On Error GoTo -1
             On Error GoTo 13
             Dim InfoDir As String = My.Application.Info.DirectoryPath
             Dim path As String = InfoDir + "\Barcode.dll"
@@ -77,6 +80,7 @@ Partial Public Class BarcodeFrm4
 13:
         End If
         If PrinerCombo.Text <> "" Then
+            On Error GoTo -1
             On Error GoTo 25
             Dim InfoDir As String = My.Application.Info.DirectoryPath
             Dim path As String = InfoDir + "\BarcodePrinter.dll"

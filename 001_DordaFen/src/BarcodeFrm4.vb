@@ -210,6 +210,7 @@ On Error GoTo L0
 L0:
 
 '''''''''''''''''''''''' save width'''''''''''''''''''''''''''''''''''''''''''''''
+        On Error GoTo -1
 On Error GoTo L1
         Dim currentFolderPath3 As String = My.Application.Info.DirectoryPath
         Dim Fullfilepath3 As String = currentFolderPath3 & "\BarcodeWidth.dll"
@@ -224,6 +225,7 @@ On Error GoTo L1
 L1:
 
         '''''''''''''''''''''''''''''''''''''''' save height'''''''''''''''''''''''''''''''''''''''''
+        On Error GoTo -1
 On Error GoTo L2
         Dim currentFolderPath4 As String = My.Application.Info.DirectoryPath
         Dim Fullfilepath4 As String = currentFolderPath4 & "\BarcodeHeight.dll"
@@ -250,6 +252,7 @@ L2:
         Me.ReportViewer3.SetPageSettings(ps)
 
         '>>>>>>>>>>>>>>>>>>>>> save Template<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<
+        On Error GoTo -1
 On Error GoTo L3
         Dim currentFolderPath As String = My.Application.Info.DirectoryPath
         Dim Fullfilepath As String = currentFolderPath & "\Barcode.dll"

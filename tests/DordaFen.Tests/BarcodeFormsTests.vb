@@ -163,4 +163,39 @@ Public Class BarcodeFormsTests
     Private Shared Sub ClickLink(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
+
+    ' Sales voucher, a line's Barcode Print, Show Preview where the page size and width settings
+    ' files can't be written (a folder of each name stands in its place): both writes are skipped
+    ' and the label is still laid out.
+    <Fact>
+    Public Sub BarcodeFrm4_PreviewsWhenItsSettingsFilesCannotBeWritten()
+        Dim dir = IO.Path.GetDirectoryName(GetType(Global.DordaFen.BarcodeFrm4).Assembly.Location)
+        Dim files = {"BarcodePageSize.dll", "BarcodeWidth.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
+        Dim item = NewItem(30D, 50D)
+        Dim voucher = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+        Try
+            For Each f In files
+                IO.File.Delete(f)
+                IO.Directory.CreateDirectory(f)
+            Next
+            AddLine(voucher, item, 2D)
+            voucher.BarcodePrintToolStripMenuItem.PerformClick()
+            Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm4
+            Assert.True(Pump(3, Function() frm.Visible))
+            frm.ComboBox2.Text = "Standard"
+            frm.PrintWidthTextBox.Text = "1.5"
+            frm.PrintHeightTextBox.Text = "1"
+            Assert.Null(Record.Exception(Sub() frm.Button3.PerformClick()))
+            Pump(1)
+            Assert.Equal(item, Assert.Single(Exported(frm.ReportViewer3.LocalReport, "Items"))("ItemName"))
+            frm.Close()
+        Finally
+            For i = 0 To files.Length - 1
+                If IO.Directory.Exists(files(i)) Then IO.Directory.Delete(files(i))
+                If saved(i) IsNot Nothing Then IO.File.WriteAllBytes(files(i), saved(i))
+            Next
+            voucher.Close()
+        End Try
+    End Sub
 End Class
