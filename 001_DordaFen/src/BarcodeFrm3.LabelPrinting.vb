@@ -205,6 +205,7 @@ L0:
             k4.Close()
 L0:
 
+            On Error GoTo -1
             On Error GoTo L1
             Dim path5 As String = My.Application.Info.DirectoryPath
             Dim fullpath5 As String = path5 & "\BarcodeHeight.dll"
@@ -271,6 +272,7 @@ L1:
         ' Only the bars are drawn; any readable text comes from the template.
         Barcode1.ShowText = False
 
+        On Error GoTo -1
         On Error GoTo L2
 
         path1 = My.Application.Info.DirectoryPath

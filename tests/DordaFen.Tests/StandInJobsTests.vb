@@ -213,4 +213,47 @@ Public Class StandInJobsTests
         t.Start()
         Return t
     End Function
+
+    ' B27, Barcode Manager's barcode print with a label size typed, where the width and height
+    ' settings files can't be written (a folder of each name stands in its place): both are
+    ' skipped and the label is still laid out.
+    <Fact>
+    Public Sub B27_BarcodeManagerPrintsWhenItsSizeFilesCannotBeWritten()
+        Dim code = Unique("BC").Replace(" ", "").ToUpper()
+        Exec("INSERT INTO ItemHeadTbl (ItemName, ItemCode, ItemBarcode, ItemUnit, ItemCategory, ItemCostRate, ItemSaleRate, ItemWholesaleRate, ItemMRPRate, ItemTAXClass) VALUES (@n, @c, @c, 'Nos', 'General', 5, 9, 8, 10, 'Exempted')",
+             "@n", "Label " & code, "@c", code)
+        Dim dir = IO.Path.GetDirectoryName(GetType(MdiMainFrm).Assembly.Location)
+        Dim files = {"BarcodeWidth.dll", "BarcodeHeight.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+        Dim saved = files.Select(Function(f) If(IO.File.Exists(f), IO.File.ReadAllBytes(f), Nothing)).ToArray()
+        OpenMain()
+        Dim home = Global.DordaFen.My.MyProject.Forms.MenueFrm
+        Assert.True(Pump(3, Function() home.Visible))
+        If Not home.SettingPnl.Visible Then home.Button4.PerformClick()
+        home.Bmanagebtn.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm3
+        Try
+            frm.BarcodePrint.PerformClick()
+            frm.ItemSearchModeComboBox.Text = "Barcode Scan"
+            frm.SearchText2.Text = code
+            Pump(0.3)
+            frm.ItemBarcodeTextBox.Text = code
+            frm.ComboBox2.Text = "Standard"
+            frm.PrintWidthTextBox.Text = "1.5"
+            frm.PrintHeightTextBox.Text = "1"
+            For Each f In files
+                IO.File.Delete(f)
+                IO.Directory.CreateDirectory(f)
+            Next
+            Assert.Null(Record.Exception(Sub() frm.Button3.PerformClick()))
+            Assert.True(Pump(10, Function() Not frm.Timer1.Enabled))
+            Assert.Equal(code, Assert.Single(Exported(frm.ReportViewer3.LocalReport, "Items"))("ItemBarcode"))
+        Finally
+            For i = 0 To files.Length - 1
+                If IO.Directory.Exists(files(i)) Then IO.Directory.Delete(files(i))
+                If saved(i) IsNot Nothing Then IO.File.WriteAllBytes(files(i), saved(i))
+            Next
+            frm.Close()
+        End Try
+    End Sub
 End Class
