@@ -29,6 +29,7 @@ Partial Public Class ApplicationSettingsFrm
 
 skipma:
 
+        On Error GoTo -1
         On Error GoTo skipman
         Dim DirName2 As String = My.Application.Info.DirectoryPath
         Dim FileN2 As String = DirName2 & "\ManageItemList.dll"
@@ -44,6 +45,7 @@ skipma:
         write2.Close()
 skipman:
 
+        On Error GoTo -1
         On Error GoTo skipman2
         Dim DirName3 As String = My.Application.Info.DirectoryPath
         Dim FileN3 As String = DirName3 & "\TransactionsDateSelection.dll"
@@ -59,6 +61,7 @@ skipman:
         write3.Close()
 skipman2:
 
+        On Error GoTo -1
         On Error GoTo skipman3
         Dim DirName9 As String = My.Application.Info.DirectoryPath
         Dim FileN9 As String = DirName9 & "\AppInterface.dll"

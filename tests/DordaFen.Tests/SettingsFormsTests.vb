@@ -105,4 +105,37 @@ Public Class SettingsFormsTests
         End Try
     End Sub
 
+    ' Settings > Application Settings, the General tab's Save where the auto backup and item list
+    ' settings files can't be written (a folder of each name stands in its place): both are
+    ' skipped and the company row is still saved.
+    <Fact>
+    Public Sub ApplicationSettingsSavesWhenItsSettingsFilesCannotBeWritten()
+        KeepingSettingsFiles(Sub()
+                                 Dim main = OpenMain()
+                                 main.ApplicationSettingsToolStripMenuItem.PerformClick()
+                                 Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
+                                 Pump(2, Function() frm.Visible)
+                                 Dim id = CType(frm.CompanyTBLBindingSource.Current, DataRowView)("ComID")
+                                 Dim before = Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComID = @p0", id)
+                                 Dim dir = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+                                 Dim folders = {"AutoBackup.dll", "ManageItemList.dll"}.Select(Function(f) IO.Path.Combine(dir, f)).ToArray()
+                                 Try
+                                     frm.CmbDesimal.SelectedItem = "00"
+                                     frm.TabControl1.SelectedTab = frm.TabPage3
+                                     Pump(0.3)
+                                     For Each f In folders
+                                         IO.File.Delete(f)
+                                         IO.Directory.CreateDirectory(f)
+                                     Next
+                                     WithoutRestart(Sub() Record.Exception(Sub() frm.Button19.PerformClick()))
+                                     Assert.Equal("n2", Scalar("SELECT ComDesimalPls FROM CompanyTBL WHERE ComID = @p0", id))
+                                 Finally
+                                     For Each f In folders.Where(Function(x) IO.Directory.Exists(x))
+                                         IO.Directory.Delete(f)
+                                     Next
+                                     Scalar("UPDATE CompanyTBL SET ComDesimalPls = @p0 WHERE ComID = @p1", before, id)
+                                     frm.Close()
+                                 End Try
+                             End Sub)
+    End Sub
 End Class
