@@ -94,7 +94,8 @@ Partial Public Class InvoiceFrm
         End If
 
         ' Use the voucher name to create a subfolder for saving bills
-        Dim folderName As String = VcNameTxt.Text
+        ' Characters a file name can't hold become "_", so the name stays one folder inside Documents.
+        Dim folderName As String = String.Join("_", VcNameTxt.Text.Split(Path.GetInvalidFileNameChars()))
         ' An empty voucher name makes this path equal to documentsPath, so the PDF lands directly
         ' in Documents.
         Dim subFolderPath As String = Path.Combine(documentsPath, folderName)
@@ -113,7 +114,8 @@ Partial Public Class InvoiceFrm
 
             ' For voucher 12 and invoice 345 the name ends in "12-345.pdf"; the date part is
             ' always dd-MM-yyyy.
-            Dim fileName As String = $"{LedName} {InvoiceDate} {VchNo}-{InvoiceNumber}.pdf" ' Customize the file name as needed
+            ' Characters a file name can't hold, such as a slash in the ledger name, become "_".
+            Dim fileName As String = String.Join("_", $"{LedName} {InvoiceDate} {VchNo}-{InvoiceNumber}.pdf".Split(Path.GetInvalidFileNameChars())) ' Customize the file name as needed
             ' The same ledger, date and numbers give the same path, so exporting again overwrites
             ' the earlier PDF.
             Dim savePath As String = Path.Combine(subFolderPath, fileName)

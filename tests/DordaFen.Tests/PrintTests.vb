@@ -151,10 +151,10 @@ Public Class PrintTests
     End Sub
 
     ' Saves a Sales bill with print mode "Show Print Preview" and runs the action on the preview.
-    Private Shared Sub WithPreview(action As Action(Of Global.DordaFen.InvoiceFrm))
+    Private Shared Sub WithPreview(action As Action(Of Global.DordaFen.InvoiceFrm), Optional party As String = Nothing)
         EnsureCompany()
         Dim item = NewItem(40, 100)
-        Dim party = NewParty("Customer")
+        If party Is Nothing Then party = NewParty("Customer")
         StockIn(item, 10)
         VExec("UPDATE VoucherSettingTBL SET PrintMode = 'Show Print Preview' WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch)
         Dim forms = Global.DordaFen.My.MyProject.Forms
@@ -183,5 +183,22 @@ Public Class PrintTests
     Private Shared Sub PressKey(target As Control, key As Keys)
         Dim msg = Message.Create(target.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
         GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {msg})
+    End Sub
+
+    ' C17: the preview's WhatsApp share of a bill whose customer's name holds a slash saves the
+    ' bill's PDF in the voucher's folder under Documents.
+    <Fact>
+    Public Sub PreviewShareSavesThePdfOfACustomerWithASlashInTheName()
+        EnsureCompany()
+        Dim party = NewParty("Customer")
+        VExec("UPDATE LedgerHeadTbl SET LedName = @p0 WHERE LedName = @p1", party & " A/B", party)
+        WithPreview(Sub(preview)
+                        Dim folder = IO.Path.Combine(Application.StartupPath, "Documents", preview.VcNameTxt.Text)
+                        preview.send.PerformClick()
+                        Pump(0.5)
+                        Dim pdfs = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, party & "*.pdf"), {})
+                        Array.ForEach(pdfs, Sub(f) IO.File.Delete(f))
+                        Assert.Single(pdfs)
+                    End Sub, party & " A/B")
     End Sub
 End Class
