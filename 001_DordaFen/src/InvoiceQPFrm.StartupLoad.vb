@@ -34,12 +34,11 @@ Partial Public Class InvoiceQPFrm
         ' Cleared first because the list is rebuilt from disk each time this handler runs. Without
         ' the clear, a repeated run would add every name twice.
         ComboBox2.Items.Clear()
-        ' The folder is taken relative to the process's current directory. The saved settings
-        ' below come from My.Application.Info.DirectoryPath, and the two differ if the program was
-        ' started from another working directory. Directory.GetFiles throws when the folder does
-        ' not exist, and no On Error handler is active yet. The exception then leaves the handler
-        ' before Timer1 is switched off.
-        Dim rptdirectory As String = System.Environment.CurrentDirectory & "\Templates\Invoices"
+        ' The folder is taken from the program's own folder, as are the saved settings below, so
+        ' a start from another working directory finds it too. Directory.GetFiles throws when the
+        ' folder does not exist, and no On Error handler is active yet. The exception then leaves
+        ' the handler before Timer1 is switched off.
+        Dim rptdirectory As String = My.Application.Info.DirectoryPath & "\Templates\Invoices"
         ' Every file in the folder is listed, whatever its extension, in the order GetFiles
         ' returns them, which is not guaranteed to be sorted.
         Dim rptname() As String = Directory.GetFiles(rptdirectory)

@@ -201,4 +201,27 @@ Public Class PrintTests
                         Assert.Single(pdfs)
                     End Sub, party & " A/B")
     End Sub
+
+    ' C17: the quick print form, opened while the program runs from another start folder (a
+    ' shortcut's), lists the invoice templates beside the program and finishes its load once.
+    <Fact>
+    Public Sub QuickPrintFormListsTheTemplatesFromAnotherStartFolder()
+        EnsureCompany()
+        MainWindow.Open()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        Dim startDir = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            Dim quick = forms.InvoiceQPFrm
+            quick.VcNameTxt.Text = "Sales"
+            quick.VcNoTxt.Text = "1"
+            quick.Timer1.Enabled = True
+            quick.Show()
+            Assert.True(Pump(5, Function() Not quick.Timer1.Enabled), "the load repeats: " & String.Join("|", Errors))
+            Assert.Contains("Standard", quick.ComboBox2.Items.Cast(Of String)())
+        Finally
+            Environment.CurrentDirectory = startDir
+            If forms.InvoiceQPFrm.Visible Then forms.InvoiceQPFrm.Close()
+        End Try
+    End Sub
 End Class
