@@ -98,9 +98,10 @@ Partial Public Class BarcodeFrm4
         '''''''''''''''''Barcode Style load'''''''''''''''''''''''''''''
 On Error GoTo L0
         Me.ComboBox2.Items.Clear()
-        ' The template list comes from the current directory. Each file name without its extension
-        ' becomes a choice that Button3 later turns back into a .rdlc path.
-        Dim folderPath As String = Environment.CurrentDirectory & "\Templates\Barcodes"
+        ' The template list comes from the program's folder, where Button3 reads the template. Each
+        ' file name without its extension becomes a choice that Button3 later turns back into a
+        ' .rdlc path.
+        Dim folderPath As String = My.Application.Info.DirectoryPath & "\Templates\Barcodes"
         For Each strFile As String In System.IO.Directory.GetFiles(folderPath)
             ComboBox2.Items.Add(Path.GetFileNameWithoutExtension(strFile))
         Next

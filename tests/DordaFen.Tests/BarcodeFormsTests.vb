@@ -198,4 +198,25 @@ Public Class BarcodeFormsTests
             voucher.Close()
         End Try
     End Sub
+
+    ' Sales voucher, a line's Barcode Print while the program runs from another start folder (a
+    ' shortcut's): the label form lists the barcode templates beside the program.
+    <Fact>
+    Public Sub BarcodeFrm4_ListsTheTemplatesFromAnotherStartFolder()
+        Dim item = NewItem(30D, 50D)
+        Dim voucher = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+        Dim startDir = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        AddLine(voucher, item, 2D)
+        voucher.BarcodePrintToolStripMenuItem.PerformClick()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm4
+        Try
+            Assert.True(Pump(3, Function() frm.Visible))
+            Assert.Contains("Standard", frm.ComboBox2.Items.Cast(Of String)())
+        Finally
+            Environment.CurrentDirectory = startDir
+            frm.Close()
+            voucher.Close()
+        End Try
+    End Sub
 End Class
