@@ -192,7 +192,7 @@ Partial Public Class FinanceReportFrm
                             ' ledgers whose path ends at the picked depth, so ledgers filed under
                             ' deeper groups are not listed here. The three blocks below apply the
                             ' same rule at depths 2, 3 and 4.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value = "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) = "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim textWithCharacter As String = row.Cells(2).Value
                                 Dim textWithoutCharacter As String = row.Cells(2).Value
                                 ' For the ledger rows only the signed text in textWithCharacter is
@@ -245,7 +245,7 @@ Partial Public Class FinanceReportFrm
                     ' Same listing for ledgers whose path ends at the main-group level.
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                         For Each row As DataGridViewRow In Me.LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim textWithCharacter As String = row.Cells(2).Value
                                 Dim textWithoutCharacter As String = row.Cells(2).Value
                                 Dim firstLetter As String = Microsoft.VisualBasic.Left(textWithCharacter, 1)
@@ -285,7 +285,7 @@ Partial Public Class FinanceReportFrm
                     ' Same listing for ledgers whose path ends at the group level.
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
                         For Each row As DataGridViewRow In Me.LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim textWithCharacter As String = row.Cells(2).Value
                                 Dim textWithoutCharacter As String = row.Cells(2).Value
                                 Dim firstLetter As String = Microsoft.VisualBasic.Left(textWithCharacter, 1)
@@ -325,7 +325,7 @@ Partial Public Class FinanceReportFrm
                     ' Same listing for ledgers filed under all four levels.
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
                         For Each row As DataGridViewRow In Me.LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value <> "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) <> "" Then
                                 Dim textWithCharacter As String = row.Cells(2).Value
                                 Dim textWithoutCharacter As String = row.Cells(2).Value
                                 Dim firstLetter As String = Microsoft.VisualBasic.Left(textWithCharacter, 1)

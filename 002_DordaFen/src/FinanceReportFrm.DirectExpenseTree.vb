@@ -195,7 +195,7 @@ Partial Class FinanceReportFrm
                             ' Only ledgers classified to exactly this depth are listed. At level
                             ' 1, cell 7 must be filled and cells 8 to 10 empty, so ledgers filed
                             ' under a deeper group are left out here.
-                            If rw.Cells(7).Value <> "" And rw.Cells(8).Value = "" And rw.Cells(9).Value = "" And rw.Cells(10).Value = "" Then
+                            If Convert.ToString(rw.Cells(7).Value) <> "" And Convert.ToString(rw.Cells(8).Value) = "" And Convert.ToString(rw.Cells(9).Value) = "" And Convert.ToString(rw.Cells(10).Value) = "" Then
                                 Dim abc As String
                                 Dim ghj As String
                                 abc = rw.Cells(2).Value
@@ -279,7 +279,7 @@ Partial Class FinanceReportFrm
                         For Each rw As DataGridViewRow In LedgerHeadTblDataGridView.Rows
                             ' Same exact-depth rule for level 2: cells 7 and 8 filled, cells 9 and
                             ' 10 empty.
-                            If rw.Cells(7).Value <> "" And rw.Cells(8).Value <> "" And rw.Cells(9).Value = "" And rw.Cells(10).Value = "" Then
+                            If Convert.ToString(rw.Cells(7).Value) <> "" And Convert.ToString(rw.Cells(8).Value) <> "" And Convert.ToString(rw.Cells(9).Value) = "" And Convert.ToString(rw.Cells(10).Value) = "" Then
 
                                 Dim abc As String
                                 Dim ghj As String
@@ -346,7 +346,7 @@ Partial Class FinanceReportFrm
                         For Each rw As DataGridViewRow In LedgerHeadTblDataGridView.Rows
                             ' Same exact-depth rule for level 3: cells 7 to 9 filled, cell 10
                             ' empty.
-                            If rw.Cells(7).Value <> "" And rw.Cells(8).Value <> "" And rw.Cells(9).Value <> "" And rw.Cells(10).Value = "" Then
+                            If Convert.ToString(rw.Cells(7).Value) <> "" And Convert.ToString(rw.Cells(8).Value) <> "" And Convert.ToString(rw.Cells(9).Value) <> "" And Convert.ToString(rw.Cells(10).Value) = "" Then
 
                                 Dim abc As String
                                 Dim ghj As String
@@ -412,7 +412,7 @@ Partial Class FinanceReportFrm
 
                         For Each rw As DataGridViewRow In LedgerHeadTblDataGridView.Rows
                             ' Level 4 takes ledgers with all of cells 7 to 10 filled.
-                            If rw.Cells(7).Value <> "" And rw.Cells(8).Value <> "" And rw.Cells(9).Value <> "" And rw.Cells(10).Value <> "" Then
+                            If Convert.ToString(rw.Cells(7).Value) <> "" And Convert.ToString(rw.Cells(8).Value) <> "" And Convert.ToString(rw.Cells(9).Value) <> "" And Convert.ToString(rw.Cells(10).Value) <> "" Then
 
                                 Dim abc As String
                                 Dim ghj As String

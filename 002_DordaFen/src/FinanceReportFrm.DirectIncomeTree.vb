@@ -175,7 +175,7 @@ Partial Public Class FinanceReportFrm
                             ' 10 are listed. Rows filled further down are left to their own deeper
                             ' node. A row whose cells are all Nothing fails the first test,
                             ' because Nothing compares equal to "".
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value = "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) = "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim numone As String
                                 Dim result As String
                                 Dim mystr As String
@@ -251,7 +251,7 @@ Partial Public Class FinanceReportFrm
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
                             ' Same listing as the loop above, for second-level selections: cells 7
                             ' and 8 filled, 9 and 10 empty.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 Dim numone As String
                                 Dim result As String
@@ -313,7 +313,7 @@ Partial Public Class FinanceReportFrm
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
                             ' Same listing for third-level selections: cells 7 to 9 filled, 10
                             ' empty.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 Dim numone As String
                                 Dim result As String
@@ -375,7 +375,7 @@ Partial Public Class FinanceReportFrm
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
                             ' Same listing for fourth-level selections: all of cells 7 to 10
                             ' filled.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value <> "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) <> "" Then
 
                                 Dim numone As String
                                 Dim result As String

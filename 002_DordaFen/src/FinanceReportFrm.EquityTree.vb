@@ -184,7 +184,7 @@ Partial Public Class FinanceReportFrm
                             ' the selected depth. A head that also has a deeper cell filled is
                             ' skipped here, so it appears only when its own deeper group is
                             ' selected.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value = "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) = "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim amountText As String = row.Cells(2).Value
                                 Dim val2 As String = row.Cells(2).Value
                                 ' A leading "-" marks a negative amount. Replace removes every
@@ -253,7 +253,7 @@ Partial Public Class FinanceReportFrm
                     End If
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim amountText As String = row.Cells(2).Value
                                 Dim val2 As String = row.Cells(2).Value
                                 Dim MyCharacter As String = Strings.Left(amountText, 1)
@@ -310,7 +310,7 @@ Partial Public Class FinanceReportFrm
 
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) = "" Then
                                 Dim amountText As String = row.Cells(2).Value
                                 Dim val2 As String = row.Cells(2).Value
                                 Dim MyCharacter As String = Strings.Left(amountText, 1)
@@ -366,7 +366,7 @@ Partial Public Class FinanceReportFrm
 
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value <> "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) <> "" Then
                                 Dim amountText As String = row.Cells(2).Value
                                 Dim val2 As String = row.Cells(2).Value
                                 Dim MyCharacter As String = Strings.Left(amountText, 1)

@@ -200,7 +200,7 @@ Partial Public Class FinanceReportFrm
                             ' Takes only ledger heads whose cells 7 to 10 are filled to exactly
                             ' the selected depth, so heads under a deeper sub-group are not listed
                             ' again at the parent level.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value = "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) = "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 Dim originalstring1 As String = row.Cells(2).Value
                                 Dim originalstring2 As String = row.Cells(2).Value
@@ -274,7 +274,7 @@ Partial Public Class FinanceReportFrm
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
 
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 Dim originalstring1 As String = row.Cells(2).Value
                                 Dim originalstring2 As String = row.Cells(2).Value
@@ -334,7 +334,7 @@ Partial Public Class FinanceReportFrm
                     ' empty.
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 Dim originalstring1 As String = row.Cells(2).Value
                                 Dim originalstring2 As String = row.Cells(2).Value
@@ -392,7 +392,7 @@ Partial Public Class FinanceReportFrm
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
 
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value <> "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) <> "" Then
 
                                 Dim originalstring1 As String = row.Cells(2).Value
                                 Dim originalstring2 As String = row.Cells(2).Value

@@ -207,7 +207,7 @@ Partial Public Class FinanceReportFrm
                             ' selected depth, so ledgers filed under a deeper group are left out
                             ' here. A Nothing cell compares equal to empty text in this
                             ' comparison, so unset cells count as empty.
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value = "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) = "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 ' Access cell values in the row
 
@@ -300,7 +300,7 @@ Partial Public Class FinanceReportFrm
 
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
 
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value = "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) = "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 ' Access cell values in the row
 
@@ -375,7 +375,7 @@ Partial Public Class FinanceReportFrm
 
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
 
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value = "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) = "" Then
 
                                 ' Access cell values in the row
 
@@ -450,7 +450,7 @@ Partial Public Class FinanceReportFrm
 
                         For Each row As DataGridViewRow In LedgerHeadTblDataGridView.Rows
 
-                            If row.Cells(7).Value <> "" And row.Cells(8).Value <> "" And row.Cells(9).Value <> "" And row.Cells(10).Value <> "" Then
+                            If Convert.ToString(row.Cells(7).Value) <> "" And Convert.ToString(row.Cells(8).Value) <> "" And Convert.ToString(row.Cells(9).Value) <> "" And Convert.ToString(row.Cells(10).Value) <> "" Then
 
                                 ' Access cell values in the row
 

@@ -197,7 +197,7 @@ Partial Public Class FinanceReportFrm
                             ' blank below it. So only ledgers sitting directly at this level are
                             ' listed; ledgers under a child group appear only when that child is
                             ' selected. A Nothing value compares equal to "" here.
-                            If dr.Cells(7).Value <> "" And dr.Cells(8).Value = "" And dr.Cells(9).Value = "" And dr.Cells(10).Value = "" Then
+                            If Convert.ToString(dr.Cells(7).Value) <> "" And Convert.ToString(dr.Cells(8).Value) = "" And Convert.ToString(dr.Cells(9).Value) = "" And Convert.ToString(dr.Cells(10).Value) = "" Then
                                 Dim data As String
                                 data = dr.Cells(2).Value
                                 Dim po As String = dr.Cells(2).Value
@@ -275,7 +275,7 @@ Partial Public Class FinanceReportFrm
 
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text = "" And TextBox4.Text = "" Then
                         For Each dr As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If dr.Cells(7).Value <> "" And dr.Cells(8).Value <> "" And dr.Cells(9).Value = "" And dr.Cells(10).Value = "" Then
+                            If Convert.ToString(dr.Cells(7).Value) <> "" And Convert.ToString(dr.Cells(8).Value) <> "" And Convert.ToString(dr.Cells(9).Value) = "" And Convert.ToString(dr.Cells(10).Value) = "" Then
                                 Dim data As String
                                 data = dr.Cells(2).Value
                                 Dim po As String = dr.Cells(2).Value
@@ -338,7 +338,7 @@ Partial Public Class FinanceReportFrm
 
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text = "" Then
                         For Each dr As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If dr.Cells(7).Value <> "" And dr.Cells(8).Value <> "" And dr.Cells(9).Value <> "" And dr.Cells(10).Value = "" Then
+                            If Convert.ToString(dr.Cells(7).Value) <> "" And Convert.ToString(dr.Cells(8).Value) <> "" And Convert.ToString(dr.Cells(9).Value) <> "" And Convert.ToString(dr.Cells(10).Value) = "" Then
                                 Dim data As String
                                 data = dr.Cells(2).Value
                                 Dim po As String = dr.Cells(2).Value
@@ -399,7 +399,7 @@ Partial Public Class FinanceReportFrm
 
                     If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
                         For Each dr As DataGridViewRow In LedgerHeadTblDataGridView.Rows
-                            If dr.Cells(7).Value <> "" And dr.Cells(8).Value <> "" And dr.Cells(9).Value <> "" And dr.Cells(10).Value <> "" Then
+                            If Convert.ToString(dr.Cells(7).Value) <> "" And Convert.ToString(dr.Cells(8).Value) <> "" And Convert.ToString(dr.Cells(9).Value) <> "" And Convert.ToString(dr.Cells(10).Value) <> "" Then
 
                                 Dim data As String
                                 data = dr.Cells(2).Value

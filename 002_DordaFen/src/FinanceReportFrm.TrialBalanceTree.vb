@@ -219,7 +219,7 @@ Partial Public Class FinanceReportFrm
                         ' Requiring the deeper cells to be empty keeps only ledgers attached
                         ' directly to the title. A ledger inside a child group appears only when
                         ' that child node is selected.
-                        If Row8.Cells(7).Value <> "" And Row8.Cells(8).Value = "" And Row8.Cells(9).Value = "" And Row8.Cells(10).Value = "" Then
+                        If Convert.ToString(Row8.Cells(7).Value) <> "" And Convert.ToString(Row8.Cells(8).Value) = "" And Convert.ToString(Row8.Cells(9).Value) = "" And Convert.ToString(Row8.Cells(10).Value) = "" Then
 
                             Dim string1 As String
                             Dim string2 As String
@@ -357,7 +357,7 @@ Partial Public Class FinanceReportFrm
 
                         ' Same depth test as level 1, one step down: the main group must be set
                         ' while group and subgroup stay empty.
-                        If Row9.Cells(7).Value <> "" And Row9.Cells(8).Value <> "" And Row9.Cells(9).Value = "" And Row9.Cells(10).Value = "" Then
+                        If Convert.ToString(Row9.Cells(7).Value) <> "" And Convert.ToString(Row9.Cells(8).Value) <> "" And Convert.ToString(Row9.Cells(9).Value) = "" And Convert.ToString(Row9.Cells(10).Value) = "" Then
 
 
                             Dim string1 As String
@@ -484,7 +484,7 @@ Partial Public Class FinanceReportFrm
 
                         ' Level 3 takes ledgers with title, main group and group set and no
                         ' subgroup.
-                        If Row10.Cells(7).Value <> "" And Row10.Cells(8).Value <> "" And Row10.Cells(9).Value <> "" And Row10.Cells(10).Value = "" Then
+                        If Convert.ToString(Row10.Cells(7).Value) <> "" And Convert.ToString(Row10.Cells(8).Value) <> "" And Convert.ToString(Row10.Cells(9).Value) <> "" And Convert.ToString(Row10.Cells(10).Value) = "" Then
 
                             Dim string1 As String
                             Dim string2 As String
@@ -612,7 +612,7 @@ Partial Public Class FinanceReportFrm
 
                         ' Level 4 takes ledgers with all four path cells set; the filter has
                         ' already pinned them to this subgroup.
-                        If Row11.Cells(7).Value <> "" And Row11.Cells(8).Value <> "" And Row11.Cells(9).Value <> "" And Row11.Cells(10).Value <> "" Then
+                        If Convert.ToString(Row11.Cells(7).Value) <> "" And Convert.ToString(Row11.Cells(8).Value) <> "" And Convert.ToString(Row11.Cells(9).Value) <> "" And Convert.ToString(Row11.Cells(10).Value) <> "" Then
 
                             Dim string1 As String
                             Dim string2 As String

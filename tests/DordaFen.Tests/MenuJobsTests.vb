@@ -291,4 +291,22 @@ Public Class MenuJobsTests
             main.CompanyTBLTableAdapter.Fill(main.DordaFenDBDataSet.CompanyTBL)
         End Try
     End Sub
+
+    ' A ledger whose group and subgroup are NULL in the database is listed under its main group
+    ' on the profit and loss statement.
+    <Fact>
+    Public Sub ProfitAndLossListsALedgerWithoutGroup()
+        Dim ledger = ChartLedger({"INCOME / REVENUE", "Operating Revenue", ""}, 0D, 120D)
+        AccountsData.Exec("UPDATE LedgerHeadTbl SET LED_GROUP = NULL, LED_SUBGROUP = NULL WHERE LedName = @p0", ledger)
+        Dim main = AccountingTests.OpenMain()
+        main.TrialBalanceNewBetaReleaseToolStripMenuItem.PerformClick()
+        Dim frm = Forms.FinanceReportFrm
+        Pump(1)
+        frm.StartDate.Value = Date.Today
+        frm.EndDate.Value = Date.Today
+        frm.BranchCombo.SelectedIndex = frm.BranchCombo.FindStringExact(Branch)
+        frm.PLRadio.Checked = True
+        Assert.True(Pump(60, Function() Shows(frm.PandLVerticalTBLBindingSource, ledger)), String.Join("|", Errors))
+        frm.Close()
+    End Sub
 End Class
