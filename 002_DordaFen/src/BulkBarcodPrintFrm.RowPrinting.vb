@@ -15,7 +15,7 @@ Partial Public Class BulkBarcodPrintFrm
 
         For Each row As Object In rows
             cancellationToken.ThrowIfCancellationRequested()
-            Dim itemCode = PrintRowText(row.RowData, "ItemCode")
+            Dim itemCode = PrintRowText(row.RowData, "MItemCode")
 
             Dim printRow = Await Task.Run(Function()
 
@@ -51,6 +51,7 @@ Partial Public Class BulkBarcodPrintFrm
                                           End Function, cancellationToken)
 
             cancellationToken.ThrowIfCancellationRequested()
+            Await Task.Run(Sub() Me.PrintRow(printRow, row.Copies, cancellationToken, NewBulkJobName(), printSubmission), cancellationToken)
 
         Next
         Catch ex As OperationCanceledException
