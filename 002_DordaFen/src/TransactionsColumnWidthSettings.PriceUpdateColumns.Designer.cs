@@ -51,9 +51,9 @@ namespace DordaFen
 		}
 		else
 		{
-			custom2chk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize2TextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70], WCustomize2TextBox.Text);
+			custom2chk.Checked = true;
 		}
 	}
 
@@ -101,9 +101,9 @@ namespace DordaFen
 		}
 		else
 		{
-			custom3chk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize3TextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71], WCustomize3TextBox.Text);
+			custom3chk.Checked = true;
 		}
 	}
 
@@ -151,9 +151,9 @@ namespace DordaFen
 		}
 		else
 		{
-			Retailperchk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPricePerTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96], WUpdRetailPricePerTextBox.Text);
+			Retailperchk.Checked = true;
 		}
 	}
 
@@ -201,9 +201,9 @@ namespace DordaFen
 		}
 		else
 		{
-			retailamtchk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPriceAmtTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97], WUpdRetailPriceAmtTextBox.Text);
+			retailamtchk.Checked = true;
 		}
 	}
 
@@ -251,9 +251,9 @@ namespace DordaFen
 		}
 		else
 		{
-			whperchk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePricePerTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98], WUpdWholesalePricePerTextBox.Text);
+			whperchk.Checked = true;
 		}
 	}
 
@@ -301,9 +301,9 @@ namespace DordaFen
 		}
 		else
 		{
-			wholesaleamtchk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePriceAmtTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99], WUpdWholesalePriceAmtTextBox.Text);
+			wholesaleamtchk.Checked = true;
 		}
 	}
 
@@ -351,9 +351,9 @@ namespace DordaFen
 		}
 		else
 		{
-			mrpper.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPPerTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100], WUpdMRPPerTextBox.Text);
+			mrpper.Checked = true;
 		}
 	}
 
@@ -401,9 +401,9 @@ namespace DordaFen
 		}
 		else
 		{
-			mrpchk.Checked = true;
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPAmtTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101], WUpdMRPAmtTextBox.Text);
+			mrpchk.Checked = true;
 		}
 	}
 
@@ -451,9 +451,9 @@ namespace DordaFen
 		}
 		else
 		{
-			chkotherlang.Checked = true;
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchDefLangTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2], WSearchDefLangTextBox.Text);
+			chkotherlang.Checked = true;
 		}
 	}
 
@@ -501,9 +501,9 @@ namespace DordaFen
 		}
 		else
 		{
-			chkitmcode.Checked = true;
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchItemCodeTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3], WSearchItemCodeTextBox.Text);
+			chkitmcode.Checked = true;
 		}
 	}
 
@@ -551,9 +551,9 @@ namespace DordaFen
 		}
 		else
 		{
-			chkbarcode.Checked = true;
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchBarcodeTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4], WSearchBarcodeTextBox.Text);
+			chkbarcode.Checked = true;
 		}
 	}
 
@@ -601,9 +601,9 @@ namespace DordaFen
 		}
 		else
 		{
-			chkcost.Checked = true;
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchCostTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11], WSearchCostTextBox.Text);
+			chkcost.Checked = true;
 		}
 	}
 
