@@ -42,12 +42,12 @@ Partial Public Class TransactionsColumnWidthSettings
 
         End If
         ' Reached both after the default above and when a width was already present. Ticked, the
-        ' text is reloaded from the column's real width, for example 100 just after the default.
-        ' Unticked, the text goes to 0, and TextChanged then hides the column.
+        ' text is applied to the column within its limits and stays as typed. Unticked, the text
+        ' goes to 0, and TextChanged then hides the column.
         If Not Val(WSearchWholeSaleTextBox.Text) = 0 Then
 
             If chkwholesale.Checked = True Then
-                WSearchWholeSaleTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(13).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(13), WSearchWholeSaleTextBox.Text)
             Else
                 WSearchWholeSaleTextBox.Text = 0
             End If
@@ -58,7 +58,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(13).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(13).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(13).Width = Val(WSearchWholeSaleTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(13), WSearchWholeSaleTextBox.Text)
         End If
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(13).Visible = False
         Else
             ' Turning Checked from False to True raises chkwholesale_CheckedChanged. That handler
-            ' writes the column's width, set just before, into this text box.
+            ' applies this box's text to the column again and leaves the text as typed.
             MainTransaction2.ItemHeadTblDataGridView.Columns(13).Visible = True
             SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(13), WSearchWholeSaleTextBox.Text)
             chkwholesale.Checked = True
@@ -94,7 +94,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WSearchMRPTextBox.Text) = 0 Then
 
             If chkmrp.Checked = True Then
-                WSearchMRPTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(14).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(14), WSearchMRPTextBox.Text)
             Else
                 WSearchMRPTextBox.Text = 0
             End If
@@ -103,7 +103,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(14).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(14).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(14).Width = Val(WSearchMRPTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(14), WSearchMRPTextBox.Text)
         End If
     End Sub
 
@@ -136,7 +136,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WCostRateTextBox.Text) = 0 Then
 
             If CostPriceChk.Checked = True Then
-                WCostRateTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(50).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(50), WCostRateTextBox.Text)
             Else
                 WCostRateTextBox.Text = 0
             End If
@@ -145,7 +145,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(50).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(50).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(50).Width = Val(WCostRateTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(50), WCostRateTextBox.Text)
         End If
     End Sub
 
@@ -178,7 +178,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WCostPlusTaxTextBox.Text) = 0 Then
 
             If CostPlusTaxChk.Checked = True Then
-                WCostPlusTaxTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(116).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(116), WCostPlusTaxTextBox.Text)
             Else
                 WCostPlusTaxTextBox.Text = 0
             End If
@@ -187,7 +187,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(116).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(116).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(116).Width = Val(WCostPlusTaxTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(116), WCostPlusTaxTextBox.Text)
         End If
     End Sub
 
@@ -220,7 +220,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WFreeQtyTextBox.Text) = 0 Then
 
             If freeqtychk.Checked = True Then
-                WFreeQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(111).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(111), WFreeQtyTextBox.Text)
             Else
                 WFreeQtyTextBox.Text = 0
             End If
@@ -229,7 +229,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(111).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(111).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(111).Width = Val(WFreeQtyTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(111), WFreeQtyTextBox.Text)
         End If
     End Sub
 
@@ -262,7 +262,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WFreeAmtTextBox.Text) = 0 Then
 
             If freeamtchk.Checked = True Then
-                WFreeAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(112).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(112), WFreeAmtTextBox.Text)
             Else
                 WFreeAmtTextBox.Text = 0
             End If
@@ -271,7 +271,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(112).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(112).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(112).Width = Val(WFreeAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(112), WFreeAmtTextBox.Text)
         End If
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WEmployeeTextBox.Text) = 0 Then
 
             If EmployeeChk.Checked = True Then
-                WEmployeeTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(10).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(10), WEmployeeTextBox.Text)
             Else
                 WEmployeeTextBox.Text = 0
             End If
@@ -313,7 +313,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(10).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(10).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(10).Width = Val(WEmployeeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(10), WEmployeeTextBox.Text)
         End If
     End Sub
 
@@ -347,7 +347,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WLineDescriptionTextBox.Text) = 0 Then
 
             If LineDiscChk.Checked = True Then
-                WLineDescriptionTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(56).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(56), WLineDescriptionTextBox.Text)
             Else
                 WLineDescriptionTextBox.Text = 0
             End If
@@ -356,7 +356,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(56).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(56).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(56).Width = Val(WLineDescriptionTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(56), WLineDescriptionTextBox.Text)
         End If
     End Sub
 
@@ -389,7 +389,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WStockLocationTextBox.Text) = 0 Then
 
             If StockLocChk.Checked = True Then
-                WStockLocationTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(76).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(76), WStockLocationTextBox.Text)
             Else
                 WStockLocationTextBox.Text = 0
             End If
@@ -398,7 +398,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(76).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(76).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(76).Width = Val(WStockLocationTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(76), WStockLocationTextBox.Text)
         End If
     End Sub
 
@@ -431,9 +431,9 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WPictureTextBox.Text) = 0 Then
 
             If PictureChk.Checked = True Then
-                ' The text is reloaded from column 129 only. Column 130 is set from that same text
+                ' The text is applied to column 129 here. Column 130 is set from that same text
                 ' below, so both end up the same width.
-                WPictureTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(129).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(129), WPictureTextBox.Text)
             Else
                 WPictureTextBox.Text = 0
             End If
@@ -445,9 +445,9 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(130).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(129).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(129).Width = Val(WPictureTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(129), WPictureTextBox.Text)
             MainTransaction2.TransactionsTBLDataGridView.Columns(130).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(130).Width = Val(WPictureTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(130), WPictureTextBox.Text)
         End If
     End Sub
 
@@ -483,7 +483,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WLandingCostTextBox.Text) = 0 Then
 
             If LandingCostChk.Checked = True Then
-                WLandingCostTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(127).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(127), WLandingCostTextBox.Text)
             Else
                 WLandingCostTextBox.Text = 0
             End If
@@ -492,7 +492,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(127).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(127).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(127).Width = Val(WLandingCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(127), WLandingCostTextBox.Text)
         End If
     End Sub
 
@@ -525,7 +525,7 @@ Partial Public Class TransactionsColumnWidthSettings
         If Not Val(WAverageCostTextBox.Text) = 0 Then
 
             If AvgCostChk.Checked = True Then
-                WAverageCostTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(125).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(125), WAverageCostTextBox.Text)
             Else
                 WAverageCostTextBox.Text = 0
             End If
@@ -534,7 +534,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(125).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(125).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(125).Width = Val(WAverageCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(125), WAverageCostTextBox.Text)
         End If
     End Sub
 

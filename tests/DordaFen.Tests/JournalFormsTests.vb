@@ -212,6 +212,14 @@ Public Class JournalFormsTests
             settings.WBarCodeTextBox.Text = "80"
             Assert.Equal("80", settings.WBarCodeTextBox.Text)
             Assert.True(settings.BarcodeChk.Checked)
+            ' A width typed key by key into the unticked wholesale box stays as typed.
+            settings.chkwholesale.Checked = False
+            settings.WSearchWholeSaleTextBox.SelectAll()
+            For Each key In {"1", "5", "0"}
+                settings.WSearchWholeSaleTextBox.SelectedText = key
+            Next
+            Assert.Equal("150", settings.WSearchWholeSaleTextBox.Text)
+            Assert.Equal(150, frm.ItemHeadTblDataGridView.Columns(13).Width)
             settings.Close()
         Finally
             VExec("UPDATE VoucherSettingTBL SET WBarCode = @p1 WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch, before)
