@@ -8,7 +8,7 @@ Partial Public Class TransactionsColumnWidthSettings
     End Sub
 
     ''' <summary>
-    ''' Three steps, in this order: give a 0 box a starting width, then sync the box from the grid,
+    ''' Three steps, in this order: give a 0 box a starting width, then apply the box to the grid,
     ''' then apply the box to the column. A Text assignment that changes the text re-enters
     ''' WSnoTextBox_TextChanged, which already applies visibility and width, so the last step
     ''' repeats what that handler did.
@@ -25,13 +25,12 @@ Partial Public Class TransactionsColumnWidthSettings
             End If
         End If
 
-        ' This runs after the default step, so a fresh 50 reaches here too and is read back as 50.
-        ' When ticked, any nonzero box is replaced by the grid column's current width, so the
-        ' grid's width wins over what the box held. When unticked, 0 is written, which hides the
-        ' column through TextChanged.
+        ' This runs after the default step, so a fresh 50 reaches here too. When ticked, any
+        ' nonzero box is applied to the grid column within its limits and the box keeps what was
+        ' typed. When unticked, 0 is written, which hides the column through TextChanged.
         If Not Val(WSnoTextBox.Text) = 0 Then
             If SerialNochk.Checked = True Then
-                WSnoTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(14).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(14), WSnoTextBox.Text)
             Else
                 WSnoTextBox.Text = 0
             End If
@@ -43,7 +42,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(14).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(14).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(14).Width = Val(WSnoTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(14), WSnoTextBox.Text)
         End If
 
     End Sub
@@ -84,7 +83,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WDefLangTextBox.Text) = 0 Then
             If DefLangChk.Checked = True Then
-                WDefLangTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(16).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(16), WDefLangTextBox.Text)
             Else
                 WDefLangTextBox.Text = 0
             End If
@@ -94,7 +93,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(16).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(16).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(16).Width = Val(WDefLangTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(16), WDefLangTextBox.Text)
         End If
 
     End Sub
@@ -131,7 +130,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WItemCodeTextBox.Text) = 0 Then
             If ItemCodeChk.Checked = True Then
-                WItemCodeTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(17).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(17), WItemCodeTextBox.Text)
             Else
                 WItemCodeTextBox.Text = 0
             End If
@@ -141,7 +140,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(17).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(17).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(17).Width = Val(WItemCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(17), WItemCodeTextBox.Text)
         End If
 
     End Sub
@@ -178,7 +177,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WBarCodeTextBox.Text) = 0 Then
             If BarcodeChk.Checked = True Then
-                WBarCodeTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(18).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(18), WBarCodeTextBox.Text)
             Else
                 WBarCodeTextBox.Text = 0
             End If
@@ -188,7 +187,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(18).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(18).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(18).Width = Val(WBarCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(18), WBarCodeTextBox.Text)
         End If
 
     End Sub
@@ -225,7 +224,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WModeTextBox.Text) = 0 Then
             If Modechk.Checked = True Then
-                WModeTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(19).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(19), WModeTextBox.Text)
             Else
                 WModeTextBox.Text = 0
             End If
@@ -235,7 +234,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(19).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(19).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(19).Width = Val(WModeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(19), WModeTextBox.Text)
         End If
 
     End Sub
@@ -272,7 +271,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WUnitTextBox.Text) = 0 Then
             If UnitChk.Checked = True Then
-                WUnitTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(20).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(20), WUnitTextBox.Text)
             Else
                 WUnitTextBox.Text = 0
             End If
@@ -282,7 +281,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(20).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(20).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(20).Width = Val(WUnitTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(20), WUnitTextBox.Text)
         End If
 
     End Sub
@@ -319,7 +318,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WCategoryTextBox.Text) = 0 Then
             If CategoryChk.Checked = True Then
-                WCategoryTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(21).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(21), WCategoryTextBox.Text)
             Else
                 WCategoryTextBox.Text = 0
             End If
@@ -329,7 +328,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(21).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(21).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(21).Width = Val(WCategoryTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(21), WCategoryTextBox.Text)
         End If
 
     End Sub
@@ -366,7 +365,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WManufacurerTextBox.Text) = 0 Then
             If ManufacurerChk.Checked = True Then
-                WManufacurerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(22).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(22), WManufacurerTextBox.Text)
             Else
                 WManufacurerTextBox.Text = 0
             End If
@@ -376,7 +375,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(22).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(22).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(22).Width = Val(WManufacurerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(22), WManufacurerTextBox.Text)
         End If
 
     End Sub
@@ -413,7 +412,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WRackTextBox.Text) = 0 Then
             If RackChk.Checked = True Then
-                WRackTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(23).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(23), WRackTextBox.Text)
             Else
                 WRackTextBox.Text = 0
             End If
@@ -423,7 +422,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(23).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(23).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(23).Width = Val(WRackTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(23), WRackTextBox.Text)
         End If
 
     End Sub
@@ -460,7 +459,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WBatchCodeTextBox.Text) = 0 Then
             If BatchChk.Checked = True Then
-                WBatchCodeTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(24).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(24), WBatchCodeTextBox.Text)
             Else
                 WBatchCodeTextBox.Text = 0
             End If
@@ -470,7 +469,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(24).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(24).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(24).Width = Val(WBatchCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(24), WBatchCodeTextBox.Text)
         End If
 
     End Sub
@@ -508,7 +507,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WExpDateTextBox.Text) = 0 Then
             If ExpiryChk.Checked = True Then
-                WExpDateTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(25).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(25), WExpDateTextBox.Text)
             Else
                 WExpDateTextBox.Text = 0
             End If
@@ -518,7 +517,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(25).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(25).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(25).Width = Val(WExpDateTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(25), WExpDateTextBox.Text)
         End If
 
     End Sub
@@ -555,7 +554,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WTaxClassTextBox.Text) = 0 Then
             If TaxClassChk.Checked = True Then
-                WTaxClassTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(26).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(26), WTaxClassTextBox.Text)
             Else
                 WTaxClassTextBox.Text = 0
             End If
@@ -565,7 +564,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(26).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(26).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(26).Width = Val(WTaxClassTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(26), WTaxClassTextBox.Text)
         End If
 
     End Sub
@@ -602,7 +601,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WQtyTextBox.Text) = 0 Then
             If QtyChk.Checked = True Then
-                WQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(28).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(28), WQtyTextBox.Text)
             Else
                 WQtyTextBox.Text = 0
             End If
@@ -612,7 +611,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(28).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(28).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(28).Width = Val(WQtyTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(28), WQtyTextBox.Text)
         End If
 
     End Sub

@@ -24,12 +24,11 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Val(WLastCostTextBox.Text) <> 0 Then
             If LastCostChk.Checked = True Then
-                ' When the box already holds a non-zero width and the checkbox is checked, the
-                ' text is replaced with the grid column's current width, so the box shows what the
-                ' grid really has. For example, a box reading "150" next to a 120-wide column
-                ' becomes "120". Right after the step above, this reads back the 100 just applied,
-                ' so nothing changes.
-                WLastCostTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123).Width)
+                ' When the box already holds a non-zero width and the checkbox is checked, that
+                ' width is applied to the grid column within its limits and the box keeps the
+                ' text as typed. Right after the step above, this applies the 100 again, so
+                ' nothing changes.
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123), WLastCostTextBox.Text)
             Else
                 WLastCostTextBox.Text = 0
             End If
@@ -44,7 +43,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123).Visible = True
             ' Val returns a Double that is converted to Integer on assignment, so "150.6" gives
             ' 151. The width must be at least the column's MinimumWidth, or DataGridView throws.
-            MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123).Width = Val(WLastCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns.Item(123), WLastCostTextBox.Text)
 
         End If
 
@@ -417,7 +416,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Val(WSearchLastPCostTextBox.Text) <> 0 Then
             If LastPcostChk.Checked = True Then
-                WSearchLastPCostTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44), WSearchLastPCostTextBox.Text)
             Else
                 WSearchLastPCostTextBox.Text = 0
             End If
@@ -427,7 +426,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44).Width = Val(WSearchLastPCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(44), WSearchLastPCostTextBox.Text)
         End If
 
     End Sub
@@ -464,7 +463,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Val(WSearchAvgCostTextBox.Text) <> 0 Then
             If AvgPcostChk.Checked = True Then
-                WSearchAvgCostTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45), WSearchAvgCostTextBox.Text)
             Else
                 WSearchAvgCostTextBox.Text = 0
             End If
@@ -474,7 +473,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45).Width = Val(WSearchAvgCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(45), WSearchAvgCostTextBox.Text)
         End If
 
     End Sub
@@ -510,7 +509,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Val(WSearchLandedCostTextBox.Text) <> 0 Then
             If LandedCostChk.Checked = True Then
-                WSearchLandedCostTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46), WSearchLandedCostTextBox.Text)
             Else
                 WSearchLandedCostTextBox.Text = 0
             End If
@@ -520,7 +519,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46).Width = Val(WSearchLandedCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns.Item(46), WSearchLandedCostTextBox.Text)
         End If
 
     End Sub

@@ -22,14 +22,14 @@ Partial Public Class TransactionsColumnWidthSettings
             End If
         End If
         ' This block is also entered straight after the default above, since the box now holds
-        ' 100. While ticked, the box is rewritten from the column's current width, which
-        ' TextChanged has just set.
+        ' 100. While ticked, the box's width is applied to the column and the box keeps its
+        ' text.
         If Val(WCustomize2TextBox.Text) <> 0 Then
             If custom2chk.Checked Then
                 ' Columns are picked by position, not by name. Reordering or inserting grid
                 ' columns points these handlers at different columns, and an index past the column
                 ' count throws ArgumentOutOfRangeException.
-                WCustomize2TextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(70).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(70), WCustomize2TextBox.Text)
             Else
                 ' Unticking clears the box, and the TextChanged this raises hides the column. The
                 ' box keeps no width afterwards, so ticking again starts over at 100.
@@ -46,7 +46,7 @@ Partial Public Class TransactionsColumnWidthSettings
             ' to even, so 120.6 becomes 121. The Width setter throws ArgumentOutOfRangeException
             ' for values below the column's MinimumWidth or above 65536. That range includes
             ' negative input such as "-5", because Val gives -5 and that is not 0.
-            MainTransaction2.TransactionsTBLDataGridView.Columns(70).Width = Val(WCustomize2TextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(70), WCustomize2TextBox.Text)
         End If
     End Sub
 
@@ -62,7 +62,7 @@ Partial Public Class TransactionsColumnWidthSettings
         Else
             ' Setting Checked raises CheckedChanged only when the value actually changes. When it
             ' does, custom2chk_CheckedChanged runs after the Visible and Width lines below. That
-            ' handler rewrites this box from the width just set, which raises this handler again.
+            ' handler applies this box's width again and leaves its text as typed.
             MainTransaction2.TransactionsTBLDataGridView.Columns(70).Visible = True
             SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(70), WCustomize2TextBox.Text)
             custom2chk.Checked = True
@@ -82,7 +82,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WCustomize3TextBox.Text) <> 0 Then
             If custom3chk.Checked Then
-                WCustomize3TextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(71).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(71), WCustomize3TextBox.Text)
             Else
                 WCustomize3TextBox.Text = 0
             End If
@@ -91,7 +91,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(71).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(71).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(71).Width = Val(WCustomize3TextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(71), WCustomize3TextBox.Text)
         End If
     End Sub
 
@@ -123,7 +123,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WUpdRetailPricePerTextBox.Text) <> 0 Then
             If Retailperchk.Checked Then
-                WUpdRetailPricePerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(96).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(96), WUpdRetailPricePerTextBox.Text)
             Else
                 WUpdRetailPricePerTextBox.Text = 0
             End If
@@ -132,7 +132,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(96).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(96).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(96).Width = Val(WUpdRetailPricePerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(96), WUpdRetailPricePerTextBox.Text)
         End If
     End Sub
 
@@ -164,7 +164,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WUpdRetailPriceAmtTextBox.Text) <> 0 Then
             If retailamtchk.Checked Then
-                WUpdRetailPriceAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(97).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(97), WUpdRetailPriceAmtTextBox.Text)
             Else
                 WUpdRetailPriceAmtTextBox.Text = 0
             End If
@@ -173,7 +173,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(97).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(97).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(97).Width = Val(WUpdRetailPriceAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(97), WUpdRetailPriceAmtTextBox.Text)
         End If
     End Sub
 
@@ -205,7 +205,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WUpdWholesalePricePerTextBox.Text) <> 0 Then
             If whperchk.Checked Then
-                WUpdWholesalePricePerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(98).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(98), WUpdWholesalePricePerTextBox.Text)
             Else
                 WUpdWholesalePricePerTextBox.Text = 0
             End If
@@ -214,7 +214,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(98).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(98).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(98).Width = Val(WUpdWholesalePricePerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(98), WUpdWholesalePricePerTextBox.Text)
         End If
     End Sub
 
@@ -246,7 +246,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WUpdWholesalePriceAmtTextBox.Text) <> 0 Then
             If wholesaleamtchk.Checked Then
-                WUpdWholesalePriceAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(99).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(99), WUpdWholesalePriceAmtTextBox.Text)
             Else
                 WUpdWholesalePriceAmtTextBox.Text = 0
             End If
@@ -255,7 +255,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(99).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(99).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(99).Width = Val(WUpdWholesalePriceAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(99), WUpdWholesalePriceAmtTextBox.Text)
         End If
     End Sub
 
@@ -287,7 +287,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WUpdMRPPerTextBox.Text) <> 0 Then
             If mrpper.Checked Then
-                WUpdMRPPerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(100).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(100), WUpdMRPPerTextBox.Text)
             Else
                 WUpdMRPPerTextBox.Text = 0
             End If
@@ -296,7 +296,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(100).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(100).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(100).Width = Val(WUpdMRPPerTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(100), WUpdMRPPerTextBox.Text)
         End If
     End Sub
 
@@ -328,7 +328,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WUpdMRPAmtTextBox.Text) <> 0 Then
             If mrpchk.Checked Then
-                WUpdMRPAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(101).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(101), WUpdMRPAmtTextBox.Text)
             Else
                 WUpdMRPAmtTextBox.Text = 0
             End If
@@ -337,7 +337,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(101).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(101).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(101).Width = Val(WUpdMRPAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(101), WUpdMRPAmtTextBox.Text)
         End If
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class TransactionsColumnWidthSettings
             If chkotherlang.Checked Then
                 ' The width is read from ItemHeadTblDataGridView, the same grid the lines below
                 ' write to. Keep both in step if this pair moves to another grid.
-                WSearchDefLangTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(2).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(2), WSearchDefLangTextBox.Text)
             Else
                 WSearchDefLangTextBox.Text = 0
             End If
@@ -383,7 +383,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(2).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(2).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(2).Width = Val(WSearchDefLangTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(2), WSearchDefLangTextBox.Text)
         End If
     End Sub
 
@@ -416,7 +416,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WSearchItemCodeTextBox.Text) <> 0 Then
             If chkitmcode.Checked Then
-                WSearchItemCodeTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(3).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(3), WSearchItemCodeTextBox.Text)
             Else
                 WSearchItemCodeTextBox.Text = 0
             End If
@@ -425,7 +425,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(3).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(3).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(3).Width = Val(WSearchItemCodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(3), WSearchItemCodeTextBox.Text)
         End If
     End Sub
 
@@ -458,7 +458,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WSearchBarcodeTextBox.Text) <> 0 Then
             If chkbarcode.Checked Then
-                WSearchBarcodeTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(4).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(4), WSearchBarcodeTextBox.Text)
             Else
                 WSearchBarcodeTextBox.Text = 0
             End If
@@ -467,7 +467,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(4).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(4).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(4).Width = Val(WSearchBarcodeTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(4), WSearchBarcodeTextBox.Text)
         End If
     End Sub
 
@@ -499,7 +499,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WSearchCostTextBox.Text) <> 0 Then
             If chkcost.Checked Then
-                WSearchCostTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(11).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(11), WSearchCostTextBox.Text)
             Else
                 WSearchCostTextBox.Text = 0
             End If
@@ -508,7 +508,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(11).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(11).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(11).Width = Val(WSearchCostTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(11), WSearchCostTextBox.Text)
         End If
     End Sub
 
@@ -540,7 +540,7 @@ Partial Public Class TransactionsColumnWidthSettings
         End If
         If Val(WSearchRetailTextBox.Text) <> 0 Then
             If chkretail.Checked Then
-                WSearchRetailTextBox.Text = Val(MainTransaction2.ItemHeadTblDataGridView.Columns(12).Width)
+                SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(12), WSearchRetailTextBox.Text)
             Else
                 WSearchRetailTextBox.Text = 0
             End If
@@ -549,7 +549,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.ItemHeadTblDataGridView.Columns(12).Visible = False
         Else
             MainTransaction2.ItemHeadTblDataGridView.Columns(12).Visible = True
-            MainTransaction2.ItemHeadTblDataGridView.Columns(12).Width = Val(WSearchRetailTextBox.Text)
+            SetColumnWidth(MainTransaction2.ItemHeadTblDataGridView.Columns(12), WSearchRetailTextBox.Text)
         End If
     End Sub
 

@@ -22,7 +22,7 @@ Namespace Global.DordaFen
             ' back into the box. After the default above, the column is already 100 wide and the
             ' text stays "100". Unchecking writes 0 here, and TextChanged then hides the column.
             If Val(WRateTextBox.Text) <> 0 Then
-                If RateChk.Checked = True Then WRateTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(31).Width) Else WRateTextBox.Text = 0
+                If RateChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(31), WRateTextBox.Text) Else WRateTextBox.Text = 0
             End If
             ' This repeats what TextChanged does, because an assignment above that leaves the text
             ' unchanged raises no TextChanged.
@@ -30,7 +30,7 @@ Namespace Global.DordaFen
                 MainTransaction2.TransactionsTBLDataGridView.Columns(31).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(31).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(31).Width = Val(WRateTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(31), WRateTextBox.Text)
             End If
         End Sub
 
@@ -64,13 +64,13 @@ Namespace Global.DordaFen
                 If DiscountPerChk.Checked = True Then WDiscPerPerQtyTextBox.Text = 100 Else WDiscPerPerQtyTextBox.Text = 0
             End If
             If Val(WDiscPerPerQtyTextBox.Text) <> 0 Then
-                If DiscountPerChk.Checked = True Then WDiscPerPerQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(32).Width) Else WDiscPerPerQtyTextBox.Text = 0
+                If DiscountPerChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(32), WDiscPerPerQtyTextBox.Text) Else WDiscPerPerQtyTextBox.Text = 0
             End If
             If Val(WDiscPerPerQtyTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(32).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(32).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(32).Width = Val(WDiscPerPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(32), WDiscPerPerQtyTextBox.Text)
             End If
         End Sub
 
@@ -98,13 +98,13 @@ Namespace Global.DordaFen
                 If DiscountAmtChk.Checked = True Then WDiscAmtPerQtyTextBox.Text = 100 Else WDiscAmtPerQtyTextBox.Text = 0
             End If
             If Val(WDiscAmtPerQtyTextBox.Text) <> 0 Then
-                If DiscountAmtChk.Checked = True Then WDiscAmtPerQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(33).Width) Else WDiscAmtPerQtyTextBox.Text = 0
+                If DiscountAmtChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(33), WDiscAmtPerQtyTextBox.Text) Else WDiscAmtPerQtyTextBox.Text = 0
             End If
             If Val(WDiscAmtPerQtyTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(33).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(33).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(33).Width = Val(WDiscAmtPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(33), WDiscAmtPerQtyTextBox.Text)
             End If
         End Sub
 
@@ -131,13 +131,13 @@ Namespace Global.DordaFen
                 If TaxableChk.Checked = True Then WTaxablePerQtyTextBox.Text = 100 Else WTaxablePerQtyTextBox.Text = 0
             End If
             If Val(WTaxablePerQtyTextBox.Text) <> 0 Then
-                If TaxableChk.Checked = True Then WTaxablePerQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(34).Width) Else WTaxablePerQtyTextBox.Text = 0
+                If TaxableChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(34), WTaxablePerQtyTextBox.Text) Else WTaxablePerQtyTextBox.Text = 0
             End If
             If Val(WTaxablePerQtyTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(34).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(34).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(34).Width = Val(WTaxablePerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(34), WTaxablePerQtyTextBox.Text)
             End If
         End Sub
 
@@ -164,13 +164,13 @@ Namespace Global.DordaFen
                 If TaxAmtChk.Checked = True Then WTaxPerQtyTextBox.Text = 100 Else WTaxPerQtyTextBox.Text = 0
             End If
             If Val(WTaxPerQtyTextBox.Text) <> 0 Then
-                If TaxAmtChk.Checked = True Then WTaxPerQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(35).Width) Else WTaxPerQtyTextBox.Text = 0
+                If TaxAmtChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(35), WTaxPerQtyTextBox.Text) Else WTaxPerQtyTextBox.Text = 0
             End If
             If Val(WTaxPerQtyTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(35).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(35).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(35).Width = Val(WTaxPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(35), WTaxPerQtyTextBox.Text)
             End If
         End Sub
 
@@ -197,13 +197,13 @@ Namespace Global.DordaFen
                 If NetRateChk.Checked = True Then WWithTaxPerQtyTextBox.Text = 100 Else WWithTaxPerQtyTextBox.Text = 0
             End If
             If Val(WWithTaxPerQtyTextBox.Text) <> 0 Then
-                If NetRateChk.Checked = True Then WWithTaxPerQtyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(36).Width) Else WWithTaxPerQtyTextBox.Text = 0
+                If NetRateChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(36), WWithTaxPerQtyTextBox.Text) Else WWithTaxPerQtyTextBox.Text = 0
             End If
             If Val(WWithTaxPerQtyTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(36).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(36).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(36).Width = Val(WWithTaxPerQtyTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(36), WWithTaxPerQtyTextBox.Text)
             End If
         End Sub
 
@@ -230,13 +230,13 @@ Namespace Global.DordaFen
                 If SGSTPerchk.Checked = True Then WSGSTPerTextBox.Text = 100 Else WSGSTPerTextBox.Text = 0
             End If
             If Val(WSGSTPerTextBox.Text) <> 0 Then
-                If SGSTPerchk.Checked = True Then WSGSTPerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(37).Width) Else WSGSTPerTextBox.Text = 0
+                If SGSTPerchk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(37), WSGSTPerTextBox.Text) Else WSGSTPerTextBox.Text = 0
             End If
             If Val(WSGSTPerTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(37).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(37).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(37).Width = Val(WSGSTPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(37), WSGSTPerTextBox.Text)
             End If
         End Sub
 
@@ -263,13 +263,13 @@ Namespace Global.DordaFen
                 If SGSTAmtchk.Checked = True Then WSGSTAmtTextBox.Text = 100 Else WSGSTAmtTextBox.Text = 0
             End If
             If Val(WSGSTAmtTextBox.Text) <> 0 Then
-                If SGSTAmtchk.Checked = True Then WSGSTAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(38).Width) Else WSGSTAmtTextBox.Text = 0
+                If SGSTAmtchk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(38), WSGSTAmtTextBox.Text) Else WSGSTAmtTextBox.Text = 0
             End If
             If Val(WSGSTAmtTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(38).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(38).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(38).Width = Val(WSGSTAmtTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(38), WSGSTAmtTextBox.Text)
             End If
         End Sub
 
@@ -296,13 +296,13 @@ Namespace Global.DordaFen
                 If CGSTPerchk.Checked = True Then WCGSTPerTextBox.Text = 100 Else WCGSTPerTextBox.Text = 0
             End If
             If Val(WCGSTPerTextBox.Text) <> 0 Then
-                If CGSTPerchk.Checked = True Then WCGSTPerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(39).Width) Else WCGSTPerTextBox.Text = 0
+                If CGSTPerchk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(39), WCGSTPerTextBox.Text) Else WCGSTPerTextBox.Text = 0
             End If
             If Val(WCGSTPerTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(39).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(39).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(39).Width = Val(WCGSTPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(39), WCGSTPerTextBox.Text)
             End If
         End Sub
 
@@ -329,13 +329,13 @@ Namespace Global.DordaFen
                 If CGSTAmtChk.Checked = True Then WCGSTAmtTextBox.Text = 100 Else WCGSTAmtTextBox.Text = 0
             End If
             If Val(WCGSTAmtTextBox.Text) <> 0 Then
-                If CGSTAmtChk.Checked = True Then WCGSTAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(40).Width) Else WCGSTAmtTextBox.Text = 0
+                If CGSTAmtChk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(40), WCGSTAmtTextBox.Text) Else WCGSTAmtTextBox.Text = 0
             End If
             If Val(WCGSTAmtTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(40).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(40).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(40).Width = Val(WCGSTAmtTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(40), WCGSTAmtTextBox.Text)
             End If
         End Sub
 
@@ -362,13 +362,13 @@ Namespace Global.DordaFen
                 If IGSTperchk.Checked = True Then WIGSTPerTextBox.Text = 100 Else WIGSTPerTextBox.Text = 0
             End If
             If Val(WIGSTPerTextBox.Text) <> 0 Then
-                If IGSTperchk.Checked = True Then WIGSTPerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(41).Width) Else WIGSTPerTextBox.Text = 0
+                If IGSTperchk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(41), WIGSTPerTextBox.Text) Else WIGSTPerTextBox.Text = 0
             End If
             If Val(WIGSTPerTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(41).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(41).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(41).Width = Val(WIGSTPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(41), WIGSTPerTextBox.Text)
             End If
         End Sub
 
@@ -395,13 +395,13 @@ Namespace Global.DordaFen
                 If igistamtchk.Checked = True Then WIGSTAmtTextBox.Text = 100 Else WIGSTAmtTextBox.Text = 0
             End If
             If Val(WIGSTAmtTextBox.Text) <> 0 Then
-                If igistamtchk.Checked = True Then WIGSTAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(42).Width) Else WIGSTAmtTextBox.Text = 0
+                If igistamtchk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(42), WIGSTAmtTextBox.Text) Else WIGSTAmtTextBox.Text = 0
             End If
             If Val(WIGSTAmtTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(42).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(42).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(42).Width = Val(WIGSTAmtTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(42), WIGSTAmtTextBox.Text)
             End If
         End Sub
 
@@ -428,13 +428,13 @@ Namespace Global.DordaFen
                 If cessperchk.Checked = True Then WCESSPerTextBox.Text = 100 Else WCESSPerTextBox.Text = 0
             End If
             If Val(WCESSPerTextBox.Text) <> 0 Then
-                If cessperchk.Checked = True Then WCESSPerTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(43).Width) Else WCESSPerTextBox.Text = 0
+                If cessperchk.Checked = True Then SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(43), WCESSPerTextBox.Text) Else WCESSPerTextBox.Text = 0
             End If
             If Val(WCESSPerTextBox.Text) = 0 Then
                 MainTransaction2.TransactionsTBLDataGridView.Columns(43).Visible = False
             Else
                 MainTransaction2.TransactionsTBLDataGridView.Columns(43).Visible = True
-                MainTransaction2.TransactionsTBLDataGridView.Columns(43).Width = Val(WCESSPerTextBox.Text)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(43), WCESSPerTextBox.Text)
             End If
         End Sub
 

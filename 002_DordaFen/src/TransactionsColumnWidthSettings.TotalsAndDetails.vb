@@ -36,11 +36,11 @@ Partial Public Class TransactionsColumnWidthSettings
             End If
         End If
 
-        ' A non-zero box while ticked is replaced by the column's current width. A hidden column
-        ' keeps the width it had when it was last shown.
+        ' A non-zero box while ticked is applied to the column's width and keeps its text. A
+        ' hidden column keeps the width it had when it was last shown.
         If Not Val(WCESSAmtTextBox.Text) = 0 Then
             If CessAmtchk.Checked = True Then
-                WCESSAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(44).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(44), WCESSAmtTextBox.Text)
             Else
                 WCESSAmtTextBox.Text = 0
             End If
@@ -52,7 +52,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(44).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(44).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(44).Width = Val(WCESSAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(44), WCESSAmtTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -87,7 +87,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WGrandTotalTextBox.Text) = 0 Then
             If totexclchk.Checked = True Then
-                WGrandTotalTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(45).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(45), WGrandTotalTextBox.Text)
             Else
                 WGrandTotalTextBox.Text = 0
             End If
@@ -97,7 +97,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(45).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(45).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(45).Width = Val(WGrandTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(45), WGrandTotalTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -129,7 +129,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WDiscTotalTextBox.Text) = 0 Then
             If totaldischk.Checked = True Then
-                WDiscTotalTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(46).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(46), WDiscTotalTextBox.Text)
             Else
                 WDiscTotalTextBox.Text = 0
             End If
@@ -139,7 +139,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(46).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(46).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(46).Width = Val(WDiscTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(46), WDiscTotalTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -170,7 +170,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WTaxableTotalTextBox.Text) = 0 Then
             If totaltaxablechk.Checked = True Then
-                WTaxableTotalTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(47).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(47), WTaxableTotalTextBox.Text)
             Else
                 WTaxableTotalTextBox.Text = 0
             End If
@@ -180,7 +180,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(47).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(47).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(47).Width = Val(WTaxableTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(47), WTaxableTotalTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -211,7 +211,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WTaxTotalTextBox.Text) = 0 Then
             If taxchk.Checked = True Then
-                WTaxTotalTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(48).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(48), WTaxTotalTextBox.Text)
             Else
                 WTaxTotalTextBox.Text = 0
             End If
@@ -221,7 +221,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(48).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(48).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(48).Width = Val(WTaxTotalTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(48), WTaxTotalTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -252,7 +252,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WNetAmtTextBox.Text) = 0 Then
             If totalinclchk.Checked = True Then
-                WNetAmtTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(49).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(49), WNetAmtTextBox.Text)
             Else
                 WNetAmtTextBox.Text = 0
             End If
@@ -262,7 +262,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(49).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(49).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(49).Width = Val(WNetAmtTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(49), WNetAmtTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -293,7 +293,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WItemDescriptionTextBox.Text) = 0 Then
             If itemdeschk.Checked = True Then
-                WItemDescriptionTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(64).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(64), WItemDescriptionTextBox.Text)
             Else
                 WItemDescriptionTextBox.Text = 0
             End If
@@ -303,7 +303,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(64).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(64).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(64).Width = Val(WItemDescriptionTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(64), WItemDescriptionTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -334,7 +334,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WImportingReferenceTextBox.Text) = 0 Then
             If importingrefchk.Checked = True Then
-                WImportingReferenceTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(65).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(65), WImportingReferenceTextBox.Text)
             Else
                 WImportingReferenceTextBox.Text = 0
             End If
@@ -344,7 +344,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(65).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(65).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(65).Width = Val(WImportingReferenceTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(65), WImportingReferenceTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -375,7 +375,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WPartyItemReferenceTextBox.Text) = 0 Then
             If partyitemrefchk.Checked = True Then
-                WPartyItemReferenceTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(66).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(66), WPartyItemReferenceTextBox.Text)
             Else
                 WPartyItemReferenceTextBox.Text = 0
             End If
@@ -385,7 +385,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(66).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(66).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(66).Width = Val(WPartyItemReferenceTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(66), WPartyItemReferenceTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -416,7 +416,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WWarrantyTextBox.Text) = 0 Then
             If waranntychk.Checked = True Then
-                WWarrantyTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(67).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(67), WWarrantyTextBox.Text)
             Else
                 WWarrantyTextBox.Text = 0
             End If
@@ -426,7 +426,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(67).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(67).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(67).Width = Val(WWarrantyTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(67), WWarrantyTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -457,7 +457,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WCountryOfOriginTextBox.Text) = 0 Then
             If contryoforiginchk.Checked = True Then
-                WCountryOfOriginTextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(68).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(68), WCountryOfOriginTextBox.Text)
             Else
                 WCountryOfOriginTextBox.Text = 0
             End If
@@ -467,7 +467,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(68).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(68).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(68).Width = Val(WCountryOfOriginTextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(68), WCountryOfOriginTextBox.Text)
         End If
     End Sub
     ''' <summary>
@@ -499,7 +499,7 @@ Partial Public Class TransactionsColumnWidthSettings
 
         If Not Val(WCustomize1TextBox.Text) = 0 Then
             If custom1chk.Checked = True Then
-                WCustomize1TextBox.Text = Val(MainTransaction2.TransactionsTBLDataGridView.Columns(69).Width)
+                SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(69), WCustomize1TextBox.Text)
             Else
                 WCustomize1TextBox.Text = 0
             End If
@@ -509,7 +509,7 @@ Partial Public Class TransactionsColumnWidthSettings
             MainTransaction2.TransactionsTBLDataGridView.Columns(69).Visible = False
         Else
             MainTransaction2.TransactionsTBLDataGridView.Columns(69).Visible = True
-            MainTransaction2.TransactionsTBLDataGridView.Columns(69).Width = Val(WCustomize1TextBox.Text)
+            SetColumnWidth(MainTransaction2.TransactionsTBLDataGridView.Columns(69), WCustomize1TextBox.Text)
         End If
     End Sub
     ''' <summary>

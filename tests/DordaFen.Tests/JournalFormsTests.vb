@@ -220,6 +220,12 @@ Public Class JournalFormsTests
             Next
             Assert.Equal("150", settings.WSearchWholeSaleTextBox.Text)
             Assert.Equal(150, frm.ItemHeadTblDataGridView.Columns(13).Width)
+            settings.custom2chk.Checked = False
+            settings.WCustomize2TextBox.SelectAll()
+            For Each key In {"1", "2", "0"}
+                settings.WCustomize2TextBox.SelectedText = key
+            Next
+            Assert.Equal("120", settings.WCustomize2TextBox.Text)
             settings.Close()
         Finally
             VExec("UPDATE VoucherSettingTBL SET WBarCode = @p1 WHERE VoucherName = 'Sales' AND VoucherBranch = @p0", Branch, before)
