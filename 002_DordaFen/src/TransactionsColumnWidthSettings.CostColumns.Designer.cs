@@ -42,7 +42,7 @@ namespace DordaFen
 			if (Conversion.Val(WSearchWholeSaleTextBox.Text) != 0d)
 			{
 				if (chkwholesale.Checked)
-					WSearchWholeSaleTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[13], WSearchWholeSaleTextBox.Text);
 				else
 				{
 					WSearchWholeSaleTextBox.Text = Conversions.ToString(0);
@@ -86,7 +86,7 @@ namespace DordaFen
 			if (Conversion.Val(WSearchMRPTextBox.Text) != 0d)
 			{
 				if (chkmrp.Checked)
-					WSearchMRPTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[14], WSearchMRPTextBox.Text);
 				else
 				{
 					WSearchMRPTextBox.Text = Conversions.ToString(0);
@@ -130,7 +130,7 @@ namespace DordaFen
 			if (Conversion.Val(WCostRateTextBox.Text) != 0d)
 			{
 				if (CostPriceChk.Checked)
-					WCostRateTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[50], WCostRateTextBox.Text);
 				else
 				{
 					WCostRateTextBox.Text = Conversions.ToString(0);
@@ -174,7 +174,7 @@ namespace DordaFen
 			if (Conversion.Val(WCostPlusTaxTextBox.Text) != 0d)
 			{
 				if (CostPlusTaxChk.Checked)
-					WCostPlusTaxTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[116], WCostPlusTaxTextBox.Text);
 				else
 				{
 					WCostPlusTaxTextBox.Text = Conversions.ToString(0);
@@ -218,7 +218,7 @@ namespace DordaFen
 			if (Conversion.Val(WFreeQtyTextBox.Text) != 0d)
 			{
 				if (freeqtychk.Checked)
-					WFreeQtyTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[111], WFreeQtyTextBox.Text);
 				else
 				{
 					WFreeQtyTextBox.Text = Conversions.ToString(0);
@@ -262,7 +262,7 @@ namespace DordaFen
 			if (Conversion.Val(WFreeAmtTextBox.Text) != 0d)
 			{
 				if (freeamtchk.Checked)
-					WFreeAmtTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[112], WFreeAmtTextBox.Text);
 				else
 				{
 					WFreeAmtTextBox.Text = Conversions.ToString(0);
@@ -306,7 +306,7 @@ namespace DordaFen
 			if (Conversion.Val(WEmployeeTextBox.Text) != 0d)
 			{
 				if (EmployeeChk.Checked)
-					WEmployeeTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[10], WEmployeeTextBox.Text);
 				else
 				{
 					WEmployeeTextBox.Text = Conversions.ToString(0);
@@ -350,7 +350,7 @@ namespace DordaFen
 			if (Conversion.Val(WLineDescriptionTextBox.Text) != 0d)
 			{
 				if (LineDiscChk.Checked)
-					WLineDescriptionTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[56], WLineDescriptionTextBox.Text);
 				else
 				{
 					WLineDescriptionTextBox.Text = Conversions.ToString(0);
@@ -394,7 +394,7 @@ namespace DordaFen
 			if (Conversion.Val(WStockLocationTextBox.Text) != 0d)
 			{
 				if (StockLocChk.Checked)
-					WStockLocationTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[76], WStockLocationTextBox.Text);
 				else
 				{
 					WStockLocationTextBox.Text = Conversions.ToString(0);
@@ -438,7 +438,7 @@ namespace DordaFen
 			if (Conversion.Val(WPictureTextBox.Text) != 0d)
 			{
 				if (PictureChk.Checked)
-					WPictureTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[129], WPictureTextBox.Text);
 				else
 				{
 					WPictureTextBox.Text = Conversions.ToString(0);
@@ -490,7 +490,7 @@ namespace DordaFen
 			if (Conversion.Val(WLandingCostTextBox.Text) != 0d)
 			{
 				if (LandingCostChk.Checked)
-					WLandingCostTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[127], WLandingCostTextBox.Text);
 				else
 				{
 					WLandingCostTextBox.Text = Conversions.ToString(0);
@@ -534,7 +534,7 @@ namespace DordaFen
 			if (Conversion.Val(WAverageCostTextBox.Text) != 0d)
 			{
 				if (AvgCostChk.Checked)
-					WAverageCostTextBox.Text = Conversions.ToString(Conversion.Val(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125].Width));
+					SetColumnWidth(global::DordaFen.My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[125], WAverageCostTextBox.Text);
 				else
 				{
 					WAverageCostTextBox.Text = Conversions.ToString(0);

@@ -24,7 +24,7 @@ namespace DordaFen
 		{
 			if (custom2chk.Checked)
 			{
-				WCustomize2TextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70], WCustomize2TextBox.Text);
 			}
 			else
 			{
@@ -38,7 +38,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize2TextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[70], WCustomize2TextBox.Text);
 		}
 	}
 
@@ -74,7 +74,7 @@ namespace DordaFen
 		{
 			if (custom3chk.Checked)
 			{
-				WCustomize3TextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71], WCustomize3TextBox.Text);
 			}
 			else
 			{
@@ -88,7 +88,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71].Width = Convert.ToInt32(Math.Round(Conversion.Val(WCustomize3TextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[71], WCustomize3TextBox.Text);
 		}
 	}
 
@@ -124,7 +124,7 @@ namespace DordaFen
 		{
 			if (Retailperchk.Checked)
 			{
-				WUpdRetailPricePerTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96], WUpdRetailPricePerTextBox.Text);
 			}
 			else
 			{
@@ -138,7 +138,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPricePerTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[96], WUpdRetailPricePerTextBox.Text);
 		}
 	}
 
@@ -174,7 +174,7 @@ namespace DordaFen
 		{
 			if (retailamtchk.Checked)
 			{
-				WUpdRetailPriceAmtTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97], WUpdRetailPriceAmtTextBox.Text);
 			}
 			else
 			{
@@ -188,7 +188,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdRetailPriceAmtTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[97], WUpdRetailPriceAmtTextBox.Text);
 		}
 	}
 
@@ -224,7 +224,7 @@ namespace DordaFen
 		{
 			if (whperchk.Checked)
 			{
-				WUpdWholesalePricePerTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98], WUpdWholesalePricePerTextBox.Text);
 			}
 			else
 			{
@@ -238,7 +238,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePricePerTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[98], WUpdWholesalePricePerTextBox.Text);
 		}
 	}
 
@@ -274,7 +274,7 @@ namespace DordaFen
 		{
 			if (wholesaleamtchk.Checked)
 			{
-				WUpdWholesalePriceAmtTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99], WUpdWholesalePriceAmtTextBox.Text);
 			}
 			else
 			{
@@ -288,7 +288,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdWholesalePriceAmtTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[99], WUpdWholesalePriceAmtTextBox.Text);
 		}
 	}
 
@@ -324,7 +324,7 @@ namespace DordaFen
 		{
 			if (mrpper.Checked)
 			{
-				WUpdMRPPerTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100], WUpdMRPPerTextBox.Text);
 			}
 			else
 			{
@@ -338,7 +338,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPPerTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[100], WUpdMRPPerTextBox.Text);
 		}
 	}
 
@@ -374,7 +374,7 @@ namespace DordaFen
 		{
 			if (mrpchk.Checked)
 			{
-				WUpdMRPAmtTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101], WUpdMRPAmtTextBox.Text);
 			}
 			else
 			{
@@ -388,7 +388,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Visible = true;
-			My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101].Width = Convert.ToInt32(Math.Round(Conversion.Val(WUpdMRPAmtTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.TransactionsTBLDataGridView.Columns[101], WUpdMRPAmtTextBox.Text);
 		}
 	}
 
@@ -424,7 +424,7 @@ namespace DordaFen
 		{
 			if (chkotherlang.Checked)
 			{
-				WSearchDefLangTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2], WSearchDefLangTextBox.Text);
 			}
 			else
 			{
@@ -438,7 +438,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchDefLangTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[2], WSearchDefLangTextBox.Text);
 		}
 	}
 
@@ -474,7 +474,7 @@ namespace DordaFen
 		{
 			if (chkitmcode.Checked)
 			{
-				WSearchItemCodeTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3], WSearchItemCodeTextBox.Text);
 			}
 			else
 			{
@@ -488,7 +488,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchItemCodeTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[3], WSearchItemCodeTextBox.Text);
 		}
 	}
 
@@ -524,7 +524,7 @@ namespace DordaFen
 		{
 			if (chkbarcode.Checked)
 			{
-				WSearchBarcodeTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4], WSearchBarcodeTextBox.Text);
 			}
 			else
 			{
@@ -538,7 +538,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchBarcodeTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[4], WSearchBarcodeTextBox.Text);
 		}
 	}
 
@@ -574,7 +574,7 @@ namespace DordaFen
 		{
 			if (chkcost.Checked)
 			{
-				WSearchCostTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11], WSearchCostTextBox.Text);
 			}
 			else
 			{
@@ -588,7 +588,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchCostTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[11], WSearchCostTextBox.Text);
 		}
 	}
 
@@ -624,7 +624,7 @@ namespace DordaFen
 		{
 			if (chkretail.Checked)
 			{
-				WSearchRetailTextBox.Text = Conversions.ToString(Conversion.Val(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Width));
+				SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12], WSearchRetailTextBox.Text);
 			}
 			else
 			{
@@ -638,7 +638,7 @@ namespace DordaFen
 		else
 		{
 			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Visible = true;
-			My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12].Width = Convert.ToInt32(Math.Round(Conversion.Val(WSearchRetailTextBox.Text)));
+			SetColumnWidth(My.MyProject.Forms.MainTransaction2.ItemHeadTblDataGridView.Columns[12], WSearchRetailTextBox.Text);
 		}
 	}
 }
