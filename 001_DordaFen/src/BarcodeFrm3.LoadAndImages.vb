@@ -98,9 +98,9 @@ Partial Public Class BarcodeFrm3
         ''Fill ComboBox2 with Barcode templates
         On Error GoTo louDone
         ComboBox2.Items.Clear()
-        ' The template folders are resolved against the current working directory, while
-        ' Barcode.dll below is read from the application folder.
-        Dim PathStringBarcode As String = Environment.CurrentDirectory & "\Templates\Barcodes"
+        ' The template folders are read from the application folder, where the label prints
+        ' read the templates and Barcode.dll below is read.
+        Dim PathStringBarcode As String = My.Application.Info.DirectoryPath & "\Templates\Barcodes"
         Dim filesBarcode() = Directory.GetFiles(PathStringBarcode)
         Dim strFileNameBarcode As String
 
@@ -110,7 +110,7 @@ Partial Public Class BarcodeFrm3
         Next
         ''Fill ComboBox1 with BatchCodes templates
         ComboBox1.Items.Clear()
-        Dim PathString As String = Environment.CurrentDirectory & "\Templates\BatchCodes"
+        Dim PathString As String = My.Application.Info.DirectoryPath & "\Templates\BatchCodes"
         Dim files() = Directory.GetFiles(PathString)
         Dim strFileName As String
 

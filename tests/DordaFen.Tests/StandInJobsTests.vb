@@ -49,7 +49,7 @@ Public Class StandInJobsTests
     End Sub
 
     ' B27, Barcode Manager started from another folder (no Templates there) before any label was
-    ' printed (no Barcode.dll): the form still finishes its load.
+    ' printed (no Barcode.dll): the form still finishes its load and lists the program's templates.
     <Fact>
     Public Sub B27_BarcodeManagerLoadsOutsideItsFolderBeforeAnyLabel()
         Dim saved = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MdiMainFrm).Assembly.Location), "Barcode.dll")
@@ -67,6 +67,8 @@ Public Class StandInJobsTests
             Dim frm = Global.DordaFen.My.MyProject.Forms.BarcodeFrm3
             Assert.True(frm.Visible)
             Assert.Equal("Item Name Search", frm.ItemSearchModeComboBox.Text)
+            Assert.NotEmpty(frm.ComboBox2.Items)
+            Assert.NotEmpty(frm.ComboBox1.Items)
             frm.Close()
         Finally
             Environment.CurrentDirectory = cwd
