@@ -255,6 +255,7 @@ namespace DordaFen
 
                     if (allbranchcheck.Checked)
                     {
+                        TransactionsTBLBindingSource.RemoveFilter();
                         if (Operators.CompareString(ConditionCmb.Text, "Default Report", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'";
