@@ -111,121 +111,121 @@ namespace DordaFen
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Mode Of Payment", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + MOPCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + MOPCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MMop ='" + MOPCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MMop ='" + MOPCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Party", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + PartyCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + PartyCombo.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MParty ='" + PartyCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MParty ='" + PartyCombo.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Employee", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EmployeeCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EmployeeCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MEmployee ='" + EmployeeCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MEmployee ='" + EmployeeCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By User", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + UserCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + UserCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MUser ='" + UserCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MUser ='" + UserCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Voucher Status", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + StatusCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + StatusCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MProcessStatus ='" + StatusCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MProcessStatus ='" + StatusCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Item", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + ItemCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + ItemCombo.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MItemCode ='" + ItemCombo.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MItemCode ='" + ItemCombo.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Category", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + CategoryCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + CategoryCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MCategory ='" + CategoryCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MCategory ='" + CategoryCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Manufacturer", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + ManufactCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + ManufactCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MManufacturer ='" + ManufactCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MManufacturer ='" + ManufactCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Tax Class", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + TaxClassCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + TaxClassCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MTaxClass ='" + TaxClassCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MTaxClass ='" + TaxClassCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Mode Of Item", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MModeOfItem ='" + Modeofitemcmb.Text.Replace("'", "''") + "'";
                             }
                         }
 
@@ -233,22 +233,22 @@ namespace DordaFen
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + SectionCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + SectionCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MSection ='" + SectionCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MSection ='" + SectionCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Pricelist", false) == 0)
                         {
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + PriceListCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + PriceListCmb.Text.Replace("'", "''") + "'";
                             }
                             if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) == 0)
                             {
-                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text + "'and MPriceList ='" + PriceListCmb.Text + "'";
+                                TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MTransactionBranch ='" + ComboBox1.Text.Replace("'", "''") + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MDestinationBranch ='" + ComboBox4.Text.Replace("'", "''") + "'and MPriceList ='" + PriceListCmb.Text.Replace("'", "''") + "'";
                             }
                         }
                     }
@@ -262,51 +262,51 @@ namespace DordaFen
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Mode Of Payment", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + MOPCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MMop ='" + MOPCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Party", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + PartyCombo.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MParty ='" + PartyCombo.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Employee", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EmployeeCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MEmployee ='" + EmployeeCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By User", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + UserCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MUser ='" + UserCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Voucher Status", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + StatusCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MProcessStatus ='" + StatusCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Item", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + ItemCombo.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MItemCode ='" + ItemCombo.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Category", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + CategoryCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MCategory ='" + CategoryCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Manufacturer", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + ManufactCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MManufacturer ='" + ManufactCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Tax Class", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + TaxClassCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MTaxClass ='" + TaxClassCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Mode Of Item", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MModeOfItem ='" + Modeofitemcmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Section", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + SectionCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MSection ='" + SectionCmb.Text.Replace("'", "''") + "'";
                         }
                         if (Operators.CompareString(ConditionCmb.Text, "By Pricelist", false) == 0)
                         {
-                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + PriceListCmb.Text + "'";
+                            if (Operators.CompareString(VoucherCmb.Text, "Stock Transfer", false) != 0) TransactionsTBLBindingSource.Filter = "MVoucherName = '" + VoucherCmb.Text + "'and MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MPriceList ='" + PriceListCmb.Text.Replace("'", "''") + "'";
                         }
                     }
 
