@@ -340,8 +340,8 @@ Partial Public Class ZReportFrm
         ' filters then narrow company and title rows to the branch in cell 3 of the selected shift
         ' row, which can differ from the branch combo used by the updates.
         ReportTittleTableAdapter.Fill(Me.DordaFenDBDataSet.ReportTittle)
-        CompanyTBLBindingSource.Filter = "ComBranch = '" & ZPOSReportDataGridView.CurrentRow.Cells(3).Value & "'"
-        ReportTittleBindingSource.Filter = "RptBranch = '" & ZPOSReportDataGridView.CurrentRow.Cells(3).Value & "'"
+        CompanyTBLBindingSource.Filter = "ComBranch = '" & ZPOSReportDataGridView.CurrentRow.Cells(3).Value.ToString().Replace("'", "''") & "'"
+        ReportTittleBindingSource.Filter = "RptBranch = '" & ZPOSReportDataGridView.CurrentRow.Cells(3).Value.ToString().Replace("'", "''") & "'"
     End Sub
 
     Private Sub PrintBtn_Click_1(sender As Object, e As EventArgs)
@@ -377,13 +377,13 @@ Partial Public Class ZReportFrm
         If AllCheck.Checked = False And CheckBox1.Checked = False Then
             ' The filters are built from combo text, which must match the stored ZBranch and ZUser
             ' values exactly.
-            ZPOSReportBindingSource.Filter = "ZBranch = '" & BranchCombo.Text & "'and ZUser ='" & UserCmb.Text & "'"
+            ZPOSReportBindingSource.Filter = "ZBranch = '" & BranchCombo.Text.Replace("'", "''") & "'and ZUser ='" & UserCmb.Text.Replace("'", "''") & "'"
         End If
         If AllCheck.Checked = True And CheckBox1.Checked = False Then
-            ZPOSReportBindingSource.Filter = "ZUser = '" & UserCmb.Text & "'"
+            ZPOSReportBindingSource.Filter = "ZUser = '" & UserCmb.Text.Replace("'", "''") & "'"
         End If
         If AllCheck.Checked = False And CheckBox1.Checked = True Then
-            ZPOSReportBindingSource.Filter = "ZBranch = '" & BranchCombo.Text & "'"
+            ZPOSReportBindingSource.Filter = "ZBranch = '" & BranchCombo.Text.Replace("'", "''") & "'"
         End If
     End Sub
 

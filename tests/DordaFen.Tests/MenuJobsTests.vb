@@ -154,6 +154,33 @@ Public Class MenuJobsTests
         frm.Close()
     End Sub
 
+    ' I2: a past Z-report of a branch whose name holds an apostrophe builds its summary for that
+    ' branch.
+    <Fact>
+    Public Sub I2_PastZReportOfBranchWithApostropheOpens()
+        Dim main = ReportsData.OpenMain()
+        Dim shift = ReportsData.Unique("Shift"), branchName = ReportsData.Unique("St John's")
+        VExec("INSERT INTO ZPOSReport (Zdate, ZUser, ZShift, ZBranch, ZOpeningCash, ZClosingCash) VALUES (@p0, @p1, @p2, @p3, 100, 100)", Date.Today, User, shift, branchName)
+        main.TendersZReportToolStripMenuItem.PerformClick()
+        Dim frm = Forms.ZReportFrm
+        Try
+            Pump(1)
+            frm.FromDT.Value = Date.Today
+            frm.ToDT.Value = Date.Today
+            frm.AllCheck.Checked = True
+            frm.CheckBox1.Checked = True
+            frm.SearchBtn.PerformClick()
+            Pump(0.5)
+            Dim grid = frm.ZPOSReportDataGridView
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = shift).Cells(1)
+            Pump(1)
+            Assert.Empty(Errors)
+            Assert.Equal("RptBranch = '" & branchName.Replace("'", "''") & "'", frm.ReportTittleBindingSource.Filter)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ' B18: renaming an area and changing its driver in one edit keeps both.
     <Fact>
     Public Sub B18_RenameWithDriverChangeKeepsBoth()
