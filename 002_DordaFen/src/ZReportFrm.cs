@@ -313,8 +313,8 @@ namespace DordaFen
 
             ReportTittleTableAdapter.Connection.ConnectionString = MyProject.Forms.Form1.DTConText.Text;
             ReportTittleTableAdapter.Fill(DordaFenDBDataSet.ReportTittle);
-            CompanyTBLBindingSource.Filter = Conversions.ToString("ComBranch = '" + ZPOSReportDataGridView.CurrentRow.Cells[3].Value + "'");
-            ReportTittleBindingSource.Filter = Conversions.ToString("RptBranch = '" + ZPOSReportDataGridView.CurrentRow.Cells[3].Value + "'");
+            CompanyTBLBindingSource.Filter = Conversions.ToString("ComBranch = '" + ZPOSReportDataGridView.CurrentRow.Cells[3].Value.ToString().Replace("'", "''") + "'");
+            ReportTittleBindingSource.Filter = Conversions.ToString("RptBranch = '" + ZPOSReportDataGridView.CurrentRow.Cells[3].Value.ToString().Replace("'", "''") + "'");
         }
 
         private void PrintBtn_Click_1(object sender, EventArgs e)
@@ -356,13 +356,13 @@ namespace DordaFen
             }
 
             if (!AllCheck.Checked & !CheckBox1.Checked)
-                ZPOSReportBindingSource.Filter = "ZBranch = '" + BranchCombo.Text + "'and ZUser ='" + UserCmb.Text + "'";
+                ZPOSReportBindingSource.Filter = "ZBranch = '" + BranchCombo.Text.Replace("'", "''") + "'and ZUser ='" + UserCmb.Text.Replace("'", "''") + "'";
 
             if (AllCheck.Checked & !CheckBox1.Checked)
-                ZPOSReportBindingSource.Filter = "ZUser = '" + UserCmb.Text + "'";
+                ZPOSReportBindingSource.Filter = "ZUser = '" + UserCmb.Text.Replace("'", "''") + "'";
 
             if (!AllCheck.Checked & CheckBox1.Checked)
-                ZPOSReportBindingSource.Filter = "ZBranch = '" + BranchCombo.Text + "'";
+                ZPOSReportBindingSource.Filter = "ZBranch = '" + BranchCombo.Text.Replace("'", "''") + "'";
 
         }
 
