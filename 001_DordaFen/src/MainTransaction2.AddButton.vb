@@ -68,17 +68,17 @@ Partial Public Class MainTransaction2
             Dim Divide_By As Decimal = Val(MdiMainFrm.WScaleWeightFractionTextBox.Text)
 
             Dim Txt As String = SearchText2.Text.Trim()
-            ' Splitting happens before the identifier is compared, so any scan longer than 10
-            ' characters must hold at least identifier + PLU + weight characters, or Substring
-            ' throws.
-            Dim I1 As String = Txt.Substring(0, Identifier.Length)
-            Dim I2 As String = Txt.Substring(Identifier.Length)
-            Dim pVal As String = I2.Substring(0, PLU_Len)
+            ' Splitting happens before the identifier is compared. Mid returns what the scan
+            ' holds, so a scan shorter than identifier + PLU + weight characters splits short
+            ' and is added as an ordinary barcode below.
+            Dim I1 As String = Mid(Txt, 1, Identifier.Length)
+            Dim I2 As String = Mid(Txt, Identifier.Length + 1)
+            Dim pVal As String = Mid(I2, 1, PLU_Len)
             ' With a two-character identifier, 5 PLU digits, 5 weight digits and a fraction
             ' setting of 1000, the weight digits 01250 give a quantity of 1.25.
-            Dim Wt As String = I2.Substring(PLU_Len, Wt_Len)
+            Dim Wt As String = Mid(I2, PLU_Len + 1, Wt_Len)
 
-            If I1 = Identifier Then
+            If I1 = Identifier And Txt.Length >= Identifier.Length + PLU_Len + Wt_Len Then
 
                 WeightOrQty = Decimal.Parse(Wt) / Divide_By
                 ItemSearchModeComboBox.Text = "Barcode Scan"

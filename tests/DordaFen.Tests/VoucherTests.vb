@@ -192,4 +192,31 @@ Public Class VoucherTests
         Assert.Equal(160D, CDec(lines.Rows(0)("MNetTotal")))
     End Sub
 
+    ' C1, weighing scale on (identifier 21, 5 PLU and 5 weight digits, so a scale barcode is 12
+    ' long): a scanned item barcode of 11 characters is an ordinary barcode, added as a line of 1.
+    <Fact>
+    Public Sub ShortItemBarcodeIsAddedWithTheScaleOn()
+        Dim item = NewItem(40, 100)
+        Dim frm = OpenVoucher(Function(m) m.SalesToolStripMenuItem, "Sales")
+        Dim main = Global.DordaFen.My.MyProject.Forms.MdiMainFrm
+        Dim boxes As Control() = {main.WeighingScaleStatusComboBox, main.WScaleWeightIdendificationTextBox, main.WScaleBarcodeDigitsTextBox, main.WScaleWeightDigitsTextBox, main.WScaleWeightFractionTextBox}
+        Dim old = boxes.Select(Function(b) b.Text).ToArray()
+        Try
+            For i = 0 To boxes.Length - 1 : boxes(i).Text = {"Enable", "21", "5", "5", "1000"}(i) : Next
+            frm.ItemSearchModeComboBox.Text = "Barcode Scan"
+            ' NewItem's barcode is its code, "T" and 10 characters.
+            frm.SearchText2.Text = item.Substring(5)
+            Pump(3, Function() frm.ItemHeadTblDataGridView.CurrentRow IsNot Nothing AndAlso CStr(frm.ItemHeadTblDataGridView.CurrentRow.Cells(1).Value) = item)
+            frm.AddBtn.PerformClick()
+            Pump(1)
+            Assert.Equal(1, frm.TransactionsTBLDataGridView.RowCount)
+            Assert.Equal(item, CStr(frm.TransactionsTBLDataGridView.Rows(0).Cells(15).Value))
+            Assert.Equal(1D, CDec(frm.TransactionsTBLDataGridView.Rows(0).Cells(28).Value))
+        Finally
+            For i = 0 To boxes.Length - 1 : boxes(i).Text = old(i) : Next
+            frm.Close()
+            Pump(0.5)
+        End Try
+    End Sub
+
 End Class
