@@ -145,15 +145,13 @@ values(
         cmd3.Parameters.Add("@SSMSStrUser", SqlDbType.VarChar).Value = MdiMainFrm.UserLBL.Text
         cmd3.Parameters.Add("@SSMSStrBranch", SqlDbType.VarChar).Value = MdiMainFrm.branchlbl.Text
         cmd3.Parameters.Add("@SSMSStrCompany", SqlDbType.VarChar).Value = MdiMainFrm.CompanyLbl.Text
-        ' The voucher is the title of the visible transaction form. When none of the three is
-        ' visible it is "SMS".
+        ' The voucher is the title of the first visible transaction form, in the order
+        ' MainTransaction2, RecPayFrm, Journalfrm3. When none of the three is visible it is "SMS".
         If MainTransaction2.Visible = True Then
             cmd3.Parameters.Add("@SSMSStrVoucher", SqlDbType.VarChar).Value = MainTransaction2.TittleHead.Text
-        End If
-        If RecPayFrm.Visible = True Then
+        ElseIf RecPayFrm.Visible = True Then
             cmd3.Parameters.Add("@SSMSStrVoucher", SqlDbType.VarChar).Value = RecPayFrm.TittleHead.Text
-        End If
-        If Journalfrm3.Visible = True Then
+        ElseIf Journalfrm3.Visible = True Then
             cmd3.Parameters.Add("@SSMSStrVoucher", SqlDbType.VarChar).Value = Journalfrm3.TittleHead.Text
         End If
         If MainTransaction2.Visible = False And RecPayFrm.Visible = False And Journalfrm3.Visible = False Then
@@ -304,11 +302,9 @@ values(
             cmd3.Parameters.Add("@SSMSStrCompany", SqlDbType.VarChar).Value = MdiMainFrm.CompanyLbl.Text
             If MainTransaction2.Visible = True Then
                 cmd3.Parameters.Add("@SSMSStrVoucher", SqlDbType.VarChar).Value = MainTransaction2.TittleHead.Text
-            End If
-            If RecPayFrm.Visible = True Then
+            ElseIf RecPayFrm.Visible = True Then
                 cmd3.Parameters.Add("@SSMSStrVoucher", SqlDbType.VarChar).Value = RecPayFrm.TittleHead.Text
-            End If
-            If Journalfrm3.Visible = True Then
+            ElseIf Journalfrm3.Visible = True Then
                 cmd3.Parameters.Add("@SSMSStrVoucher", SqlDbType.VarChar).Value = Journalfrm3.TittleHead.Text
             End If
             If MainTransaction2.Visible = False And RecPayFrm.Visible = False And Journalfrm3.Visible = False Then

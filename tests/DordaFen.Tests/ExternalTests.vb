@@ -172,6 +172,32 @@ Public Class ExternalTests
         frm.Close()
     End Sub
 
+    ' K1: with a receipt and a journal open (and the sales voucher the home menu opens), a single
+    ' SMS is logged under the title of the first of them: sales, else the receipt.
+    <Fact>
+    Public Sub K1_SmsIsLoggedWithTwoVouchersOpen()
+        Dim main = OpenMain()
+        Dim forms = Global.DordaFen.My.MyProject.Forms
+        main.ReceiptToolStripMenuItem1.PerformClick()
+        main.JournalToolStripMenuItem.PerformClick()
+        Try
+            Assert.True(Pump(10, Function() forms.RecPayFrm.Visible AndAlso forms.Journalfrm3.Visible))
+            Dim frm = OpenSmsSettings()
+            frm.SMSBtn.PerformClick()
+            PointGatewayHere(frm)
+            frm.MobnoTxt.Text = "33445566"
+            Dim text = "Two open " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            frm.SMStxt.Text = text
+            frm.SendSingleBtn.PerformClick()
+            Pump(0.5)
+            Assert.Equal(If(forms.MainTransaction2.Visible, forms.MainTransaction2.TittleHead.Text, forms.RecPayFrm.TittleHead.Text), Scalar("SELECT SMSStrVoucher FROM SMSStoreTBL WHERE SMSStrSMSTxt = @p0", text))
+            frm.Close()
+        Finally
+            forms.RecPayFrm.Close()
+            forms.Journalfrm3.Close()
+        End Try
+    End Sub
+
     ' K2: Bulk SMS to the customers goes past a customer without a mobile number and runs to the
     ' end of the list, logging the customer that has one.
     <Fact>
