@@ -180,18 +180,17 @@ Public Class FourceDeleteTransactions
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' The number is increased before deleting, so the From number itself is skipped. For
-        ' example, From 10 and To 13 deletes 11, 12 and 13. Val turns non-numeric text into 0, so
-        ' an empty From starts at 1.
-        If Val(FromVCno.Text) >= Val(ToVcNo.Text) Then
+        ' Each tick deletes the From number, then raises From by one, so From 10 and To 13
+        ' deletes 10, 11, 12 and 13. Val turns non-numeric text into 0, so an empty From starts at 0.
+        If Val(FromVCno.Text) > Val(ToVcNo.Text) Then
             Timer1.Enabled = False
             Exit Sub
         End If
+        vcnotxt.Text = Val(FromVCno.Text)
         FromVCno.Text = Val(FromVCno.Text) + 1
-        vcnotxt.Text = FromVCno.Text
         DeleteVC()
-        ' The timer stops when the number equals To, or before deleting if it has already reached To.
-        If Val(FromVCno.Text) = Val(ToVcNo.Text) Then
+        ' The timer stops once the number has passed To, or before deleting if it already has.
+        If Val(FromVCno.Text) > Val(ToVcNo.Text) Then
             Timer1.Enabled = False
             MsgBox("Deleted")
         End If

@@ -191,6 +191,31 @@ Public Class AdminTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TransactionsTBL WHERE MInvNo = @p0 AND MVoucherName = 'Sales'", no + 1)))
     End Sub
 
+    ' L10: a range delete removes every voucher from From to To, From itself included.
+    <Fact>
+    Public Sub L10_ForceDeleteRangeDeletesFromThroughTo()
+        Dim no = New Random().Next(700000, 999999)
+        Scalar("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MBranch, MInvNo) VALUES ('Sales', 'Sales', @p0, @p1)", Branch, no)
+        Scalar("INSERT INTO TransactionsTBL (MVoucherName, MVoucherType, MBranch, MInvNo) VALUES ('Sales', 'Sales', @p0, @p1)", Branch, no + 1)
+        Dim main = OpenMain()
+        WhenShown(Of FourceDeleteTransactions)(Sub(frm)
+                                                   frm.TabControl1.SelectedTab = frm.TabPage2
+                                                   frm.VouchersCmb.Text = "Sales"
+                                                   frm.BranchCombo.Text = Branch
+                                                   frm.FromVCno.Text = CStr(no)
+                                                   frm.ToVcNo.Text = CStr(no + 1)
+                                                   frm.Button1.PerformClick()
+                                                   Pump(7)
+                                                   frm.Timer1.Enabled = False
+                                                   frm.TabControl1.SelectedTab = frm.TabPage1
+                                                   frm.Close()
+                                               End Sub)
+        main.ForceDeleteTransactionsToolStripMenuItem.PerformClick()
+        Pump(0.5)
+        Assert.Contains("Deleted", Messages)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TransactionsTBL WHERE MInvNo IN (@p0, @p1) AND MVoucherName = 'Sales'", no, no + 1)))
+    End Sub
+
     ' L10: with no voucher number nothing is deleted and the screen says why.
     <Fact>
     Public Sub L10_ForceDeleteNeedsAVoucherNumber()
