@@ -23,10 +23,10 @@ Partial Public Class TaxFrm
                     If CheckBox6.Checked = True Then
                         ' The picker Text values go into the filter as quoted literals, so their
                         ' display format must be one the filter can read as a date.
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Standard Rated Domestic'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Standard Rated Domestic'"
                     Else
 
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Standard Rated Domestic'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Standard Rated Domestic'"
                     End If
 
                     ' Switches to the second tab so the grid or report is what the user sees.
@@ -68,10 +68,10 @@ Partial Public Class TaxFrm
                 If DataGridView2.CurrentRow.Cells(0).Value = "Standard Rated Import" Then
 
                     If CheckBox6.Checked = True Then
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Standard Rated Import'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Standard Rated Import'"
                     Else
 
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Standard Rated Import'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Standard Rated Import'"
                     End If
 
                     Me.TabControl1.SelectedIndex = 1
@@ -101,10 +101,10 @@ Partial Public Class TaxFrm
 
                 If DataGridView2.CurrentRow.Cells(0).Value = "Zero Rated Demestic" Then
                     If CheckBox6.Checked = True Then
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Zero Rated Demestic'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Zero Rated Demestic'"
                     Else
 
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Zero Rated Demestic'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Zero Rated Demestic'"
                     End If
 
                     Me.TabControl1.SelectedIndex = 1
@@ -134,10 +134,10 @@ Partial Public Class TaxFrm
 
                 If DataGridView2.CurrentRow.Cells(0).Value = "Zero Rated Import" Then
                     If CheckBox6.Checked = True Then
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Zero Rated Import'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Zero Rated Import'"
                     Else
 
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Zero Rated Import'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Zero Rated Import'"
                     End If
                     Me.TabControl1.SelectedIndex = 1
 
@@ -166,10 +166,10 @@ Partial Public Class TaxFrm
 
                 If DataGridView2.CurrentRow.Cells(0).Value = "Exempted" Then
                     If CheckBox6.Checked = True Then
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Exempted'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Exempted'"
                     Else
 
-                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text & "'and LedTAXCatShortNo ='Exempted'"
+                        LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text & "'and LedSinVoucherDate <='" + DateTimePicker2.Text & "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") & "'and LedTAXCatShortNo ='Exempted'"
                     End If
                     Me.TabControl1.SelectedIndex = 1
 

@@ -15,11 +15,11 @@ Partial Public Class TaxFrm
                 ' PurchaseCombo; otherwise every voucher of type Purchase counts. Val(0) joins in
                 ' as "0", so this reads MTaxPer <>'0' and leaves zero-rate rows to Zero Rated
                 ' Purchases.
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'")
 
             Else
                 '2.1
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'")
             End If
 
             ' Switch to tab 2 before deciding which of the grid or the report viewer to show. Both
@@ -73,11 +73,11 @@ Partial Public Class TaxFrm
                 ' Imports paid at customs use the other binding source and filter on
                 ' MSCustomsDate, not the transaction date, so the date range applies to the
                 ' customs date.
-                TransactionSingleTBLBindingSource.Filter = ("MSCustomsDate >= '" & DateTimePicker1.Text + "'and MSCustomsDate <='" & DateTimePicker2.Text & "'and MSVoucherName ='" & PurchaseCombo.Text & "'and MSBranch ='" & BranchCmb.Text & "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'")
+                TransactionSingleTBLBindingSource.Filter = ("MSCustomsDate >= '" & DateTimePicker1.Text + "'and MSCustomsDate <='" & DateTimePicker2.Text & "'and MSVoucherName ='" & PurchaseCombo.Text.Replace("'", "''") & "'and MSBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'")
 
             Else
                 '2.1
-                TransactionSingleTBLBindingSource.Filter = ("MSCustomsDate >= '" & DateTimePicker1.Text + "'and MSCustomsDate <='" & DateTimePicker2.Text & "'and MSVoucherType ='Purchase'and MSBranch ='" & BranchCmb.Text & "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'")
+                TransactionSingleTBLBindingSource.Filter = ("MSCustomsDate >= '" & DateTimePicker1.Text + "'and MSCustomsDate <='" & DateTimePicker2.Text & "'and MSVoucherType ='Purchase'and MSBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'")
             End If
 
             ' Imports use tab 5 and their own grid and labels, chosen by ImportTemplateCmb rather
@@ -109,11 +109,11 @@ Partial Public Class TaxFrm
             If CheckBox6.Checked = True Then
                 ' Reverse charge imports use the main transactions table and MDate. No MTaxPer
                 ' test is applied, so rows at every rate are included.
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'")
 
             Else
                 '2.1
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'")
             End If
 
             TabControl1.SelectedIndex = 2
@@ -154,11 +154,11 @@ Partial Public Class TaxFrm
             If CheckBox6.Checked = True Then
                 ' No MTaxPer test is applied here either, so rows of this category match at any
                 ' rate.
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'")
 
             Else
                 '2.1
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'")
             End If
 
 
@@ -201,11 +201,11 @@ Partial Public Class TaxFrm
                 ' category 15 but keeps only MTaxPer '0'. Rows of the class chosen in
                 ' ProfitMarginCmb and EXEMPT rows are left out, so between them the two categories
                 ' split those rows by rate.
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'")
 
             Else
                 '2.1
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'")
 
             End If
 
@@ -247,10 +247,10 @@ Partial Public Class TaxFrm
             If CheckBox6.Checked = True Then
                 ' Exempt Purchases accepts either category name but only class EXEMPT at rate 0.
                 ' This way exempt rows stored under the standard category are still counted here.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherName = '" & PurchaseCombo.Text & "' AND MBranch = '" & BranchCmb.Text & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherName = '" & PurchaseCombo.Text.Replace("'", "''") & "' AND MBranch = '" & BranchCmb.Text.Replace("'", "''") & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
             Else
                 '2.1
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherType = 'Purchase' AND MBranch = '" & BranchCmb.Text & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherType = 'Purchase' AND MBranch = '" & BranchCmb.Text.Replace("'", "''") & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
             End If
 
             TabControl1.SelectedIndex = 2
@@ -287,11 +287,11 @@ Partial Public Class TaxFrm
             If CheckBox6.Checked = True Then
                 ' Only the category, branch, date range and voucher are tested. Rate and tax class
                 ' do not narrow this list.
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseCombo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'")
 
             Else
                 '2.1
-                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'")
+                TransactionsTBLBindingSource.Filter = ("MDate >= '" & DateTimePicker1.Text + "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'")
             End If
 
             TabControl1.SelectedIndex = 2

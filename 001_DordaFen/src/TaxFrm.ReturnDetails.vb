@@ -20,9 +20,9 @@ Partial Public Class TaxFrm
                 ' The date bounds are the pickers' displayed text, so changing their Format
                 ' changes what the filter compares. Val(0) is 0, so the clause reads MTaxPer <>'0'
                 ' and keeps only rows with a non-zero tax percentage.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
             End If
 
 
@@ -63,9 +63,9 @@ Partial Public Class TaxFrm
         ' This category has no MTaxPer clause, so rows at any tax percentage are included.
         If DataGridView1.CurrentRow.Cells(0).Value = "Imports Subject To VAT Either Paid At Customs Or Deferred" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
             End If
 
 
@@ -96,9 +96,9 @@ Partial Public Class TaxFrm
         ' Like the customs imports case, there is no tax percentage condition here.
         If DataGridView1.CurrentRow.Cells(0).Value = "Imports Subject To VAT Accounted For Through Reverse Charge Mechanism" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
             End If
 
 
@@ -127,9 +127,9 @@ Partial Public Class TaxFrm
         ' There is no tax percentage condition for domestic reverse charge either.
         If DataGridView1.CurrentRow.Cells(0).Value = "Purchases Subject To Domestic Reverse Charge Mechanism" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
             End If
 
 
@@ -165,9 +165,9 @@ Partial Public Class TaxFrm
                 ' Together with the Exempt Purchases filter, this splits the 0 percent standard
                 ' rated rows by MTaxClass. Changing the EXEMPT clause here moves rows between the
                 ' two lists.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
             End If
 
 
@@ -201,11 +201,11 @@ Partial Public Class TaxFrm
                 ' If ProfitMarginCmb shows EXEMPT, the two MTaxClass clauses contradict each other
                 ' and no rows match. MTaxPer is compared with the number 0 here, not the quoted
                 ' '0' used in the other branches.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherName = '" & PurchaseRtnCmb.Text & "' AND MBranch = '" & BranchCmb.Text & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherName = '" & PurchaseRtnCmb.Text.Replace("'", "''") & "' AND MBranch = '" & BranchCmb.Text.Replace("'", "''") & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
             Else
                 ' This is the voucher-type form of the same filter and follows the same rules on
                 ' class and percentage.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherType = 'Purchase Return' AND MBranch = '" & BranchCmb.Text & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherType = 'Purchase Return' AND MBranch = '" & BranchCmb.Text.Replace("'", "''") & "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
             End If
 
 
@@ -237,9 +237,9 @@ Partial Public Class TaxFrm
         ' inside the date range and branch is listed.
         If DataGridView1.CurrentRow.Cells(0).Value = "Purchases From Non Registered Supplier" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & PurchaseRtnCmb.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Purchase Return'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
             End If
 
 

@@ -299,9 +299,9 @@ hell:
                 ' Here, standard rated means a tax percent other than 0. The zero-percent lines of
                 ' the same category are listed under "Zero Rated Domestic Sales" instead. Val(0)
                 ' concatenates as the text "0".
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
             End If
 
             TabControl1.SelectedIndex = 2
@@ -332,9 +332,9 @@ hell:
 
         If TaxCategoryHeadDataGridView.CurrentRow.Cells(0).Value = "Sales To Registered Tax Payers In Other GCC States" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
             End If
             TabControl1.SelectedIndex = 2
 
@@ -358,9 +358,9 @@ hell:
 
         If TaxCategoryHeadDataGridView.CurrentRow.Cells(0).Value = "Sales Subject To Domestic Reverse Charge Mechanism" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
             End If
             TabControl1.SelectedIndex = 2
             If MSTmpCombo.Text = "" Then
@@ -388,9 +388,9 @@ hell:
             If CheckBox6.Checked = True Then
                 ' ProfitMarginCmb.Text is used whether or not profitmarginchk shows the combo. A
                 ' value left in it still excludes that class from the results.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
             End If
             TabControl1.SelectedIndex = 2
 
@@ -414,9 +414,9 @@ hell:
 
         If TaxCategoryHeadDataGridView.CurrentRow.Cells(0).Value = "Exports" Then
             If CheckBox6.Checked = True Then
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text & "'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Exports'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherName ='" & SalesCmbo.Text.Replace("'", "''") & "'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Exports'"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text & "'and MTAXCatShortNo ='Exports'"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MVoucherType ='Sales'and MBranch ='" & BranchCmb.Text.Replace("'", "''") & "'and MTAXCatShortNo ='Exports'"
             End If
             TabControl1.SelectedIndex = 2
             If MSTmpCombo.Text = "" Then
@@ -442,9 +442,9 @@ hell:
                 ' Exempt lines may carry either category; what selects them is class EXEMPT with 0
                 ' percent. Unlike the other branches, MTaxPer is compared to the number 0 rather
                 ' than the string '0'.
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherName = '" & SalesCmbo.Text & "' AND MBranch = '" & BranchCmb.Text & "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherName = '" & SalesCmbo.Text.Replace("'", "''") & "' AND MBranch = '" & BranchCmb.Text.Replace("'", "''") & "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
             Else
-                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherType = 'Sales' AND MBranch = '" & BranchCmb.Text & "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                TransactionsTBLBindingSource.Filter = "MDate >= '" & DateTimePicker1.Text & "' AND MDate <= '" & DateTimePicker2.Text & "' AND MVoucherType = 'Sales' AND MBranch = '" & BranchCmb.Text.Replace("'", "''") & "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" & ProfitMarginCmb.Text & "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
             End If
 
             TabControl1.SelectedIndex = 2

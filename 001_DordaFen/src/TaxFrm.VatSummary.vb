@@ -63,9 +63,9 @@ Partial Public Class TaxFrm
                     ' puts 0 into the text, so the last clause reads MTaxPer <>'0'. That leaves
                     ' out zero-rated lines, which the Zero Rated Domestic Sales block counts
                     ' instead.
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 End If
 
                 ' The sum reads whatever rows the grid shows under the filter just set, so each
@@ -84,9 +84,9 @@ Partial Public Class TaxFrm
                 TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = totprov
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 End If
 
                 Dim tota As String = 0
@@ -99,9 +99,9 @@ Partial Public Class TaxFrm
                 ' This is the same sales filter as the first one, set again because the returns
                 ' filter replaced it. This time column 14, the tax on those sales, is summed.
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 End If
                 Dim totprovv As String = 0
                 Dim dv As Integer
@@ -113,9 +113,9 @@ Partial Public Class TaxFrm
                 A11.Text = totprovv
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxPer <>'" & Val(0) & "'"
                 End If
 
                 Dim totavv As String = 0
@@ -133,9 +133,9 @@ Partial Public Class TaxFrm
             ' 15 and column 2 the sales returns amount.
             If TaxCategoryHeadDataGridView.CurrentRow.Cells.Item(0).Value = "Sales To Registered Tax Payers In Other GCC States" Then
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
                 End If
 
                 Dim totprovv As String = 0
@@ -146,9 +146,9 @@ Partial Public Class TaxFrm
                 TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = totprovv
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales To Registered Tax Payers In Other GCC States'"
                 End If
                 Dim tot As String = 0
                 Dim cv As Integer
@@ -164,9 +164,9 @@ Partial Public Class TaxFrm
             ' Handled like the GCC row: amounts from column 15, tax forced to 0.
             If TaxCategoryHeadDataGridView.CurrentRow.Cells.Item(0).Value = "Sales Subject To Domestic Reverse Charge Mechanism" Then
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
                 End If
                 Dim totprovv As String = 0
                 Dim cp As Integer
@@ -176,9 +176,9 @@ Partial Public Class TaxFrm
                 TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = totprovv
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Sales Subject To Domestic Reverse Charge Mechanism'"
                 End If
                 Dim tot As String = 0
                 Dim cv As Integer
@@ -195,9 +195,9 @@ Partial Public Class TaxFrm
                     ' Zero-rated lines are stored under the Standard Rated Sales category and told
                     ' apart by a tax rate of 0. Lines in the profit margin class or the EXEMPT
                     ' class are left out of this row.
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 End If
                 Dim totprov As String = 0
                 Dim nj As Integer
@@ -207,9 +207,9 @@ Partial Public Class TaxFrm
                 TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = totprov
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Sales'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 End If
                 Dim totpr As String = 0
                 Dim ve As Integer
@@ -224,9 +224,9 @@ Partial Public Class TaxFrm
             If TaxCategoryHeadDataGridView.CurrentRow.Cells.Item(0).Value = "Exports" Then
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Exports'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesCmbo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Exports'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Exports'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Exports'"
                 End If
                 Dim totprov As String = 0
                 Dim jp As Integer
@@ -236,9 +236,9 @@ Partial Public Class TaxFrm
                 TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = totprov
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Exports'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + SalesRtnCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Exports'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Exports'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Sales Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Exports'"
                 End If
                 Dim totprs As String = 0
                 Dim rt As Integer
@@ -255,9 +255,9 @@ Partial Public Class TaxFrm
                     ' category; they are picked out by MTaxClass 'EXEMPT' with a rate of 0. The
                     ' zero-rated filter excludes EXEMPT, so a Standard Rated Sales line with a
                     ' rate of 0 lands in one of the two rows, not both.
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + SalesCmbo.Text + "' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + SalesCmbo.Text.Replace("'", "''") + "' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Sales' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Sales' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 End If
 
                 Dim totprov As String = 0
@@ -269,9 +269,9 @@ Partial Public Class TaxFrm
                 TaxCategoryHeadDataGridView.CurrentRow.Cells(1).Value = totprov
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + SalesRtnCombo.Text + "' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + SalesRtnCombo.Text.Replace("'", "''") + "' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Sales Return' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Sales Return' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Sales' OR MTAXCatShortNo = 'Exempt Sales') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 End If
 
                 Dim totp As String = 0
@@ -288,9 +288,9 @@ Partial Public Class TaxFrm
             ' written as "0".
             If TaxCategoryHeadDataGridView.CurrentRow.Cells.Item(0).Value = "Profit Margin Scheme" Then
                 If CheckBox6.Checked = True Then
-                    ProfitMarginTBLBindingSource.Filter = "PMDate >= '" + DateTimePicker1.Text + "'and PMDate <='" + DateTimePicker2.Text + "'and PMVcName ='" + SalesCmbo.Text + "'and PMBranch ='" + BranchCmb.Text + "'"
+                    ProfitMarginTBLBindingSource.Filter = "PMDate >= '" + DateTimePicker1.Text + "'and PMDate <='" + DateTimePicker2.Text + "'and PMVcName ='" + SalesCmbo.Text.Replace("'", "''") + "'and PMBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
                 Else
-                    ProfitMarginTBLBindingSource.Filter = "PMDate >= '" + DateTimePicker1.Text + "'and PMDate <='" + DateTimePicker2.Text + "'and PMVCType ='Sales'and PMBranch ='" + BranchCmb.Text + "'"
+                    ProfitMarginTBLBindingSource.Filter = "PMDate >= '" + DateTimePicker1.Text + "'and PMDate <='" + DateTimePicker2.Text + "'and PMVCType ='Sales'and PMBranch ='" + BranchCmb.Text.Replace("'", "''") + "'"
                 End If
                 Dim totpr As String = 0
                 Dim et As Integer
@@ -334,9 +334,9 @@ Partial Public Class TaxFrm
             ' column 3.
             If DataGridView1.CurrentRow.Cells.Item(0).Value = "Standard Rated Domestic Purchases" Then
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 End If
 
                 Dim totto As String = 0
@@ -347,9 +347,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(1).Value = totto
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 End If
                 Dim totd As String = 0
                 Dim kh As Integer
@@ -359,9 +359,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(2).Value = totd
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 End If
 
                 Dim totdd As String = 0
@@ -372,9 +372,9 @@ Partial Public Class TaxFrm
                 A11.Text = totdd
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxPer <>'" & Val(0) & "'"
                 End If
 
                 Dim totdfd As String = 0
@@ -394,9 +394,9 @@ Partial Public Class TaxFrm
                     ' Customs imports come from TransactionSingleTBL and are matched on the
                     ' customs date, not the voucher date. There is no return side, so column 2 is
                     ' set to 0.
-                    TransactionSingleTBLBindingSource.Filter = "MSCustomsDate >= '" + DateTimePicker1.Text + "'and MSCustomsDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + PurchaseCombo.Text + "'and MSBranch ='" + BranchCmb.Text + "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
+                    TransactionSingleTBLBindingSource.Filter = "MSCustomsDate >= '" + DateTimePicker1.Text + "'and MSCustomsDate <='" + DateTimePicker2.Text + "'and MSVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MSBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
                 Else
-                    TransactionSingleTBLBindingSource.Filter = "MSCustomsDate >= '" + DateTimePicker1.Text + "'and MSCustomsDate <='" + DateTimePicker2.Text + "'and MSVoucherType ='Purchase'and MSBranch ='" + BranchCmb.Text + "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
+                    TransactionSingleTBLBindingSource.Filter = "MSCustomsDate >= '" + DateTimePicker1.Text + "'and MSCustomsDate <='" + DateTimePicker2.Text + "'and MSVoucherType ='Purchase'and MSBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MSTAXCatShortNo ='Imports Subject To VAT Either Paid At Customs Or Deferred'"
                 End If
                 Dim totto As String = 0
                 Dim lk As Integer
@@ -421,9 +421,9 @@ Partial Public Class TaxFrm
             ' difference from column 14 into column 3.
             If DataGridView1.CurrentRow.Cells.Item(0).Value = "Imports Subject To VAT Accounted For Through Reverse Charge Mechanism" Then
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 End If
                 Dim totb As String = 0
                 Dim ui As Integer
@@ -433,9 +433,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(1).Value = totb
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 End If
                 Dim totbb As String = 0
                 Dim vu As Integer
@@ -445,9 +445,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(2).Value = totbb
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 End If
                 Dim totbv As String = 0
                 Dim st As Integer
@@ -457,9 +457,9 @@ Partial Public Class TaxFrm
                 A11.Text = totbv
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Imports Subject To VAT Accounted For Through Reverse Charge Mechanism'"
                 End If
                 Dim totbg As String = 0
                 Dim rs As Integer
@@ -475,9 +475,9 @@ Partial Public Class TaxFrm
             ' from column 14.
             If DataGridView1.CurrentRow.Cells.Item(0).Value = "Purchases Subject To Domestic Reverse Charge Mechanism" Then
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 End If
 
                 Dim totbh As String = 0
@@ -488,9 +488,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(1).Value = totbh
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 End If
                 Dim totbhb As String = 0
                 Dim ev As Integer
@@ -500,9 +500,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(2).Value = totbhb
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 End If
                 Dim totbph As String = 0
                 Dim eve As Integer
@@ -512,9 +512,9 @@ Partial Public Class TaxFrm
                 A11.Text = totbph
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases Subject To Domestic Reverse Charge Mechanism'"
                 End If
                 Dim totbphv As String = 0
                 Dim ws As Integer
@@ -532,9 +532,9 @@ Partial Public Class TaxFrm
             If DataGridView1.CurrentRow.Cells.Item(0).Value = "Zero Rated Purchases" Then
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 End If
                 Dim totbp As String = 0
                 Dim wr As Integer
@@ -544,9 +544,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(1).Value = totbp
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Standard Rated Domestic Purchases'and MTaxClass <>'" & ProfitMarginCmb.Text & "'and MTaxClass <>'EXEMPT'and MTaxPer ='" & Val(0) & "'"
                 End If
                 Dim totbpd As String = 0
                 Dim yu As Integer
@@ -562,9 +562,9 @@ Partial Public Class TaxFrm
                 If CheckBox6.Checked = True Then
                     ' As with exempt sales, lines are picked out by the EXEMPT class with a rate
                     ' of 0, whichever of the two categories they carry.
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + PurchaseCombo.Text + "' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + PurchaseCombo.Text.Replace("'", "''") + "' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Purchase' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Purchase' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 End If
 
                 Dim totbp As String = 0
@@ -576,9 +576,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(1).Value = totbp
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + PurchaseRtnCmb.Text + "' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherName = '" + PurchaseRtnCmb.Text.Replace("'", "''") + "' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Purchase Return' AND MBranch = '" + BranchCmb.Text + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "' AND MDate <= '" + DateTimePicker2.Text + "' AND MVoucherType = 'Purchase Return' AND MBranch = '" + BranchCmb.Text.Replace("'", "''") + "' AND (MTAXCatShortNo = 'Standard Rated Domestic Purchases' OR MTAXCatShortNo = 'Exempt Purchases') AND MTaxClass <> '" + ProfitMarginCmb.Text + "' AND MTaxClass = 'EXEMPT' AND MTaxPer = 0"
                 End If
 
                 Dim totby As String = 0
@@ -594,9 +594,9 @@ Partial Public Class TaxFrm
             If DataGridView1.CurrentRow.Cells.Item(0).Value = "Purchases From Non Registered Supplier" Then
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseCombo.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
                 End If
                 Dim totprov As String = 0
                 Dim de As Integer
@@ -606,9 +606,9 @@ Partial Public Class TaxFrm
                 DataGridView1.CurrentRow.Cells(1).Value = totprov
 
                 If CheckBox6.Checked = True Then
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text + "'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherName ='" + PurchaseRtnCmb.Text.Replace("'", "''") + "'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
                 Else
-                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
+                    TransactionsTBLBindingSource.Filter = "MDate >= '" + DateTimePicker1.Text + "'and MDate <='" + DateTimePicker2.Text + "'and MVoucherType ='Purchase Return'and MBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and MTAXCatShortNo ='Purchases From Non Registered Supplier'"
                 End If
                 Dim totprsd As String = 0
                 Dim ty As Integer
@@ -644,9 +644,9 @@ Partial Public Class TaxFrm
             ' 7 gives the amount in column 1 and column 9 the tax in column 2.
             If DataGridView2.CurrentRow.Cells.Item(0).Value = "Standard Rated Domestic" Then
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
                 End If
                 Dim total As String = 0
                 Dim [of] As Integer
@@ -659,9 +659,9 @@ Partial Public Class TaxFrm
                 ' The same filter is set again, so columns 1 and 2 come from the same payment
                 ' rows.
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Domestic'"
                 End If
                 Dim totj As String = 0
                 Dim dh As Integer
@@ -673,9 +673,9 @@ Partial Public Class TaxFrm
 
             If DataGridView2.CurrentRow.Cells.Item(0).Value = "Standard Rated Import" Then
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Import'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Import'"
                 End If
                 Dim totgh As String = 0
                 Dim tr As Integer
@@ -686,9 +686,9 @@ Partial Public Class TaxFrm
 
 
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Import'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Standard Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Standard Rated Import'"
                 End If
                 Dim totgj As String = 0
                 Dim tn As Integer
@@ -703,9 +703,9 @@ Partial Public Class TaxFrm
             ' row to be filled.
             If DataGridView2.CurrentRow.Cells.Item(0).Value = "Zero Rated Demestic" Then
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
                 End If
                 Dim totgh As String = 0
                 Dim tr As Integer
@@ -716,9 +716,9 @@ Partial Public Class TaxFrm
 
 
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Demestic'"
                 End If
                 Dim totgj As String = 0
                 Dim tn As Integer
@@ -730,9 +730,9 @@ Partial Public Class TaxFrm
 
             If DataGridView2.CurrentRow.Cells.Item(0).Value = "Zero Rated Import" Then
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Import'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Import'"
                 End If
                 Dim totgh As String = 0
                 Dim tr As Integer
@@ -743,9 +743,9 @@ Partial Public Class TaxFrm
 
 
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Import'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Zero Rated Import'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Zero Rated Import'"
                 End If
                 Dim totgj As String = 0
                 Dim tn As Integer
@@ -757,9 +757,9 @@ Partial Public Class TaxFrm
 
             If DataGridView2.CurrentRow.Cells.Item(0).Value = "Exempted" Then
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Exempted'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Exempted'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Exempted'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Exempted'"
                 End If
 
                 Dim totgh As String = 0
@@ -770,9 +770,9 @@ Partial Public Class TaxFrm
                 Next
                 DataGridView2.CurrentRow.Cells(1).Value = totgh
                 If CheckBox6.Checked = True Then
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text + "'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Exempted'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherName ='" + PaymentCmb.Text.Replace("'", "''") + "'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Exempted'"
                 Else
-                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text + "'and LedTAXCatShortNo ='Exempted'"
+                    LedgerVoucherTBLBindingSource.Filter = "LedSinVoucherDate >= '" + DateTimePicker1.Text + "'and LedSinVoucherDate <='" + DateTimePicker2.Text + "'and LedSinVoucherType ='Payment'and LedSinBranch ='" + BranchCmb.Text.Replace("'", "''") + "'and LedTAXCatShortNo ='Exempted'"
                 End If
                 Dim totgj As String = 0
                 Dim tn As Integer

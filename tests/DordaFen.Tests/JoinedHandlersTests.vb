@@ -375,4 +375,32 @@ Public Class JoinedHandlersTests
         frm.Close()
     End Sub
 
+    ' H1: a branch whose name holds an apostrophe gets its VAT return and its payment category's view.
+    <Fact>
+    Public Sub H1_VatReturnPaymentViewOfABranchWithAnApostrophe()
+        Dim day = New Date(2001, 1, 1).AddDays(New Random().Next(3000))
+        Dim ledger = Unique("H1 Expense")
+        Dim shop = Unique("H1 O'Hara")
+        Exec("INSERT INTO BranchHeadTbl (BranchName) VALUES (@b)", "@b", shop)
+        Exec("INSERT INTO LedgerVoucherTBL (LedSinVoucherName, LedSinVoucherType, LedSinBranch, LedSinVoucherNo, LedSinVoucherDate, LedSinSno, LedSinDebitLedger, LedSinCreditLedger, LedSinAmount, LedSinUser, LedTAXCatShortNo) VALUES ('Payment', 'Payment', @b, 1, @d, 1, @l, 'Cash', 40, @u, 'Standard Rated Domestic')",
+             "@b", shop, "@d", day, "@l", ledger, "@u", User)
+        Dim main = OpenMain()
+        main.TAXReportToolStripMenuItem.PerformClick()
+        Dim frm = Forms.TaxFrm
+        Pump(1)
+        frm.BranchCmb.SelectedIndex = frm.BranchCmb.FindStringExact(shop)
+        frm.DateTimePicker1.Value = day
+        frm.DateTimePicker2.Value = day
+        frm.ViewReport.PerformClick()
+        Pump(0.5)
+        Dim row = frm.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Standard Rated Domestic")
+        frm.DataGridView2.CurrentCell = row.Cells(0)
+        frm.pvtemplatescmb.Text = "Standard"
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.DataGridView2, {New DataGridViewCellEventArgs(frm.DataGridView2.Columns("ViewPY").Index, row.Index)})
+        Pump(1)
+        Assert.Empty(Messages)
+        Assert.Equal(ledger, CStr(Assert.Single(Exported(frm.ReportViewer2.LocalReport, "Table"))("LedSinDebitLedger")))
+        frm.Close()
+    End Sub
+
 End Class
