@@ -258,9 +258,10 @@ Partial Public Class QuickNewItemFrm
 
     Private Sub UnitNameBigger_TextChanged(sender As Object, e As EventArgs) Handles UnitNameBigger.TextChanged
         ItemNameBigger.Text = ItemNameTxt.Text & " " & UnitNameBigger.Text
-        ' A barcode is built only while this field is empty, so the first keystroke in the unit
-        ' name sets it. Later keystrokes and a typed barcode are never overwritten.
-        If BarcodeBigger.Text = "" Then
+        ' A barcode is built while this field is empty or still holds the barcode built last
+        ' (kept in its Tag), so it follows each keystroke in the unit name. A typed barcode is
+        ' never overwritten.
+        If BarcodeBigger.Text = "" OrElse BarcodeBigger.Text = BarcodeBigger.Tag Then
             BarcodeBigger.Text = ItemNameTxt.Text & " " & UnitNameBigger.Text
 
             Dim counter As Integer
@@ -280,6 +281,7 @@ Partial Public Class QuickNewItemFrm
             BarcodeBigger.Text = temp
 
             BarcodeBigger.Text = BarcodeBigger.Text.Replace(" ", "")
+            BarcodeBigger.Tag = BarcodeBigger.Text
         End If
 
         ' Empty price boxes are set to "0" so they show a number rather than a blank.
@@ -298,10 +300,10 @@ Partial Public Class QuickNewItemFrm
     End Sub
 
     Private Sub UnitName2nd_TextChanged(sender As Object, e As EventArgs) Handles UnitName2nd.TextChanged
-        ' Same name and barcode generation as for the bigger unit, including the
-        ' fill-only-when-empty rule.
+        ' Same name and barcode generation as for the bigger unit, including the rule that a
+        ' typed barcode is kept.
         ItemName2nd.Text = ItemNameTxt.Text & " " & UnitName2nd.Text
-        If Barcode2nd.Text = "" Then
+        If Barcode2nd.Text = "" OrElse Barcode2nd.Text = Barcode2nd.Tag Then
             Barcode2nd.Text = ItemNameTxt.Text & " " & UnitName2nd.Text
 
 
@@ -319,6 +321,7 @@ Partial Public Class QuickNewItemFrm
             Barcode2nd.Text = temp
 
             Barcode2nd.Text = Barcode2nd.Text.Replace(" ", "")
+            Barcode2nd.Tag = Barcode2nd.Text
         End If
 
         If Cost2nd.Text = "" Then
@@ -340,7 +343,7 @@ Partial Public Class QuickNewItemFrm
     ''' </summary>
     Private Sub UnitName3rd_TextChanged(sender As Object, e As EventArgs) Handles UnitName3rd.TextChanged
         ItemName3rd.Text = ItemNameTxt.Text & " " & UnitName3rd.Text
-        If Barcode3rd.Text = "" Then
+        If Barcode3rd.Text = "" OrElse Barcode3rd.Text = Barcode3rd.Tag Then
             Barcode3rd.Text = ItemNameTxt.Text & " " & UnitName3rd.Text
 
             Dim counter As Integer
@@ -357,6 +360,7 @@ Partial Public Class QuickNewItemFrm
             Barcode3rd.Text = temp
 
             Barcode3rd.Text = Barcode3rd.Text.Replace(" ", "")
+            Barcode3rd.Tag = Barcode3rd.Text
         End If
 
         If Cost3rd.Text = "" Then
@@ -378,7 +382,7 @@ Partial Public Class QuickNewItemFrm
     ''' </summary>
     Private Sub UnitName4th_TextChanged(sender As Object, e As EventArgs) Handles UnitName4th.TextChanged
         ItemName4th.Text = ItemNameTxt.Text & " " & UnitName4th.Text
-        If Barcode4th.Text = "" Then
+        If Barcode4th.Text = "" OrElse Barcode4th.Text = Barcode4th.Tag Then
             Barcode4th.Text = ItemNameTxt.Text & " " & UnitName4th.Text
 
             Dim counter As Integer
@@ -395,6 +399,7 @@ Partial Public Class QuickNewItemFrm
             Barcode4th.Text = temp
 
             Barcode4th.Text = Barcode4th.Text.Replace(" ", "")
+            Barcode4th.Tag = Barcode4th.Text
         End If
 
         If Cost4th.Text = "" Then

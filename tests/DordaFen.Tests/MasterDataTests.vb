@@ -600,4 +600,26 @@ Public Class MasterDataTests
         If frm.Visible Then frm.Close()
     End Sub
 
+    ' B2: a unit name typed key by key gives the conversion barcode the whole name; a typed barcode
+    ' is kept.
+    <Fact>
+    Public Sub B2_QuickItemConversionBarcodeFollowsTheTypedUnitName()
+        OpenMain()
+        Dim frm = Global.DordaFen.My.MyProject.Forms.QuickNewItemFrm
+        frm.SearchModeTxt.Text = "Item Name Search"
+        frm.Show()
+        frm.TopMost = True
+        Pump(1)
+        Dim code = Unique("Q").Replace(" ", "")
+        frm.ItemNameTxt.Text = "Quick " & code
+        For Each typed In {"B", "Bo", "Box"}
+            frm.UnitNameBigger.Text = typed
+        Next
+        Assert.Equal("Quick" & code & "Box", frm.BarcodeBigger.Text)
+        frm.Barcode2nd.Text = "OWN" & code
+        frm.UnitName2nd.Text = "Pc"
+        Assert.Equal("OWN" & code, frm.Barcode2nd.Text)
+        If frm.Visible Then frm.Close()
+    End Sub
+
 End Class
