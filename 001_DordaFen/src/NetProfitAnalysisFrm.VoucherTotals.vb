@@ -8,10 +8,6 @@ Partial Public Class NetProfitAnalysisFrm
     ''' each result panel whose permission for the current user reads "Block".
     ''' </summary>
     Private Sub NetProfitAnalysisFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This changes the short date format for every program run by the current Windows user,
-        ' not only this form. The row filters below compare dates as text from
-        ' DateTimePicker1.Text and DateTimePicker2.Text, so they depend on this format.
-        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         ' The connection string is read from Form1 at run time and must be set before Fill, or the
         ' adapter uses whatever string it was built with.
         Me.BranchHeadTblTableAdapter.Connection.ConnectionString = Form1.DTConText.Text

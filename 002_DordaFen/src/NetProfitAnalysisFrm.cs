@@ -2,7 +2,6 @@ using System;
 using System.Data;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using Microsoft.Win32;
 using System.Windows.Forms;
 
 namespace DordaFen
@@ -11,8 +10,6 @@ namespace DordaFen
     {
         private void NetProfitAnalysisFrm_Load(object sender, EventArgs e)
         {
-            Registry.SetValue(@"HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy");
-
             BranchHeadTblTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
 
             BranchHeadTblTableAdapter.Fill(DordaFenDBDataSet.BranchHeadTbl);

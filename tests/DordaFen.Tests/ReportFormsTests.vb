@@ -137,4 +137,23 @@ Public Class ReportFormsTests
             Pump(0.3)
         End Try
     End Sub
+
+    ' F9: opening Net Profit Analysis leaves the user's own short date format (a Windows setting
+    ' every program reads) as the user set it.
+    <Fact>
+    Public Sub NetProfitAnalysisKeepsTheUsersShortDateFormat()
+        Const key = "HKEY_CURRENT_USER\Control Panel\International"
+        Dim main = OpenMain()
+        Dim old = Microsoft.Win32.Registry.GetValue(key, "sShortDate", Nothing)
+        Microsoft.Win32.Registry.SetValue(key, "sShortDate", "yyyy-MM-dd")
+        Try
+            main.NetProfitAnalysisToolStripMenuItem.PerformClick()
+            Pump(1)
+            Assert.Equal("yyyy-MM-dd", Microsoft.Win32.Registry.GetValue(key, "sShortDate", Nothing))
+        Finally
+            If old IsNot Nothing Then Microsoft.Win32.Registry.SetValue(key, "sShortDate", old)
+            Global.DordaFen.My.MyProject.Forms.NetProfitAnalysisFrm.Close()
+            Pump(0.3)
+        End Try
+    End Sub
 End Class
