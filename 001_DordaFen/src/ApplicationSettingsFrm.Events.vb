@@ -5,7 +5,6 @@ Partial Class ApplicationSettingsFrm
         CountryListTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         StateListTBLTableAdapter.Fill(DordaFenDBDataSet.StateListTBL)
         CountryListTBLTableAdapter.Fill(DordaFenDBDataSet.CountryListTBL)
-        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         CompanyTBLTableAdapter.Connection.ConnectionString = Form1.DTConText.Text
         CompanyTBLTableAdapter.Fill(DordaFenDBDataSet.CompanyTBL)
         BranchCmb.Text = MdiMainFrm.branchlbl.Text

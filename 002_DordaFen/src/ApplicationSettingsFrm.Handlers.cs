@@ -165,10 +165,6 @@ namespace DordaFen
             this.CountryListTBLTableAdapter.Connection.ConnectionString = My.MyProject.Forms.Form1.DTConText.Text;
             this.StateListTBLTableAdapter.Fill(this.DordaFenDBDataSet.StateListTBL);
             this.CountryListTBLTableAdapter.Fill(this.DordaFenDBDataSet.CountryListTBL);
-            // This writes the current user's Windows short-date format as dd/MM/yyyy on every
-            // load, which changes date display for the whole user session and not just this
-            // program.
-            Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\\Control Panel\\International", "sShortDate", "dd/MM/yyyy");
             // The country and state adapters above and the company adapter here all take their
             // connection string from Form1's DTConText before any Fill, so every Fill on this form
             // runs against the same database.

@@ -46,6 +46,25 @@ Public Class SettingsFormsTests
         End Try
     End Sub
 
+    ' Settings > Application Settings leaves the user's own short date format (a Windows setting
+    ' every program reads) as the user set it.
+    <Fact>
+    Public Sub ApplicationSettingsKeepsTheUsersShortDateFormat()
+        Const key = "HKEY_CURRENT_USER\Control Panel\International"
+        Dim main = OpenMain()
+        Dim old = Microsoft.Win32.Registry.GetValue(key, "sShortDate", Nothing)
+        Microsoft.Win32.Registry.SetValue(key, "sShortDate", "yyyy-MM-dd")
+        Dim frm = Global.DordaFen.My.MyProject.Forms.ApplicationSettingsFrm
+        Try
+            main.ApplicationSettingsToolStripMenuItem.PerformClick()
+            Pump(2, Function() frm.Visible)
+            Assert.Equal("yyyy-MM-dd", Microsoft.Win32.Registry.GetValue(key, "sShortDate", Nothing))
+        Finally
+            If old IsNot Nothing Then Microsoft.Win32.Registry.SetValue(key, "sShortDate", old)
+            frm.Close()
+        End Try
+    End Sub
+
     ' Settings > Application Settings on an install without its settings files (AutoBackup.dll,
     ' AppInterface.dll, ASCheck.dll, EditableCost.dll): the General and Stock tabs open, each
     ' missing file leaving its box as it is.
