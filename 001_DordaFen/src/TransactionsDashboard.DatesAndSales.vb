@@ -96,13 +96,12 @@ Partial Public Class TransactionsDashboard
         cmd = con.CreateCommand
         cmd.CommandType = CommandType.Text
         Dim name99 As String
-        ' The dates go into the SQL as MM/dd/yyyy literals, which the server reads under the
-        ' session's date format. That format must be month-day-year for the range to come out as
-        ' intended.
+        ' The dates go in as date values without their time of day, so the server's date format
+        ' setting does not affect them.
         name99 = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and " & _
-          "MSVoucherType = 'Sales' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
+          "MSVoucherType = 'Sales' and MSDate between @StartDate And @EndDate"
         cmd.CommandText = name99
-        cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        AddDashboardParameters(cmd)
         cmd.ExecuteNonQuery()
         Dim rdr3 As SqlDataReader
         ' SUM with no GROUP BY always returns one row. When nothing matches, the value is NULL,
@@ -134,9 +133,9 @@ Partial Public Class TransactionsDashboard
         ' The payment-mode totals are separate queries, so they add up to the overall total only
         ' when every sale has one of these four modes.
         name2 = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and " & _
-          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Cash' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
+          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Cash' and MSDate between @StartDate And @EndDate"
         cmd.CommandText = name2
-        cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        AddDashboardParameters(cmd)
         cmd.ExecuteNonQuery()
         Dim rdr99 As SqlDataReader
         rdr99 = cmd.ExecuteReader()
@@ -162,9 +161,9 @@ Partial Public Class TransactionsDashboard
         cmd.CommandType = CommandType.Text
         Dim name999 As String
         name999 = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and " & _
-          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Bank' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
+          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Bank' and MSDate between @StartDate And @EndDate"
         cmd.CommandText = name999
-        cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        AddDashboardParameters(cmd)
         cmd.ExecuteNonQuery()
         Dim rdr9 As SqlDataReader
         rdr9 = cmd.ExecuteReader()
@@ -191,9 +190,9 @@ Partial Public Class TransactionsDashboard
         cmd.CommandType = CommandType.Text
         Dim name09 As String
         name09 = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and " & _
-          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Credit' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
+          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Credit' and MSDate between @StartDate And @EndDate"
         cmd.CommandText = name09
-        cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        AddDashboardParameters(cmd)
         cmd.ExecuteNonQuery()
         Dim rdr09 As SqlDataReader
         rdr09 = cmd.ExecuteReader()
@@ -221,9 +220,9 @@ Partial Public Class TransactionsDashboard
         cmd.CommandType = CommandType.Text
         Dim name09s As String
         name09s = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and " & _
-          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Mixed' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
+          "MSVoucherType = 'Sales' and MSModeOfPayment = 'Mixed' and MSDate between @StartDate And @EndDate"
         cmd.CommandText = name09s
-        cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+        AddDashboardParameters(cmd)
         cmd.ExecuteNonQuery()
         Dim rdr09s As SqlDataReader
         rdr09s = cmd.ExecuteReader()
@@ -251,8 +250,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         ' COUNT never returns NULL, so with no matching sales the label shows "0".
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE " & _
-            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
-        cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSDate between @StartDate And @EndDate"
+        AddDashboardParameters(cndcmd)
         cndcmd.ExecuteNonQuery()
         Dim SVender As SqlDataReader
         SVender = cndcmd.ExecuteReader
@@ -273,8 +272,8 @@ Partial Public Class TransactionsDashboard
         ' The status must match exactly. Documents with any other status appear only in the total
         ' count.
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE " & _
-            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSProcessStatus = 'Imported' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
-        cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSProcessStatus = 'Imported' and MSDate between @StartDate And @EndDate"
+        AddDashboardParameters(cndcmd)
         cndcmd.ExecuteNonQuery()
         Dim SVender2 As SqlDataReader
         SVender2 = cndcmd.ExecuteReader
@@ -294,8 +293,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         ' Matches only the exact text 'Non Imported'.
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE " & _
-            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSProcessStatus = 'Non Imported' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
-        cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSProcessStatus = 'Non Imported' and MSDate between @StartDate And @EndDate"
+        AddDashboardParameters(cndcmd)
         cndcmd.ExecuteNonQuery()
         Dim SVender4 As SqlDataReader
         SVender4 = cndcmd.ExecuteReader
@@ -315,8 +314,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         ' Matches only the exact text 'Partially Imported'.
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE " & _
-            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSProcessStatus = 'Partially Imported' and MSDate between '" & StartDate.Value.ToString("MM/dd/yyyy") & "' And '" & EndDate.Value.ToString("MM/dd/yyyy") & "'"
-        cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
+            "MSBranch = @Branch and MSVoucherType = 'Sales' and MSProcessStatus = 'Partially Imported' and MSDate between @StartDate And @EndDate"
+        AddDashboardParameters(cndcmd)
         cndcmd.ExecuteNonQuery()
         Dim SVender7 As SqlDataReader
         SVender7 = cndcmd.ExecuteReader

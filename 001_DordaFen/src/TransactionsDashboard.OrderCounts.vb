@@ -24,10 +24,10 @@ Partial Public Class TransactionsDashboard
         ' SUM returns one row with NULL when nothing matches, not zero rows.
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Sales Order' and MSDate between @StartDate And @EndDate"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        ' The dates go in as MM/dd/yyyy text, so the time of day is dropped. BETWEEN includes both
-        ' end dates.
-        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        ' The dates go in as date values without their time of day, so the server's date format
+        ' setting does not affect them. BETWEEN includes both end dates.
+        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim dr1 As SqlDataReader = cmd.ExecuteReader()
         Dim str1 As String
@@ -56,8 +56,8 @@ Partial Public Class TransactionsDashboard
         ' range have this status.
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Sales Order' and MSProcessStatus = 'Imported' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr1a As SqlDataReader = cndcmd.ExecuteReader()
         Dim co1a
@@ -78,8 +78,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Sales Order' and MSProcessStatus = 'Non Imported' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr1b As SqlDataReader = cndcmd.ExecuteReader()
         Dim co1b
@@ -97,8 +97,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Sales Order' and MSProcessStatus = 'Partially Imported' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr1c As SqlDataReader = cndcmd.ExecuteReader()
         Dim co1c
@@ -127,8 +127,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandType = CommandType.Text
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Job Card' and MSDate between @StartDate And @EndDate"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim dr1 As SqlDataReader = cmd.ExecuteReader()
         Dim str1 As String
@@ -149,8 +149,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Job Card' and MSProcessStatus = 'Imported' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr2a As SqlDataReader = cndcmd.ExecuteReader()
         Dim co2a
@@ -168,8 +168,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Job Card' and MSProcessStatus = 'Non Imported' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr2b As SqlDataReader = cndcmd.ExecuteReader()
         Dim co2b
@@ -187,8 +187,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Job Card' and MSProcessStatus = 'Partially Imported' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr2c As SqlDataReader = cndcmd.ExecuteReader()
         Dim co2c
@@ -217,8 +217,8 @@ Partial Public Class TransactionsDashboard
         ' The counts here cover all statuses, unlike the sales order and job card counts.
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Stock Adjustment IN' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr3a As SqlDataReader = cndcmd.ExecuteReader()
         Dim co3a
@@ -237,8 +237,8 @@ Partial Public Class TransactionsDashboard
         ' An empty range shows a value of 0 here, the same as the sales order total.
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Stock Adjustment IN' and MSDate between @StartDate And @EndDate"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim dr3b As SqlDataReader = cmd.ExecuteReader()
         Dim str1a As String
@@ -259,8 +259,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandType = CommandType.Text
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Stock Adjustment OUT' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr4a As SqlDataReader = cndcmd.ExecuteReader()
         Dim co4a
@@ -278,8 +278,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandType = CommandType.Text
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Stock Adjustment OUT' and MSDate between @StartDate And @EndDate"
         cmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim dr4b As SqlDataReader = cmd.ExecuteReader()
         Dim str4a As String
@@ -312,8 +312,8 @@ Partial Public Class TransactionsDashboard
         ' succeeds.
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @Branch and MSVoucherType = 'Production' and MSDate between @StartDate And @EndDate"
         cndcmd.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim dr6a As SqlDataReader = cndcmd.ExecuteReader()
         Dim co6a

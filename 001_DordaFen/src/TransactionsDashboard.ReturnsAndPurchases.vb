@@ -5,8 +5,8 @@ Partial Public Class TransactionsDashboard
 
     Private Sub AddDashboardParameters(command As SqlCommand)
         command.Parameters.AddWithValue("@Branch", MdiMainFrm.branchlbl.Text)
-        command.Parameters.AddWithValue("@StartDate", StartDate.Value.ToString("MM/dd/yyyy"))
-        command.Parameters.AddWithValue("@EndDate", EndDate.Value.ToString("MM/dd/yyyy"))
+        command.Parameters.AddWithValue("@StartDate", StartDate.Value.Date)
+        command.Parameters.AddWithValue("@EndDate", EndDate.Value.Date)
     End Sub
 
     Private Sub SrtnBtn_Click(sender As Object, e As EventArgs) Handles SrtnBtn.Click

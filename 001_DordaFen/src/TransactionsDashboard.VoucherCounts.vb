@@ -106,8 +106,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(LedSinAmount) FROM LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'Contra' and LedSinVoucherDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -128,8 +128,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(LedSinID) From LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'Contra' and LedSinVoucherDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -150,8 +150,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(LedSinAmount) FROM LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'Journal' and LedSinVoucherDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -172,8 +172,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(LedSinID) From LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'Journal' and LedSinVoucherDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -196,8 +196,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(LedSinAmount) FROM LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'JournalAdv' and LedSinVoucherDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -218,8 +218,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(LedSinID) From LedgerVoucherTBL WHERE LedSinBranch = @branch" &
                 " and LedSinVoucherType = 'JournalAdv' and LedSinVoucherDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -250,8 +250,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @branch" &
                 " and MSVoucherType = 'Quotation' and MSDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -273,8 +273,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Quotation' and MSProcessStatus = 'Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -293,8 +293,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Quotation' and MSProcessStatus = 'Non Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos1 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos1 As Object
@@ -313,8 +313,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Quotation' and MSProcessStatus = 'Partially Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos2 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos2 As Object
@@ -339,8 +339,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @branch" &
                 " and MSVoucherType = 'Delivery Note' and MSDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -361,8 +361,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Delivery Note' and MSProcessStatus = 'Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -381,8 +381,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Delivery Note' and MSProcessStatus = 'Non Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos1 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos1 As Object
@@ -401,8 +401,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Delivery Note' and MSProcessStatus = 'Partially Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos2 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos2 As Object
@@ -427,8 +427,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @branch" &
                 " and MSVoucherType = 'Receipt Note' and MSDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -449,8 +449,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Receipt Note' and MSProcessStatus = 'Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -469,8 +469,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Receipt Note' and MSProcessStatus = 'Non Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos1 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos1 As Object
@@ -489,8 +489,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Receipt Note' and MSProcessStatus = 'Partially Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos2 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos2 As Object
@@ -515,8 +515,8 @@ Partial Public Class TransactionsDashboard
         cmd.CommandText = "SELECT SUM(MSNetTotal) FROM TransactionSingleTBL WHERE MSBranch = @branch" &
                 " and MSVoucherType = 'Purchase Order' and MSDate between @start And @end"
         cmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cmd.ExecuteNonQuery()
         Dim arslt As SqlDataReader = cmd.ExecuteReader
         Dim astr As String
@@ -537,8 +537,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Purchase Order' and MSProcessStatus = 'Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos As SqlDataReader = cndcmd.ExecuteReader
         Dim anos As Object
@@ -557,8 +557,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Purchase Order' and MSProcessStatus = 'Non Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos1 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos1 As Object
@@ -577,8 +577,8 @@ Partial Public Class TransactionsDashboard
         cndcmd.CommandText = "Select COUNT(MSID) From TransactionSingleTBL WHERE MSBranch = @branch" &
                " and MSVoucherType = 'Purchase Order' and MSProcessStatus = 'Partially Imported' and MSDate between @start And @end"
         cndcmd.Parameters.AddWithValue("@branch", MdiMainFrm.branchlbl.Text)
-        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.ToString("MM/dd/yyyy"))
-        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.ToString("MM/dd/yyyy"))
+        cndcmd.Parameters.AddWithValue("@start", Me.StartDate.Value.Date)
+        cndcmd.Parameters.AddWithValue("@end", Me.EndDate.Value.Date)
         cndcmd.ExecuteNonQuery()
         Dim arnos2 As SqlDataReader = cndcmd.ExecuteReader
         Dim anos2 As Object

@@ -85,6 +85,31 @@ Public Class BusinessTests
         frm.Close()
     End Sub
 
+    ' J2 for a user whose regional date separator is not a slash (Hungarian "2026. 12. 18."): the
+    ' dashboard still totals the period's sales.
+    <Fact>
+    Public Sub J2_TransactionsDashboardTotalsUnderAnotherDateSeparator()
+        Dim day = QuietDay()
+        Scalar("INSERT INTO TransactionSingleTBL (MSDate, MSBranch, MSVoucherName, MSVoucherType, MSInvNo, MSNetTotal, MSModeOfPayment) VALUES (@p0, @p1, 'Sales', 'Sales', @p2, 200, 'Cash')", day, Branch, New Random().Next(700000, 999999))
+        Dim main = OpenMain()
+        main.TransactionsDashboardToolStripMenuItem.PerformClick()
+        Pump(1)
+        Dim frm = Global.DordaFen.My.MyProject.Forms.TransactionsDashboard
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hu-HU")
+            frm.StartDate.Value = day
+            frm.EndDate.Value = day
+            frm.TransactionCalc.PerformClick()
+            Pump(0.5)
+            Assert.Equal(200D, CDec(frm.DashSales.Text))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            frm.Close()
+        End Try
+        Assert.Empty(Errors)
+    End Sub
+
     ' J3: Dashboard > Branch Summary sums each branch's sales of the period into its row: total,
     ' cash part and profit.
     <Fact>
