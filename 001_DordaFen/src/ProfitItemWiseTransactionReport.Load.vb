@@ -180,8 +180,9 @@ L0:
                 ' Total profit is unit profit times the quantity in column 27. For example, 35 × 4
                 ' = 140.
                 TransactionsTBLDataGridView.Rows(I).Cells(51).Value = TransactionsTBLDataGridView.Rows(I).Cells(50).Value * TransactionsTBLDataGridView.Rows(I).Cells(27).Value
-                ' Margin is reset to 0 rather than derived.
-                TransactionsTBLDataGridView.Rows(I).Cells(52).Value = 0
+                ' Margin is unit profit over cost in percent, as the voucher saves it, and 100 when the
+                ' cost is 0. For example, 35 / 60 × 100 = 58.33.
+                TransactionsTBLDataGridView.Rows(I).Cells(52).Value = If(TransactionsTBLDataGridView.Rows(I).Cells(49).Value = 0, 100, TransactionsTBLDataGridView.Rows(I).Cells(50).Value / TransactionsTBLDataGridView.Rows(I).Cells(49).Value * 100)
             End If
             If CostingCmb.Text = "Average Cost" Then
                 ' Average cost comes from column 64. The profit steps match the last purchase
@@ -189,7 +190,7 @@ L0:
                 TransactionsTBLDataGridView.Rows(I).Cells(49).Value = TransactionsTBLDataGridView.Rows(I).Cells(64).Value
                 TransactionsTBLDataGridView.Rows(I).Cells(50).Value = TransactionsTBLDataGridView.Rows(I).Cells(28).Value - TransactionsTBLDataGridView.Rows(I).Cells(30).Value - TransactionsTBLDataGridView.Rows(I).Cells(49).Value
                 TransactionsTBLDataGridView.Rows(I).Cells(51).Value = TransactionsTBLDataGridView.Rows(I).Cells(50).Value * TransactionsTBLDataGridView.Rows(I).Cells(27).Value
-                TransactionsTBLDataGridView.Rows(I).Cells(52).Value = 0
+                TransactionsTBLDataGridView.Rows(I).Cells(52).Value = If(TransactionsTBLDataGridView.Rows(I).Cells(49).Value = 0, 100, TransactionsTBLDataGridView.Rows(I).Cells(50).Value / TransactionsTBLDataGridView.Rows(I).Cells(49).Value * 100)
             End If
             If CostingCmb.Text = "Landed Cost" Then
                 ' Landed cost comes from column 66. The profit steps match the last purchase
@@ -197,7 +198,7 @@ L0:
                 TransactionsTBLDataGridView.Rows(I).Cells(49).Value = TransactionsTBLDataGridView.Rows(I).Cells(66).Value
                 TransactionsTBLDataGridView.Rows(I).Cells(50).Value = TransactionsTBLDataGridView.Rows(I).Cells(28).Value - TransactionsTBLDataGridView.Rows(I).Cells(30).Value - TransactionsTBLDataGridView.Rows(I).Cells(49).Value
                 TransactionsTBLDataGridView.Rows(I).Cells(51).Value = TransactionsTBLDataGridView.Rows(I).Cells(50).Value * TransactionsTBLDataGridView.Rows(I).Cells(27).Value
-                TransactionsTBLDataGridView.Rows(I).Cells(52).Value = 0
+                TransactionsTBLDataGridView.Rows(I).Cells(52).Value = If(TransactionsTBLDataGridView.Rows(I).Cells(49).Value = 0, 100, TransactionsTBLDataGridView.Rows(I).Cells(50).Value / TransactionsTBLDataGridView.Rows(I).Cells(49).Value * 100)
             End If
         Next
     End Function
